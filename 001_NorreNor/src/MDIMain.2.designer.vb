@@ -1,0 +1,54 @@
+Partial Class MDIMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ContentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndexToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintPreviewToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolStripStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents PrintToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents NewToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OpenToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents mdiCases As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mdiCaseCreation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmAdministration As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmDegree As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmCLocations As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmCtype As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmJudges As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmAppearance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmAgency As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmISecrutity As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmIHearing As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmHearing As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSchedule As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmISearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÈÍËÚäÇáãÔÇÑßíäToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmParticipants As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmCaseClass As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmPartyType As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmCaseStatus As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmAlert As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmAlertSetup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmCaseType As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsmOffice As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents tspDeleteCase As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tmrAlert As System.Windows.Forms.Timer
+    Friend WithEvents tstrCreateCase As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tstrHearing As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tstrSchduel As System.Windows.Forms.ToolStripButton
+End Class

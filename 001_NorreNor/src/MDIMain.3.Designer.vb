@@ -1,0 +1,53 @@
+Partial Class MDIMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tstrCaseSearch As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RegisterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmUnlinkCase As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmShortCut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents روابطسريعةToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LinkoneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LinktoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmBackUpRestore As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmClientReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmBaseExpSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmOfficeExpens As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmOfficeExpSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSSlbl As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TSSUser As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tsmUsers As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tmrRandomHelp As System.Windows.Forms.Timer
+    Friend WithEvents NotifyIconTips As System.Windows.Forms.NotifyIcon
+    Friend WithEvents SuperMarquee1 As MarqueControl.Controls.SuperMarquee
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents SuperMarquee_Hints As MarqueControl.Controls.SuperMarquee
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblUserLogged As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TextElement1 As MarqueControl.Entity.TextElement
+    Friend WithEvents TextElement3 As MarqueControl.Entity.TextElement
+    Friend WithEvents TextElement4 As MarqueControl.Entity.TextElement
+    Friend WithEvents tsmHelpFiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmConnString As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmDepartment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmNoneCases As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmContracts As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmDepGovProc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmOptSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextElement2 As MarqueControl.Entity.TextElement
+    Friend WithEvents TestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSecurity As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmRates As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmCompanies As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmCompanyCreation As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,50 @@
+Partial Class MajorDashBoard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BunifuCards25 As Bunifu.Framework.UI.BunifuCards
+    Friend WithEvents CC_Money_Cum As LiveCharts.WinForms.CartesianChart
+    Friend WithEvents GunaLabel26 As Guna.UI.WinForms.GunaLabel
+    Friend WithEvents BunifuCards27 As Bunifu.Framework.UI.BunifuCards
+    Friend WithEvents CC_Balance_CUM_Out As LiveCharts.WinForms.CartesianChart
+    Friend WithEvents GunaLabel38 As Guna.UI.WinForms.GunaLabel
+    Friend WithEvents BunifuCards26 As Bunifu.Framework.UI.BunifuCards
+    Friend WithEvents CC_Balance_CUM_IN As LiveCharts.WinForms.CartesianChart
+    Friend WithEvents GunaLabel28 As Guna.UI.WinForms.GunaLabel
+    Friend WithEvents Guna2Panel7 As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents Reset_Home_Summary As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents GunaElipsePanel13 As Guna.UI.WinForms.GunaElipsePanel
+    Friend WithEvents GunaAdvenceButton13 As Guna.UI.WinForms.GunaAdvenceButton
+    Friend WithEvents Reset_CC_Cases_Summary As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents Reset_CC_Work_Summary As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents Reset_CC_Summary_Party As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents Reset_CC_Office_Cum As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents Reset_CC_Office_Summary As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents Reset_CC_Money_OverDue As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents Reset_CC_Money_Cum As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents Reset_CC_Balance_IN_Out As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents lbl_Balamce_prof_Money As System.Windows.Forms.Label
+    Friend WithEvents Guna2CirclePictureBox5 As Guna.UI2.WinForms.Guna2CirclePictureBox
+    Friend WithEvents NoOfNotifications_reminder As Guna.UI2.WinForms.Guna2TileButton
+    Friend WithEvents Home_switch_Actual_Planned As Guna.UI2.WinForms.Guna2ToggleSwitch
+    Friend WithEvents tsmConnectionSetting As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnLicense As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents Guna2ToggleSwitch1 As Guna.UI2.WinForms.Guna2ToggleSwitch
+    Friend WithEvents GunaColorTransition1 As Guna.UI.WinForms.GunaColorTransition
+    Friend WithEvents Timer_Fake As System.Windows.Forms.Timer
+    Friend WithEvents tbSchedule As System.Windows.Forms.TabPage
+    Friend WithEvents GunaLabel1 As Guna.UI.WinForms.GunaLabel
+    Friend WithEvents imgReminder As Guna.UI.WinForms.GunaCircleButton
+    Friend WithEvents Guna2Panel8 As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents btnFaceBook As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents Guna2PictureBox3 As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents Guna2PictureBox4 As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents PBNotPaid As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents Guna2PictureBox6 As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents Guna2PictureBox5 As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents MySchdule1 As MySchdule
+    Friend WithEvents tsmAdd_Buy_INV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmAdd_Collect_INV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnAddBills As Guna.UI.WinForms.GunaImageButton
+    Friend WithEvents tsmRewards As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmCase
+    Inherits BaseForm
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmCase
+    Inherits NorreNor.BaseForm
+
+    Friend WithEvents pnl_btn_link_3 As Panel
+    Friend WithEvents GunaAdvenceButton3 As Guna.UI.WinForms.GunaAdvenceButton
+    Friend WithEvents pnl_status_color As Guna.UI.WinForms.GunaPanel
+    Friend WithEvents CtrScreenOpener1 As ctrScreenOpener
+    Friend WithEvents txtLinkedCase As ctrTextBox
+    Friend WithEvents pnl_link_case As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents btn_C_File As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents btn_C_Results As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents btn_C_Subjects As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents btn_C_Hear As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents btn_C_Jury As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents btn_C_Party As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents btn_C_Note As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents btn_C_Related As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents btn_C_Home As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents Guna2Panel2 As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents CtrLabel13 As ctrLabel
+    Friend WithEvents lblCaseOrder As ctrLabel
+    Friend WithEvents CtrLabel12 As ctrLabel
+    Friend WithEvents ToolTip1 As ToolTip
+    Friend WithEvents txtPrevCaseResult As ctrTextBox
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents btnAddHearingOpr As Guna.UI.WinForms.GunaAdvenceButton
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents btnaddHearing As Guna.UI.WinForms.GunaAdvenceButton
+    Friend WithEvents Guna2Panel3 As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents CtrLabel14 As ctrLabel
+    Friend WithEvents chkExeclusive As Guna.UI.WinForms.GunaMediumCheckBox
+    Friend WithEvents btnSave As Guna.UI.WinForms.GunaButton
+    Friend WithEvents tb_Works As TabPage
+    Friend WithEvents BunifuCards1 As Bunifu.Framework.UI.BunifuCards
+    Friend WithEvents CtrLabel10 As ctrLabel
+    Friend WithEvents CtrCaseWork1 As ctrCaseWork
+    Friend WithEvents btn_C_Work As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents tblCaseHeader As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
+    Friend WithEvents CtrOpnerStatus As ctrScreenOpener
+    Friend WithEvents txtOfficeCode As ctrTextBox
+    Friend WithEvents CtrLabel1 As ctrLabel
+    Friend WithEvents CtrLabel3 As ctrLabel
+    Friend WithEvents txtCaseGroup As ctrTextBox
+    Friend WithEvents GunaPanel2 As Guna.UI.WinForms.GunaPanel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents tb_Case_Custom As TabPage
+    Friend WithEvents btn_C_EngCust As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents CtrCustomField1 As ctrCustomField
+    Friend WithEvents UC_ALert_View_Vertical1 As UC_ALert_View_Vertical
+    Friend WithEvents UC_ShowMoneySummary1 As UC_ShowMoneySummary
+    Friend WithEvents UC_FTP_Folders1 As UC_FTP_Folders
+    Friend WithEvents txtCaseValue As ctrTextBox
+    Friend WithEvents CtrLabel15 As ctrLabel
+End Class

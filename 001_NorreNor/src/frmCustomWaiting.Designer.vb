@@ -1,0 +1,56 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmCustomWaiting
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.picLoadingImage = New System.Windows.Forms.PictureBox()
+        CType(Me.picLoadingImage, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'picLoadingImage
+        '
+        Me.picLoadingImage.BackColor = System.Drawing.Color.Transparent
+        Me.picLoadingImage.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.picLoadingImage.Image = My.Resources.Resources.loadingBar
+        Me.picLoadingImage.ImageLocation = ""
+        Me.picLoadingImage.Location = New System.Drawing.Point(257, 99)
+        Me.picLoadingImage.Name = "picLoadingImage"
+        Me.picLoadingImage.Size = New System.Drawing.Size(132, 27)
+        Me.picLoadingImage.TabIndex = 1
+        Me.picLoadingImage.TabStop = False
+        Me.picLoadingImage.WaitOnLoad = True
+        '
+        'frmCustomWaiting
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(494, 198)
+        Me.Controls.Add(Me.picLoadingImage)
+        Me.Name = "frmCustomWaiting"
+        Me.Text = "frmCustomWaiting"
+        CType(Me.picLoadingImage, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents picLoadingImage As PictureBox
+End Class

@@ -1,0 +1,63 @@
+Partial Class frmTrustAccount
+    Inherits NorreNor.BaseForm
+
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents CtrSaveCancle1 As NorreNor.ctrSaveCancle
+    Friend WithEvents grpLocation As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents CtrEditDeleteAdd1 As NorreNor.CtrEditDeleteAdd
+    Friend WithEvents dgvExecutionMethod As NorreNor.ctrDataGridView
+    Friend WithEvents TTip As System.Windows.Forms.ToolTip
+    Friend WithEvents txtAmount As NorreNor.ctrTextBox
+    Friend WithEvents pnl_btnsrh As System.Windows.Forms.Panel
+    Friend WithEvents tblinnergrp As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnSearch As Guna.UI.WinForms.GunaButton
+    Friend WithEvents tblPager As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents CtrRowCounter1 As NorreNor.ctrRowCounter
+    Friend WithEvents btnFirst As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents btnPre As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents lblPageNo As System.Windows.Forms.Label
+    Friend WithEvents btnNext As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents btnLast As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents grpLocationInfo As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents CtrMyLabel5 As NorreNor.ctrMyLabel
+    Friend WithEvents CtrMyLabel9 As NorreNor.ctrMyLabel
+    Friend WithEvents tblNotes As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents txtExpNote As NorreNor.ctrTextBox
+    Friend WithEvents CtrMyLabel3 As NorreNor.ctrMyLabel
+    Friend WithEvents CtrMyLabel10 As NorreNor.ctrMyLabel
+    Friend WithEvents pnl_paymentHeader As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents CtrMyLabel1 As NorreNor.ctrMyLabel
+    Friend WithEvents lblInvbalanceLabel As System.Windows.Forms.Label
+    Friend WithEvents lblTotalCollected As System.Windows.Forms.Label
+    Friend WithEvents cboAccount As NorreNor.ctrComboBox
+    Friend WithEvents txtTransNO As NorreNor.ctrTextBox
+    Friend WithEvents txtRefNo As NorreNor.ctrTextBox
+    Friend WithEvents ctrPaymentNoLabel As NorreNor.ctrMyLabel
+    Friend WithEvents CtrMyLabel2 As NorreNor.ctrMyLabel
+    Friend WithEvents CtrMyLabel7 As NorreNor.ctrMyLabel
+    Friend WithEvents cboUserID As NorreNor.ctrComboBox
+    Friend WithEvents BunifuPages1 As Bunifu.UI.WinForms.BunifuPages
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents pnl_P_Right As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents lblClientWallet As System.Windows.Forms.Label
+    Friend WithEvents pnlIssue As System.Windows.Forms.Panel
+    Friend WithEvents btnSaveAndIssue As Guna.UI.WinForms.GunaButton
+    Friend WithEvents dtpPayDate As Guna.UI.WinForms.GunaDateTimePicker
+    Friend WithEvents cboTransType As NorreNor.ctrComboBox
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblTotalTransfered As Guna.UI.WinForms.GunaLabel
+    Friend WithEvents GunaLabel2 As Guna.UI.WinForms.GunaLabel
+    Friend WithEvents CtrOpenReport1 As NorreNor.ctrOpenReport
+    Friend WithEvents UC_FTP_Folders1 As NorreNor.UC_FTP_Folders
+    Friend WithEvents lblTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents ctrPartyName As NorreNor.ctrUsersLookup
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents btn_I_Add_Payment As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents strPaymentNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dblAmount As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents strPaymentType As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dtmLastUpdateDate As System.Windows.Forms.DataGridViewTextBoxColumn
+
+End Class
