@@ -1,0 +1,31 @@
+' Stand-in for Syncfusion.Windows.Forms.Tools.ProgressBarAdv (Syncfusion is not served by a registry here):
+' a WinForms ProgressBar; the drawing options are kept as plain properties.
+Imports System.Drawing
+Imports System.Windows.Forms
+
+Namespace Syncfusion.Windows.Forms.Tools
+    Public Enum TextAlignment
+        Left
+        Center
+        Right
+    End Enum
+
+    Public Class ProgressBarAdv
+        Inherits ProgressBar
+        Implements System.ComponentModel.ISupportInitialize
+        Public Property BackMultipleColors As Color()
+        Public Property BackSegments As Boolean
+        Public Property CustomText As String
+        Public Property CustomWaitingRender As Boolean
+        Public Property FontColor As Color
+        Public Property ForegroundImage As Image
+        Public Property MultipleColors As Color()
+        Public Property SegmentWidth As Integer
+        Public Property TextAlignment As TextAlignment
+        Public Property WaitingGradientWidth As Integer
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
+End Namespace
