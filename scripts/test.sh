@@ -1,0 +1,42 @@
+#!/usr/bin/env bash
+# Builds the whole solution and runs every test on a clean checkout, installing what is missing
+# (Mono, Xvfb, MariaDB). The tests run under Mono and Xvfb against MariaDB behind the SQL Server stand-in.
+set -euo pipefail
+ROOT=$(cd "$(dirname "$0")/.." && pwd)
+cd "$ROOT"
+export MONO_IOMAP=all
+
+need=()
+command -v mono >/dev/null 2>&1 || need+=(mono-complete)
+command -v xvfb-run >/dev/null 2>&1 || need+=(xvfb xauth)
+command -v mariadbd >/dev/null 2>&1 || command -v mysqld >/dev/null 2>&1 || need+=(mariadb-server mariadb-client)
+if [ ${#need[@]} -gt 0 ]; then
+  apt-get update -qq
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+fi
+
+dotnet build NorreNor.sln -nologo -v q -clp:ErrorsOnly
+
+bash scripts/db-start.sh --fresh
+export NORRENOR_CONNSTRING="Data Source=127.0.0.1,${NORRENOR_SQL_PORT:-14330};Initial Catalog=norrenor;User ID=norrenor;Password=norrenor;Encrypt=false"
+
+PKGS=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')
+RUNNER=$(ls "$PKGS"/xunit.runner.console/2.9.3/tools/net4*/xunit.console.exe | sort | tail -1)
+OUT="$ROOT/.run/test-results.xml"
+mkdir -p "$ROOT/.run"
+set +e
+xvfb-run -a -s "-screen 0 1600x1000x24" mono "$RUNNER" tests/bin/Debug/net48/Tests.dll -parallel none -noshadow -xml "$OUT" "$@"
+rc=$?
+set -e
+python3 - "$OUT" <<'PY'
+import sys, xml.etree.ElementTree as ET
+try:
+    r = ET.parse(sys.argv[1]).getroot()
+except Exception:
+    sys.exit(0)
+p = sum(int(a.get('passed', 0)) for a in r.iter('assembly'))
+f = sum(int(a.get('failed', 0)) + int(a.get('errors', 0)) for a in r.iter('assembly'))
+s = sum(int(a.get('skipped', 0)) for a in r.iter('assembly'))
+print(f"{p} passed, {f} failed, {s} skipped")
+PY
+exit $rc
