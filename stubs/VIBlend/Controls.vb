@@ -1,0 +1,102 @@
+' Stands in for VIBlend's VIBlend.WinForms.Controls (outside library, not served here): each control
+' inherits the nearest WinForms control; the vendor's cosmetic settings are plain properties.
+Imports VIBlend.Utilities
+
+Namespace VIBlend.WinForms.Controls
+
+    Public Enum vTabPageAlignment
+        Top = 0
+        Bottom
+        Left
+        Right
+    End Enum
+
+    Public Enum TabsShape
+        Rectangle = 0
+        Rounded
+        Chrome
+        Trapezoid
+    End Enum
+
+    Public Class vButton
+        Inherits System.Windows.Forms.Button
+        Public Property VIBlendTheme As VIBLEND_THEME
+        Public Property AllowAnimations As Boolean
+        Public Property RoundedCornersMask As Byte = 15
+        Public Property TextAbsolutePosition As Point
+        Public Property UseThemeTextColor As Boolean = True
+        Public Property PaintBorder As Boolean = True
+        Public Property ShowFocusRectangle As Boolean
+        Public Property HighlightTextColor As Color
+        Public Property PressedTextColor As Color
+    End Class
+
+    Public Class vCheckBox
+        Inherits System.Windows.Forms.CheckBox
+        Public Property VIBlendTheme As VIBLEND_THEME
+    End Class
+
+    Public Class vTabControl
+        Inherits System.Windows.Forms.TabControl
+        Public Property VIBlendTheme As VIBLEND_THEME
+        Public Property AllowAnimations As Boolean
+        Public Property TabAlignment As vTabPageAlignment
+        Public Property TabsShape As TabsShape
+        Public Property TabsAreaBackColor As Color
+        Public Property TabsInitialOffset As Integer
+        Public Property TabsSpacing As Integer
+        Public Property TitleHeight As Integer
+    End Class
+
+    Public Class vTabPage
+        Inherits System.Windows.Forms.TabPage
+        Public Property VIBlendTheme As VIBLEND_THEME
+        Public Property TooltipText As String
+            Get
+                Return ToolTipText
+            End Get
+            Set(value As String)
+                ToolTipText = value
+            End Set
+        End Property
+        Public Property ContentBackColor As Color
+        Public Property UseContentBackColor As Boolean
+    End Class
+
+    Public Class vPanel
+        Inherits System.Windows.Forms.Panel
+        Public Property VIBlendTheme As VIBLEND_THEME
+        Public Property AllowAnimations As Boolean
+        Public Property BorderRadius As Integer
+        Public Property CustomScrollersIntersectionColor As Color
+        Public Property Opacity As Single = 1
+        Public Property PanelBorderColor As Color
+    End Class
+
+    Public Class vGroupBox
+        Inherits System.Windows.Forms.GroupBox
+        Public Property VIBlendTheme As VIBLEND_THEME
+        Public Property UseThemeBorderColor As Boolean = True
+        Public Property BorderColor As Color
+    End Class
+
+    ''' <summary>A busy indicator; a ProgressBar keeps its range and value.</summary>
+    Public Class vCircularProgressBar
+        Inherits System.Windows.Forms.ProgressBar
+        Public Property VIBlendTheme As VIBLEND_THEME
+        Public Property AllowAnimations As Boolean
+        Public Property IndicationSpeed As Integer
+        Public Property IndicatorsCount As Integer
+        Public Property UseThemeBackground As Boolean = True
+    End Class
+
+    Public Class ToolTip
+        Inherits System.Windows.Forms.ToolTip
+        Public Sub New()
+        End Sub
+        Public Sub New(container As System.ComponentModel.IContainer)
+            MyBase.New(container)
+        End Sub
+    End Class
+
+End Namespace
