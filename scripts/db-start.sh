@@ -80,7 +80,7 @@ if [ "$FRESH" = 1 ] && [ -f "$RUN/sqlserver.pid" ]; then
 fi
 
 if ! port_open; then
-    if [ ! -f "$STANDIN/SqlServer.exe" ] || [ -n "$(find "$ROOT/stubs/SqlServer" -name '*.vb*' -newer "$STANDIN/SqlServer.exe")" ]; then
+    if [ ! -f "$STANDIN/SqlServer.exe" ] || [ -n "$(find "$ROOT/stubs/SqlServer" -maxdepth 1 -name '*.vb*' -newer "$STANDIN/SqlServer.exe")" ]; then
         echo "db-start: building the SQL Server stand-in"
         dotnet build "$ROOT/stubs/SqlServer/SqlServer.vbproj" -nologo -v:q -o "$STANDIN" >"$RUN/sqlserver-build.log" 2>&1 \
             || { grep -E "error" "$RUN/sqlserver-build.log" | sort -u; exit 1; }
