@@ -5,7 +5,8 @@
 #   scripts/db-start.sh           start both; create and load the database when it is missing
 #   scripts/db-start.sh --fresh   also drop the database and load it anew from 002_DAL/Database/*.sql
 # Ports: NORRENOR_MYSQL_PORT (default 3307), NORRENOR_SQL_PORT (default 14330).
-# Prints NORRENOR_CONNSTRING=<the program's connection string> at the end.
+# Prints NORRENOR_CONNSTRING=<the program's connection string> on stdout (the rest goes to stderr),
+# so that  export "$(scripts/db-start.sh)"  sets it.
 set -euo pipefail
 
 ROOT="$(cd "$(dirname "$0")/.." && pwd)"
@@ -22,16 +23,17 @@ FRESH=0
 [ "${1:-}" = "--fresh" ] && FRESH=1
 
 mkdir -p "$RUN"
+log() { echo "db-start: $*" >&2; }
 root_sql() { mariadb --protocol=socket -S "$SOCK" -uroot "$@"; }
 
 # --- MariaDB ---------------------------------------------------------------------------------
 if ! root_sql -e "SELECT 1" >/dev/null 2>&1; then
     if [ ! -d "$DATA/mysql" ]; then
-        echo "db-start: initialising $DATA"
+        log "initialising $DATA"
         mariadb-install-db --no-defaults --user=root --datadir="$DATA" --auth-root-authentication-method=socket \
-            --skip-test-db --lower-case-table-names=1 >"$RUN/mariadb-install.log" 2>&1 || { cat "$RUN/mariadb-install.log"; exit 1; }
+            --skip-test-db --lower-case-table-names=1 >"$RUN/mariadb-install.log" 2>&1 || { cat "$RUN/mariadb-install.log" >&2; exit 1; }
     fi
-    echo "db-start: starting MariaDB on 127.0.0.1:$MYSQL_PORT"
+    log "starting MariaDB on 127.0.0.1:$MYSQL_PORT"
     nohup mariadbd --no-defaults --datadir="$DATA" --port="$MYSQL_PORT" --socket="$SOCK" \
         --bind-address=127.0.0.1 --user=root --pid-file="$RUN/mariadb.pid" \
         --log-error="$RUN/mariadb.log" --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci \
@@ -40,16 +42,16 @@ if ! root_sql -e "SELECT 1" >/dev/null 2>&1; then
         root_sql -e "SELECT 1" >/dev/null 2>&1 && break
         sleep 0.5
     done
-    root_sql -e "SELECT 1" >/dev/null || { echo "db-start: MariaDB did not start, see $RUN/mariadb.log"; tail -20 "$RUN/mariadb.log"; exit 1; }
+    root_sql -e "SELECT 1" >/dev/null || { log "MariaDB did not start, see $RUN/mariadb.log"; tail -20 "$RUN/mariadb.log" >&2; exit 1; }
 fi
 
 if [ "$FRESH" = 1 ]; then
-    echo "db-start: dropping database $DB"
+    log "dropping database $DB"
     root_sql -e "DROP DATABASE IF EXISTS \`$DB\`"
 fi
 
 if [ -z "$(root_sql -N -e "SHOW DATABASES LIKE '$DB'")" ]; then
-    echo "db-start: creating database $DB"
+    log "creating database $DB"
     root_sql -e "CREATE DATABASE \`$DB\` CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
         CREATE USER IF NOT EXISTS '$DB_USER'@'localhost' IDENTIFIED BY '$DB_PASS';
         CREATE USER IF NOT EXISTS '$DB_USER'@'127.0.0.1' IDENTIFIED BY '$DB_PASS';
@@ -57,9 +59,9 @@ if [ -z "$(root_sql -N -e "SHOW DATABASES LIKE '$DB'")" ]; then
         GRANT ALL ON \`$DB\`.* TO '$DB_USER'@'127.0.0.1';"
     shopt -s nullglob
     for f in "$ROOT"/002_DAL/Database/*.sql; do
-        echo "db-start: loading $(basename "$f")"
+        log "loading $(basename "$f")"
         if ! out=$(root_sql --default-character-set=utf8mb4 "$DB" <"$f" 2>&1); then
-            echo "db-start: FAILED loading $f:" >&2
+            log "FAILED loading $f:"
             echo "$out" >&2
             root_sql -e "DROP DATABASE IF EXISTS \`$DB\`"   # so the next start loads again
             exit 1
@@ -81,15 +83,15 @@ fi
 
 if ! port_open; then
     if [ ! -f "$STANDIN/SqlServer.exe" ] || [ -n "$(find "$ROOT/stubs/SqlServer" -maxdepth 1 -name '*.vb*' -newer "$STANDIN/SqlServer.exe")" ]; then
-        echo "db-start: building the SQL Server stand-in"
+        log "building the SQL Server stand-in"
         dotnet build "$ROOT/stubs/SqlServer/SqlServer.vbproj" -nologo -v:q -o "$STANDIN" >"$RUN/sqlserver-build.log" 2>&1 \
-            || { grep -E "error" "$RUN/sqlserver-build.log" | sort -u; exit 1; }
+            || { grep -E "error" "$RUN/sqlserver-build.log" | sort -u >&2; exit 1; }
     fi
-    echo "db-start: starting the SQL Server stand-in on 127.0.0.1:$SQL_PORT"
+    log "starting the SQL Server stand-in on 127.0.0.1:$SQL_PORT"
     nohup mono "$STANDIN/SqlServer.exe" --port "$SQL_PORT" --mysql "$MYSQL_CS" >"$RUN/sqlserver.log" 2>&1 &
     echo $! >"$RUN/sqlserver.pid"
     for _ in $(seq 60); do port_open && break; sleep 0.5; done
-    port_open || { echo "db-start: the stand-in did not start, see $RUN/sqlserver.log"; tail -20 "$RUN/sqlserver.log"; exit 1; }
+    port_open || { log "the stand-in did not start, see $RUN/sqlserver.log"; tail -20 "$RUN/sqlserver.log" >&2; exit 1; }
 fi
 
 echo "NORRENOR_CONNSTRING=$CONNSTRING"

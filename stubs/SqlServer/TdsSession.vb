@@ -324,7 +324,11 @@ Public Class TdsSession
         Dim number = 50000
         If TypeOf ex Is MySqlException Then number = CType(ex, MySqlException).Number
         If TypeOf ex Is StandInException Then number = CType(ex, StandInException).Number
-        If Not TypeOf ex Is MySqlException AndAlso Not TypeOf ex Is StandInException Then Console.Error.WriteLine(ex)
+        If TypeOf ex Is MySqlException OrElse TypeOf ex Is StandInException Then
+            Console.WriteLine("error " & number & If(procName = "", "", " in " & procName) & ": " & ex.Message)
+        Else
+            Console.Error.WriteLine(ex)
+        End If
         resp.Error(number, ex.Message, procName)
         resp.Done(doneType, TdsWriter.DoneError, 0, 0)
     End Sub
