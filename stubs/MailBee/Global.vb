@@ -1,0 +1,19 @@
+' Stand-in for MailBee.Global, MailBee.OAuth2 and MailBee.AuthenticationMethods.
+Namespace MailBee
+    Public NotInheritable Class [Global]
+        Public Shared Property LicenseKey As String
+    End Class
+
+    Public Enum AuthenticationMethods
+        None = 0
+        SaslXOAuth2 = 2048
+    End Enum
+
+    Public Class OAuth2
+        ''' <summary>The XOAUTH2 string (user, bearer token) in Base64, used as the SMTP/IMAP password.</summary>
+        Public Shared Function GetXOAuthKeyStatic(ByVal userEmail As String, ByVal accessToken As String) As String
+            Dim raw As String = "user=" & userEmail & ChrW(1) & "auth=Bearer " & accessToken & ChrW(1) & ChrW(1)
+            Return Convert.ToBase64String(Text.Encoding.UTF8.GetBytes(raw))
+        End Function
+    End Class
+End Namespace
