@@ -926,7 +926,8 @@ BEGIN
     END IF;
 END $$
 
--- The accounts themselves. VoucherCls.Sql_Account_Trans sends these parameters to _Tax_Operations by mistake.
+-- The accounts themselves (VoucherCls.Sql_Account_Trans, which names _Tax_Operations by mistake). The DAL reads
+-- strMessage as a number (the balance): 0 here, as no posting is kept in these tables.
 DROP PROCEDURE IF EXISTS _Account_Operations $$
 CREATE PROCEDURE _Account_Operations(
     IN Opr VARCHAR(400),
@@ -944,7 +945,7 @@ BEGIN
     DECLARE vCode INT DEFAULT Acc_Code;
     DECLARE vMsg VARCHAR(20);
     IF Opr IN ('Select', 'Search') THEN
-        SELECT t.*, NULL AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName FROM Accounts t WHERE (Acc_Code IS NULL OR t.Acc_Code = Acc_Code) AND (Acc_Sub_Cnt_Code IS NULL OR t.Acc_Sub_Cnt_Code = Acc_Sub_Cnt_Code) ORDER BY t.Acc_Desc;
+        SELECT t.*, '0' AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName FROM Accounts t WHERE (Acc_Code IS NULL OR t.Acc_Code = Acc_Code) AND (Acc_Sub_Cnt_Code IS NULL OR t.Acc_Sub_Cnt_Code = Acc_Sub_Cnt_Code) ORDER BY t.Acc_Desc;
     ELSEIF Opr = 'lookup' THEN
         SELECT t.Acc_Code AS intLookupId, t.Acc_Desc AS strLookupText, t.* FROM Accounts t WHERE t.Active = 1 AND (Acc_Sub_Cnt_Code IS NULL OR t.Acc_Sub_Cnt_Code = Acc_Sub_Cnt_Code) ORDER BY t.Acc_Desc;
     ELSE
@@ -1214,6 +1215,7 @@ BEGIN
         SELECT t.*, vMsg AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName FROM (SELECT 1 AS one) d LEFT JOIN UserSecurity t ON t.GroupCode = vCode;
     END IF;
 END $$
+
 -- Judges' panels -------------------------------------------------------------------------------------
 
 DROP PROCEDURE IF EXISTS _GetAppearance $$
