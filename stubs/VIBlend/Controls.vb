@@ -51,12 +51,12 @@ Namespace VIBlend.WinForms.Controls
     Public Class vTabPage
         Inherits System.Windows.Forms.TabPage
         Public Property VIBlendTheme As VIBLEND_THEME
-        Public Property TooltipText As String
+        Public Shadows Property TooltipText As String
             Get
-                Return ToolTipText
+                Return MyBase.ToolTipText
             End Get
             Set(value As String)
-                ToolTipText = value
+                MyBase.ToolTipText = value
             End Set
         End Property
         Public Property ContentBackColor As Color
