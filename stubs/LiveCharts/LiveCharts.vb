@@ -43,7 +43,6 @@ Namespace LiveCharts
         Public Property Key As Integer
         ''' <summary>The point's share of its chart's total, from 0 to 1 (pie charts).</summary>
         Public Property Participation As Double
-        Public Property Instance As Object
         Public Property SeriesView As LiveCharts.Wpf.Series
     End Class
 

@@ -48,7 +48,7 @@ Namespace LiveCharts.WinForms
             Dim i = 0
             For Each v In s.Values
                 Dim y = Convert.ToDouble(v)
-                points.Add(New ChartPoint With {.X = i, .Y = y, .Key = i, .Instance = v, .SeriesView = s,
+                points.Add(New ChartPoint With {.X = i, .Y = y, .Key = i, .SeriesView = s,
                                                 .Participation = If(total = 0, 0, y / total)})
                 i += 1
             Next

@@ -79,10 +79,6 @@ Namespace MarqueControl.Controls
             Running = True
         End Sub
 
-        Public Sub StopMarquee()
-            Running = False
-        End Sub
-
         Private Sub OnTick(sender As Object, e As EventArgs)
             _offset += 2
             Invalidate()

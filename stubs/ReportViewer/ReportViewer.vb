@@ -18,8 +18,6 @@ Namespace Microsoft.Reporting.WinForms
 
     ''' <summary>One named data set of a report: a list, a DataTable or any other bindable value.</summary>
     Public Class ReportDataSource
-        Public Sub New()
-        End Sub
         Public Sub New(name As String, value As Object)
             Me.Name = name
             Me.Value = value
@@ -33,8 +31,6 @@ Namespace Microsoft.Reporting.WinForms
     End Class
 
     Public Class ReportParameter
-        Public Sub New()
-        End Sub
         Public Sub New(name As String, value As String)
             Me.Name = name
             Values.Add(value)
@@ -62,7 +58,6 @@ Namespace Microsoft.Reporting.WinForms
 
         Public ReadOnly Property DataSources As New ReportDataSourceCollection
         Public Property ReportEmbeddedResource As String
-        Public Property ReportPath As String
         Public Property EnableExternalImages As Boolean
 
         ''' <summary>Sets the given parameters; one of the same name is replaced.</summary>
@@ -71,10 +66,6 @@ Namespace Microsoft.Reporting.WinForms
                 _parameters.RemoveAll(Function(x) String.Equals(x.Name, p.Name, StringComparison.OrdinalIgnoreCase))
                 _parameters.Add(p)
             Next
-        End Sub
-
-        Public Sub SetParameters(parameter As ReportParameter)
-            SetParameters({parameter})
         End Sub
 
         Public Function GetParameters() As IList(Of ReportParameter)
@@ -100,7 +91,6 @@ Namespace Microsoft.Reporting.WinForms
 
         Public ReadOnly Property LocalReport As LocalReport
         Public Property ZoomMode As ZoomMode = ZoomMode.PageWidth
-        Public Property ZoomPercent As Integer = 100
         Public ReadOnly Property DisplayMode As DisplayMode
 
         Public Sub SetDisplayMode(mode As DisplayMode)
@@ -124,7 +114,7 @@ Namespace Microsoft.Reporting.WinForms
                     For Each p In params
                         table.Rows.Add(p.Name, String.Join(", ", p.Values))
                     Next
-                    AddTable(If(LocalReport.ReportEmbeddedResource, LocalReport.ReportPath), table)
+                    AddTable(LocalReport.ReportEmbeddedResource, table)
                 End If
                 For Each ds In LocalReport.DataSources
                     AddTable(ds.Name, ds.Value)

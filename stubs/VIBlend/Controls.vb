@@ -25,7 +25,6 @@ Namespace VIBlend.WinForms.Controls
         Public Property RoundedCornersMask As Byte = 15
         Public Property TextAbsolutePosition As Point
         Public Property UseThemeTextColor As Boolean = True
-        Public Property PaintBorder As Boolean = True
         Public Property ShowFocusRectangle As Boolean
         Public Property HighlightTextColor As Color
         Public Property PressedTextColor As Color
@@ -40,7 +39,15 @@ Namespace VIBlend.WinForms.Controls
         Inherits System.Windows.Forms.TabControl
         Public Property VIBlendTheme As VIBLEND_THEME
         Public Property AllowAnimations As Boolean
+        ''' <summary>Which side the tabs stand on: the TabControl's own Alignment.</summary>
         Public Property TabAlignment As vTabPageAlignment
+            Get
+                Return CType(Alignment, vTabPageAlignment)
+            End Get
+            Set(value As vTabPageAlignment)
+                Alignment = CType(value, System.Windows.Forms.TabAlignment)
+            End Set
+        End Property
         Public Property TabsShape As TabsShape
         Public Property TabsAreaBackColor As Color
         Public Property TabsInitialOffset As Integer
@@ -77,7 +84,6 @@ Namespace VIBlend.WinForms.Controls
         Inherits System.Windows.Forms.GroupBox
         Public Property VIBlendTheme As VIBLEND_THEME
         Public Property UseThemeBorderColor As Boolean = True
-        Public Property BorderColor As Color
     End Class
 
     ''' <summary>A busy indicator; a ProgressBar keeps its range and value.</summary>
