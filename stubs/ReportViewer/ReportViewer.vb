@@ -133,7 +133,11 @@ Namespace Microsoft.Reporting.WinForms
             Dim grid As New DataGridView With {
                 .ReadOnly = True, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
                 .Width = width, .Height = 200, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells}
-            If value IsNot Nothing Then grid.DataSource = New BindingSource With {.DataSource = value}
+            If value IsNot Nothing Then
+                Dim rows As New BindingSource With {.DataSource = value}
+                grid.DataSource = rows
+                grid.Height = Math.Min(400, grid.ColumnHeadersHeight + (rows.Count + 1) * grid.RowTemplate.Height)
+            End If
             _pages.Controls.Add(grid)
         End Sub
     End Class
