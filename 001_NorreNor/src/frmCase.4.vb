@@ -74,7 +74,7 @@ Partial Public Class frmCase
                                 ctrCaseNoCreate.EnableDisableCaseNO(False, True)
 
                                 'Save
-                                ctrCaseNoCreate.enmMode = CaseNo.OprEnum.GetMode
+                                ctrCaseNoCreate.enmMode = CaseSRH.OprEnum.GetMode
                                 ' FirstTimeCaseSave is True only for this one direct call. It is
                                 ' reset right after because later clicks on Save go through the
                                 ' same handler.
@@ -86,7 +86,7 @@ Partial Public Class frmCase
                                 DAL.CaseService.GetCase(objCaseData, lstCaseData, lstCaseData_Related, lstCassClassData, lstCassClassData_Assigned, lstPartyData, lstNoteData, lstAppearanceData, lstAppearanceJudgesData, lstJudgeData, lstCaseAppearance, lstSavedCaseAppearance, lstCaseHearing, lstFTP_FolderData, lstCaseResultData, lstContractData, lstCust_BuildData, lstCust_CaseData, lstCalenderData, strNoofMsg)
                                 'Enable Case no
                                 ctrCaseNoCreate.EnableDisableCaseNO(False, False)
-                                ctrCaseNoCreate.enmMode = CaseNo.OprEnum.GetMode
+                                ctrCaseNoCreate.enmMode = CaseSRH.OprEnum.GetMode
                                 ' These values come from the second GetCase, run after the save.
                                 ' They are written to both objCaseData and the inputs, so later
                                 ' saves and the judge panel use the stored court, city, serial and
@@ -141,7 +141,7 @@ Partial Public Class frmCase
                         ' overwritten from the stored record.
                         ctrCaseNoCreate.EnableDisableCaseNO(False, False)
                         'Save
-                        ctrCaseNoCreate.enmMode = CaseNo.OprEnum.GetMode
+                        ctrCaseNoCreate.enmMode = CaseSRH.OprEnum.GetMode
                         objCaseData.intCourtType = lstCaseData(0).intCourtType
                         ctrCaseNoCreate.cboCourtType.SelectedValue = lstCaseData(0).intCourtType
                         ctrCaseNoCreate.cboCity.SelectedValue = lstCaseData(0).intLocation
@@ -264,7 +264,7 @@ Partial Public Class frmCase
                 ShowHide_GunaTransitions(pnl_link_case, CType(9, Guna.UI2.AnimatorNS.AnimationType), Globals.ShowHide.Show)
                 EnableDisableTabs(False)
                 ctrCaseNoCreate.EnableDisableCaseNO(True, True)
-                ctrCaseNoCreate.enmMode = CaseNo.OprEnum.NONE
+                ctrCaseNoCreate.enmMode = CaseSRH.OprEnum.NONE
                 btnSave.Enabled = False
                 ClearControl()
             End If

@@ -74,7 +74,7 @@ Partial Public Class frmCase
     Friend WithEvents txtCaseMoneyRecord As ctrTextBox
     Friend WithEvents CtrCaseParties1 As ctrCaseParties
     Friend WithEvents CtrPanelAssign2 As ctrPanelAssign
-    Friend WithEvents ctrCaseNoCreate As CaseNo
+    Friend WithEvents ctrCaseNoCreate As CaseSRH
     Friend WithEvents pnl_case_leftMenu As Guna.UI2.WinForms.Guna2Panel
     Friend WithEvents BunifuPages1 As Bunifu.UI.WinForms.BunifuPages
     Friend WithEvents tb_cases As TabPage

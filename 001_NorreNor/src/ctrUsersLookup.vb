@@ -9,7 +9,7 @@ Imports NorreNor.ctrScreenOpener
 ''' name read-only and keeps that participant's ID, national number, address, e-mail, mobile and
 ''' type.
 ''' </summary>
-Public Class ctrUsersLookup_Copy
+Public Class ctrUsersLookup
     Inherits UC_Base
     Dim _blnAddMode As Boolean = False
 
@@ -627,18 +627,18 @@ Public Class ctrUsersLookup_Copy
     End Property
 
     Private _ScreenUserType As Common.Globals.ParticipantType = Globals.ParticipantType.None
-    Private _LookupType As ctrUsersLookup_Copy.LookupEnum
+    Private _LookupType As ctrUsersLookup.LookupEnum
 
     Private _blnBtnGetUserVisible As Boolean
 
     Private _blnRemoveOrganizationTabFromfrmParticipant As Boolean = False
     Private _blnClickSearchInParticipantForm As Boolean = False
 
-    Public Property Lookup() As ctrUsersLookup_Copy.LookupEnum
+    Public Property Lookup() As ctrUsersLookup.LookupEnum
         Get
             Return _LookupType
         End Get
-        Set(ByVal value As ctrUsersLookup_Copy.LookupEnum)
+        Set(ByVal value As ctrUsersLookup.LookupEnum)
             _LookupType = value
         End Set
     End Property

@@ -2,7 +2,7 @@
 ''' Shared borderless base window that callers configure through the public lookup properties below
 ''' before showing it.
 ''' </summary>
-Public Class BaseFormNew
+Public Class BaseForm
     Private strToolTip As String
     Private strToolTipTitle As String
     Private HelpForm As frmHelpFiles
@@ -117,6 +117,20 @@ Public Class BaseFormNew
         End Get
         Set(ByVal value As Common.BaseData)
             _objSelectedBaseData = value
+        End Set
+    End Property
+
+    Public Enum openBehav
+        OpenNormally
+    End Enum
+    Public Property enumOpenFor As openBehav
+    Public Property blnMustSave As Boolean
+    Public Property Change_My_HeaderColor_Value As Color
+        Get
+            Return MenuTop.BackColor
+        End Get
+        Set(value As Color)
+            MenuTop.BackColor = value
         End Set
     End Property
 

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class BaseFormNew
+Partial Class BaseForm
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -24,7 +24,7 @@ Partial Class BaseFormNew
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim Animation3 As BunifuAnimatorNS.Animation = New BunifuAnimatorNS.Animation()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BaseFormNew))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BaseForm))
         Dim Animation4 As BunifuAnimatorNS.Animation = New BunifuAnimatorNS.Animation()
         Me.MoverDashboard = New Bunifu.Framework.UI.BunifuDragControl(Me.components)
         Me.MenuTop = New System.Windows.Forms.Panel()
@@ -292,7 +292,7 @@ Partial Class BaseFormNew
         Me.BunifuBaseToolTip.ToolTipPosition = New System.Drawing.Point(0, 0)
         Me.BunifuBaseToolTip.ToolTipTitle = Nothing
         '
-        'BaseFormNew
+        'BaseForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 19.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -301,7 +301,7 @@ Partial Class BaseFormNew
         Me.AnimacionSidebar.SetDecoration(Me, BunifuAnimatorNS.DecorationType.None)
         Me.AnimacionSidebarBack.SetDecoration(Me, BunifuAnimatorNS.DecorationType.None)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
-        Me.Name = "BaseFormNew"
+        Me.Name = "BaseForm"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.RightToLeftLayout = True
         Me.ShowInTaskbar = False

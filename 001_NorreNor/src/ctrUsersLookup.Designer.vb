@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
-Partial Class ctrUsersLookup_Copy
+Partial Class ctrUsersLookup
     Inherits NorreNor.UC_Base
 
     'UserControl overrides dispose to clean up the component list.
