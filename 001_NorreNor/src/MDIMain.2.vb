@@ -346,7 +346,7 @@ Partial Public Class MDIMain
 #Region "License Type"
 
 
-    Private WithEvents xformz As VIBlend.Utilities.TrialForm
+    Private WithEvents xformz As New VIBlend.Utilities.TrialForm
 
 
     Private WithEvents taskbarNotifier1 As DTNotifier

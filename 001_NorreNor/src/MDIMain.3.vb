@@ -4,7 +4,6 @@ Imports System.Runtime.InteropServices
 Partial Public Class MDIMain
     Inherits System.Windows.Forms.Form
 
-    Dim xformz As New VIBlend.Utilities.TrialForm
     Dim _backColor1 As Color = Color.White
     Dim _backColor2 As Color = Color.CornflowerBlue
     Dim lstAlertData As New SerializableList(Of AlertData)

@@ -3,9 +3,12 @@ Imports Common
 Partial Public Class ctrOfficeExpens
     Inherits System.Windows.Forms.UserControl
 
-    Private Property objEnumSelectedOperation As Globals.LookUpOperationEnm
-    Private Property TotalNotPaid As Double?
-    Private Property TotalPaid As Double?
+    ''' <summary>
+    ''' Set to 0.0 rather than Nothing, because VB arithmetic on a Nullable that is Nothing yields
+    ''' Nothing and would blank every total built from it.
+    ''' </summary>
+    Private Property TotalNotPaid As Double? = 0.0
+    Private Property TotalPaid As Double? = 0.0
 
     Public Delegate Sub evExpMoneySaveClickEventHandler(sender As Object, e As EventArgs)
 

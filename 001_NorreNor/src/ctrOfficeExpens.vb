@@ -93,12 +93,6 @@ Partial Public Class ctrOfficeExpens
     Public _objEnumSelectedOperation As Globals.LookUpOperationEnm = Globals.LookUpOperationEnm.None
     Private _blnSucessOperation As Boolean
 
-    ''' <summary>
-    ''' Set to 0.0 rather than Nothing, because VB arithmetic on a Nullable that is Nothing yields
-    ''' Nothing and would blank every total built from it.
-    ''' </summary>
-    Private _TotalPaid As Double? = 0.0
-    Private _TotalNotPaid As Double? = 0.0
 
     ''' <summary>
     ''' Created at declaration, so the list is empty, not Nothing, before the first load.
