@@ -388,7 +388,7 @@ Public Class CtrFolders
     Private Function SaveFilePhysically(Optional filePath As String = "") As String
         Dim strUrdLocation As String = ""
 
-        strUrdLocation = Common.UtilCls.RemoteserverName
+        strUrdLocation = Common.UtilCls.get_RemoteserverName()
         ' The argument is only remembered in strCFilePath and never affects the returned path.
         If filePath <> "" Then
             strCFilePath = filePath

@@ -324,7 +324,7 @@ Partial Public Class MDIMain
     End Sub
 
     Private Sub tsmShortcut_Click(sender As Object, e As EventArgs) Handles tsmBackUpRestore.Click
-        If CInt(UtilCls.getSettingAllowBackUp()) = 1 Then
+        If CInt(Common.UtilCls.getSettingAllowBackUp()) = 1 Then
             If Not GlobalCls.IsOpenBackUpRestore Then
                 GlobalCls.IsOpenBackUpRestore = True
                 BackupForm = New SQLBackup

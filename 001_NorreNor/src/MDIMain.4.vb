@@ -132,12 +132,12 @@ Partial Public Class MDIMain
                 ' call.
                 If (Common.GlobalCls.objmyLicInfo.intEmailIsSent.HasValue) Then
                     If (Common.GlobalCls.objmyLicInfo.intEmailIsSent.Value = 0) Then
-                        If UtilCls.SendEmail(Common.GlobalCls.objmyLicInfo) Then
+                        If Common.UtilCls.SendEmail(Common.GlobalCls.objmyLicInfo) Then
                             Common.GlobalCls.objmyLicInfo.intEmailIsSent = 1
                         End If
                     End If
                 Else
-                    If UtilCls.SendEmail(Common.GlobalCls.objmyLicInfo) Then
+                    If Common.UtilCls.SendEmail(Common.GlobalCls.objmyLicInfo) Then
                         Common.GlobalCls.objmyLicInfo.intEmailIsSent = 1
                     End If
                 End If
@@ -154,12 +154,12 @@ Partial Public Class MDIMain
                 Common.GlobalCls.objmyLicInfo.strClientID = strLicID
                 If (Common.GlobalCls.objmyLicInfo.intEmailIsSent.HasValue) Then
                     If (Common.GlobalCls.objmyLicInfo.intEmailIsSent.Value = 0) Then
-                        If UtilCls.SendEmail(Common.GlobalCls.objmyLicInfo) Then
+                        If Common.UtilCls.SendEmail(Common.GlobalCls.objmyLicInfo) Then
                             Common.GlobalCls.objmyLicInfo.intEmailIsSent = 1
                         End If
                     End If
                 Else
-                    If UtilCls.SendEmail(Common.GlobalCls.objmyLicInfo) Then
+                    If Common.UtilCls.SendEmail(Common.GlobalCls.objmyLicInfo) Then
                         Common.GlobalCls.objmyLicInfo.intEmailIsSent = 1
                     End If
                 End If
@@ -246,7 +246,7 @@ Partial Public Class MDIMain
 
     Private Sub checkAddsUpdates()
 
-        If (UtilCls.IsConnectedToInternet()) Then
+        If (Common.UtilCls.IsConnectedToInternet()) Then
             If (System.IO.File.Exists(Application.StartupPath + "\Tips_Ads\Ads.xml")) Then
 
             End If

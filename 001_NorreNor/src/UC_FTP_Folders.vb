@@ -590,8 +590,8 @@ Public Class UC_FTP_Folders
         Dim filestr As String = ""
 
 
-        Dim AddrLocal As String = UtilCls.LocalServerAddress
-        Dim majorfoldername As String = UtilCls.MajorFolderName
+        Dim AddrLocal As String = Common.UtilCls.get_LocalServerAddress()
+        Dim majorfoldername As String = Common.UtilCls.get_MajorFolderName()
 
 
         ' A non-empty argument replaces strCFilePath, which is where the extension comes from.
@@ -630,7 +630,7 @@ Public Class UC_FTP_Folders
 
         Dim fullname As String = ""
 
-        fullname = UtilCls.LocalServerAddress & folderpath & "\" & flname
+        fullname = Common.UtilCls.get_LocalServerAddress() & folderpath & "\" & flname
         Dim path As String = ""
         Try
             path = fullname
@@ -1337,8 +1337,8 @@ Public Class UC_FTP_Folders
         Dim AddrLocal As String
         Dim majorfoldername As String
 
-        AddrLocal = UtilCls.LocalServerAddress
-        majorfoldername = UtilCls.MajorFolderName
+        AddrLocal = Common.UtilCls.get_LocalServerAddress()
+        majorfoldername = Common.UtilCls.get_MajorFolderName()
 
 
         If ISLocal Then

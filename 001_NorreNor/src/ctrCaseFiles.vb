@@ -256,13 +256,13 @@ Public Class ctrCaseFiles
         Dim strFileName As String = ""
         Dim strBasePath As String = ""
 
-        strBasePath = Common.UtilCls.RemoteserverName
+        strBasePath = Common.UtilCls.get_RemoteserverName()
 
         If filePath <> "" Then
             strCFilePath = filePath
 
         End If
-        Dim strLocalPath = Common.UtilCls.LocalserverName
+        Dim strLocalPath = Common.UtilCls.get_LocalserverName()
         Dim strApplicationPath = System.Windows.Forms.Application.StartupPath
         Dim strRemotePath = strBasePath & strCategoryFolderName & intMyCaseID.ToString() & "/" & CtrFolders1.strSubFolderName
 
@@ -285,7 +285,7 @@ Public Class ctrCaseFiles
         Dim strFileName As String = ""
         Dim strBasePath As String = ""
 
-        strBasePath = Common.UtilCls.RemoteserverName
+        strBasePath = Common.UtilCls.get_RemoteserverName()
 
         If filePath <> "" Then
             strCFilePath = filePath
@@ -380,7 +380,7 @@ Public Class ctrCaseFiles
 
                     ' The entry is already gone from both lists before this runs, so a failure
                     ' here is only logged. File.Delete raises no error for a missing file.
-                    System.IO.File.Delete(Common.UtilCls.LocalserverName & objExecutionMethodData.strFilePath)
+                    System.IO.File.Delete(Common.UtilCls.get_LocalserverName() & objExecutionMethodData.strFilePath)
 
 
                     CtrEditDeleteAdd1.blnShowAsynchronousImage(False, True)
@@ -861,7 +861,7 @@ Public Class ctrCaseFiles
             If e.RowIndex <> -1 Then
                 If dgvExecutionMethod.SelectedCells.Count > 0 Then
                     Dim ftp = New MyFtpClass
-                    Dim sss As String = Common.UtilCls.LocalserverName & lstCaseFileData(dgvExecutionMethod.SelectedRows(0).Index).strFilePath
+                    Dim sss As String = Common.UtilCls.get_LocalserverName() & lstCaseFileData(dgvExecutionMethod.SelectedRows(0).Index).strFilePath
                     ftp.OpenFileOnClick(lstCaseFileData(dgvExecutionMethod.SelectedRows(0).Index))
                     System.Diagnostics.Process.Start(sss.Replace("/", "\"))
 

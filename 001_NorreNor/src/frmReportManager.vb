@@ -496,7 +496,7 @@ Public Class frmReportManager
         End If
 
         ' Added whether or not office info exists, so every report must declare P_ofc_Logo.
-        param = New ReportParameter("P_ofc_Logo", UtilCls.GetLogo())
+        param = New ReportParameter("P_ofc_Logo", Common.UtilCls.GetLogo())
         paramList.Add(param)
 
         Return paramList
