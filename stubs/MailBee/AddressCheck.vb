@@ -3,10 +3,11 @@
 Imports System.Text.RegularExpressions
 
 Namespace MailBee.AddressCheck
+    ''' <summary>How far an address got: Syntax = its form is wrong, OK = it passed.</summary>
     Public Enum AddressValidationLevel
-        Syntax = 0
-        SendAttempt = 3
-        OK = 4
+        Syntax
+        SendAttempt
+        OK
     End Enum
 
     Public Class DnsServerCollection

@@ -4,9 +4,9 @@ Namespace MailBee
         Public Shared Property LicenseKey As String
     End Class
 
+    ''' <summary>The files set it by number only (2048, with an XOAUTH2 key as password).</summary>
     Public Enum AuthenticationMethods
         None = 0
-        SaslXOAuth2 = 2048
     End Enum
 
     Public Class OAuth2

@@ -6,7 +6,6 @@ Imports System.Net.Mail
 Namespace MailBee.SmtpMail
     Public Enum ExtendedSmtpOptions
         None = 0
-        NoChunking = 1
     End Enum
 
     Public Class SmtpServer

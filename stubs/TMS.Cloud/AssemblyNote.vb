@@ -1,1 +1,0 @@
-' Placeholder so the project builds before its stand-in types are written.
