@@ -17,11 +17,6 @@ Namespace Syncfusion.DocIO
         Automatic
         Doc
         Docx
-        Dot
-        Dotx
-        Rtf
-        Txt
-        Html
     End Enum
 End Namespace
 

@@ -8,16 +8,12 @@ Imports System.Windows.Forms
 Namespace Syncfusion.Windows.Forms.Tools
     Public Enum HubTileType
         DefaultTile
-        RotateTile
         PulsingTile
-        SlideTransition
     End Enum
 
     Public Enum TransitionDirection
         TopToBottom
-        BottomToTop
         LeftToRight
-        RightToLeft
     End Enum
 
     Public Class TransitionCompletedEventArgs

@@ -12,18 +12,12 @@ Namespace Syncfusion.Windows.Forms.Tools
 
     Public Enum ProgressBarStyles
         Constant
-        Gradient
-        Tube
         WinMedia9
-        [System]
-        Segment
     End Enum
 
     Public Enum ProgressBarBackgroundStyles
         [None]
         Flat
-        Gradient
-        Tube
     End Enum
 
     Public Class ProgressBarAdv

@@ -12,7 +12,6 @@ Imports System.Windows.Forms
 
 Namespace Syncfusion.Schedule
     Public Enum SaveOnCloseBehavior
-        PromptBeforeSave
         SaveWithoutPrompt
         DiscardChanges
     End Enum
@@ -105,15 +104,12 @@ Namespace Syncfusion.Windows.Forms.Schedule
     Public Enum ScheduleViewType
         Day
         Week
-        WorkWeek
         Month
-        Custom
     End Enum
 
     Public Enum ScheduleAppointmentClickType
         LeftClick
         RightClick
-        LeftDblClick
     End Enum
 
     Public Class ScheduleAppointmentClickEventArgs
@@ -366,7 +362,7 @@ Namespace Syncfusion.Windows.Forms.Schedule
             Select Case _type
                 Case ScheduleViewType.Day
                     Return {day, day.AddDays(1)}
-                Case ScheduleViewType.Week, ScheduleViewType.WorkWeek
+                Case ScheduleViewType.Week
                     Dim first = day.AddDays(-((7 + day.DayOfWeek - Appearance.WeekCalendarStartDayOfWeek) Mod 7))
                     Return {first, first.AddDays(7)}
                 Case Else
@@ -381,7 +377,7 @@ Namespace Syncfusion.Windows.Forms.Schedule
             Select Case _type
                 Case ScheduleViewType.Day
                     HeaderLabel.Text = r(0).ToString(Appearance.WeekMonthFullFormat, culture)
-                Case ScheduleViewType.Week, ScheduleViewType.WorkWeek
+                Case ScheduleViewType.Week
                     HeaderLabel.Text = r(0).ToString(Appearance.WeekHeaderFormat, culture) & " - " & r(1).AddDays(-1).ToString(Appearance.WeekHeaderFormat, culture)
                 Case Else
                     HeaderLabel.Text = r(0).ToString("MMMM yyyy", culture)

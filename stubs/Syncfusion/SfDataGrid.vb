@@ -30,12 +30,6 @@ Namespace Syncfusion.Data
         Friend Sub New(view As CollectionView)
             _view = view
         End Sub
-        Public ReadOnly Property Count As Integer
-            Get
-                Dim list = _view.SourceList()
-                Return If(list Is Nothing, 0, list.Count)
-            End Get
-        End Property
         Public Sub Clear()
             Dim list = _view.SourceList()
             If TypeOf list Is DataView Then
@@ -102,11 +96,7 @@ End Namespace
 Namespace Syncfusion.WinForms.DataGrid.Enums
     Public Enum AutoSizeColumnsMode
         None
-        AllCells
-        AllCellsExceptHeader
-        ColumnHeader
         Fill
-        LastColumnFill
     End Enum
 
     Public Enum GridSelectionMode
@@ -128,14 +118,10 @@ Namespace Syncfusion.WinForms.DataGrid.Styles
         End Sub
         Public Sub New(font As Font)
             Facename = font.Name
-            Size = font.Size
             Bold = font.Bold
-            Italic = font.Italic
         End Sub
         Public Property Bold As Boolean
-        Public Property Italic As Boolean
         Public Property Facename As String
-        Public Property Size As Single
     End Class
 
     Public Class HeaderCellStyle
@@ -351,11 +337,6 @@ Namespace Syncfusion.WinForms.DataGrid
         Friend Sub New(grid As DataGridView)
             _grid = grid
         End Sub
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _grid.SelectedRows.Count
-            End Get
-        End Property
         Public Sub Clear()
             _grid.ClearSelection()
         End Sub
@@ -435,18 +416,7 @@ Namespace Syncfusion.WinForms.DataGrid
             End Get
             Set(value As Enums.AutoSizeColumnsMode)
                 _autoSize = value
-                Select Case value
-                    Case Enums.AutoSizeColumnsMode.Fill, Enums.AutoSizeColumnsMode.LastColumnFill
-                        MyBase.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
-                    Case Enums.AutoSizeColumnsMode.AllCells
-                        MyBase.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
-                    Case Enums.AutoSizeColumnsMode.AllCellsExceptHeader
-                        MyBase.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCellsExceptHeader
-                    Case Enums.AutoSizeColumnsMode.ColumnHeader
-                        MyBase.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.ColumnHeader
-                    Case Else
-                        MyBase.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
-                End Select
+                MyBase.AutoSizeColumnsMode = If(value = Enums.AutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
             End Set
         End Property
 

@@ -21,7 +21,6 @@ Namespace Syncfusion.Windows.Forms.Tools
 
     Public Class InactiveStateCollection
         Public Property BackColor As Color = Color.Silver
-        Public Property BorderColor As Color
         Public Property ForeColor As Color = Color.Black
         Public Property HoverColor As Color
         Public Property Text As String = "OFF"
@@ -29,7 +28,6 @@ Namespace Syncfusion.Windows.Forms.Tools
 
     Public Class SliderCollection
         Public Property InactiveBackColor As Color = Color.Gray
-        Public Property ActiveBackColor As Color = Color.White
         Public Property Width As Integer = 10
     End Class
 
@@ -89,7 +87,7 @@ Namespace Syncfusion.Windows.Forms.Tools
             End Using
             Dim w = Math.Max(4, Slider.Width)
             Dim knob = If(Checked, New Rectangle(r.Right - w - 2, 2, w, r.Height - 4), New Rectangle(2, 2, w, r.Height - 4))
-            Using b As New SolidBrush(If(Checked, Slider.ActiveBackColor, Slider.InactiveBackColor))
+            Using b As New SolidBrush(If(Checked, Color.White, Slider.InactiveBackColor))
                 e.Graphics.FillRectangle(b, knob)
             End Using
             TextRenderer.DrawText(e.Graphics, text, Font, r, If(Enabled, fore, SystemColors.GrayText),

@@ -99,11 +99,6 @@ Namespace Syncfusion.Windows.Forms.Tools
         Inherits ContextMenuStrip
         Public Enum ContextMenuStyle
             [Default]
-            Office2016Colorful
-            Office2016White
-            Office2016Black
-            Office2016DarkGray
-            Metro
         End Enum
         Public Sub New()
         End Sub

@@ -10,7 +10,6 @@ Imports System.Windows.Forms
 Namespace Syncfusion.Windows.Forms.Tools
     Public Enum TreeSelectionMode
         [Single]
-        MultiSelectSameLevel
         MultiSelectAll
     End Enum
 

@@ -9,10 +9,8 @@ Imports System.Windows.Forms
 Namespace Syncfusion.WinForms.Core.Enums
     Public Enum PopupRelativeAlignment
         Near
-        Center
         Far
         AllBottom
-        AllTop
     End Enum
 End Namespace
 

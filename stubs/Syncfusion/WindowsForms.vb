@@ -8,26 +8,15 @@ Imports System.Windows.Forms
 Namespace Syncfusion.Windows.Forms
     Public Enum GridVisualStyles
         SystemTheme
-        Office2007Blue
-        Office2010Blue
-        Office2016White
         Metro
     End Enum
 
     Public Enum VisualStyle
         [Default]
-        Office2016Colorful
-        Office2016White
         Office2016Black
-        Office2016DarkGray
-        Metro
     End Enum
 
     Public Class MetroColorTable
-        Public Property ArrowChecked As Color
-        Public Property ArrowNormal As Color
-        Public Property ScrollerBackground As Color
-        Public Property ThumbNormal As Color
     End Class
 
     Public Class SfToolTip
@@ -42,11 +31,5 @@ End Namespace
 
 Namespace Syncfusion.Drawing
     Public Class BrushInfo
-        Public Sub New()
-        End Sub
-        Public Sub New(color As Color)
-            BackColor = color
-        End Sub
-        Public Property BackColor As Color
     End Class
 End Namespace
