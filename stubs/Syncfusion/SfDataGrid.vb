@@ -35,7 +35,7 @@ Namespace Syncfusion.Data
             If TypeOf list Is DataView Then
                 CType(list, DataView).Table.Clear()
             ElseIf list IsNot Nothing Then
-                list.Clear()
+                CObj(list).Clear() ' late bound, so a list's own Clear runs
             End If
             _view.Rebind()
         End Sub
@@ -83,7 +83,7 @@ Namespace Syncfusion.Data
             Next
             If itemType Is Nothing Then Return Nothing
             Dim item = Activator.CreateInstance(itemType)
-            list.Add(item)
+            CObj(list).Add(item) ' late bound, so a list's own Add runs
             Return item
         End Function
 
