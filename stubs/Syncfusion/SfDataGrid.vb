@@ -448,6 +448,11 @@ Namespace Syncfusion.WinForms.DataGrid
             End Get
         End Property
 
+        ''' <summary>A value the cell cannot show is left as it is, without the WinForms error dialog.</summary>
+        Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
+            MyBase.OnDataError(False, e)
+        End Sub
+
         Private Function ColumnAt(index As Integer) As GridColumn
             Return If(index >= 0 AndAlso index < Columns.Count, TryCast(Columns(index), GridColumn), Nothing)
         End Function
