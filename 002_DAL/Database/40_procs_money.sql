@@ -601,7 +601,8 @@ END $$
 
 -- Office expenses ------------------------------------------------------------------------------------------
 
--- Opr: Add/Insert, Update, Delete. ExpYear and ExpMonth default to ExpDate's. Then the expense.
+-- Opr: Add/Insert, Update, Delete. ExpYear and ExpMonth (0: not sent, OfficeExpensData's are not nullable)
+-- default to ExpDate's. Then the expense.
 DROP PROCEDURE IF EXISTS _ExpOfficeMoney_Operations $$
 CREATE PROCEDURE _ExpOfficeMoney_Operations(
     IN Opr VARCHAR(50), IN ExpCode INT, IN ExpName VARCHAR(400), IN ExpDesc VARCHAR(2000), IN ExpIsPaid INT,
@@ -613,15 +614,15 @@ BEGIN
         INSERT INTO ExpOfficeMoney (ExpName, ExpDesc, ExpIsPaid, ExpDate, ExpAmount, ExpPaidType, OrginalAmount, ExpReceiveDate,
             ExpPaidBy, ExpYear, ExpMonth)
         VALUES (ExpName, ExpDesc, IFNULL(ExpIsPaid, 0), IFNULL(ExpDate, NOW()), IFNULL(ExpAmount, 0), ExpPaidType,
-            IFNULL(OrginalAmount, ExpAmount), ExpReceiveDate, ExpPaidBy, IFNULL(ExpYear, YEAR(IFNULL(ExpDate, NOW()))),
-            IFNULL(ExpMonth, MONTH(IFNULL(ExpDate, NOW()))));
+            IFNULL(OrginalAmount, ExpAmount), ExpReceiveDate, ExpPaidBy, IFNULL(NULLIF(ExpYear, 0), YEAR(IFNULL(ExpDate, NOW()))),
+            IFNULL(NULLIF(ExpMonth, 0), MONTH(IFNULL(ExpDate, NOW()))));
         SET vCode = LAST_INSERT_ID();
     ELSEIF Opr = 'Update' THEN
         UPDATE ExpOfficeMoney e SET e.ExpName = IFNULL(ExpName, e.ExpName), e.ExpDesc = IFNULL(ExpDesc, e.ExpDesc),
             e.ExpIsPaid = IFNULL(ExpIsPaid, e.ExpIsPaid), e.ExpDate = IFNULL(ExpDate, e.ExpDate), e.ExpAmount = IFNULL(ExpAmount, e.ExpAmount),
             e.ExpPaidType = IFNULL(ExpPaidType, e.ExpPaidType), e.OrginalAmount = IFNULL(OrginalAmount, e.OrginalAmount),
             e.ExpReceiveDate = IFNULL(ExpReceiveDate, e.ExpReceiveDate), e.ExpPaidBy = IFNULL(ExpPaidBy, e.ExpPaidBy),
-            e.ExpYear = IFNULL(ExpYear, e.ExpYear), e.ExpMonth = IFNULL(ExpMonth, e.ExpMonth)
+            e.ExpYear = IFNULL(NULLIF(ExpYear, 0), e.ExpYear), e.ExpMonth = IFNULL(NULLIF(ExpMonth, 0), e.ExpMonth)
         WHERE e.ExpCode = vCode;
     ELSEIF Opr = 'Delete' THEN
         DELETE FROM ExpOfficeMoney WHERE ExpOfficeMoney.ExpCode = vCode;
