@@ -566,7 +566,7 @@ Partial Public Class MDIMain
     Private Sub tsmInvoiceSearch_Click(sender As Object, e As EventArgs) Handles tsmInvoiceSearch.Click
         If (Not Common.GlobalCls.IsOpenInvoiceSearch) Then
             Common.GlobalCls.IsOpenInvoiceSearch = True
-            SearchInvoice = New frmSearchInvoice()
+            SearchInvoice = New frmSearchVoucher()
             SearchInvoice.MdiParent = Me
             SearchInvoice.Show()
 

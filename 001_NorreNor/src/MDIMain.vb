@@ -94,7 +94,7 @@ Partial Public Class MDIMain
     Public GenMoneyForm As frmGenFin
     Public CompanySearchForm As frmSearchCompany
     Public SearchMoneyAdvForm As frmSearchMoneyAdv
-    Public SearchInvoice As frmSearchInvoice
+    Public SearchInvoice As frmSearchVoucher
     Public CompanyStatus As frmCompanyStatus
     Public CompanyType As frmCompanyType
     Public CompanyEstablish As frmCompanyEstablish

@@ -97,7 +97,7 @@ Public Class ctrScreenOpener
     Public UsersForm As frmUsers
     Public PartyTypeForm As frmPartyType
     Public SearchContracts As frmSearchContracts
-    Public SearchInvoice As frmSearchInvoice
+    Public SearchInvoice As frmSearchVoucher
     Public SearchMoney As frmSearchVoucher
     Public SearchCases As frmSearchCases
     Public SearchCases_Popup As frmSearchCases_PopupV2
@@ -475,7 +475,7 @@ Public Class ctrScreenOpener
             Case LookupEnum.BillSearch
                 If GlobalCls.IsOpenInvoiceSearch = False Then
                     GlobalCls.IsOpenInvoiceSearch = True
-                    SearchInvoice = New frmSearchInvoice
+                    SearchInvoice = New frmSearchVoucher
                     SearchInvoice.BlnIsLookUp = True
                     SearchInvoice.ShowDialog(Me)
                     MyObjData = SearchInvoice.objSelectedBaseData

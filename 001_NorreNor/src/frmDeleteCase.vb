@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Common
 
 
-Public Class frmUnlinkCase
+Public Class frmDeleteCase
 
     Private objCaseData As CaseData
     Private lstCaseData As SerializableList(Of CaseData)

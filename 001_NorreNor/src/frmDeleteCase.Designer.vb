@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmUnlinkCase
+Partial Class frmDeleteCase
     Inherits NorreNor.BaseForm
 
     'Form overrides dispose to clean up the component list.
@@ -21,7 +21,7 @@ Partial Class frmUnlinkCase
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmUnlinkCase))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDeleteCase))
         Me.Panel2 = New Guna.UI2.WinForms.Guna2Panel()
         Me.pnlCase = New System.Windows.Forms.Panel()
         Me.pnlAll = New System.Windows.Forms.Panel()
