@@ -75,7 +75,7 @@ Public Class MoneyTests
 
         Dim lines As SerializableList(Of VoucherDetailsData) = Nothing
         Dim v = Read(no, lines)
-        Assert.Equal(New Double() {100, 200}, lines.Select(Function(l) l.dblAmount.Value))
+        Assert.Equal("100 200", String.Join(" ", lines.Select(Function(l) l.dblAmount.Value)))
         Assert.Equal(300.0, v.dblAmountBTD.Value)
         Assert.Equal(30.0, v.dblDiscountAmount.Value)    ' 10 percent of the lines
         Assert.Equal(27.0, v.dblTaxValue.Value)          ' 10 percent of what is left
@@ -197,7 +197,7 @@ Public Class MoneyTests
 
         Dim months = OfficeCls.Sql_OfficeExpens_SearchADV_grpByMonth(New OfficeExpensData With {.strOpr = "grpByMonth", .intExpYear = 2026,
             .intPaidBy = paidBy, .blnIsPaid = 1})
-        Assert.Equal(New Double() {500, 50}, months.Select(Function(m) m.dblExpAmount))
+        Assert.Equal("2:500 3:50", String.Join(" ", months.Select(Function(m) m.intExpMonth & ":" & m.dblExpAmount)))
     End Sub
 
     <Fact>
@@ -212,7 +212,7 @@ Public Class MoneyTests
         Assert.Equal(200.0, Read(no & "-2").dblAmountATD.Value)
         Assert.Equal(no & "-1", Assert.Single(SaveVoucher("Select", New VoucherMasteData With {.strVoucherNo = no & "-1"})).strVoucherNo)
         Dim byStart = VoucherCls.Sql_InvoicMaster_SearchByInvNo_like(New VoucherMasteData With {.strVoucherNo = no})
-        Assert.Equal({no & "-1", no & "-2"}, byStart.Select(Function(v) v.strVoucherNo).OrderBy(Function(s) s))
+        Assert.Equal(no & "-1 " & no & "-2", String.Join(" ", byStart.Select(Function(v) v.strVoucherNo).OrderBy(Function(x) x)))
         Assert.Empty(VoucherCls.Sql_InvoicMaster_SearchByInvNo_like(New VoucherMasteData With {.strVoucherNo = no.Substring(2)}))
 
         ' By party, then by party and a date range.
