@@ -368,7 +368,7 @@ Partial Public Class frmAllAlerts
         If GlobalCls.IsOpenEmailForm = False Then
             GlobalCls.IsOpenEmailForm = True
 
-            Dim frmEmailForm As New frmEmailForm()
+            Dim frmEmailForm As New frmSendEmail()
             frmEmailForm.objcalendarData = objCalenderData
             frmEmailForm.lstPartyToSend = lstAlertPartyData
             frmEmailForm.SendedobjLookupData = lstLookupData_ALL
