@@ -31,6 +31,7 @@ Public Class DTNotifier
         Controls.AddRange(New Control() {lblClose, lblTitle, lblText})
         AddHandler lblClose.Click, AddressOf lblClose_Click
         AddHandler lblText.Click, AddressOf lblText_Click
+        AddHandler Disposed, Sub() tmrStay.Dispose()
     End Sub
 
     Public Property TitleRectangle() As Rectangle
