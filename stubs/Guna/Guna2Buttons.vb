@@ -2,7 +2,6 @@
 ' (Guna UI2 is not served by a registry here): WinForms Buttons. A button in ButtonMode.ToggleButton flips
 ' Checked when clicked; CheckedChanged is raised whenever Checked changes. FillColor also paints the back
 ' colour; the other looks are plain properties.
-Imports System.ComponentModel
 Imports Guna.UI2.WinForms.Suite
 
 Namespace Guna.UI2.WinForms
@@ -26,9 +25,7 @@ Namespace Guna.UI2.WinForms
                 RaiseEvent CheckedChanged(Me, EventArgs.Empty)
             End Set
         End Property
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property CheckedState As New ControlStateLook
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property CustomImages As New ButtonImages
         Public Property FillColor As Color
             Get
@@ -39,12 +36,10 @@ Namespace Guna.UI2.WinForms
                 If Not value.IsEmpty Then BackColor = value
             End Set
         End Property
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property HoverState As New ControlStateLook
         Public Property ImageOffset As Point
         Public Property ImageSize As Size
         Public Property PressedDepth As Integer
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property ShadowDecoration As New ShadowLook
         Public Shadows Property TextAlign As HorizontalAlignment = HorizontalAlignment.Center
 

@@ -1,6 +1,5 @@
 ' Stand-in for Guna.UI2.WinForms.Guna2ComboBox (Guna UI2 is not served by a registry here): a plain WinForms
 ' ComboBox; the border, fill, state and item looks are plain properties.
-Imports System.ComponentModel
 Imports Guna.UI2.WinForms.Suite
 
 Namespace Guna.UI2.WinForms
@@ -10,13 +9,9 @@ Namespace Guna.UI2.WinForms
         Public Property BorderRadius As Integer
         Public Property FillColor As Color
         Public Property FocusedColor As Color
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property FocusedState As New ControlStateLook
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property HoverState As New ControlStateLook
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property ItemsAppearance As New ItemsLook
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property ShadowDecoration As New ShadowLook
         Public Property TextAlign As HorizontalAlignment
     End Class

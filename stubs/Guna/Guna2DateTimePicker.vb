@@ -1,7 +1,6 @@
 ' Stand-in for Guna.UI2.WinForms.Guna2DateTimePicker (Guna UI2 is not served by a registry here): a WinForms
 ' DateTimePicker that also raises CheckedChanged when its check box (Checked) changes, by code or by the
-' user; the fill, state, shadow and text looks are plain properties.
-Imports System.ComponentModel
+' user; the border, fill, state, shadow and text looks are plain properties.
 Imports Guna.UI2.WinForms.Suite
 
 Namespace Guna.UI2.WinForms
@@ -9,6 +8,9 @@ Namespace Guna.UI2.WinForms
         Inherits DateTimePicker
         Private _lastChecked As Boolean = True
         Public Event CheckedChanged As EventHandler
+        Public Property BorderColor As Color
+        Public Property BorderRadius As Integer
+        Public Property BorderThickness As Integer
         Public Shadows Property Checked As Boolean
             Get
                 Return MyBase.Checked
@@ -18,12 +20,9 @@ Namespace Guna.UI2.WinForms
                 RaiseCheckedChangedIfChanged()
             End Set
         End Property
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property CheckedState As New ControlStateLook
         Public Property FillColor As Color
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property HoverState As New ControlStateLook
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property ShadowDecoration As New ShadowLook
         Public Property TextAlign As HorizontalAlignment
         Public Property TextRenderingHint As System.Drawing.Text.TextRenderingHint

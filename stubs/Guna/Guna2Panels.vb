@@ -1,7 +1,6 @@
 ' Stand-in for Guna.UI2.WinForms.Guna2Panel, Guna2GroupBox and Guna2Separator (Guna UI2 is not served by a
 ' registry here): a WinForms Panel, a WinForms GroupBox, and a small control that draws a line across its
 ' middle. FillColor also paints the panel's and group box's back colour; the other looks are plain properties.
-Imports System.ComponentModel
 Imports Guna.UI2.WinForms.Suite
 
 Namespace Guna.UI2.WinForms
@@ -20,7 +19,6 @@ Namespace Guna.UI2.WinForms
                 If Not value.IsEmpty Then BackColor = value
             End Set
         End Property
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property ShadowDecoration As New ShadowLook
     End Class
 
@@ -40,7 +38,6 @@ Namespace Guna.UI2.WinForms
                 If Not value.IsEmpty Then BackColor = value
             End Set
         End Property
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property ShadowDecoration As New ShadowLook
         Public Property TextAlign As HorizontalAlignment
     End Class

@@ -1,11 +1,9 @@
 ' Stand-in for the setting objects of the Guna.UI2.WinForms controls (Guna UI2 is not served by a registry
 ' here): the hover, checked, unchecked, disabled and focused looks, the list-item colours, the custom
 ' images and the shadow that the designers fill in. All are plain properties; Parent is the owning control.
-Imports System.ComponentModel
 
 Namespace Guna.UI2.WinForms.Suite
     ''' <summary>The colours and image a control takes in one state (hover, checked, disabled, ...).</summary>
-    <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class ControlStateLook
         Public Property Parent As Control
         Public Property BorderColor As Color
@@ -19,7 +17,6 @@ Namespace Guna.UI2.WinForms.Suite
     End Class
 
     ''' <summary>The colours of a combo box's drop-down items.</summary>
-    <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class ItemsLook
         Public Property Parent As Control
         Public Property BackColor As Color
@@ -27,13 +24,11 @@ Namespace Guna.UI2.WinForms.Suite
     End Class
 
     ''' <summary>The extra images of a button.</summary>
-    <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class ButtonImages
         Public Property Parent As Control
     End Class
 
     ''' <summary>The shadow drawn around a control.</summary>
-    <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class ShadowLook
         Public Property Parent As Control
         Public Property Mode As Enums.ShadowMode

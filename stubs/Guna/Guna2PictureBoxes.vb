@@ -1,12 +1,10 @@
 ' Stand-in for Guna.UI2.WinForms.Guna2PictureBox and Guna2CirclePictureBox (Guna UI2 is not served by a
 ' registry here): plain WinForms PictureBoxes; the shadow is a plain property.
-Imports System.ComponentModel
 Imports Guna.UI2.WinForms.Suite
 
 Namespace Guna.UI2.WinForms
     Public Class Guna2PictureBox
         Inherits PictureBox
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property ShadowDecoration As New ShadowLook
     End Class
 

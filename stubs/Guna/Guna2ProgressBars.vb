@@ -1,7 +1,6 @@
 ' Stand-in for Guna.UI2.WinForms.Guna2ProgressBar and Guna2CircleProgressBar (Guna UI2 is not served by a
 ' registry here): plain WinForms ProgressBars (Value within Minimum..Maximum); the ring's colours,
 ' thicknesses and animation are plain properties.
-Imports System.ComponentModel
 Imports Guna.UI2.WinForms.Suite
 
 Namespace Guna.UI2.WinForms
@@ -20,7 +19,6 @@ Namespace Guna.UI2.WinForms
         Public Property ProgressColor2 As Color
         Public Property ProgressEndCap As System.Drawing.Drawing2D.LineCap
         Public Property ProgressThickness As Integer
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property ShadowDecoration As New ShadowLook
         Public Property ShowPercentage As Boolean
     End Class

@@ -1,6 +1,5 @@
 ' Stand-in for Guna.UI2.WinForms.Guna2TextBox (Guna UI2 is not served by a registry here): a plain WinForms
 ' TextBox; DefaultText is its starting text, the state looks and the placeholder are plain properties.
-Imports System.ComponentModel
 Imports Guna.UI2.WinForms.Suite
 
 Namespace Guna.UI2.WinForms
@@ -14,14 +13,10 @@ Namespace Guna.UI2.WinForms
                 Text = value
             End Set
         End Property
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property DisabledState As New ControlStateLook
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property FocusedState As New ControlStateLook
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property HoverState As New ControlStateLook
         Public Property PlaceholderText As String
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property ShadowDecoration As New ShadowLook
     End Class
 End Namespace

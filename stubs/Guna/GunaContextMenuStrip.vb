@@ -8,7 +8,6 @@ Namespace Guna.UI.WinForms
         Public Sub New(container As System.ComponentModel.IContainer)
             MyBase.New(container)
         End Sub
-        <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>
         Public ReadOnly Property RenderStyle As New GunaMenuRenderStyle
     End Class
 

@@ -1,7 +1,5 @@
 ' Stand-in for Guna.UI.WinForms.GunaGradientButton (Guna UI is not served by a registry here):
 ' a plain WinForms Button; the gradient and hover colours are kept as plain properties.
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace Guna.UI.WinForms
     Public Class GunaGradientButton
