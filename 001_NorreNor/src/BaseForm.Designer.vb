@@ -28,6 +28,7 @@ Partial Class BaseForm
         Dim Animation4 As BunifuAnimatorNS.Animation = New BunifuAnimatorNS.Animation()
         Me.MoverDashboard = New Bunifu.Framework.UI.BunifuDragControl(Me.components)
         Me.MenuTop = New System.Windows.Forms.Panel()
+        Me.Guna2Panel1 = New Guna.UI2.WinForms.Guna2Panel()
         Me.lblPageHeader = New System.Windows.Forms.Label()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.Restaurar = New System.Windows.Forms.PictureBox()
@@ -297,6 +298,10 @@ Partial Class BaseForm
         Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 19.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(931, 616)
+        'Guna2Panel1: the body under the header, which the forms fill
+        Me.Guna2Panel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Guna2Panel1.Name = "Guna2Panel1"
+        Me.Controls.Add(Me.Guna2Panel1)
         Me.Controls.Add(Me.MenuTop)
         Me.AnimacionSidebar.SetDecoration(Me, BunifuAnimatorNS.DecorationType.None)
         Me.AnimacionSidebarBack.SetDecoration(Me, BunifuAnimatorNS.DecorationType.None)
@@ -332,6 +337,7 @@ Partial Class BaseForm
     Private WithEvents PictureBox2 As PictureBox
     Friend WithEvents BunifuBaseToolTip As Bunifu.UI.WinForms.BunifuToolTip
     Friend WithEvents TTipBaseForm As ToolTip
+    Friend WithEvents Guna2Panel1 As Guna.UI2.WinForms.Guna2Panel
     Public WithEvents MenuTop As Panel
     Private WithEvents lblPageHeader As Label
     Private WithEvents MoverDashboard As Bunifu.Framework.UI.BunifuDragControl
