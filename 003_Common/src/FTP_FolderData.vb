@@ -93,7 +93,7 @@ Public Class FTP_FolderData
             End If
             ' Only the other folder's list is asked for changes, so files edited on this copy
             ' alone do not show up here.
-            Dim objChangedFiles As List(Of Object) = objOtherUser.lst_FTP_Files.lstGetChanges(False)
+            Dim objChangedFiles As SerializableList(Of FTP_FileData) = objOtherUser.lst_FTP_Files.lstGetChanges(False)
             If objChangedFiles.Count > 0 Then
 
                 Return False

@@ -832,6 +832,16 @@ Public Class Globals
         DeleteFolder
         SaveFile
         DeleteFile
+        ' The names the callers use for the same operations.
+        AddFolder = SaveFolder
+        Add_Folder = SaveFolder
+        NewFolder = SaveFolder
+        CreateFolder = SaveFolder
+        AddFile = SaveFile
+        Add_File = SaveFile
+        CreateFile = SaveFile
+        Delete_File = DeleteFile
+        Delete_Folder = DeleteFolder
     End Enum
 #End Region
 

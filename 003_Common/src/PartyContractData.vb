@@ -2,7 +2,7 @@
 ''' Links a party, together with its lawyer, party type and side, to a contract or case, along with
 ''' contact details for the party.
 ''' </summary>
-Public Class PartyContractData
+Public Class PartyData
     Inherits BaseData
     Private _intPACode As Nullable(Of Long)
     Private _intCaseCode As Nullable(Of Long)

@@ -28,6 +28,19 @@ Public Class SerializableList(Of T As BaseData) : Inherits List(Of T)
         End Get
     End Property
 
+    ''' <summary>
+    ''' The default property also takes an index, so list(i) reads and writes the item at i as on
+    ''' any List; list("[filter]") gives the filtered view above.
+    ''' </summary>
+    Default Public Property lstDefaultView(index As Integer) As T
+        Get
+            Return MyBase.Item(index)
+        End Get
+        Set(value As T)
+            MyBase.Item(index) = value
+        End Set
+    End Property
+
     Public Property lstParentList As SerializableList(Of T)
         Get
             Return _lstMyParentList
@@ -255,7 +268,7 @@ Public Class SerializableList(Of T As BaseData) : Inherits List(Of T)
 
         End Try
     End Sub
-    Public Sub New(iarrFilledProperties As String())
+    Public Sub New(ParamArray iarrFilledProperties As String())
         ' The array is stored as given, so later changes to it by the caller change which
         ' properties are written.
         _arrFilledProperties = iarrFilledProperties

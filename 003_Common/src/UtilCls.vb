@@ -14,6 +14,8 @@ Public Class UtilCls
     Enum MachineTypeEnm
         Client = 0
         Server = 1
+        ' SerializableList asks for the desktop mode by this name.
+        DesktopApp = Client
     End Enum
 
 
