@@ -122,6 +122,6 @@ Partial Public Class frmGenFin
     ''' <summary>
     ''' Starts at none, so no lookup operation counts as selected until one is chosen.
     ''' </summary>
-    Dim objEnumSelectedOperation As LookUpOperationEnm = LookUpOperationEnm.none
+    Dim objEnumSelectedOperation As Globals.LookUpOperationEnm = Globals.LookUpOperationEnm.None
 
 End Class
