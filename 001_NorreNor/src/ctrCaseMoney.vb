@@ -4,9 +4,9 @@ Imports DAL
 ''' <summary>
 ''' Common part of the money tabs of a case or work (ctrCaseFEE, ctrCaseEXP, ctrCaseCollect,
 ''' ctrCaseCashRec): the money rows of one kind (FEIsFee: 1 fees, 0 expenses, 2 collections,
-''' 3 cash receipts) of the record, party, case or work set on it, in an editable grid. Save writes
-''' the added, edited and deleted rows, loads the rows again, works out the totals and raises
-''' evExpMoneySaveClick.
+''' 3 cash receipts) of the record, party, case or work set on it, in an editable grid (Add puts in
+''' a new row, the Delete key takes one out). Save writes the added, edited and deleted rows, loads
+''' the rows again, works out the totals and raises evExpMoneySaveClick.
 ''' </summary>
 Public MustInherit Class ctrCaseMoney
     Inherits UserControl
@@ -38,9 +38,11 @@ Public MustInherit Class ctrCaseMoney
     Private lstEdited As New List(Of CaseFinFeesData)
     Private bsMoney As New BindingSource
     Private WithEvents dgvMoney As New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False,
-        .AllowUserToAddRows = True, .AllowUserToDeleteRows = True, .RowHeadersVisible = False,
+        .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False,
         .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill, .BackgroundColor = Color.White}
-    Private WithEvents btnSave As New Button With {.Dock = DockStyle.Bottom, .Height = 30, .Text = "حفظ"}
+    Private pnlButtons As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 34}
+    Private WithEvents btnAdd As New Button With {.Text = "إضافة"}
+    Private WithEvents btnSave As New Button With {.Text = "حفظ"}
 
     Protected Sub New(ByVal intKind As Long)
         intIsFee = intKind
@@ -51,8 +53,9 @@ Public MustInherit Class ctrCaseMoney
         dgvMoney.Columns.Add(New DataGridViewCheckBoxColumn With {.DataPropertyName = "blnIsPaid", .HeaderText = "مدفوع", .TrueValue = 1L, .FalseValue = 0L})
         dgvMoney.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "strNote", .HeaderText = "ملاحظات"})
         dgvMoney.DataSource = bsMoney
+        pnlButtons.Controls.AddRange(New Control() {btnAdd, btnSave})
         Controls.Add(dgvMoney)
-        Controls.Add(btnSave)
+        Controls.Add(pnlButtons)
         ShowRows(New SerializableList(Of CaseFinFeesData))
     End Sub
 
@@ -91,12 +94,24 @@ Public MustInherit Class ctrCaseMoney
     Private Sub dgvMoney_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvMoney.CellValueChanged
         If e.RowIndex < 0 Then Return
         Dim objRow As CaseFinFeesData = TryCast(dgvMoney.Rows(e.RowIndex).DataBoundItem, CaseFinFeesData)
-        If objRow IsNot Nothing AndAlso Not lstEdited.Contains(objRow) Then lstEdited.Add(objRow)
+        If objRow IsNot Nothing AndAlso Not lstEdited.Exists(Function(r) r Is objRow) Then lstEdited.Add(objRow)
     End Sub
 
-    Private Sub dgvMoney_UserDeletingRow(ByVal sender As Object, ByVal e As DataGridViewRowCancelEventArgs) Handles dgvMoney.UserDeletingRow
-        Dim objRow As CaseFinFeesData = TryCast(e.Row.DataBoundItem, CaseFinFeesData)
-        If objRow IsNot Nothing AndAlso objRow.intCode.HasValue Then lstDeleted.Add(objRow)
+    ''' <summary>A new row, unpaid and due today, to fill in the grid.</summary>
+    Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAdd.Click
+        Dim objRow As New CaseFinFeesData With {.dtmDueDate = Date.Today, .blnIsPaid = 0}
+        bsMoney.Add(objRow)
+        lstEdited.Add(objRow)
+    End Sub
+
+    ''' <summary>The Delete key takes the current row out (rows never match by key, so by position).</summary>
+    Private Sub dgvMoney_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgvMoney.KeyDown
+        If e.KeyCode <> Keys.Delete OrElse dgvMoney.CurrentRow Is Nothing Then Return
+        Dim objRow As CaseFinFeesData = TryCast(dgvMoney.CurrentRow.DataBoundItem, CaseFinFeesData)
+        If objRow Is Nothing Then Return
+        e.Handled = True
+        If objRow.intCode.HasValue Then lstDeleted.Add(objRow)
+        bsMoney.RemoveAt(dgvMoney.CurrentRow.Index)
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
@@ -107,7 +122,7 @@ Public MustInherit Class ctrCaseMoney
             CaseFinancialCls.Sql_CaseMoneyRecored_Trans(objRow)
         Next
         For Each objRow As CaseFinFeesData In lstEdited
-            If Not lstCaseFinFees.Contains(objRow) Then Continue For
+            If Not lstCaseFinFees.Exists(Function(r) r Is objRow) Then Continue For
             objRow.strOpr = If(objRow.intCode.HasValue, "Update", "Add")
             objRow.IsFee = intIsFee
             objRow.strCaseMoneyCode = If(objRow.strCaseMoneyCode, strCaseMoneyCode)

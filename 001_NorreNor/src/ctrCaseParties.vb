@@ -2,8 +2,8 @@ Imports Common
 
 ''' <summary>
 ''' The parties tab of the case screen: the case's parties (lstPartyData, tracked from Bind so that
-''' DAL.CaseService.SaveCase writes only the changes) in a grid. Deleting a row removes the party
-''' and raises evParty_PartyDataChanged.
+''' DAL.CaseService.SaveCase writes only the changes) in a grid. The Delete key removes the party
+''' of the current row and raises evParty_PartyDataChanged.
 ''' </summary>
 Public Class ctrCaseParties
     Inherits UserControl
@@ -17,7 +17,7 @@ Public Class ctrCaseParties
     Public Property intCourtTypeCode As Long?
 
     Private WithEvents dgvParties As New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False,
-        .AllowUserToAddRows = False, .AllowUserToDeleteRows = True, .RowHeadersVisible = False,
+        .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False,
         .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill,
         .BackgroundColor = Color.White}
 
@@ -48,8 +48,10 @@ Public Class ctrCaseParties
         lstPartyData.Add(objParty)
     End Sub
 
+    ''' <summary>Removes that very party (found by reference, not by key).</summary>
     Public Sub DeleteExecutedMethod(ByVal objParty As PartyData)
-        lstPartyData.Remove(objParty)
+        Dim intIndex As Integer = lstPartyData.FindIndex(Function(p) p Is objParty)
+        If intIndex >= 0 Then lstPartyData.RemoveAt(intIndex)
     End Sub
 
     ''' <summary>Shows lstPartyData again after the caller has added or removed parties.</summary>
@@ -58,7 +60,11 @@ Public Class ctrCaseParties
         dgvParties.DataSource = New BindingSource(lstPartyData, Nothing)
     End Sub
 
-    Private Sub dgvParties_UserDeletedRow(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs) Handles dgvParties.UserDeletedRow
+    Private Sub dgvParties_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgvParties.KeyDown
+        If e.KeyCode <> Keys.Delete OrElse dgvParties.CurrentRow Is Nothing Then Return
+        e.Handled = True
+        DeleteExecutedMethod(CType(dgvParties.CurrentRow.DataBoundItem, PartyData))
+        FillExecutionMethod(lstPartyData)
         RaiseEvent evParty_PartyDataChanged()
     End Sub
 End Class
