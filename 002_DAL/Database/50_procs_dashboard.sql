@@ -7,7 +7,8 @@
 -- Rules kept here:
 --   * Opr 'ThisYear' (with a Year above 0): the rows of that year, one row a month 1..12 (months without
 --     rows give zeros); any other Opr ('All'): every year that has rows, one row a year (month 0, its name
---     the year);
+--     the year); the cases, works and parties pages get first a row of the totals (year Year, or 0 for All),
+--     the money pages for All a first row of the totals with no year (their charts skip it);
 --   * the date of a row: a case its Case_Date, a work its ContractDate, a party its CreationDate, a voucher
 --     its VDate, a fee its FEDueDate, an invoice its InvoiceDate, an office expense its ExpYear/ExpMonth;
 --   * a case is closed when its status is (CaseStatus.CaseClosed), won or lost when closed with
@@ -58,18 +59,24 @@ BEGIN
     RETURN 'Other';
 END $$
 
--- The periods of a dashboard into tDashFrame (PYear, PMonth): the months of pYear for ThisYear, else the years
--- of the caller's tDashItem rows.
+-- The periods of a dashboard into tDashFrame (IsSum, PYear, PMonth): the months of pYear for ThisYear, else the
+-- years of the caller's tDashItem rows; with pSummary 1 a first row (IsSum 1) that totals them all: year pYear
+-- for ThisYear, 0 for All (the screens show the first row of the year asked, 0 for all years, and their charts
+-- skip it).
 DROP PROCEDURE IF EXISTS Dash_Frame $$
-CREATE PROCEDURE Dash_Frame(IN pByMonth INT, IN pYear INT)
+CREATE PROCEDURE Dash_Frame(IN pByMonth INT, IN pYear INT, IN pSummary INT)
 BEGIN
     DROP TEMPORARY TABLE IF EXISTS tDashFrame;
-    CREATE TEMPORARY TABLE tDashFrame (PYear INT NOT NULL, PMonth INT NOT NULL, PRIMARY KEY (PYear, PMonth));
+    CREATE TEMPORARY TABLE tDashFrame (IsSum INT NOT NULL, PYear INT NOT NULL, PMonth INT NOT NULL,
+                                       PRIMARY KEY (IsSum, PYear, PMonth));
+    IF pSummary = 1 THEN
+        INSERT INTO tDashFrame VALUES (1, IF(pByMonth = 1, pYear, 0), 0);
+    END IF;
     IF pByMonth = 1 THEN
-        INSERT INTO tDashFrame VALUES (pYear, 1), (pYear, 2), (pYear, 3), (pYear, 4), (pYear, 5), (pYear, 6),
-            (pYear, 7), (pYear, 8), (pYear, 9), (pYear, 10), (pYear, 11), (pYear, 12);
+        INSERT INTO tDashFrame VALUES (0, pYear, 1), (0, pYear, 2), (0, pYear, 3), (0, pYear, 4), (0, pYear, 5),
+            (0, pYear, 6), (0, pYear, 7), (0, pYear, 8), (0, pYear, 9), (0, pYear, 10), (0, pYear, 11), (0, pYear, 12);
     ELSE
-        INSERT IGNORE INTO tDashFrame SELECT DISTINCT i.PYear, 0 FROM tDashItem i WHERE i.PYear IS NOT NULL;
+        INSERT IGNORE INTO tDashFrame SELECT DISTINCT 0, i.PYear, 0 FROM tDashItem i WHERE i.PYear IS NOT NULL;
     END IF;
 END $$
 
@@ -153,7 +160,7 @@ BEGIN
     CREATE TEMPORARY TABLE tDashItem AS
     SELECT e.ExpYear AS PYear, IF(pByMonth = 1, e.ExpMonth, 0) AS PMonth, e.ExpAmount AS Amount, e.ExpIsPaid AS IsPaid
     FROM ExpOfficeMoney e WHERE pByMonth = 0 OR e.ExpYear = pYear;
-    CALL Dash_Frame(pByMonth, pYear);
+    CALL Dash_Frame(pByMonth, pYear, 0);
     SELECT x.ExpYear, x.ExpMonth, x.MyMonthName,
            Dash_PrecDiff(x.total, LAG(x.total) OVER (ORDER BY x.ExpYear, x.ExpMonth)) AS precDiff,
            x.noofTotalCount, x.total, x.paidCount, x.Paid, x.notPaidCount, x.notPaid
@@ -184,7 +191,7 @@ BEGIN
     FROM CaseMoney c
     WHERE c.FEDueDate IS NOT NULL AND (IFNULL(pFeeType, -1) < 0 OR c.FEIsFee = pFeeType)
       AND (pByMonth = 0 OR YEAR(c.FEDueDate) = pYear);
-    CALL Dash_Frame(pByMonth, pYear);
+    CALL Dash_Frame(pByMonth, pYear, 0);
     DROP TEMPORARY TABLE IF EXISTS tDashExp;
     CREATE TEMPORARY TABLE tDashExp AS
     SELECT e.ExpYear AS PYear, IF(pByMonth = 1, e.ExpMonth, 0) AS PMonth, SUM(e.ExpAmount) AS Total
@@ -220,25 +227,24 @@ BEGIN
     ORDER BY x.ExpYear, x.ExpMonth;
 END $$
 
--- Income and expenses by period (tDashItem of Dash_MoneyItems, Dash_Frame done): the set of
--- _DashBoard_Home_V2 and _DashBoard_ProfitLoss.
+-- Income and expenses by period (tDashItem of Dash_MoneyItems, Dash_Frame done; its summary row with no year):
+-- the set of _DashBoard_Home_V2 and _DashBoard_ProfitLoss.
 DROP PROCEDURE IF EXISTS Dash_InOutSummary $$
 CREATE PROCEDURE Dash_InOutSummary()
 BEGIN
     SELECT x.ExpYear, x.ExpMonth, x.MyMonthName,
-           Dash_PrecDiff(x.Total_In, LAG(x.Total_In) OVER (ORDER BY x.ExpYear, x.ExpMonth)) AS PrecDiff_In,
+           Dash_PrecDiff(x.Total_In, LAG(x.Total_In) OVER (PARTITION BY x.IsSum ORDER BY x.ExpYear, x.ExpMonth)) AS PrecDiff_In,
            x.noofTotalCount_in, x.Total_In, x.Received,
-           Dash_PrecDiff(x.Total_Exp, LAG(x.Total_Exp) OVER (ORDER BY x.ExpYear, x.ExpMonth)) AS PrecDiff_Exp,
+           Dash_PrecDiff(x.Total_Exp, LAG(x.Total_Exp) OVER (PARTITION BY x.IsSum ORDER BY x.ExpYear, x.ExpMonth)) AS PrecDiff_Exp,
            x.noofTotalCount_Exp, x.Total_Exp, x.Paid
-    FROM (SELECT f.PYear AS ExpYear, f.PMonth AS ExpMonth, Dash_PeriodName(f.PYear, f.PMonth) AS MyMonthName,
-                 IFNULL(a.CntIn, 0) AS noofTotalCount_in, IFNULL(a.TotIn, 0) AS Total_In, IFNULL(a.PaidIn, 0) AS Received,
-                 IFNULL(a.CntExp, 0) AS noofTotalCount_Exp, IFNULL(a.TotExp, 0) AS Total_Exp, IFNULL(a.PaidExp, 0) AS Paid
-          FROM tDashFrame f
-          LEFT JOIN (SELECT i.PYear, i.PMonth, SUM(i.Side = 'I') AS CntIn, SUM(IF(i.Side = 'I', i.Amount, 0)) AS TotIn,
-                            SUM(IF(i.Side = 'I', i.Paid, 0)) AS PaidIn, SUM(i.Side = 'E') AS CntExp,
-                            SUM(IF(i.Side = 'E', i.Amount, 0)) AS TotExp, SUM(IF(i.Side = 'E', i.Paid, 0)) AS PaidExp
-                     FROM tDashItem i GROUP BY i.PYear, i.PMonth) a ON a.PYear = f.PYear AND a.PMonth = f.PMonth) x
-    ORDER BY x.ExpYear, x.ExpMonth;
+    FROM (SELECT f.IsSum, IF(f.IsSum = 1, NULL, f.PYear) AS ExpYear, f.PMonth AS ExpMonth,
+                 IF(f.IsSum = 1, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
+                 IFNULL(SUM(i.Side = 'I'), 0) AS noofTotalCount_in, IFNULL(SUM(IF(i.Side = 'I', i.Amount, 0)), 0) AS Total_In,
+                 IFNULL(SUM(IF(i.Side = 'I', i.Paid, 0)), 0) AS Received, IFNULL(SUM(i.Side = 'E'), 0) AS noofTotalCount_Exp,
+                 IFNULL(SUM(IF(i.Side = 'E', i.Amount, 0)), 0) AS Total_Exp, IFNULL(SUM(IF(i.Side = 'E', i.Paid, 0)), 0) AS Paid
+          FROM tDashFrame f LEFT JOIN tDashItem i ON f.IsSum = 1 OR (i.PYear = f.PYear AND i.PMonth = f.PMonth)
+          GROUP BY f.IsSum, f.PYear, f.PMonth) x
+    ORDER BY x.IsSum DESC, x.ExpYear, x.ExpMonth;
 END $$
 
 -- The expense breakdown of tDashItem (Dash_MoneyItems).
@@ -279,7 +285,7 @@ BEGIN
            CEILING(vSize) AS SizeOfFiles,
            (SELECT COUNT(*) FROM MyFav v WHERE v.UserCode = UserCode) AS TotalFav;
     CALL Dash_MoneyItems(1, vYear, 2, 1, 1, NULL);
-    CALL Dash_Frame(1, vYear);
+    CALL Dash_Frame(1, vYear, 0);
     CALL Dash_InOutSummary();
     CALL Dash_ExpBreakdown();
 END $$
@@ -350,15 +356,13 @@ BEGIN
            IFNULL(s.CaseClosed, 0) AS IsClosed, IFNULL(s.CaseWinLose, 0) AS IsWin
     FROM Cases c LEFT JOIN CaseStatus s ON s.CaseStatusCode = c.CaseStatus
     WHERE c.Case_Date IS NOT NULL AND (vByMonth = 0 OR YEAR(c.Case_Date) = Year);
-    CALL Dash_Frame(vByMonth, Year);
-    SELECT f.PYear AS TheYear, f.PMonth AS ExpMonth, Dash_PeriodName(f.PYear, f.PMonth) AS MyMonthName,
-           IFNULL(a.Total, 0) AS Total, IFNULL(a.Closed, 0) AS Closed, IFNULL(a.Total - a.Closed, 0) AS opened,
-           IFNULL(a.Win, 0) AS Win, IFNULL(a.Closed - a.Win, 0) AS lost
-    FROM tDashFrame f
-    LEFT JOIN (SELECT i.PYear, i.PMonth, COUNT(*) AS Total, SUM(i.IsClosed = 1) AS Closed,
-                      SUM(i.IsClosed = 1 AND i.IsWin = 1) AS Win
-               FROM tDashItem i GROUP BY i.PYear, i.PMonth) a ON a.PYear = f.PYear AND a.PMonth = f.PMonth
-    ORDER BY f.PYear, f.PMonth;
+    CALL Dash_Frame(vByMonth, Year, 1);
+    SELECT f.PYear AS TheYear, f.PMonth AS ExpMonth, IF(f.IsSum = 1, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
+           COUNT(i.PYear) AS Total, IFNULL(SUM(i.IsClosed = 1), 0) AS Closed, IFNULL(SUM(i.IsClosed <> 1), 0) AS opened,
+           IFNULL(SUM(i.IsClosed = 1 AND i.IsWin = 1), 0) AS Win, IFNULL(SUM(i.IsClosed = 1 AND i.IsWin <> 1), 0) AS lost
+    FROM tDashFrame f LEFT JOIN tDashItem i ON f.IsSum = 1 OR (i.PYear = f.PYear AND i.PMonth = f.PMonth)
+    GROUP BY f.IsSum, f.PYear, f.PMonth
+    ORDER BY f.IsSum DESC, f.PYear, f.PMonth;
 
     SELECT v.CaseID, v.CaseName, v.CaseStatusName, v.CaseTypeName, v.LastUpdatedByName, v.LastUpdatedDate, v.Case_Date,
            v.Case_SerialOrder, v.Case_Location, v.Case_Ctype, v.Case_Serial, v.Case_Year
@@ -404,17 +408,15 @@ BEGIN
     CREATE TEMPORARY TABLE tDashItem AS
     SELECT YEAR(k.ContractDate) AS PYear, IF(vByMonth = 1, MONTH(k.ContractDate), 0) AS PMonth, k.ContractType AS TheType
     FROM Contract k WHERE k.ContractDate IS NOT NULL AND (vByMonth = 0 OR YEAR(k.ContractDate) = Year);
-    CALL Dash_Frame(vByMonth, Year);
-    SELECT f.PYear AS TheYear, f.PMonth AS ExpMonth, Dash_PeriodName(f.PYear, f.PMonth) AS MyMonthName,
-           IFNULL(a.Total, 0) AS Total, IFNULL(a.T1, 0) AS xContract, IFNULL(a.T2, 0) AS CConsult, IFNULL(a.T3, 0) AS CMeeting,
-           IFNULL(a.T4, 0) AS CWarrent, IFNULL(a.T5, 0) AS CWarning, IFNULL(a.T6, 0) AS CBonds, IFNULL(a.T7, 0) AS CLawTable,
-           IFNULL(a.T8, 0) AS CRequest
-    FROM tDashFrame f
-    LEFT JOIN (SELECT i.PYear, i.PMonth, COUNT(*) AS Total, SUM(i.TheType = 1) AS T1, SUM(i.TheType = 2) AS T2,
-                      SUM(i.TheType = 3) AS T3, SUM(i.TheType = 4) AS T4, SUM(i.TheType = 5) AS T5, SUM(i.TheType = 6) AS T6,
-                      SUM(i.TheType = 7) AS T7, SUM(i.TheType = 8) AS T8
-               FROM tDashItem i GROUP BY i.PYear, i.PMonth) a ON a.PYear = f.PYear AND a.PMonth = f.PMonth
-    ORDER BY f.PYear, f.PMonth;
+    CALL Dash_Frame(vByMonth, Year, 1);
+    SELECT f.PYear AS TheYear, f.PMonth AS ExpMonth, IF(f.IsSum = 1, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
+           COUNT(i.PYear) AS Total, IFNULL(SUM(i.TheType = 1), 0) AS xContract, IFNULL(SUM(i.TheType = 2), 0) AS CConsult,
+           IFNULL(SUM(i.TheType = 3), 0) AS CMeeting, IFNULL(SUM(i.TheType = 4), 0) AS CWarrent,
+           IFNULL(SUM(i.TheType = 5), 0) AS CWarning, IFNULL(SUM(i.TheType = 6), 0) AS CBonds,
+           IFNULL(SUM(i.TheType = 7), 0) AS CLawTable, IFNULL(SUM(i.TheType = 8), 0) AS CRequest
+    FROM tDashFrame f LEFT JOIN tDashItem i ON f.IsSum = 1 OR (i.PYear = f.PYear AND i.PMonth = f.PMonth)
+    GROUP BY f.IsSum, f.PYear, f.PMonth
+    ORDER BY f.IsSum DESC, f.PYear, f.PMonth;
 
     SELECT v.ContractCode, v.ContractType, v.ContractTypeName, v.ContractName, v.ContractNotes, v.ContractDepartment,
            v.ContractDepartmentName, v.ContractGovProc, v.ContractGovProcName, v.HearingAppearance, v.HearingAppearanceName,
@@ -437,17 +439,15 @@ BEGIN
     SELECT YEAR(p.CreationDate) AS PYear, IF(vByMonth = 1, MONTH(p.CreationDate), 0) AS PMonth,
            p.P_ParticipantType AS TheType
     FROM Party p WHERE vByMonth = 0 OR YEAR(p.CreationDate) = Year;
-    CALL Dash_Frame(vByMonth, Year);
-    SELECT f.PYear AS TheYear, f.PMonth AS ExpMonth, Dash_PeriodName(f.PYear, f.PMonth) AS MyMonthName,
-           IFNULL(a.Total, 0) AS Total, IFNULL(a.T1, 0) AS xOthers, IFNULL(a.T2, 0) AS xOfcLawyer,
-           IFNULL(a.T3, 0) AS xAgLawyer, IFNULL(a.T4, 0) AS xofcEmp, IFNULL(a.T5, 0) AS xCompany,
-           IFNULL(a.T6, 0) AS xClient, IFNULL(a.T7, 0) AS xSupplier, IFNULL(a.T8, 0) AS XExperts
-    FROM tDashFrame f
-    LEFT JOIN (SELECT i.PYear, i.PMonth, COUNT(*) AS Total, SUM(i.TheType = 1) AS T1, SUM(i.TheType = 2) AS T2,
-                      SUM(i.TheType = 3) AS T3, SUM(i.TheType = 4) AS T4, SUM(i.TheType = 5) AS T5, SUM(i.TheType = 6) AS T6,
-                      SUM(i.TheType = 7) AS T7, SUM(i.TheType = 8) AS T8
-               FROM tDashItem i GROUP BY i.PYear, i.PMonth) a ON a.PYear = f.PYear AND a.PMonth = f.PMonth
-    ORDER BY f.PYear, f.PMonth;
+    CALL Dash_Frame(vByMonth, Year, 1);
+    SELECT f.PYear AS TheYear, f.PMonth AS ExpMonth, IF(f.IsSum = 1, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
+           COUNT(i.PYear) AS Total, IFNULL(SUM(i.TheType = 1), 0) AS xOthers, IFNULL(SUM(i.TheType = 2), 0) AS xOfcLawyer,
+           IFNULL(SUM(i.TheType = 3), 0) AS xAgLawyer, IFNULL(SUM(i.TheType = 4), 0) AS xofcEmp,
+           IFNULL(SUM(i.TheType = 5), 0) AS xCompany, IFNULL(SUM(i.TheType = 6), 0) AS xClient,
+           IFNULL(SUM(i.TheType = 7), 0) AS xSupplier, IFNULL(SUM(i.TheType = 8), 0) AS XExperts
+    FROM tDashFrame f LEFT JOIN tDashItem i ON f.IsSum = 1 OR (i.PYear = f.PYear AND i.PMonth = f.PMonth)
+    GROUP BY f.IsSum, f.PYear, f.PMonth
+    ORDER BY f.IsSum DESC, f.PYear, f.PMonth;
 
     SELECT v.ParticipantCode, v.FullName, v.P_ParticipantType, v.P_ParticipantTypeName, v.P_Social_No, v.CreationDate
     FROM vw_Party v WHERE vByMonth = 0 OR YEAR(v.CreationDate) = Year
@@ -463,21 +463,36 @@ BEGIN
     DECLARE vByMonth INT DEFAULT IF(opr = 'ThisYear' AND IFNULL(Year, 0) > 0, 1, 0);
     DECLARE vParty INT DEFAULT IF(IFNULL(PartyCode, 0) > 0, PartyCode, NULL);
     DECLARE vType INT DEFAULT IFNULL(NULLIF(VCType, 0), 2);
-    SELECT YEAR(c.Case_Date) AS TheYear, COUNT(*) AS Total
-    FROM Cases c
-    WHERE c.Case_Date IS NOT NULL AND (vByMonth = 0 OR YEAR(c.Case_Date) = Year)
-      AND (vParty IS NULL OR EXISTS (SELECT 1 FROM Case_Party cp WHERE cp.CaseCode = c.CaseID AND cp.PartyCode = vParty))
-    GROUP BY YEAR(c.Case_Date) ORDER BY TheYear;
+    SELECT t.TheYear, t.Total
+    FROM (SELECT 1 AS IsSum, IF(vByMonth = 1, Year, 0) AS TheYear, COUNT(*) AS Total
+          FROM Cases c
+          WHERE c.Case_Date IS NOT NULL AND (vByMonth = 0 OR YEAR(c.Case_Date) = Year)
+            AND (vParty IS NULL OR EXISTS (SELECT 1 FROM Case_Party cp WHERE cp.CaseCode = c.CaseID AND cp.PartyCode = vParty))
+          UNION ALL
+          SELECT 0, YEAR(c.Case_Date), COUNT(*)
+          FROM Cases c
+          WHERE vByMonth = 0 AND c.Case_Date IS NOT NULL
+            AND (vParty IS NULL OR EXISTS (SELECT 1 FROM Case_Party cp WHERE cp.CaseCode = c.CaseID AND cp.PartyCode = vParty))
+          GROUP BY YEAR(c.Case_Date)) t
+    ORDER BY t.IsSum DESC, t.TheYear;
 
-    SELECT YEAR(k.ContractDate) AS TheYear, COUNT(*) AS Total
-    FROM Contract k
-    WHERE k.ContractDate IS NOT NULL AND (vByMonth = 0 OR YEAR(k.ContractDate) = Year)
-      AND (vParty IS NULL OR k.ParticipantCode = vParty
-           OR EXISTS (SELECT 1 FROM Contract_Party cp WHERE cp.ContractCode = k.ContractCode AND cp.PartyCode = vParty))
-    GROUP BY YEAR(k.ContractDate) ORDER BY TheYear;
+    SELECT t.TheYear, t.Total
+    FROM (SELECT 1 AS IsSum, IF(vByMonth = 1, Year, 0) AS TheYear, COUNT(*) AS Total
+          FROM Contract k
+          WHERE k.ContractDate IS NOT NULL AND (vByMonth = 0 OR YEAR(k.ContractDate) = Year)
+            AND (vParty IS NULL OR k.ParticipantCode = vParty
+                 OR EXISTS (SELECT 1 FROM Contract_Party cp WHERE cp.ContractCode = k.ContractCode AND cp.PartyCode = vParty))
+          UNION ALL
+          SELECT 0, YEAR(k.ContractDate), COUNT(*)
+          FROM Contract k
+          WHERE vByMonth = 0 AND k.ContractDate IS NOT NULL
+            AND (vParty IS NULL OR k.ParticipantCode = vParty
+                 OR EXISTS (SELECT 1 FROM Contract_Party cp WHERE cp.ContractCode = k.ContractCode AND cp.PartyCode = vParty))
+          GROUP BY YEAR(k.ContractDate)) t
+    ORDER BY t.IsSum DESC, t.TheYear;
 
     CALL Dash_MoneyItems(vByMonth, Year, vType, -1, 0, vParty);
-    CALL Dash_Frame(vByMonth, Year);
+    CALL Dash_Frame(vByMonth, Year, 0);
     SELECT x.ExpYear, x.ExpMonth, x.MyMonthName,
            Dash_PrecDiff(x.Total, LAG(x.Total) OVER (ORDER BY x.ExpYear, x.ExpMonth)) AS PrecDiff,
            x.noofTotalCount, x.Total, x.Amount,
@@ -520,20 +535,20 @@ BEGIN
     DECLARE vByMonth INT DEFAULT IF(Opr = 'ThisYear' AND IFNULL(Year, 0) > 0, 1, 0);
     DECLARE vType INT DEFAULT IFNULL(NULLIF(VCType, 0), 2);
     CALL Dash_MoneyItems(vByMonth, Year, vType, -1, 0, NULL);
-    CALL Dash_Frame(vByMonth, Year);
+    CALL Dash_Frame(vByMonth, Year, 1 - vByMonth);
     SELECT x.ExpYear, x.ExpMonth, x.MyMonthName,
-           Dash_PrecDiff(x.Total_In, LAG(x.Total_In) OVER (ORDER BY x.ExpYear, x.ExpMonth)) AS PrecDiff_In,
+           Dash_PrecDiff(x.Total_In, LAG(x.Total_In) OVER (PARTITION BY x.IsSum ORDER BY x.ExpYear, x.ExpMonth)) AS PrecDiff_In,
            x.noofTotalCount_in, x.Total_In, x.Received,
            IF(vByMonth = 1 AND x.ExpMonth = 1, Dash_OldBalance(vType, Year, NULL), 0) AS OldBalance_In,
            x.Total_In - x.Received AS balance, x.noof_Open, x.noof_Partialy, x.noof_Paid
-    FROM (SELECT f.PYear AS ExpYear, f.PMonth AS ExpMonth, Dash_PeriodName(f.PYear, f.PMonth) AS MyMonthName,
-                 IFNULL(a.Cnt, 0) AS noofTotalCount_in, IFNULL(a.Total, 0) AS Total_In, IFNULL(a.Paid, 0) AS Received,
-                 IFNULL(a.NOpen, 0) AS noof_Open, IFNULL(a.NPart, 0) AS noof_Partialy, IFNULL(a.NPaid, 0) AS noof_Paid
-          FROM tDashFrame f
-          LEFT JOIN (SELECT i.PYear, i.PMonth, COUNT(*) AS Cnt, SUM(i.Amount) AS Total, SUM(i.Paid) AS Paid,
-                            SUM(i.VStatus IN (1, 5)) AS NOpen, SUM(i.VStatus = 2) AS NPart, SUM(i.VStatus = 3) AS NPaid
-                     FROM tDashItem i GROUP BY i.PYear, i.PMonth) a ON a.PYear = f.PYear AND a.PMonth = f.PMonth) x
-    ORDER BY x.ExpYear, x.ExpMonth;
+    FROM (SELECT f.IsSum, IF(f.IsSum = 1, NULL, f.PYear) AS ExpYear, f.PMonth AS ExpMonth,
+                 IF(f.IsSum = 1, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
+                 COUNT(i.Side) AS noofTotalCount_in, IFNULL(SUM(i.Amount), 0) AS Total_In, IFNULL(SUM(i.Paid), 0) AS Received,
+                 IFNULL(SUM(i.VStatus IN (1, 5)), 0) AS noof_Open, IFNULL(SUM(i.VStatus = 2), 0) AS noof_Partialy,
+                 IFNULL(SUM(i.VStatus = 3), 0) AS noof_Paid
+          FROM tDashFrame f LEFT JOIN tDashItem i ON f.IsSum = 1 OR (i.PYear = f.PYear AND i.PMonth = f.PMonth)
+          GROUP BY f.IsSum, f.PYear, f.PMonth) x
+    ORDER BY x.IsSum DESC, x.ExpYear, x.ExpMonth;
     CALL Dash_VoucherLists(vByMonth, Year, vType);
     SELECT IF(vByMonth = 1, Dash_PrecDiff(Dash_YearTotal(vType, Year, 0), Dash_YearTotal(vType, Year - 1, 0)), 0) AS PrecDiff_In;
 END $$
@@ -558,18 +573,18 @@ BEGIN
         ORDER BY e.ExpYear, e.ExpMonth, e.ExpDate, e.ExpCode;
     ELSE
         CALL Dash_MoneyItems(vByMonth, Year, VCType, -1, 0, NULL);
-        CALL Dash_Frame(vByMonth, Year);
+        CALL Dash_Frame(vByMonth, Year, 1 - vByMonth);
         SELECT x.ExpYear, x.ExpMonth, x.MyMonthName,
-               Dash_PrecDiff(x.Total_out, LAG(x.Total_out) OVER (ORDER BY x.ExpYear, x.ExpMonth)) AS PrecDiff_out,
+               Dash_PrecDiff(x.Total_out, LAG(x.Total_out) OVER (PARTITION BY x.IsSum ORDER BY x.ExpYear, x.ExpMonth)) AS PrecDiff_out,
                x.noofTotalCount_out, x.Total_out, x.Paid, 0 AS OldBalance_out, x.noof_Open, x.noof_Partialy, x.noof_Paid
-        FROM (SELECT f.PYear AS ExpYear, f.PMonth AS ExpMonth, Dash_PeriodName(f.PYear, f.PMonth) AS MyMonthName,
-                     IFNULL(a.Cnt, 0) AS noofTotalCount_out, IFNULL(a.Total, 0) AS Total_out, IFNULL(a.Paid, 0) AS Paid,
-                     IFNULL(a.NOpen, 0) AS noof_Open, IFNULL(a.NPart, 0) AS noof_Partialy, IFNULL(a.NPaid, 0) AS noof_Paid
-              FROM tDashFrame f
-              LEFT JOIN (SELECT i.PYear, i.PMonth, COUNT(*) AS Cnt, SUM(i.Amount) AS Total, SUM(i.Paid) AS Paid,
-                                SUM(i.VStatus IN (1, 5)) AS NOpen, SUM(i.VStatus = 2) AS NPart, SUM(i.VStatus = 3) AS NPaid
-                         FROM tDashItem i GROUP BY i.PYear, i.PMonth) a ON a.PYear = f.PYear AND a.PMonth = f.PMonth) x
-        ORDER BY x.ExpYear, x.ExpMonth;
+        FROM (SELECT f.IsSum, IF(f.IsSum = 1, NULL, f.PYear) AS ExpYear, f.PMonth AS ExpMonth,
+                     IF(f.IsSum = 1, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
+                     COUNT(i.Side) AS noofTotalCount_out, IFNULL(SUM(i.Amount), 0) AS Total_out, IFNULL(SUM(i.Paid), 0) AS Paid,
+                     IFNULL(SUM(i.VStatus IN (1, 5)), 0) AS noof_Open, IFNULL(SUM(i.VStatus = 2), 0) AS noof_Partialy,
+                     IFNULL(SUM(i.VStatus = 3), 0) AS noof_Paid
+              FROM tDashFrame f LEFT JOIN tDashItem i ON f.IsSum = 1 OR (i.PYear = f.PYear AND i.PMonth = f.PMonth)
+              GROUP BY f.IsSum, f.PYear, f.PMonth) x
+        ORDER BY x.IsSum DESC, x.ExpYear, x.ExpMonth;
         CALL Dash_VoucherLists(vByMonth, Year, VCType);
         SELECT IF(vByMonth = 1, Dash_PrecDiff(Dash_YearTotal(VCType, Year, 0), Dash_YearTotal(VCType, Year - 1, 0)), 0) AS PrecDiff_out;
         SELECT Dash_OldBalance(VCType, Year, NULL) AS OldBalance, 1 AS VMonth FROM DUAL WHERE vByMonth = 1;
@@ -589,7 +604,7 @@ BEGIN
         SET vExp = Dash_YearTotal(1, Year, 1), vExpPrev = Dash_YearTotal(1, Year - 1, 1);
     END IF;
     CALL Dash_MoneyItems(vByMonth, Year, 2, 1, 1, NULL);
-    CALL Dash_Frame(vByMonth, Year);
+    CALL Dash_Frame(vByMonth, Year, 1 - vByMonth);
     CALL Dash_InOutSummary();
     SELECT Dash_PrecDiff(vIn, vInPrev) AS PrecDiff_In;
     SELECT Dash_PrecDiff(vExp, vExpPrev) AS PrecDiff_exp;
