@@ -21,7 +21,7 @@ Public Class CTypeCls
         Dim objCommand As New sqlClient.SqlCommand
         Dim objResDataSet As New DataSet
 
-        Dim objCol As System.Collections.ObjectModel.Collection(Of CourtTypeData) = New SerializableList(Of CourtTypeData)(New String() {"intCourtTypeCode", "intActive", "strCourtTypeName", "strError"})
+        Dim objCol As SerializableList(Of CourtTypeData) = New SerializableList(Of CourtTypeData)(New String() {"intCourtTypeCode", "intActive", "strCourtTypeName", "strError"})
 
         ' The connection string is set before this Try, so a failure reading it propagates to the
         ' caller unlogged.
@@ -108,7 +108,7 @@ Public Class CTypeCls
         Dim objCommand As New sqlClient.SqlCommand
         Dim objResDataSet As New DataSet
 
-        Dim objCol As System.Collections.ObjectModel.Collection(Of CourtTypeData) = New SerializableList(Of CourtTypeData)(New String() {"intLookupId", "strLookupText"})
+        Dim objCol As SerializableList(Of CourtTypeData) = New SerializableList(Of CourtTypeData)(New String() {"intLookupId", "strLookupText"})
 
         Try
             objSQLConnection.Open()

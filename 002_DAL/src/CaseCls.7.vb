@@ -147,7 +147,7 @@ Partial Public Class CaseCls
                         ' example, folder path "Cases/12" and file "a.pdf" give LocalServerAddress
                         ' followed by "Cases\12\a.pdf". Any "/" inside LocalServerAddress is
                         ' turned into "\" as well.
-                        strServerFilePath = UtilCls.LocalServerAddress + oList(FolderCounter).strFolderPath + "/" + objData.strFileName
+                        strServerFilePath = UtilCls.get_LocalServerAddress() + oList(FolderCounter).strFolderPath + "/" + objData.strFileName
                         objData.strFileLocalPath = strServerFilePath.Replace("/", "\")
 
                         oList(FolderCounter).lst_FTP_Files.Add(objData)

@@ -45,16 +45,16 @@ Public Class ContractService
                     If lstWatcherChangesPartiesColl(i).enmItemStatus = BaseData.ItemStatusEnm.Added Then
                         lstWatcherChangesPartiesColl(i).intContractCode = RelatedCode
                         lstWatcherChangesPartiesColl(i).strOpr = "Add"
-                        result = Sql_Party_Trans_ServiceTrans(lstWatcherChangesPartiesColl(i), sqlConn, sqlCmd, sqlTrans)
+                        result = ContractCls.Sql_Party_Trans_ServiceTrans(lstWatcherChangesPartiesColl(i), sqlConn, sqlCmd, sqlTrans)
 
                     ElseIf lstWatcherChangesPartiesColl(i).enmItemStatus = BaseData.ItemStatusEnm.Updated Then
                         lstWatcherChangesPartiesColl(i).intContractCode = RelatedCode
                         lstWatcherChangesPartiesColl(i).strOpr = "Update"
-                        result = Sql_Party_Trans_ServiceTrans(lstWatcherChangesPartiesColl(i), sqlConn, sqlCmd, sqlTrans)
+                        result = ContractCls.Sql_Party_Trans_ServiceTrans(lstWatcherChangesPartiesColl(i), sqlConn, sqlCmd, sqlTrans)
                     ElseIf lstWatcherChangesPartiesColl(i).enmItemStatus = BaseData.ItemStatusEnm.Deleted Then
                         lstWatcherChangesPartiesColl(i).intContractCode = RelatedCode
                         lstWatcherChangesPartiesColl(i).strOpr = "Delete"
-                        result = Sql_Party_Trans_ServiceTrans(lstWatcherChangesPartiesColl(i), sqlConn, sqlCmd, sqlTrans)
+                        result = ContractCls.Sql_Party_Trans_ServiceTrans(lstWatcherChangesPartiesColl(i), sqlConn, sqlCmd, sqlTrans)
                     End If
                     ' Returning here skips the commit. Closing the connection in Finally then
                     ' rolls back the pending transaction.
@@ -67,7 +67,7 @@ Public Class ContractService
                 For i As Integer = 0 To lstContractParties.Count - 1
                     lstContractParties(i).strOpr = "Add"
                     lstContractParties(i).intCaseCode = RelatedCode
-                    result = Sql_Party_Trans_ServiceTrans(lstContractParties(i), sqlConn, sqlCmd, sqlTrans)
+                    result = ContractCls.Sql_Party_Trans_ServiceTrans(lstContractParties(i), sqlConn, sqlCmd, sqlTrans)
                     If result = False Then
                         Return False
                     End If
@@ -198,7 +198,7 @@ Public Class ContractService
             objPartyCaseData = New PartyData
             objPartyCaseData.intContractCode = intContractCode
             objPartyCaseData.strOpr = "Delete"
-            Sql_Party_Trans(objPartyCaseData)
+            ContractCls.Sql_Party_Trans(objPartyCaseData)
 
             objCaseFolderData = New FolderData
             objCaseFolderData.intCaseCode = intContractCode

@@ -22,7 +22,7 @@ Public Class JudgeCls
         Dim objCommand As New sqlClient.SqlCommand
         Dim objResDataSet As New DataSet
 
-        Dim objCol As System.Collections.ObjectModel.Collection(Of JudgeData) = New SerializableList(Of JudgeData)(New String() {"intJudgeCode", "intActive", "strJUdgeName", "strError"})
+        Dim objCol As SerializableList(Of JudgeData) = New SerializableList(Of JudgeData)(New String() {"intJudgeCode", "intActive", "strJUdgeName", "strError"})
 
         ' The connection string is set before this Try, so a failure reading it reaches the caller
         ' unlogged. Everything from Open onward is caught.
@@ -122,7 +122,7 @@ Public Class JudgeCls
         Dim objCommand As New sqlClient.SqlCommand
         Dim objResDataSet As New DataSet
 
-        Dim objCol As System.Collections.ObjectModel.Collection(Of LookupData) = New SerializableList(Of LookupData)(New String() {"intLookupId", "strLookupText"})
+        Dim objCol As SerializableList(Of LookupData) = New SerializableList(Of LookupData)(New String() {"intLookupId", "strLookupText"})
 
         Try
             objSQLConnection.Open()

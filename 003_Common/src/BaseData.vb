@@ -23,6 +23,14 @@ Public MustInherit Class BaseData
         Updated = 1
         Added = 2
         UnChanged = 3
+        ' The names the callers use for the same states.
+        AddNew = Added
+        NewItem = Added
+        New_ = Added
+        Update = Updated
+        UpdatedItem = Updated
+        Modified = Updated
+        DeleteItem = Deleted
 
     End Enum
 

@@ -205,6 +205,7 @@ Public Class Globals
     Public Enum FilesTypeLocations
         None = 0
         Cases = 1
+        [Case] = Cases
         Company = 2
         Contracts_Work = 3
         Vouchers_Sales = 4
@@ -473,6 +474,12 @@ Public Class Globals
         CashReceipt = 4
         InvoiceNote = 5
         Bills = 6
+        ' The names the journal entries (DAL TransService) use.
+        Sales = SaleInvoice
+        Purchase = PurchaseInvoice
+        Receipt = CashReceipt
+        Payment = CashPayment
+        Sales_Return = 7
 
     End Enum
     Public Enum VoucherDebitCredit
@@ -558,6 +565,7 @@ Public Class Globals
     Public Enum FileUpdateStatus
         SameVersion = 0
         NewVersion = 1
+        NotUpdated = SameVersion
     End Enum
 
     ''' <summary>
