@@ -317,6 +317,12 @@ Partial Class frmAllAlerts
         '
         'tblEventHours
         '
+        Me.tblEventHours.ColumnCount = 4
+        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.tblEventHours.RowCount = 1
         Me.tblEventHours.Controls.Add(Me.dtpTimeTo, 0, 0)
         Me.tblEventHours.Controls.Add(Me.CtrMyLabel6, 1, 0)
         Me.tblEventHours.Controls.Add(Me.dtpTimeFrom, 2, 0)
@@ -325,12 +331,6 @@ Partial Class frmAllAlerts
         Me.tblEventHours.Name = "tblEventHours"
         Me.tblEventHours.Size = New System.Drawing.Size(410, 34)
         Me.tblEventHours.TabIndex = 7
-        Me.tblEventHours.ColumnCount = 4
-        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
-        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
-        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
-        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
-        Me.tblEventHours.RowCount = 1
         '
         'CtrMyLabel4
         '
@@ -479,16 +479,16 @@ Partial Class frmAllAlerts
         '
         'TableLayoutPanel1
         '
+        Me.TableLayoutPanel1.ColumnCount = 2
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 85.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 15.0!))
+        Me.TableLayoutPanel1.RowCount = 1
         Me.TableLayoutPanel1.Controls.Add(Me.MultiSelectionComboBox1, 0, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.Label3, 1, 0)
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(260, 264)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
         Me.TableLayoutPanel1.Size = New System.Drawing.Size(730, 32)
         Me.TableLayoutPanel1.TabIndex = 20
-        Me.TableLayoutPanel1.ColumnCount = 2
-        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 85.0!))
-        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 15.0!))
-        Me.TableLayoutPanel1.RowCount = 1
         '
         'Label3
         '

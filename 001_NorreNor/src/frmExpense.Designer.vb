@@ -618,16 +618,16 @@ Partial Class frmExpense
         '
         'tblNotes
         '
+        Me.tblNotes.ColumnCount = 2
+        Me.tblNotes.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 87.0!))
+        Me.tblNotes.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 13.0!))
+        Me.tblNotes.RowCount = 1
         Me.tblNotes.Controls.Add(Me.txtExpNote, 0, 0)
         Me.tblNotes.Controls.Add(Me.CtrMyLabel3, 1, 0)
         Me.tblNotes.Location = New System.Drawing.Point(120, 244)
         Me.tblNotes.Name = "tblNotes"
         Me.tblNotes.Size = New System.Drawing.Size(870, 70)
         Me.tblNotes.TabIndex = 21
-        Me.tblNotes.ColumnCount = 2
-        Me.tblNotes.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 87.0!))
-        Me.tblNotes.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 13.0!))
-        Me.tblNotes.RowCount = 1
         '
         'CtrMyLabel3
         '
