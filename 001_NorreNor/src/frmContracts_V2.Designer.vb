@@ -1994,6 +1994,17 @@ Partial Class frmContracts_V2
         Me.CtrNoneCaseParties1.strCFullName = Nothing
         Me.CtrNoneCaseParties1.TabIndex = 0
         '
+        'Label2, CtrMyLabel4, CtrTextBox1: the twin frmContracts leaves them out of its layout and no code
+        'uses them; they stay in the information group, hidden
+        '
+        Me.grpLocationInfo.Controls.Add(Me.Label2)
+        Me.grpLocationInfo.Controls.Add(Me.CtrMyLabel4)
+        Me.grpLocationInfo.Controls.Add(Me.CtrTextBox1)
+        Me.Label2.Visible = False
+        Me.CtrMyLabel4.Visible = False
+        Me.CtrTextBox1.Visible = False
+        '
+        'frmContracts_V2
         '
         Me.AccessibleDescription = ""
         Me.AccessibleName = ""
