@@ -5,14 +5,14 @@ Imports Xunit
 ''' <summary>
 ''' The dashboards through DashBoardCls: each summary is read, rows are added through the DAL, and the summary read
 ''' again gives the counts and sums those rows add, for one year (one row a month) and for all years (one row a
-''' year). The money rows go into a year no other test writes (1800..1989), so that year's rows are this test's.
+''' year). The rows go into a year no other test writes (3000..8999; the fees, which fall due, 1800..1989).
 ''' </summary>
 Public Class DashboardTests
 
     Private Shared ReadOnly Rnd As New Random()
 
     Private Shared Function TestYear() As Integer
-        Return Rnd.Next(1800, 1990)
+        Return Rnd.Next(3000, 9000)
     End Function
 
     ''' <summary>The sum of value over the rows of a year and month (month 0: the yearly rows of All).</summary>
@@ -36,10 +36,12 @@ Public Class DashboardTests
             .intCaseStatusCode = status, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseCode
     End Function
 
-    Private Shared Sub AddWork(day As Date, type As Long, Optional party As Long? = Nothing)
+    Private Shared Function AddWork(day As Date, type As Long, Optional party As Long? = Nothing) As String
+        Dim name = TestDb.Unique("W")
         Assert.NotNull(ContractCls.Sql_Contract_Trans(New ContractData With {.strOpr = "Add", .intContractType = type,
-            .strContractName = TestDb.Unique("W"), .dtmContractDate = day, .intParticipantCode = party, .intLastUpdatedBy = 1}))
-    End Sub
+            .strContractName = name, .dtmContractDate = day, .intParticipantCode = party, .intLastUpdatedBy = 1}))
+        Return name
+    End Function
 
     Private Shared Function AddParty(type As Long) As Long?
         Return ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("D"),
@@ -122,9 +124,8 @@ Public Class DashboardTests
                    End Function
         Dim m0 = read(y, "ThisYear", NewList(Of ContractData)()), a0 = read(0, "All", NewList(Of ContractData)())
 
-        AddWork(New Date(y, 3, 1), Globals.WorkType.Contract)
-        AddWork(New Date(y, 3, 9), Globals.WorkType.Consulting)
-        AddWork(New Date(y, 7, 1), Globals.WorkType.Request)
+        Dim names = {AddWork(New Date(y, 3, 1), Globals.WorkType.Contract), AddWork(New Date(y, 3, 9), Globals.WorkType.Consulting),
+                     AddWork(New Date(y, 7, 1), Globals.WorkType.Request)}
 
         Dim works = NewList(Of ContractData)()
         Dim m1 = read(y, "ThisYear", works), a1 = read(0, "All", NewList(Of ContractData)())
@@ -134,7 +135,7 @@ Public Class DashboardTests
                                       d(m1, m0, 3, Function(r) r.intTotalCon_Consult), d(m1, m0, 3, Function(r) r.intTotalCon_Request)})
         Assert.Equal({3.0, 1}, {d(a1, a0, 0, Function(r) r.intTotalCon_Total), d(a1, a0, 0, Function(r) r.intTotalCon_Request)})
         Assert.Equal({3L, 3}, {m1(0).intTotalCon_Total.Value - m0(0).intTotalCon_Total.Value, a1(0).intTotalCon_Total.Value - a0(0).intTotalCon_Total.Value})
-        Assert.Equal(3, works.Count)
+        Assert.All(names, Sub(n) Assert.Contains(works, Function(w) w.strContractName = n))
         Assert.All(works, Sub(w) Assert.Equal(y, w.dtmContractDate.Value.Year))
 
         Dim v = NewList(Of DashBoardData)()
@@ -264,9 +265,10 @@ Public Class DashboardTests
         Dim c0 = NewList(Of DashBoardData)()
         Dim m0 = read(y, c0, NewList(Of OfficeExpensData)()), a0 = read(0, NewList(Of DashBoardData)(), NewList(Of OfficeExpensData)())
 
-        AddExpense(New Date(y, 1, 5), "إيجار المكتب", 500, True)
-        AddExpense(New Date(y, 2, 5), "كهرباء", 20, False)
-        AddExpense(New Date(y, 2, 6), "قرطاسية", 5, False)
+        Dim names = {TestDb.Unique("إيجار المكتب"), TestDb.Unique("كهرباء"), TestDb.Unique("قرطاسية")}
+        AddExpense(New Date(y, 1, 5), names(0), 500, True)
+        AddExpense(New Date(y, 2, 5), names(1), 20, False)
+        AddExpense(New Date(y, 2, 6), names(2), 5, False)
 
         Dim c1 = NewList(Of DashBoardData)()
         Dim items = NewList(Of OfficeExpensData)()
@@ -281,7 +283,7 @@ Public Class DashboardTests
         ' Running totals: 525 by February, still 525 in December.
         Assert.Equal(525.0, At(c1, y, 2, Function(r) r.dblTotal) - At(c0, y, 2, Function(r) r.dblTotal))
         Assert.Equal(525.0, At(c1, y, 12, Function(r) r.dblTotal) - At(c0, y, 12, Function(r) r.dblTotal))
-        Assert.Equal(3, items.Count)
+        Assert.All(names, Sub(n) Assert.Contains(items, Function(e) e.strExp = n))
         Assert.Equal({3.0, 525, 500}, {At(a1, y, 0, Function(r) r.intTotal_No_Of_Items) - At(a0, y, 0, Function(r) r.intTotal_No_Of_Items),
                                        At(a1, y, 0, Function(r) r.dblTotal) - At(a0, y, 0, Function(r) r.dblTotal),
                                        At(a1, y, 0, Function(r) r.dblTotalPaid) - At(a0, y, 0, Function(r) r.dblTotalPaid)})
@@ -362,7 +364,7 @@ Public Class DashboardTests
     <Fact>
     Public Sub Fees_MoneyBalanceAndOlderHome()
         TestDb.UseTestDatabase()
-        Dim y = TestYear()
+        Dim y = Rnd.Next(1800, 1990)
         Dim party = AddParty(Globals.ParticipantType.Client)
         Dim readMoney = Function(year As Integer, customers As SerializableList(Of DashBoardData))
                             Dim rows = NewList(Of DashBoardData)()
