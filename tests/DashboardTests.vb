@@ -362,6 +362,19 @@ Public Class DashboardTests
     End Sub
 
     <Fact>
+    Public Sub CaseMoneySummary_SalesInvoicesOfTheCase()
+        TestDb.UseTestDatabase()
+        Dim y = TestYear()
+        Dim caseCode = AddCase(New Date(y, 1, 1), Nothing)
+        AddVoucher(Globals.VoucherTypes.SaleInvoice, New Date(y, 1, 2), 200, paid:=50, caseCode:=caseCode)
+        AddVoucher(Globals.VoucherTypes.SaleInvoice, New Date(y, 2, 2), 100, caseCode:=caseCode)
+        AddVoucher(Globals.VoucherTypes.PurchaseInvoice, New Date(y, 2, 3), 30, caseCode:=caseCode)
+        ' frmCase's money summary: the case's sales invoices, their total, what is paid and what is left.
+        Dim sum = VoucherCls.sql_Money_Get_Summary_By_Related(caseCode, Globals.RelatedCategory.Cases).Single()
+        Assert.Equal({2.0, 300, 50, 250}, {CDbl(sum.int_Total_noof_INV), sum.dbl_Total_ALL_INV.Value, sum.dbl_All_Paid.Value, sum.dbl_Blnc_ALL_INV.Value})
+    End Sub
+
+    <Fact>
     Public Sub Fees_MoneyBalanceAndOlderHome()
         TestDb.UseTestDatabase()
         Dim y = Rnd.Next(1800, 1990)
