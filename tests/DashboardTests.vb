@@ -176,6 +176,7 @@ Public Class DashboardTests
         Assert.Equal(2.0, At(a1, y, 0, Function(r) r.intTotal_P_Supplier) - At(a0, y, 0, Function(r) r.intTotal_P_Supplier))
         Assert.Equal(3.0, At(v1, y, 0, Function(r) r.intTotal_P_All) - At(v0, y, 0, Function(r) r.intTotal_P_All))
         Assert.Contains(parties, Function(p) expert.Equals(p.intParticipantCode))
+        Assert.Contains(CType(y, Long?), Years("Party"))
     End Sub
 
     ''' <summary>Income_V3 of sales invoices (UC_Income sends VCType 2).</summary>
@@ -316,6 +317,12 @@ Public Class DashboardTests
         AddExpense(New Date(y, 3, 1), "إيجار آذار", 100, True)
         AddExpense(New Date(y, 3, 2), "فاتورة الكهرباء", 10, False)
         AddExpense(New Date(y, 3, 3), "ضيافة", 4, False)
+        ' The user's favourites and today's tasks, whatever the month.
+        Assert.NotNull(FavCls.Sql_Fav_Trans(New FavData With {.strOpr = "Add", .intUserCode = 1, .intRelatedCode = TestDb.Unique("R"),
+            .intRelatedCategory = Globals.RelatedCategory.Cases}).Result)
+        CalenderCls.Sql_Calender_Trans(New CalenderData With {.strOpr = "Add", .strTitle = TestDb.Unique("T"), .dtmDueDate = Date.Now,
+            .tmStart = Date.Now, .tmEnd = Date.Now, .intSendTo = 1, .intSendFrom = 1, .intTEMStatus = 1, .intTEMType = 1,
+            .intTEMCategoryCode = 4, .intLastUpdatedBy = 1})
 
         Dim b1 = NewList(Of DashBoardData_V2)(), hb1 = NewList(Of DashBoardData_V2)(), g1 = NewList(Of DashBoardData_V2)()
         Dim p1 = ReadProfitLoss(y, b1), all1 = ReadProfitLoss(0, NewList(Of DashBoardData_V2)()), h1 = readHome(g1, hb1)
@@ -334,7 +341,9 @@ Public Class DashboardTests
         Next
         Assert.Equal(300.0, At(all1, y, 0, Function(r) r.dblTotal) - At(all0, y, 0, Function(r) r.dblTotal))
         ' The home page's tiles count what was entered in its month.
-        Assert.Equal({1.0, 1}, {CDbl(g1.Single().intHome_Case - g0.Single().intHome_Case), CDbl(g1.Single().intHome_Work - g0.Single().intHome_Work)})
+        Assert.Equal({1L, 1, 1, 1}, {g1.Single().intHome_Case.Value - g0.Single().intHome_Case.Value, g1.Single().intHome_Work.Value - g0.Single().intHome_Work.Value,
+                                     g1.Single().intTotalFavorite.Value - g0.Single().intTotalFavorite.Value,
+                                     g1.Single().intHome_TaskToday.Value - g0.Single().intHome_TaskToday.Value})
     End Sub
 
     <Fact>
