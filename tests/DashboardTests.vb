@@ -87,9 +87,12 @@ Public Class DashboardTests
         AddCase(New Date(y, 2, 3), openSt)
         AddCase(New Date(y, 2, 10), wonSt)
         Dim lostCase = AddCase(New Date(y, 5, 1), lostSt)
+        Dim resultType = TestDb.Unique("Res")
+        CaseCls.Sql_CaseResult_Trans(New CaseResultData With {.strOpr = "Add", .intCaseCode = lostCase, .strCaseResultType = resultType,
+            .dtmCaseResultDate = New Date(y, 5, 2), .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
 
-        Dim last = NewList(Of CaseData)()
-        Dim m1 = read(y, "ThisYear")
+        Dim last = NewList(Of CaseData)(), results = NewList(Of CaseResultData)()
+        Dim m1 = DashBoardCls.Sql_DashBoard_Get_Cases_Summary_V2(y, "ThisYear", NewList(Of CaseData)(), results, NewList(Of HearingData)())
         Dim a1 = DashBoardCls.Sql_DashBoard_Get_Cases_Summary_V2(0, "All", last, NewList(Of CaseResultData)(), NewList(Of HearingData)())
         Dim v1 = DashBoardCls.Sql_DashBoard_Get_Cases_Summary(0, "All", NewList(Of CaseData)(), NewList(Of CaseResultData)(), NewList(Of HearingData)())
         Dim d = Function(after As IEnumerable(Of DashBoardData_V2), before As IEnumerable(Of DashBoardData_V2), month As Integer, f As Func(Of DashBoardData_V2, Object)) _
@@ -110,6 +113,7 @@ Public Class DashboardTests
                                          d(a1, a0, 0, Function(r) r.intTotalCaseLosed)})
         Assert.Equal(3.0, At(v1, y, 0, Function(r) r.intTotalCases) - At(v0, y, 0, Function(r) r.intTotalCases))
         Assert.Contains(last, Function(c) lostCase.Equals(c.intCaseCode))
+        Assert.Contains(results, Function(r) r.strCaseResultType = resultType AndAlso lostCase.Equals(r.intCaseCode))
         Assert.Contains(CType(y, Long?), Years("Case"))
     End Sub
 
