@@ -454,7 +454,8 @@ BEGIN
     ORDER BY v.CreationDate DESC, v.ParticipantCode DESC LIMIT 10;
 END $$
 
--- One client (PartyCode; NULL or 0: every party). 1) its cases by year; 2) its works by year; 3) its
+-- One client (PartyCode; NULL or 0: every party). 1) its cases: the total (year Year, or 0 for All), then for
+-- All one row a year; 2) its works the same way; 3) its
 -- vouchers of type VCType by period: total, paid (Amount), the balance brought forward on the first month,
 -- open / partially paid / paid counts; 4) its ten cases, works and vouchers updated last.
 DROP PROCEDURE IF EXISTS _DashBoard_Client $$
