@@ -8,8 +8,8 @@ Imports Xunit
 ''' </summary>
 Public Class LoginTests
 
-    Private Shared Function Login(login As String, password As String, Optional maxUsers As Long? = Nothing) As UserData
-        Dim lst = UsersCls.Sql_Users_Login(New UserData With {.strUserLogin = login, .strUserPassword = password, .intMaxUsers = maxUsers})
+    Private Shared Function Login(userLogin As String, password As String, Optional maxUsers As Long? = Nothing) As UserData
+        Dim lst = UsersCls.Sql_Users_Login(New UserData With {.strUserLogin = userLogin, .strUserPassword = password, .intMaxUsers = maxUsers})
         Assert.NotNull(lst)
         Return Assert.Single(lst)
     End Function
