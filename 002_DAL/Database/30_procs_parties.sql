@@ -501,12 +501,13 @@ BEGIN
     END IF;
 END $$
 
+-- PartyTypeCode is never NULL: ContractCls reads it through strConvertToString into a number.
 DROP PROCEDURE IF EXISTS _GetPartyContractByContractCode $$
 CREATE PROCEDURE _GetPartyContractByContractCode(IN ContractCode INT)
 BEGIN
     SELECT cp.ContractCode, cp.PartyCode, cp.PartyAtternoyCode AS LawyerCode, GetPartyFullName(cp.PartyCode) AS PartyFullName,
            COALESCE(d.P_Type_Name, cp.PartyTypeName) AS PartyTypeName, GetPartyFullName(cp.PartyAtternoyCode) AS LawyerFullName,
-           cp.PartyTypeCode, p.P_Address AS PAddress, COALESCE(NULLIF(p.A_M1, ''), NULLIF(p.A_OfC1, ''), p.A_H1) AS MainTell,
+           IFNULL(cp.PartyTypeCode, 0) AS PartyTypeCode, p.P_Address AS PAddress, COALESCE(NULLIF(p.A_M1, ''), NULLIF(p.A_OfC1, ''), p.A_H1) AS MainTell,
            l.P_Social_No AS Social_Lawyer, p.P_Social_No AS Social_Party, cp.PartySide
     FROM Contract_Party cp
     LEFT JOIN Party p ON p.ParticipantCode = cp.PartyCode
