@@ -295,14 +295,14 @@ Partial Class frmAllAlerts
         '
         'dtpDueDate
         '
-        Me.dtpDueDate.Location = New System.Drawing.Point(714, 74)
+        Me.dtpDueDate.Location = New System.Drawing.Point(654, 74)
         Me.dtpDueDate.Name = "dtpDueDate"
-        Me.dtpDueDate.Size = New System.Drawing.Size(160, 30)
+        Me.dtpDueDate.Size = New System.Drawing.Size(220, 30)
         Me.dtpDueDate.TabIndex = 3
         '
         'CtrMyLabel9
         '
-        Me.CtrMyLabel9.Location = New System.Drawing.Point(600, 78)
+        Me.CtrMyLabel9.Location = New System.Drawing.Point(555, 78)
         Me.CtrMyLabel9.Name = "CtrMyLabel9"
         Me.CtrMyLabel9.Size = New System.Drawing.Size(90, 22)
         Me.CtrMyLabel9.TabIndex = 6
@@ -310,18 +310,18 @@ Partial Class frmAllAlerts
         '
         'swAllDay
         '
-        Me.swAllDay.Location = New System.Drawing.Point(550, 80)
+        Me.swAllDay.Location = New System.Drawing.Point(520, 80)
         Me.swAllDay.Name = "swAllDay"
-        Me.swAllDay.Size = New System.Drawing.Size(40, 20)
+        Me.swAllDay.Size = New System.Drawing.Size(30, 20)
         Me.swAllDay.TabIndex = 5
         '
         'tblEventHours
         '
         Me.tblEventHours.ColumnCount = 4
-        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
-        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
-        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
-        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 35.0!))
+        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 15.0!))
+        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 35.0!))
+        Me.tblEventHours.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 15.0!))
         Me.tblEventHours.RowCount = 1
         Me.tblEventHours.Controls.Add(Me.dtpTimeTo, 0, 0)
         Me.tblEventHours.Controls.Add(Me.CtrMyLabel6, 1, 0)
@@ -329,15 +329,16 @@ Partial Class frmAllAlerts
         Me.tblEventHours.Controls.Add(Me.CtrMyLabel4, 3, 0)
         Me.tblEventHours.Location = New System.Drawing.Point(130, 72)
         Me.tblEventHours.Name = "tblEventHours"
-        Me.tblEventHours.Size = New System.Drawing.Size(410, 34)
+        Me.tblEventHours.Size = New System.Drawing.Size(380, 34)
         Me.tblEventHours.TabIndex = 7
         '
         'CtrMyLabel4
         '
-        Me.CtrMyLabel4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CtrMyLabel4.Name = "CtrMyLabel4"
+        Me.CtrMyLabel4.Size = New System.Drawing.Size(50, 22)
         Me.CtrMyLabel4.TabIndex = 3
         Me.CtrMyLabel4.strSetLabelText = "من:"
+        Me.CtrMyLabel4.Anchor = System.Windows.Forms.AnchorStyles.Right
         '
         'dtpTimeFrom
         '
@@ -349,10 +350,11 @@ Partial Class frmAllAlerts
         '
         'CtrMyLabel6
         '
-        Me.CtrMyLabel6.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CtrMyLabel6.Name = "CtrMyLabel6"
+        Me.CtrMyLabel6.Size = New System.Drawing.Size(50, 22)
         Me.CtrMyLabel6.TabIndex = 1
         Me.CtrMyLabel6.strSetLabelText = "إلى:"
+        Me.CtrMyLabel6.Anchor = System.Windows.Forms.AnchorStyles.Right
         '
         'dtpTimeTo
         '
@@ -600,6 +602,7 @@ Partial Class frmAllAlerts
         Me.Guna2Panel1.Controls.Add(Me.BunifuPages1)
         Me.Guna2Panel1.Controls.Add(Me.pnlRightMenue)
         Me.Name = "frmAllAlerts"
+        Me.strSetScreenName = "التنبيهات"
         Me.Text = "التنبيهات"
         Me.Panel1.ResumeLayout(False)
         Me.pnlRelatedCode.ResumeLayout(False)

@@ -451,9 +451,9 @@ Partial Class frmExpense
         '
         'dtpDate
         '
-        Me.dtpDate.Location = New System.Drawing.Point(214, 40)
+        Me.dtpDate.Location = New System.Drawing.Point(174, 40)
         Me.dtpDate.Name = "dtpDate"
-        Me.dtpDate.Size = New System.Drawing.Size(200, 30)
+        Me.dtpDate.Size = New System.Drawing.Size(240, 30)
         Me.dtpDate.TabIndex = 3
         '
         'Label2
@@ -482,9 +482,9 @@ Partial Class frmExpense
         '
         'dtpDueDate
         '
-        Me.dtpDueDate.Location = New System.Drawing.Point(214, 80)
+        Me.dtpDueDate.Location = New System.Drawing.Point(174, 80)
         Me.dtpDueDate.Name = "dtpDueDate"
-        Me.dtpDueDate.Size = New System.Drawing.Size(200, 30)
+        Me.dtpDueDate.Size = New System.Drawing.Size(240, 30)
         Me.dtpDueDate.TabIndex = 7
         '
         'CtrMyLabel5
@@ -631,10 +631,11 @@ Partial Class frmExpense
         '
         'CtrMyLabel3
         '
-        Me.CtrMyLabel3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CtrMyLabel3.Name = "CtrMyLabel3"
+        Me.CtrMyLabel3.Size = New System.Drawing.Size(100, 22)
         Me.CtrMyLabel3.TabIndex = 1
         Me.CtrMyLabel3.strSetLabelText = "ملاحظات:"
+        Me.CtrMyLabel3.Anchor = System.Windows.Forms.AnchorStyles.Right
         '
         'txtExpNote
         '
@@ -728,6 +729,7 @@ Partial Class frmExpense
         Me.Guna2Panel1.Controls.Add(Me.BunifuPages1)
         Me.Guna2Panel1.Controls.Add(Me.pnl_RightMenu)
         Me.Name = "frmExpense"
+        Me.strSetScreenName = "المصروفات"
         Me.Text = "المصروفات"
         Me.TP_Files.ResumeLayout(False)
         Me.pnlDelete.ResumeLayout(False)

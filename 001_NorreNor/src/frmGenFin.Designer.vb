@@ -107,9 +107,9 @@ Partial Class frmGenFin
         '
         'ctrPartyName
         '
-        Me.ctrPartyName.Location = New System.Drawing.Point(499, 4)
+        Me.ctrPartyName.Location = New System.Drawing.Point(560, 4)
         Me.ctrPartyName.Name = "ctrPartyName"
-        Me.ctrPartyName.Size = New System.Drawing.Size(367, 26)
+        Me.ctrPartyName.Size = New System.Drawing.Size(300, 26)
         Me.ctrPartyName.TabIndex = 1
         Me.ctrPartyName.Lookup = NorreNor.ctrUsersLookup.LookupEnum.Participant
         Me.ctrPartyName.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -133,15 +133,15 @@ Partial Class frmGenFin
         '
         'btnOpen
         '
-        Me.btnOpen.Location = New System.Drawing.Point(709, 6)
+        Me.btnOpen.Location = New System.Drawing.Point(524, 6)
         Me.btnOpen.Name = "btnOpen"
-        Me.btnOpen.Size = New System.Drawing.Size(27, 24)
+        Me.btnOpen.Size = New System.Drawing.Size(30, 24)
         Me.btnOpen.TabIndex = 4
         Me.btnOpen.Text = ". . ."
         '
         'pnlGetNew
         '
-        Me.pnlGetNew.Location = New System.Drawing.Point(606, 6)
+        Me.pnlGetNew.Location = New System.Drawing.Point(436, 6)
         Me.pnlGetNew.Name = "pnlGetNew"
         Me.pnlGetNew.Size = New System.Drawing.Size(82, 24)
         Me.pnlGetNew.TabIndex = 5
@@ -160,7 +160,7 @@ Partial Class frmGenFin
         '
         Me.txtMoneyRelatedTo.Location = New System.Drawing.Point(130, 6)
         Me.txtMoneyRelatedTo.Name = "txtMoneyRelatedTo"
-        Me.txtMoneyRelatedTo.Size = New System.Drawing.Size(470, 24)
+        Me.txtMoneyRelatedTo.Size = New System.Drawing.Size(300, 24)
         Me.txtMoneyRelatedTo.TabIndex = 6
         Me.txtMoneyRelatedTo.Text = "0"
         Me.txtMoneyRelatedTo.ReadOnly = True
