@@ -201,6 +201,10 @@ Public Class Globals
     Public Enum enmIsNegativeValueGood
         No = 0
         Yes = 1
+        ' The names the dashboards use: Good and Not_Good say whether a rise is good.
+        Good = No
+        Not_Good = Yes
+        Negativ = Yes
     End Enum
     Public Enum FilesTypeLocations
         None = 0
@@ -440,11 +444,15 @@ Public Class Globals
     Public Enum enmIsYealyData
         Monthly = 0
         Yearly = 1
+        Yes = Yearly
+        No = Monthly
         Custom = 2
     End Enum
     Public Enum enmIsPlannedData
         Actual = 0
         Planned = 1
+        Yes = Planned
+        No = Actual
     End Enum
     Public Enum YColumnType
         Monthly = 1
@@ -781,6 +789,8 @@ Public Class Globals
     Public Enum MajorFourmEnm
         None = 0
         Cases = 1
+        [Case] = Cases
+        AddNew = None
         Hearing = 2
         Work = 3
         Company = 4
