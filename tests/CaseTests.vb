@@ -118,7 +118,7 @@ Public Class CaseTests
         c2.strCaseHeaderTitle = "changed"
         Dim updated = Assert.Single(CaseCls.Update(c2))
         Assert.Equal("changed", updated.strCaseHeaderTitle)
-        Assert.Equal(c1.intCaseGroupCode, updated.intCaseGroupCode)
+        Assert.Equal(related(0).intCaseGroupCode, updated.intCaseGroupCode)
 
         CaseCls.Unlink(c2)
         related = CaseCls.GetRelatedCases(c1)
