@@ -351,63 +351,6 @@ Partial Class frmSearchCases
         Me.btnLast.TabIndex = 18
         Me.btnLast.Text = ">>"
         '
-        'dgvExecutionMethod
-        '
-        '
-        'strCaseName
-        '
-        '
-        'strCaseCodeCustom
-        '
-        '
-        'strCaseTypeName
-        '
-        '
-        'strCaseStatusName
-        '
-        '
-        'strOfficeAttParty
-        '
-        '
-        'strPlaintiffAttParty
-        '
-        '
-        'dtmCaseDate
-        '
-        '
-        'strAppearanceCode
-        '
-        '
-        'strCaseClassName
-        '
-        '
-        'strCaseResultName
-        '
-        '
-        'strExculsiveTo
-        '
-        '
-        'dgvExecutionMethodGroup
-        '
-        '
-        'strCourtTypeName
-        '
-        '
-        'strLocationName
-        '
-        '
-        'DataGridViewTextBoxColumn3
-        '
-        '
-        'DataGridViewTextBoxColumn4
-        '
-        '
-        'intYear
-        '
-        '
-        'intNoofCases
-        '
-        '
         'Panel3
         '
         Me.Panel3.Controls.Add(Me.pnlMybnt)
@@ -424,9 +367,6 @@ Partial Class frmSearchCases
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(946, 186)
         Me.Panel3.TabIndex = 0
-        '
-        'pnl_search_buttons
-        '
         '
         'pnlMybnt
         '

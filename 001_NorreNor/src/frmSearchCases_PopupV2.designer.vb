@@ -348,63 +348,6 @@ Partial Class frmSearchCases_PopupV2
         Me.btnLast.TabIndex = 18
         Me.btnLast.Text = ">>"
         '
-        'dgvExecutionMethod
-        '
-        '
-        'strCaseName
-        '
-        '
-        'strCaseCodeCustom
-        '
-        '
-        'strCaseTypeName
-        '
-        '
-        'strCaseStatusName
-        '
-        '
-        'strOfficeAttParty
-        '
-        '
-        'strPlaintiffAttParty
-        '
-        '
-        'dtmCaseDate
-        '
-        '
-        'strAppearanceCode
-        '
-        '
-        'strCaseClassName
-        '
-        '
-        'strCaseResultName
-        '
-        '
-        'strExculsiveTo
-        '
-        '
-        'dgvExecutionMethodGroup
-        '
-        '
-        'strCourtTypeName
-        '
-        '
-        'strLocationName
-        '
-        '
-        'DataGridViewTextBoxColumn3
-        '
-        '
-        'DataGridViewTextBoxColumn4
-        '
-        '
-        'intYear
-        '
-        '
-        'intNoofCases
-        '
-        '
         'Panel3
         '
         Me.Panel3.Controls.Add(Me.pnlMybnt)
@@ -421,9 +364,6 @@ Partial Class frmSearchCases_PopupV2
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(946, 186)
         Me.Panel3.TabIndex = 0
-        '
-        'pnl_search_buttons
-        '
         '
         'pnlMybnt
         '
