@@ -121,12 +121,12 @@ Partial Class frmPayments
         Me.btnSaveAndIssue = New Guna.UI.WinForms.GunaButton()
         Me.UC_FTP_Folders1 = New NorreNor.UC_FTP_Folders()
         Me.pnl_paymentHeader = New Guna.UI2.WinForms.Guna2Panel()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.lblInvItems = New System.Windows.Forms.Label()
         Me.lblPartyNameLabel = New System.Windows.Forms.Label()
         Me.lblPartyName = New System.Windows.Forms.Label()
         Me.lblInvbalanceLabel = New System.Windows.Forms.Label()
         Me.lblInvBalanceAmount = New System.Windows.Forms.Label()
-        Me.Label3 = New System.Windows.Forms.Label()
-        Me.lblInvItems = New System.Windows.Forms.Label()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.lblTotal = New Guna.UI.WinForms.GunaLabel()
         Me.GunaLabel2 = New Guna.UI.WinForms.GunaLabel()
@@ -147,6 +147,14 @@ Partial Class frmPayments
         Me.dtmPayDate = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.مصدر = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.intPStatus = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.BunifuPages1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.pnl_P_Right.SuspendLayout()
+        Me.pnlIssue.SuspendLayout()
+        Me.pnl_paymentHeader.SuspendLayout()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.Guna2Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.grpLocation.SuspendLayout()
         Me.tblinnergrp.SuspendLayout()
@@ -213,7 +221,7 @@ Partial Class frmPayments
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Padding = New System.Windows.Forms.Padding(1)
-        Me.Panel2.Size = New System.Drawing.Size(897, 625)
+        Me.Panel2.Size = New System.Drawing.Size(770, 500)
         Me.Panel2.TabIndex = 0
         '
         'grpLocation
@@ -224,7 +232,7 @@ Partial Class frmPayments
         Me.grpLocation.Location = New System.Drawing.Point(1, 76)
         Me.grpLocation.Name = "grpLocation"
         Me.grpLocation.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.grpLocation.Size = New System.Drawing.Size(893, 335)
+        Me.grpLocation.Size = New System.Drawing.Size(766, 285)
         Me.grpLocation.TabIndex = 0
         Me.grpLocation.TabStop = False
         '
@@ -552,6 +560,8 @@ Partial Class frmPayments
         Me.TableLayoutPanel4.Controls.Add(Me.txtRefNo, 3, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.CtrMyLabel10, 4, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.cboUserID, 5, 1)
+        Me.TableLayoutPanel4.ForeColor = System.Drawing.Color.Black
+        Me.tblNotes.ForeColor = System.Drawing.Color.Black
         Me.grpLocationInfo.Controls.Add(Me.CtrSaveCancle1)
         Me.grpLocationInfo.CustomBorderColor = System.Drawing.Color.DodgerBlue
         Me.grpLocationInfo.CustomBorderThickness = New System.Windows.Forms.Padding(0, 32, 0, 0)
@@ -561,7 +571,7 @@ Partial Class frmPayments
         Me.grpLocationInfo.Location = New System.Drawing.Point(1, 411)
         Me.grpLocationInfo.Name = "grpLocationInfo"
         Me.grpLocationInfo.ShadowDecoration.Parent = Me.grpLocationInfo
-        Me.grpLocationInfo.Size = New System.Drawing.Size(893, 211)
+        Me.grpLocationInfo.Size = New System.Drawing.Size(766, 211)
         Me.grpLocationInfo.TabIndex = 16
         Me.grpLocationInfo.Text = "معلومات الدفعة"
         Me.grpLocationInfo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -573,11 +583,11 @@ Partial Class frmPayments
         Me.tblNotes.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 90.45454!))
         Me.tblNotes.Controls.Add(Me.txtExpNote, 1, 0)
         Me.tblNotes.Controls.Add(Me.CtrMyLabel3, 0, 0)
-        Me.tblNotes.Location = New System.Drawing.Point(223, 104)
+        Me.tblNotes.Location = New System.Drawing.Point(8, 104)
         Me.tblNotes.Name = "tblNotes"
         Me.tblNotes.RowCount = 1
         Me.tblNotes.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.tblNotes.Size = New System.Drawing.Size(663, 56)
+        Me.tblNotes.Size = New System.Drawing.Size(750, 56)
         Me.tblNotes.TabIndex = 76
         '
         'txtExpNote
@@ -681,24 +691,24 @@ Partial Class frmPayments
         '
         Me.TableLayoutPanel4.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TableLayoutPanel4.ColumnCount = 8
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 19.23077!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 80.76923!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 51.0!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 128.0!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 60.0!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 131.0!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 75.0!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 135.0!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
         Me.TableLayoutPanel4.Controls.Add(Me.CtrMyLabel5, 2, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.txtAmount, 3, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.CtrMyLabel9, 6, 0)
-        Me.TableLayoutPanel4.Location = New System.Drawing.Point(11, 40)
+        Me.TableLayoutPanel4.Location = New System.Drawing.Point(8, 40)
         Me.TableLayoutPanel4.Margin = New System.Windows.Forms.Padding(2)
         Me.TableLayoutPanel4.Name = "TableLayoutPanel4"
         Me.TableLayoutPanel4.RowCount = 2
         Me.TableLayoutPanel4.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel4.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.TableLayoutPanel4.Size = New System.Drawing.Size(866, 60)
+        Me.TableLayoutPanel4.Size = New System.Drawing.Size(750, 60)
         Me.TableLayoutPanel4.TabIndex = 42
         '
         'CtrMyLabel5
@@ -968,44 +978,44 @@ Partial Class frmPayments
         '
         'BunifuPages1
         '
-        Me.BunifuPages1.Controls.Add(Me.TabPage1)
-        Me.BunifuPages1.Controls.Add(Me.TabPage2)
         Me.BunifuPages1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.BunifuPages1.Name = "BunifuPages1"
         Me.BunifuPages1.TabIndex = 0
+        Me.BunifuPages1.Controls.Add(Me.TabPage1)
+        Me.BunifuPages1.Controls.Add(Me.TabPage2)
         '
         'TabPage1
         '
-        Me.TabPage1.Controls.Add(Me.Panel2)
-        Me.TabPage1.Controls.Add(Me.pnl_paymentHeader)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "الدفعات"
         Me.TabPage1.UseVisualStyleBackColor = True
+        Me.TabPage1.Controls.Add(Me.Panel2)
+        Me.TabPage1.Controls.Add(Me.pnl_paymentHeader)
         '
         'TabPage2
         '
-        Me.TabPage2.Controls.Add(Me.UC_FTP_Folders1)
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "الملفات"
         Me.TabPage2.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.UC_FTP_Folders1)
         '
         'pnl_P_Right
         '
-        Me.pnl_P_Right.Controls.Add(Me.pnlIssue)
         Me.pnl_P_Right.Dock = System.Windows.Forms.DockStyle.Right
         Me.pnl_P_Right.Name = "pnl_P_Right"
         Me.pnl_P_Right.Size = New System.Drawing.Size(120, 583)
         Me.pnl_P_Right.TabIndex = 1
+        Me.pnl_P_Right.Controls.Add(Me.pnlIssue)
         '
         'pnlIssue
         '
-        Me.pnlIssue.Controls.Add(Me.btnSaveAndIssue)
         Me.pnlIssue.Location = New System.Drawing.Point(10, 10)
         Me.pnlIssue.Name = "pnlIssue"
         Me.pnlIssue.Size = New System.Drawing.Size(100, 30)
         Me.pnlIssue.TabIndex = 0
+        Me.pnlIssue.Controls.Add(Me.btnSaveAndIssue)
         '
         'btnSaveAndIssue
         '
@@ -1022,39 +1032,39 @@ Partial Class frmPayments
         '
         'pnl_paymentHeader
         '
+        Me.pnl_paymentHeader.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pnl_paymentHeader.Name = "pnl_paymentHeader"
+        Me.pnl_paymentHeader.Size = New System.Drawing.Size(770, 84)
+        Me.pnl_paymentHeader.TabIndex = 1
         Me.pnl_paymentHeader.Controls.Add(Me.lblNOinv)
         Me.pnl_paymentHeader.Controls.Add(Me.txtInvNo)
         Me.pnl_paymentHeader.Controls.Add(Me.pnl_btnsrh)
+        Me.pnl_paymentHeader.Controls.Add(Me.Label3)
+        Me.pnl_paymentHeader.Controls.Add(Me.lblInvItems)
         Me.pnl_paymentHeader.Controls.Add(Me.lblPartyNameLabel)
         Me.pnl_paymentHeader.Controls.Add(Me.lblPartyName)
         Me.pnl_paymentHeader.Controls.Add(Me.lblInvbalanceLabel)
         Me.pnl_paymentHeader.Controls.Add(Me.lblInvBalanceAmount)
-        Me.pnl_paymentHeader.Controls.Add(Me.Label3)
-        Me.pnl_paymentHeader.Controls.Add(Me.lblInvItems)
         Me.pnl_paymentHeader.Controls.Add(Me.CtrOpenReport1)
         Me.pnl_paymentHeader.Controls.Add(Me.Label2)
         Me.pnl_paymentHeader.Controls.Add(Me.TableLayoutPanel1)
-        Me.pnl_paymentHeader.Dock = System.Windows.Forms.DockStyle.Top
-        Me.pnl_paymentHeader.Name = "pnl_paymentHeader"
-        Me.pnl_paymentHeader.Size = New System.Drawing.Size(1000, 84)
-        Me.pnl_paymentHeader.TabIndex = 1
         '
         'lblNOinv
         '
         Me.lblNOinv.AutoSize = False
         Me.lblNOinv.Dock = System.Windows.Forms.DockStyle.None
-        Me.lblNOinv.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.lblNOinv.Location = New System.Drawing.Point(880, 12)
+        Me.lblNOinv.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.lblNOinv.Location = New System.Drawing.Point(660, 12)
         Me.lblNOinv.Name = "lblNOinv"
-        Me.lblNOinv.Size = New System.Drawing.Size(110, 22)
+        Me.lblNOinv.Size = New System.Drawing.Size(100, 22)
         Me.lblNOinv.Text = "رقم السند:"
         Me.lblNOinv.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'txtInvNo
         '
         Me.txtInvNo.Dock = System.Windows.Forms.DockStyle.None
-        Me.txtInvNo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtInvNo.Location = New System.Drawing.Point(674, 8)
+        Me.txtInvNo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.txtInvNo.Location = New System.Drawing.Point(455, 8)
         Me.txtInvNo.Name = "txtInvNo"
         Me.txtInvNo.Size = New System.Drawing.Size(200, 30)
         Me.txtInvNo.TabIndex = 1
@@ -1062,47 +1072,15 @@ Partial Class frmPayments
         'pnl_btnsrh
         '
         Me.pnl_btnsrh.Dock = System.Windows.Forms.DockStyle.None
-        Me.pnl_btnsrh.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.pnl_btnsrh.Location = New System.Drawing.Point(584, 8)
+        Me.pnl_btnsrh.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.pnl_btnsrh.Location = New System.Drawing.Point(367, 8)
         Me.pnl_btnsrh.Name = "pnl_btnsrh"
         Me.pnl_btnsrh.Size = New System.Drawing.Size(83, 30)
         Me.pnl_btnsrh.TabIndex = 2
         '
-        'lblPartyNameLabel
-        '
-        Me.lblPartyNameLabel.Location = New System.Drawing.Point(880, 50)
-        Me.lblPartyNameLabel.Name = "lblPartyNameLabel"
-        Me.lblPartyNameLabel.Size = New System.Drawing.Size(110, 22)
-        Me.lblPartyNameLabel.Text = "الطرف:"
-        Me.lblPartyNameLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        '
-        'lblPartyName
-        '
-        Me.lblPartyName.Location = New System.Drawing.Point(574, 50)
-        Me.lblPartyName.Name = "lblPartyName"
-        Me.lblPartyName.Size = New System.Drawing.Size(300, 22)
-        Me.lblPartyName.Text = ""
-        Me.lblPartyName.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        '
-        'lblInvbalanceLabel
-        '
-        Me.lblInvbalanceLabel.Location = New System.Drawing.Point(450, 50)
-        Me.lblInvbalanceLabel.Name = "lblInvbalanceLabel"
-        Me.lblInvbalanceLabel.Size = New System.Drawing.Size(110, 22)
-        Me.lblInvbalanceLabel.Text = "المتبقي:"
-        Me.lblInvbalanceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        '
-        'lblInvBalanceAmount
-        '
-        Me.lblInvBalanceAmount.Location = New System.Drawing.Point(360, 50)
-        Me.lblInvBalanceAmount.Name = "lblInvBalanceAmount"
-        Me.lblInvBalanceAmount.Size = New System.Drawing.Size(84, 22)
-        Me.lblInvBalanceAmount.Text = "0"
-        Me.lblInvBalanceAmount.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(450, 12)
+        Me.Label3.Location = New System.Drawing.Point(250, 12)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(110, 22)
         Me.Label3.Text = "عدد البنود:"
@@ -1110,16 +1088,48 @@ Partial Class frmPayments
         '
         'lblInvItems
         '
-        Me.lblInvItems.Location = New System.Drawing.Point(360, 12)
+        Me.lblInvItems.Location = New System.Drawing.Point(190, 12)
         Me.lblInvItems.Name = "lblInvItems"
-        Me.lblInvItems.Size = New System.Drawing.Size(84, 22)
+        Me.lblInvItems.Size = New System.Drawing.Size(56, 22)
         Me.lblInvItems.Text = "0"
         Me.lblInvItems.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblPartyNameLabel
+        '
+        Me.lblPartyNameLabel.Location = New System.Drawing.Point(660, 50)
+        Me.lblPartyNameLabel.Name = "lblPartyNameLabel"
+        Me.lblPartyNameLabel.Size = New System.Drawing.Size(100, 22)
+        Me.lblPartyNameLabel.Text = "الطرف:"
+        Me.lblPartyNameLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblPartyName
+        '
+        Me.lblPartyName.Location = New System.Drawing.Point(455, 50)
+        Me.lblPartyName.Name = "lblPartyName"
+        Me.lblPartyName.Size = New System.Drawing.Size(200, 22)
+        Me.lblPartyName.Text = ""
+        Me.lblPartyName.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblInvbalanceLabel
+        '
+        Me.lblInvbalanceLabel.Location = New System.Drawing.Point(360, 50)
+        Me.lblInvbalanceLabel.Name = "lblInvbalanceLabel"
+        Me.lblInvbalanceLabel.Size = New System.Drawing.Size(90, 22)
+        Me.lblInvbalanceLabel.Text = "المتبقي:"
+        Me.lblInvbalanceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblInvBalanceAmount
+        '
+        Me.lblInvBalanceAmount.Location = New System.Drawing.Point(270, 50)
+        Me.lblInvBalanceAmount.Name = "lblInvBalanceAmount"
+        Me.lblInvBalanceAmount.Size = New System.Drawing.Size(84, 22)
+        Me.lblInvBalanceAmount.Text = "0"
+        Me.lblInvBalanceAmount.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'CtrOpenReport1
         '
         Me.CtrOpenReport1.Dock = System.Windows.Forms.DockStyle.None
-        Me.CtrOpenReport1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.CtrOpenReport1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.CtrOpenReport1.Location = New System.Drawing.Point(10, 8)
         Me.CtrOpenReport1.Name = "CtrOpenReport1"
         Me.CtrOpenReport1.Size = New System.Drawing.Size(83, 40)
@@ -1134,9 +1144,7 @@ Partial Class frmPayments
         '
         'TableLayoutPanel1
         '
-        Me.TableLayoutPanel1.Controls.Add(Me.lblTotal, 0, 0)
-        Me.TableLayoutPanel1.Controls.Add(Me.GunaLabel2, 1, 0)
-        Me.TableLayoutPanel1.Location = New System.Drawing.Point(100, 46)
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(10, 46)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
         Me.TableLayoutPanel1.Size = New System.Drawing.Size(250, 30)
         Me.TableLayoutPanel1.TabIndex = 5
@@ -1144,6 +1152,8 @@ Partial Class frmPayments
         Me.TableLayoutPanel1.RowCount = 1
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.lblTotal, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.GunaLabel2, 1, 0)
         '
         'lblTotal
         '
@@ -1163,6 +1173,7 @@ Partial Class frmPayments
         Me.ctrPaymentNoLabel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ctrPaymentNoLabel.Name = "ctrPaymentNoLabel"
         Me.ctrPaymentNoLabel.strSetLabelText = "رقم الدفعة:"
+        Me.ctrPaymentNoLabel.ForeColor = System.Drawing.Color.Black
         '
         'txtPaymentNO
         '
@@ -1174,6 +1185,7 @@ Partial Class frmPayments
         Me.CtrMyLabel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CtrMyLabel1.Name = "CtrMyLabel1"
         Me.CtrMyLabel1.strSetLabelText = "طريقة الدفع:"
+        Me.CtrMyLabel1.ForeColor = System.Drawing.Color.Black
         '
         'cboPaymentType
         '
@@ -1190,6 +1202,7 @@ Partial Class frmPayments
         Me.CtrMyLabel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CtrMyLabel2.Name = "CtrMyLabel2"
         Me.CtrMyLabel2.strSetLabelText = "الحساب:"
+        Me.CtrMyLabel2.ForeColor = System.Drawing.Color.Black
         '
         'cboAccount
         '
@@ -1201,6 +1214,7 @@ Partial Class frmPayments
         Me.CtrMyLabel7.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CtrMyLabel7.Name = "CtrMyLabel7"
         Me.CtrMyLabel7.strSetLabelText = "رقم المرجع:"
+        Me.CtrMyLabel7.ForeColor = System.Drawing.Color.Black
         '
         'txtRefNo
         '
@@ -1212,6 +1226,7 @@ Partial Class frmPayments
         Me.CtrMyLabel10.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CtrMyLabel10.Name = "CtrMyLabel10"
         Me.CtrMyLabel10.strSetLabelText = "المستلم:"
+        Me.CtrMyLabel10.ForeColor = System.Drawing.Color.Black
         '
         'cboUserID
         '
@@ -1248,6 +1263,14 @@ Partial Class frmPayments
         Me.tblNotes.ResumeLayout(False)
         Me.TableLayoutPanel4.ResumeLayout(False)
         Me.pnl_btnsrh.ResumeLayout(False)
+        Me.BunifuPages1.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        Me.TabPage2.ResumeLayout(False)
+        Me.pnl_P_Right.ResumeLayout(False)
+        Me.pnlIssue.ResumeLayout(False)
+        Me.pnl_paymentHeader.ResumeLayout(False)
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.Guna2Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
 

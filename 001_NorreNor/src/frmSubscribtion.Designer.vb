@@ -127,6 +127,7 @@ Partial Class frmSubscribtion
         Me.chkOnline_FTP = New Syncfusion.Windows.Forms.Tools.CheckBoxAdv()
         Me.dgvExecutionMethod = New Syncfusion.WinForms.DataGrid.SfDataGrid()
         Me.Panel1.SuspendLayout()
+        Me.Guna2Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.grpLocationInfo.SuspendLayout()
         Me.BunifuPages1.SuspendLayout()
@@ -161,7 +162,7 @@ Partial Class frmSubscribtion
         Me.btn_I_Home.Name = "btn_I_Home"
         Me.btn_I_Home.Size = New System.Drawing.Size(90, 30)
         Me.btn_I_Home.TabIndex = 0
-        Me.btn_I_Home.Text = "السند"
+        Me.btn_I_Home.Text = "الاشتراك"
         Me.btn_I_Home.ButtonMode = Guna.UI2.WinForms.Enums.ButtonMode.ToggleButton
         '
         'btn_I_Detail
@@ -244,7 +245,7 @@ Partial Class frmSubscribtion
         Me.TP_InvMaster.Controls.Add(Me.pnl_inv_top)
         Me.TP_InvMaster.Name = "TP_InvMaster"
         Me.TP_InvMaster.TabIndex = 0
-        Me.TP_InvMaster.Text = "السند"
+        Me.TP_InvMaster.Text = "الاشتراك"
         Me.TP_InvMaster.Padding = New System.Windows.Forms.Padding(3)
         Me.TP_InvMaster.UseVisualStyleBackColor = True
         '
@@ -554,6 +555,10 @@ Partial Class frmSubscribtion
         '
         'Panel1
         '
+        Me.Panel1.Location = New System.Drawing.Point(0, 320)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(995, 80)
+        Me.Panel1.TabIndex = 40
         Me.Panel1.Controls.Add(Me.CtrMyLabel11)
         Me.Panel1.Controls.Add(Me.txtFTP_address)
         Me.Panel1.Controls.Add(Me.CtrMyLabel12)
@@ -561,10 +566,6 @@ Partial Class frmSubscribtion
         Me.Panel1.Controls.Add(Me.CtrMyLabel13)
         Me.Panel1.Controls.Add(Me.txtFTP_PWD)
         Me.Panel1.Controls.Add(Me.chkOnline_FTP)
-        Me.Panel1.Location = New System.Drawing.Point(0, 320)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(995, 80)
-        Me.Panel1.TabIndex = 40
         '
         'CtrMyLabel11
         '
@@ -650,6 +651,8 @@ Partial Class frmSubscribtion
         Me.grpLocationInfo.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.Guna2Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
 

@@ -118,9 +118,9 @@ Partial Class frmTrustAccount
         Me.UC_FTP_Folders1 = New NorreNor.UC_FTP_Folders()
         Me.pnl_paymentHeader = New Guna.UI2.WinForms.Guna2Panel()
         Me.lblTitleLabel = New System.Windows.Forms.Label()
-        Me.Label4 = New System.Windows.Forms.Label()
         Me.lblInvbalanceLabel = New System.Windows.Forms.Label()
         Me.lblTotalCollected = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
         Me.lblClientWallet = New System.Windows.Forms.Label()
         Me.GunaLabel2 = New Guna.UI.WinForms.GunaLabel()
         Me.lblTotalTransfered = New Guna.UI.WinForms.GunaLabel()
@@ -140,6 +140,13 @@ Partial Class frmTrustAccount
         Me.strPaymentType = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.BunifuPages1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.pnl_P_Right.SuspendLayout()
+        Me.pnlIssue.SuspendLayout()
+        Me.pnl_paymentHeader.SuspendLayout()
+        Me.Guna2Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.grpLocation.SuspendLayout()
         Me.tblinnergrp.SuspendLayout()
@@ -206,7 +213,7 @@ Partial Class frmTrustAccount
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Padding = New System.Windows.Forms.Padding(1)
-        Me.Panel2.Size = New System.Drawing.Size(897, 625)
+        Me.Panel2.Size = New System.Drawing.Size(770, 500)
         Me.Panel2.TabIndex = 0
         '
         'grpLocation
@@ -217,7 +224,7 @@ Partial Class frmTrustAccount
         Me.grpLocation.Location = New System.Drawing.Point(1, 76)
         Me.grpLocation.Name = "grpLocation"
         Me.grpLocation.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.grpLocation.Size = New System.Drawing.Size(893, 335)
+        Me.grpLocation.Size = New System.Drawing.Size(766, 285)
         Me.grpLocation.TabIndex = 0
         Me.grpLocation.TabStop = False
         '
@@ -529,6 +536,8 @@ Partial Class frmTrustAccount
         Me.TableLayoutPanel4.Controls.Add(Me.txtRefNo, 3, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.CtrMyLabel10, 4, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.cboUserID, 5, 1)
+        Me.TableLayoutPanel4.ForeColor = System.Drawing.Color.Black
+        Me.tblNotes.ForeColor = System.Drawing.Color.Black
         Me.grpLocationInfo.Controls.Add(Me.CtrSaveCancle1)
         Me.grpLocationInfo.CustomBorderColor = System.Drawing.Color.DodgerBlue
         Me.grpLocationInfo.CustomBorderThickness = New System.Windows.Forms.Padding(0, 32, 0, 0)
@@ -538,7 +547,7 @@ Partial Class frmTrustAccount
         Me.grpLocationInfo.Location = New System.Drawing.Point(1, 411)
         Me.grpLocationInfo.Name = "grpLocationInfo"
         Me.grpLocationInfo.ShadowDecoration.Parent = Me.grpLocationInfo
-        Me.grpLocationInfo.Size = New System.Drawing.Size(893, 211)
+        Me.grpLocationInfo.Size = New System.Drawing.Size(766, 211)
         Me.grpLocationInfo.TabIndex = 16
         Me.grpLocationInfo.Text = "معلومات الحركة"
         Me.grpLocationInfo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -550,11 +559,11 @@ Partial Class frmTrustAccount
         Me.tblNotes.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 90.45454!))
         Me.tblNotes.Controls.Add(Me.txtExpNote, 1, 0)
         Me.tblNotes.Controls.Add(Me.CtrMyLabel3, 0, 0)
-        Me.tblNotes.Location = New System.Drawing.Point(223, 104)
+        Me.tblNotes.Location = New System.Drawing.Point(8, 104)
         Me.tblNotes.Name = "tblNotes"
         Me.tblNotes.RowCount = 1
         Me.tblNotes.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.tblNotes.Size = New System.Drawing.Size(663, 56)
+        Me.tblNotes.Size = New System.Drawing.Size(750, 56)
         Me.tblNotes.TabIndex = 76
         '
         'txtExpNote
@@ -658,24 +667,24 @@ Partial Class frmTrustAccount
         '
         Me.TableLayoutPanel4.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TableLayoutPanel4.ColumnCount = 8
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 19.23077!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 80.76923!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 51.0!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 128.0!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 60.0!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 131.0!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 75.0!))
-        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 135.0!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
         Me.TableLayoutPanel4.Controls.Add(Me.CtrMyLabel5, 2, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.txtAmount, 3, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.CtrMyLabel9, 6, 0)
-        Me.TableLayoutPanel4.Location = New System.Drawing.Point(11, 40)
+        Me.TableLayoutPanel4.Location = New System.Drawing.Point(8, 40)
         Me.TableLayoutPanel4.Margin = New System.Windows.Forms.Padding(2)
         Me.TableLayoutPanel4.Name = "TableLayoutPanel4"
         Me.TableLayoutPanel4.RowCount = 2
         Me.TableLayoutPanel4.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel4.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.TableLayoutPanel4.Size = New System.Drawing.Size(866, 60)
+        Me.TableLayoutPanel4.Size = New System.Drawing.Size(750, 60)
         Me.TableLayoutPanel4.TabIndex = 42
         '
         'CtrMyLabel5
@@ -909,45 +918,45 @@ Partial Class frmTrustAccount
         '
         'BunifuPages1
         '
-        Me.BunifuPages1.Controls.Add(Me.TabPage1)
-        Me.BunifuPages1.Controls.Add(Me.TabPage2)
         Me.BunifuPages1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.BunifuPages1.Name = "BunifuPages1"
         Me.BunifuPages1.TabIndex = 0
+        Me.BunifuPages1.Controls.Add(Me.TabPage1)
+        Me.BunifuPages1.Controls.Add(Me.TabPage2)
         '
         'TabPage1
         '
-        Me.TabPage1.Controls.Add(Me.Panel2)
-        Me.TabPage1.Controls.Add(Me.pnl_paymentHeader)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "الحركات"
         Me.TabPage1.UseVisualStyleBackColor = True
+        Me.TabPage1.Controls.Add(Me.Panel2)
+        Me.TabPage1.Controls.Add(Me.pnl_paymentHeader)
         '
         'TabPage2
         '
-        Me.TabPage2.Controls.Add(Me.UC_FTP_Folders1)
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "الملفات"
         Me.TabPage2.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.UC_FTP_Folders1)
         '
         'pnl_P_Right
         '
-        Me.pnl_P_Right.Controls.Add(Me.pnlIssue)
-        Me.pnl_P_Right.Controls.Add(Me.btn_I_Add_Payment)
         Me.pnl_P_Right.Dock = System.Windows.Forms.DockStyle.Right
         Me.pnl_P_Right.Name = "pnl_P_Right"
         Me.pnl_P_Right.Size = New System.Drawing.Size(120, 583)
         Me.pnl_P_Right.TabIndex = 1
+        Me.pnl_P_Right.Controls.Add(Me.pnlIssue)
+        Me.pnl_P_Right.Controls.Add(Me.btn_I_Add_Payment)
         '
         'pnlIssue
         '
-        Me.pnlIssue.Controls.Add(Me.btnSaveAndIssue)
         Me.pnlIssue.Location = New System.Drawing.Point(10, 10)
         Me.pnlIssue.Name = "pnlIssue"
         Me.pnlIssue.Size = New System.Drawing.Size(100, 30)
         Me.pnlIssue.TabIndex = 0
+        Me.pnlIssue.Controls.Add(Me.btnSaveAndIssue)
         '
         'btnSaveAndIssue
         '
@@ -972,25 +981,25 @@ Partial Class frmTrustAccount
         '
         'pnl_paymentHeader
         '
+        Me.pnl_paymentHeader.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pnl_paymentHeader.Name = "pnl_paymentHeader"
+        Me.pnl_paymentHeader.Size = New System.Drawing.Size(770, 84)
+        Me.pnl_paymentHeader.TabIndex = 1
         Me.pnl_paymentHeader.Controls.Add(Me.lblTitleLabel)
         Me.pnl_paymentHeader.Controls.Add(Me.pnl_btnsrh)
-        Me.pnl_paymentHeader.Controls.Add(Me.Label4)
-        Me.pnl_paymentHeader.Controls.Add(Me.ctrPartyName)
         Me.pnl_paymentHeader.Controls.Add(Me.lblInvbalanceLabel)
         Me.pnl_paymentHeader.Controls.Add(Me.lblTotalCollected)
+        Me.pnl_paymentHeader.Controls.Add(Me.Label4)
+        Me.pnl_paymentHeader.Controls.Add(Me.ctrPartyName)
         Me.pnl_paymentHeader.Controls.Add(Me.lblClientWallet)
         Me.pnl_paymentHeader.Controls.Add(Me.CtrOpenReport1)
         Me.pnl_paymentHeader.Controls.Add(Me.Label2)
         Me.pnl_paymentHeader.Controls.Add(Me.GunaLabel2)
         Me.pnl_paymentHeader.Controls.Add(Me.lblTotalTransfered)
-        Me.pnl_paymentHeader.Dock = System.Windows.Forms.DockStyle.Top
-        Me.pnl_paymentHeader.Name = "pnl_paymentHeader"
-        Me.pnl_paymentHeader.Size = New System.Drawing.Size(1000, 84)
-        Me.pnl_paymentHeader.TabIndex = 1
         '
         'lblTitleLabel
         '
-        Me.lblTitleLabel.Location = New System.Drawing.Point(800, 12)
+        Me.lblTitleLabel.Location = New System.Drawing.Point(570, 12)
         Me.lblTitleLabel.Name = "lblTitleLabel"
         Me.lblTitleLabel.Size = New System.Drawing.Size(190, 22)
         Me.lblTitleLabel.Text = "حساب الأمانات"
@@ -999,30 +1008,15 @@ Partial Class frmTrustAccount
         'pnl_btnsrh
         '
         Me.pnl_btnsrh.Dock = System.Windows.Forms.DockStyle.None
-        Me.pnl_btnsrh.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.pnl_btnsrh.Location = New System.Drawing.Point(700, 8)
+        Me.pnl_btnsrh.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.pnl_btnsrh.Location = New System.Drawing.Point(480, 8)
         Me.pnl_btnsrh.Name = "pnl_btnsrh"
         Me.pnl_btnsrh.Size = New System.Drawing.Size(83, 30)
         Me.pnl_btnsrh.TabIndex = 2
         '
-        'Label4
-        '
-        Me.Label4.Location = New System.Drawing.Point(880, 50)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(110, 22)
-        Me.Label4.Text = "العميل:"
-        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        '
-        'ctrPartyName
-        '
-        Me.ctrPartyName.Location = New System.Drawing.Point(574, 46)
-        Me.ctrPartyName.Name = "ctrPartyName"
-        Me.ctrPartyName.Size = New System.Drawing.Size(300, 30)
-        Me.ctrPartyName.TabIndex = 1
-        '
         'lblInvbalanceLabel
         '
-        Me.lblInvbalanceLabel.Location = New System.Drawing.Point(450, 12)
+        Me.lblInvbalanceLabel.Location = New System.Drawing.Point(360, 12)
         Me.lblInvbalanceLabel.Name = "lblInvbalanceLabel"
         Me.lblInvbalanceLabel.Size = New System.Drawing.Size(110, 22)
         Me.lblInvbalanceLabel.Text = "المحصّل:"
@@ -1030,24 +1024,41 @@ Partial Class frmTrustAccount
         '
         'lblTotalCollected
         '
-        Me.lblTotalCollected.Location = New System.Drawing.Point(360, 12)
+        Me.lblTotalCollected.Location = New System.Drawing.Point(270, 12)
         Me.lblTotalCollected.Name = "lblTotalCollected"
         Me.lblTotalCollected.Size = New System.Drawing.Size(84, 22)
         Me.lblTotalCollected.Text = "0"
         Me.lblTotalCollected.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(660, 50)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(100, 22)
+        Me.Label4.Text = "العميل:"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'ctrPartyName
+        '
+        Me.ctrPartyName.Dock = System.Windows.Forms.DockStyle.None
+        Me.ctrPartyName.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.ctrPartyName.Location = New System.Drawing.Point(355, 46)
+        Me.ctrPartyName.Name = "ctrPartyName"
+        Me.ctrPartyName.Size = New System.Drawing.Size(300, 30)
+        Me.ctrPartyName.TabIndex = 1
+        '
         'lblClientWallet
         '
-        Me.lblClientWallet.Location = New System.Drawing.Point(360, 50)
+        Me.lblClientWallet.Location = New System.Drawing.Point(100, 50)
         Me.lblClientWallet.Name = "lblClientWallet"
-        Me.lblClientWallet.Size = New System.Drawing.Size(200, 22)
+        Me.lblClientWallet.Size = New System.Drawing.Size(250, 22)
         Me.lblClientWallet.Text = "0"
         Me.lblClientWallet.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'CtrOpenReport1
         '
         Me.CtrOpenReport1.Dock = System.Windows.Forms.DockStyle.None
-        Me.CtrOpenReport1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.CtrOpenReport1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.CtrOpenReport1.Location = New System.Drawing.Point(10, 8)
         Me.CtrOpenReport1.Name = "CtrOpenReport1"
         Me.CtrOpenReport1.Size = New System.Drawing.Size(83, 40)
@@ -1062,17 +1073,17 @@ Partial Class frmTrustAccount
         '
         'GunaLabel2
         '
-        Me.GunaLabel2.Location = New System.Drawing.Point(250, 12)
+        Me.GunaLabel2.Location = New System.Drawing.Point(170, 12)
         Me.GunaLabel2.Name = "GunaLabel2"
-        Me.GunaLabel2.Size = New System.Drawing.Size(100, 22)
+        Me.GunaLabel2.Size = New System.Drawing.Size(96, 22)
         Me.GunaLabel2.Text = "المحوّل:"
         Me.GunaLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblTotalTransfered
         '
-        Me.lblTotalTransfered.Location = New System.Drawing.Point(160, 12)
+        Me.lblTotalTransfered.Location = New System.Drawing.Point(100, 12)
         Me.lblTotalTransfered.Name = "lblTotalTransfered"
-        Me.lblTotalTransfered.Size = New System.Drawing.Size(84, 22)
+        Me.lblTotalTransfered.Size = New System.Drawing.Size(66, 22)
         Me.lblTotalTransfered.Text = "0"
         Me.lblTotalTransfered.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -1081,6 +1092,7 @@ Partial Class frmTrustAccount
         Me.ctrPaymentNoLabel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ctrPaymentNoLabel.Name = "ctrPaymentNoLabel"
         Me.ctrPaymentNoLabel.strSetLabelText = "رقم الحركة:"
+        Me.ctrPaymentNoLabel.ForeColor = System.Drawing.Color.Black
         '
         'txtTransNO
         '
@@ -1092,6 +1104,7 @@ Partial Class frmTrustAccount
         Me.CtrMyLabel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CtrMyLabel1.Name = "CtrMyLabel1"
         Me.CtrMyLabel1.strSetLabelText = "نوع الحركة:"
+        Me.CtrMyLabel1.ForeColor = System.Drawing.Color.Black
         '
         'cboTransType
         '
@@ -1108,6 +1121,7 @@ Partial Class frmTrustAccount
         Me.CtrMyLabel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CtrMyLabel2.Name = "CtrMyLabel2"
         Me.CtrMyLabel2.strSetLabelText = "الحساب:"
+        Me.CtrMyLabel2.ForeColor = System.Drawing.Color.Black
         '
         'cboAccount
         '
@@ -1119,6 +1133,7 @@ Partial Class frmTrustAccount
         Me.CtrMyLabel7.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CtrMyLabel7.Name = "CtrMyLabel7"
         Me.CtrMyLabel7.strSetLabelText = "رقم المرجع:"
+        Me.CtrMyLabel7.ForeColor = System.Drawing.Color.Black
         '
         'txtRefNo
         '
@@ -1130,6 +1145,7 @@ Partial Class frmTrustAccount
         Me.CtrMyLabel10.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CtrMyLabel10.Name = "CtrMyLabel10"
         Me.CtrMyLabel10.strSetLabelText = "المستخدم:"
+        Me.CtrMyLabel10.ForeColor = System.Drawing.Color.Black
         '
         'cboUserID
         '
@@ -1166,6 +1182,13 @@ Partial Class frmTrustAccount
         Me.tblNotes.ResumeLayout(False)
         Me.TableLayoutPanel4.ResumeLayout(False)
         Me.pnl_btnsrh.ResumeLayout(False)
+        Me.BunifuPages1.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        Me.TabPage2.ResumeLayout(False)
+        Me.pnl_P_Right.ResumeLayout(False)
+        Me.pnlIssue.ResumeLayout(False)
+        Me.pnl_paymentHeader.ResumeLayout(False)
+        Me.Guna2Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
 
