@@ -8,6 +8,7 @@ Imports Xunit
 ''' updated, unlinked and deleted; hearings found by date; money rows and their totals; calendar items by month,
 ''' by reminder time and deleted.
 ''' </summary>
+<Collection("CaseService globals")>
 Public Class CaseTests
 
     Private Const User As Long = 1
@@ -215,4 +216,44 @@ Public Class CaseTests
         Assert.DoesNotContain(CalenderCls.Sql_Calender_Search_Reminder(CInt(User), newOnes, count), Function(x) x.intTEMCode = code)
     End Sub
 
+    ''' <summary>
+    ''' As the case screen saves: the first save registers the number (status 5, its first status in the history);
+    ''' the next saves the parties and classes added on its tabs, in one transaction.
+    ''' </summary>
+    <Fact>
+    Public Sub CaseSavedThroughCaseServiceAsTheCaseScreenDoes()
+        TestDb.UseTestDatabase()
+        GlobalCls.objLicenseAndFearturs.FOnlineFTP = 1
+        GlobalCls.lstLoginInfo = New SerializableList(Of UserData) From {New UserData With {.intUserCode = User}}
+        Dim serial = NewSerial()
+        Dim screen = ByNumber(serial)
+        screen.dtmCaseDate = Date.Today
+        Dim lstCase As New SerializableList(Of CaseData) From {New CaseData With {.intLocation = 1, .intCourtType = 1,
+            .intSerial = serial, .intYear = 2026, .dtmCaseDate = Date.Today, .intIsExit = 0, .intCreatedBy = User, .intLastUpdatedBy = User}}
+        Dim related As New SerializableList(Of CaseData), classes As New SerializableList(Of CaseClassData)
+        Dim parties As New SerializableList(Of PartyData), notes As New SerializableList(Of NoteData)
+        Dim judges As New SerializableList(Of JudgeData), folders As New SerializableList(Of FTP_FolderData)
+        Dim results As New SerializableList(Of CaseResultData), custom As New SerializableList(Of Case_CustomField_Data)
+        Assert.Equal(1L, CaseService.SaveCase(screen, lstCase, related, classes, parties, notes, judges, folders, results, custom))
+        Dim code = lstCase(0).intCaseCode
+        Assert.Equal(code, Assert.Single(CaseCls.GetCase(ByNumber(serial))).intCaseCode)
+        Assert.Equal(5L, Assert.Single(CaseStatusProgressCls.Sql_StatusProgress_Trans(New CaseStatusProgressData With {.strOpr = "Select", .intCaseCode = code})).intCaseStatusCode.Value)
+
+        parties.TrackChanges() : classes.TrackChanges()
+        Dim client = TestDb.Unique("client")
+        parties.Add(New PartyData With {.intPartyCode = NewParty(client, "Family"), .intPartySide = 1})
+        classes.Add(New CaseClassData With {.intCaseClassCode = 3, .intMainClass = 1, .strCaseClassName = "main"})
+        screen.intCaseStatusCode = 6
+        Assert.Equal(1L, CaseService.SaveCase(screen, lstCase, related, classes, parties, notes, judges, folders, results, custom))
+
+        Assert.Equal(6L, Assert.Single(CaseCls.GetCase(New CaseData With {.intCaseCode = code})).intCaseStatusCode.Value)
+        Assert.Equal(client & " Family", Assert.Single(CaseCls.GetPartyByCaseID(code)).strPartyName)
+        Assert.Equal(3L, Assert.Single(CaseCls.GetClassesByCaseID(New CaseData With {.intCaseCode = code})).intCaseClassCode.Value)
+    End Sub
+
+End Class
+
+''' <summary>CaseService reads the login and the features from GlobalCls: its tests run when no other class runs.</summary>
+<CollectionDefinition("CaseService globals", DisableParallelization:=True)>
+Public Class CaseServiceGlobalsCollection
 End Class

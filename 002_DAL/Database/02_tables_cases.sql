@@ -73,6 +73,16 @@ CREATE TABLE IF NOT EXISTS Cases (
     KEY IX_Cases_Group (CaseGroup)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
+-- A case's status history: each status it was given and when.
+CREATE TABLE IF NOT EXISTS CaseStatusProgress (
+    StatusProgressCode INT AUTO_INCREMENT PRIMARY KEY,
+    CaseCode INT NOT NULL,
+    CaseStatusCode INT NULL,
+    CaseStatusDate DATETIME NULL,
+    CreatedBy INT NULL, LastUpdatedBy INT NULL, LastUpdatedDate DATETIME NULL,
+    KEY IX_CaseStatusProgress_Case (CaseCode)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
+
 -- PartySide: 1 the office's side (client), 2 the other side.
 CREATE TABLE IF NOT EXISTS Case_Party (
     CasePartyCode INT AUTO_INCREMENT PRIMARY KEY,

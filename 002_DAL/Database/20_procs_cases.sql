@@ -1,4 +1,4 @@
--- Procedures of the cases area: cases (CaseCls, CaseService), their parties, classes, judges, results,
+-- Procedures of the cases area: cases (CaseCls, CaseService, CaseStatusProgressCls), their parties, classes, judges, results,
 -- notes, warnings, folders and files; hearings (HearingCls); case money (CaseFinancialCls and CaseCls'
 -- base/expense/client money); alerts (AlertCls) and the calendar (CalenderCls); and the scalar functions
 -- the raw SQL of GalreniaService calls (GetUserName is in 10_procs_start.sql).
@@ -9,7 +9,7 @@
 -- and _Case_Update refuse one that another case has (no row back), _Case_CheckExists finds it.
 -- Related cases share CaseGroup, ordered by Case_SerialOrder 1..n; unlinking or deleting one closes the
 -- gap and keeps the others' order. Deleting a case deletes its parties, classes, judges, results, notes,
--- warnings, folders and files, hearings and money rows.
+-- warnings, status history, folders and files, hearings and money rows.
 
 DELIMITER $$
 
@@ -317,6 +317,7 @@ BEGIN
         DELETE FROM Case_CaseClass WHERE Case_CaseClass.CaseCode = vID;
         DELETE FROM CaseAppearanceJudge WHERE CaseAppearanceJudge.CaseCode = vID;
         DELETE FROM CaseResult WHERE CaseResult.CaseCode = vID;
+        DELETE FROM CaseStatusProgress WHERE CaseStatusProgress.CaseCode = vID;
         DELETE FROM Note WHERE Note.CaseCode = vID;
         DELETE FROM Warning WHERE Warning.CaseCode = vID;
         DELETE FROM Case_Custom_Field WHERE Case_Custom_Field.CaseCode = vID;
@@ -452,6 +453,25 @@ BEGIN
           AND (IFNULL(p_Tname, '') = '' OR j.JudgeThirdName LIKE CONCAT('%', p_Tname, '%'))
           AND (IFNULL(P_FamilyName, '') = '' OR j.JudgeFamilyName LIKE CONCAT('%', P_FamilyName, '%')))
     ORDER BY v.Case_Date DESC, v.CaseID DESC;
+END $$
+
+-- A case's status history (CaseStatusProgressCls). Opr Add/Insert (a status given at a date), Delete (that
+-- status at that date, or the whole history without them); any Opr returns the case's history, newest first.
+DROP PROCEDURE IF EXISTS _CaseStatusProgress_Operations $$
+CREATE PROCEDURE _CaseStatusProgress_Operations(
+    IN Opr VARCHAR(50), IN CaseCode INT, IN CaseStatusCode INT, IN CaseStatusDate DATETIME, IN CreatedBy INT, IN LastUpdatedBy INT)
+BEGIN
+    IF Opr IN ('Add', 'Insert') THEN
+        INSERT INTO CaseStatusProgress (CaseCode, CaseStatusCode, CaseStatusDate, CreatedBy, LastUpdatedBy, LastUpdatedDate)
+        VALUES (CaseCode, CaseStatusCode, IFNULL(CaseStatusDate, NOW()), CreatedBy, IFNULL(LastUpdatedBy, CreatedBy), NOW());
+    ELSEIF Opr = 'Delete' THEN
+        DELETE FROM CaseStatusProgress WHERE CaseStatusProgress.CaseCode = CaseCode
+            AND (CaseStatusCode IS NULL OR CaseStatusProgress.CaseStatusCode = CaseStatusCode)
+            AND (CaseStatusDate IS NULL OR CaseStatusProgress.CaseStatusDate = CaseStatusDate);
+    END IF;
+    SELECT p.CaseCode, p.CaseStatusCode, s.CaseStatusName, p.CaseStatusDate
+    FROM CaseStatusProgress p LEFT JOIN CaseStatus s ON s.CaseStatusCode = p.CaseStatusCode
+    WHERE p.CaseCode = CaseCode ORDER BY p.CaseStatusDate DESC, p.StatusProgressCode DESC;
 END $$
 
 -- Case classes ---------------------------------------------------------------------------------------
