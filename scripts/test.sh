@@ -21,7 +21,7 @@ bash scripts/db-start.sh --fresh
 export NORRENOR_CONNSTRING="Data Source=127.0.0.1,${NORRENOR_SQL_PORT:-14330};Initial Catalog=norrenor;User ID=norrenor;Password=norrenor;Encrypt=false"
 
 PKGS=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')
-RUNNER=$(ls "$PKGS"/xunit.runner.console/2.9.3/tools/net4*/xunit.console.exe | sort | tail -1)
+RUNNER="$PKGS/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 OUT="$ROOT/.run/test-results.xml"
 mkdir -p "$ROOT/.run"
 set +e

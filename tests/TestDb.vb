@@ -13,7 +13,25 @@ Public Module TestDb
         End Get
     End Property
 
+    ''' <summary>The texts of the program's message boxes, which the tests answer: a modal box would wait forever.</summary>
+    Public ReadOnly ShownMessages As New List(Of String)
+    <ThreadStatic> Private answerer As Timer
+
+    Public Sub AnswerMessageBoxes()
+        If answerer IsNot Nothing Then Return
+        answerer = New Timer With {.Interval = 200}
+        AddHandler answerer.Tick, Sub()
+                                      For Each frm In Application.OpenForms.OfType(Of frmMessageBox)().ToList()
+                                          ShownMessages.Add(frm.Controls.Find("lblMessage", True)(0).Text)
+                                          Console.Error.WriteLine("message box: " & ShownMessages.Last())
+                                          frm.Close()
+                                      Next
+                                  End Sub
+        answerer.Start()
+    End Sub
+
     Public Sub UseTestDatabase()
+        AnswerMessageBoxes()
         GlobalCls.objLicenseAndFearturs = New FeaturesData With {.ConnString = ConnString, .myDataBaseName = "norrenor", .MaxUsersAllowed = "50"}
     End Sub
 
