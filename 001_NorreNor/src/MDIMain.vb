@@ -34,7 +34,7 @@ Partial Public Class MDIMain
 
     Public frmBackImage As frmbackG
     Public BarForm As frmPBar
-    Public MainCourt As Main
+    Public MainCourt As frmMain
     Public ClocationForm As frmCLocations
     Public CompanyStatusForm As frmCompanyStatus
     Public CTypeForm As frmCType
@@ -76,7 +76,7 @@ Partial Public Class MDIMain
     ''' MainCourt, frmLogin and LoginForm are three separate fields of type Main. Setting one of
     ''' them leaves the other two unchanged.
     ''' </summary>
-    Public frmLogin As Main
+    Public frmLogin As frmMain
     Public DepartmentForm As frmDepartments
     Public ContractsForm As frmContracts
     Public GovProcForm As frmGovProc
@@ -99,7 +99,7 @@ Partial Public Class MDIMain
     Public CompanyType As frmCompanyType
     Public CompanyEstablish As frmCompanyEstablish
     Public splWaitting As splashWaitting
-    Public LoginForm As Main
+    Public LoginForm As frmMain
     Public ShortCutForm As frmLeftMenu
 
     ''' <summary>

@@ -91,7 +91,7 @@ Public Class ctrOpenReport
         End Set
     End Property
 
-    Public MainCourt As Main
+    Public MainCourt As frmMain
     Public ClocationForm As frmSearchContracts
     Public AlertForm As frmAllAlerts
     Public CTypeForm As frmCType

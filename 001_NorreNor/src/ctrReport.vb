@@ -64,7 +64,7 @@ Public Class ctrReport
         InvoiceBond = 45
         InvoiceCollect = 46
     End Enum
-    Public MainCourt As Main
+    Public MainCourt As frmMain
 
     Public ClocationForm As frmSearchContracts
     Public AlertForm As frmAllAlerts

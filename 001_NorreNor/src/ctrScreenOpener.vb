@@ -79,7 +79,7 @@ Public Class ctrScreenOpener
     ''' These fields hold the last form instance opened for each lookup. A new instance replaces it
     ''' on every open.
     ''' </summary>
-    Public MainCourt As Main
+    Public MainCourt As frmMain
     Public ClocationForm As frmCLocations
 
     Public AlertForm As frmAllAlerts

@@ -325,7 +325,7 @@ Partial Public Class frmCase
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
-    Private Async Sub ctrCaseNoCreate_evCaseIdLocationChanged(sender As Object, strLocation As String) Handles ctrCaseNoCreate.evCaseIdLocationChanged
+    Private Async Sub ctrCaseNoCreate_evCaseIdLocationChanged(strLocation As String) Handles ctrCaseNoCreate.evCaseIdLocationChanged
         ' Panels are queried only once both a court and a location are chosen. With no panels
         ' found, btnGetCase stays disabled.
         If Me.ctrCaseNoCreate.cboCourtType.SelectedValue <> "-1" AndAlso Me.ctrCaseNoCreate.cboCourtType.SelectedValue <> Nothing AndAlso Me.ctrCaseNoCreate.cboCity.SelectedValue <> "-1" Then
@@ -347,7 +347,7 @@ Partial Public Class frmCase
     ''' Party controls are set up for the chosen court type first. Panels are queried only when a
     ''' location is also chosen, using the same rule as the location handler.
     ''' </summary>
-    Private Async Sub ctrCaseNoCreate_evCaseIdTypeChanged(sender As Object, strType As String) Handles ctrCaseNoCreate.evCaseIdTypeChanged
+    Private Async Sub ctrCaseNoCreate_evCaseIdTypeChanged(strType As String) Handles ctrCaseNoCreate.evCaseIdTypeChanged
         If Me.ctrCaseNoCreate.cboCourtType.SelectedValue <> "-1" AndAlso Me.ctrCaseNoCreate.cboCourtType.SelectedValue <> Nothing Then
             Me.CtrCaseParties1.InitiatePartyControls(CType(Me.ctrCaseNoCreate.cboCourtType.SelectedValue, Long?), Globals.MajorFourmEnm.Case)
             ' SelectedItem must be a CourtTypeData for this cast to succeed.

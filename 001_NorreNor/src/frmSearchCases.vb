@@ -10,7 +10,7 @@ Imports Syncfusion.DocIO.DLS
 Imports System.ComponentModel
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmSearchCases
+Partial Public Class frmSearchCases
     Inherits BaseForm
 
     'Form overrides dispose to clean up the component list.

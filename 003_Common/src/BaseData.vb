@@ -50,6 +50,9 @@ Public MustInherit Class BaseData
         Party = 7
 
     End Enum
+    Enum EnumOperator As Byte
+        CurrentRow
+    End Enum
 
     ''' <summary>
     ''' EnmCalenderSelectedEnum
