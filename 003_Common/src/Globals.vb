@@ -223,6 +223,14 @@ Public Class Globals
         Voucher_Bill_Payment = 12
         Vouchers_Purchase = 13
         Voucher_Purchase_Payment = 14
+        ' The names the callers use.
+        COA = 15
+        CaseFilesForPreview = 16
+        General = 17
+        Generalfin = 18
+        InitiateValue = 19
+        Personal = 20
+        Work = Contracts_Work
 
     End Enum
     Public Enum LicenseType
@@ -230,6 +238,12 @@ Public Class Globals
         Gold = 2
         Platinum = 3
         All = 4
+        ' The names the callers use.
+        AllLicense = All
+        GoldenLicense = Gold
+        PlatinumLicense = Platinum
+        Platten = Platinum
+        SilverLicense = Silver
     End Enum
     Public Enum ClientEnums
         NewEmployee = 1
@@ -277,6 +291,9 @@ Public Class Globals
         NewStatus = 1
         InProgress = 2
         Compelete = 3
+        ' The names the callers use.
+        Completed = Compelete
+        New_St = NewStatus
     End Enum
 
     Public Enum LookUpOperationEnm
@@ -298,6 +315,37 @@ Public Class Globals
         DeleteMaster = 15
         UpdateMaster = 16
         Link = 17
+        ' The names the callers use.
+        Alert = 18
+        EDIT = 19
+        LookupDeleteInitiated = 20
+        LookupInitiated = 21
+        LookupNonInitiated = 22
+        LookupUpdateInitiated = 23
+        NewAdding = 24
+        PostUpdate = 25
+        RowCellEndEdit = 26
+        Save = 27
+        Saving = 28
+        ViewAllRegional = 29
+        AddMode = Add
+        AddNew = Add
+        AddNewRecord = Add
+        Adding = Add
+        DeleteFiles = DeleteFile
+        Deleting = Delete
+        Display = ViewOnly
+        EditMode = Update
+        Editing = Update
+        Insert = Add
+        InsertFiles = AddFile
+        Modify = Update
+        NULL = None
+        Non = None
+        Undefined = None
+        View = ViewOnly
+        enmAdd = Add
+        enmUpdate = Update
 
     End Enum
     Public Enum SeriesType
@@ -323,6 +371,16 @@ Public Class Globals
         Series_Balace_SideBar = 20
         Series_Blc_Paid_Total = 21
         series_P_T_B = 22 'Paid, Total, Balance
+        ' The names the callers use.
+        CasesStatus = 23
+        CasesSummary = 24
+        CostBalance = 25
+        CostBalanceInOut = 26
+        CumSplinesPaid = 27
+        Cummulative_Outcome_Income = 28
+        Party = 29
+        Work_by_Type = 30
+        num_of_Work_by_Type = 31
     End Enum
     Public Enum SeriesType_Columns_Defini
         Total = 1
@@ -379,6 +437,45 @@ Public Class Globals
         EXPRent = 52
         EXPUtilities = 53
         EXPOther = 54
+        ' The names the callers use.
+        All_Vouchers = 55
+        Client = 56
+        Closed = 57
+        Company = 58
+        Con_Total = 59
+        Employee = 60
+        Expense = 61
+        Expense_CUM = 62
+        Laywer1 = 63
+        Laywer2 = 64
+        Lost = 65
+        Lost_CUM = 66
+        Open = 67
+        Opened = 68
+        Other = 69
+        Revisions_Existing_Cases_Hrs_C = 70
+        Revisions_Existing_Cases_Rs_C = 71
+        Revisions_New_Cases_Rs_C = 72
+        Total_C = 73
+        Win = 74
+        Win_CUM = 75
+        pro_All_Complete = 76
+        pro_All_Open = 77
+        pro_All_Partial = 78
+        Con_Bond = ConBond
+        Con_Consult = ConConsult
+        Con_Contract = ConContract
+        Con_LawTable = ConLawTable
+        Con_Meeting = ConMeeting
+        Con_Request = ConRequest
+        Con_Warning = ConWarning
+        Con_Warrent = ConWarrent
+        EXP_Bdwn_CaseWork = ExpCasesWork
+        EXP_Bdwn_Other = EXPOther
+        EXP_Bdwn_Rent = EXPRent
+        EXP_Bdwn_Util = EXPUtilities
+        EXP_Bdwn_Wages = EXPWages
+        Receieve = Receive
     End Enum
     Public Enum SeriesType_Columns
         Total = 1
@@ -439,6 +536,53 @@ Public Class Globals
         Series_ProfitLoss = 15
         Series_ProfitLoss_CUM = 16
         Pie_Exp_brkDown = 17
+        ' The names the callers use.
+        AllinOneChart = 18
+        AllinOneChartNonMoney = 19
+        Bar = 20
+        CaseOverview_Project = 21
+        CaseStatus = 22
+        CasesIN = 23
+        ChartCardLine_NoSegmentation = 24
+        ChartCardPie = 25
+        ChartCardPieChart = 26
+        ClusteredBar = 27
+        ColumnSeries = 28
+        D_D_S_Except3_NonMoney = 29
+        Default_DefaultSplitLine_Except3 = 30
+        DoubleLiqud = 31
+        Doughnut = 32
+        Financial_AllinOneChart = 33
+        Financial_Default_DefaultSplitLine_Except3 = 34
+        Financial_Default_DefaultSplitLine_Except3_Drp = 35
+        GroupedBarChart = 36
+        GroupedBarChartNonMoney = 37
+        L_Dashed_D_Light = 38
+        L_DoughnutPartial = 39
+        Line = 40
+        Liqud = 41
+        MoneyPaid = 42
+        MoneyPaid_DRX = 43
+        MoneyReceived = 44
+        MoneyReceived_DRX = 45
+        Pie = 46
+        Project_progress_V2 = 47
+        RowSeries = 48
+        StackedBar = 49
+        StackingSeries = 50
+        balance_V2 = 51
+        billable_hrs_V2 = 52
+        finances_V2 = 53
+        financialProjects_V2 = 54
+        financial_profit_and_Loss_V2 = 55
+        paid_V2 = 56
+        paid_V2_CUM = 57
+        receieve_paid_V2 = 58
+        receieve_paid_progress_V2 = 59
+        receieve_paid_progress_V2_Cum = 60
+        total_V2 = 61
+        win_loss_V2 = 62
+        ColumSeries = ColumnSeries
     End Enum
 
     Public Enum enmIsYealyData
@@ -459,6 +603,27 @@ Public Class Globals
         Yearly = 2
         Quarter = 3
         CustomerBalance = 4
+        ' The names the callers use.
+        AllYears = 5
+        ChartType = 6
+        Clients = 7
+        Col_1 = 8
+        Col_2 = 9
+        Currency = 10
+        CustomList = 11
+        DateColumn = 12
+        IntMonth = 13
+        IntValue = 14
+        IntYear = 15
+        Money = 16
+        NotSet = 17
+        Number = 18
+        ThisYear = 19
+        Year = 20
+        intMathNumber = 21
+        intTheYear = 22
+        Mounths = Monthly
+        Years = Yearly
     End Enum
 
     Public Enum ServicesCategory
@@ -488,6 +653,27 @@ Public Class Globals
         Receipt = CashReceipt
         Payment = CashPayment
         Sales_Return = 7
+        ' The names the callers use.
+        Buy = 8
+        DeliverNote = 9
+        ExpensePU_PO = 10
+        ExpensePurchase = 11
+        ExpenseSales = 12
+        Expenses = 13
+        PurchaseExpensesDeduction = 14
+        Receivables = 15
+        ReturnPurchase = 16
+        Bill = Bills
+        Invoice = SaleInvoice
+        Invoice_INV = SaleInvoice
+        PaymentVoucher_PM = CashPayment
+        PurchaseInv = PurchaseInvoice
+        Purchase_Invoice = PurchaseInvoice
+        Purchases = PurchaseInvoice
+        ReciptVoucher_RC = CashReceipt
+        SALES_Voucher = SaleInvoice
+        SalesInvoice = SaleInvoice
+        payments = CashPayment
 
     End Enum
     Public Enum VoucherDebitCredit
@@ -551,6 +737,19 @@ Public Class Globals
         Work_Last = 10
         Party_last = 11
         Money_Summary = 12
+        ' The names the callers use.
+        LastClientUpdatedOrder = 13
+        LastHearing = 14
+        MonthsYears = 15
+        PaymentsDoc = 16
+        Rollup = 17
+        VoucherMaster = 18
+        LastInvoices = Money_LastInvioce
+        LastPayments = Money_LastPayments
+        WorkLast = Work_Last
+        flowHearingUndrafted = UnDraftHearing
+        flowLastCase = LastCases
+        flowresult = LastResults
 
     End Enum
     Public Enum enumAlertCatType
@@ -558,6 +757,8 @@ Public Class Globals
         OnlyThisUser = 1
         AllUsers = 2
         Custom = 3
+        ' The names the callers use.
+        General = 4
     End Enum
 
     Public Enum alertTypeEnum
@@ -607,6 +808,21 @@ Public Class Globals
         Anyone = 10
         No_EMP_Lawyer = 11
         OnlyEMP = 12
+        ' The names the callers use.
+        All = 13
+        Appeal = 14
+        CaseClass = 15
+        Judges = 16
+        Lawyer = 17
+        MoneyAdviceTabParty = 18
+        MoneyRelatedTo = 19
+        Opponent = 20
+        Other = 21
+        Partner = 22
+        Party = 23
+        SingleLookup = 24
+        freeSearch = 25
+        Customer = Client
 
     End Enum
 
@@ -644,6 +860,32 @@ Public Class Globals
         Doughnut = 6
         Pie = 7
         Neg_StackSeries = 8
+        ' The names the callers use.
+        All = 9
+        Area_Series = 10
+        BarChart_Custom1 = 11
+        Cartisian = 12
+        Column = 13
+        [Default] = 14
+        Default_Pie = 15
+        Default_PieChart = 16
+        LWithoutLineChart = 17
+        LineChart_Smooth = 18
+        None = 19
+        NotSet = 20
+        RowChart = 21
+        SplineChart = 22
+        StackedRowsDataLabelsNew_Chart = 23
+        SummationColumn = 24
+        BarChart = Bar
+        ColumnChart = Column
+        Donut = Doughnut
+        DoughnutChart = Doughnut
+        LineChart = Line
+        PieChart = Pie
+        Rows_Chart = RowChart
+        bar_chart = Bar
+        line_chart = Line
 
     End Enum
 #End Region
@@ -657,6 +899,20 @@ Public Class Globals
         AEventSch = 5
         MsgSch = 6
         Auto = 7
+        ' The names the callers use.
+        AddEvent = 8
+        AddMesseges = 9
+        AddTask = 10
+        AgencyMansoob = 11
+        Alert = 12
+        Read = 13
+        RelatedTo = 14
+        Schdule = 15
+        Screen = 16
+        TR_Calender = 17
+        Events = AEvent
+        Messeges = Msg
+        Tasks = Task
 
 
     End Enum
@@ -676,6 +932,9 @@ Public Class Globals
         Accounting = 11
         AssestLike = 12
         Supscription = 13
+        ' The names the callers use.
+        [Case] = Cases
+        Contract = Works
     End Enum
 
     Public Enum SearchFromDashBoard
@@ -729,6 +988,30 @@ Public Class Globals
         All_Cases_Client = 47
         Voucher_Client = 48
         Voucher_Client_Yearly = 49
+        ' The names the callers use.
+        ClosedAndyear = 50
+        ClosedOnly = 51
+        DB_V_OpenCasesCount = 52
+        DB_VouchersByClient = 53
+        InvoiceDashBoardMoneySummary = 54
+        MasterDashBoard = 55
+        MasterDashBoardYearly = 56
+        My_Cases_Client_All = 57
+        My_Cases_Client_Year = 58
+        My_Works_Client = 59
+        NewClient = 60
+        NoDash = 61
+        OpenandYear = 62
+        PartyALL = 63
+        PartyByYear = 64
+        PartyTotal = 65
+        SearchFromHomeCases = 66
+        SearchFromHomePart = 67
+        SearchFromHomeWork = 68
+        TotalCases = 69
+        YearOnly = 70
+        Non = None
+        PartyOpenTypeYerly = PartyOpenTypeYearly
     End Enum
 
     Private Enum RequestDashBoard_Data
@@ -749,6 +1032,20 @@ Public Class Globals
         MotionEdit = 3
         CaseHearing = 4
         MotionHearing = 5
+        ' The names the callers use.
+        AllitemsGridScreen = 6
+        Filing = 7
+        GridScreen_2 = 8
+        GridView = 9
+        List = 10
+        ListForm = 11
+        LookUP = 12
+        LookUpScreen = 13
+        Major = 14
+        Master = 15
+        Modle = 16
+        Normal = 17
+        Search = 18
     End Enum
 
 
@@ -806,6 +1103,37 @@ Public Class Globals
         HR = 14
         ClientPortal = 15
         MONEY = 16
+        ' The names the callers use.
+        CSales = 17
+        CaseFCTRL = 18
+        CaseGroupBeginningOfTheYer = 19
+        Client = 20
+        ClientExp = 21
+        ClientHearinReport = 22
+        ConsultationFCTRL = 23
+        CountryCls = 24
+        Court = 25
+        ExecutionJudgment = 26
+        ExecutionMethod = 27
+        GeneralMoney = 28
+        LOC = 29
+        Master = 30
+        MoneyFCTRL = 31
+        NavVoucher = 32
+        Others = 33
+        Participants = 34
+        Residence = 35
+        VouchersPayment = 36
+        WorkFCTRL = 37
+        frmCInvoiceMaster = 38
+        frmCaseFinacial = 39
+        frmManageTeamWorkEfforts = 40
+        frmOfficeExpenses = 41
+        frmPrintSearchLookupList = 42
+        lstContract = 43
+        payments = 44
+        receives = 45
+        Expens = Expense
     End Enum
 
     ''' <summary>
