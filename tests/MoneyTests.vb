@@ -223,4 +223,16 @@ Public Class MoneyTests
             .dtmDueDateFrom = #1/1/2026#, .dtmDueDateTo = #1/31/2026#})
         Assert.Equal(no & "-1", Assert.Single(january).strVoucherNo)
     End Sub
+    <Fact>
+    Public Sub UnpaidFeesOfAPartyFoundByDueDateRange()
+        TestDb.UseTestDatabase()
+        Dim party = NewParty()
+        For Each day In {#1/5/2024#, #1/20/2024#, #2/10/2024#}
+            CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"),
+                .dblValue = 10, .dtmDueDate = day, .blnIsPaid = 0, .IsFee = 1, .intPartyCode = party, .intCreatedBy = User, .intLastUpdatedBy = User})
+        Next
+        Dim found = InvoiceMasterCls.Sql_CaseMoneyRecored_Get_Items_WithFilter(New CaseFinFeesData With {.intPartyCode = party,
+            .dtmFromDate = #1/1/2024#, .dtmToDate = #1/31/2024#})
+        Assert.Equal({#1/5/2024#, #1/20/2024#}, found.Select(Function(f) f.dtmDueDate.Value).ToArray())
+    End Sub
 End Class

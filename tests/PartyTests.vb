@@ -149,6 +149,33 @@ Public Class PartyTests
     End Sub
 
     <Fact>
+    Public Sub Contract_NewPartiesSavedThroughContractService_DeletedWithFoldersAndFiles()
+        TestDb.UseTestDatabase()
+        GlobalCls.lstLoginInfo = New SerializableList(Of UserData) From {New UserData With {.intUserCode = 1}}
+        Dim client = AddParty(TestDb.Unique("Cl"), "Client"), opponent = AddParty(TestDb.Unique("Op"), "Opponent")
+        Dim code = ContractCls.Sql_Contract_Trans(New ContractData With {.strOpr = "Add", .intContractType = 1,
+            .strContractName = TestDb.Unique("Work"), .dtmContractDate = Date.Today, .intLastUpdatedBy = 1}).Single().intContractCode
+        ' A new contract's parties, not yet tracked: each one is added to the contract.
+        Dim parties As New SerializableList(Of PartyData) From {
+            New PartyData With {.intPartyCode = client.intParticipantCode, .intPartySide = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1},
+            New PartyData With {.intPartyCode = opponent.intParticipantCode, .intPartySide = 2, .intCreatedBy = 1, .intLastUpdatedBy = 1}}
+        Assert.True(ContractService.SaveContract(CInt(code), parties, New SerializableList(Of FTP_FolderData)))
+        Assert.Equal({client.intParticipantCode, opponent.intParticipantCode},
+                     ContractCls.GetPartyByContractCode(code).Select(Function(p) p.intPartyCode).ToArray())
+
+        ' Deleting the contract's details takes its parties, and its folders and files of the category.
+        Dim category = Globals.FilesTypeLocations.Contracts_Work
+        CaseCls.Sql_Folder_Trans(New FolderData With {.strOpr = "Add", .intCaseCode = code, .strFolderName = "F", .intFolderCategory = category})
+        Dim folder = CaseCls.Sql_Folder_GetByCaseCode(code, category).Single()
+        CaseCls.Sql_File_Trans(New CaseFileData With {.strOpr = "Add", .intCaseCode = code, .intFolderCode = folder.intFolderCode,
+                                                      .strFileName = "a.pdf", .intFileCategory = category})
+        ContractService.DeleteContract(CInt(code), category, category)
+        Assert.Empty(ContractCls.GetPartyByContractCode(code))
+        Assert.Empty(CaseCls.Sql_Folder_GetByCaseCode(code, category))
+        Assert.Empty(CaseCls.Sql_File_GetByCaseCode(code, category))
+    End Sub
+
+    <Fact>
     Public Sub FolderAndFile_SavedAndListedByCase()
         TestDb.UseTestDatabase()
         Dim caseCode = CInt(AddCase())

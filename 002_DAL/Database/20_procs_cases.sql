@@ -658,8 +658,11 @@ BEGIN
             f.FolderCategory = IFNULL(FolderCategory, f.FolderCategory), f.LastUpdatedDate = NOW()
         WHERE f.FolderCode = FolderCode;
     ELSEIF Opr = 'Delete' THEN
-        DELETE FROM File WHERE File.FolderCode = FolderCode;
-        DELETE FROM Folder WHERE Folder.FolderCode = FolderCode;
+        -- With no FolderCode (ContractService.DeleteContract): every folder of CaseCode in FolderCategory.
+        DELETE FROM File WHERE File.FolderCode IN (SELECT d.FolderCode FROM Folder d WHERE d.FolderCode = FolderCode
+            OR (FolderCode IS NULL AND d.CaseCode = CaseCode AND d.FolderCategory = FolderCategory));
+        DELETE FROM Folder WHERE Folder.FolderCode = FolderCode
+            OR (FolderCode IS NULL AND Folder.CaseCode = CaseCode AND Folder.FolderCategory = FolderCategory);
     END IF;
 END $$
 
@@ -686,7 +689,9 @@ BEGIN
             f.FolderName = IFNULL(FolderName, f.FolderName), f.LastUpdatedDate = NOW()
         WHERE f.FileCode = FileCode;
     ELSEIF Opr = 'Delete' THEN
-        DELETE FROM File WHERE File.FileCode = FileCode;
+        -- With no FileCode (ContractService and CompanyService deleting a record): every file of CaseCode in FileCategory.
+        DELETE FROM File WHERE File.FileCode = FileCode
+            OR (FileCode IS NULL AND File.CaseCode = CaseCode AND File.FileCategory = FileCategory);
     END IF;
 END $$
 

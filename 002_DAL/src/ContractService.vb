@@ -66,7 +66,8 @@ Public Class ContractService
             Else
                 For i As Integer = 0 To lstContractParties.Count - 1
                     lstContractParties(i).strOpr = "Add"
-                    lstContractParties(i).intCaseCode = RelatedCode
+                    ' intCaseCode was set here, so the new parties went without their contract's code.
+                    lstContractParties(i).intContractCode = RelatedCode
                     result = ContractCls.Sql_Party_Trans_ServiceTrans(lstContractParties(i), sqlConn, sqlCmd, sqlTrans)
                     If result = False Then
                         Return False

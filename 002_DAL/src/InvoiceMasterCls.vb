@@ -228,7 +228,8 @@ Public Class InvoiceMasterCls
             cmd.Parameters("@ContractType").Value = UtilConvertCls.objConvertToDBValue(objSendCaseFinFeesData.intContractType)
 
             cmd.Parameters("@DateFrom").Value = UtilConvertCls.objConvertToDBValue(objSendCaseFinFeesData.dtmFromDate)
-            cmd.Parameters("@DateTo").Value = UtilConvertCls.objConvertToDBValue(objSendCaseFinFeesData.dtmFromDate)
+            ' The end of the range was sent from dtmFromDate, so only the first day was searched.
+            cmd.Parameters("@DateTo").Value = UtilConvertCls.objConvertToDBValue(objSendCaseFinFeesData.dtmToDate)
             cmd.Parameters("@PartyCode").Value = UtilConvertCls.objConvertToDBValue(objSendCaseFinFeesData.intPartyCode)
             cmd.Parameters("@InvoiceType").Value = UtilConvertCls.objConvertToDBValue(objSendCaseFinFeesData.intInvoiveType)
             Da = New System.Data.SqlClient.SqlDataAdapter(cmd)
