@@ -158,7 +158,8 @@ Public Class SettingsTests
     <Fact>
     Public Sub JudgeAndJudgesPanel()
         TestDb.UseTestDatabase()
-        RoundTrip(Function(o, c, n, a) JudgeCls.Sql_Judge_Trans(New JudgeData With {.strOpr = o, .intJudgeCode = c, .strFirstName = n, .intActive = a, .intCreatedBy = 1, .intLastUpdatedBy = 1}),
+        ' JudgeData.intActive keeps its value in a String field and takes no Nothing, so a Delete sends a flag too.
+        RoundTrip(Function(o, c, n, a) JudgeCls.Sql_Judge_Trans(New JudgeData With {.strOpr = o, .intJudgeCode = c, .strFirstName = n, .intActive = If(a, 0), .intCreatedBy = 1, .intLastUpdatedBy = 1}),
                   Function() JudgeCls.Sql_Judge_Trans(New JudgeData With {.strOpr = "Select"}).Select(Function(r) Row(r.intJudgeCode, r.strFullName)),
                   Function() JudgeCls.Sql_Judge_Lookup(Lookup("lookup")))
 
@@ -203,9 +204,11 @@ Public Class SettingsTests
     <Fact>
     Public Sub FinanceYearAndItsDates()
         TestDb.UseTestDatabase()
+        ' FinanceYearData's dates are plain Dates, which the DAL always sends: a caller sets them even for a Select
+        ' (Date.MinValue is refused by SqlClient).
         Dim start = New Date(2090, 1, 1)
         RoundTrip(Function(o, c, n, a) VoucherCls.Sql_FinanceYear_Trans(New FinanceYearData With {.strOpr = o, .intFINCode = c, .strFINName = n, .dtmStartDate = start, .dtmEndDate = start.AddYears(1).AddDays(-1), .intActive = a, .intCreatedBy = 1, .intLastUpdatedBy = 1}),
-                  Function() VoucherCls.Sql_FinanceYear_Trans(New FinanceYearData With {.strOpr = "Select"}).Select(Function(r) Row(r.intFINCode, r.strFINName)),
+                  Function() VoucherCls.Sql_FinanceYear_Trans(New FinanceYearData With {.strOpr = "Select", .dtmStartDate = start, .dtmEndDate = start}).Select(Function(r) Row(r.intFINCode, r.strFINName)),
                   Function() VoucherCls.Sql_Finance_Lookup(Lookup("FinYear")))
 
         Dim year = VoucherCls.Sql_FinanceYear_Trans(New FinanceYearData With {.strOpr = "Add", .strFINName = TestDb.Unique("FY"), .dtmStartDate = start, .dtmEndDate = start.AddYears(1).AddDays(-1), .intActive = 1, .intCreatedBy = 1})(0)
@@ -220,7 +223,8 @@ Public Class SettingsTests
         TestDb.UseTestDatabase()
         RoundTrip(Function(o, c, n, a) VoucherCls.Sql_Account_SUB_Trans(New SubAccountData With {.strOpr = o, .intSubCode = c, .strName_EN = n, .intControlCode = 1, .intHeadCode = 1, .intActive = a}),
                   Function() VoucherCls.Sql_Account_SUB_Trans(New SubAccountData With {.strOpr = "Select"}).Select(Function(r) Row(r.intSubCode, r.strName_EN)))
-        RoundTrip(Function(o, c, n, a) VoucherCls.Sql_Account_Trans(New AccountData With {.strOpr = o, .intAccountCode = c, .strName_EN = n, .intSubCode = 1, .intActive = a}),
+        ' Sql_Account_Trans fills no strError: it reads the procedure's strMessage as a number into dblBalance.
+        RoundTrip(Function(o, c, n, a) VoucherCls.Sql_Account_Trans(New AccountData With {.strOpr = o, .intAccountCode = c, .strName_EN = n, .intSubCode = 1, .intActive = a}).Select(Function(r) New AccountData With {.strError = CStr(r.dblBalance)}),
                   Function() VoucherCls.Sql_Account_Trans(New AccountData With {.strOpr = "Select"}).Select(Function(r) Row(r.intAccountCode, r.strName_EN)))
         RoundTrip(Function(o, c, n, a) VoucherCls.Sql_Service_Trans(New ServiceData With {.strOpr = o, .intSubCode = c, .strServiceName = n, .intServiceCode = 1, .intActive = a, .intCreatedBy = 1, .intLastUpdatedBy = 1}),
                   Function() VoucherCls.Sql_Service_Trans(New ServiceData With {.strOpr = "Select"}).Select(Function(r) Row(r.intSubCode, r.strServiceName)))

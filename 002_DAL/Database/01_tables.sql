@@ -214,7 +214,7 @@ CREATE TABLE IF NOT EXISTS PartyTypeDefinition (
 
 CREATE TABLE IF NOT EXISTS Rate (
     RateCode INT AUTO_INCREMENT PRIMARY KEY, RateName VARCHAR(200) NOT NULL,
-    RatePerHour DECIMAL(18,3) NULL,
+    RatePerHour DECIMAL(18,3) NOT NULL DEFAULT 0,
     Active TINYINT(1) NOT NULL DEFAULT 1,
     CreatedBy INT NULL, LastUpdatedBy INT NULL, LastUpdatedDate DATETIME NULL
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
@@ -223,7 +223,7 @@ CREATE TABLE IF NOT EXISTS Rate (
 
 CREATE TABLE IF NOT EXISTS Tax (
     TaxCode INT AUTO_INCREMENT PRIMARY KEY, TaxName VARCHAR(200) NOT NULL,
-    TaxPerHour DECIMAL(18,3) NULL,
+    TaxPerHour DECIMAL(18,3) NOT NULL DEFAULT 0,
     Active TINYINT(1) NOT NULL DEFAULT 1,
     CreatedBy INT NULL, LastUpdatedBy INT NULL, LastUpdatedDate DATETIME NULL
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
@@ -309,7 +309,8 @@ CREATE TABLE IF NOT EXISTS HR_Punish_Rewards (
 CREATE TABLE IF NOT EXISTS HR_Loan_Payment (
     PayCode INT AUTO_INCREMENT PRIMARY KEY, TheCode INT NOT NULL,
     PayDate DATETIME NULL, Amount DOUBLE NULL,
-    IsPaid TINYINT(1) NOT NULL DEFAULT 0, IsPosted TINYINT(1) NOT NULL DEFAULT 0
+    -- INT, not TINYINT(1) (a Bit, "False" as text): EmpLoanCls reads both through their text into Longs.
+    IsPaid INT NOT NULL DEFAULT 0, IsPosted INT NOT NULL DEFAULT 0
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
 -- First data: the user the code logs in as (MDIMain_Load: admin / 123), in a group with every right.

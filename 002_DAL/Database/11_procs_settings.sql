@@ -62,8 +62,9 @@ CREATE PROCEDURE _Location_Operations(
 BEGIN
     DECLARE vCode INT DEFAULT LocationCode;
     DECLARE vMsg VARCHAR(20);
+    -- A new CLocationData carries code 0 (its constructor), so a Select of a fresh one asks for all: 0 is no code.
     IF Opr IN ('Select', 'Search') THEN
-        SELECT t.*, NULL AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName FROM Location t WHERE (LocationCode IS NULL OR t.LocationCode = LocationCode) ORDER BY t.LocationName;
+        SELECT t.*, NULL AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName FROM Location t WHERE (IFNULL(LocationCode, 0) = 0 OR t.LocationCode = LocationCode) ORDER BY t.LocationName;
     ELSEIF Opr = 'lookup' THEN
         SELECT t.LocationCode AS intLookupId, t.LocationName AS strLookupText, t.* FROM Location t WHERE t.Active = 1 ORDER BY t.LocationName;
     ELSE
@@ -600,7 +601,11 @@ BEGIN
         ELSE
             SET vMsg = '-500';
         END IF;
-        SELECT t.*, vMsg AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName, CONCAT_WS(' ', t.JudgeFirstName, t.JudgeSecondName, t.JudgeThirdName, t.JudgeFamilyName) AS FullName FROM (SELECT 1 AS one) d LEFT JOIN Judge t ON t.JudgeCode = vCode;
+        -- Active never null: JudgeData.intActive keeps its value in a String field, and a null (no row, as after
+        -- -1000 or -300) throws when set.
+        SELECT t.JudgeCode, t.JudgeFirstName, t.JudgeSecondName, t.JudgeThirdName, t.JudgeFamilyName, t.JudgeCourt, t.JudgeLocation,
+            IFNULL(t.Active, 0) AS Active, t.CreatedBy, t.LastUpdatedBy, t.LastUpdatedDate,
+            vMsg AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName, CONCAT_WS(' ', t.JudgeFirstName, t.JudgeSecondName, t.JudgeThirdName, t.JudgeFamilyName) AS FullName FROM (SELECT 1 AS one) d LEFT JOIN Judge t ON t.JudgeCode = vCode;
     END IF;
 END $$
 
@@ -760,7 +765,7 @@ BEGIN
             SET vMsg = '-1000';
         ELSEIF Opr IN ('Add', 'Insert') THEN
             INSERT INTO Rate (RateName, RatePerHour, Active, CreatedBy, LastUpdatedBy, LastUpdatedDate)
-            VALUES (RateName, RatePerHour, IFNULL(Active, 1), CreatedBy, IFNULL(LastUpdatedBy, CreatedBy), IFNULL(LastUpdatedDate, NOW()));
+            VALUES (RateName, IFNULL(RatePerHour, 0), IFNULL(Active, 1), CreatedBy, IFNULL(LastUpdatedBy, CreatedBy), IFNULL(LastUpdatedDate, NOW()));
             SET vCode = LAST_INSERT_ID(), vMsg = '-100';
         ELSEIF Opr = 'Update' THEN
             UPDATE Rate t SET t.RateName = IFNULL(RateName, t.RateName),
@@ -776,7 +781,9 @@ BEGIN
         ELSE
             SET vMsg = '-500';
         END IF;
-        SELECT t.*, vMsg AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName FROM (SELECT 1 AS one) d LEFT JOIN Rate t ON t.RateCode = vCode;
+        -- RatePerHour never null: the DAL reads it through its text into a Double, and "" (no row, as after -1000) would not convert.
+        SELECT t.RateCode, t.RateName, IFNULL(t.RatePerHour, 0) AS RatePerHour, t.Active, t.CreatedBy, t.LastUpdatedBy, t.LastUpdatedDate,
+            vMsg AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName FROM (SELECT 1 AS one) d LEFT JOIN Rate t ON t.RateCode = vCode;
     END IF;
 END $$
 
@@ -803,7 +810,7 @@ BEGIN
             SET vMsg = '-1000';
         ELSEIF Opr IN ('Add', 'Insert') THEN
             INSERT INTO Tax (TaxName, TaxPerHour, Active, CreatedBy, LastUpdatedBy, LastUpdatedDate)
-            VALUES (TaxName, TaxPerHour, IFNULL(Active, 1), CreatedBy, IFNULL(LastUpdatedBy, CreatedBy), IFNULL(LastUpdatedDate, NOW()));
+            VALUES (TaxName, IFNULL(TaxPerHour, 0), IFNULL(Active, 1), CreatedBy, IFNULL(LastUpdatedBy, CreatedBy), IFNULL(LastUpdatedDate, NOW()));
             SET vCode = LAST_INSERT_ID(), vMsg = '-100';
         ELSEIF Opr = 'Update' THEN
             UPDATE Tax t SET t.TaxName = IFNULL(TaxName, t.TaxName),
@@ -819,7 +826,9 @@ BEGIN
         ELSE
             SET vMsg = '-500';
         END IF;
-        SELECT t.*, vMsg AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName FROM (SELECT 1 AS one) d LEFT JOIN Tax t ON t.TaxCode = vCode;
+        -- TaxPerHour never null: the DAL reads it through its text with CDbl, and "" (no row, as after -1000) would not convert.
+        SELECT t.TaxCode, t.TaxName, IFNULL(t.TaxPerHour, 0) AS TaxPerHour, t.Active, t.CreatedBy, t.LastUpdatedBy, t.LastUpdatedDate,
+            vMsg AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName FROM (SELECT 1 AS one) d LEFT JOIN Tax t ON t.TaxCode = vCode;
     END IF;
 END $$
 
@@ -870,7 +879,11 @@ BEGIN
         ELSE
             SET vMsg = '-500';
         END IF;
-        SELECT t.*, vMsg AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName FROM (SELECT 1 AS one) d LEFT JOIN FinanceYear t ON t.Fin_Code = vCode;
+        -- FinanceYearData's dates and IsMonthClosed are plain Date/Boolean, which take no null: with no row (as after -1000
+        -- or -300) the dates sent come back, and IsMonthClosed 0.
+        SELECT t.Fin_Code, t.Fin_Name, IFNULL(t.Fin_Start, Fin_Start) AS Fin_Start, IFNULL(t.Fin_End, Fin_End) AS Fin_End,
+            t.MonthCloseStart, t.MonthCloseEnd, IFNULL(t.IsMonthClosed, 0) AS IsMonthClosed, t.Active, t.CreatedBy, t.LastUpdatedBy, t.LastUpdatedDate,
+            vMsg AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName FROM (SELECT 1 AS one) d LEFT JOIN FinanceYear t ON t.Fin_Code = vCode;
     END IF;
 END $$
 
@@ -926,7 +939,7 @@ BEGIN
     END IF;
 END $$
 
--- The accounts themselves (VoucherCls.Sql_Account_Trans, which names _Tax_Operations by mistake). The DAL reads
+-- The accounts themselves (VoucherCls.Sql_Account_Trans). The DAL reads
 -- strMessage as a number (the balance): 0 here, as no posting is kept in these tables.
 DROP PROCEDURE IF EXISTS _Account_Operations $$
 CREATE PROCEDURE _Account_Operations(
@@ -1046,7 +1059,10 @@ BEGIN
     IF Opr IN ('Select', 'Search') THEN
         SELECT t.*, NULL AS strMessage, CASE t.Incen_Value_Type WHEN 1 THEN 'Amount' WHEN 2 THEN 'Percentage' END AS Incen_Value_Type_Name FROM HR_Incentive t WHERE (Incen_Code IS NULL OR t.Incen_Code = Incen_Code) ORDER BY t.Incen_Name;
     ELSEIF Opr = 'lookup' THEN
-        SELECT t.Incen_Code AS intLookupId, t.Incen_Name AS strLookupText, t.*, CASE t.Incen_Value_Type WHEN 1 THEN 'Amount' WHEN 2 THEN 'Percentage' END AS Incen_Value_Type_Name FROM HR_Incentive t WHERE t.Active = 1 ORDER BY t.Incen_Name;
+        -- The DAL reads type, account and value through their text into numbers: none may be null ("").
+        SELECT t.Incen_Code AS intLookupId, t.Incen_Name AS strLookupText, t.Incen_Code, t.Incen_Name, t.Active,
+            IFNULL(t.Incen_Value_Type, 0) AS Incen_Value_Type, IFNULL(t.Incentive_Value, 0) AS Incentive_Value, IFNULL(t.Acc_Code, 0) AS Acc_Code,
+            CASE t.Incen_Value_Type WHEN 1 THEN 'Amount' WHEN 2 THEN 'Percentage' END AS Incen_Value_Type_Name FROM HR_Incentive t WHERE t.Active = 1 ORDER BY t.Incen_Name;
     ELSE
         IF Opr IN ('Add', 'Insert', 'Update') AND EXISTS (SELECT 1 FROM HR_Incentive o WHERE o.Incen_Name = Incen_Name
                 AND (Opr <> 'Update' OR o.Incen_Code <> vCode)) THEN
@@ -1088,7 +1104,10 @@ BEGIN
     IF Opr IN ('Select', 'Search') THEN
         SELECT t.*, NULL AS strMessage, CASE t.Incen_Value_Type WHEN 1 THEN 'Amount' WHEN 2 THEN 'Percentage' END AS Incen_Value_Type_Name FROM HR_Cuts t WHERE (Incen_Code IS NULL OR t.Incen_Code = Incen_Code) ORDER BY t.Incen_Name;
     ELSEIF Opr = 'lookup' THEN
-        SELECT t.Incen_Code AS intLookupId, t.Incen_Name AS strLookupText, t.*, CASE t.Incen_Value_Type WHEN 1 THEN 'Amount' WHEN 2 THEN 'Percentage' END AS Incen_Value_Type_Name FROM HR_Cuts t WHERE t.Active = 1 ORDER BY t.Incen_Name;
+        -- The DAL reads type, account and value through their text into numbers: none may be null ("").
+        SELECT t.Incen_Code AS intLookupId, t.Incen_Name AS strLookupText, t.Incen_Code, t.Incen_Name, t.Active,
+            IFNULL(t.Incen_Value_Type, 0) AS Incen_Value_Type, IFNULL(t.Cut_Value, 0) AS Cut_Value, IFNULL(t.Acc_Code, 0) AS Acc_Code,
+            CASE t.Incen_Value_Type WHEN 1 THEN 'Amount' WHEN 2 THEN 'Percentage' END AS Incen_Value_Type_Name FROM HR_Cuts t WHERE t.Active = 1 ORDER BY t.Incen_Name;
     ELSE
         IF Opr IN ('Add', 'Insert', 'Update') AND EXISTS (SELECT 1 FROM HR_Cuts o WHERE o.Incen_Name = Incen_Name
                 AND (Opr <> 'Update' OR o.Incen_Code <> vCode)) THEN

@@ -100,7 +100,7 @@ Public Class CaseClassCls
 
         Try
             objConnection.Open()
-            objSqlCommand.CommandText = "_Location_Operations"
+            objSqlCommand.CommandText = "_CaseClass_Operations"
             objSqlCommand.CommandType = System.Data.CommandType.StoredProcedure
             objSqlCommand.Connection = objConnection
 

@@ -84,7 +84,7 @@ Public Class RegistryBookCls
 
         Try
             objConnection.Open()
-            objCommand.CommandText = "_Location_Operations"
+            objCommand.CommandText = "_RegBook_Operations"
             objCommand.CommandType = CommandType.StoredProcedure
             objCommand.Connection = objConnection
             objCommand.Parameters.Add(New SqlClient.SqlParameter("@Opr", SqlDbType.NVarChar)).Direction = ParameterDirection.Input

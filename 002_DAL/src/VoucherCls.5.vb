@@ -92,7 +92,7 @@ Partial Public Class VoucherCls
         Try
             SQLCon.Open()
 
-            SQLCmd.CommandText = "_Tax_Operations"
+            SQLCmd.CommandText = "_Account_Operations"
             SQLCmd.CommandType = CommandType.StoredProcedure
             SQLCmd.Connection = SQLCon
             SQLCmd.Parameters.Add(New SqlParameter("@Opr", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
