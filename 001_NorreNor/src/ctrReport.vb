@@ -152,7 +152,7 @@ Public Class ctrReport
                         ' When the flag says the screen is already open, no dialog is shown.
                         ' Instead each MDI child whose Name matches is offered for closing, so
                         ' renaming a form's Name stops it from being found.
-                        For Each CForm As Form In MDIMain.MdiChildren
+                        For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                             If CForm.Name = "frmParticipants" Then
                                 If MessageShowCls.ShowDialog(" شاشة المشاركين" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                     CForm.Close()
@@ -172,7 +172,7 @@ Public Class ctrReport
                     ClocationForm.BlnIsLookUp = True
                     ClocationForm.ShowDialog(Me)
                 Else
-                    For Each CForm As Form In MDIMain.MdiChildren
+                    For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If CForm.Name = "frmClocations" Then
                             If MessageShowCls.ShowDialog(" شاشة مواقع المحاكم" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()
@@ -188,7 +188,7 @@ Public Class ctrReport
                     CTypeForm.BlnIsLookUp = True
                     CTypeForm.ShowDialog(Me)
                 Else
-                    For Each CForm As Form In MDIMain.MdiChildren
+                    For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If CForm.Name = "frmCType" Then
                             If MessageShowCls.ShowDialog(" شاشة أنواع المحاكم" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()
@@ -210,7 +210,7 @@ Public Class ctrReport
                     ' that don't assign it keep the earlier value.
                     Me.lstBaseData = Me.CaseClassForm.objlstData
                 Else
-                    For Each CForm As Form In MDIMain.MdiChildren
+                    For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If CForm.Name = "frmCaseClass" Then
                             If MessageShowCls.ShowDialog(" شاشة التصنيفات" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()
@@ -233,7 +233,7 @@ Public Class ctrReport
                     Me.lstBaseData = Me.AppearanceForm.objlstData
                     Me.lstBaseDataTwo = Me.AppearanceForm.objlstDataTwo
                 Else
-                    For Each AForm As Form In MDIMain.MdiChildren
+                    For Each AForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If AForm.Name = "frmAppearance" Then
                             If MessageShowCls.ShowDialog(" شاشة الهيئات" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 AForm.Close()
@@ -248,7 +248,7 @@ Public Class ctrReport
                     Me.CaseStatusForm.BlnIsLookUp = True
                     Me.CaseStatusForm.ShowDialog(Me)
                 Else
-                    For Each CForm As Form In MDIMain.MdiChildren
+                    For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If CForm.Name = "frmCaseStatus" Then
                             If MessageShowCls.ShowDialog(" شاشة حالة القضية" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()
@@ -263,7 +263,7 @@ Public Class ctrReport
                     Me.Regbookform.BlnIsLookUp = True
                     Me.Regbookform.ShowDialog(Me)
                 Else
-                    For Each CForm As Form In MDIMain.MdiChildren
+                    For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If CForm.Name = "frmRegBook" Then
                             If MessageShowCls.ShowDialog(" شاشة درجة المحاكم" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()
@@ -281,7 +281,7 @@ Public Class ctrReport
                     Me.JudgeForm.ShowDialog(Me)
                     Me.lstBaseData = Me.JudgeForm.objlstData
                 Else
-                    For Each CForm As Form In MDIMain.MdiChildren
+                    For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If CForm.Name = "frmJudges" Then
                             If MessageShowCls.ShowDialog(" شاشة القضاة" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()
@@ -297,7 +297,7 @@ Public Class ctrReport
                     Me.CaseTypeForm.BlnIsLookUp = True
                     Me.CaseTypeForm.ShowDialog(Me)
                 Else
-                    For Each CForm As Form In MDIMain.MdiChildren
+                    For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If CForm.Name = "frmCaseType" Then
                             If MessageShowCls.ShowDialog(" شاشة نوع القضية" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()
@@ -314,7 +314,7 @@ Public Class ctrReport
                     Me.UsersForm.BlnIsLookUp = True
                     Me.UsersForm.ShowDialog(Me)
                 Else
-                    For Each CForm As Form In MDIMain.MdiChildren
+                    For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If CForm.Name = "frmCaseType" Then
                             If MessageShowCls.ShowDialog(" شاشة المستخدمين" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()
@@ -330,7 +330,7 @@ Public Class ctrReport
                     Me.AlertForm.BlnIsLookUp = True
                     Me.AlertForm.ShowDialog(Me)
                 Else
-                    For Each CForm As Form In MDIMain.MdiChildren
+                    For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If CForm.Name = "frmAllAlerts" Then
                             If MessageShowCls.ShowDialog(" شاشة التنبيه" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()
@@ -347,7 +347,7 @@ Public Class ctrReport
                     PartyTypeForm.BlnIsLookUp = True
                     PartyTypeForm.ShowDialog(Me)
                 Else
-                    For Each CForm As Form In MDIMain.MdiChildren
+                    For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If CForm.Name = "frmCType" Then
                             If MessageShowCls.ShowDialog(" شاشة أنواع المحاكم" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()

@@ -227,7 +227,7 @@ Partial Public Class frmCase
         Else
             Dim result As DialogResult
 
-            For Each frm As Form In MDIMain.MdiChildren
+            For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
                 If frm.Name = "frmHearing" Then
                     result = MessageShowCls.ShowDialog(" شاشة تحديد الجلسات " & Dalvatra.ClosingForm, "")
                     If result = DialogResult.Yes Then
@@ -279,7 +279,7 @@ Partial Public Class frmCase
         Else
             Dim result As DialogResult
 
-            For Each frm As Form In MDIMain.MdiChildren
+            For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
                 If frm.Name = "frmHearing" Then
                     result = MessageShowCls.ShowDialog(" شاشة تحديد الجلسات " & Dalvatra.ClosingForm, "")
 

@@ -12,7 +12,7 @@ Public Class frmPBar
 
         Try
             CaseForm = New frmCase
-            CaseForm.MdiParent = MDIMain
+            CaseForm.Owner = MajorDashBoard
             CaseForm.Show()
 
             Me.Close()
@@ -30,7 +30,7 @@ Public Class frmPBar
             If GlobalCls.IsOpenCase = False Then
                 GlobalCls.IsOpenCase = True
             Else
-                For Each frmItem As Form In MDIMain.MdiChildren
+                For Each frmItem As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If (frmItem.Name = "frmHearing") Then
 
                         If MessageShowCls.ShowDialog(" شاشة تحديد الجلسات " & Dalvatra.ClosingForm, "") = Windows.Forms.DialogResult.Yes Then
