@@ -3,6 +3,9 @@
 Namespace Guna.UI.WinForms
     Public Class GunaProgressBar
         Inherits ProgressBar
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
         Public Property BorderColor As Color
         Public Property ColorStyle As ColorStyle
         Public Property IdleColor As Color

@@ -72,6 +72,11 @@ Namespace VIBlend.WinForms.Controls
 
     Public Class vPanel
         Inherits System.Windows.Forms.Panel
+        ''' <summary>The inner panel that holds the panel's controls.</summary>
+        Public ReadOnly Property Content As New Panel With {.Dock = DockStyle.Fill}
+        Public Sub New()
+            Controls.Add(Content)
+        End Sub
         Public Property VIBlendTheme As VIBLEND_THEME
         Public Property AllowAnimations As Boolean
         Public Property BorderRadius As Integer
@@ -89,6 +94,9 @@ Namespace VIBlend.WinForms.Controls
     ''' <summary>A busy indicator; a ProgressBar keeps its range and value.</summary>
     Public Class vCircularProgressBar
         Inherits System.Windows.Forms.ProgressBar
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
         Public Property VIBlendTheme As VIBLEND_THEME
         Public Property AllowAnimations As Boolean
         Public Property IndicationSpeed As Integer
