@@ -20,8 +20,11 @@ Public Class PartyTests
         Return rows.Single()
     End Function
 
+    ''' <summary>One generator: two made within the same tick would give the same case number.</summary>
+    Private Shared ReadOnly Rnd As New Random()
+
     Private Shared Function AddCase() As Long?
-        Dim rows = CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = 2026,
+        Dim rows = CaseCls.Insert(New CaseData With {.intSerial = Rnd.Next(100000, 999999), .intYear = 2026,
                                                      .dtmCaseDate = Date.Today, .intCreatedBy = 1, .intLastUpdatedBy = 1})
         Assert.NotNull(rows)
         Return rows.Single().intCaseCode

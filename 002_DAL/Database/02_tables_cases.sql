@@ -2,25 +2,9 @@
 -- files, hearings, case money (fees, base/expense/client money, agreed amounts), the calendar (_HK_Calender)
 -- and its alert parties, and the description lookups the calendar functions read (MariaDB, utf8mb4).
 -- Names and columns follow the parameters the DAL sends and the columns it reads back (20_procs_cases.sql).
--- Party is the parties area's table; it is made here only if missing, with the columns its DAL sends, so
--- the case procedures can name the parties.
+-- Party is the parties area's table (03_tables_parties.sql).
 
 SET NAMES utf8mb4;
-
-CREATE TABLE IF NOT EXISTS Party (
-    ParticipantCode INT AUTO_INCREMENT PRIMARY KEY,
-    P_Fname VARCHAR(100) NULL, P_Sname VARCHAR(100) NULL, p_Tname VARCHAR(100) NULL, P_FamilyName VARCHAR(100) NULL,
-    P_IsLawyer TINYINT(1) NOT NULL DEFAULT 0, P_IsOfficeLawyer TINYINT(1) NOT NULL DEFAULT 0,
-    P_ParticipantType INT NULL, P_Money_Record VARCHAR(100) NULL, P_Social_No VARCHAR(100) NULL,
-    P_AssociativeNo VARCHAR(100) NULL,
-    P_WebSite VARCHAR(200) NULL, P_Mail VARCHAR(200) NULL, P_PBox VARCHAR(50) NULL, P_PBoxCode VARCHAR(50) NULL,
-    P_Address VARCHAR(400) NULL, P_Note VARCHAR(1000) NULL, P_Fax VARCHAR(50) NULL,
-    A_M1 VARCHAR(50) NULL, A_M2 VARCHAR(50) NULL, A_M3 VARCHAR(50) NULL,
-    A_H1 VARCHAR(50) NULL, A_H2 VARCHAR(50) NULL, A_H3 VARCHAR(50) NULL,
-    A_OfC1 VARCHAR(50) NULL, A_OFC2 VARCHAR(50) NULL, A_OFC3 VARCHAR(50) NULL,
-    Active TINYINT(1) NOT NULL DEFAULT 1,
-    CreatedBy INT NULL, LastUpdatedBy INT NULL, LastUpdatedDate DATETIME NULL
-) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
 -- Descriptions by category and code (Get_Desc_by_Desc_Category): calendar categories, statuses, types and
 -- reminder durations, payment and fee types, hearing types.

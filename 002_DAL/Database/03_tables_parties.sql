@@ -1,8 +1,8 @@
 -- Tables of the parties area: parties and their types, companies (main data, commissioners, shareholders,
 -- managers, contacts, the company lookups), contracts ("works") with their parties, money and types, and the
 -- journal lines of TransService (MariaDB, utf8mb4). Names and columns follow the parameters the DAL sends
--- and the columns it reads back (30_procs_parties.sql). Party, Cases, Folder and File stand in
--- 02_tables_cases.sql; Party is repeated here only for a load without that file.
+-- and the columns it reads back (30_procs_parties.sql). Cases, Folder and File stand in
+-- 02_tables_cases.sql.
 
 SET NAMES utf8mb4;
 
