@@ -1,5 +1,8 @@
 ' MajorDashBoard's handlers for the events its files declare but never joined, written after the working twins in
 ' UC_Main, UC_Cases, UC_Work, UC_Party, UC_Income, UC_Office, UC_LiveChart(_V1) and the old shell MDIMain.
+' Left unjoined on purpose: btnAddBills.MouseClick and btnFormCollection.MouseClick (their Click opens the menu; both
+' would open it twice), GunaCM_BillsType.MouseClick, StatusBarAdvPanel1.Click and tbParty.Click (nothing to do there:
+' the menu's items do the work), BunifuButton1.Click (no text, twin or use shows what it is for).
 Partial Public Class MajorDashBoard
 
 #Region "Header"
