@@ -118,6 +118,13 @@ Public Class PartyTests
         Assert.Equal("N-1", CompanyCls.Sql_Company_GetByCompanyCode(code).Single().strCompanyNO)
         Dim found = CompanyService.SearchCompany(New ComapanyMainData With {.intCompanyDBYearly = 2020}, holder.intParticipantCode)
         Assert.Equal(company.strFullName, found.Single().strCompanyName)
+
+        ' Deleting the company's details takes its managers, shareholders, contacts and files.
+        CaseCls.Sql_File_Trans(New CaseFileData With {.strOpr = "Add", .intCaseCode = code, .strFileName = "deed.pdf",
+                                                      .intFileCategory = Globals.FilesTypeLocations.Company})
+        CompanyService.DeleteContract(code, Globals.FilesTypeLocations.Company)
+        CompanyService.GetCompanyDetails(code, Globals.FilesTypeLocations.Company, managers, comm, shares, contacts, files, folders)
+        Assert.Equal({0, 0, 0, 0}, {managers.Count, shares.Count, contacts.Count, files.Count})
     End Sub
 
     <Fact>
