@@ -47,11 +47,11 @@ Public Class UC_Income
         ' the old-balance difference and the old balance.
         If loadyears = 0 Then
 
-            DAL.DashBoardCls.Sql_DashBoard_Get_Income_Summary_V2(intYear:=0, strSummaryType:="All", intchartType:=2, lstDashboard:=lstDashBoard_General, lstDashboard_Payment:=lstDashBoard_Payment, lstDashboard_Voucher:=lstDashBoard_Voucher, lstDB_Top_Cust_Money:=lstDB_Top_Cust_Money)
+            DAL.DashBoardCls.Sql_DashBoard_Get_Income_Summary_V2(intTheYear:=0, myOpr:="All", intFeeType:=2, lstMoney_Summary:=lstDashBoard_General, lst_Top_Payment:=lstDashBoard_Payment, lst_Top_Inv:=lstDashBoard_Voucher, lstDB_Top_Cust_Money:=lstDB_Top_Cust_Money, YearDiffer:=YearDiffer, TheOldBalance:=TheOldBalance)
 
         Else
 
-            DAL.DashBoardCls.Sql_DashBoard_Get_Income_Summary_V2(intYear:=loadyears, strSummaryType:="ThisYear", intchartType:=2, lstDashboard:=lstDashBoard_General, lstDashboard_Payment:=lstDashBoard_Payment, lstDashboard_Voucher:=lstDashBoard_Voucher, lstDB_Top_Cust_Money:=lstDB_Top_Cust_Money, OldBalanceDiffere:=YearDiffer, TheOldBalance:=TheOldBalance)
+            DAL.DashBoardCls.Sql_DashBoard_Get_Income_Summary_V2(intTheYear:=loadyears, myOpr:="ThisYear", intFeeType:=2, lstMoney_Summary:=lstDashBoard_General, lst_Top_Payment:=lstDashBoard_Payment, lst_Top_Inv:=lstDashBoard_Voucher, lstDB_Top_Cust_Money:=lstDB_Top_Cust_Money, YearDiffer:=YearDiffer, TheOldBalance:=TheOldBalance)
 
         End If
     End Sub

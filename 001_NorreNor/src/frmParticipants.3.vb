@@ -483,7 +483,7 @@ Partial Public Class frmParticipants
         End If
         Refresh()
     End Sub
-    Private Sub SearchMode()
+    Private Sub SearchMode(Optional ByVal blnSearch As Boolean = False)
     End Sub
 
     Private Sub frmClocations_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
