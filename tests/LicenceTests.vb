@@ -89,28 +89,14 @@ Public Class LicenceTests
     <Fact>
     Public Sub NoLicenceFileShowsTheErrorAndKeepsTheUserOut()
         Dim isAuth As Boolean = False
-        Dim shown As String = Nothing
         ' The program shows the error in its message box; the test answers it.
-        Dim tmr As New Timer With {.Interval = 200}
-        AddHandler tmr.Tick, Sub()
-                                 For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                     If TypeOf frm Is frmMessageBox Then
-                                         shown = frm.Controls.Find("lblMessage", True)(0).Text
-                                         frm.Close()
-                                     End If
-                                 Next
-                             End Sub
-        tmr.Start()
-        Dim result As String
-        Try
-            result = objFeatures.CheckLicInformation(isAuth)
-        Finally
-            tmr.Stop()
-            tmr.Dispose()
-        End Try
+        TestDb.AnswerMessageBoxes()
+        Dim before = TestDb.ShownMessages.Count
+        Dim result As String = objFeatures.CheckLicInformation(isAuth)
 
         Assert.False(isAuth)
         Assert.NotEqual("GoodLogin", result)
-        Assert.Equal(result, shown)
+        Assert.Equal(before + 1, TestDb.ShownMessages.Count)
+        Assert.Equal(result, TestDb.ShownMessages.Last())
     End Sub
 End Class
