@@ -4939,6 +4939,7 @@ Partial Class MajorDashBoard
         Me.GunaElipsePanel6.Location = New System.Drawing.Point(998, 141)
         Me.GunaElipsePanel6.Name = "GunaElipsePanel6"
         Me.GunaElipsePanel6.Size = New System.Drawing.Size(243, 101)
+        Me.GunaElipsePanel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.GunaElipsePanel6.Controls.Add(Me.GunaLabel8)
         Me.GunaElipsePanel6.Controls.Add(Me.GunaAdvenceButton6)
         '
@@ -4962,6 +4963,7 @@ Partial Class MajorDashBoard
         Me.GunaElipsePanel12.Location = New System.Drawing.Point(998, 250)
         Me.GunaElipsePanel12.Name = "GunaElipsePanel12"
         Me.GunaElipsePanel12.Size = New System.Drawing.Size(243, 320)
+        Me.GunaElipsePanel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.GunaElipsePanel12.Controls.Add(Me.Guna2CirclePictureBox10)
         Me.GunaElipsePanel12.Controls.Add(Me.TableLayoutPanel45)
         Me.GunaElipsePanel12.Controls.Add(Me.GunaAdvenceButton12)
@@ -5084,6 +5086,7 @@ Partial Class MajorDashBoard
         Me.BC_Home_Cost.Location = New System.Drawing.Point(15, 150)
         Me.BC_Home_Cost.Name = "BC_Home_Cost"
         Me.BC_Home_Cost.Size = New System.Drawing.Size(380, 175)
+        Me.BC_Home_Cost.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BC_Home_Cost.Controls.Add(Me.GunaLabel22)
         Me.BC_Home_Cost.Controls.Add(Me.Guna2CirclePictureBox9)
         Me.BC_Home_Cost.Controls.Add(Me.Indicator_Home_Cost)
@@ -5211,6 +5214,7 @@ Partial Class MajorDashBoard
         Me.BC_Home_Income.Location = New System.Drawing.Point(406, 150)
         Me.BC_Home_Income.Name = "BC_Home_Income"
         Me.BC_Home_Income.Size = New System.Drawing.Size(270, 175)
+        Me.BC_Home_Income.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BC_Home_Income.Controls.Add(Me.GunaLabel23)
         Me.BC_Home_Income.Controls.Add(Me.Indicator_Home_Income)
         '
@@ -5234,6 +5238,7 @@ Partial Class MajorDashBoard
         Me.BC_Home_Balance.Location = New System.Drawing.Point(700, 150)
         Me.BC_Home_Balance.Name = "BC_Home_Balance"
         Me.BC_Home_Balance.Size = New System.Drawing.Size(270, 175)
+        Me.BC_Home_Balance.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BC_Home_Balance.Controls.Add(Me.GunaLabel24)
         Me.BC_Home_Balance.Controls.Add(Me.Guna2CirclePictureBox11)
         Me.BC_Home_Balance.Controls.Add(Me.TableLayoutPanel46)
@@ -5284,6 +5289,7 @@ Partial Class MajorDashBoard
         Me.BC_Home_In_vs_out.Location = New System.Drawing.Point(15, 335)
         Me.BC_Home_In_vs_out.Name = "BC_Home_In_vs_out"
         Me.BC_Home_In_vs_out.Size = New System.Drawing.Size(955, 300)
+        Me.BC_Home_In_vs_out.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BC_Home_In_vs_out.Controls.Add(Me.Home_switch_Actual_Planned)
         '
         'Home_switch_Actual_Planned
@@ -5323,6 +5329,7 @@ Partial Class MajorDashBoard
         Me.BunifuCards23.Location = New System.Drawing.Point(1, 14)
         Me.BunifuCards23.Name = "BunifuCards23"
         Me.BunifuCards23.Size = New System.Drawing.Size(459, 183)
+        Me.BunifuCards23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BunifuCards23.Controls.Add(Me.PieChart_Cases)
         Me.BunifuCards23.Controls.Add(Me.GunaLabel44)
         '
@@ -5451,6 +5458,7 @@ Partial Class MajorDashBoard
         Me.BunifuCards20.Location = New System.Drawing.Point(520, 208)
         Me.BunifuCards20.Name = "BunifuCards20"
         Me.BunifuCards20.Size = New System.Drawing.Size(689, 178)
+        Me.BunifuCards20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BunifuCards20.Controls.Add(Me.Reset_CC_Office_Cum)
         Me.BunifuCards20.Controls.Add(Me.CC_Office_Cum)
         Me.BunifuCards20.Controls.Add(Me.GunaLabel12)
@@ -5482,6 +5490,7 @@ Partial Class MajorDashBoard
         Me.Guna2Panel1.Controls.Add(Me.BunifuCards24)
         Me.BunifuCards24.Name = "BunifuCards24"
         Me.BunifuCards24.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BunifuCards24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BunifuCards24.Controls.Add(Me.Reset_CC_Money_OverDue)
         Me.BunifuCards24.Controls.Add(Me.CC_Money_OverDue)
         Me.BunifuCards24.Controls.Add(Me.GunaLabel25)
@@ -5681,6 +5690,7 @@ Partial Class MajorDashBoard
         Me.BunifuCards12.Location = New System.Drawing.Point(6, 6)
         Me.BunifuCards12.Name = "BunifuCards12"
         Me.BunifuCards12.Size = New System.Drawing.Size(1220, 262)
+        Me.BunifuCards12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BunifuCards12.Controls.Add(Me.GunaLabel36)
         Me.BunifuCards12.Controls.Add(Me.lbl_balance_header_title)
         Me.BunifuCards12.Controls.Add(Me.cboDashBoard_Balance_Yers)
@@ -6086,6 +6096,7 @@ Partial Class MajorDashBoard
         Me.Guna2Panel5.Location = New System.Drawing.Point(6, 274)
         Me.Guna2Panel5.Name = "Guna2Panel5"
         Me.Guna2Panel5.Size = New System.Drawing.Size(600, 330)
+        Me.Guna2Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Guna2Panel5.Controls.Add(Me.Reset_CC_Balance_IN_Out)
         Me.Guna2Panel5.Controls.Add(Me.CC_Balance_IN_Out)
         '
@@ -6115,6 +6126,7 @@ Partial Class MajorDashBoard
         Me.BunifuCards26.Name = "BunifuCards26"
         Me.BunifuCards26.Size = New System.Drawing.Size(614, 165)
         Me.BunifuCards26.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BunifuCards26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BunifuCards26.Controls.Add(Me.CC_Balance_CUM_IN)
         Me.BunifuCards26.Controls.Add(Me.GunaLabel28)
         '
@@ -6137,6 +6149,7 @@ Partial Class MajorDashBoard
         Me.BunifuCards27.Name = "BunifuCards27"
         Me.BunifuCards27.Size = New System.Drawing.Size(614, 165)
         Me.BunifuCards27.Dock = System.Windows.Forms.DockStyle.Top
+        Me.BunifuCards27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BunifuCards27.Controls.Add(Me.CC_Balance_CUM_Out)
         Me.BunifuCards27.Controls.Add(Me.GunaLabel38)
         '
