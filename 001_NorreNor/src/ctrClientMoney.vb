@@ -133,13 +133,13 @@ Public Class ctrClientMoney
             Dim enmSortingOrder As System.ComponentModel.ListSortDirection
             ' The current sort is read before DataSource is replaced and is applied again
             ' afterwards, so the user's column order survives a rebind.
-            objSortedColumn = objGetSortedColumn(dgvExecutionMethod, enmSortingOrder)
+            objSortedColumn = GridUtilCls.objGetSortedColumn(dgvExecutionMethod, enmSortingOrder)
             dgvExecutionMethod.AutoGenerateColumns = False
             dgvExecutionMethod.DataSource = New SortableBindingList(Of ClientMoneyData)(lstClientMoneyData)
-            SortGrid(dgvExecutionMethod, objSortedColumn, enmSortingOrder)
+            GridUtilCls.SortGrid(dgvExecutionMethod, objSortedColumn, enmSortingOrder)
             If IsNothing(objExecutionMethodData) = False Then
                 If lstClientMoneyData.IndexOf(objExecutionMethodData) > -1 Then
-                    SelectForDisplay(Me.dgvExecutionMethod, lstClientMoneyData.IndexOf(objExecutionMethodData), True)
+                    GridUtilCls.SelectForDisplay(Me.dgvExecutionMethod, lstClientMoneyData.IndexOf(objExecutionMethodData), True)
                 End If
             End If
             ' Clearing after the rebind drops any selection, so Update and Delete stay disabled
@@ -174,7 +174,7 @@ Public Class ctrClientMoney
                 objExecutionMethodData.dblCMDAmount = CDbl(Me.txtAmount.text)
                 objExecutionMethodData.intCreatedBy = lstLoginInfo(0).intUserCode
                 objExecutionMethodData.intLastUpdatedBy = lstLoginInfo(0).intUserCode
-                objExecutionMethodData.dtmLastUpdateDate = dtmGetCurrentDateTime()
+                objExecutionMethodData.dtmLastUpdateDate = UtilCls.dtmGetCurrentDateTime()
             Case Globals.LookUpOperationEnm.Update
                 ' Update takes the case amount as typed, not from calcOrginal.
                 objExecutionMethodData.dblCMDOrginal = (System.Convert.ToDouble(Me.txtOrginal.text))
@@ -392,16 +392,16 @@ Public Class ctrClientMoney
                 End If
             ElseIf e.RowIndex = -1 AndAlso e.ColumnIndex > -1 Then
                 Dim enmSortingOrder As System.ComponentModel.ListSortDirection
-                enmSortingOrder = objGetInvertColumnOrder(dgvExecutionMethod, e.ColumnIndex)
+                enmSortingOrder = GridUtilCls.objGetInvertColumnOrder(dgvExecutionMethod, e.ColumnIndex)
                 Dim objSelectedAchievement As ClientMoneyData = Nothing
                 If dgvExecutionMethod.SelectedRows IsNot Nothing AndAlso dgvExecutionMethod.SelectedRows.Count <> 0 Then
                     ' Items are the bound ClientMoneyData objects themselves, so this is a direct
                     ' cast.
                     objSelectedAchievement = DirectCast(dgvExecutionMethod.SelectedRows(0).DataBoundItem, ClientMoneyData)
                 End If
-                SortGrid(dgvExecutionMethod, dgvExecutionMethod.Columns(e.ColumnIndex), enmSortingOrder)
+                GridUtilCls.SortGrid(dgvExecutionMethod, dgvExecutionMethod.Columns(e.ColumnIndex), enmSortingOrder)
                 If IsNothing(objSelectedAchievement) = False AndAlso lstClientMoneyData.IndexOf(objSelectedAchievement) > -1 Then
-                    SelectForDisplay(Me.dgvExecutionMethod, lstClientMoneyData.IndexOf(objSelectedAchievement), True)
+                    GridUtilCls.SelectForDisplay(Me.dgvExecutionMethod, lstClientMoneyData.IndexOf(objSelectedAchievement), True)
                 Else
                     dgvExecutionMethod.ClearSelection()
                 End If

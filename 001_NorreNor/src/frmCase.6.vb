@@ -150,7 +150,7 @@ Partial Public Class frmCase
         ' The money summary is shown only when FIN is 0 and the user has money access. Otherwise
         ' its visibility is left untouched.
         If objLicenseAndFearturs.FIN = 0 Then
-            If lstSecurityInfo(0).intMoneyAccess.Value = Enums.YesNoType.Yes Then
+            If lstSecurityInfo(0).intMoneyAccess.Value = YesNoType.Yes Then
                 UC_ShowMoneySummary1.Visible = True
                 UC_ShowMoneySummary1.lstMoneySummary = VoucherCls.sql_Money_Get_Summary_By_Related(lstCaseData(0).intCaseCode, Globals.RelatedCategory.Case)
                 UC_ShowMoneySummary1.Bind(lstCaseData(0).intCaseCode, Globals.RelatedCategory.Case, lstCaseData(0).strCaseClassName)
@@ -270,7 +270,7 @@ Partial Public Class frmCase
     Private Sub UC_ShowMoneySummary1_evShowSummaryClosed() Handles UC_ShowMoneySummary1.evShowSummaryClosed
         Try
             If objLicenseAndFearturs.FIN = 0 Then
-                If lstSecurityInfo(0).intMoneyAccess.Value = Enums.YesNoType.Yes Then
+                If lstSecurityInfo(0).intMoneyAccess.Value = YesNoType.Yes Then
                     UC_ShowMoneySummary1.Visible = True
                     UC_ShowMoneySummary1.lstMoneySummary = VoucherCls.sql_Money_Get_Summary_By_Related(lstCaseData(0).intCaseCode, Globals.RelatedCategory.Case)
                     UC_ShowMoneySummary1.Bind(lstCaseData(0).intCaseCode, Globals.RelatedCategory.Case, lstCaseData(0).strCaseClassName)

@@ -1014,7 +1014,7 @@ Public Class Globals
         PartyOpenTypeYerly = PartyOpenTypeYearly
     End Enum
 
-    Private Enum RequestDashBoard_Data
+    Public Enum RequestDashBoard_Data
         None = 0
         Home = 1
         DBCase = 2
@@ -1190,6 +1190,47 @@ Public Class Globals
         Delete_Folder = DeleteFolder
     End Enum
 #End Region
+
+    ' Enums the program's callers use and no part held.
+    Public Enum YesNoType
+        No = 0
+        Yes = 1
+    End Enum
+    Public Enum yesno
+        no = 0
+        yes = 1
+    End Enum
+    Public Enum BooleanEnum
+        No = 0
+        Yes = 1
+    End Enum
+    ''' <summary>A chart's money filter: no, yes, or the filter hidden.</summary>
+    Public Enum YNFilter
+        No = 0
+        Yes = 1
+        YNhidden = 2
+    End Enum
+    ''' <summary>A voucher's status as the money search takes it (VoucherStatus' numbers).</summary>
+    Public Enum enuVoucherStatus
+        Open = 1
+        [Partial] = 2
+        Complete = 3
+    End Enum
+    Public Enum enmBreakdownType
+        SubJournals_Category = 1
+    End Enum
+    Public Enum RewardsPunish
+        Reward = 1
+        Punishs = 2
+    End Enum
+    ''' <summary>A favourite's kind: RelatedCategory's numbers (Cases 1, Works 3, INcome 7, Expense 8),
+    ''' as the screens that add favourites set them.</summary>
+    Public Enum FavCategory
+        [Case] = 1
+        ContrAct = 3
+        SalesInvoice = 7
+        PurchasesInvoice = 8
+    End Enum
 
 #Region "General Structures used in common procedures"
     ''' <summary>
