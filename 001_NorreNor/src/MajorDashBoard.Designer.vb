@@ -3994,7 +3994,6 @@ Partial Class MajorDashBoard
         Me.lblOffice_Header_summary.Size = New System.Drawing.Size(113, 25)
         Me.lblOffice_Header_summary.TabIndex = 27
         Me.lblOffice_Header_summary.Tag = "مجاميع اخرخمسة سنين"
-        Me.lblOffice_Header_summary.Text = "Disabled"
         '
         'BunifuCards13
         '
@@ -4036,7 +4035,6 @@ Partial Class MajorDashBoard
         Me.GunaLabel59.Size = New System.Drawing.Size(113, 25)
         Me.GunaLabel59.TabIndex = 27
         Me.GunaLabel59.Tag = " أخر عشرة مصاريف"
-        Me.GunaLabel59.Text = "Disabled"
         Me.tbOffice.Controls.Add(Me.BunifuCards21)
         Me.tbOffice.Controls.Add(Me.BunifuCards9)
         Me.tbOffice.Controls.Add(Me.BunifuCards11)
@@ -5426,6 +5424,8 @@ Partial Class MajorDashBoard
         Me.pnlPartyRight.Dock = System.Windows.Forms.DockStyle.Right
         Me.pnlPartyRight.Name = "pnlPartyRight"
         Me.pnlPartyRight.Size = New System.Drawing.Size(6, 600)
+        Me.lblOffice_Header_summary.Text = "ملخص السنوات \ الاشهر"
+        Me.GunaLabel59.Text = "أخر عشرة مصاريف مسجلة"
         Me.BunifuCards21.Controls.Add(Me.Reset_CC_Office_Summary)
         Me.BunifuCards21.Controls.Add(Me.CC_Office_Summary)
         Me.BunifuCards21.Controls.Add(Me.GunaLabel20)
@@ -5712,6 +5712,7 @@ Partial Class MajorDashBoard
         Me.cboDashBoard_Balance_Yers.Location = New System.Drawing.Point(520, 6)
         Me.cboDashBoard_Balance_Yers.Name = "cboDashBoard_Balance_Yers"
         Me.cboDashBoard_Balance_Yers.Size = New System.Drawing.Size(147, 31)
+        Me.cboDashBoard_Balance_Yers.LookupType = NorreNor.ctrComboBox.LookupEnum.DashBoardYears
         '
         'Guna2ToggleSwitch1
         '
