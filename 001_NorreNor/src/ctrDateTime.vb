@@ -309,10 +309,10 @@ Partial Public Class ctrDateTime
         windowStyle = (windowStyle And (Not remove)) Or add
         Return ctrDateTime.SetWindowStyle(hwnd, windowStyle)
     End Function
-    Private Function GetWindowStyle(ByVal hwnd As IntPtr) As Integer
+    Private Shared Function GetWindowStyle(ByVal hwnd As IntPtr) As Integer
         Return GetWindowLong(hwnd, -16)
     End Function
-    Private Function SetWindowStyle(ByVal hwnd As IntPtr, ByVal value As Integer) As Integer
+    Private Shared Function SetWindowStyle(ByVal hwnd As IntPtr, ByVal value As Integer) As Integer
         Return SetWindowLong(hwnd, -16, value)
     End Function
     Private Function DateTime_GetMonthCal(ByVal hwnd As IntPtr) As IntPtr

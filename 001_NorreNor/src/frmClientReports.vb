@@ -26,7 +26,7 @@ Public Class frmClientReports
         ' Hearings for one case are taken from lstHearReport by filtering on the selected case's
         ' intCaseCode. This needs a selected row in dgvCases, and that row's index must line up
         ' with its position in lstCaseDataReport.
-        lstHear = lstHearReport.get_lstDefaultView("[" & GetPropertyName(Function(item As HearingData) item.intCaseCode) & "=(" & lstCaseDataReport(dgvCases.SelectedRows(0).Index).intCaseCode.ToString() & ") Asc]")
+        lstHear = lstHearReport.lstDefaultView("[" & GetPropertyName(Function(item As HearingData) item.intCaseCode) & "=(" & lstCaseDataReport(dgvCases.SelectedRows(0).Index).intCaseCode.ToString() & ") Asc]")
         dgvHearing.AutoGenerateColumns = False
         dgvHearing.DataSource = New SortableBindingList(Of HearingData)(lstHear)
         dgvHearing.ClearSelection()
@@ -302,9 +302,9 @@ Public Class frmClientReports
             If lstCaseDataReport(intCurrentindex).intSelectedRow Then
                 ' The same intCaseCode filter as BindingData picks this case's hearings. A case
                 ' with no hearings adds nothing.
-                For intCaseHearingIndex As Integer = 0 To lstHearReport.get_lstDefaultView("[" & GetPropertyName(Function(item As HearingData) item.intCaseCode) & "=(" & lstCaseDataReport(intCurrentindex).intCaseCode.ToString() & ") ]").Count - 1
+                For intCaseHearingIndex As Integer = 0 To lstHearReport.lstDefaultView("[" & GetPropertyName(Function(item As HearingData) item.intCaseCode) & "=(" & lstCaseDataReport(intCurrentindex).intCaseCode.ToString() & ") ]").Count - 1
                     objHearnig = New HearingData
-                    objHearnig = lstHearReport.get_lstDefaultView("[" & GetPropertyName(Function(item As HearingData) item.intCaseCode) & "=(" & lstCaseDataReport(intCurrentindex).intCaseCode.ToString() & ") ]")(intCaseHearingIndex)
+                    objHearnig = lstHearReport.lstDefaultView("[" & GetPropertyName(Function(item As HearingData) item.intCaseCode) & "=(" & lstCaseDataReport(intCurrentindex).intCaseCode.ToString() & ") ]")(intCaseHearingIndex)
                     lstHearing.Add(objHearnig)
                 Next
             End If

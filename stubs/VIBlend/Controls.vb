@@ -53,10 +53,27 @@ Namespace VIBlend.WinForms.Controls
         Public Property TabsInitialOffset As Integer
         Public Property TabsSpacing As Integer
         Public Property TitleHeight As Integer
+        ''' <summary>The room around the pages: a plain setting (TabControl's own Padding is a Point).</summary>
+        Public Shadows Property Padding As Padding
+        ''' <summary>The page shown, as a vTabPage.</summary>
+        Public Shadows Property SelectedTab As vTabPage
+            Get
+                Return TryCast(MyBase.SelectedTab, vTabPage)
+            End Get
+            Set(value As vTabPage)
+                MyBase.SelectedTab = value
+            End Set
+        End Property
     End Class
 
     Public Class vTabPage
         Inherits System.Windows.Forms.TabPage
+        ''' <summary>The tab control that holds the page.</summary>
+        Public ReadOnly Property TabControl As vTabControl
+            Get
+                Return TryCast(Parent, vTabControl)
+            End Get
+        End Property
         Public Property VIBlendTheme As VIBLEND_THEME
         Public Shadows Property TooltipText As String
             Get
@@ -102,6 +119,10 @@ Namespace VIBlend.WinForms.Controls
         Public Property IndicationSpeed As Integer
         Public Property IndicatorsCount As Integer
         Public Property UseThemeBackground As Boolean = True
+        ''' <summary>Starts the busy indication: the bar runs as a marquee.</summary>
+        Public Sub Start()
+            Style = ProgressBarStyle.Marquee
+        End Sub
     End Class
 
     Public Class ToolTip

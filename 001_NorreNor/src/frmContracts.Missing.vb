@@ -1,0 +1,28 @@
+' Members frmContracts' code and openers use and no file held, in their plainest working form.
+Partial Public Class frmContracts
+
+    ''' <summary>The contract the opener asks the screen to show.</summary>
+    Public Property intContractCode As Long?
+        Get
+            Return _intContractCode
+        End Get
+        Set(ByVal value As Long?)
+            _intContractCode = value
+        End Set
+    End Property
+
+    Public Property objEnumSelectedOperation As Common.Globals.LookUpOperationEnm
+        Get
+            Return _objEnumSelectedOperation
+        End Get
+        Set(ByVal value As Common.Globals.LookUpOperationEnm)
+            _objEnumSelectedOperation = value
+        End Set
+    End Property
+
+    ''' <summary>Enter saves: it presses the screen's save button.</summary>
+    Private Sub CtrSaveCancelExecutionMethod_btnSaveClick(ByVal sender As Object, ByVal e As EventArgs)
+        btnSave.PerformClick()
+    End Sub
+
+End Class
