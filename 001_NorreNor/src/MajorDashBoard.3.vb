@@ -152,7 +152,7 @@ Partial Public Class MajorDashBoard
             PB_Balance_Prec_Out.Value = (lstDashBoard_General(0).dblPrecintage_To_Complete * 100)
             ' Share still unpaid: (total - paid) / total * 100. Example: total 200, paid 150 gives
             ' 25 %.
-            lbl_Balance_Prec_Comp_Out.Text = Math.Round((lstDashBoard_General(0).dblTotal - lstDashBoard_General(0).dblTotalPaid) / lstDashBoard_General(0).dblTotal * 100, 2).ToString & " % "
+            lbl_Balance_Prec_Comp_Out.Text = Math.Round(CDbl((lstDashBoard_General(0).dblTotal - lstDashBoard_General(0).dblTotalPaid) / lstDashBoard_General(0).dblTotal * 100), 2).ToString & " % "
         Else
 
             lbl_Balance_Prec_Comp_Out.Text = " 0 %"
@@ -170,7 +170,7 @@ Partial Public Class MajorDashBoard
             End If
             PB_Balance_Prec_IN.Text = (lstDashBoard_General_IN(0).dblPrecintage_To_Complete * 100)
             PB_Balance_Prec_IN.Value = (lstDashBoard_General_IN(0).dblPrecintage_To_Complete * 100)
-            lbl_Balance_Prec_Comp_IN.Text = Math.Round((lstDashBoard_General_IN(0).dblTotal - lstDashBoard_General_IN(0).dblTotalPaid) / lstDashBoard_General_IN(0).dblTotal * 100, 2).ToString & " % "
+            lbl_Balance_Prec_Comp_IN.Text = Math.Round(CDbl((lstDashBoard_General_IN(0).dblTotal - lstDashBoard_General_IN(0).dblTotalPaid) / lstDashBoard_General_IN(0).dblTotal * 100), 2).ToString & " % "
         Else
 
             lbl_Balance_Prec_Comp_IN.Text = " 0 %"

@@ -4,7 +4,7 @@ Public Class Testtafqeet
         ' Empty input skips the call, so the previous result stays shown.
         If Not CtrTextBox1.Text = "" Then
 
-            TextBox1.Text = TafqeetCls.MoneyTafqeet(CtrTextBox1.Text)
+            TextBox1.Text = DAL.TafqeetCls.MoneyTafqeet(CtrTextBox1.Text)
 
         End If
     End Sub

@@ -305,7 +305,7 @@ Partial Public Class frmCInvoiceMaster
                 ' Setting txtAmount raises its TextChanged event, so the discounted amount is
                 ' worked out again.
                 txtAmount.Text = InvoiceDetails.dblTotalFees.ToString
-                txtExpNote.Text = TafqeetCls.MoneyTafqeet(txtAmount.Text)
+                txtExpNote.Text = DAL.TafqeetCls.MoneyTafqeet(txtAmount.Text)
 
                 ' Only the in-memory row gets the new fee. The grid is then rebuilt from that list
                 ' without reading the database.

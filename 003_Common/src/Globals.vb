@@ -1014,7 +1014,7 @@ Public Class Globals
         PartyOpenTypeYerly = PartyOpenTypeYearly
     End Enum
 
-    Public Enum RequestDashBoard_Data
+    Private Enum RequestDashBoard_Data
         None = 0
         Home = 1
         DBCase = 2
