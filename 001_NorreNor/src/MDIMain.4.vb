@@ -1,8 +1,6 @@
 Imports System.Xml
 Imports Common
-Imports Common.BaseForm
 Imports Common.Globals
-Imports Common.MsgCls
 Imports DAL
 
 Partial Public Class MDIMain

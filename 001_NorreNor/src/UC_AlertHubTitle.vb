@@ -1,5 +1,4 @@
 Imports Common
-Imports Common.BaseClass
 Imports Common.Globals
 Imports DAL
 Imports Guna.UI.WinForms

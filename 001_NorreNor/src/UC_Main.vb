@@ -1,14 +1,10 @@
 Imports TMS.Cloud.WinForms
 Imports TMS.Cloud
-Imports NorreNor.ErrorHandlercls
 Imports TMS.Cloud.DAL
 Imports Common
 Imports Common.Globals
-Imports Common.Dalvatra
 Imports Common.MessageShowCls
 Imports Common.ErrorHandlercls
-Imports Common.ReportsCls
-Imports Common.SharedData
 Imports Common.GlobalCls
 Imports Syncfusion.WinForms.DataGrid.Enums
 Imports DAL

@@ -72,7 +72,7 @@ Partial Public Class ctrOfficeExpens
             Dim objSearch As New OfficeExpensData
             objSearch.strOpr = "Search"
             objSearch.intExpYear = CLng(Val(txtYear.Text))
-            objSearch.intExpMonth = cboMonthNo.SelectedIndex + 1
+            objSearch.intExpMonth = CLng(cboMonthNo.SelectedItem)
             lstData = DAL.OfficeCls.Sql_OfficeExpens_Search(objSearch)
         End If
         lstTempPaging = If(lstData, New SerializableList(Of OfficeExpensData))

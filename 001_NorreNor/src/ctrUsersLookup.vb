@@ -1,5 +1,4 @@
 Imports Common
-Imports DAL.DatabaseHandler
 Imports System.Windows.Forms.AutoCompleteSource
 Imports System.Windows.Forms.AutoCompleteMode
 Imports NorreNor.ctrScreenOpener

@@ -1,5 +1,4 @@
 Imports Common
-Imports Common.Classes
 Partial Class frmAllAlerts
     Inherits BaseForm
 

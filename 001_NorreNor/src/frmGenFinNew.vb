@@ -1,11 +1,8 @@
 Imports System.ServiceModel
-Imports BLL
-Imports Common.GlobVars
 Imports Common.Globals
 Imports DAL
 Imports System.Collections.Generic
 Imports Common
-Imports NorreNor.classMessages
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmGenFin
     Inherits BaseForm

@@ -1,6 +1,4 @@
 Imports Common
-Imports Common.Classes
-Imports Common.Cls
 Imports Common.Globals
 Imports DAL
 

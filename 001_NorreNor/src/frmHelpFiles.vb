@@ -1,5 +1,4 @@
 Imports System.Data.SqlClient
-Imports DAL.DBUtils
 Public Class frmHelpFiles
     Dim CaseForm As frmCase
     Public Property count As Long?

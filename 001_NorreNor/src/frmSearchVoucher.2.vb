@@ -2,8 +2,6 @@ Imports System.Data.SqlClient
 Imports System.Drawing.Imaging
 Imports System.Resources
 Imports System.Runtime.Remoting.Messaging
-Imports NorreNor.Common.Globals
-Imports NorreNor.Common.SystemStrings
 Imports Common
 Imports DAL
 Imports Guna.UI.WinForms

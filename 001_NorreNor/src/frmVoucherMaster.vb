@@ -1,6 +1,5 @@
 Imports System.ComponentModel
 Imports Common
-Imports Common.Controls
 Imports Common.Globals.LookUpOperationEnm
 Imports DAL
 Imports Syncfusion.Drawing
