@@ -317,7 +317,7 @@ Public Class Globals
         Link = 17
         ' The names the callers use.
         Alert = 18
-        EDIT = 19
+        EDIT = Update
         LookupDeleteInitiated = 20
         LookupInitiated = 21
         LookupNonInitiated = 22
