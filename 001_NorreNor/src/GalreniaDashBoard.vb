@@ -15,7 +15,6 @@ Imports Syncfusion.Windows.Forms.Tools
 Imports System.Data.OleDb
 
 Imports Syncfusion.Windows.Forms.Schedule
-Imports NorreNor.CustomDateTimePicker
 Imports Syncfusion.WinForms.Editors.Enums
 
 #End Region

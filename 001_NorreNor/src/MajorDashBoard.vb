@@ -1,4 +1,3 @@
-Imports NorreNor.Common
 
 Imports System.ServiceModel
 Imports DAL
@@ -6,7 +5,6 @@ Imports System.Net.Mail
 Imports System.ComponentModel
 Imports System.Configuration.ConfigurationSettings
 Imports System.Text
-Imports NorreNor.Common.BaseClass.ScheduleClass
 Imports System.Runtime.InteropServices
 
 

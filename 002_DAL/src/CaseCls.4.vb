@@ -1,5 +1,4 @@
 Imports Common
-Imports Common.ConfigurationManager
 Imports System.Data.SqlClient
 
 

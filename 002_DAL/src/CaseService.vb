@@ -1,6 +1,5 @@
 Imports Common
 Imports Common.JudgeData
-Imports Common.DateTimeUtil
 Imports System.Data.SqlClient
 ''' <summary>
 ''' Shared service that loads and saves a case with its tabs. Every member is Shared except
