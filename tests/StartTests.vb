@@ -1,0 +1,101 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Common
+Imports NorreNor
+Imports Xunit
+
+''' <summary>
+''' The start: frmMain checks the licence on Load and, behind the check, logs the user in and opens the main
+''' window, MajorDashBoard. The login tests begin behind the check as CONVENTIONS.md says: the test's own code
+''' sets the features, then fills frmMain's boxes and clicks its login button on the form not yet shown
+''' (showing it runs the check, which no test passes: no test makes a licence file).
+''' </summary>
+Public Class StartTests
+    Implements IDisposable
+
+    Public Sub New()
+        TestDb.UseTestDatabase()
+        TestDb.ShownMessages.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmOffice).ToList()
+            frm.Close()
+        Next
+        TestDb.UseTestDatabase()
+    End Sub
+
+    ''' <summary>The button's Click as a click raises it; PerformClick clicks only a button on a shown form.</summary>
+    Private Shared Sub Click(btn As Control)
+        GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(btn, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function LogIn(userLogin As String, password As String) As frmMain
+        Dim frm As New frmMain
+        frm.Controls.Find("txtUserName", True)(0).Text = userLogin
+        frm.Controls.Find("txtPassword", True)(0).Text = password
+        Click(frm.Controls.Find("btnLogin", True)(0))
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub WithoutALicenceFileTheStartFormShowsTheCheckMessageAndCloses()
+        Assert.False(File.Exists(Application.StartupPath & "\Features.lic"))
+        Dim frm As New frmMain
+        frm.Show()
+        Application.DoEvents()
+
+        Assert.True(frm.IsDisposed)
+        Assert.False(GlobalCls.Autherized)
+        Assert.Empty(Application.OpenForms.OfType(Of MajorDashBoard)())
+        Dim isAuth As Boolean
+        Assert.Equal(New clsFeatures().CheckLicInformation(isAuth), TestDb.ShownMessages.First())
+    End Sub
+
+    <Fact>
+    Public Sub FirstUserLogsInAndTheMainWindowOpensWithTheUserName()
+        Dim frm = LogIn("admin", "123")
+
+        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
+        Assert.True(frm.IsDisposed)
+        Assert.Equal("admin", GlobalCls.lstLoginInfo(0).strUserName)
+        Assert.Equal(Globals.LoginType.Admin, GlobalCls.EnumLoginType)
+        Assert.Equal(1L, GlobalCls.lstSecurityInfo(0).intSettingAccess.Value)
+        Assert.Single(GlobalCls.LstOfficeInfo)
+        Assert.Equal("admin", dash.Controls.Find("lblUserName", True)(0).Text)
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordShowsNotValidAndStaysOnTheLogin()
+        Dim frm = LogIn("admin", "wrong")
+
+        Assert.Equal("اسم المستخدم أو كلمة السر غير صحيحة", Assert.Single(TestDb.ShownMessages))
+        Assert.False(frm.IsDisposed)
+        Assert.Empty(Application.OpenForms.OfType(Of MajorDashBoard)())
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyPasswordIsRefusedBeforeTheDatabase()
+        Dim frm = LogIn("admin", "")
+
+        Assert.Equal("الرجاء إدخال اسم المستخدم و كلمة السر", Assert.Single(TestDb.ShownMessages))
+        Assert.False(frm.IsDisposed)
+        Assert.Empty(Application.OpenForms.OfType(Of MajorDashBoard)())
+    End Sub
+
+    <Fact>
+    Public Sub AMenuItemOfTheMainWindowOpensItsScreen()
+        LogIn("admin", "123")
+        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
+        GlobalCls.IsOpenOffice = False
+
+        Dim item = CType(GetType(MajorDashBoard).GetProperty("tsmOfficeInfo", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dash), ToolStripMenuItem)
+        item.PerformClick()
+        Application.DoEvents()
+
+        Assert.Single(Application.OpenForms.OfType(Of frmOffice)())
+        Assert.True(GlobalCls.IsOpenOffice)
+    End Sub
+End Class
