@@ -52,10 +52,11 @@ Partial Public Class MajorDashBoard
                     DAL.DashBoardCls.Sql_DashBoard_Get_Party_Summary(loadyears, strOpr, lstDashBoard_General, lstDashBoard_Participant)
                 Case RequestDashBoard_Data.Office
                     lstDashBoard_Office = New SerializableList(Of OfficeExpensData)
-                    DAL.DashBoardCls.Sql_DashBoard_Get_Office_Summary(loadyears, strOpr, lstDashBoard_General, lstDashBoard_General_Cum, lstDashBoard_Office)
+                    ' The office and balance combos list offsets from this year (0 this year, 1 the year before ...), -1 all years.
+                    DAL.DashBoardCls.Sql_DashBoard_Get_Office_Summary(If(loadyears = -1, 0, Date.Now.Year - loadyears), If(loadyears = -1, "All", "ThisYear"), lstDashBoard_General, lstDashBoard_General_Cum, lstDashBoard_Office)
                 Case RequestDashBoard_Data.Balanced
-                    Dim objBalance As New DashBoardData
-                    DAL.DashBoardCls.Sql_DashBoard_Get_Balance_Summary(loadyears, strOpr, 1, lstDashBoard_General, lstDashBoard_General_Cum, lstDashBoard_General_IN, lstDashBoard_General_Cum_IN, objBalance)
+                    objDashBoard_for_lastTear_Balance = New DashBoardData
+                    DAL.DashBoardCls.Sql_DashBoard_Get_Balance_Summary(If(loadyears = -1, 0, Date.Now.Year - loadyears), If(loadyears = -1, "All", "ThisYear"), 1, lstDashBoard_General, lstDashBoard_General_Cum, lstDashBoard_General_IN, lstDashBoard_General_Cum_IN, objDashBoard_for_lastTear_Balance)
             End Select
         Catch ex As Exception
             Common.ErrorHandlercls.WriteError(ex)
