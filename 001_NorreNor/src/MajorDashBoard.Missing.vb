@@ -140,7 +140,8 @@ Partial Public Class MajorDashBoard
         Next
     End Sub
 
-    ''' <summary>Draws a page's pie: one slice per column of the kind, the rows' values summed.</summary>
+    ''' <summary>Draws a page's pie: one slice per column of the kind, from the first row (the totals row the
+    ''' procedures give first; the rows after it are its parts).</summary>
     Private Sub generateChartPie(ByVal intXType As Integer, ByVal enmChartType As Common.Globals.MyChartType, ByVal myChart As LiveCharts.WinForms.PieChart,
                                  ByVal lstData As SerializableList(Of DashBoardData), ByVal enmLegend As LegendLocation, ByVal enmSeries As Common.Globals.SeriesType, ByVal intDataLabels As Integer)
         myChart.Series.Clear()
@@ -149,7 +150,7 @@ Partial Public Class MajorDashBoard
         For Each col In ChartColumns(enmSeries)
             If col.Item2 Then Continue For
             Dim f As Func(Of DashBoardData, Double?) = col.Item3
-            Dim dblSum As Double = lstData.Sum(Function(o) If(f(o), 0.0))
+            Dim dblSum As Double = If(lstData.Count = 0, 0.0, If(f(lstData(0)), 0.0))
             myChart.Series.Add(New PieSeries With {.Title = col.Item1, .Values = New LiveCharts.ChartValues(Of Double)({dblSum}), .DataLabels = True})
         Next
     End Sub
