@@ -138,7 +138,10 @@ Public Class DashboardTests
         Assert.Equal({2.0, 1, 1, 0}, {d(m1, m0, 3, Function(r) r.intTotalCon_Total), d(m1, m0, 3, Function(r) r.intTotalCon_Contract),
                                       d(m1, m0, 3, Function(r) r.intTotalCon_Consult), d(m1, m0, 3, Function(r) r.intTotalCon_Request)})
         Assert.Equal({3.0, 1}, {d(a1, a0, 0, Function(r) r.intTotalCon_Total), d(a1, a0, 0, Function(r) r.intTotalCon_Request)})
-        Assert.Equal({3L, 3}, {m1(0).intTotalCon_Total.Value - m0(0).intTotalCon_Total.Value, a1(0).intTotalCon_Total.Value - a0(0).intTotalCon_Total.Value})
+        ' For a year the first row totals every year (year 0), the second the year (MajorDashBoard reads it), then the months.
+        Assert.Equal({0L, CLng(y)}, {m1(0).intTheYear.Value, m1(1).intTheYear.Value})
+        Assert.Equal({3L, 3, 3}, {m1(1).intTotalCon_Total.Value - m0(1).intTotalCon_Total.Value, m1(0).intTotalCon_Total.Value - m0(0).intTotalCon_Total.Value,
+                                  a1(0).intTotalCon_Total.Value - a0(0).intTotalCon_Total.Value})
         Assert.All(names, Sub(n) Assert.Contains(works, Function(w) w.strContractName = n))
         Assert.All(works, Sub(w) Assert.Equal(y, w.dtmContractDate.Value.Year))
 
@@ -171,11 +174,13 @@ Public Class DashboardTests
         Dim a1 = read("All")
         Dim v1 = NewList(Of DashBoardData)()
         DashBoardCls.Sql_DashBoard_Get_Party_Summary(0, "All", v1, NewList(Of ParticipantData)())
-        ' The first row totals the year (UC_Party shows the first row of the year asked; All: year 0).
-        Assert.Equal(CLng(y), m1(0).intTheYear.Value)
-        Assert.Equal({3L, 2, 1}, {m1(0).intTotal_P_All.Value - m0(0).intTotal_P_All.Value,
-                                  m1(0).intTotal_P_Supplier.Value - m0(0).intTotal_P_Supplier.Value,
-                                  m1(0).intTotal_P_Expert.Value - m0(0).intTotal_P_Expert.Value})
+        ' For a year the first row totals every year (year 0), the second the year (MajorDashBoard reads row 1, UC_Party
+        ' the first row of the year asked); All: the first row, year 0.
+        Assert.Equal({0L, CLng(y)}, {m1(0).intTheYear.Value, m1(1).intTheYear.Value})
+        Assert.Equal({3L, 2, 1, 3}, {m1(1).intTotal_P_All.Value - m0(1).intTotal_P_All.Value,
+                                     m1(1).intTotal_P_Supplier.Value - m0(1).intTotal_P_Supplier.Value,
+                                     m1(1).intTotal_P_Expert.Value - m0(1).intTotal_P_Expert.Value,
+                                     m1(0).intTotal_P_All.Value - m0(0).intTotal_P_All.Value})
         Assert.Equal({0L, 2}, {a1(0).intTheYear.Value, a1(0).intTotal_P_Supplier.Value - a0(0).intTotal_P_Supplier.Value})
         Assert.Equal(2.0, At(a1, y, 0, Function(r) r.intTotal_P_Supplier) - At(a0, y, 0, Function(r) r.intTotal_P_Supplier))
         Assert.Equal(3.0, At(v1, y, 0, Function(r) r.intTotal_P_All) - At(v0, y, 0, Function(r) r.intTotal_P_All))
@@ -285,6 +290,10 @@ Public Class DashboardTests
         Assert.Equal({2.0, 25, 2, 25, 0}, {d(2, Function(r) r.intTotal_No_Of_Items), d(2, Function(r) r.dblTotal),
                                            d(2, Function(r) r.intTotal_NotPaid_No_Of_Items), d(2, Function(r) r.dblTotal_NotPaid),
                                            d(2, Function(r) r.dblTotalPaid)})
+        ' The first row totals the period (the office page reads it): the year, or every year as year 0.
+        Assert.Equal({3.0, 525, 500}, {CDbl(m1(0).intTotal_No_Of_Items - m0(0).intTotal_No_Of_Items), m1(0).dblTotal.Value - m0(0).dblTotal.Value,
+                                       m1(0).dblTotalPaid.Value - m0(0).dblTotalPaid.Value})
+        Assert.Equal({CLng(y), 0L, 525}, {m1(0).intTheYear.Value, a1(0).intTheYear.Value, CLng(a1(0).dblTotal.Value - a0(0).dblTotal.Value)})
         ' Running totals: 525 by February, still 525 in December.
         Assert.Equal(525.0, At(c1, y, 2, Function(r) r.dblTotal) - At(c0, y, 2, Function(r) r.dblTotal))
         Assert.Equal(525.0, At(c1, y, 12, Function(r) r.dblTotal) - At(c0, y, 12, Function(r) r.dblTotal))

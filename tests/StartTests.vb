@@ -98,4 +98,39 @@ Public Class StartTests
         Assert.Single(Application.OpenForms.OfType(Of frmOffice)())
         Assert.True(GlobalCls.IsOpenOffice)
     End Sub
+    Private Shared Function Label(dash As Form, name As String) As String
+        Return dash.Controls.Find(name, True)(0).Text
+    End Function
+
+    Private Shared Function AddCase(closed As Long) As Long?
+        Dim status = DAL.CaseStatusCls.Sql_CaseStatus_Trans(New CaseStatusData With {.strOpr = "Add", .strCaseStatusName = TestDb.Unique("St"),
+            .intCaseClosed = closed, .intCaseWinLose = 0, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseStatusCode
+        Return DAL.CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = Date.Today.Year,
+            .dtmCaseDate = Date.Today, .intCaseStatusCode = status, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseCode
+    End Function
+
+    <Fact>
+    Public Sub TheMainWindowOpensWithThisMonthsCountsFromTheDatabase()
+        Dim before = New SerializableList(Of DashBoardData)()
+        DAL.DashBoardCls.Sql_DashBoard_Get_Home_Summary(Date.Today.Year, Date.Today.Month.ToString(), before, New SerializableList(Of DashBoardData)(), New SerializableList(Of DashBoardData)())
+        AddCase(0)
+
+        LogIn("admin", "123")
+        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
+        Assert.Equal(CStr(before.Single().intHome_Case.Value + 1), Label(dash, "lbl_Home_Cases"))
+        Assert.Equal(Date.Today.ToShortDateString, Label(dash, "lblDateTodayValue"))
+    End Sub
+
+    <Fact>
+    Public Sub TheCasesTabShowsTheCountsOfTheCasesAdded()
+        Dim before = DAL.DashBoardCls.Sql_DashBoard_Get_Cases_Summary(0, "All", New SerializableList(Of CaseData)(), New SerializableList(Of CaseResultData)(), New SerializableList(Of HearingData)())(0)
+        AddCase(0)
+        AddCase(0)
+        AddCase(1)
+
+        LogIn("admin", "123")
+        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
+        Assert.Equal({CStr(before.intTotalCases + 3), CStr(before.intTotalCaseOpened + 2), CStr(before.intTotalCaseClosed + 1)},
+                     {Label(dash, "lbl_Cases_All"), Label(dash, "lbl_Cases_Openned"), Label(dash, "lbl_Cases_Closed")})
+    End Sub
 End Class

@@ -321,7 +321,7 @@ Partial Public Class MajorDashBoard
     Private Sub cboDashBoard_Money_Yers_cboLookUpIndexChanged(sender As Object, e As EventArgs) Handles cboDashBoard_Money_Yers.cboLookUpIndexChanged
         If cboDashBoard_Money_Yers.SelectedValue <> -2 Then
             If cboDashBoard_Money_Type.SelectedValue <> -1 Then
-
+                FilldataMoney()
             End If
         End If
     End Sub
@@ -329,7 +329,7 @@ Partial Public Class MajorDashBoard
     Private Sub cboDashBoard_Money_Type_cboLookUpIndexChanged(sender As Object, e As EventArgs) Handles cboDashBoard_Money_Type.cboLookUpIndexChanged
         If cboDashBoard_Money_Yers.SelectedValue <> -2 Then
             If cboDashBoard_Money_Type.SelectedValue <> -1 Then
-
+                FilldataMoney()
             End If
         End If
 

@@ -195,7 +195,7 @@ Partial Public Class MajorDashBoard
     Private Sub btn_DB_Money_CheckedChanged(sender As Object, e As EventArgs) Handles btn_DB_Money.CheckedChanged
         If Not btn_DB_Money.Checked Then Exit Sub
         BunifuPages1.SelectedTab = tbMoney
-        cboDashBoard_Money_Yers_cboLookUpIndexChanged(cboDashBoard_Money_Yers, EventArgs.Empty)
+        FilldataMoney()
     End Sub
 
     Private Sub btn_DB_Balance_CheckedChanged(sender As Object, e As EventArgs) Handles btn_DB_Balance.CheckedChanged

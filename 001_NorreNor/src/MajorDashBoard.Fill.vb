@@ -1,3 +1,5 @@
+Imports Common.Globals
+
 ''' <summary>
 ''' Opening the dashboard: the header and every page are filled from the dashboard procedures,
 ''' through the page fills and the year-combo handlers (the loader, charts and flows they call are
@@ -46,6 +48,7 @@ Partial Public Class MajorDashBoard
             Sub()
                 cboDashBoard_Money_Type.Fill()
                 SelectYear(cboDashBoard_Money_Yers, 0L)
+                FilldataMoney()
             End Sub,
             Sub()
                 SelectYear(cboDashBoard_Balance_Yers, -1L)
@@ -58,6 +61,42 @@ Partial Public Class MajorDashBoard
                 Common.ErrorHandlercls.WriteError(ex)
             End Try
         Next
+    End Sub
+
+#End Region
+
+#Region "Money"
+
+    ''' <summary>
+    ''' Fills the money page as its twin UC_Income does, from the fees summary (_DashBoard_Money) of the
+    ''' chosen year (0: all years) and fee type (none chosen: every type): the labels from the totals row
+    ''' (row 0), the running totals by month or year, and the parties with the most not paid.
+    ''' </summary>
+    Private Sub FilldataMoney()
+        Dim intYear As Integer = If(cboDashBoard_Money_Yers.SelectedValue, 0)
+        Dim intFeeType As Integer = If(cboDashBoard_Money_Type.SelectedValue, -1)
+        lstDashBoard_General = New SerializableList(Of DashBoardData)
+        lstDashBoard_General_Cum = New SerializableList(Of DashBoardData)
+        lstDashBoard_Money = New SerializableList(Of CaseFinFeesData)
+        lstDashBoard_Invoice = New SerializableList(Of InvoiceMasteData)
+        lstDB_Top_Cust_Money = New SerializableList(Of DashBoardData)
+        DAL.DashBoardCls.Sql_DashBoard_Get_Money_Summary(intYear, If(intYear = 0, "All", "ThisYear"), intFeeType, lstDashBoard_General,
+                                                        lstDashBoard_General_Cum, lstDashBoard_Money, lstDashBoard_Invoice, lstDB_Top_Cust_Money)
+        For Each lbl In {lbl_Money_Total, lbl_Money_Paid, lbl_Money_NotPaid, lbl_Money_OverDue, lbl_Money_InBills, lbl_Money_OutBill}
+            lbl.Text = 0
+        Next
+        ResetChart(CC_Money_Cum)
+        ResetChart(CC_Money_OverDue)
+        If lstDashBoard_General.Count = 0 Then Exit Sub
+
+        lbl_Money_Total.Text = ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal)
+        lbl_Money_Paid.Text = ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotalPaid)
+        lbl_Money_NotPaid.Text = ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal_NotPaid)
+        lbl_Money_OverDue.Text = ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal_OverDue)
+        lbl_Money_InBills.Text = ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal_InBills)
+        lbl_Money_OutBill.Text = ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal_OutBills)
+        generateChart(If(intYear = 0, 1, 0), "Money", MyChartType.Line, CC_Money_Cum, LegendLocation.Bottom, SeriesType.CumSplinesPaid, lstDashBoard_General_Cum, Nothing, 0, 1, Nothing)
+        generateChart(2, "Money", MyChartType.Bar, CC_Money_OverDue, LegendLocation.Bottom, SeriesType.Series_P_N_T, lstDB_Top_Cust_Money, Nothing, 1, 1, Nothing)
     End Sub
 
 #End Region

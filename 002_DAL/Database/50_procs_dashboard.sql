@@ -7,7 +7,8 @@
 -- Rules kept here:
 --   * Opr 'ThisYear' (with a Year above 0): the rows of that year, one row a month 1..12 (months without
 --     rows give zeros); any other Opr ('All'): every year that has rows, one row a year (month 0, its name
---     the year); the cases, works and parties pages get first a row of the totals (year Year, or 0 for All),
+--     the year); the cases page gets first a row of the totals (year Year, or 0 for All), the works and
+--     parties pages the totals of all years (year 0) and for ThisYear then the year's (Dash_YearFrame),
 --     the money pages for All a first row of the totals with no year (their charts skip it);
 --   * the date of a row: a case its Case_Date, a work its ContractDate, a party its CreationDate, a voucher
 --     its VDate, a fee its FEDueDate, an invoice its InvoiceDate, an office expense its ExpYear/ExpMonth;
@@ -77,6 +78,19 @@ BEGIN
             (0, pYear, 6), (0, pYear, 7), (0, pYear, 8), (0, pYear, 9), (0, pYear, 10), (0, pYear, 11), (0, pYear, 12);
     ELSE
         INSERT IGNORE INTO tDashFrame SELECT DISTINCT 0, i.PYear, 0 FROM tDashItem i WHERE i.PYear IS NOT NULL;
+    END IF;
+END $$
+
+-- The periods of the works and parties pages (MajorDashBoard reads row 0 for all years, row 1 for a year; the
+-- UC_* twins the first row of the year asked): All as Dash_Frame with its totals row (year 0); ThisYear first
+-- the totals of all years (year 0, IsSum 2), then the year's (year pYear, IsSum 1), then its months.
+-- The caller's tDashItem holds the rows of every year (by month for ThisYear).
+DROP PROCEDURE IF EXISTS Dash_YearFrame $$
+CREATE PROCEDURE Dash_YearFrame(IN pByMonth INT, IN pYear INT)
+BEGIN
+    CALL Dash_Frame(pByMonth, pYear, 1);
+    IF pByMonth = 1 THEN
+        INSERT INTO tDashFrame VALUES (2, 0, 0);
     END IF;
 END $$
 
@@ -152,79 +166,84 @@ BEGIN
     ORDER BY Balance DESC, Total DESC LIMIT 5;
 END $$
 
--- Office expenses by period (pCum 1: running totals), the columns of the office and cost sets.
+-- Office expenses by period (pCum 1: running totals), the columns of the office and cost sets; with pSummary 1
+-- first a row of the totals (year pYear for ThisYear, 0 for All: the office and balance pages read row 0).
 DROP PROCEDURE IF EXISTS Dash_OfficeSummary $$
-CREATE PROCEDURE Dash_OfficeSummary(IN pByMonth INT, IN pYear INT, IN pCum INT)
+CREATE PROCEDURE Dash_OfficeSummary(IN pByMonth INT, IN pYear INT, IN pCum INT, IN pSummary INT)
 BEGIN
     DROP TEMPORARY TABLE IF EXISTS tDashItem;
     CREATE TEMPORARY TABLE tDashItem AS
-    SELECT e.ExpYear AS PYear, IF(pByMonth = 1, e.ExpMonth, 0) AS PMonth, e.ExpAmount AS Amount, e.ExpIsPaid AS IsPaid
+    SELECT e.ExpYear AS PYear, IF(pByMonth = 1, e.ExpMonth, 0) AS PMonth, 1 AS One, e.ExpAmount AS Amount, e.ExpIsPaid AS IsPaid
     FROM ExpOfficeMoney e WHERE pByMonth = 0 OR e.ExpYear = pYear;
-    CALL Dash_Frame(pByMonth, pYear, 0);
+    CALL Dash_Frame(pByMonth, pYear, pSummary);
     SELECT x.ExpYear, x.ExpMonth, x.MyMonthName,
-           Dash_PrecDiff(x.total, LAG(x.total) OVER (ORDER BY x.ExpYear, x.ExpMonth)) AS precDiff,
+           Dash_PrecDiff(x.total, LAG(x.total) OVER (PARTITION BY x.IsSum ORDER BY x.ExpYear, x.ExpMonth)) AS precDiff,
            x.noofTotalCount, x.total, x.paidCount, x.Paid, x.notPaidCount, x.notPaid
-    FROM (SELECT f.PYear AS ExpYear, f.PMonth AS ExpMonth, Dash_PeriodName(f.PYear, f.PMonth) AS MyMonthName,
-                 IF(pCum = 1, SUM(IFNULL(a.Cnt, 0)) OVER w, IFNULL(a.Cnt, 0)) AS noofTotalCount,
-                 IF(pCum = 1, SUM(IFNULL(a.Total, 0)) OVER w, IFNULL(a.Total, 0)) AS total,
-                 IF(pCum = 1, SUM(IFNULL(a.PaidCnt, 0)) OVER w, IFNULL(a.PaidCnt, 0)) AS paidCount,
-                 IF(pCum = 1, SUM(IFNULL(a.Paid, 0)) OVER w, IFNULL(a.Paid, 0)) AS Paid,
-                 IF(pCum = 1, SUM(IFNULL(a.Cnt - a.PaidCnt, 0)) OVER w, IFNULL(a.Cnt - a.PaidCnt, 0)) AS notPaidCount,
-                 IF(pCum = 1, SUM(IFNULL(a.Total - a.Paid, 0)) OVER w, IFNULL(a.Total - a.Paid, 0)) AS notPaid
-          FROM tDashFrame f
-          LEFT JOIN (SELECT i.PYear, i.PMonth, COUNT(*) AS Cnt, SUM(i.Amount) AS Total,
-                            SUM(i.IsPaid = 1) AS PaidCnt, SUM(IF(i.IsPaid = 1, i.Amount, 0)) AS Paid
-                     FROM tDashItem i GROUP BY i.PYear, i.PMonth) a ON a.PYear = f.PYear AND a.PMonth = f.PMonth
-          WINDOW w AS (ORDER BY f.PYear, f.PMonth)) x
-    ORDER BY x.ExpYear, x.ExpMonth;
+    FROM (SELECT a.IsSum, a.ExpYear, a.ExpMonth, a.MyMonthName,
+                 IF(pCum = 1, SUM(a.Cnt) OVER w, a.Cnt) AS noofTotalCount,
+                 IF(pCum = 1, SUM(a.Total) OVER w, a.Total) AS total,
+                 IF(pCum = 1, SUM(a.PaidCnt) OVER w, a.PaidCnt) AS paidCount,
+                 IF(pCum = 1, SUM(a.Paid) OVER w, a.Paid) AS Paid,
+                 IF(pCum = 1, SUM(a.Cnt - a.PaidCnt) OVER w, a.Cnt - a.PaidCnt) AS notPaidCount,
+                 IF(pCum = 1, SUM(a.Total - a.Paid) OVER w, a.Total - a.Paid) AS notPaid
+          FROM (SELECT f.IsSum, f.PYear AS ExpYear, f.PMonth AS ExpMonth,
+                       IF(f.IsSum = 1, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
+                       COUNT(i.One) AS Cnt, IFNULL(SUM(i.Amount), 0) AS Total, IFNULL(SUM(i.IsPaid = 1), 0) AS PaidCnt,
+                       IFNULL(SUM(IF(i.IsPaid = 1, i.Amount, 0)), 0) AS Paid
+                FROM tDashFrame f LEFT JOIN tDashItem i ON f.IsSum = 1 OR (i.PYear = f.PYear AND i.PMonth = f.PMonth)
+                GROUP BY f.IsSum, f.PYear, f.PMonth) a
+          WINDOW w AS (PARTITION BY a.IsSum ORDER BY a.ExpYear, a.ExpMonth)) x
+    ORDER BY x.IsSum DESC, x.ExpYear, x.ExpMonth;
 END $$
 
--- Fees (CaseMoney) by period (pCum 1: running totals): the money columns with over due and in / out of bills.
+-- Fees (CaseMoney) by period (pCum 1: running totals): the money columns with over due and in / out of bills;
+-- pSummary as in Dash_OfficeSummary.
 DROP PROCEDURE IF EXISTS Dash_FeeSummary $$
-CREATE PROCEDURE Dash_FeeSummary(IN pByMonth INT, IN pYear INT, IN pFeeType INT, IN pCum INT, IN pWithExpDiff INT)
+CREATE PROCEDURE Dash_FeeSummary(IN pByMonth INT, IN pYear INT, IN pFeeType INT, IN pCum INT, IN pWithExpDiff INT, IN pSummary INT)
 BEGIN
     DROP TEMPORARY TABLE IF EXISTS tDashItem;
     CREATE TEMPORARY TABLE tDashItem AS
-    SELECT YEAR(c.FEDueDate) AS PYear, IF(pByMonth = 1, MONTH(c.FEDueDate), 0) AS PMonth, IFNULL(c.FEValue, 0) AS Amount,
+    SELECT YEAR(c.FEDueDate) AS PYear, IF(pByMonth = 1, MONTH(c.FEDueDate), 0) AS PMonth, 1 AS One, IFNULL(c.FEValue, 0) AS Amount,
            c.FEIsPaid AS IsPaid, (c.FEIsPaid = 0 AND c.FEDueDate < CURDATE()) AS IsOver,
            (IFNULL(c.InvoiceNo, '') <> '') AS InBill
     FROM CaseMoney c
     WHERE c.FEDueDate IS NOT NULL AND (IFNULL(pFeeType, -1) < 0 OR c.FEIsFee = pFeeType)
       AND (pByMonth = 0 OR YEAR(c.FEDueDate) = pYear);
-    CALL Dash_Frame(pByMonth, pYear, 0);
+    CALL Dash_Frame(pByMonth, pYear, pSummary);
     DROP TEMPORARY TABLE IF EXISTS tDashExp;
     CREATE TEMPORARY TABLE tDashExp AS
     SELECT e.ExpYear AS PYear, IF(pByMonth = 1, e.ExpMonth, 0) AS PMonth, SUM(e.ExpAmount) AS Total
     FROM ExpOfficeMoney e WHERE pWithExpDiff = 1 AND (pByMonth = 0 OR e.ExpYear = pYear)
     GROUP BY e.ExpYear, IF(pByMonth = 1, e.ExpMonth, 0);
     SELECT x.ExpYear, x.ExpMonth, x.MyMonthName,
-           Dash_PrecDiff(x.total, LAG(x.total) OVER (ORDER BY x.ExpYear, x.ExpMonth)) AS precDiff,
-           Dash_PrecDiff(x.ExpTotal, LAG(x.ExpTotal) OVER (ORDER BY x.ExpYear, x.ExpMonth)) AS PrecDiff_Exp,
+           Dash_PrecDiff(x.total, LAG(x.total) OVER (PARTITION BY x.IsSum ORDER BY x.ExpYear, x.ExpMonth)) AS precDiff,
+           Dash_PrecDiff(x.ExpTotal, LAG(x.ExpTotal) OVER (PARTITION BY x.IsSum ORDER BY x.ExpYear, x.ExpMonth)) AS PrecDiff_Exp,
            x.noofTotalCount, x.total, x.paidCount, x.Paid, x.notPaidCount, x.notPaid, x.OverDueCount, x.OverDue,
            x.InBillsCount, x.InBills, x.OutBillsCount, x.OutBills
-    FROM (SELECT f.PYear AS ExpYear, f.PMonth AS ExpMonth, Dash_PeriodName(f.PYear, f.PMonth) AS MyMonthName,
-                 IFNULL(d.Total, 0) AS ExpTotal,
-                 IF(pCum = 1, SUM(IFNULL(a.Cnt, 0)) OVER w, IFNULL(a.Cnt, 0)) AS noofTotalCount,
-                 IF(pCum = 1, SUM(IFNULL(a.Total, 0)) OVER w, IFNULL(a.Total, 0)) AS total,
-                 IF(pCum = 1, SUM(IFNULL(a.PaidCnt, 0)) OVER w, IFNULL(a.PaidCnt, 0)) AS paidCount,
-                 IF(pCum = 1, SUM(IFNULL(a.Paid, 0)) OVER w, IFNULL(a.Paid, 0)) AS Paid,
-                 IF(pCum = 1, SUM(IFNULL(a.Cnt - a.PaidCnt, 0)) OVER w, IFNULL(a.Cnt - a.PaidCnt, 0)) AS notPaidCount,
-                 IF(pCum = 1, SUM(IFNULL(a.Total - a.Paid, 0)) OVER w, IFNULL(a.Total - a.Paid, 0)) AS notPaid,
-                 IF(pCum = 1, SUM(IFNULL(a.OverCnt, 0)) OVER w, IFNULL(a.OverCnt, 0)) AS OverDueCount,
-                 IF(pCum = 1, SUM(IFNULL(a.OverAmt, 0)) OVER w, IFNULL(a.OverAmt, 0)) AS OverDue,
-                 IF(pCum = 1, SUM(IFNULL(a.InCnt, 0)) OVER w, IFNULL(a.InCnt, 0)) AS InBillsCount,
-                 IF(pCum = 1, SUM(IFNULL(a.InAmt, 0)) OVER w, IFNULL(a.InAmt, 0)) AS InBills,
-                 IF(pCum = 1, SUM(IFNULL(a.Cnt - a.InCnt, 0)) OVER w, IFNULL(a.Cnt - a.InCnt, 0)) AS OutBillsCount,
-                 IF(pCum = 1, SUM(IFNULL(a.Total - a.InAmt, 0)) OVER w, IFNULL(a.Total - a.InAmt, 0)) AS OutBills
-          FROM tDashFrame f
-          LEFT JOIN (SELECT i.PYear, i.PMonth, COUNT(*) AS Cnt, SUM(i.Amount) AS Total,
-                            SUM(i.IsPaid = 1) AS PaidCnt, SUM(IF(i.IsPaid = 1, i.Amount, 0)) AS Paid,
-                            SUM(i.IsOver) AS OverCnt, SUM(IF(i.IsOver, i.Amount, 0)) AS OverAmt,
-                            SUM(i.InBill) AS InCnt, SUM(IF(i.InBill, i.Amount, 0)) AS InAmt
-                     FROM tDashItem i GROUP BY i.PYear, i.PMonth) a ON a.PYear = f.PYear AND a.PMonth = f.PMonth
-          LEFT JOIN tDashExp d ON d.PYear = f.PYear AND d.PMonth = f.PMonth
-          WINDOW w AS (ORDER BY f.PYear, f.PMonth)) x
-    ORDER BY x.ExpYear, x.ExpMonth;
+    FROM (SELECT a.IsSum, a.ExpYear, a.ExpMonth, a.MyMonthName, IFNULL(d.Total, 0) AS ExpTotal,
+                 IF(pCum = 1, SUM(a.Cnt) OVER w, a.Cnt) AS noofTotalCount,
+                 IF(pCum = 1, SUM(a.Total) OVER w, a.Total) AS total,
+                 IF(pCum = 1, SUM(a.PaidCnt) OVER w, a.PaidCnt) AS paidCount,
+                 IF(pCum = 1, SUM(a.Paid) OVER w, a.Paid) AS Paid,
+                 IF(pCum = 1, SUM(a.Cnt - a.PaidCnt) OVER w, a.Cnt - a.PaidCnt) AS notPaidCount,
+                 IF(pCum = 1, SUM(a.Total - a.Paid) OVER w, a.Total - a.Paid) AS notPaid,
+                 IF(pCum = 1, SUM(a.OverCnt) OVER w, a.OverCnt) AS OverDueCount,
+                 IF(pCum = 1, SUM(a.OverAmt) OVER w, a.OverAmt) AS OverDue,
+                 IF(pCum = 1, SUM(a.InCnt) OVER w, a.InCnt) AS InBillsCount,
+                 IF(pCum = 1, SUM(a.InAmt) OVER w, a.InAmt) AS InBills,
+                 IF(pCum = 1, SUM(a.Cnt - a.InCnt) OVER w, a.Cnt - a.InCnt) AS OutBillsCount,
+                 IF(pCum = 1, SUM(a.Total - a.InAmt) OVER w, a.Total - a.InAmt) AS OutBills
+          FROM (SELECT f.IsSum, f.PYear AS ExpYear, f.PMonth AS ExpMonth,
+                       IF(f.IsSum = 1, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
+                       COUNT(i.One) AS Cnt, IFNULL(SUM(i.Amount), 0) AS Total,
+                       IFNULL(SUM(i.IsPaid = 1), 0) AS PaidCnt, IFNULL(SUM(IF(i.IsPaid = 1, i.Amount, 0)), 0) AS Paid,
+                       IFNULL(SUM(i.IsOver), 0) AS OverCnt, IFNULL(SUM(IF(i.IsOver, i.Amount, 0)), 0) AS OverAmt,
+                       IFNULL(SUM(i.InBill), 0) AS InCnt, IFNULL(SUM(IF(i.InBill, i.Amount, 0)), 0) AS InAmt
+                FROM tDashFrame f LEFT JOIN tDashItem i ON f.IsSum = 1 OR (i.PYear = f.PYear AND i.PMonth = f.PMonth)
+                GROUP BY f.IsSum, f.PYear, f.PMonth) a
+          LEFT JOIN tDashExp d ON a.IsSum = 0 AND d.PYear = a.ExpYear AND d.PMonth = a.ExpMonth
+          WINDOW w AS (PARTITION BY a.IsSum ORDER BY a.ExpYear, a.ExpMonth)) x
+    ORDER BY x.IsSum DESC, x.ExpYear, x.ExpMonth;
 END $$
 
 -- Income and expenses by period (tDashItem of Dash_MoneyItems, Dash_Frame done; its summary row with no year):
@@ -338,8 +357,8 @@ BEGIN
                  IFNULL(SUM(IFNULL(c.InvoiceNo, '') <> ''), 0) AS InCnt,
                  IFNULL(SUM(IF(IFNULL(c.InvoiceNo, '') <> '', c.FEValue, 0)), 0) AS InAmt
           FROM CaseMoney c WHERE YEAR(c.FEDueDate) = vYear AND MONTH(c.FEDueDate) = vMonth) f;
-    CALL Dash_OfficeSummary(1, vYear, 0);
-    CALL Dash_FeeSummary(1, vYear, NULL, 0, 1);
+    CALL Dash_OfficeSummary(1, vYear, 0, 0);
+    CALL Dash_FeeSummary(1, vYear, NULL, 0, 1, 0);
 END $$
 
 -- Cases -------------------------------------------------------------------------------------------------
@@ -407,14 +426,14 @@ BEGIN
     DROP TEMPORARY TABLE IF EXISTS tDashItem;
     CREATE TEMPORARY TABLE tDashItem AS
     SELECT YEAR(k.ContractDate) AS PYear, IF(vByMonth = 1, MONTH(k.ContractDate), 0) AS PMonth, k.ContractType AS TheType
-    FROM Contract k WHERE k.ContractDate IS NOT NULL AND (vByMonth = 0 OR YEAR(k.ContractDate) = Year);
-    CALL Dash_Frame(vByMonth, Year, 1);
-    SELECT f.PYear AS TheYear, f.PMonth AS ExpMonth, IF(f.IsSum = 1, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
+    FROM Contract k WHERE k.ContractDate IS NOT NULL;
+    CALL Dash_YearFrame(vByMonth, Year);
+    SELECT f.PYear AS TheYear, f.PMonth AS ExpMonth, IF(f.PYear = 0, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
            COUNT(i.PYear) AS Total, IFNULL(SUM(i.TheType = 1), 0) AS xContract, IFNULL(SUM(i.TheType = 2), 0) AS CConsult,
            IFNULL(SUM(i.TheType = 3), 0) AS CMeeting, IFNULL(SUM(i.TheType = 4), 0) AS CWarrent,
            IFNULL(SUM(i.TheType = 5), 0) AS CWarning, IFNULL(SUM(i.TheType = 6), 0) AS CBonds,
            IFNULL(SUM(i.TheType = 7), 0) AS CLawTable, IFNULL(SUM(i.TheType = 8), 0) AS CRequest
-    FROM tDashFrame f LEFT JOIN tDashItem i ON f.IsSum = 1 OR (i.PYear = f.PYear AND i.PMonth = f.PMonth)
+    FROM tDashFrame f LEFT JOIN tDashItem i ON f.PYear = 0 OR (i.PYear = f.PYear AND (f.PMonth = 0 OR i.PMonth = f.PMonth))
     GROUP BY f.IsSum, f.PYear, f.PMonth
     ORDER BY f.IsSum DESC, f.PYear, f.PMonth;
 
@@ -438,14 +457,14 @@ BEGIN
     CREATE TEMPORARY TABLE tDashItem AS
     SELECT YEAR(p.CreationDate) AS PYear, IF(vByMonth = 1, MONTH(p.CreationDate), 0) AS PMonth,
            p.P_ParticipantType AS TheType
-    FROM Party p WHERE vByMonth = 0 OR YEAR(p.CreationDate) = Year;
-    CALL Dash_Frame(vByMonth, Year, 1);
-    SELECT f.PYear AS TheYear, f.PMonth AS ExpMonth, IF(f.IsSum = 1, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
+    FROM Party p;
+    CALL Dash_YearFrame(vByMonth, Year);
+    SELECT f.PYear AS TheYear, f.PMonth AS ExpMonth, IF(f.PYear = 0, 'الجميع', Dash_PeriodName(f.PYear, f.PMonth)) AS MyMonthName,
            COUNT(i.PYear) AS Total, IFNULL(SUM(i.TheType = 1), 0) AS xOthers, IFNULL(SUM(i.TheType = 2), 0) AS xOfcLawyer,
            IFNULL(SUM(i.TheType = 3), 0) AS xAgLawyer, IFNULL(SUM(i.TheType = 4), 0) AS xofcEmp,
            IFNULL(SUM(i.TheType = 5), 0) AS xCompany, IFNULL(SUM(i.TheType = 6), 0) AS xClient,
            IFNULL(SUM(i.TheType = 7), 0) AS xSupplier, IFNULL(SUM(i.TheType = 8), 0) AS XExperts
-    FROM tDashFrame f LEFT JOIN tDashItem i ON f.IsSum = 1 OR (i.PYear = f.PYear AND i.PMonth = f.PMonth)
+    FROM tDashFrame f LEFT JOIN tDashItem i ON f.PYear = 0 OR (i.PYear = f.PYear AND (f.PMonth = 0 OR i.PMonth = f.PMonth))
     GROUP BY f.IsSum, f.PYear, f.PMonth
     ORDER BY f.IsSum DESC, f.PYear, f.PMonth;
 
@@ -556,15 +575,16 @@ END $$
 
 -- VCType sent (UC_Office_V2): the vouchers of that type as _DashBoard_Income_V3 does, paid instead of received,
 -- then 6) the balance brought forward (OldBalance) and the month it goes on (VMonth 1; no row for All).
--- No VCType (the older office page): 1) the office expenses by period: count, total, paid, not paid;
+-- No VCType (the older office page): 1) the office expenses by period: count, total, paid, not paid (first the
+-- totals of the period);
 -- 2) the same as running totals; 3) the expenses of the period.
 DROP PROCEDURE IF EXISTS _DashBoard_Office $$
 CREATE PROCEDURE _DashBoard_Office(IN Opr VARCHAR(50), IN Year INT, IN VCType INT)
 BEGIN
     DECLARE vByMonth INT DEFAULT IF(Opr = 'ThisYear' AND IFNULL(Year, 0) > 0, 1, 0);
     IF VCType IS NULL THEN
-        CALL Dash_OfficeSummary(vByMonth, Year, 0);
-        CALL Dash_OfficeSummary(vByMonth, Year, 1);
+        CALL Dash_OfficeSummary(vByMonth, Year, 0, 1);
+        CALL Dash_OfficeSummary(vByMonth, Year, 1, 0);
         SELECT e.ExpCode AS ExpOffCode, e.ExpName AS ExpOffName, e.ExpDesc AS ExpOffDesc, e.ExpDate AS ExpOffDate,
                e.ExpIsPaid AS ExpOffIsPaid, e.ExpAmount AS ExpOffAmount, e.ExpPaidType AS ExpOffPaidType,
                MoneyPayTypeName(e.ExpPaidType) AS ExpPaidTypeDesc, e.ExpReceiveDate AS ExpOffReceiveDate,
@@ -615,13 +635,13 @@ END $$
 
 -- The older money page (no caller in the tree). FeeType filters the fees (FEIsFee). 1) the fees by period;
 -- 2) the same as running totals; 3) the fees of the period; 4) the fee invoices of the period; 5) the five
--- parties with the most not paid.
+-- parties with the most not paid. 1) begins with the totals of the period.
 DROP PROCEDURE IF EXISTS _DashBoard_Money $$
 CREATE PROCEDURE _DashBoard_Money(IN Opr VARCHAR(50), IN Year INT, IN FeeType INT)
 BEGIN
     DECLARE vByMonth INT DEFAULT IF(Opr = 'ThisYear' AND IFNULL(Year, 0) > 0, 1, 0);
-    CALL Dash_FeeSummary(vByMonth, Year, FeeType, 0, 0);
-    CALL Dash_FeeSummary(vByMonth, Year, FeeType, 1, 0);
+    CALL Dash_FeeSummary(vByMonth, Year, FeeType, 0, 0, 1);
+    CALL Dash_FeeSummary(vByMonth, Year, FeeType, 1, 0, 0);
     SELECT v.CaseMoneyRecord, v.PartyMoneyRecord, v.FECode, v.FEName, v.FEPaymentType, v.FEType, v.FEPaymentTypeName,
            v.FETypeName, v.FEHour, v.FEMint, v.FERate, v.FEValue, v.FENote, v.FEDueDate, v.FEIsPaid, v.FEIsFee,
            v.FEIsFeeName, v.FEIsPaidName, v.MonthName, v.DueDateYear, v.InvoiceNo, v.PartyName, v.ContractName,
@@ -653,15 +673,15 @@ BEGIN
 END $$
 
 -- The older balance page (no caller in the tree). 1) 2) the office expenses by period and as running totals;
--- 3) 4) the fees (FeeType) the same way; 5) the fees due before the year: their total and what is paid.
+-- 3) 4) the fees (FeeType) the same way (1) and 3) begin with the totals of the period); 5) the fees due before the year: their total and what is paid.
 DROP PROCEDURE IF EXISTS _DashBoard_Balance $$
 CREATE PROCEDURE _DashBoard_Balance(IN Opr VARCHAR(50), IN Year INT, IN FeeType INT)
 BEGIN
     DECLARE vByMonth INT DEFAULT IF(Opr = 'ThisYear' AND IFNULL(Year, 0) > 0, 1, 0);
-    CALL Dash_OfficeSummary(vByMonth, Year, 0);
-    CALL Dash_OfficeSummary(vByMonth, Year, 1);
-    CALL Dash_FeeSummary(vByMonth, Year, FeeType, 0, 0);
-    CALL Dash_FeeSummary(vByMonth, Year, FeeType, 1, 0);
+    CALL Dash_OfficeSummary(vByMonth, Year, 0, 1);
+    CALL Dash_OfficeSummary(vByMonth, Year, 1, 0);
+    CALL Dash_FeeSummary(vByMonth, Year, FeeType, 0, 0, 1);
+    CALL Dash_FeeSummary(vByMonth, Year, FeeType, 1, 0, 0);
     SELECT IFNULL(SUM(c.FEValue), 0) AS blc_Total_LY, IFNULL(SUM(IF(c.FEIsPaid = 1, c.FEValue, 0)), 0) AS blc_Paid_LY
     FROM CaseMoney c
     WHERE vByMonth = 1 AND YEAR(c.FEDueDate) < Year AND (IFNULL(FeeType, -1) < 0 OR c.FEIsFee = FeeType);
