@@ -291,8 +291,9 @@ Public Class DashboardTests
                                            d(2, Function(r) r.intTotal_NotPaid_No_Of_Items), d(2, Function(r) r.dblTotal_NotPaid),
                                            d(2, Function(r) r.dblTotalPaid)})
         ' The first row totals the period (the office page reads it): the year, or every year as year 0.
-        Assert.Equal({3.0, 525, 500}, {CDbl(m1(0).intTotal_No_Of_Items - m0(0).intTotal_No_Of_Items), m1(0).dblTotal.Value - m0(0).dblTotal.Value,
-                                       m1(0).dblTotalPaid.Value - m0(0).dblTotalPaid.Value})
+        ' A year without rows gives no rows (the page shows zeros).
+        Assert.Empty(m0)
+        Assert.Equal({3.0, 525, 500}, {CDbl(m1(0).intTotal_No_Of_Items), m1(0).dblTotal.Value, m1(0).dblTotalPaid.Value})
         Assert.Equal({CLng(y), 0L, 525}, {m1(0).intTheYear.Value, a1(0).intTheYear.Value, CLng(a1(0).dblTotal.Value - a0(0).dblTotal.Value)})
         ' Running totals: 525 by February, still 525 in December.
         Assert.Equal(525.0, At(c1, y, 2, Function(r) r.dblTotal) - At(c0, y, 2, Function(r) r.dblTotal))

@@ -166,6 +166,16 @@ BEGIN
     ORDER BY Balance DESC, Total DESC LIMIT 5;
 END $$
 
+-- A summary with its totals row (pSummary 1) of a period without rows gives no rows: the pages that read its
+-- totals row show zeros for an empty list (a totals row of nothing would give them 0 of 0).
+DROP PROCEDURE IF EXISTS Dash_EmptySummary $$
+CREATE PROCEDURE Dash_EmptySummary(IN pSummary INT)
+BEGIN
+    IF pSummary = 1 AND NOT EXISTS (SELECT 1 FROM tDashItem) THEN
+        DELETE FROM tDashFrame;
+    END IF;
+END $$
+
 -- Office expenses by period (pCum 1: running totals), the columns of the office and cost sets; with pSummary 1
 -- first a row of the totals (year pYear for ThisYear, 0 for All: the office and balance pages read row 0).
 DROP PROCEDURE IF EXISTS Dash_OfficeSummary $$
@@ -176,6 +186,7 @@ BEGIN
     SELECT e.ExpYear AS PYear, IF(pByMonth = 1, e.ExpMonth, 0) AS PMonth, 1 AS One, e.ExpAmount AS Amount, e.ExpIsPaid AS IsPaid
     FROM ExpOfficeMoney e WHERE pByMonth = 0 OR e.ExpYear = pYear;
     CALL Dash_Frame(pByMonth, pYear, pSummary);
+    CALL Dash_EmptySummary(pSummary);
     SELECT x.ExpYear, x.ExpMonth, x.MyMonthName,
            Dash_PrecDiff(x.total, LAG(x.total) OVER (PARTITION BY x.IsSum ORDER BY x.ExpYear, x.ExpMonth)) AS precDiff,
            x.noofTotalCount, x.total, x.paidCount, x.Paid, x.notPaidCount, x.notPaid
@@ -210,6 +221,7 @@ BEGIN
     WHERE c.FEDueDate IS NOT NULL AND (IFNULL(pFeeType, -1) < 0 OR c.FEIsFee = pFeeType)
       AND (pByMonth = 0 OR YEAR(c.FEDueDate) = pYear);
     CALL Dash_Frame(pByMonth, pYear, pSummary);
+    CALL Dash_EmptySummary(pSummary);
     DROP TEMPORARY TABLE IF EXISTS tDashExp;
     CREATE TEMPORARY TABLE tDashExp AS
     SELECT e.ExpYear AS PYear, IF(pByMonth = 1, e.ExpMonth, 0) AS PMonth, SUM(e.ExpAmount) AS Total
