@@ -133,4 +133,14 @@ Public Class StartTests
         Assert.Equal({CStr(before.intTotalCases + 3), CStr(before.intTotalCaseOpened + 2), CStr(before.intTotalCaseClosed + 1)},
                      {Label(dash, "lbl_Cases_All"), Label(dash, "lbl_Cases_Openned"), Label(dash, "lbl_Cases_Closed")})
     End Sub
+    <Fact>
+    Public Sub TheBalancePageOfAYearWithoutRowsShowsZeros()
+        LogIn("admin", "123")
+        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
+        ' The balance combo's rows are offsets from this year: 4 years back no test writes.
+        CType(dash.Controls.Find("cboDashBoard_Balance_Yers", True)(0), ctrComboBox).SelectedValue = 4L
+        Application.DoEvents()
+
+        Assert.Equal({" 0 %", " 0 %", "0"}, {Label(dash, "lbl_Balance_Prec_Comp_Out"), Label(dash, "lbl_Balance_Prec_Comp_IN"), Label(dash, "lbl_Balance_Total_Out")})
+    End Sub
 End Class
