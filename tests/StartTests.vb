@@ -143,4 +143,21 @@ Public Class StartTests
 
         Assert.Equal({" 0 %", " 0 %", "0"}, {Label(dash, "lbl_Balance_Prec_Comp_Out"), Label(dash, "lbl_Balance_Prec_Comp_IN"), Label(dash, "lbl_Balance_Total_Out")})
     End Sub
+    <Fact>
+    Public Sub TheMoneyPageShowsTheFeesTotals()
+        Dim read = Function()
+                       Dim rows = New SerializableList(Of DashBoardData)()
+                       DAL.DashBoardCls.Sql_DashBoard_Get_Money_Summary(0, "All", -1, rows, New SerializableList(Of DashBoardData)(),
+                           New SerializableList(Of CaseFinFeesData)(), New SerializableList(Of InvoiceMasteData)(), New SerializableList(Of DashBoardData)())
+                       Return If(rows.Count = 0, New DashBoardData With {.dblTotal = 0, .dblTotal_NotPaid = 0}, rows(0))
+                   End Function
+        Dim before = read()
+        DAL.CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"),
+            .dblValue = 70, .dtmDueDate = Date.Today, .blnIsPaid = 0, .IsFee = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+
+        LogIn("admin", "123")
+        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
+        Assert.Equal({Globals.ConvertMoney_By_Culture(before.dblTotal + 70), Globals.ConvertMoney_By_Culture(before.dblTotal_NotPaid + 70)},
+                     {Label(dash, "lbl_Money_Total"), Label(dash, "lbl_Money_NotPaid")})
+    End Sub
 End Class

@@ -108,8 +108,8 @@ Partial Public Class MajorDashBoard
         Return lst
     End Function
 
-    ''' <summary>Draws a page's chart: one series per column of the kind, one point per row, the
-    ''' rows named by month (intXType 0), year (1) or party/row name (2).</summary>
+    ''' <summary>Draws a page's chart: one series per column of the kind, one point per row but the totals
+    ''' rows, the rows named by month (intXType 0), year (1) or party/row name (2).</summary>
     Private Sub generateChart(ByVal intXType As Integer, ByVal strYName As String, ByVal enmChartType As Common.Globals.MyChartType, ByVal myChart As LiveCharts.WinForms.CartesianChart,
                               ByVal enmLegend As LegendLocation, ByVal enmSeries As Common.Globals.SeriesType, ByVal lstData As SerializableList(Of DashBoardData),
                               ByVal objTag As Object, ByVal intDataLabels As Integer, ByVal intIsMoney As Integer, ByVal lstDataIN As SerializableList(Of DashBoardData))
@@ -117,7 +117,9 @@ Partial Public Class MajorDashBoard
         If lstData Is Nothing Then Exit Sub
         myChart.LegendLocation = CType(CInt(enmLegend), LiveCharts.LegendLocation)
         Dim lstLabels As New List(Of String)
-        For Each obj As DashBoardData In lstData
+        ' The totals rows the procedures give first are left out: every year's (year 0) and, by month, the year's (month 0).
+        Dim IsPoint = Function(o As DashBoardData) If(o.intTheYear, 0) <> 0 AndAlso Not (intXType = 0 AndAlso If(o.intMonthNo, 0) = 0)
+        For Each obj As DashBoardData In lstData.Where(IsPoint)
             Select Case intXType
                 Case 0 : lstLabels.Add(If(obj.strMonthName, CStr(If(obj.intMonthNo, 0))))
                 Case 1 : lstLabels.Add(CStr(If(obj.intTheYear, 0)))
@@ -130,7 +132,7 @@ Partial Public Class MajorDashBoard
             Dim lstRows As SerializableList(Of DashBoardData) = If(col.Item2, lstDataIN, lstData)
             If lstRows Is Nothing Then Continue For
             Dim f As Func(Of DashBoardData, Double?) = col.Item3
-            Dim values As New LiveCharts.ChartValues(Of Double)(lstRows.Select(Function(o) If(f(o), 0.0)))
+            Dim values As New LiveCharts.ChartValues(Of Double)(lstRows.Where(IsPoint).Select(Function(o) If(f(o), 0.0)))
             Dim s As Series
             If enmChartType = Common.Globals.MyChartType.Line Then s = New LineSeries Else s = New ColumnSeries
             s.Title = col.Item1
