@@ -160,4 +160,20 @@ Public Class StartTests
         Assert.Equal({Globals.ConvertMoney_By_Culture(before.dblTotal + 70), Globals.ConvertMoney_By_Culture(before.dblTotal_NotPaid + 70)},
                      {Label(dash, "lbl_Money_Total"), Label(dash, "lbl_Money_NotPaid")})
     End Sub
+    <Fact>
+    Public Sub ChoosingAYearOnThePartiesPageShowsThatYearsTotals()
+        DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("S"),
+            .strFamilyName = "Start", .intActive = 1, .intParticipantType = Globals.ParticipantType.Client, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        Dim y = Date.Today.Year
+        Dim rows = New SerializableList(Of DashBoardData)()
+        DAL.DashBoardCls.Sql_DashBoard_Get_Party_Summary(y, "ThisYear", rows, New SerializableList(Of ParticipantData)())
+
+        LogIn("admin", "123")
+        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
+        CType(dash.Controls.Find("cboDashBoard_Party_Yers", True)(0), ctrComboBox).SelectedValue = CLng(y)
+        Application.DoEvents()
+
+        Assert.Equal(CLng(y), rows(1).intTheYear.Value)
+        Assert.Equal({CStr(rows(1).intTotal_P_All), CStr(rows(1).intTotal_P_Client)}, {Label(dash, "lbl_Party_All"), Label(dash, "lbl_Party_Client")})
+    End Sub
 End Class
