@@ -26,17 +26,11 @@ Public Class StartTests
         TestDb.UseTestDatabase()
     End Sub
 
-    ''' <summary>The button's Click as a click raises it; PerformClick clicks only a button on a shown form.</summary>
-    Private Shared Sub Click(btn As Control)
-        GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(btn, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function LogIn(userLogin As String, password As String) As frmMain
         Dim frm As New frmMain
         frm.Controls.Find("txtUserName", True)(0).Text = userLogin
         frm.Controls.Find("txtPassword", True)(0).Text = password
-        Click(frm.Controls.Find("btnLogin", True)(0))
-        Application.DoEvents()
+        TestDb.Click(frm.Controls.Find("btnLogin", True)(0))
         Return frm
     End Function
 

@@ -1,4 +1,6 @@
+Imports System.Reflection
 Imports Common
+Imports NorreNor
 
 ''' <summary>
 ''' Points the program at the test database: the test's own code sets the features, as the start form would
@@ -38,5 +40,31 @@ Public Module TestDb
     ''' <summary>A name no earlier run has used, so tests can run again on the same database.</summary>
     Public Function Unique(prefix As String) As String
         Return prefix & "_" & Guid.NewGuid().ToString("N").Substring(0, 10)
+    End Function
+    ''' <summary>Raises a control's Click as a user's click does (PerformClick clicks only a button on a shown form).</summary>
+    Public Sub Click(ctrl As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctrl, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The control of that name anywhere on the form or control.</summary>
+    Public Function Find(Of T As Control)(parent As Control, name As String) As T
+        Return CType(parent.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>A designer member that is no control on the form (a menu item, a component) by its name.</summary>
+    Public Function Member(Of T)(owner As Object, name As String) As T
+        Const all = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim p = owner.GetType().GetProperty(name, all)
+        Return CType(If(p IsNot Nothing, p.GetValue(owner), owner.GetType().GetField("_" & name, all).GetValue(owner)), T)
+    End Function
+
+    ''' <summary>Logs in through the start form as a user does (behind the licence check) and returns the main window it opens.</summary>
+    Public Function OpenMainWindow(Optional userLogin As String = "admin", Optional password As String = "123") As MajorDashBoard
+        Dim frm As New frmMain
+        frm.Controls.Find("txtUserName", True)(0).Text = userLogin
+        frm.Controls.Find("txtPassword", True)(0).Text = password
+        Click(frm.Controls.Find("btnLogin", True)(0))
+        Return Application.OpenForms.OfType(Of MajorDashBoard)().LastOrDefault()
     End Function
 End Module
