@@ -335,6 +335,7 @@ Partial Public Class MajorDashBoard
             SearchCaseForm = New frmSearchCases
             If (cboDashBoard_Case_Yers.SelectedValue > 0) Then
                 SearchCaseForm.enumSearchFromDash = Common.Globals.SearchFromDashBoard.YearOnly
+                SearchCaseForm.intDBYear = cboDashBoard_Case_Yers.SelectedText
             Else
                 SearchCaseForm.enumSearchFromDash = Common.Globals.SearchFromDashBoard.NoDash
             End If

@@ -2043,6 +2043,16 @@ Partial Class frmSearchCases_PopupV2
         Me.dgvExecutionMethod.Name = "dgvExecutionMethod"
         Me.dgvExecutionMethod.Size = New System.Drawing.Size(935, 371)
         Me.dgvExecutionMethod.TabIndex = 1
+        Me.dgvExecutionMethod.AutoGenerateColumns = False
+        Me.dgvExecutionMethod.Columns.Add(New Syncfusion.WinForms.DataGrid.GridTextColumn() With {.MappingName = "strCaseName", .HeaderText = "القضية"})
+        Me.dgvExecutionMethod.Columns.Add(New Syncfusion.WinForms.DataGrid.GridTextColumn() With {.MappingName = "strCaseCodeCustom", .HeaderText = "الرمز"})
+        Me.dgvExecutionMethod.Columns.Add(New Syncfusion.WinForms.DataGrid.GridTextColumn() With {.MappingName = "strCaseTypeName", .HeaderText = "نوع القضية"})
+        Me.dgvExecutionMethod.Columns.Add(New Syncfusion.WinForms.DataGrid.GridTextColumn() With {.MappingName = "strCaseStatusName", .HeaderText = "حالة القضية"})
+        Me.dgvExecutionMethod.Columns.Add(New Syncfusion.WinForms.DataGrid.GridTextColumn() With {.MappingName = "strOfficeAttParty", .HeaderText = "الموكل"})
+        Me.dgvExecutionMethod.Columns.Add(New Syncfusion.WinForms.DataGrid.GridTextColumn() With {.MappingName = "strPlaintiffAttParty", .HeaderText = "الخصم"})
+        Me.dgvExecutionMethod.Columns.Add(New Syncfusion.WinForms.DataGrid.GridDateTimeColumn() With {.MappingName = "dtmCaseDate", .HeaderText = "تاريخ القضية"})
+        Me.dgvExecutionMethod.Columns.Add(New Syncfusion.WinForms.DataGrid.GridTextColumn() With {.MappingName = "strAppearanceCode", .HeaderText = "الهيئة"})
+        Me.dgvExecutionMethod.Columns.Add(New Syncfusion.WinForms.DataGrid.GridTextColumn() With {.MappingName = "strExculsiveTo", .HeaderText = "خاصة فقط ل"})
         '
         'ContextMenuStripEx1
         '

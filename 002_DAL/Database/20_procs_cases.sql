@@ -370,7 +370,8 @@ BEGIN
     ORDER BY v.Case_Date DESC, v.CaseID DESC;
 END $$
 
--- Opr: any (the search screens send none or Search).
+-- Opr: Closed / Open the cases whose status is (is not) a closed one, ThisMonth the cases dated this month (the
+-- dashboards' presets); any other: no such filter. Year: the year of Case_Date.
 DROP PROCEDURE IF EXISTS _Case_Search_ByCase $$
 CREATE PROCEDURE _Case_Search_ByCase(
     IN Opr VARCHAR(50), IN Case_Location INT, IN Case_Ctype INT, IN Case_Serial INT, IN Case_Year INT, IN Case_Status INT,
@@ -388,6 +389,9 @@ BEGIN
       AND (DateTo IS NULL OR v.Case_Date < DATE_ADD(DATE(DateTo), INTERVAL 1 DAY))
       AND (IFNULL(Year, 0) <= 0 OR YEAR(v.Case_Date) = Year)
       AND (IFNULL(CaseGroup, 0) <= 0 OR v.CaseGroup = CaseGroup)
+      AND (IFNULL(Opr, '') NOT IN ('Closed', 'Open')
+            OR (Opr = 'Closed') = IFNULL((SELECT s.CaseClosed = 1 FROM CaseStatus s WHERE s.CaseStatusCode = v.CaseStatus), 0))
+      AND (IFNULL(Opr, '') <> 'ThisMonth' OR DATE_FORMAT(v.Case_Date, '%Y%m') = DATE_FORMAT(NOW(), '%Y%m'))
       AND (IFNULL(PartyCode, 0) <= 0 OR EXISTS (SELECT 1 FROM Case_Party cp WHERE cp.CaseCode = v.CaseID
             AND (cp.PartyCode = PartyCode OR cp.PartyAtternoyCode = PartyCode)))
       AND (IFNULL(SearchCustomField, '') = '' OR v.CaseCodeCustom LIKE CONCAT('%', SearchCustomField, '%')

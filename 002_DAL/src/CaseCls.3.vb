@@ -194,6 +194,10 @@ Partial Public Class CaseCls
                 ' CaseAgreedFees column.
                 ObjSendCase.strCaseEstimatedFee = UtilConvertCls.strConvertToString(dr("CaseAgreedFees"))
                 ObjSendCase.strCaseValue = UtilConvertCls.strConvertToString(dr("CaseAgreedFees"))
+                ObjSendCase.strCaseCodeCustom = UtilConvertCls.strConvertToString(dr("CaseCodeCustom"))
+                ObjSendCase.strOfficeAttParty = UtilConvertCls.strConvertToString(dr("OfficeAttParty"))
+                ObjSendCase.strPlaintiffAttParty = UtilConvertCls.strConvertToString(dr("PlainyiffParty"))
+                ObjSendCase.strExculsiveTo = UtilConvertCls.strConvertToString(dr("ExculsiveTo"))
                 lst.Add(ObjSendCase)
             Next
 

@@ -1,0 +1,216 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Common
+Imports DAL
+Imports NorreNor
+Imports Xunit
+
+''' <summary>
+''' The case search (frmSearchCases) as the main window opens it: its presets list their cases, a search by
+''' party or by number finds the cases added and no others, a double-click opens the case in frmCase, the
+''' pager moves on; the pop-up (frmSearchCases_PopupV2) hands the chosen case back to its caller.
+''' The search and the case screen are modal: each is worked on by a timer once it shows, then closed.
+''' </summary>
+Public Class CaseSearchScreenTests
+    Implements IDisposable
+
+    Private Shared failure As Exception
+
+    Public Sub New()
+        TestDb.UseTestDatabase()
+        GlobalCls.IsOpenSearchCase = False
+        GlobalCls.IsOpenSearchCase_Popup = False
+        GlobalCls.IsOpenCase = False
+        failure = Nothing
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmSearchCases).ToList()
+            frm.Close()
+        Next
+    End Sub
+
+    ''' <summary>Runs act on the form of type T once it shows, then closes it (a failure is kept for Rethrow).</summary>
+    Private Shared Sub WhenShown(Of T As Form)(act As Action(Of T))
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                 If frm Is Nothing Then Return
+                                 tmr.Stop()
+                                 Try
+                                     act(frm)
+                                 Catch ex As Exception
+                                     If failure Is Nothing Then failure = ex
+                                 End Try
+                                 If frm.Visible Then frm.Close()
+                             End Sub
+        tmr.Start()
+    End Sub
+
+    Private Shared Sub Rethrow()
+        If failure IsNot Nothing Then Throw New Exception("on the screen", failure)
+    End Sub
+
+    Private Shared Function NewCase(Optional closed As Long = 0, Optional desc As String = Nothing) As Long
+        Dim status = CaseStatusCls.Sql_CaseStatus_Trans(New CaseStatusData With {.strOpr = "Add", .strCaseStatusName = TestDb.Unique("St"),
+            .intCaseClosed = closed, .intCaseWinLose = 0, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseStatusCode
+        Return CaseCls.Insert(New CaseData With {.intLocation = 1, .intCourtType = 1, .intSerial = (Guid.NewGuid().GetHashCode() And &H3FFFFFFF) + 1,
+            .intYear = 2026, .dtmCaseDate = Date.Today, .intCaseStatusCode = status, .intCreatedBy = 1, .intLastUpdatedBy = 1,
+            .strCaseHeaderTitle = desc}).Single().intCaseCode.Value
+    End Function
+
+    Private Shared Function NewParty(first As String, family As String) As ParticipantData
+        Dim party = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = first, .strFamilyName = family,
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single()
+        party.strFullName = first & " " & family
+        Return party
+    End Function
+
+    Private Shared Sub AddParty(caseCode As Long, partyCode As Long?)
+        CaseCls.Sql_Party_Trans(New PartyData With {.strOpr = "Add", .intCaseCode = caseCode, .intPartyCode = partyCode,
+            .intPartySide = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+    End Sub
+
+    ''' <summary>The case codes the search found (all pages).</summary>
+    Private Shared Function Found(frm As Form) As List(Of Long)
+        Dim lst = CType(frm.GetType().GetField("lstTempPaging", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm), SerializableList(Of CaseData))
+        Return lst.Select(Function(c) c.intCaseCode.Value).ToList()
+    End Function
+
+    ''' <summary>The case codes of the page the grid shows.</summary>
+    Private Shared Function Shown(frm As Form) As List(Of Long)
+        Dim dgv = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
+        Return dgv.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, CaseData).intCaseCode.Value).ToList()
+    End Function
+
+    ''' <summary>A user's double-click on a row of the grid.</summary>
+    Private Shared Sub DoubleClickRow(frm As Form, row As Integer)
+        Dim dgv = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
+        dgv.CurrentCell = dgv.Rows(row).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    Private Shared Sub ShowTab(frm As Form, tab As String)
+        Dim tbs = TestDb.Find(Of TabControl)(frm, "tbSearch")
+        tbs.SelectedTab = TestDb.Find(Of TabPage)(frm, tab)
+    End Sub
+
+    <Fact>
+    Public Sub TheCasesPageSearchButtonsListTheirCases()
+        Dim closedCase = NewCase(1), openCase = NewCase(0)
+        Dim dash = TestDb.OpenMainWindow()
+        Dim lists As New Dictionary(Of String, List(Of Long)), counts As New Dictionary(Of String, String)
+        For Each btn In {"btn_Case_Srh_All", "btn_Case_Srh_Closed", "btn_Case_Srh_Running"}
+            WhenShown(Of frmSearchCases)(Sub(frm)
+                                             lists(btn) = Found(frm)
+                                             counts(btn) = TestDb.Find(Of Label)(frm, "lblCount").Text
+                                         End Sub)
+            TestDb.Click(TestDb.Find(Of Control)(dash, btn))
+            Rethrow()
+            Assert.False(GlobalCls.IsOpenSearchCase)
+            Assert.Equal("No of Records: " & lists(btn).Count, counts(btn))
+        Next
+        Assert.Contains(closedCase, lists("btn_Case_Srh_All"))
+        Assert.Contains(openCase, lists("btn_Case_Srh_All"))
+        Assert.Contains(closedCase, lists("btn_Case_Srh_Closed"))
+        Assert.DoesNotContain(openCase, lists("btn_Case_Srh_Closed"))
+        Assert.Contains(openCase, lists("btn_Case_Srh_Running"))
+        Assert.DoesNotContain(closedCase, lists("btn_Case_Srh_Running"))
+    End Sub
+
+    <Fact>
+    Public Sub ASearchByPartyFindsItsTwoCasesAndADoubleClickOpensOneInTheCaseScreen()
+        Dim party = NewParty(TestDb.Unique("P"), TestDb.Unique("F"))
+        Dim first = NewCase(), second = NewCase()
+        AddParty(first, party.intParticipantCode)
+        AddParty(second, party.intParticipantCode)
+        NewCase()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim rows As List(Of Long) = Nothing, opened As Long? = Nothing
+        WhenShown(Of frmSearchCases)(Sub(frm)
+                                         ShowTab(frm, "TabPage2")
+                                         TestDb.Find(Of Control)(frm, "txtFirstName").Text = party.strFirstName
+                                         TestDb.Find(Of Control)(frm, "txtFamilyName").Text = party.strFamilyName
+                                         TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+                                         rows = Shown(frm)
+                                         WhenShown(Of frmCase)(Sub(c) opened = c.intCaseCode_Sened)
+                                         DoubleClickRow(frm, 1)
+                                     End Sub)
+        TestDb.Click(TestDb.Find(Of Control)(dash, "btn_Case_Srh_All"))
+        Rethrow()
+        Assert.Equal({second, first}, rows)
+        Assert.Equal(first, opened)
+        Assert.False(GlobalCls.IsOpenCase)
+    End Sub
+
+    <Fact>
+    Public Sub TheNumberAndThePartyFilterTheCasesAndClearingThePartyLiftsIt()
+        Dim party = NewParty(TestDb.Unique("P"), TestDb.Unique("F"))
+        Dim mine = NewCase(), other = NewCase()
+        AddParty(mine, party.intParticipantCode)
+        Dim serial = CaseCls.GetCase(New CaseData With {.intCaseCode = mine}).Single().intSerial
+        Using frm As New frmSearchCases
+            frm.Show()
+            Dim no = TestDb.Find(Of CaseSRH)(frm, "ctrCaseNoCreate")
+            no.strCaseSerial = serial.ToString
+            no.strCaseYear = "2026"
+            TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+            Assert.Equal({mine}, Found(frm))
+
+            no.strCaseSerial = ""
+            Dim lookup = TestDb.Find(Of ctrUsersLookup)(frm, "ctrPartyName")
+            lookup.objCustomPaticipantData = party
+            lookup.txtUserFullName.Text = party.strFullName
+            TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+            Assert.Equal({mine}, Found(frm))
+
+            TestDb.Click(TestDb.Find(Of Control)(frm, "btnClearParty"))
+            TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+            Assert.Contains(other, Found(frm))
+            Assert.Contains(mine, Found(frm))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ThePagerMovesToTheNextPage()
+        Dim tag = TestDb.Unique("page")
+        For i = 1 To 51
+            NewCase(desc:=tag)
+        Next
+        Using frm As New frmSearchCases
+            frm.Show()
+            TestDb.Find(Of Control)(frm, "txtSearchCustomField").Text = tag
+            TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+            Assert.Equal(50, Shown(frm).Count)
+            Assert.Equal("1 / 2", TestDb.Find(Of Label)(frm, "lblPageNo").Text)
+            TestDb.Click(TestDb.Find(Of Control)(frm, "btnNext"))
+            Assert.Single(Shown(frm))
+            Assert.Equal("2 / 2", TestDb.Find(Of Label)(frm, "lblPageNo").Text)
+            TestDb.Click(TestDb.Find(Of Control)(frm, "btnNext"))
+            Assert.Equal("2 / 2", TestDb.Find(Of Label)(frm, "lblPageNo").Text)
+            TestDb.Click(TestDb.Find(Of Control)(frm, "btnPre"))
+            Assert.Equal(50, Shown(frm).Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ThePopUpHandsTheChosenCaseBackToItsCaller()
+        Dim chosen = NewCase()
+        Dim serial = CaseCls.GetCase(New CaseData With {.intCaseCode = chosen}).Single().intSerial
+        Using host As New Form, opener As New ctrScreenOpener
+            host.Controls.Add(opener)
+            host.Show()
+            Dim handed As BaseData = Nothing
+            AddHandler opener.ShowDailogClosed, Sub(kind, obj, lst) handed = obj
+            WhenShown(Of frmSearchCases_PopupV2)(Sub(frm)
+                                                     TestDb.Find(Of CaseSRH)(frm, "ctrCaseNoCreate").strCaseSerial = serial.ToString
+                                                     TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+                                                     DoubleClickRow(frm, 0)
+                                                 End Sub)
+            opener.ScreenLookupType = ctrScreenOpener.LookupEnum.CaseSearchPopup
+            Rethrow()
+            Assert.Equal(chosen, CType(handed, CaseData).intCaseCode)
+            Assert.False(GlobalCls.IsOpenSearchCase_Popup)
+        End Using
+    End Sub
+End Class
