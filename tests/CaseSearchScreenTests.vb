@@ -51,11 +51,11 @@ Public Class CaseSearchScreenTests
         If failure IsNot Nothing Then Throw New Exception("on the screen", failure)
     End Sub
 
-    Private Shared Function NewCase(Optional closed As Long = 0, Optional desc As String = Nothing) As Long
+    Private Shared Function NewCase(Optional closed As Long = 0, Optional desc As String = Nothing, Optional monthsAgo As Integer = 0) As Long
         Dim status = CaseStatusCls.Sql_CaseStatus_Trans(New CaseStatusData With {.strOpr = "Add", .strCaseStatusName = TestDb.Unique("St"),
             .intCaseClosed = closed, .intCaseWinLose = 0, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseStatusCode
         Return CaseCls.Insert(New CaseData With {.intLocation = 1, .intCourtType = 1, .intSerial = (Guid.NewGuid().GetHashCode() And &H3FFFFFFF) + 1,
-            .intYear = 2026, .dtmCaseDate = Date.Today, .intCaseStatusCode = status, .intCreatedBy = 1, .intLastUpdatedBy = 1,
+            .intYear = 2026, .dtmCaseDate = Date.Today.AddMonths(-monthsAgo), .intCaseStatusCode = status, .intCreatedBy = 1, .intLastUpdatedBy = 1,
             .strCaseHeaderTitle = desc}).Single().intCaseCode.Value
     End Function
 
@@ -96,11 +96,11 @@ Public Class CaseSearchScreenTests
     End Sub
 
     <Fact>
-    Public Sub TheCasesPageSearchButtonsListTheirCases()
-        Dim closedCase = NewCase(1), openCase = NewCase(0)
+    Public Sub TheCasesAndHomePagesSearchButtonsListTheirCases()
+        Dim closedCase = NewCase(1), openCase = NewCase(0), oldCase = NewCase(0, monthsAgo:=2)
         Dim dash = TestDb.OpenMainWindow()
         Dim lists As New Dictionary(Of String, List(Of Long)), counts As New Dictionary(Of String, String)
-        For Each btn In {"btn_Case_Srh_All", "btn_Case_Srh_Closed", "btn_Case_Srh_Running"}
+        For Each btn In {"btn_Case_Srh_All", "btn_Case_Srh_Closed", "btn_Case_Srh_Running", "btn_Home_Srh_ThisMON"}
             WhenShown(Of frmSearchCases)(Sub(frm)
                                              lists(btn) = Found(frm)
                                              counts(btn) = TestDb.Find(Of Label)(frm, "lblCount").Text
@@ -116,6 +116,11 @@ Public Class CaseSearchScreenTests
         Assert.DoesNotContain(openCase, lists("btn_Case_Srh_Closed"))
         Assert.Contains(openCase, lists("btn_Case_Srh_Running"))
         Assert.DoesNotContain(closedCase, lists("btn_Case_Srh_Running"))
+        Assert.Empty(lists("btn_Case_Srh_Closed").Intersect(lists("btn_Case_Srh_Running")))
+        Assert.Equal(lists("btn_Case_Srh_All").Count, lists("btn_Case_Srh_Closed").Count + lists("btn_Case_Srh_Running").Count)
+        Assert.Contains(oldCase, lists("btn_Case_Srh_All"))
+        Assert.Contains(openCase, lists("btn_Home_Srh_ThisMON"))
+        Assert.DoesNotContain(oldCase, lists("btn_Home_Srh_ThisMON"))
     End Sub
 
     <Fact>

@@ -20,7 +20,9 @@ Partial Public Class frmSearchCases
         End If
         If enumSearchFromDash <> SearchFromDashBoard.None Then
             FillExecutionMethodSearch(objCaseFilter())
+            ' Later searches take the fields alone.
             enumSearchFromDash = SearchFromDashBoard.None
+            intDBYear = Nothing
         End If
     End Sub
 
