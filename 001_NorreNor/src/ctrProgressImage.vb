@@ -38,7 +38,13 @@ Public Class ctrProgressImage
         Dim strAniPath As String = My.Computer.FileSystem.CurrentDirectory
         strAniPath = strAniPath & "\MyLoad.ani"
         ' Passing fIcon as False makes the resource bytes load as a cursor rather than an icon.
-        Dim dptrCursor As IntPtr = CreateIconFromResource(My.Resources.MyLoad, My.Resources.MyLoad.Length, False, &H30000)
+        Dim dptrCursor As IntPtr
+        Try
+            dptrCursor = CreateIconFromResource(My.Resources.MyLoad, My.Resources.MyLoad.Length, False, &H30000)
+        Catch ex As Exception
+            ' user32 is Windows' own (under Mono it is missing): the plain wait cursor stands in.
+            Return Cursors.WaitCursor
+        End Try
         Return New Cursor(dptrCursor)
     End Function
 

@@ -500,6 +500,8 @@ Partial Public Class frmParticipants
         ' The type combo must be filled before any of the searches below, because they read its
         ' selected value.
         cboParticipantType.Fill()
+        ' Every party is loaded first: the searches below read their page size from this list.
+        FillExecutionMethod()
         dgvExecutionMethod.ColumnHeadersHeight = 23
         dgvExecutionMethod.Columns(4).Width = 50
         Try
@@ -557,7 +559,7 @@ Partial Public Class frmParticipants
         End Try
     End Sub
 
-    Private Sub lsbExecutionMethod_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lsbExecutionMethod_DoubleClick(sender As Object, e As EventArgs) Handles dgvExecutionMethod.DoubleClick
         CtrEditSearchExecutionMethod_btnSelectClick(Nothing, Nothing)
     End Sub
 

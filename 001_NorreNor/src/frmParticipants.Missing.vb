@@ -76,11 +76,13 @@ Partial Public Class frmParticipants
         CtrSaveCancle1.btnSave.Text = "بحث"
     End Sub
 
-    ''' <summary>Lookup mode: hands the selected party back to the opener.</summary>
+    ''' <summary>Lookup mode: hands the selected party back to the opener (objSelectedBaseData, and objlstData as a list of it).</summary>
     Private Sub CtrEditSearchExecutionMethod_btnSelectClick(ByVal sender As Object, ByVal e As EventArgs) Handles CtrEditDeleteAdd1.btnSelectClick
-        If dgvExecutionMethod.CurrentRow Is Nothing Then Exit Sub
+        If Not BlnIsLookUp OrElse dgvExecutionMethod.CurrentRow Is Nothing Then Exit Sub
         lstPartySelected = New SerializableList(Of ParticipantData)
         lstPartySelected.Add(lstParticipantData(dgvExecutionMethod.CurrentRow.Index))
+        objSelectedBaseData = lstPartySelected(0)
+        objlstData = lstPartySelected
         blnSucessOperation = True
         DialogResult = DialogResult.OK
         Close()

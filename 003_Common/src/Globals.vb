@@ -1002,11 +1002,11 @@ Public Class Globals
         NewClient = 60
         NoDash = 61
         OpenandYear = 62
-        PartyALL = 63
-        PartyByYear = 64
-        PartyTotal = 65
+        PartyALL = PartyOpenType
+        PartyByYear = PartyOpenTypeYearly
+        PartyTotal = OpenOnly
         SearchFromHomeCases = 66
-        SearchFromHomePart = 67
+        SearchFromHomePart = NewClient
         SearchFromHomeWork = 68
         TotalCases = 69
         YearOnly = 70

@@ -1,0 +1,132 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Common
+Imports NorreNor
+Imports Xunit
+
+''' <summary>
+''' The parties screens as a user drives them: frmParticipants (opened from the main window's parties page, or as the
+''' party lookup of other screens), the company file and search and their setup lookups, and the party transfer.
+''' The screens opened with ShowDialog are driven from a timer while their modal loop runs, as a user would.
+''' </summary>
+Public Class PartyScreenTests
+    Implements IDisposable
+
+    Private failure As Exception
+
+    Public Sub New()
+        TestDb.UseTestDatabase()
+        TestDb.ShownMessages.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is BaseForm OrElse f.Name = "host").ToList()
+            frm.Close()
+        Next
+        TestDb.UseTestDatabase()
+    End Sub
+
+    ''' <summary>Runs act on the next T shown (a modal screen, waiting for its user), then closes it if act did not.</summary>
+    Private Sub WhenShown(Of T As Form)(act As Action(Of T))
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                 If frm Is Nothing Then Return
+                                 tmr.Stop()
+                                 Try
+                                     act(frm)
+                                 Catch ex As Exception
+                                     failure = ex
+                                 End Try
+                                 If Not frm.IsDisposed AndAlso frm.Visible Then frm.Close()
+                             End Sub
+        tmr.Start()
+    End Sub
+
+    ''' <summary>Clicks ctrl, which opens a modal screen that WhenShown drives; rethrows what failed there.</summary>
+    Private Sub ClickModal(ctrl As Control)
+        TestDb.Click(ctrl)
+        If failure IsNot Nothing Then Throw New Exception("on the modal screen", failure)
+    End Sub
+
+    ''' <summary>Runs act answering Yes to the program's questions (TestDb's answerer, which closes them unanswered, waits meanwhile).</summary>
+    Private Shared Sub AnsweringYes(act As Action)
+        Dim closer = CType(GetType(TestDb).GetField("answerer", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Timer)
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 For Each box In Application.OpenForms.OfType(Of frmMessageBox)().ToList()
+                                     TestDb.ShownMessages.Add(box.Controls.Find("lblMessage", True)(0).Text)
+                                     TestDb.Click(box.Controls.Find("btnYes", True)(0))
+                                 Next
+                             End Sub
+        closer.Stop()
+        tmr.Start()
+        Try
+            act()
+        Finally
+            tmr.Stop()
+            closer.Start()
+        End Try
+    End Sub
+
+    Private Shared Sub Raise(ctrl As Control, method As String, e As EventArgs)
+        ctrl.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctrl, {e})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function GridNames(frm As frmParticipants) As List(Of String)
+        Return TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, ParticipantData).strFullName).ToList()
+    End Function
+
+    ''' <summary>Searches as a user does: the search button (the screen may already be searching), the type, the name parts, then the save button (its caption is then "بحث").</summary>
+    Private Shared Sub Search(frm As frmParticipants, type As Globals.ParticipantType, first As String, Optional third As String = "")
+        If TestDb.Find(Of Control)(frm, "CtrEditDeleteAdd1").Enabled Then TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+        TestDb.Find(Of ctrComboBox)(frm, "cboParticipantType").SelectedValue = CLng(type)
+        TestDb.Find(Of Control)(frm, "txtFirstName").Text = first
+        TestDb.Find(Of Control)(frm, "txtThirdname").Text = third
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+    End Sub
+
+    ''' <summary>The screen's way to add: a search that finds no one offers to add the party typed (Yes), then save.</summary>
+    Private Shared Sub AddThroughSearch(frm As frmParticipants, type As Globals.ParticipantType, first As String, Optional family As String = "", Optional third As String = "")
+        AnsweringYes(Sub() Search(frm, type, first, third))
+        TestDb.Find(Of Control)(frm, "txtFamilyName").Text = family
+        TestDb.Find(Of Control)(frm, "txtMobOne").Text = "0790000000"
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+    End Sub
+
+    Private Shared Function Label(dash As Form, name As String) As Long
+        Return CLng(dash.Controls.Find(name, True)(0).Text)
+    End Function
+
+    Private Shared Function PartyCount() As Integer
+        Return DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Select"}).Count
+    End Function
+
+    <Fact>
+    Public Sub FromTheMainWindowAClientAndACompanyAreAddedCountedAndTheClientFoundByPartOfItsName()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim pageButton = TestDb.Find(Of Guna.UI2.WinForms.Guna2CircleButton)(dash, "btn_DB_Parties")
+        pageButton.Checked = True
+        Dim before = {Label(dash, "lbl_Party_All"), Label(dash, "lbl_Party_Client"), Label(dash, "lbl_Party_Comapny")}
+        Dim first = TestDb.Unique("Cl"), company = TestDb.Unique("Co")
+        Dim partySearch = TestDb.Find(Of Control)(dash, "btn_Party_Search")
+
+        WhenShown(Of frmParticipants)(Sub(f) AddThroughSearch(f, Globals.ParticipantType.Client, first, "Family"))
+        ClickModal(partySearch)
+        WhenShown(Of frmParticipants)(Sub(f) AddThroughSearch(f, Globals.ParticipantType.Company, company))
+        ClickModal(partySearch)
+        pageButton.Checked = False
+        pageButton.Checked = True
+
+        Assert.Equal({before(0) + 2, before(1) + 1, before(2) + 1}, {Label(dash, "lbl_Party_All"), Label(dash, "lbl_Party_Client"), Label(dash, "lbl_Party_Comapny")})
+        Dim found As List(Of String) = Nothing
+        WhenShown(Of frmParticipants)(Sub(f)
+                                          Search(f, Globals.ParticipantType.Client, first.Substring(3, 6))
+                                          found = GridNames(f)
+                                      End Sub)
+        ClickModal(partySearch)
+        Assert.Equal({first & " Family"}, found)
+        Assert.False(GlobalCls.IsOpenParticipant)
+    End Sub
+End Class
