@@ -129,4 +129,58 @@ Public Class PartyScreenTests
         Assert.Equal({first & " Family"}, found)
         Assert.False(GlobalCls.IsOpenParticipant)
     End Sub
+
+    <Fact>
+    Public Sub APartyWithoutAFirstNameIsRefusedWithTheProgramsMessage()
+        TestDb.OpenMainWindow()
+        Dim before = PartyCount()
+        Dim frm As New frmParticipants
+        frm.Show()
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btnAdd"))
+        TestDb.Find(Of ctrComboBox)(frm, "cboParticipantType").SelectedValue = CLng(Globals.ParticipantType.Client)
+        TestDb.Find(Of Control)(frm, "txtMobOne").Text = "0790000000"
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+
+        Assert.Equal(Dalvatra.RequiredField, Assert.Single(TestDb.ShownMessages))
+        Assert.Equal(before, PartyCount())
+    End Sub
+
+    <Fact>
+    Public Sub APartyWhoseFullNameAnotherHasIsRefusedByTheProcedure()
+        TestDb.OpenMainWindow()
+        Dim first = TestDb.Unique("Du")
+        DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = first, .strSecondName = "Same",
+            .intActive = 1, .intParticipantType = Globals.ParticipantType.Client, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        Dim frm As New frmParticipants
+        frm.Show()
+        ' Other name parts (the third, not the second), the same full name: the search finds no one, the procedure refuses it.
+        AddThroughSearch(frm, Globals.ParticipantType.Client, first, third:="Same")
+
+        Assert.Equal(Dalvatra.NameExists, TestDb.ShownMessages.Last())
+        Assert.Single(DAL.ParticipantCls.Sql_PartySearch_Trans(New ParticipantData With {.strOpr = "Search", .strFirstName = first, .intSrhPartytype = -1}))
+    End Sub
+
+    <Fact>
+    Public Sub ThePartyLookupHandsTheChosenPartyToItsCaller()
+        TestDb.OpenMainWindow()
+        Dim first = TestDb.Unique("Lk")
+        Dim code = DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = first, .strFamilyName = "Picked",
+            .intActive = 1, .intParticipantType = Globals.ParticipantType.Client, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode
+        Dim host As New Form With {.Name = "host"}
+        Dim lookup As New ctrUsersLookup
+        host.Controls.Add(lookup)
+        host.Show()
+
+        WhenShown(Of frmParticipants)(Sub(f)
+                                          Search(f, Globals.ParticipantType.Client, first)
+                                          Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
+                                          grid.CurrentCell = grid.Rows(0).Cells(0)
+                                          Raise(grid, "OnDoubleClick", EventArgs.Empty)
+                                      End Sub)
+        ClickModal(TestDb.Find(Of Control)(lookup, "btnOpen"))
+
+        Assert.Equal(first & " Picked", TestDb.Find(Of Control)(lookup, "txtUserFullName").Text)
+        Assert.Equal(code, lookup.intParticipantId)
+        Assert.False(GlobalCls.IsOpenParticipant)
+    End Sub
 End Class

@@ -291,7 +291,7 @@ Public Class ctrScreenOpener
                     ParticipantForm.objSelectedBaseData = MyObjData
                     ParticipantForm.objlstData = lstBaseData
                     ParticipantForm.intPartyCode = intPartyCode
-                    ParticipantForm.intRelatedCode = CLng(intRelatedCode)
+                    ParticipantForm.intRelatedCode = intRelatedCode
                     ParticipantForm.intRelatedCategory = Me.intRelatedCategory
                     ParticipantForm.ShowRelatedParty = Me.ShowRelatedParty
                     ParticipantForm.ShowDialog(Me)
