@@ -183,4 +183,28 @@ Public Class PartyScreenTests
         Assert.Equal(code, lookup.intParticipantId)
         Assert.False(GlobalCls.IsOpenParticipant)
     End Sub
+
+    <Fact>
+    Public Sub TheSetupListsAddTheNameTypedAndRefuseItTwice()
+        TestDb.OpenMainWindow()
+        Dim court = DAL.CTypeCls.Sql_Ctype_Trans(New CourtTypeData With {.strOpr = "Add", .strCourtTypeName = TestDb.Unique("Court"),
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCourtTypeCode
+        Dim name = TestDb.Unique("Set")
+        For Each frm As BaseForm In {New frmCompanyType, New frmCompanyStatus, New frmCompanyEstablish, New frmPartyType, New frmPartyTypeDefinition}
+            frm.Show()
+            For Each n In {1, 2}
+                TestDb.Click(TestDb.Find(Of Control)(frm, "btnAdd"))
+                TestDb.Find(Of Control)(frm, "txtName").Text = name
+                If TypeOf frm Is frmPartyType Then TestDb.Find(Of ctrComboBox)(frm, "cboCourtType").SelectedValue = court
+                If TypeOf frm Is frmPartyTypeDefinition Then TestDb.Find(Of ctrComboBox)(frm, "cboSide").SelectedValue = 1L
+                TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+            Next
+
+            Dim grid = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
+            Assert.Single(grid.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("colName").Value) = name)
+            Assert.Equal(Dalvatra.Exists, TestDb.ShownMessages.Last())
+            frm.Close()
+        Next
+        Assert.Equal(5, TestDb.ShownMessages.Count)
+    End Sub
 End Class
