@@ -167,17 +167,11 @@ Public Class PartyScreenTests
         Dim code = DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = first, .strFamilyName = "Picked",
             .intActive = 1, .intParticipantType = Globals.ParticipantType.Client, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode
         Dim host As New Form With {.Name = "host"}
-        Dim lookup As New ctrUsersLookup
+        Dim lookup As New ctrUsersLookup With {.Name = "ctrPartyName"}
         host.Controls.Add(lookup)
         host.Show()
 
-        WhenShown(Of frmParticipants)(Sub(f)
-                                          Search(f, Globals.ParticipantType.Client, first)
-                                          Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
-                                          grid.CurrentCell = grid.Rows(0).Cells(0)
-                                          Raise(grid, "OnDoubleClick", EventArgs.Empty)
-                                      End Sub)
-        ClickModal(TestDb.Find(Of Control)(lookup, "btnOpen"))
+        ChooseParty(host, Globals.ParticipantType.Client, first)
 
         Assert.Equal(first & " Picked", TestDb.Find(Of Control)(lookup, "txtUserFullName").Text)
         Assert.Equal(code, lookup.intParticipantId)
@@ -206,5 +200,49 @@ Public Class PartyScreenTests
             frm.Close()
         Next
         Assert.Equal(5, TestDb.ShownMessages.Count)
+    End Sub
+
+    ''' <summary>Chooses the party named through the party lookup box (ctrUsersLookup) of frm, as a user does.</summary>
+    Private Sub ChooseParty(frm As Form, type As Globals.ParticipantType, first As String)
+        WhenShown(Of frmParticipants)(Sub(f)
+                                          Search(f, type, first)
+                                          Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
+                                          grid.CurrentCell = grid.Rows(0).Cells(0)
+                                          Raise(grid, "OnDoubleClick", EventArgs.Empty)
+                                      End Sub)
+        ClickModal(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "ctrPartyName"), "btnOpen"))
+    End Sub
+
+    <Fact>
+    Public Sub ACompanySavedWithItsStatusAndTypeIsFoundByTheCompanySearch()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim statusName = TestDb.Unique("St"), name = TestDb.Unique("Comp")
+        Dim status = DAL.CCompanyStatusCls.Sql_CCompanyStatus_Trans(New CCompanyStatusData With {.strOpr = "Add", .strCCompanyStatusName = statusName,
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCCompanyStatusCode
+        Dim type = DAL.CCompanyTypeCls.Sql_CCompanyType_Trans(New CCompanyTypeData With {.strOpr = "Add", .strCCompanyTypeName = TestDb.Unique("Ty"),
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCCompanyTypeCode
+        Dim code = DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = name, .intActive = 1,
+            .intParticipantType = Globals.ParticipantType.Company, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode
+        Dim found As List(Of String) = Nothing
+
+        WhenShown(Of frmSearchCompany)(
+            Sub(s)
+                WhenShown(Of frmCompany)(Sub(c)
+                                             ChooseParty(c, Globals.ParticipantType.Company, name)
+                                             TestDb.Find(Of ctrComboBox)(c, "cboCompanyStatus").SelectedValue = status
+                                             TestDb.Find(Of ctrComboBox)(c, "cboCompanyType").SelectedValue = type
+                                             TestDb.Find(Of Control)(c, "txtCompanyTel").Text = "065000000"
+                                             TestDb.Click(TestDb.Find(Of Control)(c, "btnSave"))
+                                         End Sub)
+                ClickModal(TestDb.Find(Of Control)(s, "btnNewCompany"))
+                TestDb.Find(Of ctrComboBox)(s, "cboCompanyStatus").SelectedValue = status
+                TestDb.Click(TestDb.Find(Of Control)(s, "btnSearch"))
+                found = TestDb.Find(Of DataGridView)(s, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Select(
+                    Function(r) CStr(r.Cells("colCompanyName").Value) & "|" & CStr(r.Cells("colCompanyStatus").Value) & "|" & CStr(r.Cells("colCompanyTel").Value)).ToList()
+            End Sub)
+        ClickModal(TestDb.Find(Of Control)(dash, "btn_Party_Search_Comp"))
+
+        Assert.Equal({name & "|" & statusName & "|065000000"}, found)
+        Assert.Equal(type, DAL.CompanyCls.Sql_Company_GetByCompanyCode(CInt(code.Value)).Single().intCompanyType)
     End Sub
 End Class
