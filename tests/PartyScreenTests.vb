@@ -245,4 +245,30 @@ Public Class PartyScreenTests
         Assert.Equal({name & "|" & statusName & "|065000000"}, found)
         Assert.Equal(type, DAL.CompanyCls.Sql_Company_GetByCompanyCode(CInt(code.Value)).Single().intCompanyType)
     End Sub
+
+    <Fact>
+    Public Sub APartyTransferMovesTheTickedPartiesWithTheTypeChosen()
+        TestDb.OpenMainWindow()
+        Dim court = DAL.CTypeCls.Sql_Ctype_Trans(New CourtTypeData With {.strOpr = "Add", .strCourtTypeName = TestDb.Unique("Court"),
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCourtTypeCode
+        Dim typeName = TestDb.Unique("Role")
+        Dim partyType = DAL.PartTypeCls.Sql_PartyType_Trans(New PartyTypeData With {.strOpr = "Add", .strP_Type_Name = typeName, .intCourtTypeCode = court,
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intP_Type_Code
+        Dim frm As New frmPartyTransfer With {.MyChildCourt = court, .strMyParentName = "Parent", .strMyChildName = "Child",
+            .lstparnt = New SerializableList(Of PartyData) From {New PartyData With {.intPartyCode = 1, .strPartyName = "P1"}, New PartyData With {.intPartyCode = 2, .strPartyName = "P2"}},
+            .lstchild = New SerializableList(Of PartyData)}
+        frm.Show()
+        ' (Mono's Controls.Find stops on a control of this screen, so its members are reached by name.)
+        Dim uc = TestDb.Member(Of UC_PartyTransfer)(frm, "UC_PartyTransfer1")
+
+        Raise(TestDb.Member(Of DataGridView)(uc, "dgvParent"), "OnCellContentClick", New DataGridViewCellEventArgs(0, 1))
+        TestDb.Member(Of ctrComboBox)(uc, "cboPartyType").SelectedValue = partyType
+        TestDb.Click(TestDb.Member(Of Control)(uc, "btnAddSelected"))
+        TestDb.Click(TestDb.Member(Of ctrSaveCancle)(uc, "CtrSaveCancle1").Controls.Find("btnSave", True)(0))
+
+        Dim moved = Assert.Single(frm.lstchild)
+        Assert.Equal({2L, partyType.Value}, {moved.intPartyCode.Value, moved.intPartyTypeCode.Value})
+        Assert.Equal({"P2", typeName}, {moved.strPartyName, moved.strPartyTypeName})
+        Assert.Equal(2, TestDb.Member(Of DataGridView)(uc, "dgvParent").Rows.Count)
+    End Sub
 End Class
