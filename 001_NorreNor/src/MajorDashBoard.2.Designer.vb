@@ -29,6 +29,7 @@ Partial Class MajorDashBoard
     Friend WithEvents tsmJury As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmCaseSubjects As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmPartyCasesType As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmPartyTypeDef As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmCaseType As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmCaseStatus As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GunaLabel30 As GunaLabel

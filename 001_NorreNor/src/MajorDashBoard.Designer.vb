@@ -77,6 +77,7 @@ Partial Class MajorDashBoard
         Me.tsmJury = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmCaseSubjects = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmPartyCasesType = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmPartyTypeDef = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmCaseType = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmCaseStatus = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmAddCustomField = New System.Windows.Forms.ToolStripMenuItem()
@@ -764,7 +765,7 @@ Partial Class MajorDashBoard
         Me.GunaCM_Cases.BackColor = System.Drawing.Color.White
         Me.GunaCM_Cases.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GunaCM_Cases.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.GunaCM_Cases.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmLocations, Me.tsmCourtType, Me.tsmCourtDegree, Me.tsmJudges, Me.tsmJury, Me.tsmCaseSubjects, Me.tsmPartyCasesType, Me.tsmCaseType, Me.tsmCaseStatus, Me.tsmAddCustomField})
+        Me.GunaCM_Cases.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmLocations, Me.tsmCourtType, Me.tsmCourtDegree, Me.tsmJudges, Me.tsmJury, Me.tsmCaseSubjects, Me.tsmPartyTypeDef, Me.tsmPartyCasesType, Me.tsmCaseType, Me.tsmCaseStatus, Me.tsmAddCustomField})
         Me.GunaCM_Cases.Name = "GunaCM_Users"
         Me.GunaCM_Cases.RenderStyle.ArrowColor = System.Drawing.Color.FromArgb(CType(CType(184, Byte), Integer), CType(CType(214, Byte), Integer), CType(CType(251, Byte), Integer))
         Me.GunaCM_Cases.RenderStyle.BorderColor = System.Drawing.Color.Gainsboro
@@ -820,6 +821,12 @@ Partial Class MajorDashBoard
         Me.tsmPartyCasesType.Name = "tsmPartyCasesType"
         Me.tsmPartyCasesType.Size = New System.Drawing.Size(166, 26)
         Me.tsmPartyCasesType.Text = "أطراف المحكمة"
+        '
+        'tsmPartyTypeDef
+        '
+        Me.tsmPartyTypeDef.Name = "tsmPartyTypeDef"
+        Me.tsmPartyTypeDef.Size = New System.Drawing.Size(166, 26)
+        Me.tsmPartyTypeDef.Text = "تعريف الأطراف"
         '
         'tsmCaseType
         '

@@ -426,6 +426,14 @@ Partial Public Class MajorDashBoard
         End If
     End Sub
 
+    Private Sub tsmPartyTypeDef_Click(sender As Object, e As EventArgs) Handles tsmPartyTypeDef.Click
+        If Not GlobalCls.IsOpenPartyTypeDef Then
+            GlobalCls.IsOpenPartyTypeDef = True
+            Dim PTypeDefForm As New frmPartyTypeDefinition
+            PTypeDefForm.ShowDialog()
+        End If
+    End Sub
+
     Private Sub tsmCaseType_Click(sender As Object, e As EventArgs) Handles tsmCaseType.Click
         If Not GlobalCls.IsOpenCaseType Then
             GlobalCls.IsOpenCaseType = True
