@@ -50,7 +50,7 @@ Partial Public Class frmParticipants
     Private _blnSucessOperation As Boolean
     Private _BlnIsLookUp As Boolean
     Private _ScreenUserType As ParticipantType
-    Private lstTempPaging As SerializableList(Of ParticipantData)
+    Private lstTempPaging As New SerializableList(Of ParticipantData)
     Private _PartyLawerType As ParticipantType
     Private _SearchFromDashBoard As SearchFromDashBoard
 
