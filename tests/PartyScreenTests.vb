@@ -1,0 +1,274 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Common
+Imports NorreNor
+Imports Xunit
+
+''' <summary>
+''' The parties screens as a user drives them: frmParticipants (opened from the main window's parties page, or as the
+''' party lookup of other screens), the company file and search and their setup lookups, and the party transfer.
+''' The screens opened with ShowDialog are driven from a timer while their modal loop runs, as a user would.
+''' </summary>
+Public Class PartyScreenTests
+    Implements IDisposable
+
+    Private failure As Exception
+
+    Public Sub New()
+        TestDb.UseTestDatabase()
+        TestDb.ShownMessages.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is BaseForm OrElse f.Name = "host").ToList()
+            frm.Close()
+        Next
+        TestDb.UseTestDatabase()
+    End Sub
+
+    ''' <summary>Runs act on the next T shown (a modal screen, waiting for its user), then closes it if act did not.</summary>
+    Private Sub WhenShown(Of T As Form)(act As Action(Of T))
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                 If frm Is Nothing Then Return
+                                 tmr.Stop()
+                                 Try
+                                     act(frm)
+                                 Catch ex As Exception
+                                     failure = ex
+                                 End Try
+                                 If Not frm.IsDisposed AndAlso frm.Visible Then frm.Close()
+                             End Sub
+        tmr.Start()
+    End Sub
+
+    ''' <summary>Clicks ctrl, which opens a modal screen that WhenShown drives; rethrows what failed there.</summary>
+    Private Sub ClickModal(ctrl As Control)
+        TestDb.Click(ctrl)
+        If failure IsNot Nothing Then Throw New Exception("on the modal screen", failure)
+    End Sub
+
+    ''' <summary>Runs act answering Yes to the program's questions (TestDb's answerer, which closes them unanswered, waits meanwhile).</summary>
+    Private Shared Sub AnsweringYes(act As Action)
+        Dim closer = CType(GetType(TestDb).GetField("answerer", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Timer)
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 For Each box In Application.OpenForms.OfType(Of frmMessageBox)().ToList()
+                                     TestDb.ShownMessages.Add(box.Controls.Find("lblMessage", True)(0).Text)
+                                     TestDb.Click(box.Controls.Find("btnYes", True)(0))
+                                 Next
+                             End Sub
+        closer.Stop()
+        tmr.Start()
+        Try
+            act()
+        Finally
+            tmr.Stop()
+            closer.Start()
+        End Try
+    End Sub
+
+    Private Shared Sub Raise(ctrl As Control, method As String, e As EventArgs)
+        ctrl.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctrl, {e})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function GridNames(frm As frmParticipants) As List(Of String)
+        Return TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, ParticipantData).strFullName).ToList()
+    End Function
+
+    ''' <summary>Searches as a user does: the search button (the screen may already be searching), the type, the name parts, then the save button (its caption is then "بحث").</summary>
+    Private Shared Sub Search(frm As frmParticipants, type As Globals.ParticipantType, first As String, Optional third As String = "")
+        If TestDb.Find(Of Control)(frm, "CtrEditDeleteAdd1").Enabled Then TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+        TestDb.Find(Of ctrComboBox)(frm, "cboParticipantType").SelectedValue = CLng(type)
+        TestDb.Find(Of Control)(frm, "txtFirstName").Text = first
+        TestDb.Find(Of Control)(frm, "txtThirdname").Text = third
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+    End Sub
+
+    ''' <summary>The screen's way to add: a search that finds no one offers to add the party typed (Yes), then save.</summary>
+    Private Shared Sub AddThroughSearch(frm As frmParticipants, type As Globals.ParticipantType, first As String, Optional family As String = "", Optional third As String = "")
+        AnsweringYes(Sub() Search(frm, type, first, third))
+        TestDb.Find(Of Control)(frm, "txtFamilyName").Text = family
+        TestDb.Find(Of Control)(frm, "txtMobOne").Text = "0790000000"
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+    End Sub
+
+    Private Shared Function Label(dash As Form, name As String) As Long
+        Return CLng(dash.Controls.Find(name, True)(0).Text)
+    End Function
+
+    Private Shared Function PartyCount() As Integer
+        Return DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Select"}).Count
+    End Function
+
+    <Fact>
+    Public Sub FromTheMainWindowAClientAndACompanyAreAddedCountedAndTheClientFoundByPartOfItsName()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim pageButton = TestDb.Find(Of Guna.UI2.WinForms.Guna2CircleButton)(dash, "btn_DB_Parties")
+        pageButton.Checked = True
+        Dim before = {Label(dash, "lbl_Party_All"), Label(dash, "lbl_Party_Client"), Label(dash, "lbl_Party_Comapny")}
+        Dim first = TestDb.Unique("Cl"), company = TestDb.Unique("Co")
+        Dim partySearch = TestDb.Find(Of Control)(dash, "btn_Party_Search")
+
+        WhenShown(Of frmParticipants)(Sub(f) AddThroughSearch(f, Globals.ParticipantType.Client, first, "Family"))
+        ClickModal(partySearch)
+        WhenShown(Of frmParticipants)(Sub(f) AddThroughSearch(f, Globals.ParticipantType.Company, company))
+        ClickModal(partySearch)
+        pageButton.Checked = False
+        pageButton.Checked = True
+
+        Assert.Equal({before(0) + 2, before(1) + 1, before(2) + 1}, {Label(dash, "lbl_Party_All"), Label(dash, "lbl_Party_Client"), Label(dash, "lbl_Party_Comapny")})
+        Dim found As List(Of String) = Nothing
+        WhenShown(Of frmParticipants)(Sub(f)
+                                          Search(f, Globals.ParticipantType.Client, first.Substring(3, 6))
+                                          found = GridNames(f)
+                                      End Sub)
+        ClickModal(partySearch)
+        Assert.Equal({first & " Family"}, found)
+        Assert.False(GlobalCls.IsOpenParticipant)
+    End Sub
+
+    <Fact>
+    Public Sub APartyWithoutAFirstNameIsRefusedWithTheProgramsMessage()
+        TestDb.OpenMainWindow()
+        Dim before = PartyCount()
+        Dim frm As New frmParticipants
+        frm.Show()
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btnAdd"))
+        TestDb.Find(Of ctrComboBox)(frm, "cboParticipantType").SelectedValue = CLng(Globals.ParticipantType.Client)
+        TestDb.Find(Of Control)(frm, "txtMobOne").Text = "0790000000"
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+
+        Assert.Equal(Dalvatra.RequiredField, Assert.Single(TestDb.ShownMessages))
+        Assert.Equal(before, PartyCount())
+    End Sub
+
+    <Fact>
+    Public Sub APartyWhoseFullNameAnotherHasIsRefusedByTheProcedure()
+        TestDb.OpenMainWindow()
+        Dim first = TestDb.Unique("Du")
+        DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = first, .strSecondName = "Same",
+            .intActive = 1, .intParticipantType = Globals.ParticipantType.Client, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        Dim frm As New frmParticipants
+        frm.Show()
+        ' Other name parts (the third, not the second), the same full name: the search finds no one, the procedure refuses it.
+        AddThroughSearch(frm, Globals.ParticipantType.Client, first, third:="Same")
+
+        Assert.Equal(Dalvatra.NameExists, TestDb.ShownMessages.Last())
+        Assert.Single(DAL.ParticipantCls.Sql_PartySearch_Trans(New ParticipantData With {.strOpr = "Search", .strFirstName = first, .intSrhPartytype = -1}))
+    End Sub
+
+    <Fact>
+    Public Sub ThePartyLookupHandsTheChosenPartyToItsCaller()
+        TestDb.OpenMainWindow()
+        Dim first = TestDb.Unique("Lk")
+        Dim code = DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = first, .strFamilyName = "Picked",
+            .intActive = 1, .intParticipantType = Globals.ParticipantType.Client, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode
+        Dim host As New Form With {.Name = "host"}
+        Dim lookup As New ctrUsersLookup With {.Name = "ctrPartyName"}
+        host.Controls.Add(lookup)
+        host.Show()
+
+        ChooseParty(host, Globals.ParticipantType.Client, first)
+
+        Assert.Equal(first & " Picked", TestDb.Find(Of Control)(lookup, "txtUserFullName").Text)
+        Assert.Equal(code, lookup.intParticipantId)
+        Assert.False(GlobalCls.IsOpenParticipant)
+    End Sub
+
+    <Fact>
+    Public Sub TheSetupListsAddTheNameTypedAndRefuseItTwice()
+        TestDb.OpenMainWindow()
+        Dim court = DAL.CTypeCls.Sql_Ctype_Trans(New CourtTypeData With {.strOpr = "Add", .strCourtTypeName = TestDb.Unique("Court"),
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCourtTypeCode
+        Dim name = TestDb.Unique("Set")
+        For Each frm As BaseForm In {New frmCompanyType, New frmCompanyStatus, New frmCompanyEstablish, New frmPartyType, New frmPartyTypeDefinition}
+            frm.Show()
+            For Each n In {1, 2}
+                TestDb.Click(TestDb.Find(Of Control)(frm, "btnAdd"))
+                TestDb.Find(Of Control)(frm, "txtName").Text = name
+                If TypeOf frm Is frmPartyType Then TestDb.Find(Of ctrComboBox)(frm, "cboCourtType").SelectedValue = court
+                If TypeOf frm Is frmPartyTypeDefinition Then TestDb.Find(Of ctrComboBox)(frm, "cboSide").SelectedValue = 1L
+                TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+            Next
+
+            Dim grid = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
+            Assert.Single(grid.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("colName").Value) = name)
+            Assert.Equal(Dalvatra.Exists, TestDb.ShownMessages.Last())
+            frm.Close()
+        Next
+        Assert.Equal(5, TestDb.ShownMessages.Count)
+    End Sub
+
+    ''' <summary>Chooses the party named through the party lookup box (ctrUsersLookup) of frm, as a user does.</summary>
+    Private Sub ChooseParty(frm As Form, type As Globals.ParticipantType, first As String)
+        WhenShown(Of frmParticipants)(Sub(f)
+                                          Search(f, type, first)
+                                          Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
+                                          grid.CurrentCell = grid.Rows(0).Cells(0)
+                                          Raise(grid, "OnDoubleClick", EventArgs.Empty)
+                                      End Sub)
+        ClickModal(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "ctrPartyName"), "btnOpen"))
+    End Sub
+
+    <Fact>
+    Public Sub ACompanySavedWithItsStatusAndTypeIsFoundByTheCompanySearch()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim statusName = TestDb.Unique("St"), name = TestDb.Unique("Comp")
+        Dim status = DAL.CCompanyStatusCls.Sql_CCompanyStatus_Trans(New CCompanyStatusData With {.strOpr = "Add", .strCCompanyStatusName = statusName,
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCCompanyStatusCode
+        Dim type = DAL.CCompanyTypeCls.Sql_CCompanyType_Trans(New CCompanyTypeData With {.strOpr = "Add", .strCCompanyTypeName = TestDb.Unique("Ty"),
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCCompanyTypeCode
+        Dim code = DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = name, .intActive = 1,
+            .intParticipantType = Globals.ParticipantType.Company, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode
+        Dim found As List(Of String) = Nothing
+
+        WhenShown(Of frmSearchCompany)(
+            Sub(s)
+                WhenShown(Of frmCompany)(Sub(c)
+                                             ChooseParty(c, Globals.ParticipantType.Company, name)
+                                             TestDb.Find(Of ctrComboBox)(c, "cboCompanyStatus").SelectedValue = status
+                                             TestDb.Find(Of ctrComboBox)(c, "cboCompanyType").SelectedValue = type
+                                             TestDb.Find(Of Control)(c, "txtCompanyTel").Text = "065000000"
+                                             TestDb.Click(TestDb.Find(Of Control)(c, "btnSave"))
+                                         End Sub)
+                ClickModal(TestDb.Find(Of Control)(s, "btnNewCompany"))
+                TestDb.Find(Of ctrComboBox)(s, "cboCompanyStatus").SelectedValue = status
+                TestDb.Click(TestDb.Find(Of Control)(s, "btnSearch"))
+                found = TestDb.Find(Of DataGridView)(s, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Select(
+                    Function(r) CStr(r.Cells("colCompanyName").Value) & "|" & CStr(r.Cells("colCompanyStatus").Value) & "|" & CStr(r.Cells("colCompanyTel").Value)).ToList()
+            End Sub)
+        ClickModal(TestDb.Find(Of Control)(dash, "btn_Party_Search_Comp"))
+
+        Assert.Equal({name & "|" & statusName & "|065000000"}, found)
+        Assert.Equal(type, DAL.CompanyCls.Sql_Company_GetByCompanyCode(CInt(code.Value)).Single().intCompanyType)
+    End Sub
+
+    <Fact>
+    Public Sub APartyTransferMovesTheTickedPartiesWithTheTypeChosen()
+        TestDb.OpenMainWindow()
+        Dim court = DAL.CTypeCls.Sql_Ctype_Trans(New CourtTypeData With {.strOpr = "Add", .strCourtTypeName = TestDb.Unique("Court"),
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCourtTypeCode
+        Dim typeName = TestDb.Unique("Role")
+        Dim partyType = DAL.PartTypeCls.Sql_PartyType_Trans(New PartyTypeData With {.strOpr = "Add", .strP_Type_Name = typeName, .intCourtTypeCode = court,
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intP_Type_Code
+        Dim frm As New frmPartyTransfer With {.MyChildCourt = court, .strMyParentName = "Parent", .strMyChildName = "Child",
+            .lstparnt = New SerializableList(Of PartyData) From {New PartyData With {.intPartyCode = 1, .strPartyName = "P1"}, New PartyData With {.intPartyCode = 2, .strPartyName = "P2"}},
+            .lstchild = New SerializableList(Of PartyData)}
+        frm.Show()
+        ' (Mono's Controls.Find stops on a control of this screen, so its members are reached by name.)
+        Dim uc = TestDb.Member(Of UC_PartyTransfer)(frm, "UC_PartyTransfer1")
+
+        Raise(TestDb.Member(Of DataGridView)(uc, "dgvParent"), "OnCellContentClick", New DataGridViewCellEventArgs(0, 1))
+        TestDb.Member(Of ctrComboBox)(uc, "cboPartyType").SelectedValue = partyType
+        TestDb.Click(TestDb.Member(Of Control)(uc, "btnAddSelected"))
+        TestDb.Click(TestDb.Member(Of ctrSaveCancle)(uc, "CtrSaveCancle1").Controls.Find("btnSave", True)(0))
+
+        Dim moved = Assert.Single(frm.lstchild)
+        Assert.Equal({2L, partyType.Value}, {moved.intPartyCode.Value, moved.intPartyTypeCode.Value})
+        Assert.Equal({"P2", typeName}, {moved.strPartyName, moved.strPartyTypeName})
+        Assert.Equal(2, TestDb.Member(Of DataGridView)(uc, "dgvParent").Rows.Count)
+    End Sub
+End Class
