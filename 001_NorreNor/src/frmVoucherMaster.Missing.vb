@@ -12,16 +12,26 @@ Partial Public Class frmVoucherMaster
 
     ''' <summary>The folder button shows only when the licence has the folder feature.</summary>
     Private Sub ManageLicenseType()
-        btnUP_Folder.Visible = GlobalCls.objLicenseAndFearturs IsNot Nothing AndAlso GlobalCls.objLicenseAndFearturs.FFolderSystem = 1
+        btnUP_Folder.Visible = GlobalCls.objLicenseAndFearturs IsNot Nothing AndAlso GlobalCls.objLicenseAndFearturs.FFolderSystem.GetValueOrDefault() = 1
     End Sub
 
-    ''' <summary>A posted voucher shows its issued mark and offers neither post nor delete; an
-    ''' unposted one the reverse.</summary>
+    ''' <summary>A voucher not yet made offers only its making; a made one its lines, files, alert, post and
+    ''' delete; a posted one shows its issued mark and offers its payments instead of post and delete.</summary>
     Private Sub ControlFormBehaviour(ByVal lst As SerializableList(Of VoucherMasteData))
-        Dim blnPosted As Boolean = lst IsNot Nothing AndAlso lst.Count > 0 AndAlso lst(0).blnPosted
+        Dim blnSaved As Boolean = lst IsNot Nothing AndAlso lst.Count > 0
+        Dim blnPosted As Boolean = blnSaved AndAlso lst(0).blnPosted
         picIssued.Visible = blnPosted
-        pnlIssue.Visible = Not blnPosted
-        pnlDelete.Visible = Not blnPosted
+        pnlCreatINV.Visible = Not blnSaved
+        pnlIssue.Visible = blnSaved AndAlso Not blnPosted
+        pnlDelete.Visible = blnSaved AndAlso Not blnPosted
+        pnlReceived.Visible = blnPosted
+        btn_I_Detail.Enabled = blnSaved
+        btn_I_Files.Enabled = blnSaved
+        btnAddAlert_Voucher.Enabled = blnSaved
+        btn_I_DeleteInv.Enabled = blnSaved AndAlso Not blnPosted
+        btn_I_Add_Payment.Enabled = blnPosted
+        btn_I_ReceivedAll.Enabled = blnPosted
+        CtrVoucherDetail1.Enabled = Not blnPosted
     End Sub
 
 End Class

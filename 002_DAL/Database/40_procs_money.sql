@@ -97,7 +97,7 @@ BEGIN
     CALL _Voucher_Status_MGT(NULL, pVoucherNo);
 END $$
 
--- Opr: Add/Insert (a new voucher; its number is made when none is sent, nothing is returned when the number
+-- Opr: Add/Insert (a new voucher; its number, when none is sent, is its V_Code (the favourites read it as a number); nothing is returned when the number
 -- is taken), Update, Post (IsPosted 1), Delete (VStatus 4), Select/Search or none (the vouchers of the number,
 -- type, party, related case or contract and finance year sent). Then the voucher with its totals.
 DROP PROCEDURE IF EXISTS _Voucher_Master_Operations $$
@@ -131,7 +131,7 @@ BEGIN
                     IFNULL(VAmountATD, 0), VNote, IFNULL(IsPosted, 0), FinCode, RelatedCode, RelatedCategoryCode, CreatedBy, NOW(),
                     IFNULL(LastUpdatedBy, CreatedBy), IFNULL(LastUpdatedDate, NOW()));
                 IF vNo IS NULL THEN
-                    SET vNo = CONCAT(YEAR(IFNULL(VDate, NOW())), '-', IFNULL(VType, 0), '-', LPAD(LAST_INSERT_ID(), 6, '0'));
+                    SET vNo = LAST_INSERT_ID();
                     UPDATE Voucher_Master m SET m.VoucherNo = vNo WHERE m.V_Code = LAST_INSERT_ID();
                 END IF;
                 CALL _Voucher_Total_Calc(vNo);
@@ -166,7 +166,7 @@ DROP PROCEDURE IF EXISTS _Voucher_Master_SrhByInvNo $$
 CREATE PROCEDURE _Voucher_Master_SrhByInvNo(IN Opr VARCHAR(50), IN VoucherNo VARCHAR(100), IN VType INT)
 BEGIN
     SELECT l.* FROM Voucher_Master_List l WHERE l.VoucherNo = VoucherNo AND (IFNULL(VType, 0) = 0 OR l.VType = VType);
-    SELECT d.*, c.Srv_Cat_Desc, s.Srv_Desc, GetCaseContractName(d.Related_Code, d.Cat_Related_Code) AS RelatedName
+    SELECT d.*, c.Srv_Cat_Desc, s.Srv_Desc, s.Acc_Code, GetCaseContractName(d.Related_Code, d.Cat_Related_Code) AS RelatedName
     FROM Voucher_Detail d
     JOIN Voucher_Master m ON m.VoucherNo = d.VoucherNo AND (IFNULL(VType, 0) = 0 OR m.VType = VType)
     LEFT JOIN Services s ON s.Srv_Sub_Code = d.Srv_Code
@@ -218,7 +218,7 @@ BEGIN
             CALL _Voucher_Total_Calc(vNo);
         END IF;
     END IF;
-    SELECT d.*, c.Srv_Cat_Desc, s.Srv_Desc, GetCaseContractName(d.Related_Code, d.Cat_Related_Code) AS RelatedName
+    SELECT d.*, c.Srv_Cat_Desc, s.Srv_Desc, s.Acc_Code, GetCaseContractName(d.Related_Code, d.Cat_Related_Code) AS RelatedName
     FROM Voucher_Detail d
     LEFT JOIN Services s ON s.Srv_Sub_Code = d.Srv_Code
     LEFT JOIN Services_Category c ON c.Srv_Code = s.Srv_Code

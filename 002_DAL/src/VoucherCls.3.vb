@@ -116,6 +116,7 @@ Partial Public Class VoucherCls
                 objVoucherDetailsData.intCalculateType = UtilConvertCls.intConvertToInt64(dr.Item("CalculateType"))
                 objVoucherDetailsData.intHours = UtilConvertCls.intConvertToInt64(dr.Item("IHours"))
                 objVoucherDetailsData.intMints = UtilConvertCls.intConvertToInt64(dr.Item("IMints"))
+                objVoucherDetailsData.intAccountCode = UtilConvertCls.intConvertToInt64(dr.Item("Acc_Code"))
                 ' The label comes from the code, not from a column, so it follows
                 ' GetServiceCalulateType's mapping.
                 objVoucherDetailsData.strCalculateType = GetServiceCalulateType(objVoucherDetailsData.intCalculateType)
@@ -250,6 +251,7 @@ Partial Public Class VoucherCls
                 objVoucherDetailsData.strCalculateType = GetServiceCalulateType(objVoucherDetailsData.intCalculateType)
                 objVoucherDetailsData.intHours = UtilConvertCls.intConvertToInt64(dr.Item("IHours"))
                 objVoucherDetailsData.intMints = UtilConvertCls.intConvertToInt64(dr.Item("IMints"))
+                objVoucherDetailsData.intAccountCode = UtilConvertCls.intConvertToInt64(dr.Item("Acc_Code"))
                 lstData.Add(objVoucherDetailsData)
             End While
             ' Finally still runs after this Return, so the connection is closed before the list

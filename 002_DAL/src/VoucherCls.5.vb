@@ -13,15 +13,19 @@ Partial Public Class VoucherCls
     ''' </summary>
     Public Shared Function Sql_TRAN_Detail_Trans_CommitRoll(ByVal objSendTransDetailData As Common.TransDetailData, ByVal SQLCon As SqlConnection, ByVal SQLCmd As SqlCommand, ByVal MyTransaction As SqlTransaction, ByRef IsSuccess As Boolean) As Common.SerializableList(Of Common.TransDetailData)
 
-        ' Setting ConnectionString throws on an open connection, so the caller must pass SQLCon
-        ' closed. It is opened below and always closed again in Finally.
-        SQLCon.ConnectionString = Common.GlobalCls.objLicenseAndFearturs.ConnString
+        ' The caller's connection is used as it is (TransService passes it open, inside its
+        ' transaction); only a closed one is opened here.
         Dim ds As New DataSet
         Dim ListTable As New Common.SerializableList(Of Common.TransDetailData)({"intTransCode", "intSerialCode"})
 
         Try
-            SQLCon.Open()
+            If SQLCon.State <> ConnectionState.Open Then
+                SQLCon.ConnectionString = Common.GlobalCls.objLicenseAndFearturs.ConnString
+                SQLCon.Open()
+            End If
 
+            SQLCmd.Transaction = MyTransaction
+            SQLCmd.Parameters.Clear()
             SQLCmd.CommandText = "_TransDetail_Operations"
             SQLCmd.CommandType = CommandType.StoredProcedure
             SQLCmd.Connection = SQLCon
@@ -43,8 +47,7 @@ Partial Public Class VoucherCls
             SQLCmd.Parameters("@Acc_Code").Value = Common.UtilConvertCls.objConvertToDBValue(objSendTransDetailData.intAccountCode)
 
             Dim DA As New SqlDataAdapter(SQLCmd)
-            ' Fill leaves an already open connection open, so the Finally block below is what
-            ' closes it.
+            ' Fill leaves an already open connection open, so the caller's transaction goes on.
             DA.Fill(ds)
             ' If the procedure returns no result set, Tables(0) throws and the failure path runs.
             ' A result set with zero rows gives an empty list and still counts as success.
@@ -72,8 +75,6 @@ Partial Public Class VoucherCls
             ' On failure the result is Nothing, not an empty list, so callers must check for
             ' Nothing as well as IsSuccess.
             Sql_TRAN_Detail_Trans_CommitRoll = Nothing
-        Finally
-            SQLCon.Close()
         End Try
 
     End Function

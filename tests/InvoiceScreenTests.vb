@@ -1,0 +1,146 @@
+Imports System.Reflection
+Imports Common
+Imports DAL
+Imports NorreNor
+Imports Xunit
+
+''' <summary>
+''' The invoice screens as a user drives them: a voucher made from the main window's bills menu (its party from
+''' the party lookup, its lines in the line editor, discount and tax), posted with its journal entry and found by
+''' the voucher search; the client invoices and the subscriptions saved and read back. The screens open modally,
+''' so each test works in them while they are shown (WhileOpen).
+''' </summary>
+Public Class InvoiceScreenTests
+    Implements IDisposable
+
+    Private Const User As Long = 1
+
+    Public Sub New()
+        TestDb.UseTestDatabase()
+        TestDb.ShownMessages.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard).ToList()
+            frm.Close()
+        Next
+    End Sub
+
+    ''' <summary>Runs open (which shows a T modally) and, while that T is shown, work on it; then closes it.</summary>
+    Private Shared Sub WhileOpen(Of T As Form)(open As Action, work As Action(Of T))
+        Dim failure As Exception = Nothing
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                 If frm Is Nothing Then Return
+                                 tmr.Stop()
+                                 Try
+                                     work(frm)
+                                 Catch ex As Exception
+                                     failure = ex
+                                 End Try
+                                 frm.Close()
+                             End Sub
+        tmr.Start()
+        open()
+        tmr.Dispose()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Private Shared Function NewParty() As ParticipantData
+        Return ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
+            .strFamilyName = "Invoice", .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
+    End Function
+
+    ''' <summary>Chooses the party as the party lookup hands it back (its screen is the parties issue's).</summary>
+    Private Shared Sub ChooseParty(lookup As ctrUsersLookup, party As ParticipantData)
+        GetType(ctrUsersLookup).GetMethod("CtrScreenOpener1_ShowDailogClosed", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(lookup, {ctrScreenOpener.LookupEnum.Participant, party, New SerializableList(Of ParticipantData) From {party}})
+    End Sub
+
+    Private Shared Sub AddLine(frm As frmVoucherMaster, service As Long, quantity As String, price As String)
+        Dim lines = Ctl(Of ctrVoucherDetail)(frm, "CtrVoucherDetail1")
+        TestDb.Find(Of ctrComboBox)(lines, "cboService").SelectedValue = service
+        TestDb.Find(Of TextBox)(lines, "txtQuantity").Text = quantity
+        TestDb.Find(Of TextBox)(lines, "txtPrice").Text = price
+        TestDb.Click(TestDb.Find(Of Button)(lines, "btnAddLine"))
+    End Sub
+
+    ''' <summary>A control of a voucher screen by its designer name (Controls.Find stops under Mono at the files
+    ''' tab's label of no name).</summary>
+    Private Shared Function Ctl(Of T)(frm As Form, name As String) As T
+        Return TestDb.Member(Of T)(frm, name)
+    End Function
+
+    Private Shared Function Text(frm As Form, name As String) As String
+        Return Ctl(Of Control)(frm, name).Text
+    End Function
+
+    ''' <summary>The journal lines (debit, credit) of the voucher's entries.</summary>
+    Private Shared Function Journal(voucherNo As String) As List(Of Tuple(Of Decimal, Decimal))
+        Dim lst As New List(Of Tuple(Of Decimal, Decimal))
+        Using con As New SqlClient.SqlConnection(TestDb.ConnString)
+            con.Open()
+            Dim cmd As New SqlClient.SqlCommand("SELECT d.Debit, d.Credit FROM TransMaster m JOIN TransDetail d ON d.Trans_Code = m.Trans_Code WHERE m.VPCode = '" &
+                                                CLng(voucherNo) & "' ORDER BY d.SerialCode", con)
+            Using rd = cmd.ExecuteReader()
+                While rd.Read()
+                    lst.Add(Tuple.Create(CDec(rd(0)), CDec(rd(1))))
+                End While
+            End Using
+        End Using
+        Return lst
+    End Function
+
+    <Fact>
+    Public Sub ASalesInvoiceOfTwoLinesIsSavedPostedAndFoundFromTheMainWindow()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim party = NewParty()
+        Dim service = VoucherCls.Sql_Service_Trans(New ServiceData With {.strOpr = "Add", .intServiceCode = Globals.ServicesCategory.IncomeServices,
+            .strServiceName = TestDb.Unique("Advice"), .intCalcutalte_Type = 1, .dblValue = 100, .intActive = 1, .intCreatedBy = User}).Single().intSubCode.Value
+        Dim tax = VoucherCls.Sql_Tax_Trans(New TaxData With {.strOpr = "Add", .strTaxName = TestDb.Unique("VAT"), .dblTaxValue = 5,
+            .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single().intTaxCode
+        Dim no As String = Nothing
+
+        WhileOpen(Of frmVoucherMaster)(
+            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmAdd_INV").PerformClick(),
+            Sub(frm)
+                ChooseParty(Ctl(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
+                Ctl(Of ctrComboBox)(frm, "cboDiscType").SelectedValue = 2L
+                Ctl(Of ctrTextBox)(frm, "txtDiscount").Text = "10"
+                Ctl(Of ctrComboBox)(frm, "cboTax").SelectedValue = tax
+                TestDb.Click(Ctl(Of Control)(frm, "btnCreateInvoice"))
+                no = Text(frm, "txtCInvoiceNo")
+                AddLine(frm, service, "1", "100")
+                AddLine(frm, service, "2", "50")
+
+                Assert.Equal({"200", "20", "9", "189"}, {Text(frm, "txtAmountBTD"), Text(frm, "txtDiscountAmount"), Text(frm, "txtTaxAmount"), Text(frm, "txtFinalAmount")})
+                Assert.Equal(DAL.TafqeetCls.MoneyTafqeet("189"), TestDb.Member(Of ToolTip)(frm, "TTip").GetToolTip(Ctl(Of Control)(frm, "txtFinalAmount")))
+                TestDb.Click(Ctl(Of Control)(frm, "btnPost"))
+                Assert.True(Ctl(Of PictureBox)(frm, "picIssued").Visible)
+            End Sub)
+
+        Assert.Empty(TestDb.ShownMessages)
+        Assert.False(GlobalCls.IsOpenInvoiceMaster_INV)
+        Dim saved As New VoucherMasteData With {.strVoucherNo = no}
+        VoucherCls.Sql_InvoicMaster_GetDetails(saved, Nothing, Nothing)
+        Assert.Equal({CLng(Globals.VoucherTypes.SaleInvoice), party.intParticipantCode.Value}, {saved.intVoucherType.Value, saved.intPartyCode.Value})
+        Assert.True(saved.blnPosted)
+        ' The entry: the voucher's amount debited, each line's credited.
+        Assert.Equal({Tuple.Create(189D, 0D), Tuple.Create(0D, 100D), Tuple.Create(0D, 100D)}, Journal(no))
+
+        ' The money page's total opens the voucher search on the vouchers of the last years; a double-click opens it.
+        WhileOpen(Of frmSearchVoucher)(
+            Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "lbl_Money_Total")),
+            Sub(search)
+                Dim grid = TestDb.Member(Of Syncfusion.WinForms.DataGrid.SfDataGrid)(search, "dgvExecutionMethod")
+                Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, VoucherMasteData).strVoucherNo = no)
+                Assert.Equal(189.0, CType(row.DataBoundItem, VoucherMasteData).dblAmountATD.Value)
+                WhileOpen(Of frmVoucherMaster)(
+                    Sub() grid.GetType().GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, row.Index)}),
+                    Sub(frm) Assert.Equal({no, "189"}, {Text(frm, "txtCInvoiceNo"), Text(frm, "txtFinalAmount")}))
+            End Sub)
+        Assert.False(GlobalCls.IsOpenInvoiceSearch)
+    End Sub
+
+End Class
