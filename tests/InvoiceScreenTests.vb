@@ -143,4 +143,40 @@ Public Class InvoiceScreenTests
         Assert.False(GlobalCls.IsOpenInvoiceSearch)
     End Sub
 
+    <Fact>
+    Public Sub APurchaseInvoiceAndACollectionNoticeSaveAsTheirTypes()
+        Dim dash = TestDb.OpenMainWindow()
+        For Each item In {Tuple.Create("tsmAdd_Buy_INV", Globals.VoucherTypes.PurchaseInvoice, "فاتورة شراء"),
+                          Tuple.Create("tsmAdd_Collect_INV", Globals.VoucherTypes.InvoiceNote, "إشعار تحصيل")}
+            Dim party = NewParty()
+            Dim no As String = Nothing
+            WhileOpen(Of frmVoucherMaster)(
+                Sub() TestDb.Member(Of ToolStripMenuItem)(dash, item.Item1).PerformClick(),
+                Sub(frm)
+                    Assert.Equal(item.Item3, Text(frm, "lblTitleLabel"))
+                    ChooseParty(Ctl(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
+                    TestDb.Click(Ctl(Of Control)(frm, "btnCreateInvoice"))
+                    no = Text(frm, "txtCInvoiceNo")
+                End Sub)
+            Dim saved As New VoucherMasteData With {.strVoucherNo = no}
+            VoucherCls.Sql_InvoicMaster_GetDetails(saved, Nothing, Nothing)
+            Assert.Equal({CLng(item.Item2), party.intParticipantCode.Value}, {saved.intVoucherType.Value, saved.intPartyCode.Value})
+        Next
+        Assert.False(GlobalCls.IsOpenInvoiceMaster_Buy OrElse GlobalCls.IsOpenInvoiceMaster_Notice)
+    End Sub
+
+    <Fact>
+    Public Sub AnInvoiceWithNoPartyIsRefusedWithTheProgramsMessage()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim before = VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Select", .intVoucherType = Globals.VoucherTypes.SaleInvoice}).Count
+        WhileOpen(Of frmVoucherMaster)(
+            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmAdd_INV").PerformClick(),
+            Sub(frm)
+                TestDb.Click(Ctl(Of Control)(frm, "btnCreateInvoice"))
+                Assert.Equal("", Text(frm, "txtCInvoiceNo"))
+            End Sub)
+        Assert.Equal("هذا الحقل إلزامي", Assert.Single(TestDb.ShownMessages))
+        Assert.Equal(before, VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Select", .intVoucherType = Globals.VoucherTypes.SaleInvoice}).Count)
+    End Sub
+
 End Class

@@ -3124,7 +3124,6 @@ Partial Class MajorDashBoard
         '
         'tsmAdd_Buy_INV
         '
-        Me.tsmAdd_Buy_INV.Enabled = False
         Me.tsmAdd_Buy_INV.Font = New System.Drawing.Font("Tahoma", 9.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Strikeout), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tsmAdd_Buy_INV.Name = "tsmAdd_Buy_INV"
         Me.tsmAdd_Buy_INV.Size = New System.Drawing.Size(191, 26)
@@ -3132,7 +3131,6 @@ Partial Class MajorDashBoard
         '
         'tsmAdd_Collect_INV
         '
-        Me.tsmAdd_Collect_INV.Enabled = False
         Me.tsmAdd_Collect_INV.Font = New System.Drawing.Font("Tahoma", 9.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Strikeout), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tsmAdd_Collect_INV.Name = "tsmAdd_Collect_INV"
         Me.tsmAdd_Collect_INV.Size = New System.Drawing.Size(191, 26)
