@@ -166,6 +166,43 @@ Public Class InvoiceScreenTests
     End Sub
 
     <Fact>
+    Public Sub AClientInvoiceIsAddedAndBillsAFeeOfTheClientAsItsLine()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim party = NewParty()
+        Dim name = TestDb.Unique("Bill")
+        CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = 300,
+            .intPartyCode = party.intParticipantCode, .dtmDueDate = Date.Today, .IsFee = 1, .intCreatedBy = User, .intLastUpdatedBy = User})
+
+        WhileOpen(Of frmCInvoiceMaster)(
+            Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "GunaAdvenceButton12")),
+            Sub(frm)
+                ChooseParty(Ctl(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
+                TestDb.Click(Ctl(Of Control)(frm, "btnGetCase"))
+                TestDb.Click(TestDb.Find(Of Control)(Ctl(Of Control)(frm, "CtrEditDeleteAdd1"), "btnAdd"))
+                Ctl(Of Control)(frm, "txtInvoiceName").Text = name
+                TestDb.Click(TestDb.Find(Of Control)(Ctl(Of Control)(frm, "CtrSaveCancle1"), "btnSave"))
+                Dim grid = Ctl(Of DataGridView)(frm, "dgvExecutionMethod")
+                Assert.Equal(name, CType(grid.Rows.Cast(Of DataGridViewRow)().Single().DataBoundItem, InvoiceMasteData).strInvoiceName)
+                grid.Rows(0).Selected = True
+                ' A double-click opens its lines: the client's fee added, "موافق" gives the total back.
+                WhileOpen(Of frmCInvoiceDetail)(
+                    Sub() grid.GetType().GetMethod("OnCellMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid,
+                              {New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))}),
+                    Sub(detail)
+                        TestDb.Click(TestDb.Find(Of Control)(detail, "btnAddItem"))
+                        Assert.Equal("300", Text(detail, "lblTotal"))
+                        TestDb.Click(TestDb.Find(Of Control)(detail, "btnOK"))
+                    End Sub)
+                Assert.Equal(300.0, CType(grid.Rows(0).DataBoundItem, InvoiceMasteData).dblInvoiceFee.Value)
+            End Sub)
+
+        Dim saved = InvoiceMasterCls.Sql_InvoicMaster_Search(New InvoiceMasteData With {.intPartyCode = party.intParticipantCode, .intInvoiceType = 0}).Single()
+        Assert.Equal({name, "300"}, {saved.strInvoiceName, CStr(saved.dblInvoiceFee)})
+        Assert.Single(InvoiceMasterCls.Sql_InvoicDetail_Trans(New InvoiceDetailsData With {.strOpr = "Select", .strInvoiceNo = saved.strInvoiceNo}))
+        Assert.Empty(TestDb.ShownMessages)
+    End Sub
+
+    <Fact>
     Public Sub AnInvoiceWithNoPartyIsRefusedWithTheProgramsMessage()
         Dim dash = TestDb.OpenMainWindow()
         Dim before = VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Select", .intVoucherType = Globals.VoucherTypes.SaleInvoice}).Count

@@ -740,6 +740,15 @@ Partial Public Class MajorDashBoard
         End If
     End Sub
 
+    ''' <summary>"الفواتير" under the fees box: the client invoices that bill the fees (nothing else opens them).</summary>
+    Private Sub GunaAdvenceButton12_Click(sender As Object, e As EventArgs) Handles GunaAdvenceButton12.Click
+        If GlobalCls.IsOpenInvoiceMaster_INV = False Then
+            GlobalCls.IsOpenInvoiceMaster_INV = True
+            Dim ClientInvoiceForm As New frmCInvoiceMaster With {.intInvoiceType = 0}
+            ClientInvoiceForm.ShowDialog()
+        End If
+    End Sub
+
     Private Sub tsmAddRecievable_Click(sender As Object, e As EventArgs) Handles tsmAddRecievable.Click
         If GlobalCls.IsOpenReceives = False Then
             GlobalCls.IsOpenReceives = True
