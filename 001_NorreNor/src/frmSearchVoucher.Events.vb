@@ -3,7 +3,8 @@ Imports Common.Globals
 
 ' frmSearchVoucher's handlers for the events its files declare: the vouchers of the filters (or of the main
 ' window's money bucket, enumSearchFromDash) in the grid, a row opened in its screen or, as a lookup, handed
-' back. Left unjoined on purpose: pnlMybnt.Click (the panel only holds the search button).
+' back. Left unjoined on purpose: pnlMybnt.Click (the panel only holds the search button); GPB_PrintPDF and
+' GPD_PrintExcel wait for the grid export of the reports' part.
 Partial Public Class frmSearchVoucher
 
     Private Sub frmSearchVoucher_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -96,6 +97,13 @@ Partial Public Class frmSearchVoucher
             InvoiceForm = New frmVoucherMaster With {.BlnIsLookUp = True, .strSendVoucherNo = obj.strVoucherNo, .intInvoiceType = obj.intVoucherType}
             InvoiceForm.ShowDialog()
         End If
+    End Sub
+
+    ''' <summary>The printing buttons print the vouchers found (the report itself is the reports' part).</summary>
+    Private Sub CtrOpenReport1_btnOpenFrom(sender As Object, e As EventArgs) Handles CtrOpenReport1.btnOpenFrom, CtrOpenReport2.btnOpenFrom, CtrOpenReport3.btnOpenFrom
+        Dim ctrReport As ctrOpenReport = If(CtrOpenReport2.Contains(sender), CtrOpenReport2, If(CtrOpenReport3.Contains(sender), CtrOpenReport3, CtrOpenReport1))
+        ctrReport.lstInvoicesData = lstCompanyData
+        ctrReport.ScreenLookupType = ctrOpenReport.LookupEnum.Invoices
     End Sub
 
     ''' <summary>The case or work of the chosen kind, through the screen opener's lookup ("..." opens it too).</summary>
