@@ -14,41 +14,17 @@ Imports Xunit
 Public Class CaseSearchScreenTests
     Implements IDisposable
 
-    Private Shared failure As Exception
-
     Public Sub New()
         TestDb.UseTestDatabase()
         GlobalCls.IsOpenSearchCase = False
         GlobalCls.IsOpenSearchCase_Popup = False
         GlobalCls.IsOpenCase = False
-        failure = Nothing
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmSearchCases).ToList()
             frm.Close()
         Next
-    End Sub
-
-    ''' <summary>Runs act on the form of type T once it shows, then closes it (a failure is kept for Rethrow).</summary>
-    Private Shared Sub WhenShown(Of T As Form)(act As Action(Of T))
-        Dim tmr As New Timer With {.Interval = 100}
-        AddHandler tmr.Tick, Sub()
-                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                 If frm Is Nothing Then Return
-                                 tmr.Stop()
-                                 Try
-                                     act(frm)
-                                 Catch ex As Exception
-                                     If failure Is Nothing Then failure = ex
-                                 End Try
-                                 If frm.Visible Then frm.Close()
-                             End Sub
-        tmr.Start()
-    End Sub
-
-    Private Shared Sub Rethrow()
-        If failure IsNot Nothing Then Throw New Exception("on the screen", failure)
     End Sub
 
     Private Shared Function NewCase(Optional closed As Long = 0, Optional desc As String = Nothing, Optional monthsAgo As Integer = 0) As Long
@@ -101,12 +77,12 @@ Public Class CaseSearchScreenTests
         Dim dash = TestDb.OpenMainWindow()
         Dim lists As New Dictionary(Of String, List(Of Long)), counts As New Dictionary(Of String, String)
         For Each btn In {"btn_Case_Srh_All", "btn_Case_Srh_Closed", "btn_Case_Srh_Running", "btn_Home_Srh_ThisMON"}
-            WhenShown(Of frmSearchCases)(Sub(frm)
+            TestDb.WhenShown(Of frmSearchCases)(Sub(frm)
                                              lists(btn) = Found(frm)
                                              counts(btn) = TestDb.Find(Of Label)(frm, "lblCount").Text
                                          End Sub)
             TestDb.Click(TestDb.Find(Of Control)(dash, btn))
-            Rethrow()
+            TestDb.Rethrow()
             Assert.False(GlobalCls.IsOpenSearchCase)
             Assert.Equal("No of Records: " & lists(btn).Count, counts(btn))
         Next
@@ -132,17 +108,17 @@ Public Class CaseSearchScreenTests
         NewCase()
         Dim dash = TestDb.OpenMainWindow()
         Dim rows As List(Of Long) = Nothing, opened As Long? = Nothing
-        WhenShown(Of frmSearchCases)(Sub(frm)
+        TestDb.WhenShown(Of frmSearchCases)(Sub(frm)
                                          ShowTab(frm, "TabPage2")
                                          TestDb.Find(Of Control)(frm, "txtFirstName").Text = party.strFirstName
                                          TestDb.Find(Of Control)(frm, "txtFamilyName").Text = party.strFamilyName
                                          TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
                                          rows = Shown(frm)
-                                         WhenShown(Of frmCase)(Sub(c) opened = c.intCaseCode_Sened)
+                                         TestDb.WhenShown(Of frmCase)(Sub(c) opened = c.intCaseCode_Sened)
                                          DoubleClickRow(frm, 1)
                                      End Sub)
         TestDb.Click(TestDb.Find(Of Control)(dash, "btn_Case_Srh_All"))
-        Rethrow()
+        TestDb.Rethrow()
         Assert.Equal({second, first}, rows)
         Assert.Equal(first, opened)
         Assert.False(GlobalCls.IsOpenCase)
@@ -207,13 +183,13 @@ Public Class CaseSearchScreenTests
             host.Show()
             Dim handed As BaseData = Nothing
             AddHandler opener.ShowDailogClosed, Sub(kind, obj, lst) handed = obj
-            WhenShown(Of frmSearchCases_PopupV2)(Sub(frm)
+            TestDb.WhenShown(Of frmSearchCases_PopupV2)(Sub(frm)
                                                      TestDb.Find(Of CaseSRH)(frm, "ctrCaseNoCreate").strCaseSerial = serial.ToString
                                                      TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
                                                      DoubleClickRow(frm, 0)
                                                  End Sub)
             opener.ScreenLookupType = ctrScreenOpener.LookupEnum.CaseSearchPopup
-            Rethrow()
+            TestDb.Rethrow()
             Assert.Equal(chosen, CType(handed, CaseData).intCaseCode)
             Assert.False(GlobalCls.IsOpenSearchCase_Popup)
         End Using

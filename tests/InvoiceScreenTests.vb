@@ -28,23 +28,9 @@ Public Class InvoiceScreenTests
 
     ''' <summary>Runs open (which shows a T modally) and, while that T is shown, work on it; then closes it.</summary>
     Private Shared Sub WhileOpen(Of T As Form)(open As Action, work As Action(Of T))
-        Dim failure As Exception = Nothing
-        Dim tmr As New Timer With {.Interval = 100}
-        AddHandler tmr.Tick, Sub()
-                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                 If frm Is Nothing Then Return
-                                 tmr.Stop()
-                                 Try
-                                     work(frm)
-                                 Catch ex As Exception
-                                     failure = ex
-                                 End Try
-                                 frm.Close()
-                             End Sub
-        tmr.Start()
+        TestDb.WhenShown(work)
         open()
-        tmr.Dispose()
-        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        TestDb.Rethrow()
     End Sub
 
     Private Shared Function NewParty() As ParticipantData

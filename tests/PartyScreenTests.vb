@@ -12,8 +12,6 @@ Imports Xunit
 Public Class PartyScreenTests
     Implements IDisposable
 
-    Private failure As Exception
-
     Public Sub New()
         TestDb.UseTestDatabase()
         TestDb.ShownMessages.Clear()
@@ -24,49 +22,6 @@ Public Class PartyScreenTests
             frm.Close()
         Next
         TestDb.UseTestDatabase()
-    End Sub
-
-    ''' <summary>Runs act on the next T shown (a modal screen, waiting for its user), then closes it if act did not.</summary>
-    Private Sub WhenShown(Of T As Form)(act As Action(Of T))
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                 If frm Is Nothing Then Return
-                                 tmr.Stop()
-                                 Try
-                                     act(frm)
-                                 Catch ex As Exception
-                                     failure = ex
-                                 End Try
-                                 If Not frm.IsDisposed AndAlso frm.Visible Then frm.Close()
-                             End Sub
-        tmr.Start()
-    End Sub
-
-    ''' <summary>Clicks ctrl, which opens a modal screen that WhenShown drives; rethrows what failed there.</summary>
-    Private Sub ClickModal(ctrl As Control)
-        TestDb.Click(ctrl)
-        If failure IsNot Nothing Then Throw New Exception("on the modal screen", failure)
-    End Sub
-
-    ''' <summary>Runs act answering Yes to the program's questions (TestDb's answerer, which closes them unanswered, waits meanwhile).</summary>
-    Private Shared Sub AnsweringYes(act As Action)
-        Dim closer = CType(GetType(TestDb).GetField("answerer", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Timer)
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 For Each box In Application.OpenForms.OfType(Of frmMessageBox)().ToList()
-                                     TestDb.ShownMessages.Add(box.Controls.Find("lblMessage", True)(0).Text)
-                                     TestDb.Click(box.Controls.Find("btnYes", True)(0))
-                                 Next
-                             End Sub
-        closer.Stop()
-        tmr.Start()
-        Try
-            act()
-        Finally
-            tmr.Stop()
-            closer.Start()
-        End Try
     End Sub
 
     Private Shared Sub Raise(ctrl As Control, method As String, e As EventArgs)
@@ -89,7 +44,9 @@ Public Class PartyScreenTests
 
     ''' <summary>The screen's way to add: a search that finds no one offers to add the party typed (Yes), then save.</summary>
     Private Shared Sub AddThroughSearch(frm As frmParticipants, type As Globals.ParticipantType, first As String, Optional family As String = "", Optional third As String = "")
-        AnsweringYes(Sub() Search(frm, type, first, third))
+        TestDb.AnswerYes = True
+        Search(frm, type, first, third)
+        TestDb.AnswerYes = False
         TestDb.Find(Of Control)(frm, "txtFamilyName").Text = family
         TestDb.Find(Of Control)(frm, "txtMobOne").Text = "0790000000"
         TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
@@ -112,20 +69,20 @@ Public Class PartyScreenTests
         Dim first = TestDb.Unique("Cl"), company = TestDb.Unique("Co")
         Dim partySearch = TestDb.Find(Of Control)(dash, "btn_Party_Search")
 
-        WhenShown(Of frmParticipants)(Sub(f) AddThroughSearch(f, Globals.ParticipantType.Client, first, "Family"))
-        ClickModal(partySearch)
-        WhenShown(Of frmParticipants)(Sub(f) AddThroughSearch(f, Globals.ParticipantType.Company, company))
-        ClickModal(partySearch)
+        TestDb.WhenShown(Of frmParticipants)(Sub(f) AddThroughSearch(f, Globals.ParticipantType.Client, first, "Family"))
+        TestDb.ClickModal(partySearch)
+        TestDb.WhenShown(Of frmParticipants)(Sub(f) AddThroughSearch(f, Globals.ParticipantType.Company, company))
+        TestDb.ClickModal(partySearch)
         pageButton.Checked = False
         pageButton.Checked = True
 
         Assert.Equal({before(0) + 2, before(1) + 1, before(2) + 1}, {Label(dash, "lbl_Party_All"), Label(dash, "lbl_Party_Client"), Label(dash, "lbl_Party_Comapny")})
         Dim found As List(Of String) = Nothing
-        WhenShown(Of frmParticipants)(Sub(f)
+        TestDb.WhenShown(Of frmParticipants)(Sub(f)
                                           Search(f, Globals.ParticipantType.Client, first.Substring(3, 6))
                                           found = GridNames(f)
                                       End Sub)
-        ClickModal(partySearch)
+        TestDb.ClickModal(partySearch)
         Assert.Equal({first & " Family"}, found)
         Assert.False(GlobalCls.IsOpenParticipant)
     End Sub
@@ -204,13 +161,13 @@ Public Class PartyScreenTests
 
     ''' <summary>Chooses the party named through the party lookup box (ctrUsersLookup) of frm, as a user does.</summary>
     Private Sub ChooseParty(frm As Form, type As Globals.ParticipantType, first As String)
-        WhenShown(Of frmParticipants)(Sub(f)
+        TestDb.WhenShown(Of frmParticipants)(Sub(f)
                                           Search(f, type, first)
                                           Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
                                           grid.CurrentCell = grid.Rows(0).Cells(0)
                                           Raise(grid, "OnDoubleClick", EventArgs.Empty)
                                       End Sub)
-        ClickModal(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "ctrPartyName"), "btnOpen"))
+        TestDb.ClickModal(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "ctrPartyName"), "btnOpen"))
     End Sub
 
     <Fact>
@@ -225,22 +182,22 @@ Public Class PartyScreenTests
             .intParticipantType = Globals.ParticipantType.Company, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode
         Dim found As List(Of String) = Nothing
 
-        WhenShown(Of frmSearchCompany)(
+        TestDb.WhenShown(Of frmSearchCompany)(
             Sub(s)
-                WhenShown(Of frmCompany)(Sub(c)
+                TestDb.WhenShown(Of frmCompany)(Sub(c)
                                              ChooseParty(c, Globals.ParticipantType.Company, name)
                                              TestDb.Find(Of ctrComboBox)(c, "cboCompanyStatus").SelectedValue = status
                                              TestDb.Find(Of ctrComboBox)(c, "cboCompanyType").SelectedValue = type
                                              TestDb.Find(Of Control)(c, "txtCompanyTel").Text = "065000000"
                                              TestDb.Click(TestDb.Find(Of Control)(c, "btnSave"))
                                          End Sub)
-                ClickModal(TestDb.Find(Of Control)(s, "btnNewCompany"))
+                TestDb.ClickModal(TestDb.Find(Of Control)(s, "btnNewCompany"))
                 TestDb.Find(Of ctrComboBox)(s, "cboCompanyStatus").SelectedValue = status
                 TestDb.Click(TestDb.Find(Of Control)(s, "btnSearch"))
                 found = TestDb.Find(Of DataGridView)(s, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Select(
                     Function(r) CStr(r.Cells("colCompanyName").Value) & "|" & CStr(r.Cells("colCompanyStatus").Value) & "|" & CStr(r.Cells("colCompanyTel").Value)).ToList()
             End Sub)
-        ClickModal(TestDb.Find(Of Control)(dash, "btn_Party_Search_Comp"))
+        TestDb.ClickModal(TestDb.Find(Of Control)(dash, "btn_Party_Search_Comp"))
 
         Assert.Equal({name & "|" & statusName & "|065000000"}, found)
         Assert.Equal(type, DAL.CompanyCls.Sql_Company_GetByCompanyCode(CInt(code.Value)).Single().intCompanyType)

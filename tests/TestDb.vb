@@ -26,14 +26,19 @@ Public Module TestDb
                                       For Each frm In Application.OpenForms.OfType(Of frmMessageBox)().ToList()
                                           ShownMessages.Add(frm.Controls.Find("lblMessage", True)(0).Text)
                                           Console.Error.WriteLine("message box: " & ShownMessages.Last())
-                                          frm.Close()
+                                          If AnswerYes Then Click(frm.Controls.Find("btnYes", True)(0)) Else frm.Close()
                                       Next
                                   End Sub
         answerer.Start()
     End Sub
 
+    ''' <summary>True: the program's questions are answered Yes (else they are closed unanswered). Each test begins with False.</summary>
+    Public Property AnswerYes As Boolean
+
     Public Sub UseTestDatabase()
         AnswerMessageBoxes()
+        AnswerYes = False
+        failure = Nothing
         GlobalCls.objLicenseAndFearturs = New FeaturesData With {.ConnString = ConnString, .myDataBaseName = "norrenor", .MaxUsersAllowed = "50"}
     End Sub
 
@@ -67,4 +72,35 @@ Public Module TestDb
         Click(frm.Controls.Find("btnLogin", True)(0))
         Return Application.OpenForms.OfType(Of MajorDashBoard)().LastOrDefault()
     End Function
+    Private failure As Exception
+
+    ''' <summary>Runs act on the next T shown (a modal screen waiting for its user), then closes it if act did not;
+    ''' a failure there is thrown again by Rethrow.</summary>
+    Public Sub WhenShown(Of T As Form)(act As Action(Of T))
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                 If frm Is Nothing Then Return
+                                 tmr.Dispose()
+                                 Try
+                                     act(frm)
+                                 Catch ex As Exception
+                                     If failure Is Nothing Then failure = ex
+                                 End Try
+                                 If Not frm.IsDisposed AndAlso frm.Visible Then frm.Close()
+                             End Sub
+        tmr.Start()
+    End Sub
+
+    Public Sub Rethrow()
+        Dim ex = failure
+        failure = Nothing
+        If ex IsNot Nothing Then Throw New Exception("on the screen: " & ex.Message, ex)
+    End Sub
+
+    ''' <summary>Clicks ctrl, which opens a modal screen that WhenShown drives, then throws again what failed there.</summary>
+    Public Sub ClickModal(ctrl As Control)
+        Click(ctrl)
+        Rethrow()
+    End Sub
 End Module
