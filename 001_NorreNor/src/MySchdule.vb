@@ -150,13 +150,14 @@ Public Class MySchdule
         Dim myMenuItem1 As MenuItem = New MenuItem("Add Event")
         Dim myMenuItem2 As MenuItem = New MenuItem("Edit appointments")
         Dim myMenuItem3 As MenuItem = New MenuItem("Delete appointments")
-        Dim myMenuItem4 As MenuItem = New MenuItem("Add Event")
+        Dim myMenuItem4 As MenuItem = New MenuItem("Add Task")
         Dim myMenuItem5 As MenuItem = New MenuItem("day")
 
 
         AddHandler myMenuItem1.Click, AddressOf item_add_event_Click
         AddHandler myMenuItem2.Click, AddressOf item_Edit_Click
         AddHandler myMenuItem3.Click, AddressOf item_Delete_Click
+        AddHandler myMenuItem4.Click, AddressOf item_add_task_Click
 
         AddHandler myMenuItem5.Click, AddressOf item2_Click
 
@@ -193,8 +194,8 @@ Public Class MySchdule
             Dim stryear As String = str.Substring(str.Length - 4, str.Length - (str.Length - 4))
 
             ' Only a change of month or year triggers a new query; repeated TextChanged for the
-            ' month already loaded returns here. Load seeds the current month and year, so the
-            ' header for the opening month does not trigger a query.
+            ' month already loaded returns here. Load seeds the current month and year and loads
+            ' that month itself, so the header for the opening month does not query it again.
             If Me.int_SelectedMonth = CDbl(strmonth) And Me.int_SelectedYear = CDbl(stryear) Then
 
                 Return
@@ -490,6 +491,7 @@ Public Class MySchdule
 
             Me.int_SelectedMonth = DateTime.Now.Month
             Me.int_SelectedYear = DateTime.Now.Year
+            Me.filter()
         Catch ex As Exception
 
         End Try

@@ -18,8 +18,8 @@ Partial Public Class frmAllAlerts
 
     ''' <summary>
     ''' Normalises ScreenType: AddTask becomes Tasks, Events becomes AddEvent and AddMesseges
-    ''' becomes Messeges. Add_Edit_Delete_GS_Sch writes to the schedule only for Schdule or
-    ''' AddEvent, so event screens reach the scheduler while task and message screens do not.
+    ''' becomes Messeges. Add_Edit_Delete_GS_Sch writes to the schedule for Schdule, AddEvent and
+    ''' Tasks, so event and task screens reach the scheduler while message screens do not.
     ''' </summary>
     Private Sub SetupTheForm()
 
@@ -48,8 +48,8 @@ Partial Public Class frmAllAlerts
     End Sub
 #Region "Open from"
     Public Sub openViewAlert()
-
-
+        openAndUpdateAlert()
+        ViewOnly()
     End Sub
     Public Sub openUpdatedStatus()
 
@@ -208,7 +208,9 @@ Partial Public Class frmAllAlerts
 
     End Sub
 
-    Private Sub cboAlertTo_cboLookUpIndexChanged(sender As Object, e As EventArgs)
+    ''' <summary>The users the combo lists become the attendees to choose from.</summary>
+    Private Sub cboAlertTo_cboLookUpIndexChanged(sender As Object, e As EventArgs) Handles cboUserID.cboLookUpIndexChanged
+        GetAllUsers_addtoAttendance()
     End Sub
 
     Private Sub btnCompleted_Click(sender As Object, e As EventArgs) Handles btnCompleted.Click, btnInProgress.Click, btnNew.Click
@@ -218,12 +220,12 @@ Partial Public Class frmAllAlerts
     End Sub
 #Region "Saving Separate"
     ''' <summary>
-    ''' Only schedule and event screens are mirrored to the schedule; other operations do nothing
-    ''' here.
+    ''' Only schedule, event and task screens are mirrored to the schedule; other operations do
+    ''' nothing here.
     ''' </summary>
     Private Sub Add_Edit_Delete_GS_Sch(objItem As CalenderData, LookUpOperationEnum As LookUpOperationEnm)
 
-        If ScreenType = ScreenCalenderCategoryEnum.Schdule Or ScreenType = ScreenCalenderCategoryEnum.AddEvent Then
+        If ScreenType = ScreenCalenderCategoryEnum.Schdule Or ScreenType = ScreenCalenderCategoryEnum.AddEvent Or ScreenType = ScreenCalenderCategoryEnum.Tasks Then
             Select Case LookUpOperationEnum
                 Case LookUpOperationEnm.Save
                     AddItem_Schdule(objItem)

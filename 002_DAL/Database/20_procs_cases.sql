@@ -1199,7 +1199,7 @@ BEGIN
 END $$
 
 -- The items sent to a user whose reminder is due at MySystemDateTime: not completed, the reminder time
--- (ReminderDurationTime minutes before the start) passed, the item not over yet.
+-- (ReminderDurationTime minutes before the start) passed, the item's last day not over yet.
 DROP PROCEDURE IF EXISTS _Calender_Reminder $$
 CREATE PROCEDURE _Calender_Reminder(IN SendTo INT, IN MySystemDateTime DATETIME)
 BEGIN
@@ -1207,7 +1207,7 @@ BEGIN
     SELECT k.* FROM vw_Calender k
     WHERE (k.SendTo = SendTo OR k.SendTo = 9999990) AND k.TEMStatus <> 3
       AND DATE_SUB(k.TEMStart, INTERVAL IFNULL(k.ReminderDurationTime, 0) MINUTE) <= vNow
-      AND IFNULL(k.TEMEnd, k.TEMStart) >= vNow
+      AND DATE(IFNULL(k.TEMEnd, k.TEMStart)) >= DATE(vNow)
     ORDER BY k.TEMStart, k.TEMCode;
 END $$
 

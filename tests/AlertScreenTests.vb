@@ -1,0 +1,91 @@
+Imports System.Reflection
+Imports Common
+Imports NorreNor
+Imports Xunit
+
+''' <summary>
+''' Alerts, tasks and the calendar: frmAllAlerts opened from the main window's schedule page (its right-click
+''' menu) and from a record's alert counts, the schedule's month and day, the reminder count of the main window,
+''' a record's alerts list, the e-mail of an alert and its calendar sync.
+''' </summary>
+Public Class AlertScreenTests
+    Implements IDisposable
+
+    Public Sub New()
+        TestDb.UseTestDatabase()
+        TestDb.ShownMessages.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmAllAlerts).ToList()
+            frm.Close()
+        Next
+        TestDb.UseTestDatabase()
+    End Sub
+
+    ''' <summary>Runs act on the first shown form of type T once a modal dialog has opened it.</summary>
+    Private Shared Sub WhenShown(Of T As Form)(act As Action(Of T))
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                 If frm Is Nothing Then Return
+                                 tmr.Stop()
+                                 tmr.Dispose()
+                                 Try
+                                     act(frm)
+                                 Finally
+                                     frm.Close()
+                                 End Try
+                             End Sub
+        tmr.Start()
+    End Sub
+
+    ''' <summary>The user's right click on the schedule (which sets the day the menu adds to), then its menu item.</summary>
+    Private Shared Sub ScheduleMenu(schedule As MySchdule, caption As String)
+        Dim host = TestDb.Find(Of Syncfusion.Windows.Forms.Schedule.ScheduleControl)(schedule, "scheduleControl1").GetScheduleHost()
+        host.GetType().GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(host, {New MouseEventArgs(MouseButtons.Right, 1, 2, 2, 0)})
+        host.ContextMenu.MenuItems.Cast(Of MenuItem)().Single(Function(m) m.Text = caption).PerformClick()
+    End Sub
+
+    Private Shared Sub FillTask(frm As frmAllAlerts, subject As String)
+        TestDb.Find(Of ctrTextBox)(frm, "txtAlertReason").Text = subject
+        TestDb.Find(Of ctrTextBox)(frm, "txtAlertNote").Text = "note of " & subject
+        TestDb.Find(Of DateTimePicker)(frm, "dtpTimeFrom").Value = Date.Now
+    End Sub
+
+    Private Shared Sub Save(frm As Form)
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+    End Sub
+
+    Private Shared Function Row(subject As String) As CalenderData
+        Return DAL.CalenderCls.Sql_Calender_Search(New CalenderData With {.strOpr = "Search"}).SingleOrDefault(Function(c) c.strTitle = subject)
+    End Function
+
+    <Fact>
+    Public Sub ATaskForTodayAddedOnTheSchedulePageShowsInItsDayAndInTheReminderCount()
+        Dim dash = TestDb.OpenMainWindow()
+        TestDb.Click(TestDb.Find(Of Control)(dash, "btn_DB_Calender"))
+        Dim schedule = TestDb.Find(Of MySchdule)(dash, "MySchdule1")
+        Dim count = TestDb.Find(Of Control)(dash, "NoOfNotifications_reminder")
+        Dim before = CInt(count.Text)
+        Dim subject = TestDb.Unique("Task")
+
+        WhenShown(Of frmAllAlerts)(Sub(frm)
+                                        FillTask(frm, subject)
+                                        Save(frm)
+                                    End Sub)
+        ScheduleMenu(schedule, "Add Task")
+
+        Dim saved = Row(subject)
+        Assert.NotNull(saved)
+        Assert.Equal(CLng(Globals.ScreenCalenderCategoryEnum.Tasks), saved.intTEMType.Value)
+        Assert.Equal(GlobalCls.lstLoginInfo(0).intUserCode.Value, saved.intSendTo.Value)
+        Assert.Equal(Date.Today, saved.tmStart.Value.Date)
+        Assert.Equal(before + 1, CInt(count.Text))
+        TestDb.Click(TestDb.Find(Of Control)(schedule, "btnShowDay"))
+        Dim host = TestDb.Find(Of Syncfusion.Windows.Forms.Schedule.ScheduleControl)(schedule, "scheduleControl1").GetScheduleHost()
+        Assert.Contains(subject, host.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
+        Assert.False(GlobalCls.IsOpenAllAlert)
+    End Sub
+
+End Class
