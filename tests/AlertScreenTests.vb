@@ -88,4 +88,31 @@ Public Class AlertScreenTests
         Assert.False(GlobalCls.IsOpenAllAlert)
     End Sub
 
+    <Fact>
+    Public Sub AnAlertAddedFromACaseShowsInTheCountsAndTheAlertsListOfThatCase()
+        Dim caseCode = DAL.CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = Date.Today.Year,
+            .dtmCaseDate = Date.Today, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseCode
+        TestDb.OpenMainWindow()
+        Dim view As New UC_ALert_View_Vertical
+        view.Initail_Alert_View(caseCode, Globals.RelatedCategory.Cases)
+        view.ScreenCategory = Globals.RelatedCategory.Cases
+        Dim subject = TestDb.Unique("CaseTask")
+
+        WhenShown(Of frmAllAlerts)(Sub(frm)
+                                        FillTask(frm, subject)
+                                        Save(frm)
+                                    End Sub)
+        TestDb.Click(TestDb.Find(Of Control)(view, "btnAddAlert"))
+
+        Assert.Equal("1", TestDb.Find(Of Control)(view, "lblAll").Text)
+        Assert.Equal("1", TestDb.Find(Of Control)(view, "lblToday").Text)
+        Dim listed As New List(Of String)
+        WhenShown(Of frmShowRelatedAlerts)(Sub(frm) listed.AddRange(frm.lstCalenderData.Select(Function(c) c.strTitle)))
+        Dim lbl = TestDb.Find(Of Control)(view, "lblAll")
+        lbl.GetType().GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(lbl, {EventArgs.Empty})
+        Assert.Equal({subject}, listed)
+        Assert.Equal(caseCode, Row(subject).intRelatedCode)
+        view.Dispose()
+    End Sub
+
 End Class

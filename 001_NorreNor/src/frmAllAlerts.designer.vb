@@ -380,6 +380,7 @@ Partial Class frmAllAlerts
         '
         'cboLabelColored
         '
+        Me.cboLabelColored.Items.AddRange(New Object() {"أخرى", "قضايا", "جلسات", "أعمال محاماة", "مشاركين", "شركات", "مكتب", "فواتير", "مصاريف", "رواتب", "تحصيلات", "محاسبة", "أصول"})
         Me.cboLabelColored.Location = New System.Drawing.Point(444, 114)
         Me.cboLabelColored.Name = "cboLabelColored"
         Me.cboLabelColored.Size = New System.Drawing.Size(120, 26)

@@ -1232,7 +1232,8 @@ END $$
 
 -- Opr Summary_Numbers: counts of the items (of the record when RelatedCode is given, of the user when
 -- UserCode is): all, new, in progress, completed, and those not completed starting today, this week, this
--- month. Any other Opr: the items themselves.
+-- month. Any other Opr: the items of that count (Summary_All, _New, _InProg, _Complete, _Today, _Week,
+-- _Month; Summary_Today_All as _Today).
 DROP PROCEDURE IF EXISTS _Calender_Get_Summary $$
 CREATE PROCEDURE _Calender_Get_Summary(IN RelatedCode INT, IN RelatedCategoryCode INT, IN opr VARCHAR(50), IN UserCode INT)
 BEGIN
@@ -1251,6 +1252,13 @@ BEGIN
         WHERE (IFNULL(RelatedCode, 0) <= 0 OR (k.RelatedCode = RelatedCode
                 AND (IFNULL(RelatedCategoryCode, 0) <= 0 OR k.RelatedCategoryCode = RelatedCategoryCode)))
           AND Calender_IsForUser(k.SendTo, k.SendFrom, NULLIF(UserCode, 0))
+          AND CASE opr WHEN 'Summary_New' THEN k.TEMStatus = 1 WHEN 'Summary_InProg' THEN k.TEMStatus = 2
+                       WHEN 'Summary_Complete' THEN k.TEMStatus = 3
+                       WHEN 'Summary_Today' THEN k.TEMStatus <> 3 AND DATE(k.TEMStart) = CURDATE()
+                       WHEN 'Summary_Today_All' THEN k.TEMStatus <> 3 AND DATE(k.TEMStart) = CURDATE()
+                       WHEN 'Summary_Week' THEN k.TEMStatus <> 3 AND YEARWEEK(k.TEMStart, 1) = YEARWEEK(CURDATE(), 1)
+                       WHEN 'Summary_Month' THEN k.TEMStatus <> 3 AND YEAR(k.TEMStart) = YEAR(CURDATE()) AND MONTH(k.TEMStart) = MONTH(CURDATE())
+                       ELSE TRUE END
         ORDER BY k.TEMStart DESC, k.TEMCode DESC;
     END IF;
 END $$
