@@ -10,6 +10,7 @@ need=()
 command -v mono >/dev/null 2>&1 || need+=(mono-complete)
 command -v xvfb-run >/dev/null 2>&1 || need+=(xvfb xauth)
 command -v mariadbd >/dev/null 2>&1 || command -v mysqld >/dev/null 2>&1 || need+=(mariadb-server mariadb-client)
+command -v python3 >/dev/null 2>&1 || need+=(python3)
 if [ ${#need[@]} -gt 0 ]; then
   apt-get update -qq
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
@@ -19,6 +20,12 @@ dotnet build NorreNor.sln -nologo -v q -clp:ErrorsOnly
 
 bash scripts/db-start.sh --fresh
 export NORRENOR_CONNSTRING="Data Source=127.0.0.1,${NORRENOR_SQL_PORT:-14330};Initial Catalog=norrenor;User ID=norrenor;Password=norrenor;Encrypt=false"
+
+# The e-mail tests' mail server: on the port of the program's SmtpPort setting (2525), each message to .run/mail.
+export NORRENOR_MAIL_DIR="$ROOT/.run/mail"
+python3 scripts/smtp-sink.py 2525 "$NORRENOR_MAIL_DIR" &
+SMTP_PID=$!
+trap 'kill $SMTP_PID 2>/dev/null' EXIT
 
 PKGS=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')
 RUNNER="$PKGS/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"

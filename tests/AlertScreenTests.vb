@@ -57,12 +57,29 @@ Public Class AlertScreenTests
         TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
     End Sub
 
+    ''' <summary>The messages the local mail server (scripts/smtp-sink.py, started by scripts/test.sh) has taken.</summary>
+    Private Shared Function Mails() As List(Of String)
+        Dim folder = If(Environment.GetEnvironmentVariable("NORRENOR_MAIL_DIR"), IO.Path.Combine(".run", "mail"))
+        If Not IO.Directory.Exists(folder) Then Return New List(Of String)
+        Return IO.Directory.GetFiles(folder, "*.eml").Select(Function(f) IO.File.ReadAllText(f)).ToList()
+    End Function
+
+    ''' <summary>The alert's e-mail screen, opened from frmAllAlerts, sent to the address given.</summary>
+    Private Shared Sub SendEmail(frm As frmAllAlerts, strTo As String)
+        WhenShown(Of frmSendEmail)(Sub(mail)
+                                        TestDb.Find(Of ctrTextBox)(mail, "txtFrom").Text = "office@example.com"
+                                        TestDb.Find(Of ctrTextBox)(mail, "txtTo").Text = strTo
+                                        TestDb.Click(TestDb.Find(Of Control)(mail, "btnSend"))
+                                    End Sub)
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btn_A_SendEMail"))
+    End Sub
+
     Private Shared Function Row(subject As String) As CalenderData
         Return DAL.CalenderCls.Sql_Calender_Search(New CalenderData With {.strOpr = "Search"}).SingleOrDefault(Function(c) c.strTitle = subject)
     End Function
 
     <Fact>
-    Public Sub ATaskForTodayAddedOnTheSchedulePageShowsInItsDayAndInTheReminderCount()
+    Public Sub ATaskForTodayAddedOnTheSchedulePageShowsInItsDayAndInTheReminderCountAndIsEMailed()
         Dim dash = TestDb.OpenMainWindow()
         TestDb.Click(TestDb.Find(Of Control)(dash, "btn_DB_Calender"))
         Dim schedule = TestDb.Find(Of MySchdule)(dash, "MySchdule1")
@@ -73,6 +90,7 @@ Public Class AlertScreenTests
         WhenShown(Of frmAllAlerts)(Sub(frm)
                                         FillTask(frm, subject)
                                         Save(frm)
+                                        SendEmail(frm, "lawyer@example.com")
                                     End Sub)
         ScheduleMenu(schedule, "Add Task")
 
@@ -86,6 +104,24 @@ Public Class AlertScreenTests
         Dim host = TestDb.Find(Of Syncfusion.Windows.Forms.Schedule.ScheduleControl)(schedule, "scheduleControl1").GetScheduleHost()
         Assert.Contains(subject, host.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
         Assert.False(GlobalCls.IsOpenAllAlert)
+        Dim mail = Assert.Single(Mails().Where(Function(m) m.Contains(subject)))
+        Assert.Contains("Subject: " & subject, mail)
+        Assert.Contains("lawyer@example.com", mail)
+    End Sub
+
+    <Fact>
+    Public Sub AnEMailToABadAddressIsRefusedWithTheProgramsMessageAndNotSent()
+        TestDb.OpenMainWindow()
+        Dim subject = TestDb.Unique("BadMail")
+        Dim frm As New frmAllAlerts With {.ScreenType = Globals.ScreenCalenderCategoryEnum.AddTask}
+        frm.Show()
+        FillTask(frm, subject)
+        Save(frm)
+
+        SendEmail(frm, "not an address")
+
+        Assert.Equal("البريد الإلكتروني غير صحيح: not an address", Assert.Single(TestDb.ShownMessages))
+        Assert.Empty(Mails().Where(Function(m) m.Contains(subject)))
     End Sub
 
     <Fact>

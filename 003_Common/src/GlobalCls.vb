@@ -510,9 +510,9 @@ Public Class GlobalCls
             Dim result As MailBee.AddressCheck.AddressValidationLevel = valid.Verify(theEmail)
             Select Case result
                 Case MailBee.AddressCheck.AddressValidationLevel.OK
-                    Return "Bad Format"
-                Case MailBee.AddressCheck.AddressValidationLevel.SendAttempt
                     Return "OK"
+                Case MailBee.AddressCheck.AddressValidationLevel.SendAttempt
+                    Return "Bad Format"
             End Select
 
         Catch ex As Exception

@@ -1,5 +1,5 @@
 ' Stand-in for MailBee.SmtpMail (Smtp, SmtpServer, ExtendedSmtpOptions): sending hands on to
-' System.Net.Mail, to the host and port the program's SmtpServer names.
+' System.Net.Mail, to the host and port the program's SmtpServer names (TLS on the secure ports 465 and 587).
 Imports System.Net
 Imports System.Net.Mail
 
@@ -39,7 +39,7 @@ Namespace MailBee.SmtpMail
                 msg.Subject = If(Subject, "")
                 msg.Body = If(BodyPlainText, "")
                 Using client As New SmtpClient(server.Name, server.Port)
-                    client.EnableSsl = server.Port <> 25
+                    client.EnableSsl = server.Port = 465 OrElse server.Port = 587
                     If server.Password IsNot Nothing Then
                         client.Credentials = New NetworkCredential(If(server.AccountName, From.Email), server.Password)
                     End If
