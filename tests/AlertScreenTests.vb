@@ -151,4 +151,56 @@ Public Class AlertScreenTests
         view.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub AnAllDayEventKeepsItsDateAndNoTimes()
+        TestDb.OpenMainWindow()
+        Dim day = Date.Today.AddDays(3)
+        Dim frm As New frmAllAlerts With {.ScreenType = Globals.ScreenCalenderCategoryEnum.Events, .myDate_Sended = day}
+        frm.Show()
+        Dim subject = TestDb.Unique("AllDay")
+        FillTask(frm, subject)
+        TestDb.Find(Of CheckBox)(frm, "swAllDay").Checked = True
+        Assert.False(TestDb.Find(Of Control)(frm, "tblEventHours").Visible)
+        Save(frm)
+
+        Dim saved = Row(subject)
+        Assert.Equal(1L, saved.intAllDay.Value)
+        Assert.Equal(CLng(Globals.ScreenCalenderCategoryEnum.Events), saved.intTEMType.Value)
+        Assert.Equal(day, saved.dtmDueDate.Value)
+        Assert.Equal(day, saved.tmStart.Value)
+        Assert.Equal(day, saved.tmEnd.Value)
+    End Sub
+
+    <Fact>
+    Public Sub ATaskWithNoSubjectIsRefusedWithTheProgramsMessage()
+        TestDb.OpenMainWindow()
+        Dim before = DAL.CalenderCls.Sql_Calender_Search(New CalenderData With {.strOpr = "Search"}).Count
+        Dim frm As New frmAllAlerts With {.ScreenType = Globals.ScreenCalenderCategoryEnum.AddTask}
+        frm.Show()
+        FillTask(frm, "  ")
+        Save(frm)
+
+        Assert.Equal(Dalvatra.RequiredField, Assert.Single(TestDb.ShownMessages))
+        Assert.Equal(before, DAL.CalenderCls.Sql_Calender_Search(New CalenderData With {.strOpr = "Search"}).Count)
+    End Sub
+
+    <Fact>
+    Public Sub ChangingTheMonthOfTheScheduleShowsThatMonthsItemsAndRaisesTheChange()
+        Dim dash = TestDb.OpenMainWindow()
+        TestDb.Click(TestDb.Find(Of Control)(dash, "btn_DB_Calender"))
+        Dim schedule = TestDb.Find(Of MySchdule)(dash, "MySchdule1")
+        Dim day = New Date(Date.Today.Year, Date.Today.Month, 1).AddMonths(2).AddDays(4).AddHours(10)
+        Dim subject = TestDb.Unique("NextMonth")
+        DAL.CalenderCls.Sql_Calender_Trans(New CalenderData With {.strOpr = "Add", .intTEMType = 1, .intTEMCategoryCode = 1, .strTitle = subject, .dtmDueDate = day,
+            .tmStart = day, .tmEnd = day.AddHours(1), .intSendTo = 1, .intSendFrom = 1})
+        Dim raised = 0
+        AddHandler schedule.UC_CalenderChanged, Sub() raised += 1
+        Dim control = TestDb.Find(Of Syncfusion.Windows.Forms.Schedule.ScheduleControl)(schedule, "scheduleControl1")
+
+        control.Calendar.SetDate(day)
+        Assert.Equal(day.ToString("MMMM yyyy", Globalization.CultureInfo.InvariantCulture), control.HeaderLabel.Text)
+        Assert.Equal(1, raised)
+        Assert.Contains(subject, control.GetScheduleHost().Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
+    End Sub
+
 End Class
