@@ -17,7 +17,7 @@ Public Class AlertScreenTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmAllAlerts).ToList()
+        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmAllAlerts OrElse TypeOf f Is Notifier).ToList()
             frm.Close()
         Next
         TestDb.UseTestDatabase()
@@ -59,7 +59,7 @@ Public Class AlertScreenTests
 
     ''' <summary>The messages the local mail server (scripts/smtp-sink.py, started by scripts/test.sh) has taken.</summary>
     Private Shared Function Mails() As List(Of String)
-        Dim folder = If(Environment.GetEnvironmentVariable("NORRENOR_MAIL_DIR"), IO.Path.Combine(".run", "mail"))
+        Dim folder = If(Environment.GetEnvironmentVariable("NORRENOR_MAIL_DIR"), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".run", "mail"))
         If Not IO.Directory.Exists(folder) Then Return New List(Of String)
         Return IO.Directory.GetFiles(folder, "*.eml").Select(Function(f) IO.File.ReadAllText(f)).ToList()
     End Function
@@ -201,6 +201,35 @@ Public Class AlertScreenTests
         Assert.Equal(day.ToString("MMMM yyyy", Globalization.CultureInfo.InvariantCulture), control.HeaderLabel.Text)
         Assert.Equal(1, raised)
         Assert.Contains(subject, control.GetScheduleHost().Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
+    End Sub
+
+    Private Shared Sub AddToday(subject As String)
+        DAL.CalenderCls.Sql_Calender_Trans(New CalenderData With {.strOpr = "Add", .intTEMType = 1, .intTEMCategoryCode = 1, .strTitle = subject,
+            .dtmDueDate = Date.Today, .tmStart = Date.Now, .tmEnd = Date.Now, .intSendTo = 1, .intSendFrom = 1, .intLastUpdatedBy = 1})
+    End Sub
+
+    <Fact>
+    Public Sub OnOpeningTheMainWindowShowsTheCountAndTheNoticeOfTheDueReminders()
+        AddToday(TestDb.Unique("Due"))
+        Dim intNew As Long? = 0
+        DAL.CalenderCls.Sql_Calender_Search_Reminder(1, New SerializableList(Of CalenderData), intNew)
+
+        Dim dash = TestDb.OpenMainWindow()
+
+        Assert.Equal(intNew.ToString(), TestDb.Find(Of Control)(dash, "NoOfNotifications_reminder").Text)
+        Dim notice = Assert.Single(Application.OpenForms.OfType(Of Notifier)())
+        Assert.Contains("(" & intNew.ToString() & ")", TestDb.Find(Of Control)(notice, "lblMsg").Text)
+    End Sub
+
+    <Fact>
+    Public Sub GalreniaServiceGivesACalendarItemWithItsNamesThroughTheStandIn()
+        AddToday(TestDb.Unique("Service"))
+
+        Dim row = Assert.Single(New GalreniaService().Get().AlertTable.Rows.Cast(Of DataRow)())
+
+        For Each strColumn In {"SendFromName", "TEMCategoryDesc", "TEMStatusDesc", "LastUpdatedByName", "myTimedesc"}
+            Assert.False(IsDBNull(row(strColumn)), strColumn)
+        Next
     End Sub
 
 End Class

@@ -113,7 +113,8 @@ Partial Public Class MajorDashBoard
     End Sub
 
     ''' <summary>
-    ''' Every hour: ends when the session is no longer authorised, else refreshes the reminders.
+    ''' Every hour: ends when the session is no longer authorised, else refreshes the reminders and,
+    ''' when some are new, shows their notice.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Timer1.Stop()
@@ -124,6 +125,14 @@ Partial Public Class MajorDashBoard
             Return
         End If
         RefreshReminders()
+        ShowReminderNotice()
+    End Sub
+
+    ''' <summary>The notice of the new reminders, when there are some.</summary>
+    Private Sub ShowReminderNotice()
+        If CInt(NoOfNotifications_reminder.Text) = 0 Then Exit Sub
+        notiferForm = New Notifier With {.intNoOfAlerts = CInt(NoOfNotifications_reminder.Text)}
+        notiferForm.Show()
     End Sub
 
     ''' <summary>

@@ -14,7 +14,7 @@ Partial Public Class MajorDashBoard
     ''' home page for this month, the others for all years, where the page fills read the totals
     ''' row (each year combo lists its years and stands on its all-years row: 0, or -1 in the office
     ''' and balance combos, whose rows are offsets from this year). One page that fails is logged
-    ''' and leaves the others filled.
+    ''' and leaves the others filled. Then the reminders' count and notice, refreshed every hour after.
     ''' </summary>
     Private Sub MajorDashBoard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If GlobalCls.lstLoginInfo IsNot Nothing AndAlso GlobalCls.lstLoginInfo.Count > 0 Then
@@ -61,6 +61,10 @@ Partial Public Class MajorDashBoard
                 Common.ErrorHandlercls.WriteError(ex)
             End Try
         Next
+        RefreshReminders()
+        ShowReminderNotice()
+        Timer1.Interval = CInt(TimeSpan.FromMinutes(60).TotalMilliseconds)
+        Timer1.Start()
     End Sub
 
 #End Region

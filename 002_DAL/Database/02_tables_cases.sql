@@ -19,8 +19,11 @@ CREATE TABLE IF NOT EXISTS Desc_Category (
 INSERT IGNORE INTO Desc_Category (DescCategory, DescCode, DescText, DescValue) VALUES
     ('TEM-Status-Desc', 1, 'جديدة', NULL), ('TEM-Status-Desc', 2, 'قيد التنفيذ', NULL), ('TEM-Status-Desc', 3, 'مكتملة', NULL),
     ('TEM-Type-Desc', 1, 'مهمة', NULL), ('TEM-Type-Desc', 2, 'موعد', NULL), ('TEM-Type-Desc', 3, 'تذكير', NULL),
-    ('TEM-Category-Desc', 1, 'قضايا', NULL), ('TEM-Category-Desc', 2, 'جلسات', NULL), ('TEM-Category-Desc', 3, 'أعمال', NULL),
-    ('TEM-Category-Desc', 4, 'عام', NULL),
+    ('TEM-Category-Desc', 0, 'أخرى', NULL), ('TEM-Category-Desc', 1, 'قضايا', NULL), ('TEM-Category-Desc', 2, 'جلسات', NULL),
+    ('TEM-Category-Desc', 3, 'أعمال محاماة', NULL), ('TEM-Category-Desc', 4, 'مشاركين', NULL), ('TEM-Category-Desc', 5, 'شركات', NULL),
+    ('TEM-Category-Desc', 6, 'مكتب', NULL), ('TEM-Category-Desc', 7, 'فواتير', NULL), ('TEM-Category-Desc', 8, 'مصاريف', NULL),
+    ('TEM-Category-Desc', 9, 'رواتب', NULL), ('TEM-Category-Desc', 10, 'تحصيلات', NULL), ('TEM-Category-Desc', 11, 'محاسبة', NULL),
+    ('TEM-Category-Desc', 12, 'أصول', NULL),
     ('Reminder-Duration', 1, '15 دقيقة', 15), ('Reminder-Duration', 2, '30 دقيقة', 30), ('Reminder-Duration', 3, 'ساعة', 60),
     ('Reminder-Duration', 4, 'يوم', 1440), ('Reminder-Duration', 5, 'أسبوع', 10080),
     ('Paid-Type-Desc', 1, 'نقدا', NULL), ('Paid-Type-Desc', 2, 'شيك', NULL), ('Paid-Type-Desc', 3, 'تحويل', NULL),
