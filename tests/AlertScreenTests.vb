@@ -17,7 +17,7 @@ Public Class AlertScreenTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmAllAlerts OrElse TypeOf f Is Notifier).ToList()
+        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmAllAlerts OrElse TypeOf f Is Notifier OrElse TypeOf f Is frmLawyerSchedule OrElse TypeOf f Is frmSearchTasks).ToList()
             frm.Close()
         Next
         TestDb.UseTestDatabase()
@@ -230,6 +230,61 @@ Public Class AlertScreenTests
         For Each strColumn In {"SendFromName", "TEMCategoryDesc", "TEMStatusDesc", "LastUpdatedByName", "myTimedesc"}
             Assert.False(IsDBNull(row(strColumn)), strColumn)
         Next
+    End Sub
+
+    Private Shared Function AddHearing(day As Date, reason As String) As HearingData
+        Dim caseCode = DAL.CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = day.Year,
+            .dtmCaseDate = day, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseCode
+        Return DAL.HearingCls.Sql_Hearing_Trans(New HearingData With {.strOpr = "Add", .intCaseCode = caseCode, .strHearingReason = reason,
+            .dtmFromDate = day, .dtmTimeDate = day, .intUserID = 1, .intHearingType = 1, .intLastUpdatedBy = 1}).Single(Function(h) h.strHearingReason = reason)
+    End Function
+
+    <Fact>
+    Public Sub TheUnpostedHearingsLabelOpensTheLawyersAgendaWithTodaysHearings()
+        Dim reason = TestDb.Unique("Hear")
+        AddHearing(Date.Today.AddHours(11), reason)
+        Dim dash = TestDb.OpenMainWindow()
+
+        TestDb.Click(TestDb.Find(Of Control)(dash, "GunaLabel31"))
+
+        Dim agenda = Assert.Single(Application.OpenForms.OfType(Of frmLawyerSchedule)())
+        Assert.Contains(reason, agenda.lstHearingData.Select(Function(h) h.strHearingReason))
+    End Sub
+
+    <Fact>
+    Public Sub TheAgendaAsALookupHandsBackTheHearingDoubleClickedInItsRange()
+        TestDb.OpenMainWindow()
+        Dim day = New Date(2091, 1, 1).AddDays(New Random().Next(300))
+        Dim reason = TestDb.Unique("Hear")
+        Dim hearing = AddHearing(day.AddHours(9), reason)
+        AddHearing(day.AddDays(9), TestDb.Unique("Later"))
+        Dim agenda As New frmLawyerSchedule With {.BlnIsLookUp = True}
+        agenda.Show()
+        TestDb.Find(Of DateTimePicker)(agenda, "dtpFrom").Value = day
+        TestDb.Find(Of DateTimePicker)(agenda, "dtpTo").Value = day.AddDays(1)
+        TestDb.Click(TestDb.Find(Of Control)(agenda, "btnSearch"))
+
+        Dim row = Assert.Single(agenda.lstHearingData)
+        Dim grid = TestDb.Find(Of DataGridView)(agenda, "dgvExecutionMethod")
+        grid.GetType().GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
+
+        Assert.Equal(hearing.intHearingCode, CType(agenda.objSelectedBaseData, HearingData).intHearingCode)
+        Assert.True(agenda.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub TheTaskSearchListsTheUsersItemsOfTheStatusChosen()
+        TestDb.OpenMainWindow()
+        Dim subject = TestDb.Unique("Search")
+        AddToday(subject)
+        Dim search As New frmSearchTasks
+        search.Show()
+        Assert.Contains(subject, search.lstCalenderData.Select(Function(c) c.strTitle))
+
+        TestDb.Find(Of ComboBox)(search, "cboStatus").SelectedIndex = 3
+
+        Assert.DoesNotContain(subject, search.lstCalenderData.Select(Function(c) c.strTitle))
+        Assert.All(search.lstCalenderData, Sub(c) Assert.Equal(3L, c.intTEMStatus.Value))
     End Sub
 
 End Class

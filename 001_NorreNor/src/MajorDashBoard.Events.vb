@@ -85,6 +85,16 @@ Partial Public Class MajorDashBoard
     End Sub
 
     ''' <summary>
+    ''' The hearings not posted yet in the lawyer's agenda, as the old shell's notice of them opened it.
+    ''' </summary>
+    Private Sub GunaLabel31_Click(sender As Object, e As EventArgs) Handles GunaLabel31.Click
+        If GlobalCls.IsOpenLawyerSchedule Then Exit Sub
+        GlobalCls.IsOpenLawyerSchedule = True
+        LawyerScheduleForm = New frmLawyerSchedule With {.Islookup = True}
+        LawyerScheduleForm.Show()
+    End Sub
+
+    ''' <summary>
     ''' Lists the open windows under the menu's own items; a click on one brings its window forward.
     ''' </summary>
     Private Sub btnFormCollection_Click(sender As Object, e As EventArgs) Handles btnFormCollection.Click
