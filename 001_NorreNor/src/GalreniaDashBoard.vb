@@ -144,4 +144,13 @@ Partial Public Class GalreniaDashBoard
     Private builder As System.Text.StringBuilder
     Private _StrNewMsges_Total As String
 #End Region
+
+    ''' <summary>The Google menu: signing in opens the calendar GoogleUtli keeps; signing out revokes it.</summary>
+    Private Async Sub tsmSignIN_google_Click(sender As Object, e As EventArgs) Handles tsmSignIN_google.Click
+        Await GoogleUtli.LoginTogoogleAsync()
+    End Sub
+
+    Private Async Sub tsmSignOut_Google_Click(sender As Object, e As EventArgs) Handles tsmSignOut_Google.Click
+        Await GoogleUtli.SiginOff_google()
+    End Sub
 End Class
