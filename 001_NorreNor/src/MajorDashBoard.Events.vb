@@ -85,6 +85,16 @@ Partial Public Class MajorDashBoard
     End Sub
 
     ''' <summary>
+    ''' The hearings not posted yet in the lawyer's agenda, as the old shell's notice of them opened it.
+    ''' </summary>
+    Private Sub GunaLabel31_Click(sender As Object, e As EventArgs) Handles GunaLabel31.Click
+        If GlobalCls.IsOpenLawyerSchedule Then Exit Sub
+        GlobalCls.IsOpenLawyerSchedule = True
+        LawyerScheduleForm = New frmLawyerSchedule With {.Islookup = True}
+        LawyerScheduleForm.Show()
+    End Sub
+
+    ''' <summary>
     ''' Lists the open windows under the menu's own items; a click on one brings its window forward.
     ''' </summary>
     Private Sub btnFormCollection_Click(sender As Object, e As EventArgs) Handles btnFormCollection.Click
@@ -113,7 +123,8 @@ Partial Public Class MajorDashBoard
     End Sub
 
     ''' <summary>
-    ''' Every hour: ends when the session is no longer authorised, else refreshes the reminders.
+    ''' Every hour: ends when the session is no longer authorised, else refreshes the reminders and,
+    ''' when some are new, shows their notice.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Timer1.Stop()
@@ -124,6 +135,14 @@ Partial Public Class MajorDashBoard
             Return
         End If
         RefreshReminders()
+        ShowReminderNotice()
+    End Sub
+
+    ''' <summary>The notice of the new reminders, when there are some.</summary>
+    Private Sub ShowReminderNotice()
+        If CInt(NoOfNotifications_reminder.Text) = 0 Then Exit Sub
+        notiferForm = New Notifier With {.intNoOfAlerts = CInt(NoOfNotifications_reminder.Text)}
+        notiferForm.Show()
     End Sub
 
     ''' <summary>
