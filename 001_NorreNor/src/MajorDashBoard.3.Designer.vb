@@ -13,6 +13,7 @@ Partial Class MajorDashBoard
     Friend WithEvents btn_Works_Work_Search_open As Guna.UI.WinForms.GunaAdvenceButton
     Friend WithEvents BunifuCards4 As Bunifu.Framework.UI.BunifuCards
     Friend WithEvents GIB_Work_Setting As Guna.UI.WinForms.GunaImageButton
+    Friend WithEvents btn_Works_Work_Add As Guna.UI.WinForms.GunaImageButton
     Friend WithEvents GunaLabel33 As Guna.UI.WinForms.GunaLabel
     Friend WithEvents GunaCM_Work As Guna.UI.WinForms.GunaContextMenuStrip
     Friend WithEvents tsmDepartments As System.Windows.Forms.ToolStripMenuItem

@@ -114,6 +114,7 @@ Partial Class MajorDashBoard
         Me.BunifuCards17 = New Bunifu.Framework.UI.BunifuCards()
         Me.BunifuCards4 = New Bunifu.Framework.UI.BunifuCards()
         Me.GIB_Work_Setting = New Guna.UI.WinForms.GunaImageButton()
+        Me.btn_Works_Work_Add = New Guna.UI.WinForms.GunaImageButton()
         Me.GunaCM_Work = New Guna.UI.WinForms.GunaContextMenuStrip()
         Me.tsmDepartments = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmDepartment_Work = New System.Windows.Forms.ToolStripMenuItem()
@@ -1350,6 +1351,7 @@ Partial Class MajorDashBoard
         Me.BunifuCards4.BorderRadius = 5
         Me.BunifuCards4.BottomSahddow = False
         Me.BunifuCards4.color = System.Drawing.Color.FromArgb(CType(CType(208, Byte), Integer), CType(CType(125, Byte), Integer), CType(CType(69, Byte), Integer))
+        Me.BunifuCards4.Controls.Add(Me.btn_Works_Work_Add)
         Me.BunifuCards4.Controls.Add(Me.GIB_Work_Setting)
         Me.BunifuCards4.Controls.Add(Me.GunaElipsePanel7)
         Me.BunifuCards4.Controls.Add(Me.GunaLabel33)
@@ -1373,6 +1375,14 @@ Partial Class MajorDashBoard
         Me.GIB_Work_Setting.OnHoverImageOffset = New System.Drawing.Point(0, 0)
         Me.GIB_Work_Setting.Size = New System.Drawing.Size(25, 25)
         Me.GIB_Work_Setting.TabIndex = 28
+        '
+        'btn_Works_Work_Add
+        '
+        Me.btn_Works_Work_Add.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btn_Works_Work_Add.Location = New System.Drawing.Point(700, 9)
+        Me.btn_Works_Work_Add.Name = "btn_Works_Work_Add"
+        Me.btn_Works_Work_Add.Size = New System.Drawing.Size(25, 25)
+        Me.btn_Works_Work_Add.Text = "+"
         '
         'GunaCM_Work
         '

@@ -470,6 +470,15 @@ Partial Public Class MajorDashBoard
         End If
     End Sub
 
+    Private Sub btn_Works_Work_Add_Click(sender As Object, e As EventArgs) Handles btn_Works_Work_Add.Click
+        If GlobalCls.IsOpenContracts = False Then
+            GlobalCls.IsOpenContracts = True
+            ContractsForm = New frmContracts
+            ContractsForm.objEnumSelectedOperation = Common.Globals.LookUpOperationEnm.Add
+            ContractsForm.Show()
+        End If
+    End Sub
+
     Private Sub btn_Works_Work_Search_open_Click(sender As Object, e As EventArgs) Handles btn_Works_Work_Search_open.Click
         If GlobalCls.IsOpenWorkSearch = False Then
             GlobalCls.IsOpenWorkSearch = True

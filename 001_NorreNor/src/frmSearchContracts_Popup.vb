@@ -1,9 +1,13 @@
-' Screen not finished yet (issue 13): the class its callers create, with the members they use.
+''' <summary>
+''' The works' search as a pick-only pop-up (ctrScreenOpener's WorkSearchPopup): the chosen work goes back
+''' in objSelectedBaseData.
+''' </summary>
 Public Class frmSearchContracts_Popup
-    Inherits BaseForm
+    Inherits frmSearchContracts
 
     Public Sub New()
         Name = "frmSearchContracts_Popup"
+        BlnIsLookUp = True
     End Sub
 
     Private Sub frmSearchContracts_Popup_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

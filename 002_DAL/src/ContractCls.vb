@@ -100,6 +100,9 @@ Public Class ContractCls
                 objContractData.intContract_Location = UtilConvertCls.intConvertToInt64(dr("Contract_Location"))
                 objContractData.intContract_Court = UtilConvertCls.intConvertToInt64(dr("Contract_Court"))
                 objContractData.strContractType_Sub = UtilConvertCls.strConvertToString(dr("ContractTypeSubName"))
+                ' The linked case's number, which the Word template merges (frmContracts.ControlMerge).
+                objContractData.intContract_CaseSerial = UtilConvertCls.intConvertToInt64(dr("CaseSerial"))
+                objContractData.intContract_CaseYear = UtilConvertCls.intConvertToInt64(dr("CaseYear"))
 
                 objResult.Add(objContractData)
 

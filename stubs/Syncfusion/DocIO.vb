@@ -1,9 +1,9 @@
 ' Stand-in for Syncfusion.DocIO (WordDocument, MailMerge, MailMergeDataTable, FormatType) (Syncfusion is not
 ' served by a registry here): the work is handed on to the Open XML SDK (DocumentFormat.OpenXml). Open reads
-' a Word (.docx) file, MailMerge.Execute fills its MERGEFIELDs by name, MailMerge.ExecuteGroup repeats the
-' region between the TableStart:Name and TableEnd:Name fields once per item (filling fields from the item's
-' properties), and Save writes the result as .docx. A file the SDK cannot read (such as a binary .doc)
-' makes Open throw.
+' a Word (.docx) file or its Flat OPC XML text, MailMerge.Execute fills its MERGEFIELDs by name,
+' MailMerge.ExecuteGroup repeats the region between the TableStart:Name and TableEnd:Name fields once per
+' item (filling fields from the item's properties), and Save writes the result as .docx. A file the SDK
+' cannot read (such as a binary .doc) makes Open throw.
 Imports System.Collections
 Imports System.ComponentModel
 Imports System.IO
@@ -51,8 +51,13 @@ Namespace Syncfusion.DocIO.DLS
             Close()
             _stream = New MemoryStream()
             Dim bytes = File.ReadAllBytes(path)
-            _stream.Write(bytes, 0, bytes.Length)
-            _doc = WordprocessingDocument.Open(_stream, True)
+            If bytes.Length > 1 AndAlso bytes(0) = AscW("P"c) AndAlso bytes(1) = AscW("K"c) Then
+                _stream.Write(bytes, 0, bytes.Length)
+                _doc = WordprocessingDocument.Open(_stream, True)
+            Else
+                ' A Word package written out as XML text (Flat OPC), as the program's templates ship.
+                _doc = WordprocessingDocument.FromFlatOpcString(File.ReadAllText(path))
+            End If
         End Sub
 
         ''' <summary>The body, headers and footers of the open document.</summary>
