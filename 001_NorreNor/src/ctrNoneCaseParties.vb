@@ -22,10 +22,10 @@ Public Class ctrNoneCaseParties
         .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False,
         .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill,
         .BackgroundColor = Color.White}
-    Friend ctrParty As New ctrUsersLookup With {.Lookup = ctrUsersLookup.LookupEnum.Participant, .Width = 260, .Dock = DockStyle.Right}
-    Friend cboPartyType As New ctrComboBox With {.LookupType = ctrComboBox.LookupEnum.PartyDefinition, .Width = 180, .Dock = DockStyle.Right}
-    Friend cboPartySide As New ctrComboBox With {.LookupType = ctrComboBox.LookupEnum.PartySide, .Width = 120, .Dock = DockStyle.Right}
-    Friend WithEvents btnAdd As New Button With {.Text = "إضافة", .Width = 70, .Dock = DockStyle.Right}
+    Friend ctrParty As New ctrUsersLookup With {.Name = "ctrParty", .Lookup = ctrUsersLookup.LookupEnum.Participant, .Width = 260, .Dock = DockStyle.Right}
+    Friend cboPartyType As New ctrComboBox With {.Name = "cboPartyType", .LookupType = ctrComboBox.LookupEnum.PartyDefinition, .Width = 180, .Dock = DockStyle.Right}
+    Friend cboPartySide As New ctrComboBox With {.Name = "cboPartySide", .LookupType = ctrComboBox.LookupEnum.PartySide, .Width = 120, .Dock = DockStyle.Right}
+    Friend WithEvents btnAdd As New Button With {.Name = "btnAdd", .Text = "إضافة", .Width = 70, .Dock = DockStyle.Right}
 
     Public Sub New()
         RightToLeft = RightToLeft.Yes
@@ -64,20 +64,17 @@ Public Class ctrNoneCaseParties
         lstOrginalPartyData = lstPartyData.objDeepClone()
     End Sub
 
-    ''' <summary>Adds the chosen party with its type and side; a party must be chosen.</summary>
+    ''' <summary>Adds the chosen party with its type (the templates sort the parties by it) and side.</summary>
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
-        If Not ctrParty.intParticipantId.HasValue Then
+        If Not ctrParty.intParticipantId.HasValue OrElse Not cboPartyType.SelectedValue > 0 Then
             MessageShowCls.ShowInfo(Dalvatra.RequiredField)
             Exit Sub
         End If
         Dim objParty As New PartyData With {.intPartyCode = ctrParty.intParticipantId, .strPartyName = ctrParty.txtUserFullName.Text,
             .strAddress = ctrParty.strParticipantAddress, .strMainTel = ctrParty.strParticipantMobile,
             .strSocial_Party = ctrParty.strNationalID, .intContractCode = intContractCode,
+            .intPartyTypeCode = cboPartyType.SelectedValue, .strPartyTypeName = cboPartyType.SelectedText,
             .intLastUpdatedBy = GlobalCls.lstLoginInfo(0).intUserCode}
-        If cboPartyType.SelectedValue > 0 Then
-            objParty.intPartyTypeCode = cboPartyType.SelectedValue
-            objParty.strPartyTypeName = cboPartyType.SelectedText
-        End If
         If cboPartySide.SelectedValue > 0 Then
             objParty.intPartySide = cboPartySide.SelectedValue
             objParty.strPartySideName = cboPartySide.SelectedText
