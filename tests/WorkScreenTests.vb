@@ -134,4 +134,112 @@ Public Class WorkScreenTests
             End Sub)
         Assert.Equal(code, Assert.Single(found).intContractCode.Value)
     End Sub
+    <Fact>
+    Public Sub AWorkWithTwoPartiesAndALinkedCaseSavesReadsBackAndUnlinks()
+        Dim client = NewClient()
+        Dim other = NewClient()
+        Dim clientType = NewPartyType("الموكل")
+        Dim otherType = NewPartyType("الخصم")
+        Dim theCase = CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = Date.Today.Year,
+            .dtmCaseDate = Date.Today, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim frm = OpenNewWork(dash)
+        Ctl(Of ctrComboBox)(frm, "cboContractType").SelectedValue = 1L
+        AddParty(frm, client, clientType)
+        AddParty(frm, other, otherType)
+        ' The case is chosen in the case search pop-up, which hands it back.
+        WhileModal(Of frmSearchCases_PopupV2)(Sub() TestDb.Click(Ctl(Of Control)(frm, "btnGetCase")),
+                                              Sub(pop) pop.objSelectedBaseData = theCase)
+        TestDb.Click(Ctl(Of Control)(frm, "btnSave"))
+        Dim code = CLng(Ctl(Of Control)(frm, "lblContractNo").Text)
+        Assert.Equal(theCase.intCaseCode, ContractCls.Sql_Get_Contract_ById(code).Single().intCaseCode)
+        frm.Close()
+
+        ' Read back: the search's double-click opens the work.
+        WhileModal(Of frmSearchContracts)(
+            Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "btn_Works_Work_Search_open")),
+            Sub(srh)
+                Ctl(Of ctrUsersLookup)(srh, "ctrPartyName").intParticipantId = other.intParticipantCode
+                TestDb.Click(Ctl(Of Control)(srh, "btnGetCase"))
+                Dim grid = Ctl(Of DataGridView)(srh, "dgvExecutionMethod")
+                Assert.Equal(code, CType(grid.Rows(0).DataBoundItem, ContractData).intContractCode.Value)
+                WhileModal(Of frmContracts)(
+                    Sub() GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+                        Invoke(grid, {New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))}),
+                    Sub(work)
+                        Assert.Equal(CStr(code), Ctl(Of Control)(work, "lblContractNo").Text)
+                        Assert.Equal({client.strFullName, other.strFullName}.OrderBy(Function(n) n),
+                                     Ctl(Of ctrNoneCaseParties)(work, "CtrNoneCaseParties1").lstPartyData.Select(Function(p) p.strPartyName).OrderBy(Function(n) n))
+                        Assert.Equal(ContractCls.Sql_Get_Contract_ById(code).Single().strCaseName, Ctl(Of Control)(work, "txtLinkedCase").Text)
+                        TestDb.Click(Ctl(Of Control)(work, "btnUnlink"))
+                    End Sub)
+            End Sub)
+        Assert.False(ContractCls.Sql_Get_Contract_ById(code).Single().intCaseCode.HasValue)
+    End Sub
+    <Fact>
+    Public Sub AWorkWithoutItsTypeIsRefusedWithTheProgramsMessage()
+        Dim before = ContractCls.Sql_Get_Contract(Nothing, Nothing, Nothing, Nothing, "Search", Nothing, 0).Count
+        Dim frm = OpenNewWork(TestDb.OpenMainWindow())
+        Ctl(Of Control)(frm, "txtClocation").Text = TestDb.Unique("NoType")
+
+        TestDb.Click(Ctl(Of Control)(frm, "btnSave"))
+
+        Assert.Equal(Dalvatra.RequiredField, Assert.Single(TestDb.ShownMessages))
+        Assert.Equal("---", Ctl(Of Control)(frm, "lblContractNo").Text)
+        Assert.Equal(before, ContractCls.Sql_Get_Contract(Nothing, Nothing, Nothing, Nothing, "Search", Nothing, 0).Count)
+    End Sub
+
+    <Fact>
+    Public Sub TheWorksPopUpHandsTheChosenWorkBack()
+        Dim client = NewClient()
+        Dim work = ContractCls.Sql_Contract_Trans(New ContractData With {.strOpr = "Add", .intContractType = 2,
+            .strContractName = TestDb.Unique("Consult"), .intParticipantCode = client.intParticipantCode, .dtmContractDate = Date.Today,
+            .intLastUpdatedBy = User}).Single()
+        Dim opener As New ctrScreenOpener
+        Dim chosen As BaseData = Nothing
+        AddHandler opener.ShowDailogClosed, Sub(kind, data, lst) chosen = data
+        GlobalCls.IsOpenWorkSearch_Popup = False
+
+        WhileModal(Of frmSearchContracts_Popup)(
+            Sub() opener.ScreenLookupType = ctrScreenOpener.LookupEnum.WorkSearchPopup,
+            Sub(pop)
+                Ctl(Of ctrUsersLookup)(pop, "ctrPartyName").intParticipantId = client.intParticipantCode
+                TestDb.Click(Ctl(Of Control)(pop, "btnGetCase"))
+                GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+                    Invoke(Ctl(Of DataGridView)(pop, "dgvExecutionMethod"), {New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
+            End Sub)
+
+        Assert.Equal(work.intContractCode, CType(chosen, ContractData).intContractCode)
+        Assert.False(GlobalCls.IsOpenWorkSearch_Popup)
+        opener.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ADepartmentIsAddedWithTwoProcedures()
+        Dim dash = TestDb.OpenMainWindow()
+        GlobalCls.IsOpenDepartments = False
+        TestDb.Member(Of ToolStripMenuItem)(dash, "tsmDepartments").PerformClick()
+        Dim dep = Application.OpenForms.OfType(Of frmDepartments)().Single()
+        Dim name = TestDb.Unique("Dept")
+        TestDb.Click(TestDb.Find(Of Control)(Ctl(Of Control)(dep, "CtrEditDeleteAdd1"), "btnAdd"))
+        Ctl(Of Control)(dep, "txtDepartmentName").Text = name
+        TestDb.Click(TestDb.Find(Of Control)(Ctl(Of Control)(dep, "CtrSaveCancle1"), "btnSave"))
+        Dim department = DepartmentsCls.Sql_Department_Trans(New DepartmentData With {.strOpr = "Select"}).Single(Function(d) d.strDepartmentName = name)
+        dep.Close()
+
+        GlobalCls.IsOpenGovProcs = False
+        TestDb.Member(Of ToolStripMenuItem)(dash, "tsmDepartment_Work").PerformClick()
+        Dim procs = Application.OpenForms.OfType(Of frmGovProc)().Single()
+        Ctl(Of ctrComboBox)(procs, "cboDepartments").SelectedValue = department.intDepartmentCode.Value
+        For Each proc In {"تسجيل", "تجديد"}
+            TestDb.Click(TestDb.Find(Of Control)(Ctl(Of Control)(procs, "CtrEditDeleteAdd1"), "btnAdd"))
+            Ctl(Of Control)(procs, "txtGovProcName").Text = proc
+            TestDb.Click(TestDb.Find(Of Control)(Ctl(Of Control)(procs, "CtrSaveCancle1"), "btnSave"))
+        Next
+
+        Assert.Empty(TestDb.ShownMessages)
+        Assert.Equal({"تجديد", "تسجيل"}, Ctl(Of DataGridView)(procs, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().
+            Select(Function(r) CType(r.DataBoundItem, GovProcData).strGovProcName).OrderBy(Function(n) n))
+        Assert.Equal(2, GovProcCls.Sql_GovProc_Lookup(New LookupData With {.strOpr = "lookup", .intFirstParam = department.intDepartmentCode}).Count)
+    End Sub
 End Class
