@@ -18,6 +18,8 @@ Public Module TestDb
     ''' <summary>The texts of the program's message boxes, which the tests answer: a modal box would wait forever.</summary>
     Public ReadOnly ShownMessages As New List(Of String)
     <ThreadStatic> Private answerer As Timer
+    ''' <summary>True: the boxes are answered Yes (a confirmation is agreed to); False: they are closed.</summary>
+    Public AnswerYes As Boolean
 
     Public Sub AnswerMessageBoxes()
         If answerer IsNot Nothing Then Return
@@ -26,7 +28,7 @@ Public Module TestDb
                                       For Each frm In Application.OpenForms.OfType(Of frmMessageBox)().ToList()
                                           ShownMessages.Add(frm.Controls.Find("lblMessage", True)(0).Text)
                                           Console.Error.WriteLine("message box: " & ShownMessages.Last())
-                                          frm.Close()
+                                          If AnswerYes Then frm.DialogResult = DialogResult.Yes Else frm.Close()
                                       Next
                                   End Sub
         answerer.Start()
