@@ -20,12 +20,6 @@ Partial Class frmCLocations
         Me.lblName.Text = "اسم الموقع:*"
         Me.lblName.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'txtName
-        '
-        Me.txtName.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.txtName.Name = "txtName"
-        Me.txtName.TabIndex = 1
-        '
         'lblActive
         '
         Me.lblActive.Dock = System.Windows.Forms.DockStyle.Fill
@@ -33,11 +27,17 @@ Partial Class frmCLocations
         Me.lblActive.Text = "فعال:"
         Me.lblActive.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
+        'txtName
+        '
+        Me.txtName.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtName.Name = "txtName"
+        Me.txtName.TabIndex = 1
+        '
         'chkActive
         '
         Me.chkActive.BackColor = System.Drawing.Color.White
-        Me.chkActive.Name = "chkActive"
         Me.chkActive.Size = New System.Drawing.Size(27, 24)
+        Me.chkActive.Name = "chkActive"
         Me.chkActive.TabIndex = 2
         '
         'tblFields
@@ -53,16 +53,16 @@ Partial Class frmCLocations
         Me.strCLocationName.HeaderText = "الموقع"
         Me.strCLocationName.Name = "strCLocationName"
         Me.strCLocationName.ReadOnly = True
+        Me.dgvExecutionMethod.Columns.Insert(0, Me.strCLocationName)
         '
         'intActive
         '
         Me.intActive.DataPropertyName = "intActive"
         Me.intActive.FalseValue = 0L
+        Me.intActive.TrueValue = 1L
         Me.intActive.HeaderText = "فعال"
         Me.intActive.Name = "intActive"
         Me.intActive.ReadOnly = True
-        Me.intActive.TrueValue = 1L
-        Me.dgvExecutionMethod.Columns.Insert(0, Me.strCLocationName)
         Me.dgvExecutionMethod.Columns.Insert(1, Me.intActive)
         '
         'frmCLocations

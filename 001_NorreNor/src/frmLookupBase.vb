@@ -34,6 +34,11 @@ Partial Public MustInherit Class frmLookupBase(Of T As {BaseData, New})
     ''' <summary>The name a search matches.</summary>
     Protected MustOverride Function strRowName(ByVal objData As T) As String
 
+    ''' <summary>The message of a rule the fields break beyond their required ones, or Nothing.</summary>
+    Protected Overridable Function strValidate() As String
+        Return Nothing
+    End Function
+
     ''' <summary>The Select of the rows: a screen with a filter sends it here.</summary>
     Protected Overridable Function objSelectData() As T
         Dim objData As New T
@@ -49,6 +54,12 @@ Partial Public MustInherit Class frmLookupBase(Of T As {BaseData, New})
     ''' <summary>Fills the screen's filter combos before the rows are read.</summary>
     Protected Overridable Sub InitiateScreen()
     End Sub
+
+    ''' <summary>The code a filter combo shows; Nothing for its "----" row.</summary>
+    Protected Shared Function intComboValue(ByVal cbo As ctrComboBox) As Long?
+        If cbo.SelectedValue Is Nothing OrElse CLng(cbo.SelectedValue) = -1 Then Return Nothing
+        Return CLng(cbo.SelectedValue)
+    End Function
 
     Protected ReadOnly Property objCurrentRow As T
         Get
@@ -191,6 +202,10 @@ Partial Public MustInherit Class frmLookupBase(Of T As {BaseData, New})
         If ctrEmpty IsNot Nothing Then
             MessageShowCls.ShowWarrning(Dalvatra.RequiredField)
             ctrEmpty.Focus()
+            Exit Sub
+        End If
+        If objEnumSelectedOperation <> LookUpOperationEnm.Delete AndAlso strValidate() IsNot Nothing Then
+            MessageShowCls.ShowWarrning(strValidate())
             Exit Sub
         End If
         If SaveExecutionMethod(objEnumSelectedOperation) Then

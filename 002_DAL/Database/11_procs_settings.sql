@@ -572,7 +572,7 @@ BEGIN
     DECLARE vCode INT DEFAULT JudgeCode;
     DECLARE vMsg VARCHAR(20);
     IF Opr IN ('Select', 'Search') THEN
-        SELECT t.*, NULL AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName, CONCAT_WS(' ', t.JudgeFirstName, t.JudgeSecondName, t.JudgeThirdName, t.JudgeFamilyName) AS FullName FROM Judge t WHERE (JudgeCode IS NULL OR t.JudgeCode = JudgeCode) ORDER BY CONCAT_WS(' ', t.JudgeFirstName, t.JudgeSecondName, t.JudgeThirdName, t.JudgeFamilyName);
+        SELECT t.*, NULL AS strMessage, GetUserName(t.LastUpdatedBy) AS LastUpdatedByName, CONCAT_WS(' ', t.JudgeFirstName, t.JudgeSecondName, t.JudgeThirdName, t.JudgeFamilyName) AS FullName FROM Judge t WHERE (JudgeCode IS NULL OR t.JudgeCode = JudgeCode) AND (JudgeCourt IS NULL OR t.JudgeCourt = JudgeCourt) AND (JudgeLocation IS NULL OR t.JudgeLocation = JudgeLocation) ORDER BY CONCAT_WS(' ', t.JudgeFirstName, t.JudgeSecondName, t.JudgeThirdName, t.JudgeFamilyName);
     ELSEIF Opr = 'lookup' THEN
         SELECT t.JudgeCode AS intLookupId, CONCAT_WS(' ', t.JudgeFirstName, t.JudgeSecondName, t.JudgeThirdName, t.JudgeFamilyName) AS strLookupText, t.*, CONCAT_WS(' ', t.JudgeFirstName, t.JudgeSecondName, t.JudgeThirdName, t.JudgeFamilyName) AS FullName FROM Judge t WHERE t.Active = 1 ORDER BY CONCAT_WS(' ', t.JudgeFirstName, t.JudgeSecondName, t.JudgeThirdName, t.JudgeFamilyName);
     ELSE

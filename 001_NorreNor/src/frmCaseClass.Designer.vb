@@ -1,0 +1,111 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmCaseClass
+    Inherits frmLookupBase(Of Common.CaseClassData)
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblName = New System.Windows.Forms.Label()
+        Me.txtName = New ctrTextBox()
+        Me.lblActive = New System.Windows.Forms.Label()
+        Me.chkActive = New ctrChkBox()
+        Me.lblCourtType = New System.Windows.Forms.Label()
+        Me.cboCourtType = New ctrComboBox()
+        Me.strCaseClassName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.intActive = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.tblFields.SuspendLayout()
+        Me.tblFilter.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'lblName
+        '
+        Me.lblName.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblName.Name = "lblName"
+        Me.lblName.Text = "الموضوع:*"
+        Me.lblName.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblActive
+        '
+        Me.lblActive.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblActive.Name = "lblActive"
+        Me.lblActive.Text = "فعال:"
+        Me.lblActive.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblCourtType
+        '
+        Me.lblCourtType.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblCourtType.Name = "lblCourtType"
+        Me.lblCourtType.Text = "نوع المحكمة:*"
+        Me.lblCourtType.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'txtName
+        '
+        Me.txtName.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtName.Name = "txtName"
+        Me.txtName.TabIndex = 1
+        '
+        'chkActive
+        '
+        Me.chkActive.BackColor = System.Drawing.Color.White
+        Me.chkActive.Size = New System.Drawing.Size(27, 24)
+        Me.chkActive.Name = "chkActive"
+        Me.chkActive.TabIndex = 2
+        '
+        'cboCourtType
+        '
+        Me.cboCourtType.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.cboCourtType.LookupType = ctrComboBox.LookupEnum.CourtsType
+        Me.cboCourtType.Name = "cboCourtType"
+        Me.cboCourtType.TabIndex = 3
+        '
+        'tblFields
+        '
+        Me.tblFields.Controls.Add(Me.lblName, 0, 0)
+        Me.tblFields.Controls.Add(Me.txtName, 1, 0)
+        Me.tblFields.Controls.Add(Me.lblActive, 2, 0)
+        Me.tblFields.Controls.Add(Me.chkActive, 3, 0)
+        '
+        'tblFilter
+        '
+        Me.tblFilter.Controls.Add(Me.lblCourtType, 0, 0)
+        Me.tblFilter.Controls.Add(Me.cboCourtType, 1, 0)
+        Me.tblFilter.Visible = True
+        '
+        'strCaseClassName
+        '
+        Me.strCaseClassName.DataPropertyName = "strCaseClassName"
+        Me.strCaseClassName.HeaderText = "الموضوع"
+        Me.strCaseClassName.Name = "strCaseClassName"
+        Me.strCaseClassName.ReadOnly = True
+        Me.dgvExecutionMethod.Columns.Insert(0, Me.strCaseClassName)
+        '
+        'intActive
+        '
+        Me.intActive.DataPropertyName = "intActive"
+        Me.intActive.FalseValue = 0L
+        Me.intActive.TrueValue = 1L
+        Me.intActive.HeaderText = "فعال"
+        Me.intActive.Name = "intActive"
+        Me.intActive.ReadOnly = True
+        Me.dgvExecutionMethod.Columns.Insert(1, Me.intActive)
+        '
+        'frmCaseClass
+        '
+        Me.grpInfo.Text = "معلومات الموضوع"
+        Me.Name = "frmCaseClass"
+        Me.strSetScreenName = " الموضوعات"
+        Me.Text = " الموضوعات"
+        Me.tblFields.ResumeLayout(False)
+        Me.tblFilter.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents txtName As ctrTextBox
+    Friend WithEvents lblActive As System.Windows.Forms.Label
+    Friend WithEvents chkActive As ctrChkBox
+    Friend WithEvents lblCourtType As System.Windows.Forms.Label
+    Friend WithEvents cboCourtType As ctrComboBox
+    Friend WithEvents strCaseClassName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents intActive As System.Windows.Forms.DataGridViewCheckBoxColumn
+End Class

@@ -1,0 +1,85 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmCaseType
+    Inherits frmLookupBase(Of Common.CaseTypeData)
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblName = New System.Windows.Forms.Label()
+        Me.txtName = New ctrTextBox()
+        Me.lblActive = New System.Windows.Forms.Label()
+        Me.chkActive = New ctrChkBox()
+        Me.strCaseTypeName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.intActive = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.tblFields.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'lblName
+        '
+        Me.lblName.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblName.Name = "lblName"
+        Me.lblName.Text = "نوع القضية:*"
+        Me.lblName.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblActive
+        '
+        Me.lblActive.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblActive.Name = "lblActive"
+        Me.lblActive.Text = "فعال:"
+        Me.lblActive.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'txtName
+        '
+        Me.txtName.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtName.Name = "txtName"
+        Me.txtName.TabIndex = 1
+        '
+        'chkActive
+        '
+        Me.chkActive.BackColor = System.Drawing.Color.White
+        Me.chkActive.Size = New System.Drawing.Size(27, 24)
+        Me.chkActive.Name = "chkActive"
+        Me.chkActive.TabIndex = 2
+        '
+        'tblFields
+        '
+        Me.tblFields.Controls.Add(Me.lblName, 0, 0)
+        Me.tblFields.Controls.Add(Me.txtName, 1, 0)
+        Me.tblFields.Controls.Add(Me.lblActive, 2, 0)
+        Me.tblFields.Controls.Add(Me.chkActive, 3, 0)
+        '
+        'strCaseTypeName
+        '
+        Me.strCaseTypeName.DataPropertyName = "strCaseTypeName"
+        Me.strCaseTypeName.HeaderText = "نوع القضية"
+        Me.strCaseTypeName.Name = "strCaseTypeName"
+        Me.strCaseTypeName.ReadOnly = True
+        Me.dgvExecutionMethod.Columns.Insert(0, Me.strCaseTypeName)
+        '
+        'intActive
+        '
+        Me.intActive.DataPropertyName = "intActive"
+        Me.intActive.FalseValue = 0L
+        Me.intActive.TrueValue = 1L
+        Me.intActive.HeaderText = "فعال"
+        Me.intActive.Name = "intActive"
+        Me.intActive.ReadOnly = True
+        Me.dgvExecutionMethod.Columns.Insert(1, Me.intActive)
+        '
+        'frmCaseType
+        '
+        Me.grpInfo.Text = "معلومات النوع"
+        Me.Name = "frmCaseType"
+        Me.strSetScreenName = " انواع القضايا"
+        Me.Text = " انواع القضايا"
+        Me.tblFields.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents txtName As ctrTextBox
+    Friend WithEvents lblActive As System.Windows.Forms.Label
+    Friend WithEvents chkActive As ctrChkBox
+    Friend WithEvents strCaseTypeName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents intActive As System.Windows.Forms.DataGridViewCheckBoxColumn
+End Class
