@@ -67,25 +67,116 @@ Public Class CaseSettingsScreenTests
         ClickOn(frm, "btnSave")
     End Sub
 
+    ''' <summary>
+    ''' Adds a row through the screen (its name in nameField, the other fields as Save takes them), refuses the same
+    ''' row again ("-1000", shown as Dalvatra.Exists) and a row without its name (before the database), renames the
+    ''' row and deletes it; names gives the names the database holds for the screen's rows.
+    ''' </summary>
+    Private Shared Sub AddEditDelete(frm As Form, names As Func(Of List(Of String)), nameField As String, name As String, ParamArray fields As String())
+        Dim all = {nameField, name}.Concat(fields).ToArray()
+        Save(frm, "btnAdd", all)
+        Assert.Contains(name, names())
+        Assert.Contains(name, GridTexts(frm).Select(Function(t) t.Trim))
+
+        TestDb.ShownMessages.Clear()
+        Save(frm, "btnAdd", all)
+        Assert.Equal(Dalvatra.Exists, TestDb.ShownMessages.Single())
+        Assert.Single(names().Where(Function(n) n = name))
+        ClickOn(frm, "btnCancle")
+        TestDb.ShownMessages.Clear()
+        Save(frm, "btnAdd", {nameField, ""}.Concat(fields).ToArray())
+        Assert.Equal(Dalvatra.RequiredField, TestDb.ShownMessages.Single())
+        ClickOn(frm, "btnCancle")
+
+        SelectRow(frm, name)
+        Save(frm, "btnUpdate", nameField, name & "b")
+        Assert.Contains(name & "b", names())
+        Assert.DoesNotContain(name, names())
+
+        SelectRow(frm, name & "b")
+        ClickOn(frm, "btnDelete")
+        Assert.DoesNotContain(name & "b", names())
+        Assert.DoesNotContain(name & "b", GridTexts(frm).Select(Function(t) t.Trim))
+    End Sub
+
     <Fact>
     Public Sub ALocationIsAddedEditedAndDeletedThroughItsScreen()
         Dim name = TestDb.Unique("Loc")
         Dim frm = Open(Of frmCLocations)()
         Save(frm, "btnAdd", "txtName", name)
-        Assert.Contains(name, GridTexts(frm))
         Dim row = CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Select"}).Single(Function(l) l.strCLocationName = name)
         Assert.Equal(1L, row.intActive.Value)
-
         SelectRow(frm, name)
-        Save(frm, "btnUpdate", "txtName", name & "b", "chkActive", "0")
-        Dim edited = CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Select", .intCLocationCode = row.intCLocationCode}).Single()
-        Assert.Equal(name & "b", edited.strCLocationName)
-        Assert.Equal(0L, edited.intActive.Value)
+        Save(frm, "btnUpdate", "chkActive", "0")
+        Assert.Equal(0L, CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Select", .intCLocationCode = row.intCLocationCode}).Single().intActive.Value)
 
-        SelectRow(frm, name & "b")
-        ClickOn(frm, "btnDelete")
-        Assert.Equal(Dalvatra.ConfirmDelete, TestDb.ShownMessages.Last())
-        Assert.Empty(CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Select", .intCLocationCode = row.intCLocationCode}))
-        Assert.DoesNotContain(name & "b", GridTexts(frm))
+        AddEditDelete(frm, Function() CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Select"}).Select(Function(l) l.strCLocationName).ToList(), "txtName", TestDb.Unique("Loc"))
+        Assert.Contains(Dalvatra.ConfirmDelete, TestDb.ShownMessages)
     End Sub
+
+    <Fact>
+    Public Sub ADegreeAndACaseTypeAreAddedEditedAndDeletedThroughTheirScreens()
+        AddEditDelete(Open(Of frmRegBook)(), Function() RegistryBookCls.Sql_RegBook_Trans(New RegistryData With {.strOpr = "Select"}).Select(Function(r) r.strRegistryBookName).ToList(), "txtName", TestDb.Unique("Deg"))
+        AddEditDelete(Open(Of frmCaseType)(), Function() CaseTypeCls.Sql_CaseType_GetAll().Select(Function(r) r.strCaseTypeName).ToList(), "txtName", TestDb.Unique("CType"))
+    End Sub
+
+    <Fact>
+    Public Sub ACaseStatusIsSavedWithItsClosedAndWonFlags()
+        Dim name = TestDb.Unique("Stat")
+        Dim read = Function() CaseStatusCls.Sql_CaseStatus_Trans(New CaseStatusData With {.strOpr = "Select"}).ToList()
+        Dim frm = Open(Of frmCaseStatus)()
+        AddEditDelete(frm, Function() read().Select(Function(r) r.strCaseStatusName).ToList(), "txtName", name, "chkCaseClosed", "1", "chkCaseWinLose", "1")
+        Save(frm, "btnAdd", "txtName", name, "chkCaseClosed", "1", "chkCaseWinLose", "1")
+        Dim row = read().Single(Function(r) r.strCaseStatusName = name)
+        Assert.Equal({1L, 1L}, {row.intCaseClosed.Value, row.intCaseWinLose.Value})
+        SelectRow(frm, name)
+        Save(frm, "btnUpdate", "chkCaseWinLose", "0")
+        Assert.Equal(0L, read().Single(Function(r) r.strCaseStatusName = name).intCaseWinLose.Value)
+    End Sub
+
+    <Fact>
+    Public Sub ACourtTypeIsFiledUnderTheDegreeChosenInItsFilter()
+        Dim degree = RegistryBookCls.Sql_RegBook_Trans(New RegistryData With {.strOpr = "Add", .strRegistryBookName = TestDb.Unique("Deg"), .intActive = 1, .intCreatedBy = 1})(0).intRegistryBookCode.Value
+        Dim read = Function() CTypeCls.Sql_Ctype_Trans(New CourtTypeData With {.strOpr = "Select", .intRegBookCode = degree}).Select(Function(r) r.strCourtTypeName).ToList()
+        Dim frm = Show(New frmCType With {.intRegBook = degree})
+        AddEditDelete(frm, read, "txtName", TestDb.Unique("Court"), "txtNoOfAppearance", "3")
+
+        TestDb.ShownMessages.Clear()
+        TestDb.Find(Of ctrComboBox)(frm, "cboRegBook").SelectedValue = -1
+        Save(frm, "btnAdd", "txtName", TestDb.Unique("Court"))
+        Assert.Equal(Dalvatra.RequiredField, TestDb.ShownMessages.Single())
+    End Sub
+
+    <Fact>
+    Public Sub ASubjectIsFiledUnderTheCourtTypeChosenInItsFilter()
+        Dim court = NewCourtType(1)
+        Dim read = Function() CaseClassCls.Sql_Trans(New CaseClassData With {.strOpr = "Select", .intCourtCode = court}).Select(Function(r) r.strCaseClassName).ToList()
+        AddEditDelete(Show(New frmCaseClass With {.intCourtType = court}), read, "txtName", TestDb.Unique("Subj"))
+    End Sub
+
+    <Fact>
+    Public Sub AJudgeIsFiledUnderTheCourtAndLocationOfTheFilters()
+        Dim court = NewCourtType(1), location = NewLocation()
+        Dim read = Function() JudgeCls.Sql_Judge_Trans(New JudgeData With {.strOpr = "Select", .intJudgeCourt = court, .intJudgeLocation = location}).Select(Function(j) j.strFullName.Trim).ToList()
+        Dim frm = Show(New frmJudges With {.intCourtID = court, .intLocationID = location})
+        AddEditDelete(frm, read, "txtFirstName", TestDb.Unique("J"))
+        Assert.Empty(GridTexts(frm))
+    End Sub
+
+    Private Shared Function Show(Of F As Form)(frm As F) As F
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>A court type under a new degree, with judges per panel.</summary>
+    Private Shared Function NewCourtType(judgesPerPanel As Long) As Long
+        Dim degree = RegistryBookCls.Sql_RegBook_Trans(New RegistryData With {.strOpr = "Add", .strRegistryBookName = TestDb.Unique("Deg"), .intActive = 1, .intCreatedBy = 1})(0).intRegistryBookCode
+        Return CTypeCls.Sql_Ctype_Trans(New CourtTypeData With {.strOpr = "Add", .intRegBookCode = degree, .strCourtTypeName = TestDb.Unique("Court"),
+            .intNoOfAppearance = judgesPerPanel, .intActive = 1, .intCreatedBy = 1})(0).intCourtTypeCode.Value
+    End Function
+
+    Private Shared Function NewLocation() As Long
+        Return CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Add", .strCLocationName = TestDb.Unique("Loc"), .intActive = 1, .intCreatedBy = 1})(0).intCLocationCode.Value
+    End Function
 End Class
