@@ -163,6 +163,69 @@ Public Class CaseSettingsScreenTests
         Assert.Empty(GridTexts(frm))
     End Sub
 
+    <Fact>
+    Public Sub APanelIsSavedWithItsJudgeAsChiefAndRefusedWithoutJudges()
+        Dim court = NewCourtType(1), location = NewLocation()
+        Dim judge = NewJudge(court, location)
+        Dim panels = Function() AppearanceJudgesCls.Sql_Appearance_Trans(New AppearanceData With {.strOpr = "Select", .intAppearanceCourtCode = court, .intAppearanceLocationCode = location}).ToList()
+        Dim frm = Show(New frmAppearance With {.intCourtID = court, .intLocationID = location})
+        Dim name = TestDb.Unique("Panel")
+
+        TestDb.ShownMessages.Clear()
+        Save(frm, "btnAdd", "txtName", name)
+        Assert.Equal(Dalvatra.NoJudgesSelected, TestDb.ShownMessages.Single())
+        Dim all = TestDb.Find(Of ListBox)(frm, "lsbAlljudges")
+        all.SelectedIndex = all.Items.Cast(Of JudgeData)().ToList().FindIndex(Function(j) j.intJudgeCode = judge)
+        ClickOn(frm, "btnAssignJudge2")
+        ClickOn(frm, "btnSave")
+        Dim panel = panels().Single(Function(p) p.strAppearanceName = name)
+        Dim link = AppearanceJudgesCls.Sql_GetAppearanceJudges(New AppearanceJudgesData With {.intAppearanceCourtCode = court, .intAppearanceLocationCode = location}).Single()
+        Assert.Equal({panel.intAppearanceCode, judge, 1L}, {link.intAppearanceCode, link.intJudgeCode, link.intJudgeChief})
+
+        SelectRow(frm, name)
+        Assert.Equal(judge, TestDb.Find(Of ListBox)(frm, "lsbAssignedJudges").Items.Cast(Of JudgeData)().Single().intJudgeCode)
+        Save(frm, "btnUpdate", "txtName", name & "b")
+        Assert.Equal(name & "b", panels().Single().strAppearanceName)
+        SelectRow(frm, name & "b")
+        ClickOn(frm, "btnDelete")
+        Assert.Empty(panels())
+        Assert.Empty(AppearanceJudgesCls.Sql_GetAppearanceJudges(New AppearanceJudgesData With {.intAppearanceCourtCode = court, .intAppearanceLocationCode = location}))
+    End Sub
+
+    <Fact>
+    Public Sub ACaseTypesCustomFieldIsEditedOnItsScreenAndShownOnACaseOfThatType()
+        Dim typeName = TestDb.Unique("Type")
+        Save(Open(Of frmCaseType)(), "btnAdd", "txtName", typeName)
+        Dim typeCode = CaseTypeCls.Sql_CaseType_GetAll().Single(Function(t) t.strCaseTypeName = typeName).intCaseTypeCode.Value
+        Dim fields = Function() Ctype_CustomFieldCls.Sql_Ctype_CustomField_Trans(New CaseType_CustomField_Data With {.strOpr = "Select", .intCaseTypeCode = typeCode}).Select(Function(f) f.strTheName).ToList()
+        Dim frm = Open(Of frmCustomCType)()
+        TestDb.Find(Of ctrComboBox)(frm, "cboCaseType").SelectedValue = typeCode
+        AddEditDelete(frm, fields, "txtName", TestDb.Unique("Fld"), "chkIsSearchable", "1")
+        Dim field = TestDb.Unique("Fld")
+        Save(frm, "btnAdd", "txtName", field)
+
+        ' a case of that type, loaded as the case screen loads it (CaseService.GetCase) into its custom-fields tab
+        Dim serial = New Random().Next(100000, 999999)
+        Dim code = CaseCls.Insert(New CaseData With {.intLocation = 1, .intCourtType = 1, .intSerial = serial, .intYear = 2026, .dtmCaseDate = Date.Today,
+            .intCaseStatusCode = 5, .intCaseTypeCode = typeCode, .intCreatedBy = 1, .intLastUpdatedBy = 1})(0).intCaseCode
+        Dim lstCase As New SerializableList(Of CaseData), lstBuild As New SerializableList(Of CaseType_CustomField_Data), lstValues As New SerializableList(Of Case_CustomField_Data)
+        CaseService.GetCase(New CaseData With {.intCaseCode = code, .loginLUserID = 1}, lstCase, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, lstBuild, lstValues, Nothing, Nothing)
+        Dim tab = TestDb.Member(Of ctrCustomField)(Show(New frmCase With {.enmFormType = frmCase.FormType.Add}), "CtrCustomField1")
+        tab.intCaseCode = code
+        tab.intCaseTypeCode = typeCode
+        tab.Bind(lstValues, lstBuild)
+        Dim grid = tab.Controls.OfType(Of DataGridView)().Single()
+        Assert.Equal({field}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
+        grid.Rows(0).Cells(1).Value = "value"
+        Dim value = Assert.Single(tab.lstCase_CustomField_Data)
+        Assert.Equal({"value", field}, {value.strTheValue, value.strTheName})
+    End Sub
+
+    Private Shared Function NewJudge(court As Long, location As Long) As Long
+        Return JudgeCls.Sql_Judge_Trans(New JudgeData With {.strOpr = "Add", .strFirstName = TestDb.Unique("J"), .intJudgeCourt = court, .intJudgeLocation = location,
+            .intActive = 1, .intCreatedBy = 1})(0).intJudgeCode.Value
+    End Function
+
     Private Shared Function Show(Of F As Form)(frm As F) As F
         frm.Show()
         Application.DoEvents()

@@ -25,7 +25,7 @@ Public Class ctrMyLabel
             Return lbltext.Name
         End Get
         Set(ByVal value As String)
-            lbltext.Name = value
+            lbltext.Name = If(value, "")
         End Set
     End Property
 End Class
