@@ -68,6 +68,102 @@ Public Class CaseSettingsScreenTests
     End Sub
 
     ''' <summary>
+    ''' The next time the program shows a form of type screen (this test's timer ticks inside the dialog's loop),
+    ''' runs act on it and closes it; returns what act threw, or Nothing, once the caller's click has returned.
+    ''' </summary>
+    Private Shared Function WhenShown(screen As Type, act As Action(Of Form)) As Func(Of Exception)
+        Dim thrown As Exception = Nothing, seen = False
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim frm = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType() Is screen AndAlso f.Visible)
+                               If frm Is Nothing Then Return
+                               t.Stop()
+                               seen = True
+                               Try
+                                   act(frm)
+                               Catch ex As Exception
+                                   thrown = ex
+                               End Try
+                               frm.Close()
+                           End Sub
+        t.Start()
+        Return Function()
+                   t.Dispose()
+                   Return If(thrown, If(seen, Nothing, New Exception(screen.Name & " was not shown")))
+               End Function
+    End Function
+
+    <Fact>
+    Public Sub EachMenuItemOpensItsScreenWhereALocationJudgeAndStatusAreAddedThatTheCaseScreensOffer()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim court = NewCourtType(1), location = TestDb.Unique("Loc"), judge = TestDb.Unique("J"), status = TestDb.Unique("Stat")
+        Dim items As New Dictionary(Of String, Type) From {{"tsmLocations", GetType(frmCLocations)}, {"tsmCourtType", GetType(frmCType)},
+            {"tsmCourtDegree", GetType(frmRegBook)}, {"tsmJudges", GetType(frmJudges)}, {"tsmJury", GetType(frmAppearance)},
+            {"tsmCaseSubjects", GetType(frmCaseClass)}, {"tsmCaseType", GetType(frmCaseType)}, {"tsmCaseStatus", GetType(frmCaseStatus)},
+            {"tsmAddCustomField", GetType(frmCustomCType)}}
+        Dim locationCode As Long? = Nothing
+        For Each item In items
+            Dim done = WhenShown(item.Value, Sub(frm)
+                                                 If TypeOf frm Is frmCLocations Then Save(frm, "btnAdd", "txtName", location)
+                                                 If TypeOf frm Is frmCaseStatus Then Save(frm, "btnAdd", "txtName", status)
+                                                 If TypeOf frm Is frmJudges Then
+                                                     locationCode = CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Select"}).Single(Function(l) l.strCLocationName = location).intCLocationCode
+                                                     TestDb.Find(Of ctrComboBox)(frm, "cboCourtType").SelectedValue = court
+                                                     TestDb.Find(Of ctrComboBox)(frm, "cboLocation").SelectedValue = locationCode
+                                                     Save(frm, "btnAdd", "txtFirstName", judge)
+                                                 End If
+                                             End Sub)
+            TestDb.Member(Of ToolStripMenuItem)(dash, item.Key).PerformClick()
+            Assert.Null(done())
+            Assert.Empty(Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType() Is item.Value))
+        Next
+        Assert.False(GlobalCls.IsOpenClocation OrElse GlobalCls.IsOpenJudges OrElse GlobalCls.IsOpenCaseStatus OrElse GlobalCls.IsOpenCType_CustomField)
+
+        ' the case screen's location combo, the panels' judges of that court and location, the case statuses' lookup
+        Dim cs = Show(New frmCase With {.enmFormType = frmCase.FormType.Add})
+        Dim city = TestDb.Find(Of ctrComboBox)(TestDb.Member(Of CaseSRH)(cs, "ctrCaseNoCreate"), "cboCity")
+        Assert.Contains(location, CType(city.DataSource, IEnumerable).Cast(Of LookupData)().Select(Function(l) l.strLookupText))
+        Dim panels = Show(New frmAppearance With {.intCourtID = court, .intLocationID = locationCode})
+        Assert.Contains(judge, TestDb.Find(Of ListBox)(panels, "lsbAlljudges").Items.Cast(Of JudgeData)().Select(Function(j) j.strFullName.Trim))
+        Assert.Contains(status, CaseStatusCls.Sql_Ctype_Lookup(New LookupData With {.strOpr = "lookup"}).Select(Function(l) l.strLookupText))
+    End Sub
+
+    <Fact>
+    Public Sub ALocationAddedThroughTheLookupOfTheCaseScreensCityComboIsThenListedThere()
+        Dim cs = Show(New frmCase With {.enmFormType = frmCase.FormType.Add})
+        Dim city = TestDb.Find(Of ctrComboBox)(TestDb.Member(Of CaseSRH)(cs, "ctrCaseNoCreate"), "cboCity")
+        Dim name = TestDb.Unique("Loc")
+        Dim lookup As Boolean
+        Dim done = WhenShown(GetType(frmCLocations), Sub(frm)
+                                                        lookup = CType(frm, BaseForm).BlnIsLookUp
+                                                        Save(frm, "btnAdd", "txtName", name)
+                                                    End Sub)
+        ClickOn(city, "btnOpen")
+        Assert.Null(done())
+        Assert.True(lookup)
+        Assert.False(GlobalCls.IsOpenClocation)
+        Assert.Contains(name, CType(city.DataSource, IEnumerable).Cast(Of LookupData)().Select(Function(l) l.strLookupText))
+    End Sub
+
+    <Fact>
+    Public Sub TheSelectButtonOfALookupHandsTheRowBackAndTheJudgesLookupItsJudges()
+        Dim court = NewCourtType(1), location = NewLocation()
+        Dim judge = NewJudge(court, location)
+        Dim selected As BaseData = Nothing
+        Dim done = WhenShown(GetType(frmJudges), Sub(frm)
+                                                    Assert.True(TestDb.Find(Of Control)(frm, "btnSelect").Visible)
+                                                    SelectRow(frm, TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows(0).Cells(0).FormattedValue.ToString)
+                                                    ClickOn(frm, "btnSelect")
+                                                    selected = CType(frm, BaseForm).objSelectedBaseData
+                                                End Sub)
+        Dim opener As New ctrScreenOpener With {.intCourtType = court, .intLocation = location}
+        opener.ScreenLookupType = ctrScreenOpener.LookupEnum.Judges
+        Assert.Null(done())
+        Assert.Equal(judge, CType(selected, JudgeData).intJudgeCode)
+        Assert.Equal({judge}, CType(opener.lstBaseData, SerializableList(Of JudgeData)).Select(Function(j) j.intJudgeCode.Value))
+    End Sub
+
+    ''' <summary>
     ''' Adds a row through the screen (its name in nameField, the other fields as Save takes them), refuses the same
     ''' row again ("-1000", shown as Dalvatra.Exists) and a row without its name (before the database), renames the
     ''' row and deletes it; names gives the names the database holds for the screen's rows.
