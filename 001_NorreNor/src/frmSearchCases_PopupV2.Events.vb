@@ -1,5 +1,7 @@
 ' The case pop-up's handlers (the first commit left the form without methods), as its twin frmSearchCases has
 ' them: the search of each tab, the pager, the chosen case handed back to the caller (ctrScreenOpener).
+Imports Syncfusion.WinForms.DataGridConverter
+
 Partial Public Class frmSearchCases_PopupV2
 
     Private intPageNo As Long
@@ -182,13 +184,30 @@ Partial Public Class frmSearchCases_PopupV2
         CtrOpenReport3.ScreenLookupType = ctrOpenReport.LookupEnum.Cases
     End Sub
 
+    ''' <summary>The grid's page as an .xlsx in the temporary folder (named after the form), opened.</summary>
     Private Sub GPD_PrintExcel_Click(sender As Object, e As EventArgs) Handles GPD_PrintExcel.Click
-        exportingOptions_Excel = New Syncfusion.WinForms.DataGridConverter.ExcelExportingOptions()
+        Try
+            exportingOptions_Excel = New Syncfusion.WinForms.DataGridConverter.ExcelExportingOptions()
+            Dim objExcelEngine = dgvExecutionMethod.ExportToExcel(dgvExecutionMethod.View, exportingOptions_Excel)
+            Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), Me.Name & ".xlsx")
+            objExcelEngine.Excel.Workbooks(0).SaveAs(strFile)
+            Process.Start(strFile)
+        Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
+        End Try
     End Sub
 
+    ''' <summary>The grid's page as a PDF in the temporary folder (named after the form), opened.</summary>
     Private Sub GPB_PrintPDF_Click(sender As Object, e As EventArgs) Handles GPB_PrintPDF.Click
-        exportingOptions_PDF = New Syncfusion.WinForms.DataGridConverter.PdfExportingOptions()
-        strMyPdfHeader = Me.Text
+        Try
+            exportingOptions_PDF = New Syncfusion.WinForms.DataGridConverter.PdfExportingOptions()
+            strMyPdfHeader = Me.Text
+            Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), Me.Name & ".pdf")
+            dgvExecutionMethod.ExportToPdf(exportingOptions_PDF).Save(strFile)
+            Process.Start(strFile)
+        Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
+        End Try
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
