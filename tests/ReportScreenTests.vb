@@ -126,4 +126,37 @@ Public Class ReportScreenTests
         Assert.Equal(cases.Select(Function(c) c.intCaseCode.Value).OrderBy(Function(x) x), shown.OrderBy(Function(x) x))
     End Sub
 
+    <Fact>
+    Public Sub AClientsMoneyReportShowsTheClientsInvoicesWithTheirLines()
+        Dim cases As List(Of CaseData) = Nothing
+        Dim party = ClientWithTwoCases(cases)
+        Dim numbers = {TestDb.Unique("INV"), TestDb.Unique("INV")}
+        For Each no In numbers
+            VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = no, .intVoucherType = 2,
+                .intPartyCode = party.intParticipantCode, .dtmVoucherDate = Date.Today, .dtmVoucherDueDate = Date.Today.AddDays(30), .intCreatedBy = 1, .intLastUpdatedBy = 1})
+            VoucherCls.Sql_VoucherDetail_Trans(New VoucherDetailsData With {.strOpr = "Add", .strVoucherNo = no, .intCalculateType = 1, .dblAmount = 150})
+        Next
+        Dim invoices As List(Of String) = Nothing, lines As List(Of String) = Nothing, caseRows As Integer
+        Dim dash = TestDb.OpenMainWindow()
+        WhenShown(Of frmClientMoneyReports)(Sub(frm)
+                                                Dim lookup = TestDb.Find(Of ctrUsersLookup)(frm, "ctrPartyName")
+                                                lookup.objCustomPaticipantData = party
+                                                lookup.txtUserFullName.Text = party.strFullName
+                                                TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+                                                caseRows = TestDb.Find(Of DataGridView)(frm, "dgvCases").Rows.Count
+                                                WhenShown(Of frmReportManager)(Sub(rpt)
+                                                                                   Dim sources = TestDb.Find(Of ReportViewer)(rpt, "rptViewer").LocalReport.DataSources
+                                                                                   invoices = CType(sources.Single(Function(d) d.Name = "Common_VoucherMasteData").Value, IEnumerable(Of VoucherMasteData)).Select(Function(v) v.strVoucherNo).ToList()
+                                                                                   lines = CType(sources.Single(Function(d) d.Name = "Common_VoucherDetailsData").Value, IEnumerable(Of VoucherDetailsData)).Select(Function(d) d.strVoucherNo).ToList()
+                                                                               End Sub)
+                                                TestDb.Click(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "CtrOpenReportMoney"), "btnOpen"))
+                                            End Sub)
+        TestDb.Click(TestDb.Find(Of Control)(dash, "btnClientMoneyReport"))
+        Rethrow()
+        Assert.False(GlobalCls.IsOpenClientReport)
+        Assert.Equal(2, caseRows)
+        Assert.Equal(numbers.OrderBy(Function(n) n), invoices.OrderBy(Function(n) n))
+        Assert.Equal(numbers.OrderBy(Function(n) n), lines.OrderBy(Function(n) n))
+    End Sub
+
 End Class

@@ -58,6 +58,8 @@ Partial Class MajorDashBoard
     Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
     Friend WithEvents lbl_Cases_Openned As Guna.UI.WinForms.GunaLabel
     Friend WithEvents GunaLabel9 As Guna.UI.WinForms.GunaLabel
+    Friend WithEvents btnOpenReport As Guna.UI.WinForms.GunaImageButton
+    Friend WithEvents btnClientMoneyReport As Guna.UI.WinForms.GunaImageButton
 
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()>
@@ -67,6 +69,7 @@ Partial Class MajorDashBoard
         Me.cboDashBoard_Case_Yers = New NorreNor.ctrComboBox()
         Me.btnUnlickCase = New Guna.UI.WinForms.GunaImageButton()
         Me.btnDeleteMyCase = New Guna.UI.WinForms.GunaImageButton()
+        Me.btnOpenReport = New Guna.UI.WinForms.GunaImageButton()
         Me.GunaLabel30 = New Guna.UI.WinForms.GunaLabel()
         Me.GIB_Cases_Setting = New Guna.UI.WinForms.GunaImageButton()
         Me.GunaCM_Cases = New Guna.UI.WinForms.GunaContextMenuStrip()
@@ -220,6 +223,7 @@ Partial Class MajorDashBoard
         Me.lbl_Money_OutBill = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.btnAddBills = New Guna.UI.WinForms.GunaImageButton()
+        Me.btnClientMoneyReport = New Guna.UI.WinForms.GunaImageButton()
         Me.GunaCM_BillsType = New Guna.UI.WinForms.GunaContextMenuStrip()
         Me.tsmAdd_INV = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmAdd_Buy_INV = New System.Windows.Forms.ToolStripMenuItem()
@@ -724,6 +728,13 @@ Partial Class MajorDashBoard
         Me.btnUnlickCase.OnHoverImageOffset = New System.Drawing.Point(0, 0)
         Me.btnUnlickCase.Size = New System.Drawing.Size(25, 25)
         Me.btnUnlickCase.TabIndex = 26
+        '
+        'btnOpenReport (the client's hearings report, as the cases page's twin UC_Cases has it)
+        '
+        Me.btnOpenReport.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnOpenReport.Location = New System.Drawing.Point(386, 12)
+        Me.btnOpenReport.Name = "btnOpenReport"
+        Me.btnOpenReport.Size = New System.Drawing.Size(25, 25)
         '
         'btnDeleteMyCase
         '
@@ -1244,6 +1255,7 @@ Partial Class MajorDashBoard
         Me.BunifuCards2.BorderRadius = 5
         Me.BunifuCards2.BottomSahddow = False
         Me.BunifuCards2.color = System.Drawing.Color.DarkGoldenrod
+        Me.BunifuCards2.Controls.Add(Me.btnOpenReport)
         Me.BunifuCards2.Controls.Add(Me.GunaLabel31)
         Me.BunifuCards2.Controls.Add(Me.FLPHearUndraft)
         Me.BunifuCards2.LeftSahddow = False
@@ -2860,6 +2872,7 @@ Partial Class MajorDashBoard
         Me.BunifuCards10.Controls.Add(Me.Guna2Panel7)
         Me.BunifuCards10.Controls.Add(Me.Guna2Panel2)
         Me.BunifuCards10.Controls.Add(Me.btnAddBills)
+        Me.BunifuCards10.Controls.Add(Me.btnClientMoneyReport)
         Me.BunifuCards10.Controls.Add(Me.GunaLabel68)
         Me.BunifuCards10.Controls.Add(Me.GIB_Money_SettingMoney)
         Me.BunifuCards10.Controls.Add(Me.cboDashBoard_Money_Yers)
@@ -3082,6 +3095,13 @@ Partial Class MajorDashBoard
         Me.Label2.TabIndex = 35
         Me.Label2.Text = "Balance"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'btnClientMoneyReport (the client's money report, frmClientMoneyReports)
+        '
+        Me.btnClientMoneyReport.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnClientMoneyReport.Location = New System.Drawing.Point(1103, 13)
+        Me.btnClientMoneyReport.Name = "btnClientMoneyReport"
+        Me.btnClientMoneyReport.Size = New System.Drawing.Size(29, 29)
         '
         'btnAddBills
         '

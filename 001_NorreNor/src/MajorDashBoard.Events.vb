@@ -329,6 +329,14 @@ Partial Public Class MajorDashBoard
         End If
     End Sub
 
+    Private Sub btnOpenReport_Click(sender As Object, e As EventArgs) Handles btnOpenReport.Click
+        If Not GlobalCls.IsOpenClientReport Then
+            GlobalCls.IsOpenClientReport = True
+            ClientReportForm = New frmClientReports
+            ClientReportForm.ShowDialog()
+        End If
+    End Sub
+
     Private Sub btn_Case_Srh_All_Click(sender As Object, e As EventArgs) Handles btn_Case_Srh_All.Click
         If Not GlobalCls.IsOpenSearchCase Then
             GlobalCls.IsOpenSearchCase = True
@@ -712,6 +720,15 @@ Partial Public Class MajorDashBoard
     Private Sub btnAddBills_Click(sender As Object, e As EventArgs) Handles btnAddBills.Click
         ' Click only: MouseClick as well would open the menu twice for one click.
         GunaCM_BillsType.Show(btnAddBills, btnAddBills.PointToClient(Cursor.Position))
+    End Sub
+
+    ''' <summary>The client's money report: frmClientMoneyReports shares the client report's open flag.</summary>
+    Private Sub btnClientMoneyReport_Click(sender As Object, e As EventArgs) Handles btnClientMoneyReport.Click
+        If Not GlobalCls.IsOpenClientReport Then
+            GlobalCls.IsOpenClientReport = True
+            Dim ClientMoneyReportForm As New frmClientMoneyReports
+            ClientMoneyReportForm.ShowDialog()
+        End If
     End Sub
 
     Private Sub tsmAdd_INV_Click(sender As Object, e As EventArgs) Handles tsmAdd_INV.Click

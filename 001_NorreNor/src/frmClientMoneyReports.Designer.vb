@@ -30,6 +30,7 @@ Partial Class frmClientMoneyReports
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.CtrOpenReportSelectedHearing = New NorreNor.ctrOpenReport()
+        Me.CtrOpenReportMoney = New NorreNor.ctrOpenReport()
         Me.CtrExitHelp1 = New NorreNor.CtrExitHelp()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.CtrCounterHearing = New NorreNor.ctrRowCounter()
@@ -69,6 +70,7 @@ Partial Class frmClientMoneyReports
         Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(173, Byte), Integer), CType(CType(211, Byte), Integer), CType(CType(186, Byte), Integer))
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel1.Controls.Add(Me.CtrOpenReportSelectedHearing)
+        Me.Panel1.Controls.Add(Me.CtrOpenReportMoney)
         Me.Panel1.Controls.Add(Me.CtrExitHelp1)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Panel1.Location = New System.Drawing.Point(0, 568)
@@ -107,6 +109,15 @@ Partial Class frmClientMoneyReports
         Me.CtrOpenReportSelectedHearing.strButtonText = "طباعة القضية المختارة و جلساتها"
         Me.CtrOpenReportSelectedHearing.strReportName = Nothing
         Me.CtrOpenReportSelectedHearing.TabIndex = 9
+        '
+        'CtrOpenReportMoney
+        '
+        Me.CtrOpenReportMoney.Location = New System.Drawing.Point(300, 2)
+        Me.CtrOpenReportMoney.Margin = New System.Windows.Forms.Padding(0)
+        Me.CtrOpenReportMoney.Name = "CtrOpenReportMoney"
+        Me.CtrOpenReportMoney.Size = New System.Drawing.Size(165, 26)
+        Me.CtrOpenReportMoney.strButtonText = "طباعة فواتير الموكل"
+        Me.CtrOpenReportMoney.TabIndex = 10
         '
         'CtrExitHelp1
         '
@@ -547,6 +558,7 @@ Partial Class frmClientMoneyReports
     Friend WithEvents grpHearing As System.Windows.Forms.GroupBox
     Friend WithEvents dgvHearing As NorreNor.ctrDataGridView
     Friend WithEvents CtrOpenReportSelectedHearing As NorreNor.ctrOpenReport
+    Friend WithEvents CtrOpenReportMoney As NorreNor.ctrOpenReport
     Friend WithEvents CtrCounterHearing As NorreNor.ctrRowCounter
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents txtNoOfHearing As NorreNor.ctrTextBox

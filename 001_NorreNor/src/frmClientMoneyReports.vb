@@ -4,8 +4,8 @@ Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 Imports System.Linq
 
 ''' <summary>
-''' Screen that lists a client's cases and hearings and prints the hearings of the ticked cases.
-''' Search fills both lists, and changing the hearing limit empties them again.
+''' Screen that lists a client's cases and hearings and prints the hearings of the ticked cases,
+''' or the client's invoices. Search fills both lists, and changing the hearing limit empties them again.
 ''' </summary>
 Public Class frmClientMoneyReports
     Public Event btnOpenLookupClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -97,6 +97,7 @@ Public Class frmClientMoneyReports
 
             dgvCases.ClearSelection()
 
+            CtrOpenReportMoney.Enabled = True
             ' Printing is only offered when the client has at least one case.
             If lstCaseDataReport.Count > 0 Then
                 CtrOpenReportSelectedHearing.Enabled = True
@@ -141,6 +142,7 @@ Public Class frmClientMoneyReports
             EnableDisableFormObjects(True)
             txtNoOfHearing.BackColor = Color.WhiteSmoke
             CtrOpenReportSelectedHearing.Enabled = False
+            CtrOpenReportMoney.Enabled = False
             ' The row counters follow these grids from load onward.
             CtrCounterHearing.CountableGrid = dgvHearing
             CtrRowCounter1.CountableGrid = dgvCases
@@ -315,6 +317,26 @@ Public Class frmClientMoneyReports
         CtrOpenReportSelectedHearing.strReportName = "rptClientHearingByPartyCode.rdlc"
         CtrOpenReportSelectedHearing.ScreenLookupType = ctrOpenReport.LookupEnum.ClientCustomHearing
 
+    End Sub
+
+    ''' <summary>
+    ''' The searched client's invoices (every kind, deleted ones left out) with their lines, as the
+    ''' invoice report shows them.
+    ''' </summary>
+    Private Sub CtrOpenReportMoney_btnOpenFrom(sender As Object, e As EventArgs) Handles CtrOpenReportMoney.btnOpenFrom
+        Try
+            Dim lstInvoices As SerializableList(Of VoucherMasteData) = VoucherCls.Sql_InvoicMaster_Search_Form(New VoucherMasteData With {.intPartyCode = ctrPartyName.objCustomPaticipantData.intParticipantCode})
+            Dim lstInvoiceLines As New SerializableList(Of VoucherDetailsData)
+            For Each objInvoice As VoucherMasteData In lstInvoices
+                lstInvoiceLines.AddRange(VoucherCls.Sql_VoucherDetail_Trans(New VoucherDetailsData With {.strVoucherNo = objInvoice.strVoucherNo}))
+            Next
+            CtrOpenReportMoney.lstInvoicesData = lstInvoices
+            CtrOpenReportMoney.lstInvoicesDetailData = lstInvoiceLines
+            CtrOpenReportMoney.strReportName = "rptInvoicePrint.rdlc"
+            CtrOpenReportMoney.ScreenLookupType = ctrOpenReport.LookupEnum.Invoices
+        Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
+        End Try
     End Sub
 
     Private Sub CtrOpenReportAllHearing_btnOpenFrom(sender As Object, e As EventArgs)
