@@ -159,4 +159,61 @@ Public Class ReportScreenTests
         Assert.Equal(numbers.OrderBy(Function(n) n), lines.OrderBy(Function(n) n))
     End Sub
 
+    ''' <summary>The titles and values of a chart's series, as the chart holds them.</summary>
+    Private Shared Function SeriesOf(chart As LiveCharts.WinForms.ChartBase) As List(Of String)
+        Return chart.Series.Select(Function(x) x.Title & ":" & String.Join(",", x.Values.Cast(Of Object)())).ToList()
+    End Function
+
+    <Fact>
+    Public Sub ADashboardChartShowsItsSeriesAndItsEnlargeButtonOpensTheZoomedChart()
+        Dim rows As New SerializableList(Of DashBoardData_V2) From {
+            New DashBoardData_V2 With {.intTheYear = 0, .dblTotal = 300, .dblReceived = 100, .dblBalance = 200},
+            New DashBoardData_V2 With {.intTheYear = 2025, .dblTotal = 120, .dblReceived = 20, .dblBalance = 100},
+            New DashBoardData_V2 With {.intTheYear = 2026, .dblTotal = 180, .dblReceived = 80, .dblBalance = 100}}
+        Using host As New Form With {.Width = 900, .Height = 500}
+            Dim chart As New UC_LiveChart_V1 With {.Dock = DockStyle.Fill, .LC_SeriesTypeFilter = Globals.SeriesType_V2.total_V2,
+                .LC_ChartTypeFilter = Globals.MyChartType.LineChart_Smooth, .LC_IgnoreFirstRow = 1, .ShowEnlarge = True}
+            host.Controls.Add(chart)
+            host.Show()
+            chart.Bind(rows, "الفواتير")
+            Assert.Equal({"Total:120,180", "Receieve:20,80", "Balance:100,100"}, SeriesOf(TestDb.Find(Of LiveCharts.WinForms.ChartBase)(chart, "CC_Summary")))
+            Dim zoomedRows As Object = Nothing, header As String = Nothing
+            WhenShown(Of frmZoomedLiveChart)(Sub(frm)
+                                                 zoomedRows = frm.lstDashboard_Sended
+                                                 header = frm.strHeaderName
+                                             End Sub)
+            TestDb.Click(TestDb.Find(Of Control)(chart, "btnNext"))
+            Rethrow()
+            Assert.Same(rows, zoomedRows)
+            Assert.Equal("الفواتير", header)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheClientReportsCasesGridOpensItsLargerCopyFromItsCorner()
+        Dim cases As List(Of CaseData) = Nothing
+        Dim party = ClientWithTwoCases(cases)
+        Dim copied As List(Of Long) = Nothing, title As String = Nothing, formTitle As String = Nothing
+        Dim dash = TestDb.OpenMainWindow()
+        WhenShown(Of frmClientReports)(Sub(frm)
+                                           formTitle = frm.Text
+                                           Dim lookup = TestDb.Find(Of ctrUsersLookup)(frm, "ctrPartyName")
+                                           lookup.objCustomPaticipantData = party
+                                           lookup.txtUserFullName.Text = party.strFullName
+                                           TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+                                           WhenShown(Of frmClonedGrid)(Sub(copy)
+                                                                           title = copy.Text
+                                                                           copied = copy.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, CaseData).intCaseCode.Value).ToList()
+                                                                       End Sub)
+                                           Dim dgv = TestDb.Find(Of DataGridView)(frm, "dgvCases")
+                                           ' The corner's click goes to the handler it is joined to (Mono raises no cell click for the corner).
+                                           GetType(ctrDataGridView).GetMethod("ctrDataGridView_CellMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {dgv, New DataGridViewCellMouseEventArgs(-1, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                                       End Sub)
+        TestDb.Click(TestDb.Find(Of Control)(dash, "btnOpenReport"))
+        Rethrow()
+        Assert.False(GlobalCls.IsOpenClientReport)
+        Assert.Equal(formTitle, title)
+        Assert.Equal(cases.Select(Function(c) c.intCaseCode.Value).OrderBy(Function(x) x), copied.OrderBy(Function(x) x))
+    End Sub
+
 End Class

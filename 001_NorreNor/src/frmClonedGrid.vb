@@ -1,5 +1,5 @@
-' Screen not finished yet (issue 13): the class its callers create, with the members they use.
-' A larger copy of a grid: the copy fills the window, its clicks and edits are passed back.
+' A larger copy of a grid (a ctrDataGridView's corner click opens it): the copy fills the maximised window
+' under the source form's title, its clicks and edits are passed back.
 Public Class frmClonedGrid
     Inherits Form
 
@@ -12,12 +12,14 @@ Public Class frmClonedGrid
 
     Public Sub New()
         Name = "frmClonedGrid"
+        WindowState = FormWindowState.Maximized
     End Sub
 
     Public Sub FillPanel(objClone As Object, objSource As ctrDataGridView)
         dgvClone = TryCast(objClone, DataGridView)
         If dgvClone Is Nothing Then Return
         dgvClone.Dock = DockStyle.Fill
+        Text = objSource.FindForm()?.Text
         Controls.Add(dgvClone)
     End Sub
 
