@@ -362,6 +362,7 @@ Public Class ctrReport
                 ' The collection's Add takes a ReportDataSource, so lstBaseData must already hold
                 ' one before ScreenLookupType is set to Cases.
                 Me.rptViewer.LocalReport.DataSources.Add(Me.lstBaseData)
+                Me.rptViewer.RefreshReport()
         End Select
         ' This is raised for every kind, including NONE, kinds with no Case, and the close-prompt
         ' branches. In those paths MyObjData and lstBaseData still hold whatever an earlier lookup
