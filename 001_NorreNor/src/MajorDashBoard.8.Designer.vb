@@ -45,6 +45,7 @@ Partial Class MajorDashBoard
     Friend WithEvents MySchdule1 As MySchdule
     Friend WithEvents tsmAdd_Buy_INV As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmAdd_Collect_INV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSubscription As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents btnAddBills As Guna.UI.WinForms.GunaImageButton
     Friend WithEvents tsmRewards As System.Windows.Forms.ToolStripMenuItem
 End Class

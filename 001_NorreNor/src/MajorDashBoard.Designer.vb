@@ -226,6 +226,7 @@ Partial Class MajorDashBoard
         Me.tsmAdd_INV = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmAdd_Buy_INV = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmAdd_Collect_INV = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmSubscription = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmAddRecievable = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmAddPayable = New System.Windows.Forms.ToolStripMenuItem()
         Me.GunaLabel68 = New Guna.UI.WinForms.GunaLabel()
@@ -3118,7 +3119,7 @@ Partial Class MajorDashBoard
         Me.GunaCM_BillsType.BackColor = System.Drawing.Color.White
         Me.GunaCM_BillsType.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GunaCM_BillsType.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.GunaCM_BillsType.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmAdd_INV, Me.tsmAdd_Buy_INV, Me.tsmAdd_Collect_INV, Me.tsmAddRecievable, Me.tsmAddPayable})
+        Me.GunaCM_BillsType.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmAdd_INV, Me.tsmAdd_Buy_INV, Me.tsmAdd_Collect_INV, Me.tsmSubscription, Me.tsmAddRecievable, Me.tsmAddPayable})
         Me.GunaCM_BillsType.Name = "GunaCM_Users"
         Me.GunaCM_BillsType.RenderStyle.ArrowColor = System.Drawing.Color.Maroon
         Me.GunaCM_BillsType.RenderStyle.BorderColor = System.Drawing.Color.Gainsboro
@@ -3152,6 +3153,13 @@ Partial Class MajorDashBoard
         Me.tsmAdd_Collect_INV.Name = "tsmAdd_Collect_INV"
         Me.tsmAdd_Collect_INV.Size = New System.Drawing.Size(191, 26)
         Me.tsmAdd_Collect_INV.Text = "إشعار تحصيل"
+        '
+        'tsmSubscription
+        '
+        Me.tsmSubscription.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.tsmSubscription.Name = "tsmSubscription"
+        Me.tsmSubscription.Size = New System.Drawing.Size(191, 26)
+        Me.tsmSubscription.Text = "الاشتراكات"
         '
         'tsmAddRecievable
         '

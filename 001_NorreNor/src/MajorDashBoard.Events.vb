@@ -777,6 +777,15 @@ Partial Public Class MajorDashBoard
         End If
     End Sub
 
+    ''' <summary>"الاشتراكات" in the bills menu: a client's subscriptions (nothing else opens them).</summary>
+    Private Sub tsmSubscription_Click(sender As Object, e As EventArgs) Handles tsmSubscription.Click
+        If GlobalCls.IsOpenSubscription = False Then
+            GlobalCls.IsOpenSubscription = True
+            Dim SubscriptionForm As New frmSubscribtion
+            SubscriptionForm.ShowDialog()
+        End If
+    End Sub
+
     ''' <summary>"الفواتير" under the fees box: the client invoices that bill the fees (nothing else opens them).</summary>
     Private Sub GunaAdvenceButton12_Click(sender As Object, e As EventArgs) Handles GunaAdvenceButton12.Click
         If GlobalCls.IsOpenInvoiceMaster_INV = False Then

@@ -59,6 +59,8 @@ Partial Class frmSubscribtion
     Friend WithEvents txtFTP_PWD As NorreNor.ctrTextBox
     Friend WithEvents txtFTP_usr As NorreNor.ctrTextBox
     Friend WithEvents txtFTP_address As NorreNor.ctrTextBox
+    Friend WithEvents CtrMyLabel14 As NorreNor.ctrMyLabel
+    Friend WithEvents txtCycle As NorreNor.ctrTextBox
     Private WithEvents dgvExecutionMethod As Syncfusion.WinForms.DataGrid.SfDataGrid
 
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -66,6 +68,17 @@ Partial Class frmSubscribtion
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
+        Dim GridTextColumn1 As Syncfusion.WinForms.DataGrid.GridTextColumn = New Syncfusion.WinForms.DataGrid.GridTextColumn()
+        Dim GridCheckBoxColumn1 As Syncfusion.WinForms.DataGrid.GridCheckBoxColumn = New Syncfusion.WinForms.DataGrid.GridCheckBoxColumn()
+        Dim GridCheckBoxColumn2 As Syncfusion.WinForms.DataGrid.GridCheckBoxColumn = New Syncfusion.WinForms.DataGrid.GridCheckBoxColumn()
+        Dim GridCheckBoxColumn3 As Syncfusion.WinForms.DataGrid.GridCheckBoxColumn = New Syncfusion.WinForms.DataGrid.GridCheckBoxColumn()
+        Dim GridCheckBoxColumn4 As Syncfusion.WinForms.DataGrid.GridCheckBoxColumn = New Syncfusion.WinForms.DataGrid.GridCheckBoxColumn()
+        Dim GridCheckBoxColumn5 As Syncfusion.WinForms.DataGrid.GridCheckBoxColumn = New Syncfusion.WinForms.DataGrid.GridCheckBoxColumn()
+        Dim GridCheckBoxColumn6 As Syncfusion.WinForms.DataGrid.GridCheckBoxColumn = New Syncfusion.WinForms.DataGrid.GridCheckBoxColumn()
+        Dim GridCheckBoxColumn7 As Syncfusion.WinForms.DataGrid.GridCheckBoxColumn = New Syncfusion.WinForms.DataGrid.GridCheckBoxColumn()
+        Dim GridCheckBoxColumn8 As Syncfusion.WinForms.DataGrid.GridCheckBoxColumn = New Syncfusion.WinForms.DataGrid.GridCheckBoxColumn()
+        Dim GridCheckBoxColumn9 As Syncfusion.WinForms.DataGrid.GridCheckBoxColumn = New Syncfusion.WinForms.DataGrid.GridCheckBoxColumn()
+        Dim GridCheckBoxColumn10 As Syncfusion.WinForms.DataGrid.GridCheckBoxColumn = New Syncfusion.WinForms.DataGrid.GridCheckBoxColumn()
         Me.components = New System.ComponentModel.Container()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.CtrSaveCancle1 = New NorreNor.ctrSaveCancle()
@@ -117,6 +130,8 @@ Partial Class frmSubscribtion
         Me.CtrMyLabel10 = New NorreNor.ctrMyLabel()
         Me.txtConnString = New NorreNor.ctrTextBox()
         Me.chkOnline_DB = New Syncfusion.Windows.Forms.Tools.CheckBoxAdv()
+        Me.CtrMyLabel14 = New NorreNor.ctrMyLabel()
+        Me.txtCycle = New NorreNor.ctrTextBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.CtrMyLabel11 = New NorreNor.ctrMyLabel()
         Me.txtFTP_address = New NorreNor.ctrTextBox()
@@ -316,6 +331,8 @@ Partial Class frmSubscribtion
         Me.grpLocationInfo.Controls.Add(Me.CtrMyLabel10)
         Me.grpLocationInfo.Controls.Add(Me.txtConnString)
         Me.grpLocationInfo.Controls.Add(Me.chkOnline_DB)
+        Me.grpLocationInfo.Controls.Add(Me.CtrMyLabel14)
+        Me.grpLocationInfo.Controls.Add(Me.txtCycle)
         Me.grpLocationInfo.Controls.Add(Me.Panel1)
         Me.grpLocationInfo.Controls.Add(Me.Panel3)
         Me.grpLocationInfo.Controls.Add(Me.pnlIssue)
@@ -553,6 +570,21 @@ Partial Class frmSubscribtion
         Me.chkOnline_DB.Text = "قاعدة بيانات على الإنترنت"
         Me.chkOnline_DB.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         '
+        'CtrMyLabel14
+        '
+        Me.CtrMyLabel14.Location = New System.Drawing.Point(420, 284)
+        Me.CtrMyLabel14.Name = "CtrMyLabel14"
+        Me.CtrMyLabel14.Size = New System.Drawing.Size(110, 22)
+        Me.CtrMyLabel14.TabIndex = 32
+        Me.CtrMyLabel14.strSetLabelText = "دورة الدفع (شهر):"
+        '
+        'txtCycle
+        '
+        Me.txtCycle.Location = New System.Drawing.Point(120, 280)
+        Me.txtCycle.Name = "txtCycle"
+        Me.txtCycle.Size = New System.Drawing.Size(294, 30)
+        Me.txtCycle.TabIndex = 33
+        '
         'Panel1
         '
         Me.Panel1.Location = New System.Drawing.Point(0, 320)
@@ -623,6 +655,61 @@ Partial Class frmSubscribtion
         '
         'dgvExecutionMethod
         '
+        Me.dgvExecutionMethod.AllowEditing = True
+        Me.dgvExecutionMethod.AutoGenerateColumns = False
+        GridTextColumn1.HeaderText = "رقم الخطة"
+        GridTextColumn1.MappingName = "intPlanCode"
+        GridCheckBoxColumn1.FalseValue = 0L
+        GridCheckBoxColumn1.HeaderText = "الأساسية"
+        GridCheckBoxColumn1.MappingName = "intF_Base"
+        GridCheckBoxColumn1.TrueValue = 1L
+        GridCheckBoxColumn2.FalseValue = 0L
+        GridCheckBoxColumn2.HeaderText = "الأعمال"
+        GridCheckBoxColumn2.MappingName = "intF_Work"
+        GridCheckBoxColumn2.TrueValue = 1L
+        GridCheckBoxColumn3.FalseValue = 0L
+        GridCheckBoxColumn3.HeaderText = "الحقول المخصصة"
+        GridCheckBoxColumn3.MappingName = "intF_CustomField"
+        GridCheckBoxColumn3.TrueValue = 1L
+        GridCheckBoxColumn4.FalseValue = 0L
+        GridCheckBoxColumn4.HeaderText = "الشركات"
+        GridCheckBoxColumn4.MappingName = "intF_Company"
+        GridCheckBoxColumn4.TrueValue = 1L
+        GridCheckBoxColumn5.FalseValue = 0L
+        GridCheckBoxColumn5.HeaderText = "الإيرادات"
+        GridCheckBoxColumn5.MappingName = "intF_Income"
+        GridCheckBoxColumn5.TrueValue = 1L
+        GridCheckBoxColumn6.FalseValue = 0L
+        GridCheckBoxColumn6.HeaderText = "المصروفات"
+        GridCheckBoxColumn6.MappingName = "intF_Outcome"
+        GridCheckBoxColumn6.TrueValue = 1L
+        GridCheckBoxColumn7.FalseValue = 0L
+        GridCheckBoxColumn7.HeaderText = "التحصيل"
+        GridCheckBoxColumn7.MappingName = "intF_Collect"
+        GridCheckBoxColumn7.TrueValue = 1L
+        GridCheckBoxColumn8.FalseValue = 0L
+        GridCheckBoxColumn8.HeaderText = "الرواتب"
+        GridCheckBoxColumn8.MappingName = "intF_Payroll"
+        GridCheckBoxColumn8.TrueValue = 1L
+        GridCheckBoxColumn9.FalseValue = 0L
+        GridCheckBoxColumn9.HeaderText = "المحاسبة"
+        GridCheckBoxColumn9.MappingName = "intF_Accounting"
+        GridCheckBoxColumn9.TrueValue = 1L
+        GridCheckBoxColumn10.FalseValue = 0L
+        GridCheckBoxColumn10.HeaderText = "البحث في المستندات"
+        GridCheckBoxColumn10.MappingName = "intF_DocSearch"
+        GridCheckBoxColumn10.TrueValue = 1L
+        Me.dgvExecutionMethod.Columns.Add(GridTextColumn1)
+        Me.dgvExecutionMethod.Columns.Add(GridCheckBoxColumn1)
+        Me.dgvExecutionMethod.Columns.Add(GridCheckBoxColumn2)
+        Me.dgvExecutionMethod.Columns.Add(GridCheckBoxColumn3)
+        Me.dgvExecutionMethod.Columns.Add(GridCheckBoxColumn4)
+        Me.dgvExecutionMethod.Columns.Add(GridCheckBoxColumn5)
+        Me.dgvExecutionMethod.Columns.Add(GridCheckBoxColumn6)
+        Me.dgvExecutionMethod.Columns.Add(GridCheckBoxColumn7)
+        Me.dgvExecutionMethod.Columns.Add(GridCheckBoxColumn8)
+        Me.dgvExecutionMethod.Columns.Add(GridCheckBoxColumn9)
+        Me.dgvExecutionMethod.Columns.Add(GridCheckBoxColumn10)
         Me.dgvExecutionMethod.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgvExecutionMethod.Name = "dgvExecutionMethod"
         Me.dgvExecutionMethod.TabIndex = 0

@@ -2,8 +2,8 @@ Imports System.Data.SqlClient
 Imports Common
 
 ''' <summary>
-''' Reads subscription data from the central database and runs client-office and lookup operations
-''' against the office database.
+''' Reads an office's subscription features, reads and writes the clients' subscriptions and their plans,
+''' and runs client-office and lookup operations, all where the program's connection setting points.
 ''' </summary>
 Public Class SubscriptionCls
 
@@ -13,9 +13,8 @@ Public Class SubscriptionCls
     ''' </summary>
     Public Shared Function Sql_GetSubData(objBaseExpData As FeaturesData) As List(Of FeaturesData)
         Dim connSql As New SqlConnection()
-        ' Uses a fixed connection because the office's own connection string is one of the columns
-        ' this call reads.
-        connSql.ConnectionString = "Data Source=203.0.113.10;Network Library=DBMSSOCN;Initial Catalog=example_HQ;User ID=example_user;Password=YOUR_PASSWORD"
+        ' The subscriptions are read where the program's own connection setting points.
+        connSql.ConnectionString = GlobalCls.objLicenseAndFearturs.ConnString
         Dim cmdSql As SqlCommand = New SqlCommand()
         Dim dsTables As New DataSet()
         Dim objList As New List(Of FeaturesData)
@@ -179,6 +178,139 @@ Public Class SubscriptionCls
                 objBase.intLookupId = intConvertToInt64(dr("intLookupId"))
                 objBase.strLookupText = strConvertToString(dr("strLookupText"))
 
+                objList.Add(objBase)
+            Next
+
+            Return objList
+        Catch ex As Exception
+            WriteError(ex)
+            Return Nothing
+        Finally
+            connSql.Close()
+        End Try
+    End Function
+    ''' <summary>
+    ''' Sends one subscription to _Subscription_M_Operations (strOpr: Search by code or by party, Add, Update, Post,
+    ''' Delete) and maps the returned rows, each with the procedure's message in strError. Nothing on error.
+    ''' </summary>
+    Public Shared Function Sql_Subscription_M_Trans(objSendSubscriptionData As Subscription_M_Data) As SerializableList(Of Subscription_M_Data)
+        Dim connSql As New SqlConnection()
+        connSql.ConnectionString = GlobalCls.objLicenseAndFearturs.ConnString
+        Dim cmdSql As SqlCommand = New SqlCommand()
+        Dim dsTables As New DataSet()
+        Dim objList As New SerializableList(Of Subscription_M_Data)("intSubscriptionCode", "strOfficeCode", "intActive", "strError")
+
+        Try
+            connSql.Open()
+            cmdSql.CommandText() = "_Subscription_M_Operations"
+            cmdSql.CommandType = CommandType.StoredProcedure
+            cmdSql.Connection = connSql
+            cmdSql.Parameters.Add(New SqlParameter("@Opr", SqlDbType.NVarChar)).Value() = objConvertToDBValue(objSendSubscriptionData.strOpr)
+            cmdSql.Parameters.Add(New SqlParameter("@SubscriptionCode", SqlDbType.Int)).Value() = objConvertToDBValue(objSendSubscriptionData.intSubscriptionCode)
+            cmdSql.Parameters.Add(New SqlParameter("@OfficeCode", SqlDbType.NVarChar)).Value() = objConvertToDBValue(objSendSubscriptionData.strOfficeCode)
+            cmdSql.Parameters.Add(New SqlParameter("@PartyCode", SqlDbType.Int)).Value() = objConvertToDBValue(objSendSubscriptionData.intPartynCode)
+            cmdSql.Parameters.Add(New SqlParameter("@PlanCode", SqlDbType.Int)).Value() = objConvertToDBValue(objSendSubscriptionData.intPlanCode)
+            cmdSql.Parameters.Add(New SqlParameter("@AgreedFees", SqlDbType.Decimal)).Value() = objConvertToDBValue(objSendSubscriptionData.dblAgreedFees)
+            cmdSql.Parameters.Add(New SqlParameter("@Cycle", SqlDbType.Int)).Value() = objConvertToDBValue(objSendSubscriptionData.intCycle)
+            cmdSql.Parameters.Add(New SqlParameter("@StartDate", SqlDbType.DateTime)).Value() = If(objSendSubscriptionData.dtmStartDate = Date.MinValue, DBNull.Value, CObj(objSendSubscriptionData.dtmStartDate))
+            cmdSql.Parameters.Add(New SqlParameter("@EndDate", SqlDbType.DateTime)).Value() = If(objSendSubscriptionData.dtmEndDate = Date.MinValue, DBNull.Value, CObj(objSendSubscriptionData.dtmEndDate))
+            cmdSql.Parameters.Add(New SqlParameter("@MaxUsers", SqlDbType.Int)).Value() = objConvertToDBValue(objSendSubscriptionData.intMaxUsers)
+            cmdSql.Parameters.Add(New SqlParameter("@MaxStorage", SqlDbType.Int)).Value() = objConvertToDBValue(objSendSubscriptionData.intMaxStorage)
+            cmdSql.Parameters.Add(New SqlParameter("@F_FTPOnline", SqlDbType.Int)).Value() = objConvertToDBValue(objSendSubscriptionData.intF_FTPOnline)
+            cmdSql.Parameters.Add(New SqlParameter("@F_DBOnline", SqlDbType.Int)).Value() = objConvertToDBValue(objSendSubscriptionData.intF_DBOnline)
+            cmdSql.Parameters.Add(New SqlParameter("@ConnString", SqlDbType.NVarChar)).Value() = objConvertToDBValue(objSendSubscriptionData.strConnectionString)
+            cmdSql.Parameters.Add(New SqlParameter("@FTP_Address", SqlDbType.NVarChar)).Value() = objConvertToDBValue(objSendSubscriptionData.strFTP_Address)
+            cmdSql.Parameters.Add(New SqlParameter("@FTP_UserName", SqlDbType.NVarChar)).Value() = objConvertToDBValue(objSendSubscriptionData.strFTP_UserName)
+            cmdSql.Parameters.Add(New SqlParameter("@FTP_Password", SqlDbType.NVarChar)).Value() = objConvertToDBValue(objSendSubscriptionData.strFTP_Password)
+            cmdSql.Parameters.Add(New SqlParameter("@Active", SqlDbType.Int)).Value() = objConvertToDBValue(objSendSubscriptionData.intActive)
+            cmdSql.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Value() = objConvertToDBValue(objSendSubscriptionData.intCreatedBy)
+            cmdSql.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Value() = objConvertToDBValue(objSendSubscriptionData.intLastUpdatedBy)
+
+            Dim sdaAdapter As SqlDataAdapter = New SqlDataAdapter(cmdSql)
+            sdaAdapter.Fill(dsTables)
+            For Each dr As DataRow In dsTables.Tables(0).Rows
+                Dim objBase As New Subscription_M_Data()
+                objBase.intSubscriptionCode = intConvertToInt64(dr("Sub_Code"))
+                objBase.strOfficeCode = strConvertToString(dr("Office_Code"))
+                objBase.intPartynCode = intConvertToInt64(dr("PartyCode"))
+                objBase.intPlanCode = intConvertToInt64(dr("Plan_Code"))
+                objBase.dblAgreedFees = dblConvertToDouble(dr("AgreedFees"))
+                objBase.intCycle = intConvertToInt64(dr("Cycle"))
+                objBase.dtmStartDate = dtmConvertToDateTime(dr("F_Start")).GetValueOrDefault()
+                objBase.dtmEndDate = dtmConvertToDateTime(dr("F_End")).GetValueOrDefault()
+                objBase.intMaxUsers = intConvertToInt64(dr("F_MaxUsers"))
+                objBase.intMaxStorage = intConvertToInt64(dr("F_MaxStorage"))
+                objBase.intF_FTPOnline = intConvertToInt64(dr("F_OnlineStorage"))
+                objBase.intF_DBOnline = intConvertToInt64(dr("F_OnlineDB"))
+                objBase.strConnectionString = strConvertToString(dr("ConnString"))
+                objBase.strFTP_Address = strConvertToString(dr("FTP_Address"))
+                objBase.strFTP_UserName = strConvertToString(dr("FTP_UserName"))
+                objBase.strFTP_Password = strConvertToString(dr("FTP_Password"))
+                objBase.intActive = intConvertToInt64(dr("Active"))
+                objBase.strError = strConvertToString(dr("strMessage"))
+                objBase.strLastUpdatedBy = strConvertToString(dr("LastUpdatedByName"))
+                objBase.dtmLastUpdatedDate = dtmConvertToDateTime(dr("LastUpdatedDate")).GetValueOrDefault()
+                objList.Add(objBase)
+            Next
+
+            Return objList
+        Catch ex As Exception
+            WriteError(ex)
+            Return Nothing
+        Finally
+            connSql.Close()
+        End Try
+    End Function
+    ''' <summary>
+    ''' Reads (strOpr Select) or writes (Save) the plan of a subscription through _Plan_M_Operations: the features it
+    ''' grants. Nothing on error.
+    ''' </summary>
+    Public Shared Function Sql_Plan_M_Trans(objSendPlanData As Plan_M_Data) As SerializableList(Of Plan_M_Data)
+        Dim connSql As New SqlConnection()
+        connSql.ConnectionString = GlobalCls.objLicenseAndFearturs.ConnString
+        Dim cmdSql As SqlCommand = New SqlCommand()
+        Dim dsTables As New DataSet()
+        Dim objList As New SerializableList(Of Plan_M_Data)("intSubscriptionCode", "strOfficeCode", "intActive", "strError")
+
+        Try
+            connSql.Open()
+            cmdSql.CommandText() = "_Plan_M_Operations"
+            cmdSql.CommandType = CommandType.StoredProcedure
+            cmdSql.Connection = connSql
+            cmdSql.Parameters.Add(New SqlParameter("@Opr", SqlDbType.NVarChar)).Value() = objConvertToDBValue(objSendPlanData.strOpr)
+            cmdSql.Parameters.Add(New SqlParameter("@SubscriptionCode", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intSubscriptionCode)
+            cmdSql.Parameters.Add(New SqlParameter("@PlanCode", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intPlanCode)
+            cmdSql.Parameters.Add(New SqlParameter("@F_Base", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intF_Base)
+            cmdSql.Parameters.Add(New SqlParameter("@F_Work", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intF_Work)
+            cmdSql.Parameters.Add(New SqlParameter("@F_CustomFields", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intF_CustomField)
+            cmdSql.Parameters.Add(New SqlParameter("@F_Company", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intF_Company)
+            cmdSql.Parameters.Add(New SqlParameter("@F_Income", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intF_Income)
+            cmdSql.Parameters.Add(New SqlParameter("@F_Outcome", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intF_Outcome)
+            cmdSql.Parameters.Add(New SqlParameter("@F_Collect", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intF_Collect)
+            cmdSql.Parameters.Add(New SqlParameter("@F_Payroll", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intF_Payroll)
+            cmdSql.Parameters.Add(New SqlParameter("@F_Accounting", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intF_Accounting)
+            cmdSql.Parameters.Add(New SqlParameter("@F_DocSearch", SqlDbType.Int)).Value() = objConvertToDBValue(objSendPlanData.intF_DocSearch)
+
+            Dim sdaAdapter As SqlDataAdapter = New SqlDataAdapter(cmdSql)
+            sdaAdapter.Fill(dsTables)
+            For Each dr As DataRow In dsTables.Tables(0).Rows
+                Dim objBase As New Plan_M_Data()
+                objBase.intSubscriptionCode = intConvertToInt64(dr("Sub_Code"))
+                objBase.intPlanCode = intConvertToInt64(dr("Plan_Code"))
+                objBase.strOfficeCode = strConvertToString(dr("Office_Code"))
+                objBase.intF_Base = intConvertToInt64(dr("F_Base"))
+                objBase.intF_Work = intConvertToInt64(dr("F_Work"))
+                objBase.intF_CustomField = intConvertToInt64(dr("F_CustomFields"))
+                objBase.intF_Company = intConvertToInt64(dr("F_Company"))
+                objBase.intF_Income = intConvertToInt64(dr("F_Income"))
+                objBase.intF_Outcome = intConvertToInt64(dr("F_Outcome"))
+                objBase.intF_Collect = intConvertToInt64(dr("F_Collect"))
+                objBase.intF_Payroll = intConvertToInt64(dr("F_Payroll"))
+                objBase.intF_Accounting = intConvertToInt64(dr("F_Accounting"))
+                objBase.intF_DocSearch = intConvertToInt64(dr("F_DocSearch"))
+                objBase.dtmStartDate = dtmConvertToDateTime(dr("F_Start")).GetValueOrDefault()
+                objBase.dtmEndDate = dtmConvertToDateTime(dr("F_End")).GetValueOrDefault()
+                objBase.intActive = intConvertToInt64(dr("Active"))
                 objList.Add(objBase)
             Next
 

@@ -410,6 +410,7 @@ Public Class GlobalCls
         End Set
     End Property
 
+    Public Shared Property IsOpenSubscription As Boolean
     Public Shared _IsOpenInvoiceMaster_INV As Boolean = False
     Public Shared Property IsOpenInvoiceMaster_INV() As Boolean
         Get

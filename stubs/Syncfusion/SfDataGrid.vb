@@ -474,7 +474,9 @@ Namespace Syncfusion.WinForms.DataGrid
             RaiseEvent CellCheckBoxClick(Me, args)
             If Not args.Cancel Then
                 Try
-                    cell.Value = (args.NewValue = CheckState.Checked)
+                    ' A column of other values than True/False (1L/0L for a Long? member) writes its TrueValue or FalseValue.
+                    Dim value As Object = If(args.NewValue = CheckState.Checked, col.TrueValue, col.FalseValue)
+                    cell.Value = If(TypeOf value Is String, args.NewValue = CheckState.Checked, value)
                 Catch ex As Exception
                 End Try
             End If
