@@ -613,6 +613,16 @@ Partial Public Class MajorDashBoard
         End If
     End Sub
 
+    ''' <summary>The old shell's office expenses item; the office page shows the new totals after it closes.</summary>
+    Private Sub tsmOfficeExpens_Click(sender As Object, e As EventArgs) Handles tsmOfficeExpens.Click
+        If Not GlobalCls.IsOpenOfficeExpens Then
+            GlobalCls.IsOpenOfficeExpens = True
+            OfficeExpensForm = New frmOfficeExpense()
+            OfficeExpensForm.ShowDialog()
+            cboDashBoard_office_Yers_cboLookUpIndexChanged(cboDashBoard_office_Yers, EventArgs.Empty)
+        End If
+    End Sub
+
     Private Sub tsmRewards_Click(sender As Object, e As EventArgs) Handles tsmRewards.Click
         If GlobalCls.IsOpenRewards = False Then
             GlobalCls.IsOpenRewards = True

@@ -25,7 +25,8 @@ Public Class ctrMyLabel
             Return lbltext.Name
         End Get
         Set(ByVal value As String)
-            lbltext.Name = value
+            ' Mono keeps a name of Nothing, where Controls.Find then fails; .NET reads it as "".
+            lbltext.Name = If(value, "")
         End Set
     End Property
 End Class

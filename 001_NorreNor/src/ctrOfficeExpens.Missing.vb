@@ -24,6 +24,11 @@ Partial Public Class ctrOfficeExpens
         txtNotpaid.Text = "0"
         txtOrginal.Text = "0"
         txtYear.Text = Date.Today.Year.ToString()
+        ' FillDataObject and BindingData store the combo index: 0 cash, 1 cheque, 2 promissory note.
+        cboBasePaidType.Items.Clear()
+        cboBasePaidType.Items.AddRange(New Object() {"كاش", "شيك", "كمبيالة"})
+        cboBasePaidType.SelectedIndex = 0
+        cboUserID.Fill()
     End Sub
 
     ''' <summary>True: browsing the grid, the fields closed; False: adding or editing, the fields open.</summary>
@@ -101,6 +106,107 @@ Partial Public Class ctrOfficeExpens
             Case Else
                 grpLocationInfo.CustomBorderColor = Color.DodgerBlue
         End Select
+    End Sub
+
+    Private Sub FillDataObject(ByVal LookUpOperationEnum As Common.Globals.LookUpOperationEnm)
+        If LookUpOperationEnum <> Common.Globals.LookUpOperationEnm.Add Then
+            objExecutionMethodData.intExpCode = lstOfficeExpensData(dgvExecutionMethod.SelectedRows(0).Index).intExpCode
+        End If
+        objExecutionMethodData.strOpr = {"Add", "Update", "Delete"}(LookUpOperationEnum - 1)
+        If LookUpOperationEnum = Common.Globals.LookUpOperationEnm.Delete Then Exit Sub
+        objExecutionMethodData.strExp = txtExpFeeName.Text
+        objExecutionMethodData.strExpDesc = txtExpNote.Text
+        objExecutionMethodData.dblExpAmount = CDbl(txtExpFeeAmount.Text)
+        objExecutionMethodData.intExpPaidType = cboBasePaidType.SelectedIndex
+        objExecutionMethodData.blnIsPaid = If(chkIsPaid.Checked, 1, 0)
+        objExecutionMethodData.dtmExpDate = dtpDueDate.Value
+        If dtpExpPayDate.Checked Then objExecutionMethodData.dtmExpReceiveDate = dtpExpPayDate.value
+        objExecutionMethodData.intPaidBy = cboUserID.SelectedValue
+        ' The month the fetch button loaded is the expense's month.
+        objExecutionMethodData.intExpYear = CLng(txtYear.Text)
+        objExecutionMethodData.intExpMonth = CLng(cboMonthNo.SelectedItem)
+    End Sub
+
+    ''' <summary>Each operation is saved at once; the month is then read again from the database.</summary>
+    Private Sub SaveExecutionMethod(ByVal enmOperation As Common.Globals.LookUpOperationEnm)
+        objExecutionMethodData = New OfficeExpensData
+        FillDataObject(enmOperation)
+        DAL.OfficeCls.Sql_ExpMoney_Trans(objExecutionMethodData)
+        lstOfficeExpensData = Nothing
+        blnSucessOperation = True
+    End Sub
+
+    Private Sub CtrEditSearchExecutionMethod_btnAddClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CtrEditDeleteAdd1.btnAddClick
+        txtExpFeeName.Text = ""
+        txtExpFeeAmount.Text = ""
+        txtExpNote.Text = ""
+        objEnumSelectedOperation = Common.Globals.LookUpOperationEnm.Add
+        EnableDisableFormObjects(False)
+        SetRequiredColor(True)
+        txtExpFeeName.Focus()
+    End Sub
+
+    Private Sub CtrEditSearchExecutionMethod_btnUpdateClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CtrEditDeleteAdd1.btnUpdateClick
+        objEnumSelectedOperation = Common.Globals.LookUpOperationEnm.Update
+        EnableDisableFormObjects(False)
+        SetRequiredColor(True)
+        txtExpFeeName.Focus()
+    End Sub
+
+    Private Sub CtrEditSearchExecutionMethod_btnDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CtrEditDeleteAdd1.btnDeleteClick
+        If dgvExecutionMethod.SelectedRows.Count = 0 Then Exit Sub
+        If MessageShowCls.ShowDialog(Dalvatra.ConfirmDelete, "") = DialogResult.Yes Then
+            objEnumSelectedOperation = Common.Globals.LookUpOperationEnm.Delete
+            CtrEditDeleteAdd1.blnShowAsynchronousImage(True)
+            SaveExecutionMethod(Common.Globals.LookUpOperationEnm.Delete)
+            AfterDeleteComplete()
+            CalculateMoney()
+            RaiseEvent evExpMoneySaveClick(sender, e)
+        End If
+    End Sub
+
+    Private Sub CtrSaveCancelExecutionMethod_btnCancelClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CtrSaveCancle1.btnCancelClick
+        If CtrSaveCancle1.Affirm() Then
+            ClearForm()
+            EnableDisableFormObjects(True)
+            EnableDisableUpdateDelete(False)
+        End If
+    End Sub
+
+    Private Sub CtrSaveCancelExecutionMethod_btnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CtrSaveCancle1.btnSaveClick
+        If txtExpFeeName.Text.Trim = "" Then
+            MessageShowCls.ShowInfo(Dalvatra.RequiredField)
+            txtExpFeeName.Focus()
+        ElseIf MoneyCheckerOnSave() Then
+            Dim enmOperation = objEnumSelectedOperation
+            CtrSaveCancle1.blnShowAsynchronousImage(True)
+            SaveExecutionMethod(enmOperation)
+            If enmOperation = Common.Globals.LookUpOperationEnm.Add Then AfterInsertComplete() Else AfterUpdateComplete()
+            CalculateMoney()
+            RaiseEvent evExpMoneySaveClick(sender, e)
+        End If
+    End Sub
+
+    Private Sub dgvExecutionMethod_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvExecutionMethod.CellMouseClick
+        Try
+            If e.RowIndex <> -1 Then
+                EnableDisableUpdateDelete(dgvExecutionMethod.SelectedCells.Count > 0)
+                BindingData()
+            ElseIf e.ColumnIndex > -1 Then
+                ' A header click flips that column's sort and keeps the selected expense selected.
+                Dim enmOrder As System.ComponentModel.ListSortDirection = GridUtilCls.objGetInvertColumnOrder(dgvExecutionMethod, e.ColumnIndex)
+                Dim objSelected As OfficeExpensData = Nothing
+                If dgvExecutionMethod.SelectedRows.Count <> 0 Then objSelected = CType(dgvExecutionMethod.SelectedRows(0).DataBoundItem, OfficeExpensData)
+                GridUtilCls.SortGrid(dgvExecutionMethod, dgvExecutionMethod.Columns(e.ColumnIndex), enmOrder)
+                If objSelected IsNot Nothing AndAlso lstOfficeExpensData.IndexOf(objSelected) > -1 Then
+                    GridUtilCls.SelectForDisplay(dgvExecutionMethod, lstOfficeExpensData.IndexOf(objSelected), True)
+                Else
+                    dgvExecutionMethod.ClearSelection()
+                End If
+            End If
+        Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
+        End Try
     End Sub
 
 End Class
