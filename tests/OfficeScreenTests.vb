@@ -49,6 +49,19 @@ Public Class OfficeScreenTests
         TestDb.Find(Of Control)(parent, name).Text = value
     End Sub
 
+    ''' <summary>A user's click on the grid row whose column shows the value (the row selected, then its cell clicked).</summary>
+    Private Shared Sub ClickRow(grid As DataGridView, column As String, value As Object)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Object.Equals(r.Cells(column).Value, value))
+        grid.CurrentCell = row.Cells(column)
+        row.Selected = True
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid,
+            {New DataGridViewCellMouseEventArgs(row.Cells(column).ColumnIndex, row.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+    End Sub
+
+    Private Shared Sub ClickIn(parent As Control, holder As String, button As String)
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Find(Of Control)(parent, holder), button))
+    End Sub
+
     Private Shared Function OfficeTotal() As Double
         Dim rows = New SerializableList(Of DashBoardData)()
         DashBoardCls.Sql_DashBoard_Get_Office_Summary(0, "All", rows, New SerializableList(Of DashBoardData)(), New SerializableList(Of OfficeExpensData)())
@@ -81,5 +94,86 @@ Public Class OfficeScreenTests
         Assert.Equal(CStr(month.Sum(Function(x) x.dblExpAmount.Value)), monthTotal)
         Assert.False(GlobalCls.IsOpenOfficeExpens)
         Assert.Equal(Globals.ConvertMoney_By_Culture(before + 125), Text(dash, "lblOffice_Total"))
+    End Sub
+
+    ''' <summary>Opens a non-modal screen from a main-window menu item and returns it.</summary>
+    Private Shared Function OpenFromMenu(Of T As Form)(dash As MajorDashBoard, item As String) As T
+        TestDb.Member(Of ToolStripMenuItem)(dash, item).PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>Through the privileges and users screens: a group with the given rights checked, and a user in it.</summary>
+    Private Shared Function MakeUserInNewGroup(dash As MajorDashBoard, login As String, ParamArray rights As String()) As Long?
+        Dim group = TestDb.Unique("Grp")
+        Dim sec = OpenFromMenu(Of frmUsersSecurity)(dash, "tsmPrivilege")
+        ClickIn(sec, "CtrEditDeleteAdd1", "btnAdd")
+        SetText(sec, "txtGroupName", group)
+        For Each r In rights
+            TestDb.Find(Of CheckBox)(sec, "chk" & r).Checked = True
+        Next
+        ClickIn(sec, "CtrSaveCancle1", "btnSave")
+        sec.Close()
+        Dim groupCode = UserSecurityCls.Sql_UsersSecurity_GetAll().Single(Function(g) g.strGroupName = group).intGroupCode
+
+        Dim users = OpenFromMenu(Of frmUsers)(dash, "tsmUsers")
+        ClickIn(users, "CtrEditDeleteAdd1", "btnAdd")
+        SetText(users, "txtUserName", login & " name")
+        SetText(users, "txtUserLogin", login)
+        SetText(users, "txtPassword", "pw1")
+        SetText(users, "txtPasswordConfirm", "pw1")
+        TestDb.Find(Of ctrComboBox)(users, "cboRole").SelectedValue = CLng(Globals.LoginType.NormalUser)
+        TestDb.Find(Of ctrComboBox)(users, "cboGroup").SelectedValue = groupCode
+        ClickIn(users, "CtrSaveCancle1", "btnSave")
+        Dim grid = TestDb.Find(Of DataGridView)(users, "dgvExecutionMethod")
+        Assert.Contains(grid.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("strUserLogin").Value) = login)
+        users.Close()
+        Return groupCode
+    End Function
+
+    <Fact>
+    Public Sub ANewUserMadeOnTheScreensLogsInAndSeesOnlyWhatTheGroupAllows()
+        Dim login = TestDb.Unique("u")
+        Dim groupCode = MakeUserInNewGroup(TestDb.OpenMainWindow(), login, "OfficeAccess", "ExpensViewOnly")
+        Application.OpenForms.OfType(Of MajorDashBoard)().Single().Close()
+
+        Dim dash = TestDb.OpenMainWindow(login, "pw1")
+        Assert.NotNull(dash)
+        Assert.Equal(login & " name", GlobalCls.lstLoginInfo(0).strUserName)
+        Assert.Equal(groupCode, GlobalCls.lstLoginInfo(0).intGroupCode)
+        ' No party right: the clients tile refuses; view only office expenses: no add, edit or delete.
+        TestDb.Click(TestDb.Find(Of Control)(dash, "lbl_Home_Clients"))
+        Assert.Contains(Dalvatra.NoPrivileges, TestDb.ShownMessages)
+        Assert.Empty(Application.OpenForms.OfType(Of frmParticipants)())
+        Dim visible As Boolean() = Nothing
+        OnDialog(Of frmOfficeExpense)(Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmOfficeExpens").PerformClick(),
+            Sub(frm)
+                Dim eda = TestDb.Find(Of CtrEditDeleteAdd)(frm, "CtrEditDeleteAdd1")
+                visible = {eda.btnAddVisible, eda.btnUpdateVisible, eda.btnDeleteVisible}
+            End Sub)
+        Assert.Equal({False, False, False}, visible)
+    End Sub
+
+    <Fact>
+    Public Sub AUserDeactivatedOnTheUsersScreenIsRefusedWithItsMessage()
+        Dim login = TestDb.Unique("u")
+        Dim dash = TestDb.OpenMainWindow()
+        MakeUserInNewGroup(dash, login, "PartyAccess")
+        Dim users = OpenFromMenu(Of frmUsers)(dash, "tsmUsers")
+        ClickRow(TestDb.Find(Of DataGridView)(users, "dgvExecutionMethod"), "strUserLogin", login)
+        ClickIn(users, "CtrEditDeleteAdd1", "btnUpdate")
+        Assert.Equal(login, Text(users, "txtUserLogin"))
+        TestDb.Find(Of CheckBox)(TestDb.Find(Of ctrChkBox)(users, "chkActive"), "chkActive").Checked = False
+        ClickIn(users, "CtrSaveCancle1", "btnSave")
+        Assert.Equal(0L, UsersCls.Sql_Users_GetAll().Single(Function(u) u.strUserLogin = login).intActive)
+        TestDb.ShownMessages.Clear()
+
+        Dim frm As New frmMain
+        SetText(frm, "txtUserName", login)
+        SetText(frm, "txtPassword", "pw1")
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btnLogin"))
+        Assert.Equal("هذا المستخدم غير فعال", Assert.Single(TestDb.ShownMessages))
+        Assert.False(frm.IsDisposed)
+        frm.Close()
     End Sub
 End Class

@@ -314,7 +314,7 @@ Public Class CtrEditDeleteAdd
                     btnDeleteVisible = False
                 End If
             End If
-        ElseIf MajorFourmEnmType = Globals.MajorFourmEnm.Expens Then
+        ElseIf MajorFourmEnmType = Globals.MajorFourmEnm.Expens OrElse MajorFourmEnmType = Globals.MajorFourmEnm.frmOfficeExpenses Then
             If lstMySecurityInfo.Count > 0 Then
                 If lstMySecurityInfo(0).intExpensDelete.Value = 0 Then
                     btnDeleteVisible = False

@@ -570,7 +570,7 @@ Partial Class ctrOfficeExpens
         '
         'dtmExpDate
         '
-        Me.dtmExpDate.DataPropertyName = "dtmBaseDate"
+        Me.dtmExpDate.DataPropertyName = "dtmExpDate"
         Me.dtmExpDate.HeaderText = "التاريخ"
         Me.dtmExpDate.Name = "dtmExpDate"
         Me.dtmExpDate.ReadOnly = True
