@@ -26,12 +26,15 @@ Public Class OfficeScreenTests
     ''' <summary>Clicks a modal screen's opener and, while the screen is shown, does what a user does on it, then closes it.</summary>
     Private Shared Sub OnDialog(Of T As Form)(opener As Action, work As Action(Of T))
         Dim tmr As New Timer With {.Interval = 100}
+        Dim failure As Exception = Nothing
         AddHandler tmr.Tick, Sub()
                                  Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                                  If frm Is Nothing Then Return
                                  tmr.Stop()
                                  Try
                                      work(frm)
+                                 Catch ex As Exception
+                                     failure = ex
                                  Finally
                                      frm.Close()
                                  End Try
@@ -39,6 +42,7 @@ Public Class OfficeScreenTests
         tmr.Start()
         opener()
         tmr.Dispose()
+        If failure IsNot Nothing Then Throw New Exception("on the screen: " & failure.Message, failure)
     End Sub
 
     Private Shared Function Text(parent As Control, name As String) As String
@@ -175,5 +179,66 @@ Public Class OfficeScreenTests
         Assert.Equal("هذا المستخدم غير فعال", Assert.Single(TestDb.ShownMessages))
         Assert.False(frm.IsDisposed)
         frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheOfficesInformationIsSavedAndReadBack()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim frm = OpenFromMenu(Of frmOffice)(dash, "tsmOfficeInfo")
+        Dim name = TestDb.Unique("Office")
+        SetText(frm, "txtOfficeName", name)
+        SetText(frm, "txtOfficeMobile", "0790000000")
+        ClickIn(frm, "CtrSaveCancle1", "btnSave")
+
+        Dim row = OfficeCls.Sql_Office_Trans(New OfficeData With {.strOpr = "Select"}).Single()
+        Assert.Equal({name, "0790000000"}, {row.strOfficeName, row.strOfficeMobile})
+        Assert.Equal(name, GlobalCls.LstOfficeInfo(0).strOfficeName)
+        frm.Close()
+        Assert.Equal(name, Text(OpenFromMenu(Of frmOffice)(dash, "tsmOfficeInfo"), "txtOfficeName"))
+    End Sub
+
+    <Fact>
+    Public Sub ARewardGivenOnTheRewardsScreenIsSavedAndReadBack()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim frm = OpenFromMenu(Of frmPunish_Rewards)(dash, "tsmRewards")
+        Dim reason = TestDb.Unique("Bonus")
+        TestDb.Find(Of ctrComboBox)(frm, "cboEmployee").SelectedValue = GlobalCls.lstLoginInfo(0).intUserCode
+        ClickIn(frm, "CtrEditDeleteAdd1", "btnAdd")
+        SetText(frm, "txtAmount", "50")
+        SetText(frm, "txtReason", reason)
+        ClickIn(frm, "CtrSaveCancle1", "btnSave")
+
+        Dim grid = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
+        Assert.Contains(grid.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("strTheReason").Value) = reason)
+        Dim saved = PunishRewardCls.Sql_Trans(New PunishRewardData With {.strOpr = "Select", .intCat_Pun_Rew = Globals.RewardsPunish.Reward,
+            .intParty_Code = GlobalCls.lstLoginInfo(0).intUserCode}).Single(Function(x) x.strTheReason = reason)
+        Assert.Equal(50.0, saved.dblAmount.Value)
+        ' A reward is no penalty: the penalties' list leaves it out.
+        Assert.DoesNotContain(PunishRewardCls.Sql_Trans(New PunishRewardData With {.strOpr = "Select", .intCat_Pun_Rew = Globals.RewardsPunish.Punishs}),
+                              Function(x) x.strTheReason = reason)
+    End Sub
+
+    <Fact>
+    Public Sub ALoanInTwoInstalmentsIsSavedAndReadBackOnTheLoansPage()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim reason = TestDb.Unique("Car")
+        Dim instalments As Double() = Nothing
+        OnDialog(Of frmEmpSalary)(Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmEmpLoan").PerformClick(),
+            Sub(frm)
+                Assert.Equal("tpLoans", TestDb.Find(Of TabControl)(frm, "tabMain").SelectedTab.Name)
+                TestDb.Find(Of ctrComboBox)(frm, "cboEmployee").SelectedValue = GlobalCls.lstLoginInfo(0).intUserCode
+                SetText(frm, "txtLoanAmount", "200")
+                SetText(frm, "txtLoanReason", reason)
+                SetText(frm, "txtNoofPayments", "2")
+                TestDb.Click(TestDb.Find(Of Control)(frm, "btnAddLoan"))
+                ClickRow(TestDb.Find(Of DataGridView)(frm, "dgvLoans"), "strTheReason", reason)
+                instalments = TestDb.Find(Of DataGridView)(frm, "dgvLoanDetail").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CDbl(r.Cells("ddblAmount").Value)).ToArray()
+            End Sub)
+
+        Assert.Equal({100.0, 100.0}, instalments)
+        Dim loan = EmpLoanCls.Sql_Master_GetData(New EMPLoanMasterData With {.intParty_Code = GlobalCls.lstLoginInfo(0).intUserCode}).Single(Function(x) x.strTheReason = reason)
+        Assert.Equal({200.0, 2.0}, {loan.dblAmount.Value, CDbl(loan.intNoofPayments.Value)})
+        Assert.Equal(Date.Today.AddMonths(1), loan.lstEmpLoanDetail(1).dtmPayDate.Value.Date)
+        Assert.False(GlobalCls.IsOpenEmpLoan)
     End Sub
 End Class

@@ -3850,8 +3850,7 @@ Partial Class MajorDashBoard
         'tsmRewards
         '
         Me.tsmRewards.BackColor = System.Drawing.Color.White
-        Me.tsmRewards.Enabled = False
-        Me.tsmRewards.Font = New System.Drawing.Font("Tahoma", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Strikeout), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tsmRewards.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tsmRewards.Name = "tsmRewards"
         Me.tsmRewards.Size = New System.Drawing.Size(162, 26)
         Me.tsmRewards.Text = "المكافئات"
@@ -3859,7 +3858,7 @@ Partial Class MajorDashBoard
         'tsmPunish
         '
         Me.tsmPunish.BackColor = System.Drawing.Color.White
-        Me.tsmPunish.Font = New System.Drawing.Font("Tahoma", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Strikeout), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tsmPunish.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tsmPunish.Name = "tsmPunish"
         Me.tsmPunish.Size = New System.Drawing.Size(162, 26)
         Me.tsmPunish.Text = "الخصومات"
@@ -3867,8 +3866,7 @@ Partial Class MajorDashBoard
         'tsmEmpLoan
         '
         Me.tsmEmpLoan.BackColor = System.Drawing.Color.White
-        Me.tsmEmpLoan.Enabled = False
-        Me.tsmEmpLoan.Font = New System.Drawing.Font("Tahoma", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Strikeout), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tsmEmpLoan.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tsmEmpLoan.Name = "tsmEmpLoan"
         Me.tsmEmpLoan.Size = New System.Drawing.Size(162, 26)
         Me.tsmEmpLoan.Text = "السلف المالية"
@@ -3903,8 +3901,7 @@ Partial Class MajorDashBoard
         'EmpSalaryToolStripMenuItem
         '
         Me.EmpSalaryToolStripMenuItem.BackColor = System.Drawing.Color.White
-        Me.EmpSalaryToolStripMenuItem.Enabled = False
-        Me.EmpSalaryToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Strikeout), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EmpSalaryToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EmpSalaryToolStripMenuItem.Name = "EmpSalaryToolStripMenuItem"
         Me.EmpSalaryToolStripMenuItem.Size = New System.Drawing.Size(162, 26)
         Me.EmpSalaryToolStripMenuItem.Text = "EmpSalary"

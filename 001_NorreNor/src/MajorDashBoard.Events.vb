@@ -642,10 +642,19 @@ Partial Public Class MajorDashBoard
     End Sub
 
     ''' <summary>
-    ''' Loans, custody and payroll have no screen yet; their items do nothing, as in UC_Office.
+    ''' Custody and payroll have no screen and no DAL code; their items do nothing, as in UC_Office.
     ''' </summary>
-    Private Sub tsmEmpLoan_Click(sender As Object, e As EventArgs) Handles tsmEmpLoan.Click, tsmCustdy.Click, tsmPayroll_Issue.Click, tsmPayrollPayment.Click
+    Private Sub tsmCustdy_Click(sender As Object, e As EventArgs) Handles tsmCustdy.Click, tsmPayroll_Issue.Click, tsmPayrollPayment.Click
 
+    End Sub
+
+    ''' <summary>The loans are the employees' screen's loans page.</summary>
+    Private Sub tsmEmpLoan_Click(sender As Object, e As EventArgs) Handles tsmEmpLoan.Click
+        If GlobalCls.IsOpenEmpLoan = False Then
+            GlobalCls.IsOpenEmpLoan = True
+            OfficeEMPSalary = New frmEmpSalary With {.blnLoans = True}
+            OfficeEMPSalary.ShowDialog()
+        End If
     End Sub
 
     Private Sub EmpSalaryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EmpSalaryToolStripMenuItem.Click

@@ -297,7 +297,7 @@ CREATE TABLE IF NOT EXISTS HR_EMP_Incen (
     P_EffectiveDate DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
--- Punishments/rewards (Cat_Pun_Rew: 1 punishment, 2 reward) and loans (Cat_Pun_Rew NULL,
+-- Punishments/rewards (Cat_Pun_Rew: 1 reward, 2 punishment) and loans (Cat_Pun_Rew NULL,
 -- IsMultiPayment 1 when paid in NoofPayment monthly instalments): the DAL sends both to one procedure.
 CREATE TABLE IF NOT EXISTS HR_Punish_Rewards (
     TheCode INT AUTO_INCREMENT PRIMARY KEY, PartyCode INT NULL,

@@ -1458,7 +1458,7 @@ END $$
 
 -- HR -------------------------------------------------------------------------------------------------
 
--- Punishments/rewards (PunishRewardCls, Cat_Pun_Rew 1 punishment, 2 reward) and loans (EmpLoanCls sends no
+-- Punishments/rewards (PunishRewardCls, Cat_Pun_Rew Globals.RewardsPunish: 1 reward, 2 punishment) and loans (EmpLoanCls sends no
 -- Cat_Pun_Rew). Opr: Select, Add, Update, Delete; no Opr (EmpLoanCls.Sql_Master_GetData): the party's loans,
 -- then their instalments. A loan is paid in NoofPayment monthly instalments from StartPayDate.
 DROP PROCEDURE IF EXISTS _HR_Punish_Rewards_Operations $$
@@ -1480,8 +1480,9 @@ BEGIN
         FROM HR_Loan_Payment p JOIN HR_Punish_Rewards t ON t.TheCode = p.TheCode
         WHERE t.Cat_Pun_Rew IS NULL AND (PartyCode IS NULL OR t.PartyCode = PartyCode) ORDER BY p.TheCode, p.PayDate;
     ELSEIF Opr IN ('Select', 'Search') THEN
-        SELECT t.*, NULL AS strMessage, CASE t.Cat_Pun_Rew WHEN 1 THEN 'Punishment' WHEN 2 THEN 'Reward' END AS Cat_Pun_Rew_Name
+        SELECT t.*, NULL AS strMessage, CASE t.Cat_Pun_Rew WHEN 1 THEN 'Reward' WHEN 2 THEN 'Punishment' END AS Cat_Pun_Rew_Name
         FROM HR_Punish_Rewards t WHERE t.Cat_Pun_Rew IS NOT NULL AND (PartyCode IS NULL OR t.PartyCode = PartyCode)
+          AND (Cat_Pun_Rew IS NULL OR t.Cat_Pun_Rew = Cat_Pun_Rew)
         ORDER BY t.IssueDate DESC, t.TheCode DESC;
     ELSE
         IF Opr IN ('Add', 'Insert') THEN
@@ -1518,7 +1519,7 @@ BEGIN
                 SET i = i + 1;
             END WHILE;
         END IF;
-        SELECT t.*, vMsg AS strMessage, CASE t.Cat_Pun_Rew WHEN 1 THEN 'Punishment' WHEN 2 THEN 'Reward' END AS Cat_Pun_Rew_Name
+        SELECT t.*, vMsg AS strMessage, CASE t.Cat_Pun_Rew WHEN 1 THEN 'Reward' WHEN 2 THEN 'Punishment' END AS Cat_Pun_Rew_Name
         FROM (SELECT 1 AS one) d LEFT JOIN HR_Punish_Rewards t ON t.TheCode = vCode;
     END IF;
 END $$
