@@ -241,4 +241,70 @@ Public Class OfficeScreenTests
         Assert.Equal(Date.Today.AddMonths(1), loan.lstEmpLoanDetail(1).dtmPayDate.Value.Date)
         Assert.False(GlobalCls.IsOpenEmpLoan)
     End Sub
+
+    <Fact>
+    Public Sub TheLogSearchFindsTheLogin()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim rows As List(Of DataGridViewRow) = Nothing
+        OnDialog(Of frmLogSearch)(Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmLogFile").PerformClick(),
+            Sub(frm)
+                TestDb.Find(Of ctrComboBox)(frm, "cboUser").SelectedValue = GlobalCls.lstLoginInfo(0).intUserCode
+                TestDb.Find(Of ComboBox)(frm, "cboCategory").SelectedIndex = 4
+                TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+                rows = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().ToList()
+            End Sub)
+
+        Assert.NotEmpty(rows)
+        Assert.All(rows, Sub(r) Assert.Equal({"LogIn", "admin"}, {CStr(r.Cells("strLogCategoryDesc").Value), CStr(r.Cells("strUserName").Value)}))
+        Assert.Equal(Date.Today, CDate(rows(0).Cells("dtmLastUpdatedDate").Value).Date)
+    End Sub
+
+    <Fact>
+    Public Sub TheOfficeExpensesSearchFiltersByPaidAndSumsByMonth()
+        Dim year = 2019, name = TestDb.Unique("Ink")
+        For Each e In {(name, 30.0, 1L), (name, 20.0, 0L)}
+            OfficeCls.Sql_ExpMoney_Trans(New OfficeExpensData With {.strOpr = "Add", .strExp = e.Item1, .dblExpAmount = e.Item2, .blnIsPaid = e.Item3,
+                .dtmExpDate = New Date(year, 3, 5), .intExpYear = year, .intExpMonth = 3})
+        Next
+        Dim all = OfficeCls.Sql_OfficeExpens_SearchADV(New OfficeExpensData With {.intExpYear = year, .intExpMonth = 3, .blnIsPaid = -1})
+        Dim dash = TestDb.OpenMainWindow()
+        Dim paid As String() = Nothing, total As String = Nothing, months As Integer
+        OnDialog(Of frmOfficeExpensSearch)(Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "lblOffice_Total")),
+            Sub(frm)
+                SetText(frm, "txtYear", CStr(year))
+                TestDb.Find(Of ComboBox)(frm, "cboMonth").SelectedIndex = 3
+                TestDb.Find(Of ComboBox)(frm, "cboPaid").SelectedIndex = 2
+                TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+                Dim grid = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
+                paid = grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells("strExp").Value) = name).Select(Function(r) CStr(r.Cells("dblExpAmount").Value)).ToArray()
+                TestDb.Find(Of ComboBox)(frm, "cboPaid").SelectedIndex = 0
+                TestDb.Find(Of CheckBox)(frm, "chkByMonth").Checked = True
+                TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+                months = grid.Rows.Count
+                total = Text(frm, "lblTotal")
+            End Sub)
+
+        Assert.Equal({"30"}, paid)
+        ' By month: one row for the paid and one for the unpaid of March, and the same total.
+        Assert.Equal(2, months)
+        Assert.Equal(Globals.ConvertMoney_By_Culture(all.Sum(Function(x) x.dblExpAmount.Value)), total)
+    End Sub
+
+    <Fact>
+    Public Sub ThePaymentsAndExpensesSearchFindsACasesPaymentByItsAmount()
+        Dim caseCode = CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = 2026, .dtmCaseDate = Date.Today,
+            .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseCode
+        Dim name = TestDb.Unique("Fee"), amount = New Random().Next(100000, 900000) + 0.5
+        CaseCls.Sql_BaseMoney_Trans(New BasicMoneyData With {.strOpr = "Add", .intCaseCode = caseCode, .strBase = name, .dblBaseAmount = amount, .dblBaseOrginal = amount,
+            .blnIsPaid = 0, .dtmBaseDate = Date.Today, .intBasePaidType = 0})
+        Dim dash = TestDb.OpenMainWindow()
+        Dim frm = OpenFromMenu(Of frmSearchBasicExpenss)(dash, "tsmBaseExpSearch")
+        TestDb.Find(Of ComboBox)(frm, "cboMoneyType").SelectedIndex = 1
+        SetText(frm, "txtMinAmount", CStr(amount))
+        SetText(frm, "txtMaxAmount", CStr(amount))
+        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+
+        Dim row = Assert.Single(TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)())
+        Assert.Equal({name, CStr(amount)}, {CStr(row.Cells("strBase").Value), CStr(row.Cells("dblRemain").Value)})
+    End Sub
 End Class

@@ -30,6 +30,7 @@ Partial Class MajorDashBoard
     Friend WithEvents GunaCM_Office As Guna.UI.WinForms.GunaContextMenuStrip
     Friend WithEvents tsmOfficeInfo As ToolStripMenuItem
     Friend WithEvents tsmOfficeExpens As ToolStripMenuItem
+    Friend WithEvents tsmBaseExpSearch As ToolStripMenuItem
     Friend WithEvents BunifuCards10 As Bunifu.Framework.UI.BunifuCards
     Friend WithEvents GIB_Money_SettingMoney As Guna.UI.WinForms.GunaImageButton
     Friend WithEvents GunaLabel68 As Guna.UI.WinForms.GunaLabel

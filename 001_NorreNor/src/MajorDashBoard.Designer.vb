@@ -272,6 +272,7 @@ Partial Class MajorDashBoard
         Me.GunaCM_Office = New Guna.UI.WinForms.GunaContextMenuStrip()
         Me.tsmOfficeInfo = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmOfficeExpens = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmBaseExpSearch = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmRewards = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmPunish = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmEmpLoan = New System.Windows.Forms.ToolStripMenuItem()
@@ -3822,7 +3823,7 @@ Partial Class MajorDashBoard
         '
         Me.GunaCM_Office.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GunaCM_Office.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.GunaCM_Office.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmOfficeInfo, Me.tsmOfficeExpens, Me.tsmRewards, Me.tsmPunish, Me.tsmEmpLoan, Me.tsmCustdy, Me.tsmPayroll_Issue, Me.tsmPayrollPayment, Me.EmpSalaryToolStripMenuItem, Me.ServicesToolStripMenuItem})
+        Me.GunaCM_Office.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmOfficeInfo, Me.tsmOfficeExpens, Me.tsmBaseExpSearch, Me.tsmRewards, Me.tsmPunish, Me.tsmEmpLoan, Me.tsmCustdy, Me.tsmPayroll_Issue, Me.tsmPayrollPayment, Me.EmpSalaryToolStripMenuItem, Me.ServicesToolStripMenuItem})
         Me.GunaCM_Office.Name = "GunaCM_Users"
         Me.GunaCM_Office.RenderStyle.ArrowColor = System.Drawing.Color.Maroon
         Me.GunaCM_Office.RenderStyle.BorderColor = System.Drawing.Color.Gainsboro
@@ -3846,6 +3847,9 @@ Partial Class MajorDashBoard
         Me.tsmOfficeExpens.Font = Me.tsmOfficeInfo.Font
         Me.tsmOfficeExpens.Name = "tsmOfficeExpens"
         Me.tsmOfficeExpens.Text = "مصروفات المكتب"
+        Me.tsmBaseExpSearch.Font = Me.tsmOfficeInfo.Font
+        Me.tsmBaseExpSearch.Name = "tsmBaseExpSearch"
+        Me.tsmBaseExpSearch.Text = "بحث الدفعات و المصاريف"
         '
         'tsmRewards
         '

@@ -613,13 +613,21 @@ Partial Public Class MajorDashBoard
         End If
     End Sub
 
-    ''' <summary>The old shell's office expenses item; the office page shows the new totals after it closes.</summary>
+    ''' <summary>The old shell's office expenses item (and below its payments and expenses search); the office page shows the new totals after it closes.</summary>
     Private Sub tsmOfficeExpens_Click(sender As Object, e As EventArgs) Handles tsmOfficeExpens.Click
         If Not GlobalCls.IsOpenOfficeExpens Then
             GlobalCls.IsOpenOfficeExpens = True
             OfficeExpensForm = New frmOfficeExpense()
             OfficeExpensForm.ShowDialog()
             cboDashBoard_office_Yers_cboLookUpIndexChanged(cboDashBoard_office_Yers, EventArgs.Empty)
+        End If
+    End Sub
+
+    Private Sub tsmBaseExpSearch_Click(sender As Object, e As EventArgs) Handles tsmBaseExpSearch.Click
+        If Not GlobalCls.IsOpenBaseExpSearch Then
+            GlobalCls.IsOpenBaseExpSearch = True
+            BaseExpSearch = New frmSearchBasicExpenss()
+            BaseExpSearch.Show()
         End If
     End Sub
 
