@@ -307,4 +307,34 @@ Public Class OfficeScreenTests
         Dim row = Assert.Single(TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)())
         Assert.Equal({name, CStr(amount)}, {CStr(row.Cells("strBase").Value), CStr(row.Cells("dblRemain").Value)})
     End Sub
+
+    <Fact>
+    Public Sub ACaseAddedToTheFavouritesShowsOnTheHomePagesListAndOpensFromIt()
+        Dim serial = New Random().Next(100000, 999999)
+        Dim caseCode = CaseCls.Insert(New CaseData With {.intSerial = serial, .intYear = 2026, .dtmCaseDate = Date.Today,
+            .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseCode
+        Dim dash = TestDb.OpenMainWindow()
+        ' As the case screen does: its favourite switch, told the case, turned on.
+        Dim fav As New UC_Fav With {.intRelatedCode = caseCode, .intRelatedCategory = Globals.FavCategory.Case, .intVOC_Type = 0,
+            .intUserCode = GlobalCls.lstLoginInfo(0).intUserCode}
+        fav.Fav_Check_IS_Fav()
+        TestDb.Find(Of Syncfusion.Windows.Forms.Tools.ToggleButton)(fav, "tglFav").ToggleState = Syncfusion.Windows.Forms.Tools.ToggleButtonState.Active
+        Application.DoEvents()
+
+        TestDb.Click(TestDb.Find(Of Control)(dash, "btnShowFav"))
+        Dim frm = Application.OpenForms.OfType(Of frmShowFav)().Single()
+        Dim grid = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
+        ' A case is listed by its name (serial - year - court - place).
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("strRelatedName").Value).StartsWith(serial & " - 2026"))
+        Assert.Equal("قضية", CStr(row.Cells("strCategoryName").Value))
+        Dim opened As Long? = Nothing
+        OnDialog(Of frmCase)(Sub()
+                                 grid.CurrentCell = row.Cells(0)
+                                 GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid,
+                                     {New DataGridViewCellEventArgs(0, row.Index)})
+                             End Sub,
+            Sub(c) opened = c.intCaseCode_Sened)
+        Assert.Equal(caseCode, opened)
+        fav.Dispose()
+    End Sub
 End Class

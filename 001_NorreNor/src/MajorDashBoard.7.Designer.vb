@@ -39,6 +39,7 @@ Partial Class MajorDashBoard
     Friend WithEvents lbl_Home_Cost_OverDue As Label
     Friend WithEvents GunaElipsePanel12 As Guna.UI.WinForms.GunaElipsePanel
     Friend WithEvents GunaAdvenceButton12 As Guna.UI.WinForms.GunaAdvenceButton
+    Friend WithEvents btnShowFav As Guna.UI.WinForms.GunaAdvenceButton
     Friend WithEvents TableLayoutPanel45 As TableLayoutPanel
     Friend WithEvents Label19 As Label
     Friend WithEvents lbl_Home_INV_Paid As Label

@@ -315,6 +315,7 @@ Partial Class MajorDashBoard
         Me.GunaElipsePanel13 = New Guna.UI.WinForms.GunaElipsePanel()
         Me.GunaAdvenceButton13 = New Guna.UI.WinForms.GunaAdvenceButton()
         Me.GunaAdvenceButton12 = New Guna.UI.WinForms.GunaAdvenceButton()
+        Me.btnShowFav = New Guna.UI.WinForms.GunaAdvenceButton()
         Me.BC_Home_Balance = New Bunifu.Framework.UI.BunifuCards()
         Me.BC_Home_Cost = New Bunifu.Framework.UI.BunifuCards()
         Me.BC_Home_In_vs_out = New Bunifu.Framework.UI.BunifuCards()
@@ -4516,6 +4517,11 @@ Partial Class MajorDashBoard
         Me.GunaAdvenceButton12.TabIndex = 0
         Me.GunaAdvenceButton12.Text = "Disabled"
         Me.GunaAdvenceButton12.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.btnShowFav.Location = New System.Drawing.Point(406, 150)
+        Me.btnShowFav.Name = "btnShowFav"
+        Me.btnShowFav.Size = New System.Drawing.Size(270, 40)
+        Me.btnShowFav.Text = "المفضل لدي"
+        Me.tbHome.Controls.Add(Me.btnShowFav)
         Me.tbHome.Controls.Add(Me.GunaElipsePanel13)
         Me.tbHome.Controls.Add(Me.GunaElipsePanel10)
         Me.tbHome.Controls.Add(Me.GunaElipsePanel11)

@@ -7,6 +7,14 @@ Partial Public Class MajorDashBoard
 
 #Region "Header"
 
+    ''' <summary>The user's favourites, as UC_Main's home page opens them.</summary>
+    Private Sub btnShowFav_Click(sender As Object, e As EventArgs) Handles btnShowFav.Click
+        If GlobalCls.IsOpenFav Then Exit Sub
+        GlobalCls.IsOpenFav = True
+        Dim frm As New frmShowFav
+        frm.Show()
+    End Sub
+
     Private Sub btnAdminSetting_Click(sender As Object, e As EventArgs) Handles btnAdminSetting.Click
         GunaCM_Users.Show(btnAdminSetting, btnAdminSetting.PointToClient(Cursor.Position))
     End Sub

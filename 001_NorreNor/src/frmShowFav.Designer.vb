@@ -319,8 +319,8 @@ Partial Class frmShowFav
         Me.intDEFPageSize = 5
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmShowFav"
-        Me.strSetScreenName = " مواقع المحاكم"
-        Me.Text = " مواقع المحاكم"
+        Me.strSetScreenName = "المفضل لدي"
+        Me.Text = "المفضل لدي"
         Me.Controls.SetChildIndex(Me.Guna2Panel1, 0)
         Me.Guna2Panel1.ResumeLayout(False)
         Me.grpLocation.ResumeLayout(False)

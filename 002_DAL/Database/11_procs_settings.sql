@@ -1421,8 +1421,11 @@ BEGIN
         SELECT IF(EXISTS (SELECT 1 FROM MyFav f WHERE f.UserCode = UserCode AND f.RelatedCode = RelatedCode
                           AND f.RelatedCategory <=> RelatedCategory), 1, 0) AS blnFav;
     ELSEIF Opr = 'Select' THEN
-        SELECT f.FavCode, f.UserCode, f.RelatedCode, f.RelatedCategory, f.RelatedCode AS RelatedName,
-               NULL AS RelatedDesc, f.VoucherType AS VoucherTypeCode, NULL AS VoucherTypeName_AR
+        -- A case shows its name (vw_Cases), the others their code; the kind by Globals.FavCategory.
+        SELECT f.FavCode, f.UserCode, f.RelatedCode, f.RelatedCategory,
+               IFNULL(IF(f.RelatedCategory = 1, (SELECT v.CaseName FROM vw_Cases v WHERE v.CaseID = f.RelatedCode), NULL), f.RelatedCode) AS RelatedName,
+               ELT(f.RelatedCategory, 'قضية', NULL, 'عمل', NULL, NULL, NULL, 'فاتورة مبيعات', 'فاتورة مشتريات') AS RelatedDesc,
+               f.VoucherType AS VoucherTypeCode, NULL AS VoucherTypeName_AR
         FROM MyFav f WHERE (UserCode IS NULL OR f.UserCode = UserCode) ORDER BY f.FavCode DESC;
     END IF;
 END $$
