@@ -98,6 +98,7 @@ Public Class OfficeScreenTests
         Assert.Equal(CStr(month.Sum(Function(x) x.dblExpAmount.Value)), monthTotal)
         Assert.False(GlobalCls.IsOpenOfficeExpens)
         Assert.Equal(Globals.ConvertMoney_By_Culture(before + 125), Text(dash, "lblOffice_Total"))
+        Assert.Contains(TestDb.Find(Of FlowLayoutPanel)(dash, "FLP_Office_Last_Ten").Controls.OfType(Of ctrOfficeLastTen)(), Function(c) c.objDBData.strExp = name)
     End Sub
 
     ''' <summary>Opens a non-modal screen from a main-window menu item and returns it.</summary>

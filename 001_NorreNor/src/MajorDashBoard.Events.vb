@@ -708,6 +708,8 @@ Partial Public Class MajorDashBoard
         Indicator_Office_Main.LoadIndicater(0, Common.Globals.enmIsNegativeValueGood.Not_Good, Common.Globals.enmIsYealyData.Yes, Common.Globals.enmIsPlannedData.Yes)
         ResetChart(CC_Office_Summary)
         ResetChart(CC_Office_Cum)
+        GenerateFlow(FLP_Office_Summary, Common.Globals.MyFlowLayoutType.OfficeSummary)
+        GenerateFlow(FLP_Office_Last_Ten, Common.Globals.MyFlowLayoutType.OfficeFeesLastTen)
         If lstDashBoard_General Is Nothing OrElse lstDashBoard_General.Count = 0 Then Exit Sub
 
         lblOffice_Total.Text = Common.Globals.ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal)

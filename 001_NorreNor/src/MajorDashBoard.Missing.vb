@@ -209,6 +209,26 @@ Partial Public Class MajorDashBoard
                         flowchartName.Controls.Add(ctrItem)
                     Next
                 End If
+            Case Common.Globals.MyFlowLayoutType.OfficeSummary
+                ' Row 0 is the totals row; the others the years (all years chosen) or the year's months.
+                If lstDashBoard_General IsNot Nothing Then
+                    For i As Integer = 0 To lstDashBoard_General.Count - 1
+                        Dim ctrItem As New ctrOffice_Summary With {.objDBData = lstDashBoard_General(i), .IsFirstRow = i,
+                            .ThisYear = If(lstDashBoard_General(i).intTheYear, 0),
+                            .Isyearly = If(cboDashBoard_office_Yers.SelectedValue = -1, Common.Globals.enmIsYealyData.Yearly, Common.Globals.enmIsYealyData.Monthly)}
+                        ctrItem.FillControlData()
+                        flowchartName.Controls.Add(ctrItem)
+                    Next
+                End If
+            Case Common.Globals.MyFlowLayoutType.OfficeFeesLastTen
+                If lstDashBoard_Office IsNot Nothing Then
+                    ' The card lists the last ten expenses entered.
+                    For Each obj As OfficeExpensData In lstDashBoard_Office.OrderByDescending(Function(x) x.intExpCode).Take(10)
+                        Dim ctrItem As New ctrOfficeLastTen With {.objDBData = obj}
+                        ctrItem.FillControlData()
+                        flowchartName.Controls.Add(ctrItem)
+                    Next
+                End If
         End Select
         flowchartName.ResumeLayout()
     End Sub
