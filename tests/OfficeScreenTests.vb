@@ -81,8 +81,9 @@ Public Class OfficeScreenTests
         OnDialog(Of frmOfficeExpense)(Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmOfficeExpens").PerformClick(),
             Sub(frm)
                 Dim ctr = TestDb.Find(Of ctrOfficeExpens)(frm, "CtrOfficeExpens1")
-                SetText(ctr, "txtYear", CStr(Date.Today.Year))
-                TestDb.Find(Of ComboBox)(ctr, "cboMonthNo").SelectedItem = CStr(Date.Today.Month)
+                ' A month no other test writes, so its list is one page.
+                SetText(ctr, "txtYear", "2011")
+                TestDb.Find(Of ComboBox)(ctr, "cboMonthNo").SelectedItem = "7"
                 TestDb.Click(TestDb.Find(Of Control)(ctr, "btnGetCase"))
                 TestDb.Click(TestDb.Find(Of Control)(TestDb.Find(Of Control)(ctr, "CtrEditDeleteAdd1"), "btnAdd"))
                 SetText(ctr, "txtExpFeeName", name)
@@ -94,7 +95,7 @@ Public Class OfficeScreenTests
             End Sub)
 
         Assert.Equal(1, rows)
-        Dim month = OfficeCls.Sql_OfficeExpens_Search(New OfficeExpensData With {.intExpYear = Date.Today.Year, .intExpMonth = Date.Today.Month})
+        Dim month = OfficeCls.Sql_OfficeExpens_Search(New OfficeExpensData With {.intExpYear = 2011, .intExpMonth = 7})
         Assert.Equal(CStr(month.Sum(Function(x) x.dblExpAmount.Value)), monthTotal)
         Assert.False(GlobalCls.IsOpenOfficeExpens)
         Assert.Equal(Globals.ConvertMoney_By_Culture(before + 125), Text(dash, "lblOffice_Total"))
