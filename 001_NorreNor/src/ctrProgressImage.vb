@@ -21,7 +21,12 @@ Public Class ctrProgressImage
             objOldInstance.Dispose()
             ' Must come after Dispose, because the old instance's Disposed handler resets the
             ' cursor to default and would replace the wait cursor.
-            Cursor.Current = CreateCursor()
+            Try
+                Cursor.Current = CreateCursor()
+            Catch ex As Exception When TypeOf ex Is EntryPointNotFoundException OrElse TypeOf ex Is DllNotFoundException
+                ' The animated cursor comes from Windows' user32; elsewhere (Mono) the wait cursor stands in.
+                Cursor.Current = Cursors.WaitCursor
+            End Try
         End If
         objOldInstance = Me
         ' Add any initialization after the InitializeComponent() call.
