@@ -57,6 +57,10 @@ Partial Public Class ctrOfficeExpens
         If obj.intExpPaidType.HasValue Then cboBasePaidType.SelectedIndex = CInt(obj.intExpPaidType.Value)
         chkIsPaid.Checked = If(obj.blnIsPaid, 0) = 1
         If obj.dtmExpDate.HasValue Then dtpDueDate.Value = obj.dtmExpDate.Value
+        ' An update sends the payer and pay date shown, so they show the expense's own.
+        If obj.intPaidBy.HasValue Then cboUserID.SelectedValue = obj.intPaidBy
+        dtpExpPayDate.Checked = obj.dtmExpReceiveDate.HasValue
+        If obj.dtmExpReceiveDate.HasValue Then dtpExpPayDate.value = obj.dtmExpReceiveDate.Value
     End Sub
 
     Public Sub ClearForm()
