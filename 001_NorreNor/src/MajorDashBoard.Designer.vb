@@ -278,6 +278,8 @@ Partial Class MajorDashBoard
         Me.GIB_Office_Setting = New Guna.UI.WinForms.GunaImageButton()
         Me.GunaCM_Office = New Guna.UI.WinForms.GunaContextMenuStrip()
         Me.tsmOfficeInfo = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmOfficeExpens = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmBaseExpSearch = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmRewards = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmPunish = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmEmpLoan = New System.Windows.Forms.ToolStripMenuItem()
@@ -320,6 +322,7 @@ Partial Class MajorDashBoard
         Me.GunaElipsePanel13 = New Guna.UI.WinForms.GunaElipsePanel()
         Me.GunaAdvenceButton13 = New Guna.UI.WinForms.GunaAdvenceButton()
         Me.GunaAdvenceButton12 = New Guna.UI.WinForms.GunaAdvenceButton()
+        Me.btnShowFav = New Guna.UI.WinForms.GunaAdvenceButton()
         Me.BC_Home_Balance = New Bunifu.Framework.UI.BunifuCards()
         Me.BC_Home_Cost = New Bunifu.Framework.UI.BunifuCards()
         Me.BC_Home_In_vs_out = New Bunifu.Framework.UI.BunifuCards()
@@ -3864,7 +3867,7 @@ Partial Class MajorDashBoard
         '
         Me.GunaCM_Office.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GunaCM_Office.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.GunaCM_Office.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmOfficeInfo, Me.tsmRewards, Me.tsmPunish, Me.tsmEmpLoan, Me.tsmCustdy, Me.tsmPayroll_Issue, Me.tsmPayrollPayment, Me.EmpSalaryToolStripMenuItem, Me.ServicesToolStripMenuItem})
+        Me.GunaCM_Office.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmOfficeInfo, Me.tsmOfficeExpens, Me.tsmBaseExpSearch, Me.tsmRewards, Me.tsmPunish, Me.tsmEmpLoan, Me.tsmCustdy, Me.tsmPayroll_Issue, Me.tsmPayrollPayment, Me.EmpSalaryToolStripMenuItem, Me.ServicesToolStripMenuItem})
         Me.GunaCM_Office.Name = "GunaCM_Users"
         Me.GunaCM_Office.RenderStyle.ArrowColor = System.Drawing.Color.Maroon
         Me.GunaCM_Office.RenderStyle.BorderColor = System.Drawing.Color.Gainsboro
@@ -3885,12 +3888,17 @@ Partial Class MajorDashBoard
         Me.tsmOfficeInfo.Name = "tsmOfficeInfo"
         Me.tsmOfficeInfo.Size = New System.Drawing.Size(162, 26)
         Me.tsmOfficeInfo.Text = "معلومات المكتب"
+        Me.tsmOfficeExpens.Font = Me.tsmOfficeInfo.Font
+        Me.tsmOfficeExpens.Name = "tsmOfficeExpens"
+        Me.tsmOfficeExpens.Text = "مصروفات المكتب"
+        Me.tsmBaseExpSearch.Font = Me.tsmOfficeInfo.Font
+        Me.tsmBaseExpSearch.Name = "tsmBaseExpSearch"
+        Me.tsmBaseExpSearch.Text = "بحث الدفعات و المصاريف"
         '
         'tsmRewards
         '
         Me.tsmRewards.BackColor = System.Drawing.Color.White
-        Me.tsmRewards.Enabled = False
-        Me.tsmRewards.Font = New System.Drawing.Font("Tahoma", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Strikeout), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tsmRewards.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tsmRewards.Name = "tsmRewards"
         Me.tsmRewards.Size = New System.Drawing.Size(162, 26)
         Me.tsmRewards.Text = "المكافئات"
@@ -3898,7 +3906,7 @@ Partial Class MajorDashBoard
         'tsmPunish
         '
         Me.tsmPunish.BackColor = System.Drawing.Color.White
-        Me.tsmPunish.Font = New System.Drawing.Font("Tahoma", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Strikeout), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tsmPunish.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tsmPunish.Name = "tsmPunish"
         Me.tsmPunish.Size = New System.Drawing.Size(162, 26)
         Me.tsmPunish.Text = "الخصومات"
@@ -3906,8 +3914,7 @@ Partial Class MajorDashBoard
         'tsmEmpLoan
         '
         Me.tsmEmpLoan.BackColor = System.Drawing.Color.White
-        Me.tsmEmpLoan.Enabled = False
-        Me.tsmEmpLoan.Font = New System.Drawing.Font("Tahoma", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Strikeout), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tsmEmpLoan.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tsmEmpLoan.Name = "tsmEmpLoan"
         Me.tsmEmpLoan.Size = New System.Drawing.Size(162, 26)
         Me.tsmEmpLoan.Text = "السلف المالية"
@@ -3942,8 +3949,7 @@ Partial Class MajorDashBoard
         'EmpSalaryToolStripMenuItem
         '
         Me.EmpSalaryToolStripMenuItem.BackColor = System.Drawing.Color.White
-        Me.EmpSalaryToolStripMenuItem.Enabled = False
-        Me.EmpSalaryToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Strikeout), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EmpSalaryToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EmpSalaryToolStripMenuItem.Name = "EmpSalaryToolStripMenuItem"
         Me.EmpSalaryToolStripMenuItem.Size = New System.Drawing.Size(162, 26)
         Me.EmpSalaryToolStripMenuItem.Text = "EmpSalary"
@@ -4554,6 +4560,11 @@ Partial Class MajorDashBoard
         Me.GunaAdvenceButton12.TabIndex = 0
         Me.GunaAdvenceButton12.Text = "Disabled"
         Me.GunaAdvenceButton12.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.btnShowFav.Location = New System.Drawing.Point(406, 150)
+        Me.btnShowFav.Name = "btnShowFav"
+        Me.btnShowFav.Size = New System.Drawing.Size(270, 40)
+        Me.btnShowFav.Text = "المفضل لدي"
+        Me.tbHome.Controls.Add(Me.btnShowFav)
         Me.tbHome.Controls.Add(Me.GunaElipsePanel13)
         Me.tbHome.Controls.Add(Me.GunaElipsePanel10)
         Me.tbHome.Controls.Add(Me.GunaElipsePanel11)

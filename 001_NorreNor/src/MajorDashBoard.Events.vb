@@ -7,6 +7,14 @@ Partial Public Class MajorDashBoard
 
 #Region "Header"
 
+    ''' <summary>The user's favourites, as UC_Main's home page opens them.</summary>
+    Private Sub btnShowFav_Click(sender As Object, e As EventArgs) Handles btnShowFav.Click
+        If GlobalCls.IsOpenFav Then Exit Sub
+        GlobalCls.IsOpenFav = True
+        Dim frm As New frmShowFav
+        frm.Show()
+    End Sub
+
     Private Sub btnAdminSetting_Click(sender As Object, e As EventArgs) Handles btnAdminSetting.Click
         GunaCM_Users.Show(btnAdminSetting, btnAdminSetting.PointToClient(Cursor.Position))
     End Sub
@@ -658,6 +666,24 @@ Partial Public Class MajorDashBoard
         End If
     End Sub
 
+    ''' <summary>The old shell's office expenses item (and below its payments and expenses search); the office page shows the new totals after it closes.</summary>
+    Private Sub tsmOfficeExpens_Click(sender As Object, e As EventArgs) Handles tsmOfficeExpens.Click
+        If Not GlobalCls.IsOpenOfficeExpens Then
+            GlobalCls.IsOpenOfficeExpens = True
+            OfficeExpensForm = New frmOfficeExpense()
+            OfficeExpensForm.ShowDialog()
+            cboDashBoard_office_Yers_cboLookUpIndexChanged(cboDashBoard_office_Yers, EventArgs.Empty)
+        End If
+    End Sub
+
+    Private Sub tsmBaseExpSearch_Click(sender As Object, e As EventArgs) Handles tsmBaseExpSearch.Click
+        If Not GlobalCls.IsOpenBaseExpSearch Then
+            GlobalCls.IsOpenBaseExpSearch = True
+            BaseExpSearch = New frmSearchBasicExpenss()
+            BaseExpSearch.Show()
+        End If
+    End Sub
+
     Private Sub tsmRewards_Click(sender As Object, e As EventArgs) Handles tsmRewards.Click
         If GlobalCls.IsOpenRewards = False Then
             GlobalCls.IsOpenRewards = True
@@ -677,10 +703,19 @@ Partial Public Class MajorDashBoard
     End Sub
 
     ''' <summary>
-    ''' Loans, custody and payroll have no screen yet; their items do nothing, as in UC_Office.
+    ''' Custody and payroll have no screen and no DAL code; their items do nothing, as in UC_Office.
     ''' </summary>
-    Private Sub tsmEmpLoan_Click(sender As Object, e As EventArgs) Handles tsmEmpLoan.Click, tsmCustdy.Click, tsmPayroll_Issue.Click, tsmPayrollPayment.Click
+    Private Sub tsmCustdy_Click(sender As Object, e As EventArgs) Handles tsmCustdy.Click, tsmPayroll_Issue.Click, tsmPayrollPayment.Click
 
+    End Sub
+
+    ''' <summary>The loans are the employees' screen's loans page.</summary>
+    Private Sub tsmEmpLoan_Click(sender As Object, e As EventArgs) Handles tsmEmpLoan.Click
+        If GlobalCls.IsOpenEmpLoan = False Then
+            GlobalCls.IsOpenEmpLoan = True
+            OfficeEMPSalary = New frmEmpSalary With {.blnLoans = True}
+            OfficeEMPSalary.ShowDialog()
+        End If
     End Sub
 
     Private Sub EmpSalaryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EmpSalaryToolStripMenuItem.Click
@@ -718,6 +753,8 @@ Partial Public Class MajorDashBoard
         Indicator_Office_Main.LoadIndicater(0, Common.Globals.enmIsNegativeValueGood.Not_Good, Common.Globals.enmIsYealyData.Yes, Common.Globals.enmIsPlannedData.Yes)
         ResetChart(CC_Office_Summary)
         ResetChart(CC_Office_Cum)
+        GenerateFlow(FLP_Office_Summary, Common.Globals.MyFlowLayoutType.OfficeSummary)
+        GenerateFlow(FLP_Office_Last_Ten, Common.Globals.MyFlowLayoutType.OfficeFeesLastTen)
         If lstDashBoard_General Is Nothing OrElse lstDashBoard_General.Count = 0 Then Exit Sub
 
         lblOffice_Total.Text = Common.Globals.ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal)
