@@ -23,6 +23,7 @@ Partial Class MajorDashBoard
     Friend WithEvents lbl_balance_header_title As Guna.UI.WinForms.GunaLabel
     Friend WithEvents btnDeleteMyCase As Guna.UI.WinForms.GunaImageButton
     Friend WithEvents btnUnlickCase As Guna.UI.WinForms.GunaImageButton
+    Friend WithEvents btn_Cases_Case_AddCase As Guna.UI.WinForms.GunaImageButton
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents StatusBarAdvPanel1 As Syncfusion.Windows.Forms.Tools.StatusBarAdvPanel
     Friend WithEvents pnlPartyRight As Guna.UI2.WinForms.Guna2Panel

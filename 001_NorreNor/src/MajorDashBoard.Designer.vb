@@ -67,6 +67,7 @@ Partial Class MajorDashBoard
         Me.cboDashBoard_Case_Yers = New NorreNor.ctrComboBox()
         Me.btnUnlickCase = New Guna.UI.WinForms.GunaImageButton()
         Me.btnDeleteMyCase = New Guna.UI.WinForms.GunaImageButton()
+        Me.btn_Cases_Case_AddCase = New Guna.UI.WinForms.GunaImageButton()
         Me.GunaLabel30 = New Guna.UI.WinForms.GunaLabel()
         Me.GIB_Cases_Setting = New Guna.UI.WinForms.GunaImageButton()
         Me.GunaCM_Cases = New Guna.UI.WinForms.GunaContextMenuStrip()
@@ -658,6 +659,7 @@ Partial Class MajorDashBoard
         Me.BunifuCards1.Controls.Add(Me.cboDashBoard_Case_Yers)
         Me.BunifuCards1.Controls.Add(Me.btnUnlickCase)
         Me.BunifuCards1.Controls.Add(Me.btnDeleteMyCase)
+        Me.BunifuCards1.Controls.Add(Me.btn_Cases_Case_AddCase)
         Me.BunifuCards1.Controls.Add(Me.GunaLabel30)
         Me.BunifuCards1.Controls.Add(Me.GIB_Cases_Setting)
         Me.BunifuCards1.Controls.Add(Me.GunaElipsePanel3)
@@ -735,6 +737,15 @@ Partial Class MajorDashBoard
         Me.btnDeleteMyCase.OnHoverImageOffset = New System.Drawing.Point(0, 0)
         Me.btnDeleteMyCase.Size = New System.Drawing.Size(25, 25)
         Me.btnDeleteMyCase.TabIndex = 26
+        '
+        'btn_Cases_Case_AddCase (the new-case button, as the cases page of UC_Cases has it)
+        '
+        Me.btn_Cases_Case_AddCase.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btn_Cases_Case_AddCase.ImageSize = New System.Drawing.Size(25, 25)
+        Me.btn_Cases_Case_AddCase.Location = New System.Drawing.Point(549, 12)
+        Me.btn_Cases_Case_AddCase.Name = "btn_Cases_Case_AddCase"
+        Me.btn_Cases_Case_AddCase.Size = New System.Drawing.Size(25, 25)
+        Me.btn_Cases_Case_AddCase.TabIndex = 27
         '
         'GunaLabel30
         '

@@ -311,6 +311,14 @@ Partial Public Class MajorDashBoard
 
 #Region "Cases"
 
+    ''' <summary>A new case: the wait form opens the case screen (frmPBar sets IsOpenCase, frmCase clears it).</summary>
+    Private Sub btn_Cases_Case_AddCase_Click(sender As Object, e As EventArgs) Handles btn_Cases_Case_AddCase.Click
+        If Not GlobalCls.IsOpenCase Then
+            BarForm = New frmPBar
+            BarForm.Show()
+        End If
+    End Sub
+
     Private Sub btnDeleteMyCase_Click(sender As Object, e As EventArgs) Handles btnDeleteMyCase.Click
         If Not GlobalCls.IsOpenDeleteCase Then
             GlobalCls.IsOpenDeleteCase = True

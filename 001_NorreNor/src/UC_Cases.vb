@@ -189,7 +189,7 @@ Public Class UC_Cases
         ' stays True the button does nothing. The same pattern guards every window below.
         If Not GlobalCls.IsOpenCase Then
             GlobalCls.IsOpenCase = True
-            CaseForm = New frmCase
+            CaseForm = New frmCase With {.enmFormType = frmCase.FormType.Add}
             CaseForm.ShowDialog()
         End If
     End Sub

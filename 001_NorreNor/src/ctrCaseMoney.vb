@@ -41,8 +41,8 @@ Public MustInherit Class ctrCaseMoney
         .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False,
         .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill, .BackgroundColor = Color.White}
     Private pnlButtons As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 34}
-    Private WithEvents btnAdd As New Button With {.Text = "إضافة"}
-    Private WithEvents btnSave As New Button With {.Text = "حفظ"}
+    Private WithEvents btnAdd As New Button With {.Name = "btnAdd", .Text = "إضافة"}
+    Private WithEvents btnSave As New Button With {.Name = "btnSave", .Text = "حفظ"}
 
     Protected Sub New(ByVal intKind As Long)
         intIsFee = intKind

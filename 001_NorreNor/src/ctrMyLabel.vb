@@ -25,7 +25,8 @@ Public Class ctrMyLabel
             Return lbltext.Name
         End Get
         Set(ByVal value As String)
-            lbltext.Name = value
+            ' Nothing reads back as "" on .NET, but as Nothing under Mono, where Controls.Find then fails.
+            lbltext.Name = If(value, "")
         End Set
     End Property
 End Class

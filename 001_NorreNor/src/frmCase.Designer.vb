@@ -839,6 +839,7 @@ Partial Class frmCase
         'cboCaseStatus
         '
         Me.cboCaseStatus.Location = New System.Drawing.Point(126, 10)
+        Me.cboCaseStatus.LookupType = NorreNor.ctrComboBox.LookupEnum.CaseStatus
         Me.cboCaseStatus.Name = "cboCaseStatus"
         Me.cboCaseStatus.Size = New System.Drawing.Size(260, 30)
         Me.cboCaseStatus.TabIndex = 0
@@ -876,6 +877,7 @@ Partial Class frmCase
         'cboCaseType
         '
         Me.cboCaseType.Location = New System.Drawing.Point(6, 84)
+        Me.cboCaseType.LookupType = NorreNor.ctrComboBox.LookupEnum.CaseType
         Me.cboCaseType.Name = "cboCaseType"
         Me.cboCaseType.Size = New System.Drawing.Size(380, 30)
         Me.cboCaseType.TabIndex = 2

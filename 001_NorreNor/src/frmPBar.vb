@@ -11,7 +11,7 @@ Public Class frmPBar
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
 
         Try
-            CaseForm = New frmCase
+            CaseForm = New frmCase With {.enmFormType = frmCase.FormType.Add}
             CaseForm.Owner = MajorDashBoard
             CaseForm.Show()
 

@@ -109,7 +109,7 @@ DELIMITER ;
 -- descriptions.
 
 CREATE OR REPLACE VIEW vw_Cases AS
-SELECT c.Case_SerialOrder, c.CaseGroup, c.CaseID, c.CaseOfficeCode, c.Case_Location, c.Case_Ctype, c.Case_Serial,
+SELECT IFNULL(c.Case_SerialOrder, 0) AS Case_SerialOrder, c.CaseGroup, c.CaseID, c.CaseOfficeCode, c.Case_Location, c.Case_Ctype, c.Case_Serial,
        c.Case_Year, c.Case_Date, c.CaseStatus, GetUserName(c.LastUpdatedBy) AS LastUpdatedByName, c.LastUpdatedDate,
        c.CaseType, CONCAT_WS(' - ', c.Case_Serial, c.Case_Year, t.CourtTypeName, l.LocationName) AS CaseName,
        s.CaseStatusName, y.CaseTypeName, c.CaseExclusive,
@@ -261,6 +261,8 @@ CREATE PROCEDURE _Case_Insert(
 BEGIN
     DECLARE vID INT DEFAULT NULL;
     IF NOT Case_NumberTaken(NULL, Case_Location, Case_Ctype, Case_Serial, Case_Year, CaseCodeCustom) THEN
+        -- The office's own number of the case (the case screen shows it): the next one when none is given.
+        IF CaseOfficeCode IS NULL THEN SELECT IFNULL(MAX(c.CaseOfficeCode), 0) + 1 INTO CaseOfficeCode FROM Cases c; END IF;
         INSERT INTO Cases (CaseOfficeCode, Case_Location, Case_Ctype, Case_Serial, Case_Year, Case_Date, CaseStatus, CaseType,
                            CaseExclusive, CaseCodeCustom, CaseMoneyRecord, CaseDesc, CaseAgreedFees, CaseValue,
                            CreatedBy, LastUpdatedBy, LastUpdatedDate)
