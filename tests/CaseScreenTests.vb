@@ -15,7 +15,7 @@ Public Class CaseScreenTests
 
     ''' <summary>Court settings of one test: a location and court type with a panel of one judge, a party type, a case type, a status.</summary>
     Private Class Court
-        Public Location, CourtType, Panel, PartyType, CaseType, Status As Long
+        Public Location, CourtType, Panel, Judge, PartyType, CaseType, Status As Long
     End Class
 
     Public Sub New()
@@ -39,10 +39,10 @@ Public Class CaseScreenTests
         c.CourtType = CTypeCls.Sql_Ctype_Trans(New CourtTypeData With {.strOpr = "Add", .strCourtTypeName = TestDb.Unique("Court"), .intActive = 1, .intCreatedBy = 1})(0).intCourtTypeCode.Value
         c.Panel = AppearanceJudgesCls.Sql_Appearance_Trans(New AppearanceData With {.strOpr = "Add", .strAppearanceName = TestDb.Unique("Panel"),
             .intAppearanceCourtCode = c.CourtType, .intAppearanceLocationCode = c.Location, .intActive = 1, .intCreatedBy = 1})(0).intAppearanceCode.Value
-        Dim judge = JudgeCls.Sql_Judge_Trans(New JudgeData With {.strOpr = "Add", .strFirstName = "J", .strFamilyName = TestDb.Unique("Judge"),
-            .intJudgeCourt = c.CourtType, .intJudgeLocation = c.Location, .intActive = 1, .intCreatedBy = 1})(0).intJudgeCode
+        c.Judge = JudgeCls.Sql_Judge_Trans(New JudgeData With {.strOpr = "Add", .strFirstName = "J", .strFamilyName = TestDb.Unique("Judge"),
+            .intJudgeCourt = c.CourtType, .intJudgeLocation = c.Location, .intActive = 1, .intCreatedBy = 1})(0).intJudgeCode.Value
         AppearanceJudgesCls.Sql_AppearanceJudges_Trans(New JudgeData With {.strOpr = "Add", .intAppearanceCode = c.Panel, .intJudgeCourt = c.CourtType,
-            .intJudgeLocation = c.Location, .intJudgeCode = judge, .intJudgeChief = 1})
+            .intJudgeLocation = c.Location, .intJudgeCode = c.Judge, .intJudgeChief = 1})
         c.PartyType = PartTypeCls.Sql_PartyType_Trans(New PartyTypeData With {.strOpr = "Add", .strP_Type_Name = TestDb.Unique("PType"),
             .intCourtTypeCode = c.CourtType, .intActive = 1, .intCreatedBy = 1})(0).intP_Type_Code.Value
         Dim typeName = TestDb.Unique("CType")
@@ -52,6 +52,23 @@ Public Class CaseScreenTests
             .intCaseClosed = 0, .intCaseWinLose = 0, .intCreatedBy = 1, .intLastUpdatedBy = 1})(0).intCaseStatusCode.Value
         Return c
     End Function
+
+    ''' <summary>A case of that court saved as the case screen leaves it (type, status 5, its panel's judge).</summary>
+    Private Shared Function NewCase(c As Court, serial As Long, Optional relatedTo As Long? = Nothing, Optional value As String = Nothing) As Long
+        Dim code = CaseCls.Insert(New CaseData With {.intLocation = c.Location, .intCourtType = c.CourtType, .intSerial = serial, .intYear = 2026,
+            .dtmCaseDate = Date.Today, .intCaseStatusCode = 5, .intCaseTypeCode = c.CaseType, .intCreatedBy = 1, .intLastUpdatedBy = 1,
+            .intRelatedCaseID = relatedTo, .strCaseValue = value})(0).intCaseCode.Value
+        CaseCls.Sql_Appearance_Trans(New JudgeData With {.strOpr = "Add", .intCaseCode = code, .intAppearanceCode = c.Panel, .intJudgeCode = c.Judge, .intJudgeChief = 1})
+        Return code
+    End Function
+
+    ''' <summary>A user's click on a grid row (the grid's CellMouseClick, as a mouse raises it).</summary>
+    Private Shared Sub ClickRow(grid As DataGridView, row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        grid.Rows(row).Selected = True
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid,
+            {New DataGridViewCellMouseEventArgs(0, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+    End Sub
 
     Private Shared Function NewParticipant(name As String) As ParticipantData
         Dim p = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = name, .strFamilyName = "Party",
@@ -90,10 +107,17 @@ Public Class CaseScreenTests
         tmr.Start()
     End Sub
 
-    ''' <summary>Answers Yes to the next question whose text contains part (TestDb answers every other box).</summary>
+    ''' <summary>
+    ''' Answers Yes to the next question whose text contains part. TestDb, which answers every box, waits
+    ''' meanwhile, or the two would race for it.
+    ''' </summary>
     Private Shared Sub AnswerYes(part As String)
-        WhenShown(Of frmMessageBox)(Sub(m) TestDb.Click(m.Controls.Find("btnYes", True)(0)),
-                                    Function(m) m.Controls.Find("lblMessage", True)(0).Text.Contains(part))
+        Dim answerer = CType(GetType(TestDb).GetField("answerer", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing), Timer)
+        answerer.Stop()
+        WhenShown(Of frmMessageBox)(Sub(m)
+                                        TestDb.Click(m.Controls.Find("btnYes", True)(0))
+                                        answerer.Start()
+                                    End Sub, Function(m) m.Controls.Find("lblMessage", True)(0).Text.Contains(part))
     End Sub
 
     ''' <summary>The new-case button of the main window's cases page opens the case screen (through frmPBar).</summary>
@@ -219,5 +243,153 @@ Public Class CaseScreenTests
                                     End Sub)
         TestDb.Click(TestDb.Member(Of Control)(dash, "btnDeleteMyCase"))
         Assert.Equal(-1L, CaseOf(c, serial).intCaseCode.Value)
+    End Sub
+
+    <Fact>
+    Public Sub TheCaseNumberAndTheCaseTypeAreRequiredBeforeAnythingIsWritten()
+        Dim c = NewCourt()
+        Dim serial = NewSerial()
+        Dim frm = OpenCaseScreen(TestDb.OpenMainWindow())
+
+        GetCase(frm, c, serial, year:="")
+        Assert.Contains(Dalvatra.RequiredField, TestDb.ShownMessages)
+        Assert.Equal("إحضار", TestDb.Member(Of Control)(frm, "btnGetCase").Text)
+        Assert.Equal(-1L, CaseOf(c, serial).intCaseCode.Value)
+
+        GetCase(frm, c, serial)
+        Dim code = CaseOf(c, serial).intCaseCode.Value
+        Dim panel = TestDb.Member(Of ctrPanelAssign)(frm, "CtrPanelAssign2")
+        TestDb.Find(Of ListBox)(panel, "lsbAlljudges").SelectedValue = c.Panel
+        TestDb.Click(TestDb.Find(Of Control)(panel, "btnAssignJudge"))
+        AddParty(TestDb.Member(Of ctrCaseParties)(frm, "CtrCaseParties1"), NewParticipant(TestDb.Unique("P")), c, 1)
+        TestDb.ShownMessages.Clear()
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        Assert.Equal({Dalvatra.CaseTypeMustBeChosen}, TestDb.ShownMessages)
+        Assert.Empty(CaseCls.GetPartyByCaseID(code))
+    End Sub
+
+    <Fact>
+    Public Sub APartyNeedsItsTypeAndSideIsOnTheCaseOnceAndARemovedPartyIsDeleted()
+        Dim c = NewCourt()
+        Dim serial = NewSerial()
+        Dim code = NewCase(c, serial)
+        Dim first = NewParticipant(TestDb.Unique("First")), second = NewParticipant(TestDb.Unique("Second"))
+        CaseCls.Sql_Party_Trans(New PartyData With {.strOpr = "Add", .intCaseCode = code, .intPartyCode = first.intParticipantCode,
+            .intPartyTypeCode = c.PartyType, .intPartySide = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        Dim frm = OpenCaseScreen(TestDb.OpenMainWindow())
+        GetCase(frm, c, serial)
+        Dim parties = TestDb.Member(Of ctrCaseParties)(frm, "CtrCaseParties1")
+        Assert.Single(parties.lstPartyData)
+
+        WhenShown(Of frmParticipants)(Sub(f) f.objSelectedBaseData = second)
+        TestDb.Click(TestDb.Find(Of ctrScreenOpener)(parties, "CtrScreenOpener1").btnOpen)
+        TestDb.Click(TestDb.Find(Of Control)(parties, "btnAddParty"))
+        AddParty(parties, first, c, 2)
+        Assert.Equal({Dalvatra.RequiredField, Dalvatra.Exists}, TestDb.ShownMessages)
+        Assert.Single(parties.lstPartyData)
+
+        ClickRow(TestDb.Find(Of DataGridView)(parties, "dgvParties"), 0)
+        TestDb.Click(TestDb.Find(Of Control)(parties, "btnDeleteParty"))
+        AddParty(parties, second, c, 2)
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        Dim saved = Assert.Single(CaseCls.GetPartyByCaseID(code))
+        Assert.Equal(second.intParticipantCode, saved.intPartyCode)
+        Assert.Equal(2L, saved.intPartySide.Value)
+    End Sub
+
+    <Fact>
+    Public Sub AHearingNeedsItsReasonAndIsEditedAndDeleted()
+        Dim c = NewCourt()
+        Dim serial = NewSerial()
+        Dim code = NewCase(c, serial)
+        Dim frm = OpenCaseScreen(TestDb.OpenMainWindow())
+        GetCase(frm, c, serial)
+        Dim reasons = Function() HearingCls.Sql_Hearing_GetByCaseCode(CInt(code), -1, Nothing, Nothing).Select(Function(h) h.strHearingReason).ToArray()
+
+        WhenShown(Of frmHearing)(Sub(h)
+                                     Dim bar = TestDb.Member(Of Control)(h, "CtrEditDeleteAdd1"), save = TestDb.Member(Of Control)(h, "CtrSaveCancle1")
+                                     TestDb.Click(TestDb.Find(Of Control)(bar, "btnAdd"))
+                                     TestDb.Click(TestDb.Find(Of Control)(save, "btnSave"))
+                                     Assert.Equal({Dalvatra.RequiredField}, TestDb.ShownMessages)
+                                     TestDb.Member(Of Control)(h, "txtHearingReason").Text = "to be moved"
+                                     TestDb.Click(TestDb.Find(Of Control)(save, "btnSave"))
+                                     ClickRow(TestDb.Member(Of DataGridView)(h, "dgvExecutionMethod"), 0)
+                                     TestDb.Click(TestDb.Find(Of Control)(bar, "btnUpdate"))
+                                     TestDb.Member(Of Control)(h, "txtHearingReason").Text = "moved"
+                                     TestDb.Click(TestDb.Find(Of Control)(save, "btnSave"))
+                                 End Sub)
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnAddHearingOpr"))
+        Dim saved = Assert.Single(HearingCls.Sql_Hearing_GetByCaseCode(CInt(code), -1, Nothing, Nothing))
+        Assert.Equal("moved", saved.strHearingReason)
+        Assert.Equal(2L, saved.intHearingType.Value)
+        Assert.Equal(1, TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Count)
+
+        WhenShown(Of frmHearing)(Sub(h)
+                                     ClickRow(TestDb.Member(Of DataGridView)(h, "dgvExecutionMethod"), 0)
+                                     AnswerYes(Dalvatra.ConfirmDelete)
+                                     TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(h, "CtrEditDeleteAdd1"), "btnDelete"))
+                                 End Sub)
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnaddHearing"))
+        Assert.Empty(reasons())
+    End Sub
+
+    <Fact>
+    Public Sub ACaseIsUnlinkedThroughItsScreenAndAnUnknownNumberIsRefused()
+        Dim c = NewCourt()
+        Dim first = NewSerial(), second = NewSerial()
+        Dim firstCode = NewCase(c, first)
+        Dim secondCode = NewCase(c, second, relatedTo:=firstCode)
+        Assert.NotNull(CaseCls.GetCase(New CaseData With {.intCaseCode = secondCode, .loginLUserID = 1})(0).intCaseGroupCode)
+        Dim dash = TestDb.OpenMainWindow()
+
+        WhenShown(Of frmCaseUnlink)(Sub(u)
+                                        GetCase(u, c, NewSerial())
+                                        Assert.Equal({Dalvatra.NotExists}, TestDb.ShownMessages)
+                                        GetCase(u, c, second)
+                                        AnswerYes(Dalvatra.ConfirmCaseUnlink)
+                                        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(u, "CtrSaveCancle1"), "btnSave"))
+                                    End Sub)
+        TestDb.Click(TestDb.Member(Of Control)(dash, "btnUnlickCase"))
+        Assert.Null(CaseCls.GetCase(New CaseData With {.intCaseCode = secondCode, .loginLUserID = 1})(0).intCaseGroupCode)
+        Assert.False(GlobalCls.IsOpenUnlinkCase)
+    End Sub
+
+    <Fact>
+    Public Sub ARelatedCasesOrderIsSavedOnThatCaseAndItsValueIsItsOwn()
+        Dim c = NewCourt()
+        Dim first = NewSerial(), second = NewSerial()
+        Dim firstCode = NewCase(c, first, value:="1000")
+        Dim secondCode = NewCase(c, second, relatedTo:=firstCode, value:="2000")
+        Dim frm = OpenCaseScreen(TestDb.OpenMainWindow())
+        GetCase(frm, c, first)
+        Dim related = TestDb.Member(Of ctrRelatedCases)(frm, "CtrRelatedCases1")
+        Assert.Equal({"1000", "2000"}, related.lstRelatedCaseData.Select(Function(r) r.strCaseValue))
+
+        Dim grid = TestDb.Find(Of DataGridView)(related, "dgvRelatedCases")
+        grid.CurrentCell = grid.Rows(1).Cells(0)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "1"
+        grid.NotifyCurrentCellDirty(True)
+        grid.EndEdit()
+        TestDb.ShownMessages.Clear()
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        Assert.Equal({secondCode, firstCode}, CaseCls.GetRelatedCases(New CaseData With {.intCaseCode = firstCode}).Select(Function(r) r.intCaseCode.Value))
+    End Sub
+
+    <Fact>
+    Public Sub ANoteSavedByAnotherUserIsHis()
+        Dim c = NewCourt()
+        Dim serial = NewSerial()
+        NewCase(c, serial)
+        Dim login = TestDb.Unique("clerk")
+        UsersCls.Sql_Users_Trans(New UserData With {.strOpr = "Add", .strUserLogin = login, .strUserName = login, .strUserPassword = "pw",
+            .intActive = 1, .intRoleCode = Globals.LoginType.NormalUser, .intGroupCode = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        Dim frm = OpenCaseScreen(TestDb.OpenMainWindow(login, "pw"))
+        GetCase(frm, c, serial)
+        Dim notes = TestDb.Member(Of ctrNotes)(frm, "CtrNotes1")
+        TestDb.Find(Of Control)(notes, "txtNote").Text = "clerk's note"
+        TestDb.Click(TestDb.Find(Of Control)(notes, "btnAddNote"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        Assert.Equal(login, Assert.Single(CaseCls.Sql_Note_GetByCaseCode(CaseOf(c, serial).intCaseCode)).strLastUpdatedBy)
     End Sub
 End Class

@@ -28,7 +28,7 @@ Public Class ctrCaseParties
     Private WithEvents btnAddParty As New Button With {.Name = "btnAddParty", .Text = "إضافة", .Width = 60}
     Private WithEvents btnDeleteParty As New Button With {.Name = "btnDeleteParty", .Text = "حذف", .Width = 60}
 
-    Private WithEvents dgvParties As New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False,
+    Private WithEvents dgvParties As New DataGridView With {.Name = "dgvParties", .Dock = DockStyle.Fill, .AutoGenerateColumns = False,
         .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False,
         .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill,
         .BackgroundColor = Color.White}

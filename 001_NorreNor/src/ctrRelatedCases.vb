@@ -1,23 +1,25 @@
 Imports Common
 
 ''' <summary>
-''' The related cases tab of the case screen: the cases linked to this one (lstRelatedCaseData) in a grid.
+''' The related cases tab of the case screen: the cases linked to this one (lstRelatedCaseData) in a grid,
+''' in their order in the group; a case's order is edited in place (the case save writes it).
 ''' </summary>
 Public Class ctrRelatedCases
     Inherits UserControl
 
     Public Property lstRelatedCaseData As SerializableList(Of CaseData)
 
-    Private dgvData As New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .ReadOnly = True,
+    Private dgvData As New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .Name = "dgvRelatedCases",
         .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False,
         .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill,
         .BackgroundColor = Color.White}
 
     Public Sub New()
         RightToLeft = RightToLeft.Yes
-        dgvData.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "strCaseName", .HeaderText = "القضية"})
-        dgvData.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "strCaseTypeName", .HeaderText = "النوع"})
-        dgvData.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "strCaseStatusName", .HeaderText = "الحالة"})
+        dgvData.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "intCaseSerialOrder", .HeaderText = "الترتيب"})
+        dgvData.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "strCaseName", .HeaderText = "القضية", .ReadOnly = True})
+        dgvData.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "strCaseTypeName", .HeaderText = "النوع", .ReadOnly = True})
+        dgvData.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "strCaseStatusName", .HeaderText = "الحالة", .ReadOnly = True})
         Controls.Add(dgvData)
         Bind(New SerializableList(Of CaseData))
     End Sub

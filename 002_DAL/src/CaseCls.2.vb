@@ -191,7 +191,7 @@ Partial Public Class CaseCls
 
                 objData.strCaseHeaderTitle = UtilConvertCls.strConvertToString(row("CaseDesc"))
                 objData.strCaseEstimatedFee = UtilConvertCls.strConvertToString(row("CaseAgreedFees"))
-                objData.strCaseValue = UtilConvertCls.strConvertToString(row("CaseAgreedFees"))
+                objData.strCaseValue = UtilConvertCls.strConvertToString(row("CaseValue"))
 
 
                 objConvertedList.Add(objData)
@@ -299,8 +299,8 @@ Partial Public Class CaseCls
             SQLCmd.Parameters.Add(New SqlParameter("@CaseResultType", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlParameter("@CaseResultNotes", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlParameter("@CaseResultDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
 

@@ -26,8 +26,8 @@ Partial Public Class CaseCls
             SQLCmd.Parameters.Add(New SqlClient.SqlParameter("@CaseResultType", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlClient.SqlParameter("@CaseResultNotes", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlClient.SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New SqlClient.SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New SqlClient.SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlClient.SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlClient.SqlParameter("@CaseResultDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
 
@@ -190,10 +190,8 @@ Partial Public Class CaseCls
                 ObjSendCase.strCaseTypeName = UtilConvertCls.strConvertToString(dr("CaseTypeName"))
                 ObjSendCase.strAppearanceCode = UtilConvertCls.strConvertToString(dr("AppearanceName"))
                 ObjSendCase.strCaseHeaderTitle = UtilConvertCls.strConvertToString(dr("CaseDesc"))
-                ' Both strCaseEstimatedFee and strCaseValue are filled from the same
-                ' CaseAgreedFees column.
                 ObjSendCase.strCaseEstimatedFee = UtilConvertCls.strConvertToString(dr("CaseAgreedFees"))
-                ObjSendCase.strCaseValue = UtilConvertCls.strConvertToString(dr("CaseAgreedFees"))
+                ObjSendCase.strCaseValue = UtilConvertCls.strConvertToString(dr("CaseValue"))
                 lst.Add(ObjSendCase)
             Next
 

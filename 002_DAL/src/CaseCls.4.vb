@@ -75,7 +75,7 @@ Partial Public Class CaseCls
                 objCase.strPlaintiffAttParty = UtilConvertCls.strConvertToString(R("PlainyiffParty"))
                 objCase.strCaseHeaderTitle = UtilConvertCls.strConvertToString(R("CaseDesc"))
                 objCase.strCaseEstimatedFee = UtilConvertCls.strConvertToString(R("CaseAgreedFees"))
-                objCase.strCaseValue = UtilConvertCls.strConvertToString(R("CaseAgreedFees"))
+                objCase.strCaseValue = UtilConvertCls.strConvertToString(R("CaseValue"))
                 objSerializableList.Add(objCase)
 
             Next

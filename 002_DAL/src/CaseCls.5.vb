@@ -24,8 +24,8 @@ Partial Public Class CaseCls
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@AppealDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Notes", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             SQLCmd.Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objSendWarningData.strOpr)
             SQLCmd.Parameters("@CaseCode").Value = UtilConvertCls.objConvertToDBValue(objSendWarningData.intCaseCode)
@@ -131,8 +131,8 @@ Partial Public Class CaseCls
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@NoteType", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Notes", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             SQLCmd.Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objSendNoteData.strOpr)
             SQLCmd.Parameters("@CaseCode").Value = UtilConvertCls.objConvertToDBValue(objSendNoteData.intCaseCode)
@@ -178,8 +178,8 @@ Partial Public Class CaseCls
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@NoteType", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Notes", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             SQLCmd.Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objSendNoteData.strOpr)
             SQLCmd.Parameters("@CaseCode").Value = UtilConvertCls.objConvertToDBValue(objSendNoteData.intCaseCode)
@@ -273,8 +273,8 @@ Partial Public Class CaseCls
             ' value sent in it.
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@PartyAtternoyCode", SqlDbType.Int)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@CaseCode", SqlDbType.Int)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             ' @PartySide is added last, but binding is by name, so its position in the collection
             ' does not matter.

@@ -27,8 +27,8 @@ Partial Public Class CaseCls
             SQLCmd.Parameters.Add(New SqlParameter("@PartyTypeCode", SqlDbType.Int)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlParameter("@PartyAtternoyCode", SqlDbType.Int)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlParameter("@CaseCode", SqlDbType.Int)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlParameter("@PartySide", SqlDbType.Int)).Direction = ParameterDirection.Input
 

@@ -145,7 +145,7 @@ Partial Public Class CaseCls
             mycmd.Parameters.Add(New SqlClient.SqlParameter("@ClnDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             mycmd.Parameters.Add(New SqlClient.SqlParameter("@ClnAmount", SqlDbType.Decimal)).Direction = ParameterDirection.Input
             mycmd.Parameters.Add(New SqlClient.SqlParameter("@ClnPaidType", SqlDbType.Int)).Direction = ParameterDirection.Input
-            mycmd.Parameters.Add(New SqlClient.SqlParameter("@OrginalAmount", SqlDbType.Int)).Direction = ParameterDirection.Input
+            mycmd.Parameters.Add(New SqlClient.SqlParameter("@OrginalAmount", SqlDbType.Decimal)).Direction = ParameterDirection.Input
             mycmd.Parameters.Add(New SqlClient.SqlParameter("@ClnReceiveDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             mycmd.Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objSendClientMoneyData.strOpr)
             mycmd.Parameters("@CaseCode").Value = UtilConvertCls.objConvertToDBValue(objSendClientMoneyData.intCaseCode)

@@ -411,20 +411,18 @@ Public Class CaseService
 
                 Dim lstChangedCase_Related As New Common.SerializableList(Of Common.CaseData)
                 lstChangedCase_Related = lstCaseData_Related.lstGetChanges
+                ' A related case keeps its own code: the order written is that case's order.
                 If lstChangedCase_Related IsNot Nothing Then
                     For i As Integer = 0 To lstChangedCase_Related.Count - 1
                         If lstChangedCase_Related(i).enmItemStatus = Common.BaseData.ItemStatusEnm.AddNew Then
-                            lstChangedCase_Related(i).intCaseCode = lstCaseData(0).intCaseCode
                             lstChangedCase_Related(i).strOpr = "Add"
                             MyException = CaseCls.UpdatedRelatedCasesSerialOrder_ServiceTrans(lstChangedCase_Related(i), objConnection, MySqlCommand, objTransFamily)
 
                         ElseIf lstChangedCase_Related(i).enmItemStatus = Common.BaseData.ItemStatusEnm.Update Then
-                            lstChangedCase_Related(i).intCaseCode = lstCaseData(0).intCaseCode
                             lstChangedCase_Related(i).strOpr = "Update"
                             MyException = CaseCls.UpdatedRelatedCasesSerialOrder_ServiceTrans(lstChangedCase_Related(i), objConnection, MySqlCommand, objTransFamily)
 
                         ElseIf lstChangedCase_Related(i).enmItemStatus = Common.BaseData.ItemStatusEnm.Deleted Then
-                            lstChangedCase_Related(i).intCaseCode = lstCaseData(0).intCaseCode
                             lstChangedCase_Related(i).strOpr = "Delete"
                             MyException = CaseCls.UpdatedRelatedCasesSerialOrder_ServiceTrans(lstChangedCase_Related(i), objConnection, MySqlCommand, objTransFamily)
 
