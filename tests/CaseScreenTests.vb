@@ -174,6 +174,8 @@ Public Class CaseScreenTests
         Dim lsbPanels = TestDb.Find(Of ListBox)(panel, "lsbAlljudges")
         lsbPanels.SelectedValue = c.Panel
         TestDb.Click(TestDb.Find(Of Control)(panel, "btnAssignJudge"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btn_C_Party"))
+        Assert.Equal(3, TestDb.Member(Of Bunifu.UI.WinForms.BunifuPages)(frm, "BunifuPages1").PageIndex)
         Dim parties = TestDb.Member(Of ctrCaseParties)(frm, "CtrCaseParties1")
         AddParty(parties, client, c, 1)
         AddParty(parties, other, c, 2)
@@ -391,5 +393,49 @@ Public Class CaseScreenTests
         TestDb.Click(TestDb.Find(Of Control)(notes, "btnAddNote"))
         TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
         Assert.Equal(login, Assert.Single(CaseCls.Sql_Note_GetByCaseCode(CaseOf(c, serial).intCaseCode)).strLastUpdatedBy)
+    End Sub
+
+    <Fact>
+    Public Sub AResultIsSavedOnceAndShownAsTheCasesLastResult()
+        Dim c = NewCourt()
+        Dim serial = NewSerial()
+        NewCase(c, serial)
+        Dim frm = OpenCaseScreen(TestDb.OpenMainWindow())
+        GetCase(frm, c, serial)
+        Dim results = TestDb.Member(Of ctrCaseResults)(frm, "CtrCaseResults1")
+        TestDb.Click(TestDb.Find(Of Control)(results, "btnAddResult"))
+        Assert.Equal({Dalvatra.RequiredField}, TestDb.ShownMessages)
+        TestDb.Find(Of Control)(results, "txtResultType").Text = "حكم ابتدائي"
+        TestDb.Click(TestDb.Find(Of Control)(results, "btnAddResult"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        Assert.Single(CaseCls.Sql_CaseResult_GetByCaseCode(CaseOf(c, serial).intCaseCode))
+
+        frm.Dispose()
+        GlobalCls.IsOpenCase = False
+        frm = OpenCaseScreen(Application.OpenForms.OfType(Of MajorDashBoard)().Single())
+        GetCase(frm, c, serial)
+        Assert.Equal("حكم ابتدائي", TestDb.Member(Of Control)(frm, "txtPrevCaseResult").Text)
+    End Sub
+
+    <Fact>
+    Public Sub ACaseOpenedFromADashboardListIsLoadedByItsCode()
+        Dim c = NewCourt()
+        Dim serial = NewSerial()
+        Dim code = NewCase(c, serial)
+        CaseCls.Sql_Party_Trans(New PartyData With {.strOpr = "Add", .intCaseCode = code, .intPartyCode = NewParticipant(TestDb.Unique("P")).intParticipantCode,
+            .intPartyTypeCode = c.PartyType, .intPartySide = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        TestDb.OpenMainWindow()
+        Dim item As New ctrLastClientUpdated With {.objDBData = New DashBoardData_V2 With {.strTheCategory = "قضايا", .intTheCode = code, .strTheName = "case"}}
+        Dim shown As String = Nothing, partyCount As Integer
+        WhenShown(Of frmCase)(Sub(f)
+                                  Pump(300)
+                                  shown = TestDb.Find(Of Control)(TestDb.Member(Of CaseSRH)(f, "ctrCaseNoCreate"), "txtSerial").Text
+                                  partyCount = TestDb.Member(Of ctrCaseParties)(f, "CtrCaseParties1").lstPartyData.Count
+                              End Sub)
+        TestDb.Click(TestDb.Find(Of Control)(item, "btnMsgType"))
+        Assert.Equal(CStr(serial), shown)
+        Assert.Equal(1, partyCount)
+        Assert.False(GlobalCls.IsOpenCase)
     End Sub
 End Class

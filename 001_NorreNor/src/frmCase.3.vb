@@ -283,6 +283,7 @@ Partial Public Class frmCase
                         CtrCaseParties1.intCaseCode = lstCaseData(0).intCaseCode
                         CtrCaseParties1.lstPartyData.TrackChanges()
                         CtrNotes1.lstNoteData.TrackChanges()
+                        CtrCaseResults1.lstCaseResultData.TrackChanges()
                         CtrCaseClassAssign1.Bind(lstCassClassData)
                         CtrCaseClassAssign1.BindingData(lstCassClassData_Assigned)
                         CtrRelatedCases1.lstRelatedCaseData.TrackChanges()

@@ -127,17 +127,18 @@ Public Class frmHearingNotice
 #Region "Form Events"
 
 
-    Private Sub frmClocations_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub frmClocations_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the shared flag so other screens see this form as closed.
         GlobalCls.IsOpenHearing = False
     End Sub
 
-    Private Sub frmClocations_Load(sender As Object, e As EventArgs)
+    Private Sub frmClocations_Load(sender As Object, e As EventArgs) Handles Me.Load
         blnSucessOperation = False
         EnableDisableFormObjects(True)
 
         ' The report button stays disabled until the grid fill finds hearings.
         CtrOpenReport1.Enabled = False
+        FillExecutionMethod()
     End Sub
 
 
@@ -146,12 +147,12 @@ Public Class frmHearingNotice
         Me.Close()
     End Sub
 
-    Private Sub dgvExecutionMethod_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub dgvExecutionMethod_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvExecutionMethod.CellMouseDoubleClick
         Dim objParentf As Boolean = Me.IsMdiChild()
     End Sub
 
 
-    Private Sub frmExecutionMethod_Shown(sender As Object, e As EventArgs)
+    Private Sub frmExecutionMethod_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         dgvExecutionMethod.ClearSelection()
     End Sub
 
