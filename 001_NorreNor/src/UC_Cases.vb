@@ -125,7 +125,7 @@ Public Class UC_Cases
                 GenerateFlow(FLP_Cases_results, Globals.MyFlowLayoutType.flowresult)
                 GenerateFlow(FLPHearUndraft, Globals.MyFlowLayoutType.flowHearingUndrafted)
                 UC_LiveChart_V1_Pie_WinLose.LC_YNameFilter = "Win/Lose"
-                UC_LiveChart_V1_Pie_WinLose.LC_SeriesTypeFilter = Globals.SeriesType_V2.Pie
+                UC_LiveChart_V1_Pie_WinLose.LC_SeriesTypeFilter = Globals.SeriesType_V2.win_loss_V2
                 ' The pie is drawn from the whole summary list.
                 UC_LiveChart_V1_Pie_WinLose.BindPie(lstDashBoard_General, "الفوز و الخسارة", 0, 0)
                 UC_LiveChart_V1_Cases.LC_SeriesTypeFilter = Globals.SeriesType_V2.Bar

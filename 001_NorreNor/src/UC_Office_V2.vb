@@ -164,7 +164,7 @@ Public Class UC_Office_V2
                 UC_LiveChart_V1_Income_Summary.LC_ChartTypeFilter = MyChartType.RowChart
                 UC_LiveChart_V1_Income_Summary.LC_YColumnFilter = YColumnType.Number
                 UC_LiveChart_V1_Income_Summary.LC_YNameFilter = "My cloumn name"
-                UC_LiveChart_V1_Income_Summary.LC_SeriesTypeFilter = SeriesType_V2.Pie
+                UC_LiveChart_V1_Income_Summary.LC_SeriesTypeFilter = SeriesType_V2.paid_V2
                 UC_LiveChart_V1_Income_Summary.Bind(lstDashBoard_General, intYear)
             End If
             ' The value is paid over total, times 100. For example, 250 paid of 1000 gives 25. A
