@@ -216,4 +216,31 @@ Public Class ReportScreenTests
         Assert.Equal(cases.Select(Function(c) c.intCaseCode.Value).OrderBy(Function(x) x), copied.OrderBy(Function(x) x))
     End Sub
 
+    <Fact>
+    Public Sub TheVoucherSearchsExcelExportHoldsTheVoucherFound()
+        Dim party = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("P"),
+            .strFamilyName = TestDb.Unique("F"), .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single()
+        Dim no = TestDb.Unique("V")
+        Assert.Single(VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = no,
+            .intVoucherType = Globals.VoucherTypes.SaleInvoice, .dtmVoucherDate = Date.Today, .dblAmountBTD = 75, .dblAmountATD = 75,
+            .intPartyCode = party.intParticipantCode, .intCreatedBy = 1, .intLastUpdatedBy = 1}))
+        Dim xlsx = Path.Combine(Path.GetTempPath(), "frmSearchVoucher.xlsx")
+        File.Delete(xlsx)
+        Dim dash = TestDb.OpenMainWindow()
+        TestDb.WhenShown(Of frmSearchVoucher)(Sub(frm)
+                                                  Dim lookup = TestDb.Find(Of ctrUsersLookup)(frm, "ctrPartyName")
+                                                  lookup.intParticipantId = party.intParticipantCode
+                                                  lookup.txtUserFullName.Text = party.strFirstName
+                                                  TestDb.Click(TestDb.Find(Of Control)(frm, "btnGetCase"))
+                                                  TestDb.Click(TestDb.Find(Of Control)(frm, "GPD_PrintExcel"))
+                                              End Sub)
+        TestDb.Click(TestDb.Find(Of Control)(dash, "lbl_Money_Total"))
+        TestDb.Rethrow()
+        Using book As New ClosedXML.Excel.XLWorkbook(xlsx)
+            Dim sheet = book.Worksheet(1)
+            Assert.Equal(2, sheet.LastRowUsed().RowNumber())
+            Assert.Contains(no, sheet.Row(2).CellsUsed().Select(Function(c) c.GetString()))
+        End Using
+    End Sub
+
 End Class

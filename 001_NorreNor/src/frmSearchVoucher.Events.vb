@@ -1,10 +1,11 @@
 Imports Common
 Imports Common.Globals
+Imports Syncfusion.WinForms.DataGridConverter
 
 ' frmSearchVoucher's handlers for the events its files declare: the vouchers of the filters (or of the main
 ' window's money bucket, enumSearchFromDash) in the grid, a row opened in its screen or, as a lookup, handed
-' back. Left unjoined on purpose: pnlMybnt.Click (the panel only holds the search button); GPB_PrintPDF and
-' GPD_PrintExcel wait for the grid export of the reports' part.
+' back, the grid's page exported as .xlsx or PDF. Left unjoined on purpose: pnlMybnt.Click (the panel only
+' holds the search button).
 Partial Public Class frmSearchVoucher
 
     Private Sub frmSearchVoucher_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -125,6 +126,32 @@ Partial Public Class frmSearchVoucher
             intSelectedRelatedToID = DirectCast(CtrScreenOpener1.MyObjData, ContractData).intContractCode
             txtMoneyRelatedTo.Text = DirectCast(CtrScreenOpener1.MyObjData, ContractData).strContractName
         End If
+    End Sub
+
+    ''' <summary>The grid's page as an .xlsx in the temporary folder (named after the form), opened.</summary>
+    Private Sub GPD_PrintExcel_Click(sender As Object, e As EventArgs) Handles GPD_PrintExcel.Click
+        Try
+            exportingOptions_Excel = New ExcelExportingOptions()
+            Dim objExcelEngine = dgvExecutionMethod.ExportToExcel(dgvExecutionMethod.View, exportingOptions_Excel)
+            Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), Me.Name & ".xlsx")
+            objExcelEngine.Excel.Workbooks(0).SaveAs(strFile)
+            Process.Start(strFile)
+        Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
+        End Try
+    End Sub
+
+    ''' <summary>The grid's page as a PDF in the temporary folder (named after the form), opened.</summary>
+    Private Sub GPB_PrintPDF_Click(sender As Object, e As EventArgs) Handles GPB_PrintPDF.Click
+        Try
+            exportingOptions_PDF = New PdfExportingOptions()
+            strMyPdfHeader = Me.Text
+            Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), Me.Name & ".pdf")
+            dgvExecutionMethod.ExportToPdf(exportingOptions_PDF).Save(strFile)
+            Process.Start(strFile)
+        Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
+        End Try
     End Sub
 
 End Class
