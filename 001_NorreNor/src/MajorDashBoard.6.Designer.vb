@@ -5,6 +5,9 @@ Partial Class MajorDashBoard
     Friend WithEvents tsmAdd_INV As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmAddRecievable As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmAddPayable As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSearchRec As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSearchMoneyAdv As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmTrustAccount As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BunifuCards13 As Bunifu.Framework.UI.BunifuCards
     Friend WithEvents GunaLabel59 As Guna.UI.WinForms.GunaLabel
     Friend WithEvents Indicator_Office_Main As IndicatorUpDown

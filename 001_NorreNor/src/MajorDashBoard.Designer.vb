@@ -228,6 +228,9 @@ Partial Class MajorDashBoard
         Me.tsmAdd_Collect_INV = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmAddRecievable = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmAddPayable = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmSearchRec = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmSearchMoneyAdv = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmTrustAccount = New System.Windows.Forms.ToolStripMenuItem()
         Me.GunaLabel68 = New Guna.UI.WinForms.GunaLabel()
         Me.GIB_Money_SettingMoney = New Guna.UI.WinForms.GunaImageButton()
         Me.GunaCM_Hour_Rate = New Guna.UI.WinForms.GunaContextMenuStrip()
@@ -3118,7 +3121,7 @@ Partial Class MajorDashBoard
         Me.GunaCM_BillsType.BackColor = System.Drawing.Color.White
         Me.GunaCM_BillsType.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GunaCM_BillsType.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.GunaCM_BillsType.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmAdd_INV, Me.tsmAdd_Buy_INV, Me.tsmAdd_Collect_INV, Me.tsmAddRecievable, Me.tsmAddPayable})
+        Me.GunaCM_BillsType.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmAdd_INV, Me.tsmAdd_Buy_INV, Me.tsmAdd_Collect_INV, Me.tsmAddRecievable, Me.tsmAddPayable, Me.tsmSearchRec, Me.tsmSearchMoneyAdv, Me.tsmTrustAccount})
         Me.GunaCM_BillsType.Name = "GunaCM_Users"
         Me.GunaCM_BillsType.RenderStyle.ArrowColor = System.Drawing.Color.Maroon
         Me.GunaCM_BillsType.RenderStyle.BorderColor = System.Drawing.Color.Gainsboro
@@ -3167,6 +3170,21 @@ Partial Class MajorDashBoard
         Me.tsmAddPayable.Name = "tsmAddPayable"
         Me.tsmAddPayable.Size = New System.Drawing.Size(191, 26)
         Me.tsmAddPayable.Text = "مدفوعات"
+        '
+        'tsmSearchRec, tsmSearchMoneyAdv, tsmTrustAccount
+        '
+        Me.tsmSearchRec.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.tsmSearchRec.Name = "tsmSearchRec"
+        Me.tsmSearchRec.Size = New System.Drawing.Size(191, 26)
+        Me.tsmSearchRec.Text = "بحث المدفوعات"
+        Me.tsmSearchMoneyAdv.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.tsmSearchMoneyAdv.Name = "tsmSearchMoneyAdv"
+        Me.tsmSearchMoneyAdv.Size = New System.Drawing.Size(191, 26)
+        Me.tsmSearchMoneyAdv.Text = "بحث المالية"
+        Me.tsmTrustAccount.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.tsmTrustAccount.Name = "tsmTrustAccount"
+        Me.tsmTrustAccount.Size = New System.Drawing.Size(191, 26)
+        Me.tsmTrustAccount.Text = "حساب الأمانات"
         '
         'GunaLabel68
         '

@@ -804,6 +804,31 @@ Partial Public Class MajorDashBoard
         End If
     End Sub
 
+    Private Sub tsmSearchRec_Click(sender As Object, e As EventArgs) Handles tsmSearchRec.Click
+        If GlobalCls.IsOpenPaymentsSearch = False Then
+            GlobalCls.IsOpenPaymentsSearch = True
+            Dim SearchPayments As New frmSearchPayments
+            SearchPayments.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub tsmSearchMoneyAdv_Click(sender As Object, e As EventArgs) Handles tsmSearchMoneyAdv.Click
+        If GlobalCls.IsOpenSearchCaseMoney = False Then
+            GlobalCls.IsOpenSearchCaseMoney = True
+            SearchMoneyAdvForm = New frmSearchMoneyAdv
+            SearchMoneyAdvForm.ShowDialog()
+        End If
+    End Sub
+
+    ''' <summary>"حساب الأمانات": a client's trust money (nothing else opens it).</summary>
+    Private Sub tsmTrustAccount_Click(sender As Object, e As EventArgs) Handles tsmTrustAccount.Click
+        If GlobalCls.IsOpenTrustAccount = False Then
+            GlobalCls.IsOpenTrustAccount = True
+            Dim TrustAccountForm As New frmTrustAccount
+            TrustAccountForm.ShowDialog()
+        End If
+    End Sub
+
     Private Sub tsmHourRate_Click(sender As Object, e As EventArgs) Handles tsmHourRate.Click
         ' The dashboard's FormRate field is typed frmPayments, so the rate screen is held locally.
         If GlobalCls.IsOpenRate = False Then

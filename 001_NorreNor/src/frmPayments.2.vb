@@ -77,12 +77,13 @@ Partial Public Class frmPayments
                 objExecutionMethodData.dtmLastUpdateDate = DateTime.Now
         End Select
     End Sub
-    Private Sub AddExecutionMethod()
+    Private Sub AddExecutionMethod(Optional ByVal post As Boolean = False)
         objExecutionMethodData = New VoucherMasterPaymentData
         Try
 
-            FillDataObject(LookUpOperationEnm.Insert)
+            ' Validated first: an empty amount would fail its conversion in FillDataObject.
             If validateAllControls() Then
+                FillDataObject(LookUpOperationEnm.Insert, post)
                 ' Only the insert path sets blnSucessOperation, and only after validation passes.
                 blnSucessOperation = True
                 CtrSaveCancle1.blnShowAsynchronousImage(True)
@@ -272,18 +273,18 @@ Partial Public Class frmPayments
 #Region "Form Events"
 
     Private Sub CInvoiceMaster_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        ' Payments and ReturnPurchase clear IsOpenPayments. Receivables, SalesInvoice and
-        ' PurchaseInv clear IsOpenReceives.
+        ' Payments, ReturnPurchase and PurchaseInv clear IsOpenPayments (as their openers set it).
+        ' Receivables, SalesInvoice and InvoiceNote clear IsOpenReceives.
         If intInvoiceType.Value = VoucherTypes.payments Then
             GlobalCls.IsOpenPayments = False
         ElseIf intInvoiceType.Value = VoucherTypes.Receivables Then
             GlobalCls.IsOpenReceives = False 'لانو فتح فاتورة شراء في فتح فاتورة مبيعات لانو افتراضي
-        ElseIf intInvoiceType.Value = VoucherTypes.SalesInvoice Then
+        ElseIf intInvoiceType.Value = VoucherTypes.SalesInvoice OrElse intInvoiceType.Value = VoucherTypes.InvoiceNote Then
             GlobalCls.IsOpenReceives = False 'لانو فتح فاتورة شراء في فتح فاتورة مبيعات لانو افتراضي
         ElseIf intInvoiceType.Value = VoucherTypes.ReturnPurchase Then
             GlobalCls.IsOpenPayments = False 'لانو فتح فاتورة شراء في فتح فاتورة مبيعات لانو افتراضي
         ElseIf intInvoiceType.Value = VoucherTypes.PurchaseInv Then
-            GlobalCls.IsOpenReceives = False 'لانو فتح فاتورة شراء في فتح فاتورة مبيعات لانو افتراضي
+            GlobalCls.IsOpenPayments = False
         End If
     End Sub
 
@@ -516,7 +517,7 @@ Partial Public Class frmPayments
         End Try
 
     End Sub
-    Private Sub dgvExecutionMethod_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub dgvExecutionMethod_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvExecutionMethod.CellMouseDoubleClick
         ' Double-click posts or unposts only when the form is not an MDI child.
         If Not Me.IsMdiChild Then CtrEditSearchExecutionMethod_btnSelectClick(Nothing, Nothing)
     End Sub

@@ -1191,6 +1191,7 @@ Partial Class frmPayments
         '
         Me.cboPaymentType.Dock = System.Windows.Forms.DockStyle.Fill
         Me.cboPaymentType.Name = "cboPaymentType"
+        Me.cboPaymentType.LookupType = NorreNor.ctrComboBox.LookupEnum.PaymentType
         '
         'dtpPayDate
         '
@@ -1232,6 +1233,7 @@ Partial Class frmPayments
         '
         Me.cboUserID.Dock = System.Windows.Forms.DockStyle.Fill
         Me.cboUserID.Name = "cboUserID"
+        Me.cboUserID.LookupType = NorreNor.ctrComboBox.LookupEnum.Users
         '
         'TTip
         '

@@ -89,11 +89,11 @@ Partial Public Class frmPayments
         SetRequiredColor(False)
     End Sub
 
-    ''' <summary>Totals the payments in force (intPStatus 0) and shows what is left of the voucher.</summary>
+    ''' <summary>Totals the payments in force (intPStatus 0, of every page) and shows what is left of the voucher.</summary>
     Private Sub CalculateBalance()
         Dim dblPaid As Double = 0
-        If lstPaymentData IsNot Nothing Then
-            For Each obj As VoucherMasterPaymentData In lstPaymentData
+        If lstTempPaging IsNot Nothing Then
+            For Each obj As VoucherMasterPaymentData In lstTempPaging
                 If If(obj.intPStatus, 0) = 0 Then dblPaid += If(obj.dblAmount, 0)
             Next
         End If
@@ -117,13 +117,21 @@ Partial Public Class frmPayments
         FillExecutionMethod_No_DataBase(DAL.VoucherCls.Sql_PaymentMaster_Get_By_VocNo(strVoucherNo))
     End Sub
 
-    ''' <summary>Shows a payment list already at hand in the grid.</summary>
+    ''' <summary>Shows a payment list already at hand in the grid, from its first page.</summary>
     Private Sub FillExecutionMethod_No_DataBase(ByVal lst As SerializableList(Of VoucherMasterPaymentData))
-        lstPaymentData = If(lst, New SerializableList(Of VoucherMasterPaymentData))
+        lstTempPaging = If(lst, New SerializableList(Of VoucherMasterPaymentData))
+        intPageCount = Math.Max(1, CLng(Math.Ceiling(lstTempPaging.Count / 50)))
+        intPageNo = 0
+        FillGridPagingMethod()
+        CalculateBalance()
+    End Sub
+
+    ''' <summary>The page intPageNo of the payments (50 a page) in the grid.</summary>
+    Private Sub FillGridPagingMethod()
+        lstPaymentData = SerializableList(Of VoucherMasterPaymentData).GetPaging(lstTempPaging, CInt(intPageNo.Value), 50)
         dgvExecutionMethod.DataSource = Nothing
         dgvExecutionMethod.DataSource = lstPaymentData
         dgvExecutionMethod.ClearSelection()
-        CalculateBalance()
     End Sub
 
     ''' <summary>Shows the grid's current payment in the fields.</summary>

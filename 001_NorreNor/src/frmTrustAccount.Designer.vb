@@ -1151,6 +1151,7 @@ Partial Class frmTrustAccount
         '
         Me.cboUserID.Dock = System.Windows.Forms.DockStyle.Fill
         Me.cboUserID.Name = "cboUserID"
+        Me.cboUserID.LookupType = NorreNor.ctrComboBox.LookupEnum.Users
         '
         'TTip
         '

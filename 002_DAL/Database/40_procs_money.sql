@@ -346,7 +346,7 @@ DROP PROCEDURE IF EXISTS _Voucher_Pay_Search $$
 CREATE PROCEDURE _Voucher_Pay_Search(IN PayType INT, IN VStatus INT, IN VType INT, IN Party_Code INT, IN DateFrom DATETIME, IN DateTo DATETIME)
 BEGIN
     SELECT p.VoucherNo, p.PaymentNo, p.PayDate, l.PartyName, MoneyPayTypeName(p.PayType) AS PayTypeName, l.VstatusName,
-           l.VTypeName, p.Amount, p.IsPosted, YEAR(p.PayDate) AS XYear, MonthNameAr(MONTH(p.PayDate)) AS MonthNameArabic,
+           l.VType, l.VTypeName, p.Amount, p.IsPosted, YEAR(p.PayDate) AS XYear, MonthNameAr(MONTH(p.PayDate)) AS MonthNameArabic,
            p.Note, l.RelatedName
     FROM Voucher_Pay_Master p JOIN Voucher_Master_List l ON l.VoucherNo = p.VoucherNo
     WHERE p.PStatus = 0

@@ -183,6 +183,7 @@ Public Class FinLookupCls
                 objFinLookupData.intCourtType = UtilConvertCls.intConvertToInt64(row.Item("Case_Ctype"))
                 objFinLookupData.intSerial = UtilConvertCls.intConvertToInt64(row.Item("Case_Serial"))
                 objFinLookupData.intYear = UtilConvertCls.intConvertToInt64(row.Item("Case_Year"))
+                objFinLookupData.strCaseMoneyRecored = UtilConvertCls.strConvertToString(row.Item("CaseMoneyRecord"))
 
                 objReturnArr.Add(objFinLookupData)
 

@@ -280,6 +280,7 @@ Partial Public Class VoucherCls
                 obj.strPaymentType = strConvertToString(Mydr("PayTypeName"))
                 obj.strVoucherStatus = strConvertToString(Mydr("VstatusName"))
                 obj.strVoucherType = strConvertToString(Mydr("VTypeName"))
+                obj.intVoucherType = intConvertToInt64(Mydr("VType"))
                 ' Here dblAmount comes from the Double reading, unlike the two calls above, which
                 ' use the Decimal reading.
                 obj.dblAmount = dblConvertToDouble(Mydr("Amount"))

@@ -1,0 +1,230 @@
+Imports System.Reflection
+Imports Common
+Imports DAL
+Imports NorreNor
+Imports Xunit
+
+''' <summary>
+''' The receipts screen, the trust account and the money searches as a user drives them from the main window's
+''' bills menu: a receipt of part of an invoice lowers its balance and the payments search finds it; a payment
+''' above the balance or without an amount is refused; a client's deposit and transfer move its wallet; the money
+''' search filters a party's money; the money lookup hands back a case of the party with its money record.
+''' </summary>
+Public Class PaymentScreenTests
+    Implements IDisposable
+
+    Private Const User As Long = 1
+
+    Public Sub New()
+        TestDb.UseTestDatabase()
+        TestDb.ShownMessages.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard).ToList()
+            frm.Close()
+        Next
+    End Sub
+
+    Private Shared Sub WhileOpen(Of T As Form)(open As Action, work As Action(Of T))
+        TestDb.WhenShown(work)
+        open()
+        TestDb.Rethrow()
+    End Sub
+
+    Private Shared Function NewParty() As ParticipantData
+        Return ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
+            .strFamilyName = "Payment", .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
+    End Function
+
+    ''' <summary>A posted sales invoice of the party for the amount, paid already by paid when above 0.</summary>
+    Private Shared Function NewInvoice(party As ParticipantData, amount As Double, Optional paid As Double = 0) As String
+        Dim no = TestDb.Unique("INV")
+        Assert.Single(VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = no,
+            .intVoucherType = Globals.VoucherTypes.SaleInvoice, .dtmVoucherDate = Date.Today, .dblAmountBTD = amount, .dblAmountATD = amount,
+            .intPartyCode = party.intParticipantCode, .blnPosted = True, .intCreatedBy = User, .intLastUpdatedBy = User}))
+        If paid > 0 Then
+            VoucherCls.Sql_PaymentMaster_Trans(New VoucherMasterPaymentData With {.strOpr = "Add", .strVoucherNo = no, .dtmPayDate = Date.Today,
+                .dblAmount = paid, .intPaymentType = 1, .intIs_DR_CR = 1, .intCreatedBy = User, .intLastUpdatedBy = User})
+        End If
+        Return no
+    End Function
+
+    Private Shared Function Balance(no As String) As Double
+        Dim v As New VoucherMasteData With {.strVoucherNo = no}
+        VoucherCls.Sql_InvoicMaster_GetDetails(v, Nothing, Nothing)
+        Return v.dblBalance.Value
+    End Function
+
+    Private Shared Sub ChooseParty(lookup As ctrUsersLookup, party As ParticipantData)
+        GetType(ctrUsersLookup).GetMethod("CtrScreenOpener1_ShowDailogClosed", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(lookup, {ctrScreenOpener.LookupEnum.Participant, party, New SerializableList(Of ParticipantData) From {party}})
+    End Sub
+
+    Private Shared Function Ctl(Of T)(frm As Form, name As String) As T
+        Return TestDb.Member(Of T)(frm, name)
+    End Function
+
+    Private Shared Sub ClickIn(frm As Form, holder As String, button As String)
+        TestDb.Click(TestDb.Find(Of Control)(Ctl(Of Control)(frm, holder), button))
+    End Sub
+
+    ''' <summary>A user's click on a row of the grid (its cell made current first).</summary>
+    Private Shared Sub ClickRow(grid As DataGridView, row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        grid.GetType().GetMethod("OnCellMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid,
+            {New DataGridViewCellMouseEventArgs(0, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+    End Sub
+
+    Private Shared Sub DoubleClickRow(grid As DataGridView, row As Integer)
+        grid.GetType().GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    ''' <summary>The receipts screen from the bills menu, the invoice found by its number, an amount added and saved.</summary>
+    Private Shared Sub Receive(frm As frmPayments, no As String, amount As String)
+        Ctl(Of Control)(frm, "txtInvNo").Text = no
+        TestDb.Click(Ctl(Of Control)(frm, "btnSearch"))
+        ClickIn(frm, "CtrEditDeleteAdd1", "btnAdd")
+        Ctl(Of Control)(frm, "txtAmount").Text = amount
+        Ctl(Of ctrComboBox)(frm, "cboPaymentType").SelectedValue = 1L
+        ClickIn(frm, "CtrSaveCancle1", "btnSave")
+    End Sub
+
+    <Fact>
+    Public Sub AReceiptOfPartOfAnInvoiceFromTheMainWindowLowersItsBalanceAndThePaymentsSearchListsIt()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim party = NewParty()
+        Dim no = NewInvoice(party, 500)
+
+        WhileOpen(Of frmPayments)(
+            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmAddRecievable").PerformClick(),
+            Sub(frm)
+                Receive(frm, no, "200")
+                Assert.Equal({"300", "1"}, {Ctl(Of Control)(frm, "lblInvBalanceAmount").Text, CStr(Ctl(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Count)})
+                Assert.Equal(party.strFullName, Ctl(Of Control)(frm, "lblPartyName").Text)
+            End Sub)
+        Assert.Empty(TestDb.ShownMessages)
+        Assert.False(GlobalCls.IsOpenReceives)
+        Assert.Equal(300.0, Balance(no))
+
+        ' The payments search of the bills menu lists it for its party; a double click opens its invoice's payments.
+        WhileOpen(Of frmSearchPayments)(
+            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmSearchRec").PerformClick(),
+            Sub(search)
+                ChooseParty(Ctl(Of ctrUsersLookup)(search, "ctrPartyName"), party)
+                TestDb.Click(Ctl(Of Control)(search, "btnSearch"))
+                Dim grid = Ctl(Of DataGridView)(search, "dgvExecutionMethod")
+                Dim found = CType(grid.Rows.Cast(Of DataGridViewRow)().Single().DataBoundItem, VoucherMasterPaymentData)
+                Assert.Equal({no, "200"}, {found.strVoucherNo, CStr(found.dblAmount)})
+                WhileOpen(Of frmPayments)(
+                    Sub() DoubleClickRow(grid, 0),
+                    Sub(frm) Assert.Equal({no, "300"}, {Ctl(Of Control)(frm, "txtInvNo").Text, Ctl(Of Control)(frm, "lblInvBalanceAmount").Text}))
+            End Sub)
+        Assert.False(GlobalCls.IsOpenPaymentsSearch)
+    End Sub
+
+    <Fact>
+    Public Sub APaymentAboveTheBalanceOrWithoutAnAmountIsRefusedWithTheProgramsMessageAndTheWholeBalanceIsTaken()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim no = NewInvoice(NewParty(), 500, paid:=400)
+
+        WhileOpen(Of frmPayments)(
+            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmAddRecievable").PerformClick(),
+            Sub(frm)
+                Receive(frm, no, "150")
+                Assert.Equal(Dalvatra.TotalPaymentLager & " 500", TestDb.ShownMessages.Single())
+                Ctl(Of Control)(frm, "txtAmount").Text = ""
+                ClickIn(frm, "CtrSaveCancle1", "btnSave")
+                Assert.Equal(Dalvatra.RequiredField, TestDb.ShownMessages.Last())
+                ' A double click on the balance takes all of it, which is accepted.
+                GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Ctl(Of Label)(frm, "lblInvBalanceAmount"), {EventArgs.Empty})
+                Assert.Equal("100", Ctl(Of Control)(frm, "txtAmount").Text)
+                ClickIn(frm, "CtrSaveCancle1", "btnSave")
+                Assert.Equal("0", Ctl(Of Control)(frm, "lblInvBalanceAmount").Text)
+            End Sub)
+        Assert.Equal(2, TestDb.ShownMessages.Count)
+        Assert.Equal(0.0, Balance(no))
+        Assert.Equal(2, VoucherCls.Sql_PaymentMaster_Get_By_VocNo(no).Count)
+    End Sub
+
+    <Fact>
+    Public Sub ATrustDepositAndATransferMoveTheClientsWalletAndATransferAboveItIsRefused()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim party = NewParty()
+        Dim collected, transferred As Double?
+
+        WhileOpen(Of frmTrustAccount)(
+            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmTrustAccount").PerformClick(),
+            Sub(frm)
+                ChooseParty(Ctl(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
+                For Each item In {Tuple.Create(1L, "1000"), Tuple.Create(2L, "300"), Tuple.Create(2L, "800")}
+                    ClickIn(frm, "CtrEditDeleteAdd1", "btnAdd")
+                    Ctl(Of ctrComboBox)(frm, "cboTransType").SelectedValue = item.Item1
+                    Ctl(Of Control)(frm, "txtAmount").Text = item.Item2
+                    ClickIn(frm, "CtrSaveCancle1", "btnSave")
+                Next
+                ' The last transfer is more than the 700 left.
+                Assert.Equal(Dalvatra.AmountLargethanOrginal & " 100", TestDb.ShownMessages.Single())
+                TestDb.ShownMessages.Clear()
+                TestDb.AnswerYes = True
+                ClickIn(frm, "CtrSaveCancle1", "btnCancle")
+                Assert.Equal({"1000", "300", "700"}, {Ctl(Of Control)(frm, "lblTotalCollected").Text, Ctl(Of Control)(frm, "lblTotalTransfered").Text,
+                                                      Ctl(Of Control)(frm, "lblClientWallet").Text})
+
+                ' The transfer deleted, the wallet is whole again.
+                Dim grid = Ctl(Of DataGridView)(frm, "dgvExecutionMethod")
+                ClickRow(grid, 1)
+                ClickIn(frm, "CtrEditDeleteAdd1", "btnDelete")
+                Assert.Equal({"0", "1000", "1"}, {Ctl(Of Control)(frm, "lblTotalTransfered").Text, Ctl(Of Control)(frm, "lblClientWallet").Text, CStr(grid.Rows.Count)})
+            End Sub)
+        Assert.False(GlobalCls.IsOpenTrustAccount)
+        VoucherCls.Sql_TrustAccount_Trans(New TrustAccountData With {.strOpr = "Select", .intPartyCode = party.intParticipantCode}, collected, transferred)
+        Assert.Equal({1000.0, 0.0}, {collected.Value, transferred.Value})
+    End Sub
+
+    <Fact>
+    Public Sub TheMoneySearchListsAPartysUnpaidMoney()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim party = NewParty()
+        For Each paid In {1L, 0L}
+            CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = 100 + paid,
+                .intPartyCode = party.intParticipantCode, .dtmDueDate = Date.Today, .IsFee = 1, .blnIsPaid = paid, .intCreatedBy = User, .intLastUpdatedBy = User})
+        Next
+
+        WhileOpen(Of frmSearchMoneyAdv)(
+            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmSearchMoneyAdv").PerformClick(),
+            Sub(search)
+                ChooseParty(Ctl(Of ctrUsersLookup)(search, "ctrPartyName"), party)
+                Ctl(Of ComboBox)(search, "cboPaid").SelectedIndex = 2
+                TestDb.Click(Ctl(Of Control)(search, "btnSearch"))
+                Dim found = CType(Ctl(Of DataGridView)(search, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Single().DataBoundItem, CaseFinFeesData)
+                Assert.Equal(100.0, found.dblValue.Value)
+            End Sub)
+        Assert.False(GlobalCls.IsOpenSearchCaseMoney)
+    End Sub
+
+    <Fact>
+    Public Sub TheMoneyLookupHandsBackACaseOfThePartyWithItsMoneyRecord()
+        Dim party = NewParty()
+        Dim record = TestDb.Unique("MR")
+        Dim c = CaseCls.Insert(New CaseData With {.intLocation = 1, .intCourtType = 1, .intSerial = New Random().Next(100000, 999999), .intYear = 2026,
+            .dtmCaseDate = Date.Today, .intCaseStatusCode = 5, .strCaseMoneyRecord = record, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
+        CaseCls.Sql_Party_Trans(New PartyData With {.strOpr = "Add", .intCaseCode = c.intCaseCode, .intPartyCode = party.intParticipantCode,
+            .intPartySide = 1, .intCreatedBy = User, .intLastUpdatedBy = User})
+
+        GlobalCls.IsOpenFinLookup = True
+        Dim lookup As New frmFinLookUp With {.intPartyCode = party.intParticipantCode, .FinlookupType = 1}
+        TestDb.WhenShown(Of frmFinLookUp)(
+            Sub(frm) DoubleClickRow(Ctl(Of DataGridView)(frm, "dgvExecutionMethod"), 0))
+        lookup.ShowDialog()
+        TestDb.Rethrow()
+        Assert.Equal({record, c.intCaseCode.ToString()}, {lookup.objSelectedRowData.strCaseMoneyRecored, lookup.objSelectedRowData.intCaseID.ToString()})
+        Assert.False(GlobalCls.IsOpenFinLookup)
+
+        ' Sent a money record, it lists the cases of that record.
+        Dim byRecord As New frmFinLookUp With {.strCaseMoneyRecored_send = record}
+        TestDb.WhenShown(Of frmFinLookUp)(Sub(frm) Assert.Single(Ctl(Of DataGridView)(frm, "dgvExecutionMethod").Rows))
+        byRecord.ShowDialog()
+        TestDb.Rethrow()
+    End Sub
+End Class
