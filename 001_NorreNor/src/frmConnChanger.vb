@@ -12,7 +12,7 @@ Public Class frmConnChanger
             Else
                 Backup = 0
             End If
-            ' Only those two fields are loaded; every other field sends its designer text.
+            ' Only the folder, the server address and the connection string are loaded; every other field sends its designer text.
             MysettingChanger.SetConnectionString(txtConn.Text, txtFolderName.Text, txtLocalServerAddress.Text, Backup, txtBKLocation.Text, txtFtp_Address.Text, txtFTP_Port.Text, txtFTP_User.Text, txtFTP_Pass.Text)
         Catch ex As Exception
             ' Failures are only logged; the user sees no message.
@@ -37,6 +37,7 @@ Public Class frmConnChanger
             Next
             txtFolderName.Text = Hostareservername
             txtLocalServerAddress.Text = LocalServerAddress
+            txtConn.Text = GlobalCls.objLicenseAndFearturs.ConnString
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
         End Try

@@ -3,10 +3,12 @@ Imports System.Configuration
 
 Public Class MysettingChanger
     ''' <summary>
-    ''' Only fldName and cnnLocalServer are written to the configuration file.
+    ''' Only fldName and cnnLocalServer are written to the configuration file; cnnString becomes the connection
+    ''' the program's calls open from now on.
     ''' </summary>
     Public Shared Sub SetConnectionString(cnnString As String, fldName As String, cnnLocalServer As String, intallowbackup As Integer, cnnServerBK As String, FTP_Add As String, FTP_Port As String, FTP_User As String, FTP_Pass As String)
         Try
+            Common.GlobalCls.objLicenseAndFearturs.ConnString = cnnString
             Dim xml As New XmlDocument
             Dim node As XmlElement
             xml.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)

@@ -1,6 +1,8 @@
 ' Stand-in for Microsoft SQL Server: one client connection. Answers PRELOGIN (no encryption) and LOGIN7,
 ' then runs each request on this connection's own MariaDB connection: RPC (a stored procedure of the same
 ' name, parameters matched by name), SQL batch (passed through), transaction manager (begin/commit/rollback).
+' SQL Server's backup and restore procedures (sp_BackupDatabase, sp_RestoreDatabase) dump the database to a file
+' with mariadb-dump and load it again with the mariadb client.
 Imports System.Collections.Concurrent
 Imports System.IO
 Imports System.Net.Sockets
@@ -14,6 +16,10 @@ Public Class TdsSession
     Private packetSize As Integer = 4096
     Private transactionId As Long = 0
     Private inTransaction As Boolean = False
+
+    ''' <summary>Where sp_BackupDatabase writes its files: the command line's --backup, else the folder the program's
+    ''' BackupLoc setting names.</summary>
+    Public Shared BackupFolder As String = "/tmp/NorreNor/Backup"
 
     ''' <summary>Each procedure's parameter names in order, by database and lower-case name.</summary>
     Private Shared ReadOnly procParams As New ConcurrentDictionary(Of String, String())
@@ -222,9 +228,11 @@ Public Class TdsSession
             If Not r.AtEnd Then r.U8()  ' batch separator
             Try
                 If failure IsNot Nothing Then Throw failure
-                Using cmd = RpcCommand(name, names, values)
-                    SendResults(cmd, resp, True)
-                End Using
+                If Not BackupOrRestore(name, names, values) Then
+                    Using cmd = RpcCommand(name, names, values)
+                        SendResults(cmd, resp, True)
+                    End Using
+                End If
                 resp.ReturnStatus(0)
                 resp.Done(TdsWriter.TokDoneProc, If(r.AtEnd, 0, TdsWriter.DoneMore), 0, 0)
             Catch ex As Exception
@@ -254,6 +262,50 @@ Public Class TdsSession
         Next
         cmd.CommandText = "CALL `" & proc & "`(" & String.Join(", ", args) & ")"
         Return cmd
+    End Function
+
+    ''' <summary>sp_BackupDatabase(@databaseName, @backupType): the database dumped into BackupFolder as
+    ''' database_type_yyyyMMdd_HHmmss_fff.bak; sp_RestoreDatabase(@databaseName, @SourceBkup_File, @SourceBkup_Folder):
+    ''' that file loaded into the database. False for any other procedure.</summary>
+    Private Function BackupOrRestore(name As String, names As List(Of String), values As List(Of Object)) As Boolean
+        Dim proc = name.Split("."c).Last().Trim("["c, "]"c).ToLowerInvariant()
+        If proc <> "sp_backupdatabase" AndAlso proc <> "sp_restoredatabase" Then Return False
+        Dim arg = Function(n As String) As String
+                      Dim k = names.FindIndex(Function(x) x.Equals(n, StringComparison.OrdinalIgnoreCase))
+                      Return If(k < 0 OrElse TypeOf values(k) Is DBNull, "", CStr(values(k)))
+                  End Function
+        Dim csb As New MySqlConnectionStringBuilder(mysqlConnString)
+        Dim database = If(arg("databaseName") = "", db.Database, arg("databaseName"))
+        Dim backup = proc = "sp_backupdatabase"
+        Dim file = If(backup, Path.Combine(BackupFolder, $"{database}_{arg("backupType")}_{Date.Now:yyyyMMdd_HHmmss_fff}.bak"),
+                      Path.Combine(arg("SourceBkup_Folder"), arg("SourceBkup_File")))
+        If Not backup AndAlso Not IO.File.Exists(file) Then Throw New StandInException(3201, $"Cannot open backup device '{file}'.")
+        ' The tables only: the views and procedures are the schema's (and their definer is not this login).
+        Dim tables As New List(Of String)
+        If backup Then
+            Directory.CreateDirectory(BackupFolder)
+            Using cmd As New MySqlCommand("SELECT TABLE_NAME FROM information_schema.TABLES WHERE TABLE_SCHEMA = @db AND TABLE_TYPE = 'BASE TABLE'", db)
+                cmd.Parameters.AddWithValue("@db", database)
+                Using rd = cmd.ExecuteReader()
+                    While rd.Read()
+                        tables.Add($"""{rd.GetString(0)}""")
+                    End While
+                End Using
+            End Using
+        End If
+        Dim psi As New ProcessStartInfo(If(backup, "mariadb-dump", "mariadb"),
+            $"{If(backup, "--single-transaction ", "")}-h{csb.Server} -P{csb.Port} -u{csb.UserID} ""--password={csb.Password}"" ""{database}"" {String.Join(" ", tables)}") With {
+            .UseShellExecute = False, .RedirectStandardInput = Not backup, .RedirectStandardOutput = backup, .RedirectStandardError = True}
+        Using p = Process.Start(psi)
+            Dim errors = p.StandardError.ReadToEndAsync()
+            Using fs = If(backup, IO.File.Create(file), IO.File.OpenRead(file))
+                If backup Then p.StandardOutput.BaseStream.CopyTo(fs) Else fs.CopyTo(p.StandardInput.BaseStream)
+            End Using
+            If Not backup Then p.StandardInput.Close()
+            p.WaitForExit()
+            If p.ExitCode <> 0 Then Throw New StandInException(3013, $"{proc} terminated abnormally: {errors.Result}")
+        End Using
+        Return True
     End Function
 
     Private Function GetProcParams(proc As String) As String()

@@ -16,5 +16,10 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.NorreNor.frmMain
         End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
+        Protected Overrides Sub OnCreateSplashScreen()
+            Me.SplashScreen = Global.NorreNor.SplashScreen
+        End Sub
     End Class
 End Namespace
