@@ -88,6 +88,8 @@ Public Module TestDb
                                      If failure Is Nothing Then failure = ex
                                  End Try
                                  If Not frm.IsDisposed AndAlso frm.Visible Then frm.Close()
+                                 ' A screen that refuses to close (frmCase asks for what a case lacks) is closed as its window goes.
+                                 If Not frm.IsDisposed AndAlso frm.Visible Then frm.Dispose()
                              End Sub
         tmr.Start()
     End Sub
