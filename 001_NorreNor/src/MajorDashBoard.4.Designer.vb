@@ -34,6 +34,11 @@ Partial Class MajorDashBoard
     Friend WithEvents GunaLabel68 As Guna.UI.WinForms.GunaLabel
     Friend WithEvents GunaCM_Hour_Rate As Guna.UI.WinForms.GunaContextMenuStrip
     Friend WithEvents tsmHourRate As ToolStripMenuItem
+    Friend WithEvents tsmTaxes As New ToolStripMenuItem With {.Name = "tsmTaxes", .Text = "ضرائب"}
+    Friend WithEvents tsmCOA As New ToolStripMenuItem With {.Name = "tsmCOA", .Text = "الشجرة المحاسبية"}
+    Friend WithEvents tsmFinYear As New ToolStripMenuItem With {.Name = "tsmFinYear", .Text = "السنة المالية"}
+    Friend WithEvents tsmSearchGL As New ToolStripMenuItem With {.Name = "tsmSearchGL", .Text = "بحث القيود"}
+    Friend WithEvents tsmBills As New ToolStripMenuItem With {.Name = "tsmBills", .Text = "المصاريف"}
     Friend WithEvents Guna2Panel2 As Guna.UI2.WinForms.Guna2Panel
     Friend WithEvents TableLayoutPanel25 As TableLayoutPanel
     Friend WithEvents Guna2Separator1 As Guna.UI2.WinForms.Guna2Separator

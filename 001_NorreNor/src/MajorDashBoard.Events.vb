@@ -813,6 +813,51 @@ Partial Public Class MajorDashBoard
         End If
     End Sub
 
+    ''' <summary>The money settings menu also offers what UC_Income's and UC_AccountModule's offer: taxes, the chart of
+    ''' accounts, finance years and the journal entries' search.</summary>
+    Private Sub tsmTaxes_Click(sender As Object, e As EventArgs) Handles tsmTaxes.Click
+        If GlobalCls.IsOpenTax = False Then
+            GlobalCls.IsOpenTax = True
+            Dim TaxForm As New frmTaxes
+            TaxForm.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub tsmCOA_Click(sender As Object, e As EventArgs) Handles tsmCOA.Click
+        If GlobalCls.IsOpenCOA = False Then
+            GlobalCls.IsOpenCOA = True
+            Dim COAForm As New frmChartOfAccount
+            COAForm.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub tsmFinYear_Click(sender As Object, e As EventArgs) Handles tsmFinYear.Click
+        If GlobalCls.IsOpenFinanceYear = False Then
+            GlobalCls.IsOpenFinanceYear = True
+            Dim FinanceYearForm As New frmFinanceYear
+            FinanceYearForm.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub tsmSearchGL_Click(sender As Object, e As EventArgs) Handles tsmSearchGL.Click
+        If GlobalCls.IsOpenSearchTrans = False Then
+            GlobalCls.IsOpenSearchTrans = True
+            Dim Gen_LedgerForm As New frmSearchGL
+            Gen_LedgerForm.ShowDialog()
+        End If
+    End Sub
+
+    ''' <summary>The expense vouchers, as UC_Office's bills menu opens them; the office page then counts the new ones.</summary>
+    Private Sub tsmBills_Click(sender As Object, e As EventArgs) Handles tsmBills.Click
+        If GlobalCls.IsOpenInvoiceMaster_Bill = False Then
+            GlobalCls.IsOpenInvoiceMaster_Bill = True
+            Dim ExpenseForm As New frmExpense
+            ExpenseForm.intInvoiceType = Common.Globals.VoucherTypes.Bill
+            ExpenseForm.ShowDialog()
+            cboDashBoard_office_Yers_cboLookUpIndexChanged(cboDashBoard_office_Yers, EventArgs.Empty)
+        End If
+    End Sub
+
     ''' <summary>
     ''' Each money label (or its caption) opens the voucher search for its bucket: of the chosen year,
     ''' or of the last years when none is chosen; the money type combo narrows the voucher type.

@@ -39,6 +39,11 @@ Partial Public MustInherit Class frmLookupBase(Of T As {BaseData, New})
         Return Nothing
     End Function
 
+    ''' <summary>The text of a message of the screen's own procedure beyond the shared codes, or Nothing.</summary>
+    Protected Overridable Function strProcMessage(ByVal strMessage As String) As String
+        Return Nothing
+    End Function
+
     ''' <summary>The Select of the rows: a screen with a filter sends it here.</summary>
     Protected Overridable Function objSelectData() As T
         Dim objData As New T
@@ -135,7 +140,7 @@ Partial Public MustInherit Class frmLookupBase(Of T As {BaseData, New})
             Case "-400"
                 MessageShowCls.ShowWarrning(Dalvatra.NotExists)
             Case Else
-                MessageShowCls.ShowError(If(LookUpOperationEnum = LookUpOperationEnm.Delete, Dalvatra.UsedInSystem, Dalvatra.NotExists))
+                MessageShowCls.ShowError(If(strProcMessage(strMessage), If(LookUpOperationEnum = LookUpOperationEnm.Delete, Dalvatra.UsedInSystem, Dalvatra.NotExists)))
         End Select
         Return False
     End Function

@@ -857,6 +857,10 @@ BEGIN
         IF Opr IN ('Add', 'Insert', 'Update') AND EXISTS (SELECT 1 FROM FinanceYear o WHERE o.Fin_Name = Fin_Name
                 AND (Opr <> 'Update' OR o.Fin_Code <> vCode)) THEN
             SET vMsg = '-1000';
+        -- One active year a day: an active year whose days overlap another active year's is refused.
+        ELSEIF Opr IN ('Add', 'Insert', 'Update') AND IFNULL(Active, 1) = 1 AND EXISTS (SELECT 1 FROM FinanceYear o WHERE o.Active = 1
+                AND (Opr <> 'Update' OR o.Fin_Code <> vCode) AND DATE(o.Fin_Start) <= DATE(Fin_End) AND DATE(o.Fin_End) >= DATE(Fin_Start)) THEN
+            SET vMsg = '-1100';
         ELSEIF Opr IN ('Add', 'Insert') THEN
             INSERT INTO FinanceYear (Fin_Name, Fin_Start, Fin_End, MonthCloseStart, MonthCloseEnd, IsMonthClosed, Active, CreatedBy, LastUpdatedBy, LastUpdatedDate)
             VALUES (Fin_Name, Fin_Start, Fin_End, MonthCloseStart, MonthCloseEnd, IFNULL(IsMonthClosed, 0), IFNULL(Active, 1), CreatedBy, IFNULL(LastUpdatedBy, CreatedBy), IFNULL(LastUpdatedDate, NOW()));

@@ -176,7 +176,7 @@ BEGIN
     END IF;
 END $$
 
--- Office expenses by period (pCum 1: running totals), the columns of the office and cost sets; with pSummary 1
+-- Office expenses and expense vouchers (VType 6, not deleted; paid when VStatus 3) by period (pCum 1: running totals), the columns of the office and cost sets; with pSummary 1
 -- first a row of the totals (year pYear for ThisYear, 0 for All: the office and balance pages read row 0).
 DROP PROCEDURE IF EXISTS Dash_OfficeSummary $$
 CREATE PROCEDURE Dash_OfficeSummary(IN pByMonth INT, IN pYear INT, IN pCum INT, IN pSummary INT)
@@ -184,7 +184,10 @@ BEGIN
     DROP TEMPORARY TABLE IF EXISTS tDashItem;
     CREATE TEMPORARY TABLE tDashItem AS
     SELECT e.ExpYear AS PYear, IF(pByMonth = 1, e.ExpMonth, 0) AS PMonth, 1 AS One, e.ExpAmount AS Amount, e.ExpIsPaid AS IsPaid
-    FROM ExpOfficeMoney e WHERE pByMonth = 0 OR e.ExpYear = pYear;
+    FROM ExpOfficeMoney e WHERE pByMonth = 0 OR e.ExpYear = pYear
+    UNION ALL
+    SELECT YEAR(m.VDate), IF(pByMonth = 1, MONTH(m.VDate), 0), 1, m.VAmountATD, m.VStatus = 3
+    FROM Voucher_Master m WHERE m.VType = 6 AND m.VStatus <> 4 AND (pByMonth = 0 OR YEAR(m.VDate) = pYear);
     CALL Dash_Frame(pByMonth, pYear, pSummary);
     CALL Dash_EmptySummary(pSummary);
     SELECT x.ExpYear, x.ExpMonth, x.MyMonthName,

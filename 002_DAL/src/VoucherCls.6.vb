@@ -342,6 +342,8 @@ Partial Public Class VoucherCls
                 objRetServiceData.strServiceName = UtilConvertCls.strConvertToString(objDataRow.Item("Srv_Desc"))
                 objRetServiceData.dblAccountCode = UtilConvertCls.intConvertToInt64(objDataRow.Item("Acc_Code"))
                 objRetServiceData.dblAccountCode_Aganist = UtilConvertCls.intConvertToInt64(objDataRow.Item("Acc_Code_To"))
+                objRetServiceData.intCalcutalte_Type = UtilConvertCls.intConvertToInt64(objDataRow.Item("Calculate_Type"))
+                objRetServiceData.dblValue = UtilConvertCls.dtmConvertToDouble(objDataRow.Item("TheValue"))
                 ' The account descriptions are only read back from the result rows and are never
                 ' sent. They come from the procedure's own result.
                 objRetServiceData.strAccount_Desc = UtilConvertCls.strConvertToString(objDataRow.Item("ACC_Desc"))
