@@ -19,6 +19,11 @@ Public Class frmFinanceYear
         cboMonthEnd.Fill()
     End Sub
 
+    ''' <summary>The DAL always sends the plain dates, which SqlClient refuses unset.</summary>
+    Protected Overrides Function objSelectData() As FinanceYearData
+        Return New FinanceYearData With {.strOpr = "Select", .dtmStartDate = Date.Today, .dtmEndDate = Date.Today}
+    End Function
+
     Protected Overrides Function Trans(ByVal objData As FinanceYearData) As SerializableList(Of FinanceYearData)
         Return DAL.VoucherCls.Sql_FinanceYear_Trans(objData)
     End Function
