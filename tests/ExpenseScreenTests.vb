@@ -7,7 +7,8 @@ Imports Xunit
 ''' The expense voucher and the money setup screens as a user drives them from the main window: an expense of two
 ''' lines made from the bills menu, posted with its journal entry, moves the office page's total; a tax, a service,
 ''' an hourly rate, an account and a finance year are added, edited and deleted through the money settings menu's
-''' screens; a new tax is offered by the invoice screen's tax combo; an overlapping finance year is refused.
+''' screens; a new tax is offered by the invoice screen's tax combo; an overlapping finance year is refused; a manual
+''' journal entry is saved only when it balances, and the journal search finds it.
 ''' </summary>
 Public Class ExpenseScreenTests
     Implements IDisposable
@@ -206,5 +207,44 @@ Public Class ExpenseScreenTests
             y.strOpr = "Delete"
             VoucherCls.Sql_FinanceYear_Trans(y)
         Next
+    End Sub
+
+    Private Shared Sub AddEntryLine(frm As frmTrasManual, account As Long, debit As String, credit As String)
+        Ctl(Of ctrComboBox)(frm, "cboAccount").SelectedValue = account
+        Ctl(Of Control)(frm, "txtDebit").Text = debit
+        Ctl(Of Control)(frm, "txtCredit").Text = credit
+        TestDb.Click(Ctl(Of Control)(frm, "btnAddLine"))
+    End Sub
+
+    <Fact>
+    Public Sub AManualEntryIsSavedOnlyWhenItBalancesAndIsFoundByTheJournalSearch()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim cash = NewAccount(), rent = NewAccount(), desc = TestDb.Unique("Entry")
+        FromMenu(Of frmSearchGL)(dash, "tsmSearchGL",
+            Sub(gl)
+                TestDb.WhenShown(Of frmTrasManual)(
+                    Sub(frm)
+                        Ctl(Of Control)(frm, "txtDesc").Text = desc
+                        AddEntryLine(frm, rent, "100", "0")
+                        AddEntryLine(frm, cash, "0", "90")
+                        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+                        Assert.Equal({Dalvatra.TransNotBalanced}, TestDb.ShownMessages)
+                        AddEntryLine(frm, cash, "0", "10")
+                        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+                        Assert.Equal({"100", "100"}, {Ctl(Of Control)(frm, "lblDebit").Text, Ctl(Of Control)(frm, "lblCredit").Text})
+                        Assert.False(Ctl(Of Control)(frm, "CtrSaveCancle1").Visible)
+                    End Sub)
+                TestDb.Click(Ctl(Of Control)(gl, "btnNew"))
+                TestDb.Rethrow()
+                Ctl(Of Control)(gl, "txtDesc").Text = desc
+                TestDb.Click(Ctl(Of Control)(gl, "btnSearch"))
+                Dim found = Ctl(Of DataGridView)(gl, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Single()
+                Assert.Equal(100.0, CType(found.DataBoundItem, TransMasterData).dblAmount.Value)
+            End Sub)
+        Assert.Equal({Dalvatra.TransNotBalanced}, TestDb.ShownMessages)
+        Assert.False(GlobalCls.IsOpenSearchTrans OrElse GlobalCls.IsOpenManualTrans)
+        Dim entry = VoucherCls.Sql_TRAN_Master_Trans(New TransMasterData With {.strOpr = "Select", .dtmTransDate = Date.Today}).Single(Function(t) t.strTransDesc = desc)
+        Assert.Equal({Tuple.Create(rent, 100.0, 0.0), Tuple.Create(cash, 0.0, 90.0), Tuple.Create(cash, 0.0, 10.0)},
+                     VoucherCls.Sql_TRAN_Detail_Trans(New TransDetailData With {.strOpr = "Select", .intTransCode = entry.intTransCode}).Select(Function(l) Tuple.Create(l.intAccountCode.Value, l.dblDebit.Value, l.dblCredit.Value)))
     End Sub
 End Class

@@ -53,6 +53,7 @@ Public Class Dalvatra
     Public Shared NoPrivileges As String = "ليس لديك صلاحية لفتح هذه الشاشة"
     Public Shared DBChanged_Case As String = "قاعدة البيانات قد تغيرت الرجاء إعادة إحضار القضية"
     Public Shared GridIsEmpty As String = "لا توجد معلومات للحفظ"
+    Public Shared TransNotBalanced As String = "القيد غير متوازن, مجموع المدين لا يساوي مجموع الدائن"
     ''' <summary>
     ''' States that exactly one financial year may be active.
     ''' </summary>

@@ -64,6 +64,7 @@ Partial Class UC_AccountModule
         btnSearch_Trans.TabIndex = 30
         btnSearch_Trans.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         AddHandler btnSearch_Trans.Click, AddressOf Me.btnSearch_Trans_Click
+        AddHandler btnAdd_Invoice.Click, AddressOf Me.btnAdd_Invoice_Click
         '
         'btnAdd_Invoice
         '

@@ -34,7 +34,7 @@ Public Class UC_AccountModule
 
     Private Sub tsmServices_Click(sender As Object, e As EventArgs) Handles tsmServices.Click
         If Not Common.GlobalCls.IsOpenServices Then
-            Common.GlobalCls.IsOpenSearchCaseMoney = True
+            Common.GlobalCls.IsOpenServices = True
             ServicesForm = New frmServices
             ServicesForm.ShowDialog()
         End If
@@ -42,8 +42,8 @@ Public Class UC_AccountModule
 
     Private Sub tsmTax_Click(sender As Object, e As EventArgs) Handles tsmTax.Click
         If Not Common.GlobalCls.IsOpenTax Then
-            ' The flag is set before ShowDialog, which blocks until the dialog closes. Nothing in
-            ' this class clears it, so later clicks do nothing while it stays True.
+            ' The flag is set before ShowDialog, which blocks until the dialog closes; the screen
+            ' clears it when it closes.
             Common.GlobalCls.IsOpenTax = True
             TaxForm = New frmTaxes
             TaxForm.ShowDialog()
@@ -68,6 +68,17 @@ Public Class UC_AccountModule
             Common.GlobalCls.IsOpenSearchTrans = True
             Gen_LedgerForm = New frmSearchGL
             Gen_LedgerForm.ShowDialog()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The add button (joined in the designer, as the search button is) makes a manual journal entry.
+    ''' </summary>
+    Private Sub btnAdd_Invoice_Click(sender As Object, e As EventArgs)
+        If Not Common.GlobalCls.IsOpenManualTrans Then
+            Common.GlobalCls.IsOpenManualTrans = True
+            ManualTransForm = New frmTrasManual
+            ManualTransForm.ShowDialog()
         End If
     End Sub
 

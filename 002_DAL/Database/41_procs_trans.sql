@@ -11,7 +11,7 @@ CREATE TABLE IF NOT EXISTS TransMaster (
 DELIMITER $$
 
 -- Opr: Add (answers the new Trans_Code), Update, Delete (the entry and its lines), Select (the entry, or all).
--- Answers the rows of the entry (the DAL reads Trans_Code).
+-- Answers the rows of the entry with the sum of its debits (Amount).
 DROP PROCEDURE IF EXISTS _TransMaster_Operations $$
 CREATE PROCEDURE _TransMaster_Operations(
     IN Opr VARCHAR(50), IN Trans_Code INT, IN FinYearCode INT, IN VPCode VARCHAR(100), IN TransDesc VARCHAR(1000),
@@ -31,7 +31,8 @@ BEGIN
         DELETE FROM TransDetail WHERE TransDetail.Trans_Code = vCode;
         DELETE FROM TransMaster WHERE TransMaster.Trans_Code = vCode;
     END IF;
-    SELECT t.Trans_Code, t.FinYearCode, t.VPCode, t.TransDesc, t.TransDate, t.CreatedBy, t.LastUpdatedBy, t.LastUpdatedDate
+    SELECT t.Trans_Code, t.FinYearCode, t.VPCode, t.TransDesc, t.TransDate, t.CreatedBy, t.LastUpdatedBy, t.LastUpdatedDate,
+        (SELECT IFNULL(SUM(d.Debit), 0) FROM TransDetail d WHERE d.Trans_Code = t.Trans_Code) AS Amount
     FROM TransMaster t WHERE (vCode IS NULL AND Opr = 'Select') OR t.Trans_Code = vCode ORDER BY t.Trans_Code;
 END $$
 

@@ -22,6 +22,11 @@ Partial Public Class VoucherCls
         For Each row As DataRow In ds.Tables(0).Rows
             Dim objData As New TransMasterData
             objData.intTransCode = UtilConvertCls.intConvertToInt64(row("Trans_Code"))
+            objData.intFinYearCode = UtilConvertCls.intConvertToInt64(row("FinYearCode"))
+            objData.strVPCode = UtilConvertCls.strConvertToString(row("VPCode"))
+            objData.strTransDesc = UtilConvertCls.strConvertToString(row("TransDesc"))
+            objData.dtmTransDate = UtilConvertCls.dtmConvertToDateTime(row("TransDate"))
+            objData.dblAmount = UtilConvertCls.dtmConvertToDouble(row("Amount"))
             lstData.Add(objData)
         Next
         Return lstData
@@ -101,6 +106,9 @@ Partial Public Class VoucherCls
                     Dim objData As New TransDetailData
                     objData.intTransCode = UtilConvertCls.intConvertToInt64(row("Trans_Code"))
                     objData.intSerialCode = UtilConvertCls.intConvertToInt64(row("SerialCode"))
+                    objData.dblDebit = UtilConvertCls.dtmConvertToDouble(row("Debit"))
+                    objData.dblCredit = UtilConvertCls.dtmConvertToDouble(row("Credit"))
+                    objData.intAccountCode = UtilConvertCls.intConvertToInt64(row("Acc_Code"))
                     lstData.Add(objData)
                 Next
             End If
