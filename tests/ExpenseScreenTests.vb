@@ -247,4 +247,52 @@ Public Class ExpenseScreenTests
         Assert.Equal({Tuple.Create(rent, 100.0, 0.0), Tuple.Create(cash, 0.0, 90.0), Tuple.Create(cash, 0.0, 10.0)},
                      VoucherCls.Sql_TRAN_Detail_Trans(New TransDetailData With {.strOpr = "Select", .intTransCode = entry.intTransCode}).Select(Function(l) Tuple.Create(l.intAccountCode.Value, l.dblDebit.Value, l.dblCredit.Value)))
     End Sub
+
+    ''' <summary>Opens the main window's (non-modal) screen of the menu item.</summary>
+    Private Shared Function Opened(Of T As Form)(dash As MajorDashBoard, item As String) As T
+        TestDb.Member(Of ToolStripMenuItem)(dash, item).PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    Private Shared Function NewFee(party As Long?, record As String, value As Double, isFee As Long) As CaseFinFeesData
+        Dim fee As New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = value, .intPartyCode = party, .strCaseMoneyCode = record,
+            .dtmDueDate = Date.Today, .IsFee = isFee, .intCreatedBy = User, .intLastUpdatedBy = User}
+        CaseFinancialCls.Sql_CaseMoneyRecored_Trans(fee)
+        Return fee
+    End Function
+
+    <Fact>
+    Public Sub APartysGeneralFinanceShowsItsFeesAndExpensesWithTheirTotals()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim party = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
+            .strFamilyName = "Fin", .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
+        NewFee(party.intParticipantCode, Nothing, 300, 1)
+        NewFee(party.intParticipantCode, Nothing, 40, 0)
+        Dim frm = Opened(Of frmGenFin)(dash, "tsmGenMoney")
+        Dim lookup = Ctl(Of ctrUsersLookup)(frm, "ctrPartyName")
+        GetType(ctrUsersLookup).GetMethod("CtrScreenOpener1_ShowDailogClosed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+            .Invoke(lookup, {ctrScreenOpener.LookupEnum.Participant, party, New SerializableList(Of ParticipantData) From {party}})
+        ' The party's money record as the finance lookup (the payments issue's screen) hands it back.
+        TestDb.WhenShown(Of frmFinLookUp)(Sub(l) l.objSelectedRowData = New FinLookupData With {.strCaseName = "عام"})
+        TestDb.ClickModal(Ctl(Of Control)(frm, "btnOpen"))
+        TestDb.Click(Ctl(Of Control)(frm, "btnGetCase"))
+        Assert.Equal({"300", "40", "340"}, {Ctl(Of Control)(frm, "txtTotalFees").Text, Ctl(Of Control)(frm, "txtTotalExp").Text, Ctl(Of Control)(frm, "txtTotalAll").Text})
+        frm.Close()
+        Assert.False(GlobalCls.IsOpenGenMoney)
+    End Sub
+
+    <Fact>
+    Public Sub ACasesFinanceShowsTheFeesOfItsMoneyRecord()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim record = TestDb.Unique("CM")
+        NewFee(Nothing, record, 500, 1)
+        Dim frm = Opened(Of frmCaseFin)(dash, "tsmCaseMoney")
+        Ctl(Of Control)(frm, "txtSelectedData").Text = record
+        TestDb.Click(Ctl(Of Control)(frm, "btnGetCase"))
+        Assert.Empty(TestDb.ShownMessages)
+        Assert.Equal("500", Ctl(Of Control)(frm, "txtTotalFees").Text)
+        frm.Close()
+        Assert.False(GlobalCls.IsOpenCaseMoney)
+    End Sub
 End Class

@@ -39,6 +39,8 @@ Partial Class MajorDashBoard
     Friend WithEvents tsmFinYear As New ToolStripMenuItem With {.Name = "tsmFinYear", .Text = "السنة المالية"}
     Friend WithEvents tsmSearchGL As New ToolStripMenuItem With {.Name = "tsmSearchGL", .Text = "بحث القيود"}
     Friend WithEvents tsmBills As New ToolStripMenuItem With {.Name = "tsmBills", .Text = "المصاريف"}
+    Friend WithEvents tsmCaseMoney As New ToolStripMenuItem With {.Name = "tsmCaseMoney", .Text = "مالية القضايا"}
+    Friend WithEvents tsmGenMoney As New ToolStripMenuItem With {.Name = "tsmGenMoney", .Text = "مالية افراد و الشركات"}
     Friend WithEvents Guna2Panel2 As Guna.UI2.WinForms.Guna2Panel
     Friend WithEvents TableLayoutPanel25 As TableLayoutPanel
     Friend WithEvents Guna2Separator1 As Guna.UI2.WinForms.Guna2Separator

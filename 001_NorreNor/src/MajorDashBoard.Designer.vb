@@ -3118,7 +3118,7 @@ Partial Class MajorDashBoard
         Me.GunaCM_BillsType.BackColor = System.Drawing.Color.White
         Me.GunaCM_BillsType.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GunaCM_BillsType.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.GunaCM_BillsType.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmAdd_INV, Me.tsmAdd_Buy_INV, Me.tsmAdd_Collect_INV, Me.tsmAddRecievable, Me.tsmAddPayable, Me.tsmBills})
+        Me.GunaCM_BillsType.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmAdd_INV, Me.tsmAdd_Buy_INV, Me.tsmAdd_Collect_INV, Me.tsmAddRecievable, Me.tsmAddPayable, Me.tsmBills, Me.tsmCaseMoney, Me.tsmGenMoney})
         Me.GunaCM_BillsType.Name = "GunaCM_Users"
         Me.GunaCM_BillsType.RenderStyle.ArrowColor = System.Drawing.Color.Maroon
         Me.GunaCM_BillsType.RenderStyle.BorderColor = System.Drawing.Color.Gainsboro

@@ -847,6 +847,25 @@ Partial Public Class MajorDashBoard
         End If
     End Sub
 
+    ''' <summary>A case's finance and a party's (individuals and companies), as the old shell's money menu opens them.</summary>
+    Private Sub tsmCaseMoney_Click(sender As Object, e As EventArgs) Handles tsmCaseMoney.Click
+        If GlobalCls.IsOpenCaseMoney = False Then
+            GlobalCls.IsOpenCaseMoney = True
+            CaseMoneyForm = New frmCaseFin
+            CaseMoneyForm.bln_Is_Case_Fin = True
+            CaseMoneyForm.Show()
+        End If
+    End Sub
+
+    Private Sub tsmGenMoney_Click(sender As Object, e As EventArgs) Handles tsmGenMoney.Click
+        If GlobalCls.IsOpenGenMoney = False Then
+            GlobalCls.IsOpenGenMoney = True
+            GenMoneyForm = New frmGenFin
+            GenMoneyForm.bln_Is_Case_Fin = False
+            GenMoneyForm.Show()
+        End If
+    End Sub
+
     ''' <summary>The expense vouchers, as UC_Office's bills menu opens them; the office page then counts the new ones.</summary>
     Private Sub tsmBills_Click(sender As Object, e As EventArgs) Handles tsmBills.Click
         If GlobalCls.IsOpenInvoiceMaster_Bill = False Then

@@ -445,6 +445,8 @@ Public Class frmCaseFin
                 CtrCaseFEE1.InitiateExpens()
                 CtrCaseEXP1.strPartyMoneyCode = xobject.strPartyMoneyCode
                 CtrCaseEXP1.InitiateExpens()
+                ' The totals of the rows fetched, as frmGenFin shows them.
+                CalculateAll()
 
                 ' When no agreed-amount row was found, this is -1, because lblAgreedCode was set
                 ' to "-1" above.

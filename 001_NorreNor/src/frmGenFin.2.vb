@@ -440,6 +440,9 @@ Partial Public Class frmGenFin
                     CtrCaseFiles1.intMyCaseID = ctrPartyName.objCustomPaticipantData.intParticipantCode
                 End If
 
+                ' The party's files and folders as SaveFiles stores them (category 9).
+                lstCompanyFiles = DAL.CaseCls.Sql_File_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), 9)
+                lstCompanyFolder = DAL.CaseCls.Sql_Folder_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), 9)
                 CtrCaseFiles1.Bind(lstCompanyFiles, lstCompanyFolder)
 
 
