@@ -295,4 +295,28 @@ Public Class ExpenseScreenTests
         frm.Close()
         Assert.False(GlobalCls.IsOpenCaseMoney)
     End Sub
+
+    <Fact>
+    Public Sub AnInvoiceAddedFromACasesMoneySummaryIsOfThatCaseAndMovesTheSummary()
+        TestDb.OpenMainWindow()
+        Dim caseCode As Long = 900000 + New Random().Next(99999)
+        Dim party = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
+            .strFamilyName = "Sum", .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
+        Dim summary As New UC_ShowMoneySummary
+        Dim closed = 0
+        AddHandler summary.evShowSummaryClosed, Sub() closed += 1
+        summary.Bind(caseCode, Globals.RelatedCategory.Cases, "قضية")
+        TestDb.WhenShown(Of frmVoucherMaster)(
+            Sub(frm)
+                Assert.Equal("قضية", Ctl(Of Control)(frm, "txtMoneyRelatedTo").Text)
+                GetType(ctrUsersLookup).GetMethod("CtrScreenOpener1_ShowDailogClosed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+                    .Invoke(Ctl(Of ctrUsersLookup)(frm, "ctrPartyName"), {ctrScreenOpener.LookupEnum.Participant, party, New SerializableList(Of ParticipantData) From {party}})
+                TestDb.Click(Ctl(Of Control)(frm, "btnCreateInvoice"))
+            End Sub)
+        TestDb.ClickModal(Ctl(Of Control)(summary, "btnAddAlert"))
+        Assert.Equal(1, closed)
+        summary.lstMoneySummary = VoucherCls.sql_Money_Get_Summary_By_Related(caseCode, Globals.RelatedCategory.Cases)
+        summary.Bind(caseCode, Globals.RelatedCategory.Cases, "قضية")
+        Assert.Equal("1", Ctl(Of Control)(summary, "lblNoofINV").Text)
+    End Sub
 End Class

@@ -50,6 +50,11 @@ Partial Public Class frmVoucherMaster
     ''' <summary>An empty screen for a new voucher of the type.</summary>
     Private Sub NewVoucher()
         ClearForm()
+        ' Opened from a case's or work's money summary: the new voucher is of that record.
+        If OpenFrom_UC_ShowSummary Then
+            cboRelatedCategory.SelectedValue = intRelated_Category
+            txtMoneyRelatedTo.Text = strDesc_RelatedName
+        End If
         TTip.SetToolTip(txtFinalAmount, "")
         objEnumSelectedOperation = LookUpOperationEnm.Add
         EnableDisableFormObjects(True)
