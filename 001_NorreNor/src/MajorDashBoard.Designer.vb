@@ -41,6 +41,10 @@ Partial Class MajorDashBoard
     Friend WithEvents tbOffice As TabPage
     Friend WithEvents tbMoney As TabPage
     Friend WithEvents tbBalance As TabPage
+    ' The clients page, as GalreniaDashBoard has it.
+    Friend WithEvents tbClient As TabPage
+    Friend WithEvents btn_DB_Client As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents UC_Client1 As UC_Client
     Friend WithEvents BunifuCards1 As Bunifu.Framework.UI.BunifuCards
     Friend WithEvents GunaElipsePanel3 As Guna.UI.WinForms.GunaElipsePanel
     Friend WithEvents Guna2PictureBox1 As Guna.UI2.WinForms.Guna2PictureBox
@@ -431,6 +435,9 @@ Partial Class MajorDashBoard
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.MySchdule1 = New MySchdule()
+        Me.UC_Client1 = New UC_Client()
+        Me.tbClient = New System.Windows.Forms.TabPage()
+        Me.btn_DB_Client = New Guna.UI2.WinForms.Guna2CircleButton()
         Me.NoOfNotifications1 = New Guna.UI2.WinForms.Guna2TileButton()
         Me.NoOfNotifications_reminder = New Guna.UI2.WinForms.Guna2TileButton()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
@@ -4807,6 +4814,7 @@ Partial Class MajorDashBoard
         Me.pnl_gu_right_Menu.Controls.Add(Me.btn_DB_Money)
         Me.pnl_gu_right_Menu.Controls.Add(Me.btn_DB_Balance)
         Me.pnl_gu_right_Menu.Controls.Add(Me.btn_DB_Calender)
+        Me.pnl_gu_right_Menu.Controls.Add(Me.btn_DB_Client)
         '
         'btn_DB_Home
         '
@@ -4877,6 +4885,14 @@ Partial Class MajorDashBoard
         Me.btn_DB_Calender.Text = "Schedule"
         Me.btn_DB_Calender.Font = New System.Drawing.Font("Tahoma", 8.25!)
         '
+        'btn_DB_Client
+        '
+        Me.btn_DB_Client.Location = New System.Drawing.Point(10, 586)
+        Me.btn_DB_Client.Name = "btn_DB_Client"
+        Me.btn_DB_Client.Size = New System.Drawing.Size(64, 64)
+        Me.btn_DB_Client.Text = "Clients"
+        Me.btn_DB_Client.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        '
         'StatusBarAdvPanel1
         '
         Me.StatusBarAdvPanel1.Dock = System.Windows.Forms.DockStyle.Bottom
@@ -4898,6 +4914,23 @@ Partial Class MajorDashBoard
         Me.BunifuPages1.TabPages.Add(Me.tbMoney)
         Me.BunifuPages1.TabPages.Add(Me.tbBalance)
         Me.BunifuPages1.TabPages.Add(Me.tbSchedule)
+        Me.BunifuPages1.TabPages.Add(Me.tbClient)
+        '
+        'tbClient
+        '
+        Me.tbClient.Location = New System.Drawing.Point(4, 22)
+        Me.tbClient.Name = "tbClient"
+        Me.tbClient.Size = New System.Drawing.Size(1238, 674)
+        Me.tbClient.Text = "Clients"
+        Me.tbClient.AutoScroll = True
+        Me.tbClient.BackColor = System.Drawing.Color.White
+        Me.tbClient.UseVisualStyleBackColor = False
+        Me.tbClient.Controls.Add(Me.UC_Client1)
+        '
+        'UC_Client1
+        '
+        Me.UC_Client1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.UC_Client1.Name = "UC_Client1"
         '
         'tbHome
         '

@@ -235,6 +235,10 @@ Partial Public Class MajorDashBoard
         BunifuPages1.SelectedTab = tbSchedule
     End Sub
 
+    Private Sub btn_DB_Client_Click(sender As Object, e As EventArgs) Handles btn_DB_Client.Click
+        BunifuPages1.SelectedTab = tbClient
+    End Sub
+
 #End Region
 
 #Region "Charts"

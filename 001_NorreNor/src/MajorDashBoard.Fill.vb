@@ -53,7 +53,8 @@ Partial Public Class MajorDashBoard
             Sub()
                 SelectYear(cboDashBoard_Balance_Yers, -1L)
                 cboDashBoard_Balance_Yers_cboLookUpIndexChanged(cboDashBoard_Balance_Yers, EventArgs.Empty)
-            End Sub}
+            End Sub,
+            Sub() UC_Client1.Initaite_Client_DashBoard()}
         For Each fillPage In pages
             Try
                 fillPage()

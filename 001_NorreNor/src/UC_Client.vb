@@ -177,10 +177,10 @@ Public Class UC_Client
             Me.cboDashBoard_Yers.ValueMember = "intLookupId"
             Me.cboVoucherType.DisplayMember = "strLookupText"
             Me.cboVoucherType.ValueMember = "intLookupId"
-            ' blnLoadData is false while setting SfComboBox2 and true afterwards. Only then does a
-            ' voucher-type change reload the data.
+            ' blnLoadData is false while setting the default voucher type (revenue) and true
+            ' afterwards. Only then does a voucher-type change reload the data.
             blnLoadData = False
-            Me.SfComboBox2.SelectedValue = 2
+            Me.cboVoucherType.SelectedValue = 2
 
 
             blnLoadData = True

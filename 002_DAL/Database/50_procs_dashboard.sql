@@ -549,7 +549,7 @@ BEGIN
           WHERE vParty IS NULL OR k.ParticipantCode = vParty
              OR EXISTS (SELECT 1 FROM Contract_Party cp WHERE cp.ContractCode = k.ContractCode AND cp.PartyCode = vParty)
           UNION ALL
-          SELECT l.V_Code, l.VoucherNo, l.VTypeName, IFNULL(l.LastUpdatedDate, l.CreationDate), l.VType
+          SELECT l.V_Code, l.VoucherNo, 'فواتير', IFNULL(l.LastUpdatedDate, l.CreationDate), l.VType
           FROM Voucher_Master_List l
           WHERE l.VStatus <> 4 AND (vParty IS NULL OR l.PartyCode = vParty)) u
     ORDER BY u.LastUpdatedDate DESC LIMIT 10;

@@ -1,6 +1,7 @@
 ' Stand-in for the Syncfusion.WinForms editors and buttons (Syncfusion is not served by a registry here):
 ' SfButton (a WinForms Button), SfForm (a Form), SfDateTimeEdit (a DateTimePicker that raises ValueChanged
-' with the old and new date), SfComboBox (a ComboBox that raises DropDownClosed) and SfDataPager (a plain
+' with the old and new date), SfComboBox (a ComboBox that raises DropDownClosed
+' and finds a value's item across numeric types) and SfDataPager (a plain
 ' control). Looks are plain properties; a button's Style colours and image go to the button itself.
 Imports System.ComponentModel
 Imports System.Drawing
@@ -183,6 +184,24 @@ Namespace Syncfusion.WinForms.ListView
                 MyBase.DropDownStyle = If(value = Enums.DropDownStyle.DropDownList, ComboBoxStyle.DropDownList, ComboBoxStyle.DropDown)
             End Set
         End Property
+
+        ''' <summary>As the real control, a value finds its item by value equality across numeric types (2 finds 2L).</summary>
+        Public Shadows Property SelectedValue As Object
+            Get
+                Return MyBase.SelectedValue
+            End Get
+            Set(value As Object)
+                For i As Integer = 0 To Items.Count - 1
+                    Dim v As Object = FilterItemOnProperty(Items(i), ValueMember)
+                    If IsNumber(v) AndAlso IsNumber(value) AndAlso CDec(v) = CDec(value) Then SelectedIndex = i : Return
+                Next
+                MyBase.SelectedValue = value
+            End Set
+        End Property
+
+        Private Shared Function IsNumber(o As Object) As Boolean
+            Return Convert.GetTypeCode(o) >= TypeCode.SByte AndAlso Convert.GetTypeCode(o) <= TypeCode.Decimal
+        End Function
 
         Protected Overrides Sub OnDropDownClosed(e As EventArgs)
             MyBase.OnDropDownClosed(e)
