@@ -26,10 +26,12 @@ Public Class ClientScreenTests
         TestDb.UseTestDatabase()
     End Sub
 
-    ''' <summary>A client with a case, a work and two sales invoices of this year (120 with 20 paid, and 30); its name.</summary>
-    Private Shared Function AddClient(ByRef caseCode As Long?, ByRef voucherNo As String) As String
+    Private party As Long?
+
+    ''' <summary>A client (party) with a case, a work and two sales invoices of this year (120 with 20 paid, and 30); its name.</summary>
+    Private Function AddClient(ByRef caseCode As Long?, ByRef voucherNo As String) As String
         Dim name = TestDb.Unique("Cl")
-        Dim party = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = name, .intActive = 1,
+        party = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = name, .intActive = 1,
             .intParticipantType = Globals.ParticipantType.Client, .strAddress = "Irbid", .strMobOne = "0791111111", .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode
         caseCode = CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = Date.Today.Year, .dtmCaseDate = Date.Today,
             .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseCode
@@ -37,9 +39,9 @@ Public Class ClientScreenTests
         ContractCls.Sql_Contract_Trans(New ContractData With {.strOpr = "Add", .intContractType = Globals.WorkType.Contract,
             .strContractName = TestDb.Unique("W"), .dtmContractDate = Date.Today, .intParticipantCode = party, .intLastUpdatedBy = 1})
         For Each amount In {120.0, 30.0}
-            voucherNo = TestDb.Unique("CV")
+            voucherNo = CStr(Date.UtcNow.Ticks Mod 10000000000000L) ' a number, as the invoice screen's
             VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = voucherNo, .intVoucherType = Globals.VoucherTypes.SaleInvoice,
-                .dtmVoucherDate = Date.Today, .dblAmountBTD = amount, .dblAmountATD = amount, .intPartyCode = party, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+                .dtmVoucherDate = Date.Today, .dtmVoucherDueDate = Date.Today, .dblDiscountRate = 0, .dblDiscountAmount = 0, .dblTaxValue = 0, .dblAmountBTD = amount, .dblAmountATD = amount, .intPartyCode = party, .intCreatedBy = 1, .intLastUpdatedBy = 1})
         Next
         VoucherCls.Sql_PaymentMaster_Trans(New VoucherMasterPaymentData With {.strOpr = "Add", .strVoucherNo = voucherNo, .strPaymentNo = TestDb.Unique("CP"),
             .dtmPayDate = Date.Today, .dblAmount = 20, .intPaymentType = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
@@ -78,5 +80,51 @@ Public Class ClientScreenTests
         Assert.Equal({"1", "1"}, {Text(page, "lbl_Cases_Total"), Text(page, "lbl_Work_Total")})
         Assert.Equal({Globals.ConvertMoney_By_Culture(150.0), Globals.ConvertMoney_By_Culture(20.0)}, {Text(page, "lbl_Money_Total"), Text(page, "lbl_Money_Total_Paid")})
         Assert.Equal(4, TestDb.Find(Of FlowLayoutPanel)(page, "FLP_Cases_Last").Controls.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TheVoucherTypeAndYearReloadTheClientsMoneyAndNoTypeKeepsIt()
+        Dim caseCode As Long?, voucherNo As String = Nothing
+        Dim name = AddClient(caseCode, voucherNo)
+        For Each v In {Tuple.Create(Globals.VoucherTypes.PurchaseInvoice, Date.Today, 80.0), Tuple.Create(Globals.VoucherTypes.SaleInvoice, Date.Today.AddYears(-1), 50.0)}
+            VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = TestDb.Unique("CV"), .intVoucherType = v.Item1,
+                .dtmVoucherDate = v.Item2, .dblAmountBTD = v.Item3, .dblAmountATD = v.Item3, .intPartyCode = party, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        Next
+        Dim page = ChooseClient(name)
+        Dim vType = TestDb.Find(Of Syncfusion.WinForms.ListView.SfComboBox)(page, "cboVoucherType")
+        Dim years = TestDb.Find(Of Syncfusion.WinForms.ListView.SfComboBox)(page, "cboDashBoard_Yers")
+        Dim money = Function() {Text(page, "lbl_Money_Total"), Text(page, "lbl_Cases_Total")}
+
+        ' Expenses: the client's purchase invoices of the year.
+        vType.SelectedValue = 1
+        Assert.Equal({Globals.ConvertMoney_By_Culture(80.0), "1"}, money())
+        ' Revenue over all years (the first row of the years): this year's and last year's sales invoices.
+        vType.SelectedValue = 2
+        years.SelectedIndex = 0
+        GetType(Syncfusion.WinForms.ListView.SfComboBox).GetMethod("OnDropDownClosed", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(years, {EventArgs.Empty})
+        Assert.Equal({Globals.ConvertMoney_By_Culture(200.0), "1"}, money())
+        ' No type ("---") loads nothing: the page keeps what it shows.
+        vType.SelectedValue = -1
+        Assert.Equal({Globals.ConvertMoney_By_Culture(200.0), "1"}, money())
+    End Sub
+
+    <Fact>
+    Public Sub TheLastUpdatedListShowsTheClientsInvoiceAndCaseAndOpensThem()
+        Dim caseCode As Long?, voucherNo As String = Nothing
+        Dim name = AddClient(caseCode, voucherNo)
+        Dim items = TestDb.Find(Of FlowLayoutPanel)(ChooseClient(name), "FLP_Cases_Last").Controls.Cast(Of ctrLastClientUpdated)().ToList()
+        Dim invoice = items.Single(Function(c) Text(c, "lblTheNameDesc") = voucherNo)
+        Dim aCase = items.Single(Function(c) c.objDBData.intTheCode = caseCode AndAlso c.objDBData.strTheCategory = "قضايا")
+        Assert.True(TestDb.Find(Of Control)(invoice, "PBVoc").Visible AndAlso TestDb.Find(Of Control)(aCase, "PBCase").Visible)
+        Assert.False(TestDb.Find(Of Control)(invoice, "PBWork").Visible)
+
+        Dim shownNo As String = Nothing, shownCase As Long? = Nothing
+        TestDb.WhenShown(Of frmVoucherMaster)(Sub(f) shownNo = Text(f, "txtCInvoiceNo"))
+        TestDb.ClickModal(TestDb.Find(Of Control)(invoice, "btnMsgType"))
+        TestDb.WhenShown(Of frmCase)(Sub(f) shownCase = f.intCaseCode_Sened)
+        TestDb.ClickModal(TestDb.Find(Of Control)(aCase, "btnMsgType"))
+        Assert.Equal(voucherNo, shownNo)
+        Assert.Equal(caseCode, shownCase)
+        Assert.False(GlobalCls.IsOpenInvoiceMaster_INV OrElse GlobalCls.IsOpenCase)
     End Sub
 End Class
