@@ -48,21 +48,26 @@ Public Class ClientScreenTests
         Return name
     End Function
 
-    ''' <summary>Opens the main window's clients page and chooses the client through its party lookup, as a user does.</summary>
-    Private Shared Function ChooseClient(name As String) As UC_Client
-        Dim dash = TestDb.OpenMainWindow()
-        TestDb.Click(TestDb.Member(Of Control)(dash, "btn_DB_Client"))
-        Dim page = TestDb.Member(Of UC_Client)(dash, "UC_Client1")
+    ''' <summary>Chooses the party through the party lookup box (ctrUsersLookup), as a user does: its search, then a double click.</summary>
+    Private Shared Sub ChooseParty(lookup As Control, type As Globals.ParticipantType, name As String)
         TestDb.WhenShown(Of frmParticipants)(Sub(f)
                                                  If TestDb.Find(Of Control)(f, "CtrEditDeleteAdd1").Enabled Then TestDb.Click(TestDb.Find(Of Control)(f, "btnSearch"))
-                                                 TestDb.Find(Of ctrComboBox)(f, "cboParticipantType").SelectedValue = CLng(Globals.ParticipantType.Client)
+                                                 TestDb.Find(Of ctrComboBox)(f, "cboParticipantType").SelectedValue = CLng(type)
                                                  TestDb.Find(Of Control)(f, "txtFirstName").Text = name
                                                  TestDb.Click(TestDb.Find(Of Control)(f, "btnSave"))
                                                  Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
                                                  grid.CurrentCell = grid.Rows(0).Cells(0)
                                                  GetType(DataGridView).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {EventArgs.Empty})
                                              End Sub)
-        TestDb.ClickModal(TestDb.Find(Of Control)(TestDb.Find(Of Control)(page, "ctrPartyName"), "btnOpen"))
+        TestDb.ClickModal(TestDb.Find(Of Control)(lookup, "btnOpen"))
+    End Sub
+
+    ''' <summary>Opens the main window's clients page and chooses the client there.</summary>
+    Private Shared Function ChooseClient(name As String) As UC_Client
+        Dim dash = TestDb.OpenMainWindow()
+        TestDb.Click(TestDb.Member(Of Control)(dash, "btn_DB_Client"))
+        Dim page = TestDb.Member(Of UC_Client)(dash, "UC_Client1")
+        ChooseParty(TestDb.Find(Of Control)(page, "ctrPartyName"), Globals.ParticipantType.Client, name)
         Return page
     End Function
 
@@ -126,5 +131,44 @@ Public Class ClientScreenTests
         Assert.Equal(voucherNo, shownNo)
         Assert.Equal(caseCode, shownCase)
         Assert.False(GlobalCls.IsOpenInvoiceMaster_INV OrElse GlobalCls.IsOpenCase)
+    End Sub
+
+    <Fact>
+    Public Sub ACompanysManagersAndShareholdersAreSavedWithItsFileAndReadBack()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim names = {TestDb.Unique("Comp"), TestDb.Unique("Mgr"), TestDb.Unique("Sh")}
+        Dim codes = names.Select(Function(n, i) ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = n, .intActive = 1,
+            .intParticipantType = If(i = 0, Globals.ParticipantType.Company, Globals.ParticipantType.Client), .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode).ToList()
+        Dim shown As List(Of String) = Nothing
+        Dim fill = Sub(c As frmCompany)
+                       ChooseParty(TestDb.Find(Of Control)(c, "ctrPartyName"), Globals.ParticipantType.Company, names(0))
+                       TestDb.Click(TestDb.Find(Of Control)(c, "btnAddManager"))
+                       ChooseParty(TestDb.Find(Of Control)(c, "ctrMgtParty"), Globals.ParticipantType.Client, names(1))
+                       TestDb.Click(TestDb.Find(Of Control)(c, "btnAddManager"))
+                       ChooseParty(TestDb.Find(Of Control)(c, "ctrShareParty"), Globals.ParticipantType.Client, names(2))
+                       TestDb.Find(Of Control)(c, "txtShareDividend").Text = "60%"
+                       TestDb.Click(TestDb.Find(Of Control)(c, "btnAddShareHolder"))
+                       ' Saved twice: the second save replaces the lists, it does not add them again.
+                       TestDb.Click(TestDb.Find(Of Control)(c, "btnSave"))
+                       TestDb.Click(TestDb.Find(Of Control)(c, "btnSave"))
+                   End Sub
+        TestDb.WhenShown(Of frmSearchCompany)(
+            Sub(s)
+                TestDb.WhenShown(Of frmCompany)(fill)
+                TestDb.ClickModal(TestDb.Find(Of Control)(s, "btnNewCompany"))
+                TestDb.WhenShown(Of frmCompany)(Sub(c)
+                                                     ChooseParty(TestDb.Find(Of Control)(c, "ctrPartyName"), Globals.ParticipantType.Company, names(0))
+                                                     shown = {"dgvManagers", "dgvShareHolders"}.SelectMany(Function(g) TestDb.Find(Of DataGridView)(c, g).Rows.Cast(Of DataGridViewRow)() _
+                                                         .Select(Function(r) CStr(r.Cells(0).Value) & "|" & CStr(r.Cells(1).Value))).ToList()
+                                                 End Sub)
+                TestDb.ClickModal(TestDb.Find(Of Control)(s, "btnNewCompany"))
+            End Sub)
+        TestDb.ClickModal(TestDb.Find(Of Control)(dash, "btn_Party_Search_Comp"))
+
+        ' The manager without a party is refused with the program's message.
+        Assert.Equal(1, TestDb.ShownMessages.Where(Function(m) m = Dalvatra.RequiredField).Count())
+        Assert.Equal({names(1) & "|", names(2) & "|60%"}, shown)
+        Assert.Equal(codes(1), CompanyCls.Sql_Company_MGT_GetByCompanyCode(CInt(codes(0).Value)).Single().intMgtPartyCode)
+        Assert.Equal(codes(2), CompanyCls.Sql_Company_Share_GetByCompanyCode(CInt(codes(0).Value)).Single().intPartyCode)
     End Sub
 End Class

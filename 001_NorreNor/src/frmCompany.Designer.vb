@@ -52,6 +52,35 @@ Partial Class frmCompany
         Me.txtCompanyAddress = New NorreNor.ctrTextBox()
         Me.btnDeleteCompany = New Guna.UI.WinForms.GunaButton()
         Me.CtrSaveCancle1 = New NorreNor.ctrSaveCancle()
+        Me.grpManagers = New Guna.UI2.WinForms.Guna2GroupBox()
+        Me.lblMgtParty = New System.Windows.Forms.Label()
+        Me.ctrMgtParty = New NorreNor.ctrUsersLookup()
+        Me.lblMgtRole = New System.Windows.Forms.Label()
+        Me.cboMgtRole = New NorreNor.ctrComboBox()
+        Me.lblMgtStartDate = New System.Windows.Forms.Label()
+        Me.dtpMgtStartDate = New System.Windows.Forms.DateTimePicker()
+        Me.lblMgtEndDate = New System.Windows.Forms.Label()
+        Me.dtpMgtEndDate = New System.Windows.Forms.DateTimePicker()
+        Me.btnAddManager = New Guna.UI.WinForms.GunaButton()
+        Me.btnDeleteManager = New Guna.UI.WinForms.GunaButton()
+        Me.dgvManagers = New NorreNor.ctrDataGridView()
+        Me.colMgtPartyName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.colMgtRoleName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.colMgtStartDate = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.colMgtEndDate = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.grpShareHolders = New Guna.UI2.WinForms.Guna2GroupBox()
+        Me.lblShareParty = New System.Windows.Forms.Label()
+        Me.ctrShareParty = New NorreNor.ctrUsersLookup()
+        Me.lblShareDividend = New System.Windows.Forms.Label()
+        Me.txtShareDividend = New NorreNor.ctrTextBox()
+        Me.lblSharePIK = New System.Windows.Forms.Label()
+        Me.txtSharePIK = New NorreNor.ctrTextBox()
+        Me.btnAddShareHolder = New Guna.UI.WinForms.GunaButton()
+        Me.btnDeleteShareHolder = New Guna.UI.WinForms.GunaButton()
+        Me.dgvShareHolders = New NorreNor.ctrDataGridView()
+        Me.colSharePartyName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.colShareDividend = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.colSharePIK = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Guna2Panel1.SuspendLayout()
         Me.grpInfo.SuspendLayout()
         Me.SuspendLayout()
@@ -59,6 +88,8 @@ Partial Class frmCompany
         'Guna2Panel1
         '
         Me.Guna2Panel1.Controls.Add(Me.grpInfo)
+        Me.Guna2Panel1.Controls.Add(Me.grpManagers)
+        Me.Guna2Panel1.Controls.Add(Me.grpShareHolders)
         '
         'grpInfo
         '
@@ -388,9 +419,292 @@ Partial Class frmCompany
         Me.CtrSaveCancle1.Size = New System.Drawing.Size(135, 32)
         Me.CtrSaveCancle1.TabIndex = 30
         '
+        '
+        'grpManagers
+        '
+        Me.grpManagers.BorderColor = System.Drawing.Color.DodgerBlue
+        Me.grpManagers.Controls.Add(Me.lblMgtParty)
+        Me.grpManagers.Controls.Add(Me.ctrMgtParty)
+        Me.grpManagers.Controls.Add(Me.lblMgtRole)
+        Me.grpManagers.Controls.Add(Me.cboMgtRole)
+        Me.grpManagers.Controls.Add(Me.lblMgtStartDate)
+        Me.grpManagers.Controls.Add(Me.dtpMgtStartDate)
+        Me.grpManagers.Controls.Add(Me.lblMgtEndDate)
+        Me.grpManagers.Controls.Add(Me.dtpMgtEndDate)
+        Me.grpManagers.Controls.Add(Me.btnAddManager)
+        Me.grpManagers.Controls.Add(Me.btnDeleteManager)
+        Me.grpManagers.Controls.Add(Me.dgvManagers)
+        Me.grpManagers.CustomBorderColor = System.Drawing.Color.DodgerBlue
+        Me.grpManagers.ForeColor = System.Drawing.Color.White
+        Me.grpManagers.Location = New System.Drawing.Point(475, 365)
+        Me.grpManagers.Name = "grpManagers"
+        Me.grpManagers.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.grpManagers.Size = New System.Drawing.Size(475, 300)
+        Me.grpManagers.Text = "الإدارة"
+        Me.grpManagers.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblMgtParty
+        '
+        Me.lblMgtParty.AutoSize = True
+        Me.lblMgtParty.ForeColor = System.Drawing.Color.Black
+        Me.lblMgtParty.Location = New System.Drawing.Point(400, 50)
+        Me.lblMgtParty.Name = "lblMgtParty"
+        Me.lblMgtParty.Text = "المدير:*"
+        '
+        'ctrMgtParty
+        '
+        Me.ctrMgtParty.Lookup = NorreNor.ctrUsersLookup.LookupEnum.Participant
+        Me.ctrMgtParty.Location = New System.Drawing.Point(230, 45)
+        Me.ctrMgtParty.Name = "ctrMgtParty"
+        Me.ctrMgtParty.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.ctrMgtParty.Size = New System.Drawing.Size(165, 29)
+        Me.ctrMgtParty.TabIndex = 41
+        '
+        'lblMgtRole
+        '
+        Me.lblMgtRole.AutoSize = True
+        Me.lblMgtRole.ForeColor = System.Drawing.Color.Black
+        Me.lblMgtRole.Location = New System.Drawing.Point(170, 50)
+        Me.lblMgtRole.Name = "lblMgtRole"
+        Me.lblMgtRole.Text = "الصفة:"
+        '
+        'cboMgtRole
+        '
+        Me.cboMgtRole.LookupType = ctrComboBox.LookupEnum.CompanyMGT
+        Me.cboMgtRole.Location = New System.Drawing.Point(10, 45)
+        Me.cboMgtRole.Name = "cboMgtRole"
+        Me.cboMgtRole.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.cboMgtRole.Size = New System.Drawing.Size(155, 29)
+        Me.cboMgtRole.TabIndex = 42
+        '
+        'lblMgtStartDate
+        '
+        Me.lblMgtStartDate.AutoSize = True
+        Me.lblMgtStartDate.ForeColor = System.Drawing.Color.Black
+        Me.lblMgtStartDate.Location = New System.Drawing.Point(400, 85)
+        Me.lblMgtStartDate.Name = "lblMgtStartDate"
+        Me.lblMgtStartDate.Text = "من:"
+        '
+        'dtpMgtStartDate
+        '
+        Me.dtpMgtStartDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpMgtStartDate.Location = New System.Drawing.Point(230, 80)
+        Me.dtpMgtStartDate.Name = "dtpMgtStartDate"
+        Me.dtpMgtStartDate.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.dtpMgtStartDate.Size = New System.Drawing.Size(165, 29)
+        Me.dtpMgtStartDate.TabIndex = 43
+        '
+        'lblMgtEndDate
+        '
+        Me.lblMgtEndDate.AutoSize = True
+        Me.lblMgtEndDate.ForeColor = System.Drawing.Color.Black
+        Me.lblMgtEndDate.Location = New System.Drawing.Point(170, 85)
+        Me.lblMgtEndDate.Name = "lblMgtEndDate"
+        Me.lblMgtEndDate.Text = "إلى:"
+        '
+        'dtpMgtEndDate
+        '
+        Me.dtpMgtEndDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpMgtEndDate.ShowCheckBox = True
+        Me.dtpMgtEndDate.Checked = False
+        Me.dtpMgtEndDate.Location = New System.Drawing.Point(10, 80)
+        Me.dtpMgtEndDate.Name = "dtpMgtEndDate"
+        Me.dtpMgtEndDate.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.dtpMgtEndDate.Size = New System.Drawing.Size(155, 29)
+        Me.dtpMgtEndDate.TabIndex = 44
+        '
+        'btnAddManager
+        '
+        Me.btnAddManager.BaseColor = System.Drawing.Color.DodgerBlue
+        Me.btnAddManager.Location = New System.Drawing.Point(355, 115)
+        Me.btnAddManager.Name = "btnAddManager"
+        Me.btnAddManager.Size = New System.Drawing.Size(110, 28)
+        Me.btnAddManager.TabIndex = 45
+        Me.btnAddManager.Text = "إضافة"
+        '
+        'btnDeleteManager
+        '
+        Me.btnDeleteManager.BaseColor = System.Drawing.Color.DodgerBlue
+        Me.btnDeleteManager.Location = New System.Drawing.Point(240, 115)
+        Me.btnDeleteManager.Name = "btnDeleteManager"
+        Me.btnDeleteManager.Size = New System.Drawing.Size(110, 28)
+        Me.btnDeleteManager.TabIndex = 46
+        Me.btnDeleteManager.Text = "حذف"
+        '
+        'dgvManagers
+        '
+        Me.dgvManagers.AllowUserToAddRows = False
+        Me.dgvManagers.AllowUserToDeleteRows = False
+        Me.dgvManagers.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.dgvManagers.BackgroundColor = System.Drawing.Color.White
+        Me.dgvManagers.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colMgtPartyName, Me.colMgtRoleName, Me.colMgtStartDate, Me.colMgtEndDate})
+        Me.dgvManagers.Location = New System.Drawing.Point(10, 150)
+        Me.dgvManagers.MultiSelect = False
+        Me.dgvManagers.Name = "dgvManagers"
+        Me.dgvManagers.ReadOnly = True
+        Me.dgvManagers.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.dgvManagers.RowHeadersVisible = False
+        Me.dgvManagers.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgvManagers.Size = New System.Drawing.Size(455, 140)
+        Me.dgvManagers.TabIndex = 47
+        '
+        'colMgtPartyName
+        '
+        Me.colMgtPartyName.DataPropertyName = "strMgtPartyName"
+        Me.colMgtPartyName.HeaderText = "المدير"
+        Me.colMgtPartyName.Name = "colMgtPartyName"
+        Me.colMgtPartyName.ReadOnly = True
+        '
+        'colMgtRoleName
+        '
+        Me.colMgtRoleName.DataPropertyName = "strMgtRoleName"
+        Me.colMgtRoleName.HeaderText = "الصفة"
+        Me.colMgtRoleName.Name = "colMgtRoleName"
+        Me.colMgtRoleName.ReadOnly = True
+        '
+        'colMgtStartDate
+        '
+        Me.colMgtStartDate.DataPropertyName = "dtmMgtStartDate"
+        Me.colMgtStartDate.HeaderText = "من"
+        Me.colMgtStartDate.Name = "colMgtStartDate"
+        Me.colMgtStartDate.ReadOnly = True
+        '
+        'colMgtEndDate
+        '
+        Me.colMgtEndDate.DataPropertyName = "dtmMgtEndDate"
+        Me.colMgtEndDate.HeaderText = "إلى"
+        Me.colMgtEndDate.Name = "colMgtEndDate"
+        Me.colMgtEndDate.ReadOnly = True
+        '
+        'grpShareHolders
+        '
+        Me.grpShareHolders.BorderColor = System.Drawing.Color.DodgerBlue
+        Me.grpShareHolders.Controls.Add(Me.lblShareParty)
+        Me.grpShareHolders.Controls.Add(Me.ctrShareParty)
+        Me.grpShareHolders.Controls.Add(Me.lblShareDividend)
+        Me.grpShareHolders.Controls.Add(Me.txtShareDividend)
+        Me.grpShareHolders.Controls.Add(Me.lblSharePIK)
+        Me.grpShareHolders.Controls.Add(Me.txtSharePIK)
+        Me.grpShareHolders.Controls.Add(Me.btnAddShareHolder)
+        Me.grpShareHolders.Controls.Add(Me.btnDeleteShareHolder)
+        Me.grpShareHolders.Controls.Add(Me.dgvShareHolders)
+        Me.grpShareHolders.CustomBorderColor = System.Drawing.Color.DodgerBlue
+        Me.grpShareHolders.ForeColor = System.Drawing.Color.White
+        Me.grpShareHolders.Location = New System.Drawing.Point(0, 365)
+        Me.grpShareHolders.Name = "grpShareHolders"
+        Me.grpShareHolders.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.grpShareHolders.Size = New System.Drawing.Size(475, 300)
+        Me.grpShareHolders.Text = "الشركاء"
+        Me.grpShareHolders.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblShareParty
+        '
+        Me.lblShareParty.AutoSize = True
+        Me.lblShareParty.ForeColor = System.Drawing.Color.Black
+        Me.lblShareParty.Location = New System.Drawing.Point(400, 50)
+        Me.lblShareParty.Name = "lblShareParty"
+        Me.lblShareParty.Text = "الشريك:*"
+        '
+        'ctrShareParty
+        '
+        Me.ctrShareParty.Lookup = NorreNor.ctrUsersLookup.LookupEnum.Participant
+        Me.ctrShareParty.Location = New System.Drawing.Point(230, 45)
+        Me.ctrShareParty.Name = "ctrShareParty"
+        Me.ctrShareParty.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.ctrShareParty.Size = New System.Drawing.Size(165, 29)
+        Me.ctrShareParty.TabIndex = 51
+        '
+        'lblShareDividend
+        '
+        Me.lblShareDividend.AutoSize = True
+        Me.lblShareDividend.ForeColor = System.Drawing.Color.Black
+        Me.lblShareDividend.Location = New System.Drawing.Point(400, 85)
+        Me.lblShareDividend.Name = "lblShareDividend"
+        Me.lblShareDividend.Text = "حصة الأرباح:"
+        '
+        'txtShareDividend
+        '
+        Me.txtShareDividend.Location = New System.Drawing.Point(230, 80)
+        Me.txtShareDividend.Name = "txtShareDividend"
+        Me.txtShareDividend.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.txtShareDividend.Size = New System.Drawing.Size(165, 29)
+        Me.txtShareDividend.TabIndex = 52
+        '
+        'lblSharePIK
+        '
+        Me.lblSharePIK.AutoSize = True
+        Me.lblSharePIK.ForeColor = System.Drawing.Color.Black
+        Me.lblSharePIK.Location = New System.Drawing.Point(170, 85)
+        Me.lblSharePIK.Name = "lblSharePIK"
+        Me.lblSharePIK.Text = "الحصة العينية:"
+        '
+        'txtSharePIK
+        '
+        Me.txtSharePIK.Location = New System.Drawing.Point(10, 80)
+        Me.txtSharePIK.Name = "txtSharePIK"
+        Me.txtSharePIK.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.txtSharePIK.Size = New System.Drawing.Size(155, 29)
+        Me.txtSharePIK.TabIndex = 53
+        '
+        'btnAddShareHolder
+        '
+        Me.btnAddShareHolder.BaseColor = System.Drawing.Color.DodgerBlue
+        Me.btnAddShareHolder.Location = New System.Drawing.Point(355, 115)
+        Me.btnAddShareHolder.Name = "btnAddShareHolder"
+        Me.btnAddShareHolder.Size = New System.Drawing.Size(110, 28)
+        Me.btnAddShareHolder.TabIndex = 54
+        Me.btnAddShareHolder.Text = "إضافة"
+        '
+        'btnDeleteShareHolder
+        '
+        Me.btnDeleteShareHolder.BaseColor = System.Drawing.Color.DodgerBlue
+        Me.btnDeleteShareHolder.Location = New System.Drawing.Point(240, 115)
+        Me.btnDeleteShareHolder.Name = "btnDeleteShareHolder"
+        Me.btnDeleteShareHolder.Size = New System.Drawing.Size(110, 28)
+        Me.btnDeleteShareHolder.TabIndex = 55
+        Me.btnDeleteShareHolder.Text = "حذف"
+        '
+        'dgvShareHolders
+        '
+        Me.dgvShareHolders.AllowUserToAddRows = False
+        Me.dgvShareHolders.AllowUserToDeleteRows = False
+        Me.dgvShareHolders.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.dgvShareHolders.BackgroundColor = System.Drawing.Color.White
+        Me.dgvShareHolders.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colSharePartyName, Me.colShareDividend, Me.colSharePIK})
+        Me.dgvShareHolders.Location = New System.Drawing.Point(10, 150)
+        Me.dgvShareHolders.MultiSelect = False
+        Me.dgvShareHolders.Name = "dgvShareHolders"
+        Me.dgvShareHolders.ReadOnly = True
+        Me.dgvShareHolders.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.dgvShareHolders.RowHeadersVisible = False
+        Me.dgvShareHolders.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgvShareHolders.Size = New System.Drawing.Size(455, 140)
+        Me.dgvShareHolders.TabIndex = 56
+        '
+        'colSharePartyName
+        '
+        Me.colSharePartyName.DataPropertyName = "strPartyName"
+        Me.colSharePartyName.HeaderText = "الشريك"
+        Me.colSharePartyName.Name = "colSharePartyName"
+        Me.colSharePartyName.ReadOnly = True
+        '
+        'colShareDividend
+        '
+        Me.colShareDividend.DataPropertyName = "strShare_dividend"
+        Me.colShareDividend.HeaderText = "حصة الأرباح"
+        Me.colShareDividend.Name = "colShareDividend"
+        Me.colShareDividend.ReadOnly = True
+        '
+        'colSharePIK
+        '
+        Me.colSharePIK.DataPropertyName = "strShare_PIK"
+        Me.colSharePIK.HeaderText = "الحصة العينية"
+        Me.colSharePIK.Name = "colSharePIK"
+        Me.colSharePIK.ReadOnly = True
+        '
         'frmCompany
         '
-        Me.ClientSize = New System.Drawing.Size(950, 413)
+        Me.ClientSize = New System.Drawing.Size(950, 713)
         Me.Name = "frmCompany"
         Me.Text = "ملف الشركة"
         Me.Guna2Panel1.ResumeLayout(False)
@@ -435,4 +749,33 @@ Partial Class frmCompany
     Friend WithEvents txtCompanyAddress As NorreNor.ctrTextBox
     Friend WithEvents btnDeleteCompany As Guna.UI.WinForms.GunaButton
     Friend WithEvents CtrSaveCancle1 As NorreNor.ctrSaveCancle
+    Friend WithEvents grpManagers As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents lblMgtParty As System.Windows.Forms.Label
+    Friend WithEvents ctrMgtParty As NorreNor.ctrUsersLookup
+    Friend WithEvents lblMgtRole As System.Windows.Forms.Label
+    Friend WithEvents cboMgtRole As NorreNor.ctrComboBox
+    Friend WithEvents lblMgtStartDate As System.Windows.Forms.Label
+    Friend WithEvents dtpMgtStartDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblMgtEndDate As System.Windows.Forms.Label
+    Friend WithEvents dtpMgtEndDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents btnAddManager As Guna.UI.WinForms.GunaButton
+    Friend WithEvents btnDeleteManager As Guna.UI.WinForms.GunaButton
+    Friend WithEvents dgvManagers As NorreNor.ctrDataGridView
+    Friend WithEvents colMgtPartyName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMgtRoleName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMgtStartDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMgtEndDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents grpShareHolders As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents lblShareParty As System.Windows.Forms.Label
+    Friend WithEvents ctrShareParty As NorreNor.ctrUsersLookup
+    Friend WithEvents lblShareDividend As System.Windows.Forms.Label
+    Friend WithEvents txtShareDividend As NorreNor.ctrTextBox
+    Friend WithEvents lblSharePIK As System.Windows.Forms.Label
+    Friend WithEvents txtSharePIK As NorreNor.ctrTextBox
+    Friend WithEvents btnAddShareHolder As Guna.UI.WinForms.GunaButton
+    Friend WithEvents btnDeleteShareHolder As Guna.UI.WinForms.GunaButton
+    Friend WithEvents dgvShareHolders As NorreNor.ctrDataGridView
+    Friend WithEvents colSharePartyName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colShareDividend As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSharePIK As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

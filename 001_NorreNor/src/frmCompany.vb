@@ -5,13 +5,16 @@ Imports DAL
 ''' <summary>
 ''' A company's file: the company is a party (chosen with the party lookup); its type, activity, establishment,
 ''' status, creation date, numbers, capital and contacts are saved under the party's code (Company_Main), added
-''' the first time and updated after; delete removes the file with its lists.
+''' the first time and updated after, with its managers and shareholders (CompanyService.SaveContract); delete
+''' removes the file with its lists.
 ''' </summary>
 Partial Public Class frmCompany
     Inherits BaseForm
 
     Private objExecutionMethodData As ComapanyMainData
     Private blnCompanyExists As Boolean
+    Private lstManagers As SerializableList(Of CompanyMgtData)
+    Private lstShareHolders As SerializableList(Of CompanyShareData)
 
     ''' <summary>The company to open (its party code), as frmSearchCompany sends it; Nothing: choose one.</summary>
     Public Property intCompanyCode As Long?
@@ -26,6 +29,7 @@ Partial Public Class frmCompany
         cboCompanyTypeTwo.Fill()
         cboCompanyEstablish.Fill()
         cboCompanyStatus.Fill()
+        cboMgtRole.Fill()
         ClearForm()
         If intCompanyCode.HasValue Then
             ctrPartyName.intParticipantId = intCompanyCode
@@ -48,6 +52,16 @@ Partial Public Class frmCompany
             txt.Text = ""
         Next
         btnDeleteCompany.Enabled = False
+        lstManagers = New SerializableList(Of CompanyMgtData)
+        lstShareHolders = New SerializableList(Of CompanyShareData)
+        BindLists()
+    End Sub
+
+    Private Sub BindLists()
+        dgvManagers.AutoGenerateColumns = False
+        dgvManagers.DataSource = New SortableBindingList(Of CompanyMgtData)(lstManagers)
+        dgvShareHolders.AutoGenerateColumns = False
+        dgvShareHolders.DataSource = New SortableBindingList(Of CompanyShareData)(lstShareHolders)
     End Sub
 
     ''' <summary>Shows the chosen company's file, or empty fields for a company without one yet.</summary>
@@ -73,6 +87,9 @@ Partial Public Class frmCompany
         txtCompanyFax.Text = obj.strCompanyFax
         txtCompanyEmail.Text = obj.strCompanyEmail
         txtCompanyAddress.Text = obj.strCompanyAddress
+        lstManagers = If(CompanyCls.Sql_Company_MGT_GetByCompanyCode(CInt(obj.intCompanyCode.Value)), lstManagers)
+        lstShareHolders = If(CompanyCls.Sql_Company_Share_GetByCompanyCode(CInt(obj.intCompanyCode.Value)), lstShareHolders)
+        BindLists()
     End Sub
 
     ''' <summary>A combo on its "----" row sends Nothing.</summary>
@@ -115,6 +132,11 @@ Partial Public Class frmCompany
         End If
         FillDataObject(If(blnCompanyExists, "Update", "Add"))
         If CompanyCls.Sql_CompanyMain_Trans(objExecutionMethodData) <= 0 Then Exit Sub
+        ' The shareholders' first row carries the Delete of the old rows, so each row takes the company's code.
+        For Each objShare In lstShareHolders
+            objShare.intCompanyCode = ctrPartyName.intParticipantId
+        Next
+        CompanyService.SaveContract(CInt(ctrPartyName.intParticipantId.Value), 0, lstManagers, Nothing, lstShareHolders, Nothing, Nothing, Nothing)
         MessageShowCls.ShowStandard_Messeges(Dalvatra.SaveSucessfully, frmAlertSide.StatusEnum.Success)
         BindingData()
     End Sub
@@ -128,5 +150,38 @@ Partial Public Class frmCompany
         FillDataObject("Delete")
         CompanyCls.Sql_CompanyMain_Trans(objExecutionMethodData)
         ClearForm()
+    End Sub
+
+    Private Sub btnAddManager_Click(sender As Object, e As EventArgs) Handles btnAddManager.Click
+        If Not ctrMgtParty.intParticipantId.HasValue OrElse ctrMgtParty.txtUserFullName.Text.Trim = "" Then
+            MessageShowCls.ShowWarrning(Dalvatra.RequiredField)
+            Exit Sub
+        End If
+        lstManagers.Add(New CompanyMgtData With {.intMgtPartyCode = ctrMgtParty.intParticipantId, .strMgtPartyName = ctrMgtParty.txtUserFullName.Text,
+            .intMgtRoleCode = intChosen(cboMgtRole), .strMgtRoleName = If(intChosen(cboMgtRole).HasValue, cboMgtRole.SelectedText, ""),
+            .dtmMgtStartDate = dtpMgtStartDate.Value.Date, .dtmMgtEndDate = If(dtpMgtEndDate.Checked, dtpMgtEndDate.Value.Date, CType(Nothing, Date?))})
+        BindLists()
+    End Sub
+
+    Private Sub btnDeleteManager_Click(sender As Object, e As EventArgs) Handles btnDeleteManager.Click
+        If dgvManagers.CurrentRow Is Nothing Then Exit Sub
+        lstManagers.RemoveAt(dgvManagers.CurrentRow.Index)
+        BindLists()
+    End Sub
+
+    Private Sub btnAddShareHolder_Click(sender As Object, e As EventArgs) Handles btnAddShareHolder.Click
+        If Not ctrShareParty.intParticipantId.HasValue OrElse ctrShareParty.txtUserFullName.Text.Trim = "" Then
+            MessageShowCls.ShowWarrning(Dalvatra.RequiredField)
+            Exit Sub
+        End If
+        lstShareHolders.Add(New CompanyShareData With {.intPartyCode = ctrShareParty.intParticipantId, .strPartyName = ctrShareParty.txtUserFullName.Text,
+            .strShare_dividend = txtShareDividend.Text, .strShare_PIK = txtSharePIK.Text})
+        BindLists()
+    End Sub
+
+    Private Sub btnDeleteShareHolder_Click(sender As Object, e As EventArgs) Handles btnDeleteShareHolder.Click
+        If dgvShareHolders.CurrentRow Is Nothing Then Exit Sub
+        lstShareHolders.RemoveAt(dgvShareHolders.CurrentRow.Index)
+        BindLists()
     End Sub
 End Class
