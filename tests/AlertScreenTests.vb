@@ -1,5 +1,8 @@
 Imports System.Reflection
 Imports Common
+Imports Google.Apis.Auth.OAuth2
+Imports Google.Apis.Auth.OAuth2.Flows
+Imports Google.Apis.Auth.OAuth2.Responses
 Imports NorreNor
 Imports Xunit
 
@@ -287,4 +290,30 @@ Public Class AlertScreenTests
         Assert.All(search.lstCalenderData, Sub(c) Assert.Equal(3L, c.intTEMStatus.Value))
     End Sub
 
+    <Fact>
+    Public Sub ACalendarSyncFromTheAlertScreenWritesTheEventToTheStandIn()
+        ' What a finished sign-in from the Google menu leaves (GoogleUtli.LoginTogoogleAsync), with a token made here.
+        Dim user = TestDb.Unique("user")
+        Dim flow As New GoogleAuthorizationCodeFlow(New GoogleAuthorizationCodeFlow.Initializer With {.ClientSecrets = New ClientSecrets With {.ClientId = "test", .ClientSecret = "test"}})
+        GoogleUtli.My_GoogleProfileData = New GoogleProfileData With {.Email = user & "@example.com", .My_UserCredential = New UserCredential(flow, user, New TokenResponse With {.AccessToken = "test", .ExpiresInSeconds = 3600, .IssuedUtc = Date.UtcNow})}
+        Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "Google.Apis.Calendar.v3", user)
+        Try
+            Dim dash = TestDb.OpenMainWindow()
+            TestDb.Click(TestDb.Find(Of Control)(dash, "btn_DB_Calender"))
+            Dim sent = Date.Now
+            WhenShown(Of frmAllAlerts)(Sub(frm)
+                                            FillTask(frm, TestDb.Unique("Task"))
+                                            Save(frm)
+                                            TestDb.Click(TestDb.Find(Of Control)(frm, "btnSendToGoogle"))
+                                        End Sub)
+            ScheduleMenu(TestDb.Find(Of MySchdule)(dash, "MySchdule1"), "Add Task")
+
+            Dim ev = Assert.Single(Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of Google.Apis.Calendar.v3.Data.Event))(IO.File.ReadAllText(IO.Path.Combine(folder, "events-primary.json"))))
+            Assert.Equal("a New Hearing Reminder", ev.Summary)
+            Assert.InRange(ev.Start.DateTime.Value, sent.AddDays(4).AddHours(2), Date.Now.AddDays(4).AddHours(2))
+        Finally
+            GoogleUtli.My_GoogleProfileData = Nothing
+            If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
 End Class
