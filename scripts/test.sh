@@ -27,6 +27,16 @@ python3 scripts/smtp-sink.py 2525 "$NORRENOR_MAIL_DIR" &
 SMTP_PID=$!
 trap 'kill $SMTP_PID 2>/dev/null' EXIT
 
+# The office's file server (FTP), on NORRENOR_FTP_PORT with its files in NORRENOR_FTP_ROOT: Debian's pyftpdlib.
+/usr/bin/python3 -c 'import pyftpdlib' 2>/dev/null || {
+  apt-get update -qq
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq python3-pyftpdlib >/dev/null
+}
+export NORRENOR_FTP_PORT="${NORRENOR_FTP_PORT:-2121}" NORRENOR_FTP_ROOT="${NORRENOR_FTP_ROOT:-$ROOT/.run/ftp}"
+/usr/bin/python3 scripts/ftp-server.py &
+FTP_PID=$!
+trap 'kill $SMTP_PID $FTP_PID 2>/dev/null' EXIT
+
 PKGS=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')
 RUNNER="$PKGS/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 OUT="$ROOT/.run/test-results.xml"

@@ -108,6 +108,13 @@ Partial Public Class MajorDashBoard
             lbl_Home_Work.Text = lstDashBoard_General(0).intHome_Work
             lbl_Home_Clients.Text = lstDashBoard_General(0).intHome_Client
             lbl_Home_Files.Text = lstDashBoard_General(0).intHome_File
+            ' The files' stored total, as the home page's twin UC_Main keeps it for the files tabs' storage limit (UC_FTP_Folders).
+            Dim lstFilesSize As New SerializableList(Of DashBoardData_V2)
+            DAL.DashBoardCls.Sql_DashBoard_Get_Home_Summary_V2(intYear, intMonth, lstFilesSize, New SerializableList(Of DashBoardData_V2), GlobalCls.lstLoginInfo(0).intUserCode, 0, 0, 0, New SerializableList(Of DashBoardData_V2))
+            If lstFilesSize.Count > 0 Then
+                GlobalCls.Setting_dblTotalSizeSaved = lstFilesSize(0).lngHome_File_Size
+                GlobalCls.Setting_dblTotalSizeSaved_Desc = lstFilesSize(0).strtHome_File_Size
+            End If
 
             Me.lbl_Home_Cost_NotPaid.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(0).dbl_Cost_NotPaid)
             Me.lbl_Home_Cost_Paid.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(0).dbl_Cost_Paid)

@@ -145,10 +145,6 @@ Public Class ContractService
                 Next
             End If
 
-            If GlobalCls.objLicenseAndFearturs.FOnlineFTP = False Then
-                Dim utlFTP As New Util_FTP
-                utlFTP.FTP_Operations(lstFolderExcute)
-            End If
             ' When FOnlineFTP is False, the FTP result decides the commit. Otherwise the last SQL
             ' result decides it.
             If GlobalCls.objLicenseAndFearturs.FOnlineFTP = False Then

@@ -1,0 +1,164 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Common
+Imports DAL
+Imports NorreNor
+Imports Xunit
+
+''' <summary>
+''' A record's files on the office's file server (scripts/ftp-server.py, which scripts/test.sh starts on
+''' NORRENOR_FTP_PORT with its files in NORRENOR_FTP_ROOT): the licence features point the program at it, and the
+''' local copy of the files is App.config's LocalServerName/LocalServerAddress (.run/local).
+''' Files are chosen in the program's open-file dialog as a user does.
+''' </summary>
+Public Class FileScreenTests
+    Implements IDisposable
+
+    ''' <summary>The local copy of the files (App.config's LocalServerAddress).</summary>
+    Private Shared ReadOnly strLocal As String = Path.GetFullPath(Common.UtilCls.get_LocalServerAddress())
+    Private Shared ReadOnly strServerRoot As String = If(Environment.GetEnvironmentVariable("NORRENOR_FTP_ROOT"),
+        Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".run", "ftp")))
+
+    Public Sub New()
+        TestDb.UseTestDatabase()
+        TestDb.ShownMessages.Clear()
+        Dim objFeatures = GlobalCls.objLicenseAndFearturs
+        objFeatures.FTP_Address = "127.0.0.1"
+        objFeatures.FTP_Port = If(Environment.GetEnvironmentVariable("NORRENOR_FTP_PORT"), "2121")
+        objFeatures.FTP_UserName = If(Environment.GetEnvironmentVariable("NORRENOR_FTP_USER"), "norrenor")
+        objFeatures.FTP_Password = If(Environment.GetEnvironmentVariable("NORRENOR_FTP_PASSWORD"), "norrenor")
+        objFeatures.FOnlineFTP = 0
+        objFeatures.FStorageUnit = 2
+        objFeatures.FTpSizeLimitation = 1
+        objFeatures.myFolderName = "NorreNorFiles"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot frmMessageBox).ToList()
+            frm.Close()
+        Next
+        GlobalCls.IsOpenContracts = False
+        TestDb.UseTestDatabase()
+    End Sub
+
+    ''' <summary>Answers the next open-file dialog with strFile, as a user types its name and clicks Open.</summary>
+    Private Shared Sub ChooseFile(strFile As String)
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 Dim dlg = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "DialogForm")
+                                 If dlg Is Nothing Then Return
+                                 tmr.Dispose()
+                                 Dim all = Descendants(dlg).ToList()
+                                 all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = strFile
+                                 all.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                             End Sub
+        tmr.Start()
+    End Sub
+
+    Private Shared Iterator Function Descendants(ctrl As Control) As IEnumerable(Of Control)
+        For Each c As Control In ctrl.Controls
+            Yield c
+            For Each d In Descendants(c)
+                Yield d
+            Next
+        Next
+    End Function
+
+    ''' <summary>Clicks a menu item of the files' right-click menu.</summary>
+    Private Shared Sub ClickItem(item As ToolStripItem)
+        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function NodeOf(tree As TreeView, item As Object) As TreeNode
+        Return Descend(tree.Nodes).First(Function(n) n.Tag Is item)
+    End Function
+
+    Private Shared Iterator Function Descend(nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        For Each n As TreeNode In nodes
+            Yield n
+            For Each d In Descend(n.Nodes)
+                Yield d
+            Next
+        Next
+    End Function
+
+    ''' <summary>Makes a folder on the files tab: the menu's add-folder item, its name, the tab's save.</summary>
+    Private Shared Function AddFolder(files As UC_FTP_Folders, strName As String) As FTP_FolderData
+        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmAddFolder"))
+        TestDb.Member(Of Control)(files, "txtNoteType").Text = strName
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(files, "CtrSaveCancle1"), "btnSave"))
+        Return files.lstFTP_FolderData_To_Save.Single(Function(f) f.strFolderName = strName)
+    End Function
+
+    ''' <summary>Adds a file to a folder: the folder chosen in the tree, the menu's add-file item, the file chosen, the tab's save.</summary>
+    Private Shared Sub AddFile(files As UC_FTP_Folders, objFolder As FTP_FolderData, strFile As String)
+        Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
+        tree.SelectedNode = NodeOf(tree, objFolder)
+        ChooseFile(strFile)
+        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmAddFile"))
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(files, "CtrSaveCancle1"), "btnSave"))
+    End Sub
+
+    Private Shared Function NewFile(strName As String, intSize As Integer) As String
+        Dim strDir = Path.Combine(Path.GetTempPath(), TestDb.Unique("picked"))
+        Directory.CreateDirectory(strDir)
+        Dim strFile = Path.Combine(strDir, strName)
+        Dim bytes(intSize - 1) As Byte
+        Call New Random().NextBytes(bytes)
+        File.WriteAllBytes(strFile, bytes)
+        Return strFile
+    End Function
+
+    Private Shared Function OnServer(strPath As String) As String
+        Return Path.Combine(strServerRoot, strPath.TrimStart("/"c))
+    End Function
+
+    <Fact>
+    Public Sub FromTheMainWindowAWorksFileIsUploadedDownloadedTheSameAndDeleted()
+        Dim dash = TestDb.OpenMainWindow()
+        GlobalCls.IsOpenContracts = False
+        TestDb.Click(TestDb.Find(Of Control)(dash, "btn_Works_Work_Add"))
+        Dim frm = Application.OpenForms.OfType(Of frmContracts)().Single()
+        TestDb.Member(Of ctrComboBox)(frm, "cboContractType").SelectedValue = 1L
+        TestDb.Member(Of Control)(frm, "txtClocation").Text = TestDb.Unique("Files")
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        Dim intCode = CLng(TestDb.Member(Of Control)(frm, "lblContractNo").Text)
+
+        Dim files = TestDb.Member(Of UC_FTP_Folders)(frm, "UC_FTP_Folders1")
+        Dim strFolder = TestDb.Unique("Papers")
+        Dim strPicked = NewFile("contract.pdf", 5000)
+        AddFile(files, AddFolder(files, strFolder), strPicked)
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+
+        Dim strPath = "/NorreNorFiles/" & CInt(Globals.FilesTypeLocations.Contracts_Work) & "/" & intCode & "/" & strFolder & "/contract.pdf"
+        Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(OnServer(strPath)))
+
+        ' Opened where no local copy is kept (as on another desk): fetched from the server to the local folder.
+        File.Delete(strLocal & strPath)
+        OpenFile(files, "contract.pdf")
+        Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(strLocal & strPath))
+
+        ' Deleted from its folder (the program asks twice) and the work saved: gone from the server.
+        Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
+        tree.SelectedNode = Descend(tree.Nodes).First(Function(n) TypeOf n.Tag Is FTP_FileData)
+        TestDb.AnswerYes = True
+        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFile"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        Assert.False(File.Exists(OnServer(strPath)))
+        Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(intCode, Globals.FilesTypeLocations.Contracts_Work).Single().lst_FTP_Files)
+    End Sub
+
+    ''' <summary>Double-clicks a file in the tree. The program then opens the local copy with the desktop's program for it,
+    ''' which Mono under Xvfb has none of: that last step fails there.</summary>
+    Private Shared Sub OpenFile(files As UC_FTP_Folders, strName As String)
+        Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
+        Dim node = Descend(tree.Nodes).First(Function(n) TypeOf n.Tag Is FTP_FileData AndAlso CType(n.Tag, FTP_FileData).strFileName = strName)
+        Try
+            GetType(TreeView).GetMethod("OnNodeMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).
+                Invoke(tree, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 2, 0, 0)})
+        Catch ex As TargetInvocationException When TypeOf ex.InnerException Is System.ComponentModel.Win32Exception
+        End Try
+    End Sub
+End Class
