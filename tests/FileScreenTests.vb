@@ -150,6 +150,54 @@ Public Class FileScreenTests
         Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(intCode, Globals.FilesTypeLocations.Contracts_Work).Single().lst_FTP_Files)
     End Sub
 
+    ''' <summary>The case screen's files tab as frmCase sets it up on a case, on a window of its own.</summary>
+    Private Shared Function CaseFilesTab(objCase As CaseData) As UC_FTP_Folders
+        Dim frm As New Form
+        Dim files As New UC_FTP_Folders With {.Dock = DockStyle.Fill}
+        frm.Controls.Add(files)
+        frm.Show()
+        files.Initiate_UC_Folder_Files(Globals.FilesTypeLocations.CaseFilesForPreview)
+        files.enumFilesType = Globals.FilesTypeLocations.CaseFilesForPreview
+        files.Bind(CaseCls.Sql_FTP_Folder_GetByRelatedCode(objCase.intCaseCode, Globals.FilesTypeLocations.Case))
+        files.intRelatedCode = objCase.intCaseCode
+        Return files
+    End Function
+
+    ''' <summary>Saves the case with its files tab's folders, as frmCase saves it, and shows the folders read back.</summary>
+    Private Shared Sub SaveCase(objCase As CaseData, files As UC_FTP_Folders)
+        Dim lstFolders = files.lstFTP_FolderData_To_Save
+        objCase.intIsExit = 1
+        Assert.Equal(1L, CaseService.SaveCase(objCase, New SerializableList(Of CaseData) From {objCase}, New SerializableList(Of CaseData),
+            New SerializableList(Of CaseClassData), New SerializableList(Of PartyData), New SerializableList(Of NoteData), New SerializableList(Of JudgeData),
+            lstFolders, New SerializableList(Of CaseResultData), New SerializableList(Of Case_CustomField_Data)))
+        files.Bind(lstFolders)
+    End Sub
+
+    <Fact>
+    Public Sub ACasesFolderWithAFileIsMadeListedAndDeletedWithItsFilesFromTheServer()
+        TestDb.OpenMainWindow()
+        Dim objCase = CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = Date.Today.Year,
+            .dtmCaseDate = Date.Today, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single()
+        Dim files = CaseFilesTab(objCase)
+        Dim strFolder = TestDb.Unique("Hearings")
+        Dim strPicked = NewFile("minutes.docx", 3000)
+        AddFile(files, AddFolder(files, strFolder), strPicked)
+        SaveCase(objCase, files)
+
+        Dim strDir = OnServer("/NorreNorFiles/" & CInt(Globals.FilesTypeLocations.Case) & "/" & objCase.intCaseCode & "/" & strFolder)
+        Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(Path.Combine(strDir, "minutes.docx")))
+        Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
+        Assert.Equal({strFolder, "minutes.docx"}, Descend(tree.Nodes).Select(Function(n) n.Text))
+
+        tree.SelectedNode = tree.Nodes(0)
+        TestDb.AnswerYes = True
+        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFolder"))
+        SaveCase(objCase, files)
+        Assert.False(Directory.Exists(strDir))
+        Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(objCase.intCaseCode, Globals.FilesTypeLocations.Case))
+        Assert.Equal(0, tree.Nodes.Count)
+    End Sub
+
     ''' <summary>Double-clicks a file in the tree. The program then opens the local copy with the desktop's program for it,
     ''' which Mono under Xvfb has none of: that last step fails there.</summary>
     Private Shared Sub OpenFile(files As UC_FTP_Folders, strName As String)

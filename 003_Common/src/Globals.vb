@@ -225,7 +225,8 @@ Public Class Globals
         Voucher_Purchase_Payment = 14
         ' The names the callers use.
         COA = 15
-        CaseFilesForPreview = 16
+        ' The case screen's files tab: the case's own folders, which CaseService reads as Case.
+        CaseFilesForPreview = Cases
         General = 17
         Generalfin = 18
         InitiateValue = 19
