@@ -42,7 +42,7 @@ Public Class FileScreenTests
         TestDb.UseTestDatabase()
     End Sub
 
-    ''' <summary>Answers the next open-file dialog with strFile, as a user types its name and clicks Open.</summary>
+    ''' <summary>Answers the next open-file dialog with strFile, as a user types its name and clicks Open (Nothing: Cancel).</summary>
     Private Shared Sub ChooseFile(strFile As String)
         Dim tmr As New Timer With {.Interval = 50}
         AddHandler tmr.Tick, Sub()
@@ -50,8 +50,8 @@ Public Class FileScreenTests
                                  If dlg Is Nothing Then Return
                                  tmr.Dispose()
                                  Dim all = Descendants(dlg).ToList()
-                                 all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = strFile
-                                 all.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                 If strFile IsNot Nothing Then all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = strFile
+                                 all.OfType(Of Button)().First(Function(b) b.Text = If(strFile Is Nothing, "Cancel", "Open")).PerformClick()
                              End Sub
         tmr.Start()
     End Sub
@@ -196,6 +196,80 @@ Public Class FileScreenTests
         Assert.False(Directory.Exists(strDir))
         Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(objCase.intCaseCode, Globals.FilesTypeLocations.Case))
         Assert.Equal(0, tree.Nodes.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AFileNotChosenIsRefusedWithTheProgramsMessage()
+        TestDb.OpenMainWindow()
+        ' The case's files tab: the open-file dialog cancelled.
+        Dim objCase = CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = Date.Today.Year,
+            .dtmCaseDate = Date.Today, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single()
+        Dim files = CaseFilesTab(objCase)
+        Dim objFolder = AddFolder(files, TestDb.Unique("Empty"))
+        AddFile(files, objFolder, Nothing)
+        Assert.Equal(Dalvatra.RequiredField, TestDb.ShownMessages.Last())
+        Assert.Empty(objFolder.lst_FTP_Files)
+
+        ' A document without its folder (ctrCaseFiles, as frmGenFin sets it up).
+        Dim frm As New Form
+        Dim docs As New ctrCaseFiles With {.Dock = DockStyle.Fill}
+        frm.Controls.Add(docs)
+        frm.Show()
+        docs.InitiateCaseFiles(Globals.MajorFourmEnm.Money)
+        docs.enumFilesType = Globals.FilesTypeLocations.Generalfin
+        docs.intMyCaseID = objCase.intCaseCode
+        docs.Bind(New SerializableList(Of CaseFileData), New SerializableList(Of FolderData))
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(docs, "CtrEditDeleteAdd1"), "btnAdd"))
+        ChooseFile(NewFile("receipt.pdf", 100))
+        TestDb.Click(TestDb.Member(Of Control)(docs, "btnOpenFileToSave"))
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(docs, "CtrSaveCancle1"), "btnSave"))
+        Assert.Equal(Dalvatra.RequiredField_Folder, TestDb.ShownMessages.Last())
+        Assert.Empty(docs.lstCaseFileData_To_Save)
+    End Sub
+
+    <Fact>
+    Public Sub WithOnlineFilesOffAPartysFilesAreKeptInTheLocalFolderOnly()
+        GlobalCls.objLicenseAndFearturs.FOnlineFTP = 1
+        Dim strFirst = TestDb.Unique("Owner")
+        Dim objParty = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = strFirst, .strFamilyName = "Files",
+            .strAddress = "Amman", .intParticipantType = Globals.ParticipantType.Client, .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})(0)
+        Dim dash = TestDb.OpenMainWindow()
+        Dim strFolder = TestDb.Unique("Deeds")
+        Dim strPicked = NewFile("deed.pdf", 2000)
+        Dim strPath = "/NorreNorFiles/" & CInt(Globals.FilesTypeLocations.Party) & "/" & objParty.intParticipantCode & "/" & strFolder & "/deed.pdf"
+        Dim blnKept, blnOnServer, blnDeleted As Boolean
+        ' The parties' search finds the party; its files column opens its files, where a folder and a file are saved, then the file deleted.
+        TestDb.WhenShown(Of frmParticipants)(
+            Sub(frm)
+                If TestDb.Find(Of Control)(frm, "CtrEditDeleteAdd1").Enabled Then TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+                TestDb.Find(Of ctrComboBox)(frm, "cboParticipantType").SelectedValue = CLng(Globals.ParticipantType.Client)
+                TestDb.Find(Of Control)(frm, "txtFirstName").Text = strFirst
+                TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+                TestDb.WhenShown(Of frmPartyFiles)(
+                    Sub(pf)
+                        Dim files = TestDb.Member(Of UC_FTP_Folders)(pf, "UC_FTP_Folders1")
+                        AddFile(files, AddFolder(files, strFolder), strPicked)
+                        TestDb.Click(TestDb.Member(Of Control)(pf, "btn_DB_Upload"))
+                        blnKept = File.ReadAllBytes(strLocal & strPath).SequenceEqual(File.ReadAllBytes(strPicked))
+                        blnOnServer = File.Exists(OnServer(strPath))
+                        Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
+                        tree.SelectedNode = Descend(tree.Nodes).First(Function(n) TypeOf n.Tag Is FTP_FileData)
+                        TestDb.AnswerYes = True
+                        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFile"))
+                        TestDb.Click(TestDb.Member(Of Control)(pf, "btn_DB_Upload"))
+                        blnDeleted = Not File.Exists(strLocal & strPath)
+                    End Sub)
+                Dim grid = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
+                GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid,
+                    {New DataGridViewCellMouseEventArgs(grid.Columns("PFiles").Index, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+                TestDb.Rethrow()
+            End Sub)
+        TestDb.ClickModal(TestDb.Find(Of Control)(dash, "btn_Party_Search"))
+
+        Assert.True(blnKept)
+        Assert.False(blnOnServer)
+        Assert.True(blnDeleted)
+        Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(objParty.intParticipantCode, Globals.FilesTypeLocations.Party).Single().lst_FTP_Files)
     End Sub
 
     ''' <summary>Double-clicks a file in the tree. The program then opens the local copy with the desktop's program for it,

@@ -17,6 +17,10 @@ Public Class utlc_Files
         Select Case enmOpr
             Case Globals.FileOperations.SaveFolder
                 Directory.CreateDirectory(LocalPath(objFolder.strFolderPath))
+                ' A new folder comes with the files picked into it, as Util_FTP sends them with it.
+                For Each objNew As FTP_FileData In objFolder.lst_FTP_Files
+                    If objNew.strExistingFilePath <> "" Then Operations(Globals.FileOperations.SaveFile, objFolder, objNew)
+                Next
             Case Globals.FileOperations.SaveFile
                 Dim strTarget As String = LocalPath(objFile.strFilePath & "\" & objFile.strFileName)
                 Directory.CreateDirectory(Path.GetDirectoryName(strTarget))
