@@ -272,6 +272,41 @@ Public Class FileScreenTests
         Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(objParty.intParticipantCode, Globals.FilesTypeLocations.Party).Single().lst_FTP_Files)
     End Sub
 
+    <Fact>
+    Public Sub AnInvoicesFilesAreStoredAtOnceAndItsFolderDeletedFromTheServer()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim objParty = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
+            .strFamilyName = "Invoice", .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single()
+        Dim strFolder = TestDb.Unique("Receipts")
+        Dim strPicked = NewFile("receipt.png", 1500)
+        Dim strDir As String = Nothing
+        Dim blnStored, blnListed As Boolean
+        TestDb.WhenShown(Of frmVoucherMaster)(
+            Sub(frm)
+                GetType(ctrUsersLookup).GetMethod("CtrScreenOpener1_ShowDailogClosed", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(
+                    TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), {ctrScreenOpener.LookupEnum.Participant, objParty, New SerializableList(Of ParticipantData) From {objParty}})
+                TestDb.Click(TestDb.Member(Of Control)(frm, "btnCreateInvoice"))
+                Dim objInvoice As New VoucherMasteData With {.strVoucherNo = TestDb.Member(Of Control)(frm, "txtCInvoiceNo").Text}
+                VoucherCls.Sql_InvoicMaster_GetDetails(objInvoice, Nothing, Nothing)
+                TestDb.Member(Of Guna.UI2.WinForms.Guna2CircleButton)(frm, "btn_I_Files").Checked = True
+                Dim files = TestDb.Member(Of UC_FTP_Folders)(frm, "UC_FTP_Folders1")
+                AddFile(files, AddFolder(files, strFolder), strPicked)
+                strDir = OnServer("/NorreNorFiles/" & CInt(Globals.FilesTypeLocations.Vouchers_Sales) & "/" & objInvoice.intVoucherCode & "/" & strFolder)
+                blnStored = File.ReadAllBytes(Path.Combine(strDir, "receipt.png")).SequenceEqual(File.ReadAllBytes(strPicked))
+                blnListed = CaseCls.Sql_FTP_Folder_GetByRelatedCode(objInvoice.intVoucherCode, Globals.FilesTypeLocations.Vouchers_Sales).Single().lst_FTP_Files.Single().strFileName = "receipt.png"
+                Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
+                tree.SelectedNode = tree.Nodes(0)
+                TestDb.AnswerYes = True
+                ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFolder"))
+                Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(objInvoice.intVoucherCode, Globals.FilesTypeLocations.Vouchers_Sales))
+            End Sub)
+        TestDb.Member(Of ToolStripMenuItem)(dash, "tsmAdd_INV").PerformClick()
+        TestDb.Rethrow()
+        Assert.True(blnStored)
+        Assert.True(blnListed)
+        Assert.False(Directory.Exists(strDir))
+    End Sub
+
     ''' <summary>Double-clicks a file in the tree. The program then opens the local copy with the desktop's program for it,
     ''' which Mono under Xvfb has none of: that last step fails there.</summary>
     Private Shared Sub OpenFile(files As UC_FTP_Folders, strName As String)

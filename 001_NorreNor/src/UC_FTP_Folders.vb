@@ -887,6 +887,7 @@ Public Class UC_FTP_Folders
                 If AddExecutionMethod() = True Then
 
                     RaiseEvent btnMustSave(True)
+                    SaveDirectly()
 
                     RaiseEvent evHideParentSaveButton(False)
 
@@ -899,6 +900,7 @@ Public Class UC_FTP_Folders
 
                 If AddExecutionMethod_File() = True Then
                     RaiseEvent btnMustSave(True)
+                    SaveDirectly()
                     RaiseEvent evHideParentSaveButton(False)
 
 
@@ -1118,6 +1120,7 @@ Public Class UC_FTP_Folders
             Me.objEnumSelectedOperation = Common.Globals.LookUpOperationEnm.DeleteFiles
             Me.DeleteExecutedMethod_File()
             RaiseEvent btnMustSave(True)
+            SaveDirectly()
             RaiseEvent evHideParentSaveButton(False)
 
         End If
@@ -1131,7 +1134,34 @@ Public Class UC_FTP_Folders
             Me.objEnumSelectedOperation = Common.Globals.LookUpOperationEnm.Delete
             Me.DeleteExecutedMethod()
             RaiseEvent btnMustSave(True)
+            SaveDirectly()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Where the screen keeps no save of its own for its files (Save_Upload_Directly, the vouchers' files tabs), each
+    ''' change is stored at once: rows, local copy and server through FileFolderServices in one transaction; then the
+    ''' folders are read back.
+    ''' </summary>
+    Private Sub SaveDirectly()
+        If Not Save_Upload_Directly Then Exit Sub
+        Dim conn As New SqlClient.SqlConnection(GlobalCls.objLicenseAndFearturs.ConnString)
+        Try
+            conn.Open()
+            Dim tran As SqlClient.SqlTransaction = conn.BeginTransaction()
+            Dim cmd As New SqlClient.SqlCommand With {.Connection = conn, .Transaction = tran}
+            If DAL.FileFolderServices.Files_Opeartions(intRelatedCode, lstFTP_FolderData_To_Save, conn, cmd, tran) Then
+                tran.Commit()
+                Bind(DAL.CaseCls.Sql_FTP_Folder_GetByRelatedCode(intRelatedCode, enumFilesType))
+                RaiseEvent btnMustSave(False)
+            Else
+                MessageShowCls.ShowError(Dalvatra.ErrorMsg)
+            End If
+        Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
+        Finally
+            conn.Close()
+        End Try
     End Sub
 
     Private Sub tsmAddFile_Click(sender As System.Object, e As System.EventArgs) Handles tsmAddFile.Click

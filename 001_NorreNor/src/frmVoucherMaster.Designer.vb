@@ -312,6 +312,7 @@ Partial Class frmVoucherMaster
         '
         Me.UC_FTP_Folders1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UC_FTP_Folders1.Name = "UC_FTP_Folders1"
+        Me.UC_FTP_Folders1.Save_Upload_Directly = True
         Me.UC_FTP_Folders1.TabIndex = 0
         '
         'pnl_inv_top
