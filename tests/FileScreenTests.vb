@@ -129,8 +129,16 @@ Public Class FileScreenTests
         Dim files = TestDb.Member(Of UC_FTP_Folders)(frm, "UC_FTP_Folders1")
         Dim strFolder = TestDb.Unique("Papers")
         Dim strPicked = NewFile("contract.pdf", 5000)
-        AddFile(files, AddFolder(files, strFolder), strPicked)
-        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        Dim btnSave = TestDb.Member(Of Control)(frm, "btnSave")
+        ' The work's save button waits while a folder is being named; then the work must be saved.
+        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmAddFolder"))
+        Assert.False(btnSave.Enabled)
+        TestDb.Member(Of Control)(files, "txtNoteType").Text = strFolder
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(files, "CtrSaveCancle1"), "btnSave"))
+        Assert.True(btnSave.Enabled AndAlso files.MustSave_Lbl_Msgs)
+        AddFile(files, files.lstFTP_FolderData_To_Save.Single(), strPicked)
+        TestDb.Click(btnSave)
+        Assert.False(files.MustSave_Lbl_Msgs)
 
         Dim strPath = "/NorreNorFiles/" & CInt(Globals.FilesTypeLocations.Contracts_Work) & "/" & intCode & "/" & strFolder & "/contract.pdf"
         Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(OnServer(strPath)))
