@@ -315,6 +315,54 @@ Public Class FileScreenTests
         Assert.False(Directory.Exists(strDir))
     End Sub
 
+    <Fact>
+    Public Sub ADocumentOfAFolderIsStoredOpenedFromTheServerAndDeletedWithItsFolder()
+        TestDb.OpenMainWindow()
+        ' ctrCaseFiles as frmGenFin sets it up for a party's money files.
+        Dim frm As New Form
+        Dim docs As New ctrCaseFiles With {.Dock = DockStyle.Fill}
+        frm.Controls.Add(docs)
+        frm.Show()
+        docs.InitiateCaseFiles(Globals.MajorFourmEnm.Money)
+        docs.enumFilesType = Globals.FilesTypeLocations.Generalfin
+        docs.intMyCaseID = 1
+        docs.Bind(New SerializableList(Of CaseFileData), New SerializableList(Of FolderData))
+        Dim folders = TestDb.Member(Of CtrFolders)(docs, "CtrFolders1")
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(folders, "CtrEditDeleteAddFolder"), "btnAdd"))
+        Dim strFolder = TestDb.Unique("Fees")
+        TestDb.Member(Of Control)(folders, "txtFolderName").Text = strFolder
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(folders, "CtrSaveCancleFolder"), "btnSave"))
+        Dim folderGrid = TestDb.Member(Of DataGridView)(folders, "dgvExecutionMethodFolder")
+        folderGrid.Rows(0).Selected = True
+        TestDb.Click(TestDb.Member(Of Control)(folders, "btnSelectFolder"))
+
+        Dim strPicked = NewFile("receipt.pdf", 4000)
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(docs, "CtrEditDeleteAdd1"), "btnAdd"))
+        ChooseFile(strPicked)
+        TestDb.Click(TestDb.Member(Of Control)(docs, "btnOpenFileToSave"))
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(docs, "CtrSaveCancle1"), "btnSave"))
+        Dim strPath = docs.lstCaseFileData_To_Save.Single().strFilePath
+        Assert.EndsWith("/" & strFolder & "/receipt.pdf", strPath)
+        Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(OnServer(strPath)))
+
+        ' Opened where no local copy is kept: fetched from the server (MyFtpClass), then opened.
+        Dim strLocalCopy = Path.GetFullPath(Common.UtilCls.get_LocalserverName()) & strPath
+        File.Delete(strLocalCopy)
+        Dim grid = TestDb.Member(Of DataGridView)(docs, "dgvExecutionMethod")
+        grid.Rows(0).Selected = True
+        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid,
+            {New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
+        Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(strLocalCopy))
+
+        ' The folder deleted: its document goes from the local folder and the server.
+        folderGrid.Rows(0).Selected = True
+        TestDb.AnswerYes = True
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(folders, "CtrEditDeleteAddFolder"), "btnDelete"))
+        Assert.Empty(docs.lstCaseFileData_To_Save)
+        Assert.False(File.Exists(OnServer(strPath)))
+        Assert.False(File.Exists(strLocalCopy))
+    End Sub
+
     ''' <summary>Double-clicks a file in the tree. The program then opens the local copy with the desktop's program for it,
     ''' which Mono under Xvfb has none of: that last step fails there.</summary>
     Private Shared Sub OpenFile(files As UC_FTP_Folders, strName As String)

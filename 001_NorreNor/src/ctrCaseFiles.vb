@@ -220,6 +220,7 @@ Public Class ctrCaseFiles
         Try
             FillDataObject(Globals.LookUpOperationEnm.Add)
             If validateAllControls() Then
+                StoreFile(objExecutionMethodData)
                 lstCaseFileData.Add(objExecutionMethodData)
                 FilesListManagement("Add", objExecutionMethodData, objExecutionMethodData)
                 blnSucessOperation = True
@@ -381,6 +382,7 @@ Public Class ctrCaseFiles
                     ' The entry is already gone from both lists before this runs, so a failure
                     ' here is only logged. File.Delete raises no error for a missing file.
                     System.IO.File.Delete(Common.UtilCls.get_LocalserverName() & objExecutionMethodData.strFilePath)
+                    RemoveFromServer(objExecutionMethodData)
 
 
                     CtrEditDeleteAdd1.blnShowAsynchronousImage(False, True)
@@ -775,6 +777,8 @@ Public Class ctrCaseFiles
             If lst(index).strFolderDesc = strSubFolderName Then
                 lstCaseFileData.Remove(lst(index))
                 FilesListManagement("Delete", lst(index), objExecutionMethodData)
+                System.IO.File.Delete(Common.UtilCls.get_LocalserverName() & lst(index).strFilePath)
+                RemoveFromServer(lst(index))
             End If
         Next
         EnableDisableTabs(False)
@@ -799,6 +803,27 @@ Public Class ctrCaseFiles
             End If
         Next
 
+    End Sub
+
+    ''' <summary>
+    ''' The picked file is kept at once, as a deleted one is removed at once: its local copy (LocalserverName and its
+    ''' path, where the double-click opens it) and, with online files, the file server's copy through MyFtpClass.
+    ''' </summary>
+    Private Sub StoreFile(ByVal objFile As CaseFileData)
+        Dim strLocal As String = (Common.UtilCls.get_LocalserverName() & objFile.strFilePath).Replace("/", "\")
+        System.IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(strLocal))
+        System.IO.File.Copy(objFile.strFileLocalPath, strLocal, True)
+        If GlobalCls.objLicenseAndFearturs.FOnlineFTP = 0 Then
+            Dim ftp As New MyFtpClass
+            If ftp.Connect() Then ftp.UploadFileAsync(objFile.strFileLocalPath, objFile.strFilePath, ftp.ConnFtpClient).Wait()
+        End If
+    End Sub
+
+    Private Sub RemoveFromServer(ByVal objFile As CaseFileData)
+        If GlobalCls.objLicenseAndFearturs.FOnlineFTP = 0 Then
+            Dim ftp As New MyFtpClass
+            If ftp.Connect() Then ftp.DeleteFileAsync(objFile.strFilePath, ftp.ConnFtpClient).Wait()
+        End If
     End Sub
 
     Private Sub EnableDisableTabs(ibool As Boolean)

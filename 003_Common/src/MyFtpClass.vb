@@ -45,7 +45,9 @@ Public Class MyFtpClass
     End Function
 
     Public Function DeleteFileAsync(ByVal strPath As String, ByVal client As FtpClient) As Task
-        Return Task.Run(Sub() client.DeleteFile(strPath))
+        Return Task.Run(Sub()
+                            If client.FileExists(strPath) Then client.DeleteFile(strPath)
+                        End Sub)
     End Function
 
     ''' <summary>
