@@ -43,7 +43,8 @@ Public Class Util_FTP
                                 If objFile.enmItemStatus = BaseData.ItemStatusEnm.Added Then
                                     UploadFile(objFile)
                                 ElseIf objFile.enmItemStatus = BaseData.ItemStatusEnm.Deleted Then
-                                    objClient.DeleteFile(objFile.strFilePath & "/" & objFile.strFileName)
+                                    ' The callers queue an updated folder once for each changed file, so a file may be gone already.
+                                    If objClient.FileExists(objFile.strFilePath & "/" & objFile.strFileName) Then objClient.DeleteFile(objFile.strFilePath & "/" & objFile.strFileName)
                                 End If
                             Next
                         End If
