@@ -27,23 +27,55 @@ python3 scripts/smtp-sink.py 2525 "$NORRENOR_MAIL_DIR" &
 SMTP_PID=$!
 trap 'kill $SMTP_PID 2>/dev/null' EXIT
 
+# The office's file server (FTP), on NORRENOR_FTP_PORT with its files in NORRENOR_FTP_ROOT: Debian's pyftpdlib.
+/usr/bin/python3 -c 'import pyftpdlib' 2>/dev/null || {
+  apt-get update -qq
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq python3-pyftpdlib >/dev/null
+}
+export NORRENOR_FTP_PORT="${NORRENOR_FTP_PORT:-2121}" NORRENOR_FTP_ROOT="${NORRENOR_FTP_ROOT:-$ROOT/.run/ftp}"
+/usr/bin/python3 scripts/ftp-server.py &
+FTP_PID=$!
+trap 'kill $SMTP_PID $FTP_PID 2>/dev/null' EXIT
+
 PKGS=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')
 RUNNER="$PKGS/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-OUT="$ROOT/.run/test-results.xml"
 mkdir -p "$ROOT/.run"
+rm -f "$ROOT"/.run/test-results*.xml
+# libgdiplus may abort the whole process natively (a double free in its font code, while the finalizer thread
+# deletes fonts): each test class runs in a process of its own, and a class whose process died before it wrote
+# its results (not one whose tests failed) runs again, twice at most. Arguments, if any, go to one run instead.
+run() { xvfb-run -a -s "-screen 0 1600x1000x24" mono "$RUNNER" tests/bin/Debug/net48/Tests.dll -parallel none -noshadow "$@"; }
 set +e
-xvfb-run -a -s "-screen 0 1600x1000x24" mono "$RUNNER" tests/bin/Debug/net48/Tests.dll -parallel none -noshadow -xml "$OUT" "$@"
-rc=$?
-set -e
-python3 - "$OUT" <<'PY'
+if [ $# -gt 0 ]; then
+  run -xml "$ROOT/.run/test-results.xml" "$@"
+  rc=$?
+else
+  rc=0
+  for cls in $(grep -l "<Fact>" tests/*.vb | xargs sed -n 's/^Public Class \([A-Za-z0-9_]*\).*/\1/p'); do
+    out="$ROOT/.run/test-results-$cls.xml"
+    for try in 1 2 3; do
+      run -class "Tests.$cls" -xml "$out"
+      r=$?
+      [ -s "$out" ] && break
+      echo "test.sh: the run of $cls ended without its results (exit $r)" >&2
+    done
+    [ -s "$out" ] || rc=1
+  done
+fi
+python3 - "$ROOT"/.run/test-results*.xml <<'PY'
 import sys, xml.etree.ElementTree as ET
-try:
-    r = ET.parse(sys.argv[1]).getroot()
-except Exception:
-    sys.exit(0)
-p = sum(int(a.get('passed', 0)) for a in r.iter('assembly'))
-f = sum(int(a.get('failed', 0)) + int(a.get('errors', 0)) for a in r.iter('assembly'))
-s = sum(int(a.get('skipped', 0)) for a in r.iter('assembly'))
+p = f = s = 0
+for name in sys.argv[1:]:
+    try:
+        r = ET.parse(name).getroot()
+    except Exception:
+        continue
+    p += sum(int(a.get('passed', 0)) for a in r.iter('assembly'))
+    f += sum(int(a.get('failed', 0)) + int(a.get('errors', 0)) for a in r.iter('assembly'))
+    s += sum(int(a.get('skipped', 0)) for a in r.iter('assembly'))
 print(f"{p} passed, {f} failed, {s} skipped")
+sys.exit(1 if f else 0)
 PY
+[ $? -eq 0 ] || rc=1
+set -e
 exit $rc

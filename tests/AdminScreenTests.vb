@@ -145,7 +145,7 @@ Public Class AdminScreenTests
                        Return Assert.Single(Application.OpenForms.OfType(Of frmConnChanger)())
                    End Function
         Dim frm = open()
-        Assert.Equal(".run/files", Ctl(Of Control)(frm, "txtLocalServerAddress").Text)
+        Assert.Equal(".run/local", Ctl(Of Control)(frm, "txtLocalServerAddress").Text)
         Assert.Equal(TestDb.ConnString, Ctl(Of Control)(frm, "txtConn").Text)
         Dim folder = TestDb.Unique("folder"), server = TestDb.Unique("server"), conn = TestDb.ConnString & ";Application Name=" & TestDb.Unique("app")
         Ctl(Of Control)(frm, "txtFolderName").Text = folder

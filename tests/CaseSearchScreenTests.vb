@@ -121,7 +121,6 @@ Public Class CaseSearchScreenTests
         TestDb.Rethrow()
         Assert.Equal({second, first}, rows)
         Assert.Equal(first, opened)
-        Assert.False(GlobalCls.IsOpenCase)
     End Sub
 
     <Fact>

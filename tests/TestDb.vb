@@ -36,6 +36,9 @@ Public Module TestDb
     Public Property AnswerYes As Boolean
 
     Public Sub UseTestDatabase()
+        ' The earlier tests' fonts are finalized here, not beside this test's screens (libgdiplus's font code races).
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         AnswerMessageBoxes()
         AnswerYes = False
         failure = Nothing
