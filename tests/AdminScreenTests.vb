@@ -172,4 +172,22 @@ Public Class AdminScreenTests
             Sub(v) Assert.Equal(File.ReadAllText(strVersionFile).Trim(), Ctl(Of RichTextBox)(v, "RichTextBox1").Text.Trim()))
         TestDb.ClickModal(Ctl(Of Control)(frm, "PictureBox1"))
     End Sub
+
+    <Fact>
+    Public Sub HelpButtonOfTheClientMoneyReportOpensTheHelpScreenWhoseExitClosesIt()
+        Dim dash = TestDb.OpenMainWindow()
+        TestDb.WhenShown(Of frmClientMoneyReports)(
+            Sub(rpt)
+                Dim help As frmHelpFiles = Nothing
+                TestDb.WhenShown(Of frmHelpFiles)(
+                    Sub(hlp)
+                        help = hlp
+                        TestDb.Click(Ctl(Of Control)(Ctl(Of Control)(hlp, "CtrExitHelp1"), "btnExit"))
+                        Assert.False(hlp.Visible)
+                    End Sub)
+                TestDb.ClickModal(Ctl(Of Control)(Ctl(Of Control)(rpt, "CtrExitHelp1"), "btnHelp"))
+                Assert.NotNull(Ctl(Of WebBrowser)(help, "wbHelps"))
+            End Sub)
+        TestDb.ClickModal(Ctl(Of Control)(dash, "btnClientMoneyReport"))
+    End Sub
 End Class

@@ -320,8 +320,9 @@ Public Class frmCaseFin
 
     End Sub
 
-    Private Sub CtrExitHelp1_btnHelpClick(ByVal sender As Object, ByVal e As System.EventArgs)
-
+    Private Sub CtrExitHelp1_btnHelpClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CtrExitHelp1.btnHelpClick
+        Dim HelpForm As New frmHelpFiles
+        HelpForm.ShowDialog()
     End Sub
 
     Private Sub Panel2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel2.Paint

@@ -193,7 +193,9 @@ Public Class frmClientMoneyReports
         blnCheckIfExecutionMethodExist()
     End Sub
 
-    Private Sub CtrExitHelp1_btnHelpClick(sender As Object, e As EventArgs)
+    Private Sub CtrExitHelp1_btnHelpClick(sender As Object, e As EventArgs) Handles CtrExitHelp1.btnHelpClick
+        Dim HelpForm As New frmHelpFiles
+        HelpForm.ShowDialog()
     End Sub
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
         Try
