@@ -75,7 +75,8 @@ Partial Public Class MajorDashBoard
     ''' <summary>
     ''' Fills the money page as its twin UC_Income does, from the fees summary (_DashBoard_Money) of the
     ''' chosen year (0: all years) and fee type (none chosen: every type): the labels from the totals row
-    ''' (row 0), the running totals by month or year, and the parties with the most not paid.
+    ''' (row 0), the running totals by month or year, the parties with the most not paid, and the
+    ''' sales invoices' summary tiles.
     ''' </summary>
     Private Sub FilldataMoney()
         Dim intYear As Integer = If(cboDashBoard_Money_Yers.SelectedValue, 0)
@@ -92,6 +93,18 @@ Partial Public Class MajorDashBoard
         Next
         ResetChart(CC_Money_Cum)
         ResetChart(CC_Money_OverDue)
+        ' The summary tiles (CtrMoneySummary) of the sales invoices by year, or by month of the chosen year, as UC_Income's.
+        Dim lstMoney_Summary As New SerializableList(Of DashBoardData_V2)
+        DAL.DashBoardCls.Sql_DashBoard_Get_Income_Summary_V2(intYear, If(intYear = 0, "All", "ThisYear"), 2, lstMoney_Summary, New SerializableList(Of VoucherMasterPaymentData),
+                                                            New SerializableList(Of VoucherMasteData), New SerializableList(Of DashBoardData_V2), 0, 0)
+        ClearControls_From_Flow(FLP_Money_Summary)
+        lblMoney_Header_Summary.Text = If(intYear = 0, "ملخص السنوات  الماضية", "ملخص  لعام " & intYear)
+        For i As Integer = 0 To lstMoney_Summary.Count - 1
+            Dim ctr As New CtrMoneySummary With {.Isyearly = If(intYear = 0, enmIsYealyData.Yes, enmIsYealyData.No), .ThisYear = intYear,
+                .IsFirstRow = i, .IsNegativGood = enmIsNegativeValueGood.No, .objDBData = lstMoney_Summary(i)}
+            ctr.FillControlData()
+            FLP_Money_Summary.Controls.Add(ctr)
+        Next
         If lstDashBoard_General.Count = 0 Then Exit Sub
 
         lbl_Money_Total.Text = ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal)

@@ -1,0 +1,46 @@
+Imports Common
+Imports DAL
+Imports NorreNor
+Imports Xunit
+
+''' <summary>
+''' The main window's money page shows a summary tile (CtrMoneySummary) a month of the year chosen, as UC_Income's
+''' money summary does: the sales invoices of the month, their count and total. The invoice goes into a year no other
+''' test writes (2400..2899).
+''' </summary>
+Public Class MoneySummaryScreenTests
+    Implements IDisposable
+
+    Public Sub New()
+        TestDb.UseTestDatabase()
+        TestDb.ShownMessages.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In Application.OpenForms.OfType(Of MajorDashBoard)().ToList()
+            frm.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TheMoneyPagesYearShowsTheSalesInvoicesOfEachMonthInItsSummaryTiles()
+        Dim y = New Random().Next(2400, 2900)
+        Assert.Single(VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = TestDb.Unique("MS"),
+            .intVoucherType = Globals.VoucherTypes.SaleInvoice, .dtmVoucherDate = New Date(y, 5, 10), .dblAmountBTD = 123,
+            .dblAmountATD = 123, .intCreatedBy = 1, .intLastUpdatedBy = 1}))
+        Dim dash = TestDb.OpenMainWindow()
+
+        ' The year chosen, the money page button loads it (the year combo alone reloads only with a fee type chosen).
+        TestDb.Member(Of ctrComboBox)(dash, "cboDashBoard_Money_Yers").SelectedValue = CLng(y)
+        TestDb.Click(TestDb.Member(Of Control)(dash, "btn_DB_Money"))
+
+        Dim tiles = TestDb.Member(Of FlowLayoutPanel)(dash, "FLP_Money_Summary").Controls.OfType(Of CtrMoneySummary)().ToList()
+        Assert.Equal(12, tiles.Count)
+        Dim may = tiles(4)
+        Assert.Equal({CStr(y), "1", CStr(Globals.ConvertMoney_By_Culture(123))},
+                     {"lblYear", "lblCount", "lblValue"}.Select(Function(n) TestDb.Member(Of Control)(may, n).Text))
+        Assert.Equal("0", TestDb.Member(Of Control)(tiles(3), "lblCount").Text)
+        Assert.Contains(CStr(y), TestDb.Member(Of Control)(dash, "lblMoney_Header_Summary").Text)
+    End Sub
+
+End Class
