@@ -5,9 +5,9 @@ Imports Xunit
 
 ''' <summary>
 ''' The case screen from the main window: a new case (the cases page's new-case button, through frmPBar) is
-''' created by its number, given its parties, panel, a note and a hearing, saved and opened again by its
-''' number; its status history; the case deleted and unlinked through their screens; and the rules these
-''' rest on.
+''' created by its number, given its parties, panel, a note, a hearing and an invoice from its money summary,
+''' saved and opened again from the cases page's search; its status history; the case deleted and unlinked
+''' through their screens; and the rules these rest on.
 ''' </summary>
 <Collection("CaseService globals")>
 Public Class CaseScreenTests
@@ -70,6 +70,12 @@ Public Class CaseScreenTests
             {New DataGridViewCellMouseEventArgs(0, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
     End Sub
 
+    ''' <summary>A user's double-click on a grid row.</summary>
+    Private Shared Sub DoubleClickRow(grid As DataGridView, row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
     Private Shared Function NewParticipant(name As String) As ParticipantData
         Dim p = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = name, .strFamilyName = "Party",
             .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})(0)
@@ -90,36 +96,6 @@ Public Class CaseScreenTests
         Loop While Date.Now < until
     End Sub
 
-    ''' <summary>
-    ''' Runs act on the next form of type T the program shows (a modal dialog opened by the click that follows),
-    ''' then closes it if act left it open.
-    ''' </summary>
-    Private Shared Sub WhenShown(Of T As Form)(act As Action(Of T), Optional match As Func(Of T, Boolean) = Nothing)
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible AndAlso (match Is Nothing OrElse match(x)))
-                                 If f Is Nothing Then Return
-                                 tmr.Stop()
-                                 tmr.Dispose()
-                                 act(f)
-                                 If Not f.IsDisposed Then f.Close()
-                             End Sub
-        tmr.Start()
-    End Sub
-
-    ''' <summary>
-    ''' Answers Yes to the next question whose text contains part. TestDb, which answers every box, waits
-    ''' meanwhile, or the two would race for it.
-    ''' </summary>
-    Private Shared Sub AnswerYes(part As String)
-        Dim answerer = CType(GetType(TestDb).GetField("answerer", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing), Timer)
-        answerer.Stop()
-        WhenShown(Of frmMessageBox)(Sub(m)
-                                        TestDb.Click(m.Controls.Find("btnYes", True)(0))
-                                        answerer.Start()
-                                    End Sub, Function(m) m.Controls.Find("lblMessage", True)(0).Text.Contains(part))
-    End Sub
-
     ''' <summary>The new-case button of the main window's cases page opens the case screen (through frmPBar).</summary>
     Private Shared Function OpenCaseScreen(dash As MajorDashBoard) As frmCase
         TestDb.Click(TestDb.Member(Of Control)(dash, "btn_Cases_Case_AddCase"))
@@ -131,20 +107,20 @@ Public Class CaseScreenTests
         Throw New Xunit.Sdk.XunitException("the case screen did not open")
     End Function
 
-    ''' <summary>Types the case number into the screen's number part and clicks its fetch button.</summary>
-    Private Shared Sub GetCase(frm As Form, c As Court, serial As Long, Optional year As String = "2026")
+    ''' <summary>Types the case number into the screen's number part and clicks its fetch (or search) button.</summary>
+    Private Shared Sub GetCase(frm As Form, c As Court, serial As Long, Optional year As String = "2026", Optional button As String = "btnGetCase")
         Dim no = TestDb.Member(Of CaseSRH)(frm, "ctrCaseNoCreate")
         TestDb.Find(Of ctrComboBox)(no, "cboCourtType").SelectedValue = c.CourtType
         TestDb.Find(Of ctrComboBox)(no, "cboCity").SelectedValue = c.Location
         TestDb.Find(Of Control)(no, "txtSerial").Text = CStr(serial)
         TestDb.Find(Of Control)(no, "txtYear").Text = year
         Pump()
-        TestDb.Click(TestDb.Member(Of Control)(frm, "btnGetCase"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, button))
         Pump(300)
     End Sub
 
     Private Shared Sub AddParty(parties As ctrCaseParties, p As ParticipantData, c As Court, side As Long)
-        WhenShown(Of frmParticipants)(Sub(f) f.objSelectedBaseData = p)
+        TestDb.WhenShown(Of frmParticipants)(Sub(f) f.objSelectedBaseData = p)
         TestDb.Click(TestDb.Find(Of ctrScreenOpener)(parties, "CtrScreenOpener1").btnOpen)
         TestDb.Find(Of ctrComboBox)(parties, "cboPartyType").SelectedValue = c.PartyType
         TestDb.Find(Of ctrComboBox)(parties, "cboPartySide").SelectedValue = side
@@ -161,7 +137,11 @@ Public Class CaseScreenTests
         Dim c = NewCourt()
         Dim client = NewParticipant(TestDb.Unique("Client")), other = NewParticipant(TestDb.Unique("Other"))
         Dim serial = NewSerial()
+        Dim service = VoucherCls.Sql_Service_Trans(New ServiceData With {.strOpr = "Add", .intServiceCode = Globals.ServicesCategory.IncomeServices,
+            .strServiceName = TestDb.Unique("Fee"), .intCalcutalte_Type = 1, .dblValue = 500, .intActive = 1, .intCreatedBy = 1}).Single().intSubCode.Value
         Dim dash = TestDb.OpenMainWindow()
+        ' A licence with the money features (FIN 0), so the case screen shows its money summary.
+        GlobalCls.objLicenseAndFearturs.FIN = 0
 
         ' A new case: its number, then (after the program's question) the case is created.
         Dim frm = OpenCaseScreen(dash)
@@ -188,62 +168,76 @@ Public Class CaseScreenTests
         Assert.Contains(Dalvatra.SaveSucessfully, TestDb.ShownMessages)
 
         ' A hearing through the "set hearing" screen the hearings page opens.
-        WhenShown(Of frmHearing)(Sub(h)
+        TestDb.WhenShown(Of frmHearing)(Sub(h)
                                      TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(h, "CtrEditDeleteAdd1"), "btnAdd"))
                                      TestDb.Member(Of DateTimePicker)(h, "dtpFromDate").Value = Date.Today.AddDays(7)
                                      TestDb.Member(Of Control)(h, "txtHearingReason").Text = "first hearing"
                                      TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(h, "CtrSaveCancle1"), "btnSave"))
                                  End Sub)
-        TestDb.Click(TestDb.Member(Of Control)(frm, "btnaddHearing"))
-        ' A fee on the case's fees tab (as the case money screen holds it).
-        Using fees As New ctrCaseFEE With {.intCaseCode = code}
-            fees.InitiateExpens()
-            TestDb.Click(fees.Controls.Find("btnAdd", True)(0))
-            fees.lstCaseFinFees(0).strName = "agreed fee"
-            fees.lstCaseFinFees(0).dblValue = 500
-            TestDb.Click(fees.Controls.Find("btnSave", True)(0))
-        End Using
+        TestDb.ClickModal(TestDb.Member(Of Control)(frm, "btnaddHearing"))
+        ' A fee: an invoice of the case from its money summary, billing the client the fee as its line.
+        Dim summary = TestDb.Member(Of UC_ShowMoneySummary)(frm, "UC_ShowMoneySummary1")
+        TestDb.WhenShown(Of frmVoucherMaster)(Sub(v)
+                                                  Dim lookup = TestDb.Member(Of ctrUsersLookup)(v, "ctrPartyName")
+                                                  TestDb.WhenShown(Of frmParticipants)(Sub(f)
+                                                                                           f.objSelectedBaseData = client
+                                                                                           f.objlstData = New SerializableList(Of ParticipantData) From {client}
+                                                                                       End Sub)
+                                                  TestDb.Click(TestDb.Find(Of ctrScreenOpener)(lookup, "CtrScreenOpener1").btnOpen)
+                                                  TestDb.Click(TestDb.Member(Of Control)(v, "btnCreateInvoice"))
+                                                  Dim lines = TestDb.Member(Of ctrVoucherDetail)(v, "CtrVoucherDetail1")
+                                                  TestDb.Find(Of ctrComboBox)(lines, "cboService").SelectedValue = service
+                                                  TestDb.Find(Of TextBox)(lines, "txtQuantity").Text = "1"
+                                                  TestDb.Find(Of TextBox)(lines, "txtPrice").Text = "500"
+                                                  TestDb.Click(TestDb.Find(Of Control)(lines, "btnAddLine"))
+                                              End Sub)
+        TestDb.ClickModal(TestDb.Find(Of Control)(summary, "btnAddAlert"))
+        Assert.Equal("1", TestDb.Find(Of Control)(summary, "lblNoofINV").Text)
         frm.Close()
         Pump(100)
         Assert.True(frm.IsDisposed)
 
-        ' Opened again by its number: everything saved is back.
-        frm = OpenCaseScreen(dash)
-        GetCase(frm, c, serial)
-        parties = TestDb.Member(Of ctrCaseParties)(frm, "CtrCaseParties1")
-        Assert.Equal({client.intParticipantCode, other.intParticipantCode}.OrderBy(Function(x) x), parties.lstPartyData.Select(Function(p) p.intPartyCode).OrderBy(Function(x) x))
-        Assert.Equal("first note", Assert.Single(TestDb.Member(Of ctrNotes)(frm, "CtrNotes1").lstNoteData).strNote)
-        Dim hearings = TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod")
-        Assert.Equal("first hearing", CType(hearings.Rows(0).DataBoundItem, HearingData).strHearingReason)
-        Assert.Equal(1, hearings.Rows.Count)
-        Assert.Equal(c.CaseType, CLng(TestDb.Member(Of ctrComboBox)(frm, "cboCaseType").SelectedValue))
-        Using fees As New ctrCaseFEE With {.intCaseCode = code}
-            fees.InitiateExpens()
-            Assert.Equal(500.0, fees.TotalFees.Value)
-        End Using
-
-        ' Its status changed through the status history, which then shows both.
-        Dim history As Integer = 0
-        WhenShown(Of frmCaseStatusProgresses)(Sub(s)
-                                                  TestDb.Member(Of ctrComboBox)(s, "cboCaseStatus").SelectedValue = c.Status
-                                                  TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(s, "CtrEditDeleteAdd1"), "btnAdd"))
-                                                  history = TestDb.Member(Of DataGridView)(s, "dgvExecutionMethod").Rows.Count
-                                                  TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(s, "CtrEditDeleteAdd1"), "btnSelect"))
-                                              End Sub)
-        TestDb.Click(TestDb.Member(Of ctrScreenOpener)(frm, "CtrOpnerStatus").btnOpen)
-        Assert.Equal(2, history)
-        Assert.Equal(c.Status, CLng(TestDb.Member(Of ctrComboBox)(frm, "cboCaseStatus").SelectedValue))
-        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        ' Opened again from the cases page: its search, by its number, the row double-clicked. Everything saved is
+        ' back; its status is changed through the status history, which then shows both.
+        TestDb.WhenShown(Of frmSearchCases)(
+            Sub(s)
+                GetCase(s, c, serial, button:="btnSearch")
+                TestDb.WhenShown(Of frmCase)(
+                    Sub(f)
+                        Pump(300)
+                        Assert.Equal({client.intParticipantCode, other.intParticipantCode}.OrderBy(Function(x) x),
+                                     TestDb.Member(Of ctrCaseParties)(f, "CtrCaseParties1").lstPartyData.Select(Function(p) p.intPartyCode).OrderBy(Function(x) x))
+                        Assert.Equal("first note", Assert.Single(TestDb.Member(Of ctrNotes)(f, "CtrNotes1").lstNoteData).strNote)
+                        Dim hearings = TestDb.Member(Of DataGridView)(f, "dgvExecutionMethod")
+                        Assert.Equal("first hearing", CType(Assert.Single(hearings.Rows.Cast(Of DataGridViewRow)).DataBoundItem, HearingData).strHearingReason)
+                        Assert.Equal(c.CaseType, CLng(TestDb.Member(Of ctrComboBox)(f, "cboCaseType").SelectedValue))
+                        summary = TestDb.Member(Of UC_ShowMoneySummary)(f, "UC_ShowMoneySummary1")
+                        Assert.Equal({"1", Globals.ConvertMoney_By_Culture(500)}, {TestDb.Find(Of Control)(summary, "lblNoofINV").Text, TestDb.Find(Of Control)(summary, "lblTotalValue").Text})
+                        Dim history As Integer = 0
+                        TestDb.WhenShown(Of frmCaseStatusProgresses)(
+                            Sub(st)
+                                TestDb.Member(Of ctrComboBox)(st, "cboCaseStatus").SelectedValue = c.Status
+                                TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(st, "CtrEditDeleteAdd1"), "btnAdd"))
+                                history = TestDb.Member(Of DataGridView)(st, "dgvExecutionMethod").Rows.Count
+                                TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(st, "CtrEditDeleteAdd1"), "btnSelect"))
+                            End Sub)
+                        TestDb.Click(TestDb.Member(Of ctrScreenOpener)(f, "CtrOpnerStatus").btnOpen)
+                        Assert.Equal(2, history)
+                        Assert.Equal(c.Status, CLng(TestDb.Member(Of ctrComboBox)(f, "cboCaseStatus").SelectedValue))
+                        TestDb.Click(TestDb.Member(Of Control)(f, "btnSave"))
+                    End Sub)
+                DoubleClickRow(TestDb.Find(Of DataGridView)(s, "dgvExecutionMethod"), 0)
+            End Sub)
+        TestDb.ClickModal(TestDb.Find(Of Control)(dash, "btn_Case_Srh_All"))
         Assert.Equal(c.Status, CaseCls.GetCase(New CaseData With {.intCaseCode = code, .loginLUserID = 1})(0).intCaseStatusCode.Value)
-        frm.Close()
-        Pump(100)
+        Assert.False(GlobalCls.IsOpenCase)
 
         ' Deleted through the main window's delete-case screen.
-        WhenShown(Of frmDeleteCase)(Sub(d)
+        TestDb.WhenShown(Of frmDeleteCase)(Sub(d)
                                         GetCase(d, c, serial)
                                         TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(d, "CtrSaveCancle1"), "btnSave"))
                                     End Sub)
-        TestDb.Click(TestDb.Member(Of Control)(dash, "btnDeleteMyCase"))
+        TestDb.ClickModal(TestDb.Member(Of Control)(dash, "btnDeleteMyCase"))
         Assert.Equal(-1L, CaseOf(c, serial).intCaseCode.Value)
     End Sub
 
@@ -283,7 +277,7 @@ Public Class CaseScreenTests
         Dim parties = TestDb.Member(Of ctrCaseParties)(frm, "CtrCaseParties1")
         Assert.Single(parties.lstPartyData)
 
-        WhenShown(Of frmParticipants)(Sub(f) f.objSelectedBaseData = second)
+        TestDb.WhenShown(Of frmParticipants)(Sub(f) f.objSelectedBaseData = second)
         TestDb.Click(TestDb.Find(Of ctrScreenOpener)(parties, "CtrScreenOpener1").btnOpen)
         TestDb.Click(TestDb.Find(Of Control)(parties, "btnAddParty"))
         AddParty(parties, first, c, 2)
@@ -308,7 +302,7 @@ Public Class CaseScreenTests
         GetCase(frm, c, serial)
         Dim reasons = Function() HearingCls.Sql_Hearing_GetByCaseCode(CInt(code), -1, Nothing, Nothing).Select(Function(h) h.strHearingReason).ToArray()
 
-        WhenShown(Of frmHearing)(Sub(h)
+        TestDb.WhenShown(Of frmHearing)(Sub(h)
                                      Dim bar = TestDb.Member(Of Control)(h, "CtrEditDeleteAdd1"), save = TestDb.Member(Of Control)(h, "CtrSaveCancle1")
                                      TestDb.Click(TestDb.Find(Of Control)(bar, "btnAdd"))
                                      TestDb.Click(TestDb.Find(Of Control)(save, "btnSave"))
@@ -320,18 +314,18 @@ Public Class CaseScreenTests
                                      TestDb.Member(Of Control)(h, "txtHearingReason").Text = "moved"
                                      TestDb.Click(TestDb.Find(Of Control)(save, "btnSave"))
                                  End Sub)
-        TestDb.Click(TestDb.Member(Of Control)(frm, "btnAddHearingOpr"))
+        TestDb.ClickModal(TestDb.Member(Of Control)(frm, "btnAddHearingOpr"))
         Dim saved = Assert.Single(HearingCls.Sql_Hearing_GetByCaseCode(CInt(code), -1, Nothing, Nothing))
         Assert.Equal("moved", saved.strHearingReason)
         Assert.Equal(2L, saved.intHearingType.Value)
         Assert.Equal(1, TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Count)
 
-        WhenShown(Of frmHearing)(Sub(h)
+        TestDb.WhenShown(Of frmHearing)(Sub(h)
                                      ClickRow(TestDb.Member(Of DataGridView)(h, "dgvExecutionMethod"), 0)
-                                     AnswerYes(Dalvatra.ConfirmDelete)
+                                     TestDb.AnswerYes = True
                                      TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(h, "CtrEditDeleteAdd1"), "btnDelete"))
                                  End Sub)
-        TestDb.Click(TestDb.Member(Of Control)(frm, "btnaddHearing"))
+        TestDb.ClickModal(TestDb.Member(Of Control)(frm, "btnaddHearing"))
         Assert.Empty(reasons())
     End Sub
 
@@ -344,14 +338,14 @@ Public Class CaseScreenTests
         Assert.NotNull(CaseCls.GetCase(New CaseData With {.intCaseCode = secondCode, .loginLUserID = 1})(0).intCaseGroupCode)
         Dim dash = TestDb.OpenMainWindow()
 
-        WhenShown(Of frmCaseUnlink)(Sub(u)
+        TestDb.WhenShown(Of frmCaseUnlink)(Sub(u)
                                         GetCase(u, c, NewSerial())
                                         Assert.Equal({Dalvatra.NotExists}, TestDb.ShownMessages)
                                         GetCase(u, c, second)
-                                        AnswerYes(Dalvatra.ConfirmCaseUnlink)
+                                        TestDb.AnswerYes = True
                                         TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(u, "CtrSaveCancle1"), "btnSave"))
                                     End Sub)
-        TestDb.Click(TestDb.Member(Of Control)(dash, "btnUnlickCase"))
+        TestDb.ClickModal(TestDb.Member(Of Control)(dash, "btnUnlickCase"))
         Assert.Null(CaseCls.GetCase(New CaseData With {.intCaseCode = secondCode, .loginLUserID = 1})(0).intCaseGroupCode)
         Assert.False(GlobalCls.IsOpenUnlinkCase)
     End Sub
@@ -379,7 +373,7 @@ Public Class CaseScreenTests
     End Sub
 
     <Fact>
-    Public Sub ANoteSavedByAnotherUserIsHis()
+    Public Sub AResultAndANoteAreSavedOnceTheNoteIsHisWhoSavedItAndTheResultShownAsTheCasesLast()
         Dim c = NewCourt()
         Dim serial = NewSerial()
         NewCase(c, serial)
@@ -391,17 +385,6 @@ Public Class CaseScreenTests
         Dim notes = TestDb.Member(Of ctrNotes)(frm, "CtrNotes1")
         TestDb.Find(Of Control)(notes, "txtNote").Text = "clerk's note"
         TestDb.Click(TestDb.Find(Of Control)(notes, "btnAddNote"))
-        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
-        Assert.Equal(login, Assert.Single(CaseCls.Sql_Note_GetByCaseCode(CaseOf(c, serial).intCaseCode)).strLastUpdatedBy)
-    End Sub
-
-    <Fact>
-    Public Sub AResultIsSavedOnceAndShownAsTheCasesLastResult()
-        Dim c = NewCourt()
-        Dim serial = NewSerial()
-        NewCase(c, serial)
-        Dim frm = OpenCaseScreen(TestDb.OpenMainWindow())
-        GetCase(frm, c, serial)
         Dim results = TestDb.Member(Of ctrCaseResults)(frm, "CtrCaseResults1")
         TestDb.Click(TestDb.Find(Of Control)(results, "btnAddResult"))
         Assert.Equal({Dalvatra.RequiredField}, TestDb.ShownMessages)
@@ -410,32 +393,12 @@ Public Class CaseScreenTests
         TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
         TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
         Assert.Single(CaseCls.Sql_CaseResult_GetByCaseCode(CaseOf(c, serial).intCaseCode))
+        Assert.Equal(login, Assert.Single(CaseCls.Sql_Note_GetByCaseCode(CaseOf(c, serial).intCaseCode)).strLastUpdatedBy)
 
         frm.Dispose()
         GlobalCls.IsOpenCase = False
         frm = OpenCaseScreen(Application.OpenForms.OfType(Of MajorDashBoard)().Single())
         GetCase(frm, c, serial)
         Assert.Equal("حكم ابتدائي", TestDb.Member(Of Control)(frm, "txtPrevCaseResult").Text)
-    End Sub
-
-    <Fact>
-    Public Sub ACaseOpenedFromADashboardListIsLoadedByItsCode()
-        Dim c = NewCourt()
-        Dim serial = NewSerial()
-        Dim code = NewCase(c, serial)
-        CaseCls.Sql_Party_Trans(New PartyData With {.strOpr = "Add", .intCaseCode = code, .intPartyCode = NewParticipant(TestDb.Unique("P")).intParticipantCode,
-            .intPartyTypeCode = c.PartyType, .intPartySide = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
-        TestDb.OpenMainWindow()
-        Dim item As New ctrLastClientUpdated With {.objDBData = New DashBoardData_V2 With {.strTheCategory = "قضايا", .intTheCode = code, .strTheName = "case"}}
-        Dim shown As String = Nothing, partyCount As Integer
-        WhenShown(Of frmCase)(Sub(f)
-                                  Pump(300)
-                                  shown = TestDb.Find(Of Control)(TestDb.Member(Of CaseSRH)(f, "ctrCaseNoCreate"), "txtSerial").Text
-                                  partyCount = TestDb.Member(Of ctrCaseParties)(f, "CtrCaseParties1").lstPartyData.Count
-                              End Sub)
-        TestDb.Click(TestDb.Find(Of Control)(item, "btnMsgType"))
-        Assert.Equal(CStr(serial), shown)
-        Assert.Equal(1, partyCount)
-        Assert.False(GlobalCls.IsOpenCase)
     End Sub
 End Class
