@@ -7,7 +7,7 @@ Imports System.IO
 Public Class utlc_Files
 
     Private Shared Function LocalPath(ByVal strPath As String) As String
-        Return (UtilCls.get_LocalServerAddress() & strPath).Replace("/", "\")
+        Return Path.GetFullPath((UtilCls.get_LocalServerAddress() & strPath).Replace("/", "\"))
     End Function
 
     ''' <summary>
