@@ -36,9 +36,11 @@ Public Class FileScreenTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot frmMessageBox).ToList()
-            frm.Close()
+            ' The case screen refuses to close while its case lacks a party.
+            If TypeOf frm Is frmCase Then frm.Dispose() Else frm.Close()
         Next
         GlobalCls.IsOpenContracts = False
+        GlobalCls.IsOpenCase = False
         TestDb.UseTestDatabase()
     End Sub
 
@@ -156,6 +158,64 @@ Public Class FileScreenTests
         TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
         Assert.False(File.Exists(OnServer(strPath)))
         Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(intCode, Globals.FilesTypeLocations.Contracts_Work).Single().lst_FTP_Files)
+    End Sub
+
+    <Fact>
+    Public Sub FromTheMainWindowACasesFileIsUploadedInItsFilesTabDownloadedTheSameAndDeleted()
+        ' A case of a court of its own, with its type, status and panel, as the case screen leaves it.
+        Dim intLocation = CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Add", .strCLocationName = TestDb.Unique("Loc"), .intActive = 1, .intCreatedBy = 1})(0).intCLocationCode.Value
+        Dim intCourt = CTypeCls.Sql_Ctype_Trans(New CourtTypeData With {.strOpr = "Add", .strCourtTypeName = TestDb.Unique("Court"), .intActive = 1, .intCreatedBy = 1})(0).intCourtTypeCode.Value
+        Dim intPanel = AppearanceJudgesCls.Sql_Appearance_Trans(New AppearanceData With {.strOpr = "Add", .strAppearanceName = TestDb.Unique("Panel"),
+            .intAppearanceCourtCode = intCourt, .intAppearanceLocationCode = intLocation, .intActive = 1, .intCreatedBy = 1})(0).intAppearanceCode.Value
+        Dim intJudge = JudgeCls.Sql_Judge_Trans(New JudgeData With {.strOpr = "Add", .strFirstName = "J", .strFamilyName = TestDb.Unique("Judge"),
+            .intJudgeCourt = intCourt, .intJudgeLocation = intLocation, .intActive = 1, .intCreatedBy = 1})(0).intJudgeCode.Value
+        Dim strType = TestDb.Unique("CType")
+        CaseTypeCls.Sql_CaseType_Trans(New CaseTypeData With {.strOpr = "Add", .strCaseTypeName = strType, .intActive = 1, .intCreatedBy = 1})
+        Dim intSerial = New Random().Next(100000, 999999)
+        Dim intCode = CaseCls.Insert(New CaseData With {.intLocation = intLocation, .intCourtType = intCourt, .intSerial = intSerial, .intYear = 2026,
+            .dtmCaseDate = Date.Today, .intCaseStatusCode = 5, .intCaseTypeCode = CaseTypeCls.Sql_CaseType_GetAll().Single(Function(t) t.strCaseTypeName = strType).intCaseTypeCode,
+            .intCreatedBy = 1, .intLastUpdatedBy = 1})(0).intCaseCode.Value
+        CaseCls.Sql_Appearance_Trans(New JudgeData With {.strOpr = "Add", .intCaseCode = intCode, .intAppearanceCode = intPanel, .intJudgeCode = intJudge, .intJudgeChief = 1})
+
+        ' The cases page's new-case button opens the case screen, where the case is fetched by its number.
+        Dim dash = TestDb.OpenMainWindow()
+        TestDb.Click(TestDb.Member(Of Control)(dash, "btn_Cases_Case_AddCase"))
+        Dim frm As frmCase = Nothing
+        For i = 1 To 200
+            frm = Application.OpenForms.OfType(Of frmCase)().FirstOrDefault()
+            If frm IsNot Nothing Then Exit For
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Next
+        Dim no = TestDb.Member(Of CaseSRH)(frm, "ctrCaseNoCreate")
+        TestDb.Find(Of ctrComboBox)(no, "cboCourtType").SelectedValue = intCourt
+        TestDb.Find(Of ctrComboBox)(no, "cboCity").SelectedValue = intLocation
+        TestDb.Find(Of Control)(no, "txtSerial").Text = CStr(intSerial)
+        TestDb.Find(Of Control)(no, "txtYear").Text = "2026"
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnGetCase"))
+
+        ' Its files tab: a folder and a file, the case saved.
+        Dim files = TestDb.Member(Of UC_FTP_Folders)(frm, "UC_FTP_Folders1")
+        Dim strFolder = TestDb.Unique("Pleadings")
+        Dim strPicked = NewFile("pleading.pdf", 4000)
+        AddFile(files, AddFolder(files, strFolder), strPicked)
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        Dim strPath = "/NorreNorFiles/" & CInt(Globals.FilesTypeLocations.Case) & "/" & intCode & "/" & strFolder & "/pleading.pdf"
+        Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(OnServer(strPath)))
+
+        ' Opened where no local copy is kept: fetched from the server the same.
+        File.Delete(strLocal & strPath)
+        OpenFile(files, "pleading.pdf")
+        Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(strLocal & strPath))
+
+        ' Deleted and the case saved: gone from the server and the case's folder.
+        Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
+        tree.SelectedNode = Descend(tree.Nodes).First(Function(n) TypeOf n.Tag Is FTP_FileData)
+        TestDb.AnswerYes = True
+        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFile"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+        Assert.False(File.Exists(OnServer(strPath)))
+        Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(intCode, Globals.FilesTypeLocations.Case).Single().lst_FTP_Files)
     End Sub
 
     ''' <summary>The case screen's files tab as frmCase sets it up on a case, on a window of its own.</summary>
