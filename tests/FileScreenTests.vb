@@ -376,7 +376,7 @@ Public Class FileScreenTests
     End Sub
 
     <Fact>
-    Public Sub ADocumentOfAFolderIsStoredOpenedFromTheServerAndDeletedWithItsFolder()
+    Public Sub ADocumentOfAFolderIsStoredOpenedFromTheServerMovedWithItsRenamedFolderAndDeletedWithIt()
         TestDb.OpenMainWindow()
         ' ctrCaseFiles as frmGenFin sets it up for a party's money files.
         Dim frm As New Form
@@ -412,6 +412,21 @@ Public Class FileScreenTests
         grid.Rows(0).Selected = True
         GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid,
             {New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
+        Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(strLocalCopy))
+
+        ' The folder renamed: its document moves on the server and in the local folder.
+        Dim strOld = strPath
+        Dim strRenamed = TestDb.Unique("Dues")
+        folderGrid.CurrentCell = folderGrid.Rows(0).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(folders, "CtrEditDeleteAddFolder"), "btnUpdate"))
+        TestDb.Member(Of Control)(folders, "txtFolderName").Text = strRenamed
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(folders, "CtrSaveCancleFolder"), "btnSave"))
+        strPath = docs.lstCaseFileData_To_Save.Single().strFilePath
+        Assert.Equal(strOld.Replace("/" & strFolder & "/", "/" & strRenamed & "/"), strPath)
+        Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(OnServer(strPath)))
+        Assert.False(Directory.Exists(Path.GetDirectoryName(OnServer(strOld))))
+        Assert.False(Directory.Exists(Path.GetDirectoryName(strLocalCopy)))
+        strLocalCopy = Path.GetFullPath(Common.UtilCls.get_LocalserverName()) & strPath
         Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(strLocalCopy))
 
         ' The folder deleted: its document goes from the local folder and the server.

@@ -312,12 +312,13 @@ Public Class CtrFolders
                 ' still reach the folder under its previous name.
                 strOldFolderPath = lstFolderData(dgvExecutionMethodFolder.SelectedRows.Item(0).Index).strFolderPath
                 strOldFolderName = lstFolderData(dgvExecutionMethodFolder.SelectedRows.Item(0).Index).strFolderName
-                intSubFolderCode = objExecutionMethodDataFolders.intFolderCode
-                strSubFolderName = objExecutionMethodDataFolders.strFolderName
                 objExecutionMethodDataFolders.strOpr = "Update"
                 objExecutionMethodDataFolders.intCaseCode = intMyCaseID
                 objExecutionMethodDataFolders.intFolderCode = lstFolderData(dgvExecutionMethodFolder.SelectedRows.Item(0).Index).intFolderCode
                 objExecutionMethodDataFolders.strFolderName = txtFolderName.Text
+                ' The host reads the folder's new name here (ctrCaseFiles moves its documents under it).
+                intSubFolderCode = objExecutionMethodDataFolders.intFolderCode
+                strSubFolderName = objExecutionMethodDataFolders.strFolderName
                 objExecutionMethodDataFolders.strFolderDesc = txtFolderDesc.Text
                 objExecutionMethodDataFolders.intFolderCategory = Me.enumFilesType
 

@@ -774,7 +774,7 @@ Public Class ctrCaseFiles
         lst = lstCaseFileData.lstDefaultView("[strFolderDesc=(" & CtrFolders1.strSubFolderName & ") Asc]").objDeepClone
         BindSelectedFolder(lst)
         For index = 0 To lst.Count - 1
-            If lst(index).strFolderDesc = strSubFolderName Then
+            If lst(index).strFolderDesc = CtrFolders1.strSubFolderName Then
                 lstCaseFileData.Remove(lst(index))
                 FilesListManagement("Delete", lst(index), objExecutionMethodData)
                 System.IO.File.Delete(Common.UtilCls.get_LocalserverName() & lst(index).strFilePath)
@@ -785,10 +785,11 @@ Public Class ctrCaseFiles
     End Sub
 
     ''' <summary>
-    ''' Handles a folder rename. Each file of the old folder is cloned with the new folder name and
+    ''' Handles a folder rename: the folder is moved (MoveFolder), then each file of the old folder is cloned with the new folder name and
     ''' a path from ChangePath, then replaces the old entry in both lists.
     ''' </summary>
     Private Sub CtrFolders1_btnUpdateClick(sender As Object, e As EventArgs) Handles CtrFolders1.btnUpdateClick
+        MoveFolder(CtrFolders1.strOldFolderPath, ChangePath(CtrFolders1.strOldFolderPath))
         lst.Clear()
         lst = lstCaseFileData.lstDefaultView("[strFolderDesc=(" & CtrFolders1.strOldFolderName & ") Asc]").objDeepClone
         BindSelectedFolder(lst)
@@ -823,6 +824,17 @@ Public Class ctrCaseFiles
         If GlobalCls.objLicenseAndFearturs.FOnlineFTP = 0 Then
             Dim ftp As New MyFtpClass
             If ftp.Connect() Then ftp.DeleteFileAsync(objFile.strFilePath, ftp.ConnFtpClient).Wait()
+        End If
+    End Sub
+
+    ''' <summary>A renamed folder is moved at once, as its documents are kept: its local copy and, with online files, the file server's.</summary>
+    Private Sub MoveFolder(ByVal strOldPath As String, ByVal strNewPath As String)
+        If strOldPath = strNewPath Then Exit Sub
+        Dim strLocal As String = Common.UtilCls.get_LocalserverName()
+        If System.IO.Directory.Exists(strLocal & strOldPath) Then System.IO.Directory.Move(strLocal & strOldPath, strLocal & strNewPath)
+        If GlobalCls.objLicenseAndFearturs.FOnlineFTP = 0 Then
+            Dim ftp As New MyFtpClass
+            If ftp.Connect() Then ftp.MoveDirectoryAsync(strOldPath, strNewPath, ftp.ConnFtpClient).Wait()
         End If
     End Sub
 

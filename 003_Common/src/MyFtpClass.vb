@@ -40,6 +40,10 @@ Public Class MyFtpClass
         Return Task.Run(Sub() DeleteDirectory(strPath, client))
     End Function
 
+    Public Function MoveDirectoryAsync(ByVal strPath As String, ByVal strNewPath As String, ByVal client As FtpClient) As Task
+        Return Task.Run(Sub() client.MoveDirectory(strPath, strNewPath))
+    End Function
+
     Public Function UploadFileAsync(ByVal strLocalPath As String, ByVal strRemotePath As String, ByVal client As FtpClient) As Task
         Return Task.Run(Sub() client.UploadFile(strLocalPath, strRemotePath, FtpRemoteExists.Overwrite, True))
     End Function
