@@ -1,193 +1,58 @@
 Imports Common
-Imports DAL
+Imports Common.Globals
 
 ''' <summary>
-''' The procedures of a government department (a work's procedure): the chosen department's procedures,
-''' added, updated and deleted through GovProcCls.Sql_GovProc_Trans, ten to a page in the grid.
+''' The procedures of a government department (a work's procedure): the department chosen (the filter) and its
+''' procedures, added, updated and deleted through DAL.GovProcCls.Sql_GovProc_Trans (strOpr).
 ''' </summary>
-Partial Public Class frmGovProc
-    Inherits BaseForm
-
-    Private objExecutionMethodData As GovProcData
-    ''' <summary>The rows of the page shown; lstTempPaging holds them all.</summary>
-    Public lstGovProcData As New SerializableList(Of GovProcData)
-    Private lstTempPaging As New SerializableList(Of GovProcData)
-    Public objEnumSelectedOperation As Common.Globals.LookUpOperationEnm
-    Private intPageNo As Integer
-    Private intPageCount As Integer = 1
+Public Class frmGovProc
+    Inherits frmLookupBase(Of GovProcData)
 
     Public Sub New()
         InitializeComponent()
         Name = "frmGovProc"
     End Sub
 
-    Private Sub frmGovProc_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        GlobalCls.IsOpenGovProcs = False
-    End Sub
-
-    Private Sub frmGovProc_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Protected Overrides Sub InitiateScreen()
         cboDepartments.Fill()
-        FillExecutionMethod()
-        EnableDisableFormObjects(True)
-        EnableDisableUpdateDelete(False)
     End Sub
 
-    ''' <summary>Reloads the chosen department's procedures and shows the current page.</summary>
-    Private Sub FillExecutionMethod()
-        Dim objFilter As New GovProcData With {.strOpr = "Select"}
-        If cboDepartments.SelectedValue > 0 Then objFilter.intDepartmentCode = cboDepartments.SelectedValue
-        lstTempPaging = GovProcCls.Sql_GovProc_Trans(objFilter)
-        If lstTempPaging Is Nothing Then lstTempPaging = New SerializableList(Of GovProcData)
-        intPageCount = Math.Max(1, CInt(Math.Ceiling(lstTempPaging.Count / 10)))
-        If intPageNo > intPageCount - 1 Then intPageNo = intPageCount - 1
-        FillGridPagingMethod()
+    Protected Overrides Function objSelectData() As GovProcData
+        Return New GovProcData With {.strOpr = "Select", .intDepartmentCode = intComboValue(cboDepartments)}
+    End Function
+
+    Protected Overrides Function Trans(ByVal objData As GovProcData) As SerializableList(Of GovProcData)
+        Return DAL.GovProcCls.Sql_GovProc_Trans(objData)
+    End Function
+
+    Protected Overrides Sub FillDataObject(ByVal objData As GovProcData, ByVal LookUpOperationEnum As LookUpOperationEnm)
+        If LookUpOperationEnum <> LookUpOperationEnm.Add AndAlso LookUpOperationEnum <> LookUpOperationEnm.Search Then objData.intGovProcCode = objCurrentRow.intGovProcCode
+        objData.intDepartmentCode = intComboValue(cboDepartments)
+        objData.strGovProcName = txtGovProcName.Text.Trim
+        objData.intCreatedBy = GlobalCls.lstLoginInfo(0).intUserCode
+        objData.intLastUpdatedBy = GlobalCls.lstLoginInfo(0).intUserCode
+        objData.dtmLastUpdateDate = UtilCls.dtmGetCurrentDateTime()
     End Sub
 
-    Private Sub FillGridPagingMethod()
-        lstGovProcData = SerializableList(Of GovProcData).GetPaging(lstTempPaging, intPageNo, 10)
-        dgvExecutionMethod.DataSource = Nothing
-        dgvExecutionMethod.DataSource = lstGovProcData
-        dgvExecutionMethod.ClearSelection()
-        lblPageNo.Text = (intPageNo + 1) & " / " & intPageCount
-    End Sub
-
-    ''' <summary>True is browse mode (grid and buttons), False edit mode (the fields and save/cancel).</summary>
-    Private Sub EnableDisableFormObjects(ByVal iblnBool As Boolean)
-        CtrEditDeleteAdd1.Enabled = iblnBool
-        dgvExecutionMethod.Enabled = iblnBool
-        txtGovProcName.Enabled = Not iblnBool
-        cboDepartments.Enabled = iblnBool
-        CtrSaveCancle1.Visible = Not iblnBool
-    End Sub
-
-    Private Sub EnableDisableUpdateDelete(ByVal iblnFlag As Boolean)
-        CtrEditDeleteAdd1.btnUpdateEnabled = iblnFlag
-        CtrEditDeleteAdd1.btnDeleteEnabled = iblnFlag
-    End Sub
-
-    Public Sub ClearForm()
-        txtGovProcName.Text = ""
-    End Sub
-
-    Private Sub BindingData()
-        Dim objData As GovProcData = lstGovProcData(dgvExecutionMethod.SelectedRows(0).Index)
+    Protected Overrides Sub BindingData(ByVal objData As GovProcData)
         txtGovProcName.Text = objData.strGovProcName
     End Sub
 
-    Private Sub FillDataObject(ByVal LookUpOperationEnum As Common.Globals.LookUpOperationEnm)
-        objExecutionMethodData = New GovProcData
-        If LookUpOperationEnum <> Common.Globals.LookUpOperationEnm.Add Then
-            objExecutionMethodData.intGovProcCode = lstGovProcData(dgvExecutionMethod.SelectedRows(0).Index).intGovProcCode
-        End If
-        objExecutionMethodData.strOpr = LookUpOperationEnum.ToString()
-        objExecutionMethodData.intDepartmentCode = cboDepartments.SelectedValue
-        objExecutionMethodData.strGovProcName = txtGovProcName.Text.Trim
-        objExecutionMethodData.intCreatedBy = GlobalCls.lstLoginInfo(0).intUserCode
-        objExecutionMethodData.intLastUpdatedBy = GlobalCls.lstLoginInfo(0).intUserCode
-        objExecutionMethodData.dtmLastUpdateDate = UtilCls.dtmGetCurrentDateTime()
-    End Sub
-
-    ''' <summary>Runs the operation; a name another procedure of the department has is refused with the procedure's answer.</summary>
-    Private Function blnSaveData(ByVal LookUpOperationEnum As Common.Globals.LookUpOperationEnm) As Boolean
-        FillDataObject(LookUpOperationEnum)
-        Dim lstResult As SerializableList(Of GovProcData) = GovProcCls.Sql_GovProc_Trans(objExecutionMethodData)
-        If lstResult Is Nothing OrElse lstResult.Count = 0 Then
-            MessageShowCls.ShowError(Dalvatra.ErrorMsg)
-            Return False
-        ElseIf lstResult(0).strError = "-1000" Then
-            MessageShowCls.ShowInfo(Dalvatra.Exists)
-            txtGovProcName.Focus()
-            Return False
-        End If
-        Return True
+    Protected Overrides Function ctrRequiredEmpty() As Control
+        If intComboValue(cboDepartments).GetValueOrDefault <= 0 Then Return cboDepartments
+        Return If(txtGovProcName.Text.Trim = "", txtGovProcName, Nothing)
     End Function
 
-    Private Sub AfterOperationComplete()
-        FillExecutionMethod()
-        ClearForm()
-        EnableDisableFormObjects(True)
-        EnableDisableUpdateDelete(False)
-    End Sub
-
-#Region "Controls Events Execution Method"
-    Private Sub CtrEditSearchExecutionMethod_btnAddClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CtrEditDeleteAdd1.btnAddClick
-        ClearForm()
-        objEnumSelectedOperation = Common.Globals.LookUpOperationEnm.Add
-        EnableDisableFormObjects(False)
-        txtGovProcName.Focus()
-    End Sub
-
-    Private Sub CtrEditSearchExecutionMethod_btnUpdateClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CtrEditDeleteAdd1.btnUpdateClick
-        objEnumSelectedOperation = Common.Globals.LookUpOperationEnm.Update
-        EnableDisableFormObjects(False)
-        txtGovProcName.Focus()
-    End Sub
-
-    Private Sub CtrEditSearchExecutionMethod_btnDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CtrEditDeleteAdd1.btnDeleteClick
-        If MessageShowCls.ShowDialog(Dalvatra.ConfirmDelete, "") <> DialogResult.Yes Then Exit Sub
-        If blnSaveData(Common.Globals.LookUpOperationEnm.Delete) Then
-            MessageShowCls.ShowStandard_Messeges(Dalvatra.DeleteSucessfully, frmAlertSide.StatusEnum.Warning)
-        End If
-        AfterOperationComplete()
-    End Sub
-
-    Private Sub CtrSaveCancelExecutionMethod_btnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CtrSaveCancle1.btnSaveClick
-        If Not cboDepartments.SelectedValue > 0 OrElse txtGovProcName.Text.Trim = "" Then
-            MessageShowCls.ShowInfo(Dalvatra.RequiredField)
-            txtGovProcName.Focus()
-            Exit Sub
-        End If
-        If blnSaveData(objEnumSelectedOperation) Then
-            MessageShowCls.ShowStandard_Messeges(Dalvatra.SaveSucessfully, frmAlertSide.StatusEnum.Success)
-            AfterOperationComplete()
-        End If
-    End Sub
-
-    Private Sub CtrSaveCancelExecutionMethod_btnCancelClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CtrSaveCancle1.btnCancelClick
-        If CtrSaveCancle1.Affirm() Then
-            ClearForm()
-            EnableDisableFormObjects(True)
-            EnableDisableUpdateDelete(False)
-        End If
-    End Sub
-
-    Private Sub dgvExecutionMethod_CellMouseClick(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles dgvExecutionMethod.CellMouseClick
-        If e.RowIndex < 0 OrElse dgvExecutionMethod.SelectedRows.Count = 0 Then Exit Sub
-        BindingData()
-        EnableDisableUpdateDelete(True)
-    End Sub
-#End Region
+    Protected Overrides Function strRowName(ByVal objData As GovProcData) As String
+        Return objData.strGovProcName
+    End Function
 
     ''' <summary>The chosen department's procedures.</summary>
     Private Sub cboDepartments_cboLookUpIndexChanged(sender As Object, e As EventArgs) Handles cboDepartments.cboLookUpIndexChanged
-        intPageNo = 0
-        FillExecutionMethod()
+        If Visible AndAlso objEnumSelectedOperation = LookUpOperationEnm.None Then FillExecutionMethod()
     End Sub
 
-#Region "Paging"
-    Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click
-        If intPageNo < intPageCount - 1 Then
-            intPageNo += 1
-            FillGridPagingMethod()
-        End If
+    Private Sub frmGovProc_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        GlobalCls.IsOpenGovProcs = False
     End Sub
-
-    Private Sub btnPre_Click(sender As Object, e As EventArgs) Handles btnPre.Click
-        If intPageNo > 0 Then
-            intPageNo -= 1
-            FillGridPagingMethod()
-        End If
-    End Sub
-
-    Private Sub btnFirst_Click(sender As Object, e As EventArgs) Handles btnFirst.Click
-        intPageNo = 0
-        FillGridPagingMethod()
-    End Sub
-
-    Private Sub btnLast_Click(sender As Object, e As EventArgs) Handles btnLast.Click
-        intPageNo = intPageCount - 1
-        FillGridPagingMethod()
-    End Sub
-#End Region
-
 End Class

@@ -1,165 +1,55 @@
 Imports Common
 Imports Common.Globals
-Imports DAL
 
 ''' <summary>
-''' تعريف الأطراف وجهتها (PartyTypeDefinition): add, update and delete through its procedure (strOpr), the name required and a name
-''' taken refused with the procedure's answer (-1000); as a lookup (BlnIsLookUp) the chosen row goes back to
-''' the caller as objSelectedBaseData.
+''' تعريف الأطراف وجهتها (PartyTypeDefinition): name, side and active flag through
+''' DAL.PartTypeCls.Sql_PartyType_Definition_Trans (strOpr).
 ''' </summary>
-Partial Public Class frmPartyTypeDefinition
-    Inherits BaseForm
-
-    Private objExecutionMethodData As PartyTypeData
-    Private lstData As SerializableList(Of PartyTypeData)
-    Private objEnumSelectedOperation As LookUpOperationEnm = LookUpOperationEnm.Display
+Public Class frmPartyTypeDefinition
+    Inherits frmLookupBase(Of PartyTypeData)
 
     Public Sub New()
         InitializeComponent()
+        Name = "frmPartyTypeDefinition"
     End Sub
 
-    Private Sub frmPartyTypeDefinition_Load(sender As Object, e As EventArgs) Handles Me.Load
-        strSetScreenName = "تعريف الأطراف"
-        CtrEditDeleteAdd1.btnSelectVisible = BlnIsLookUp
+    Protected Overrides Sub InitiateScreen()
         cboSide.Fill()
-        FillExecutionMethod()
     End Sub
+
+    Protected Overrides Function Trans(ByVal objData As PartyTypeData) As SerializableList(Of PartyTypeData)
+        Return DAL.PartTypeCls.Sql_PartyType_Definition_Trans(objData)
+    End Function
+
+    Protected Overrides Sub FillDataObject(ByVal objData As PartyTypeData, ByVal LookUpOperationEnum As LookUpOperationEnm)
+        If LookUpOperationEnum <> LookUpOperationEnm.Add AndAlso LookUpOperationEnum <> LookUpOperationEnm.Search Then objData.intP_Type_Code = objCurrentRow.intP_Type_Code
+        objData.strP_Type_Name = txtName.Text.Trim
+        objData.intSideCode = intComboValue(cboSide)
+        objData.intActive = If(chkActive.chkActive.Checked, 1, 0)
+        objData.intCreatedBy = GlobalCls.lstLoginInfo(0).intUserCode
+        objData.intLastUpdatedBy = GlobalCls.lstLoginInfo(0).intUserCode
+    End Sub
+
+    Protected Overrides Sub BindingData(ByVal objData As PartyTypeData)
+        txtName.Text = objData.strP_Type_Name
+        cboSide.SelectedValue = If(objData.intSideCode, -1)
+        chkActive.chkActive.Checked = objData.intActive.GetValueOrDefault = 1
+    End Sub
+
+    Protected Overrides Function ctrRequiredEmpty() As Control
+        If txtName.Text.Trim = "" Then Return txtName
+        Return If(intComboValue(cboSide) Is Nothing, cboSide, Nothing)
+    End Function
+
+    Protected Overrides Function strRowName(ByVal objData As PartyTypeData) As String
+        Return objData.strP_Type_Name
+    End Function
+
+    Protected Overrides Function objNewRow() As PartyTypeData
+        Return New PartyTypeData With {.intActive = 1}
+    End Function
 
     Private Sub frmPartyTypeDefinition_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         GlobalCls.IsOpenPartyTypeDef = False
-    End Sub
-
-    Private Sub FillExecutionMethod()
-        objExecutionMethodData = New PartyTypeData
-        objExecutionMethodData.strOpr = "Select"
-        lstData = PartTypeCls.Sql_PartyType_Definition_Trans(objExecutionMethodData)
-        If lstData Is Nothing Then lstData = New SerializableList(Of PartyTypeData)
-        dgvExecutionMethod.AutoGenerateColumns = False
-        dgvExecutionMethod.DataSource = New SortableBindingList(Of PartyTypeData)(lstData)
-        ClearForm()
-        EnableDisableFormObjects(True)
-        EnableDisableUpdateDelete(False)
-    End Sub
-
-    Private Sub ClearForm()
-        txtName.Text = ""
-        chkActive.chkActive.Checked = False
-        cboSide.SelectedValue = -1
-        dgvExecutionMethod.ClearSelection()
-        objEnumSelectedOperation = LookUpOperationEnm.Display
-    End Sub
-
-    ''' <summary>True is browsing (list and its buttons on, the record's fields locked), False editing.</summary>
-    Private Sub EnableDisableFormObjects(ByVal iblnBool As Boolean)
-        CtrEditDeleteAdd1.Enabled = iblnBool
-        dgvExecutionMethod.Enabled = iblnBool
-        txtName.Enabled = Not iblnBool
-        chkActive.chkActive.Enabled = Not iblnBool
-        cboSide.Enabled = Not iblnBool
-        CtrSaveCancle1.Visible = Not iblnBool
-    End Sub
-
-    Private Sub EnableDisableUpdateDelete(ByVal iblnFlag As Boolean)
-        CtrEditDeleteAdd1.btnUpdateEnabled = iblnFlag
-        CtrEditDeleteAdd1.btnDeleteEnabled = iblnFlag
-        CtrEditDeleteAdd1.btnSelectEnabled = iblnFlag
-    End Sub
-
-    Private Sub BindingData()
-        Dim obj As PartyTypeData = lstData(dgvExecutionMethod.SelectedRows(0).Index)
-        txtName.Text = obj.strP_Type_Name
-        chkActive.chkActive.Checked = (obj.intActive = 1)
-        cboSide.SelectedValue = obj.intSideCode
-    End Sub
-
-    Private Sub FillDataObject(ByVal LookUpOperationEnum As LookUpOperationEnm)
-        objExecutionMethodData = New PartyTypeData
-        objExecutionMethodData.strOpr = If(LookUpOperationEnum = LookUpOperationEnm.Add, "Add", If(LookUpOperationEnum = LookUpOperationEnm.Update, "Update", "Delete"))
-        If LookUpOperationEnum <> LookUpOperationEnm.Add Then
-            objExecutionMethodData.intP_Type_Code = lstData(dgvExecutionMethod.SelectedRows(0).Index).intP_Type_Code
-        End If
-        objExecutionMethodData.strP_Type_Name = txtName.Text.Trim
-        objExecutionMethodData.intActive = If(chkActive.chkActive.Checked, 1, 0)
-        objExecutionMethodData.intSideCode = cboSide.SelectedValue
-        objExecutionMethodData.intCreatedBy = GlobalCls.lstLoginInfo(0).intUserCode
-        objExecutionMethodData.intLastUpdatedBy = GlobalCls.lstLoginInfo(0).intUserCode
-    End Sub
-
-    Private Function validateAllControls() As Boolean
-        If txtName.Text.Trim = "" Then
-            MessageShowCls.ShowWarrning(Dalvatra.RequiredField)
-            txtName.Focus()
-            Return False
-        End If
-        If cboSide.SelectedValue Is Nothing OrElse cboSide.SelectedValue = -1 Then
-            MessageShowCls.ShowWarrning(Dalvatra.RequiredField)
-            Return False
-        End If
-        Return True
-    End Function
-
-    ''' <summary>Add, Update or Delete through the procedure; its answer -1000 (the name is taken) or -400 (not deleted) is shown.</summary>
-    Private Sub SaveExecutionMethod(ByVal LookUpOperationEnum As LookUpOperationEnm)
-        If LookUpOperationEnum <> LookUpOperationEnm.Delete AndAlso Not validateAllControls() Then Exit Sub
-        FillDataObject(LookUpOperationEnum)
-        Dim lstResult As SerializableList(Of PartyTypeData) = PartTypeCls.Sql_PartyType_Definition_Trans(objExecutionMethodData)
-        If lstResult Is Nothing OrElse lstResult.Count = 0 Then Exit Sub
-        If lstResult(0).strError = "-1000" Then
-            MessageShowCls.ShowError(Dalvatra.Exists)
-            Exit Sub
-        ElseIf lstResult(0).strError = "-400" Then
-            MessageShowCls.ShowError(Dalvatra.UsedInSystem)
-            Exit Sub
-        End If
-        MessageShowCls.ShowStandard_Messeges(Dalvatra.SaveSucessfully, frmAlertSide.StatusEnum.Success)
-        FillExecutionMethod()
-    End Sub
-
-    Private Sub CtrEditSearchExecutionMethod_btnAddClick(sender As Object, e As EventArgs) Handles CtrEditDeleteAdd1.btnAddClick
-        ClearForm()
-        objEnumSelectedOperation = LookUpOperationEnm.Add
-        EnableDisableFormObjects(False)
-        chkActive.chkActive.Checked = True
-    End Sub
-
-    Private Sub CtrEditSearchExecutionMethod_btnUpdateClick(sender As Object, e As EventArgs) Handles CtrEditDeleteAdd1.btnUpdateClick
-        If dgvExecutionMethod.SelectedRows.Count = 0 Then Exit Sub
-        objEnumSelectedOperation = LookUpOperationEnm.Update
-        EnableDisableFormObjects(False)
-    End Sub
-
-    Private Sub CtrEditSearchExecutionMethod_btnDeleteClick(sender As Object, e As EventArgs) Handles CtrEditDeleteAdd1.btnDeleteClick
-        If dgvExecutionMethod.SelectedRows.Count = 0 Then Exit Sub
-        If MessageShowCls.ShowDialog(Dalvatra.ConfirmDelete, "") <> DialogResult.Yes Then Exit Sub
-        SaveExecutionMethod(LookUpOperationEnm.Delete)
-    End Sub
-
-    Private Sub CtrEditSearchExecutionMethod_btnSelectClick(sender As Object, e As EventArgs) Handles CtrEditDeleteAdd1.btnSelectClick
-        If Not BlnIsLookUp OrElse dgvExecutionMethod.SelectedRows.Count = 0 Then Exit Sub
-        objSelectedBaseData = lstData(dgvExecutionMethod.SelectedRows(0).Index)
-        DialogResult = DialogResult.OK
-        Close()
-    End Sub
-
-    Private Sub CtrSaveCancelExecutionMethod_btnSaveClick(sender As Object, e As EventArgs) Handles CtrSaveCancle1.btnSaveClick
-        SaveExecutionMethod(objEnumSelectedOperation)
-    End Sub
-
-    Private Sub CtrSaveCancelExecutionMethod_btnCancelClick(sender As Object, e As EventArgs) Handles CtrSaveCancle1.btnCancelClick
-        If CtrSaveCancle1.Affirm Then
-            ClearForm()
-            EnableDisableFormObjects(True)
-            EnableDisableUpdateDelete(False)
-        End If
-    End Sub
-
-    Private Sub dgvExecutionMethod_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvExecutionMethod.CellMouseClick
-        If e.RowIndex = -1 OrElse dgvExecutionMethod.SelectedRows.Count = 0 Then Exit Sub
-        EnableDisableUpdateDelete(True)
-        BindingData()
-    End Sub
-
-    Private Sub dgvExecutionMethod_DoubleClick(sender As Object, e As EventArgs) Handles dgvExecutionMethod.DoubleClick
-        CtrEditSearchExecutionMethod_btnSelectClick(Nothing, Nothing)
     End Sub
 End Class
