@@ -14,7 +14,7 @@ Imports Xunit
 ''' (frmConnChanger) are saved and read back (the settings file is put back as it was); the version details.
 ''' </summary>
 Public Class AdminScreenTests
-    Implements IDisposable
+    Inherits ScreenTest
 
     Private ReadOnly strLicFile As String = Application.StartupPath & "\Features.lic"
     Private ReadOnly strVersionFile As String = Application.StartupPath & "\VersionDetails.txt"
@@ -22,26 +22,17 @@ Public Class AdminScreenTests
     Private ReadOnly strConfigText As String
 
     Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
         GlobalCls.IsOpenBackUpRestore = False
         strConfigText = File.ReadAllText(strConfig)
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is BaseForm OrElse TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmConnChanger).ToList()
-            frm.Close()
-        Next
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         File.Delete(strLicFile)
         File.Delete(strVersionFile)
         File.WriteAllText(strConfig, strConfigText)
         ConfigurationManager.RefreshSection("appSettings")
-        TestDb.UseTestDatabase()
     End Sub
-
-    Private Shared Function Ctl(Of T)(frm As Object, name As String) As T
-        Return TestDb.Member(Of T)(frm, name)
-    End Function
 
     <Fact>
     Public Sub LicenceScreenFromTheMainWindowShowsTheFeaturesInForceAndRecomputesTheDays()
@@ -54,20 +45,20 @@ Public Class AdminScreenTests
         TestDb.WhenShown(Of FrmLicense)(
             Sub(frm)
                 Application.DoEvents()
-                Assert.Equal("17", Ctl(Of Control)(frm, "txtOfficeCode").Text)
-                Assert.Equal("9", Ctl(Of Control)(frm, "txtMaxUsers").Text)
-                Assert.Equal("40", Ctl(Of Control)(frm, "txtDaysRemain").Text)
-                Assert.Equal("60", Ctl(Of Control)(frm, "txtTotalDays").Text)
-                Assert.Equal(ToggleButtonState.Active, Ctl(Of ToggleButton)(frm, "tog_Work").ToggleState)
-                Assert.Equal(ToggleButtonState.Inactive, Ctl(Of ToggleButton)(frm, "tog_Company").ToggleState)
-                Assert.Equal(ToggleButtonState.Inactive, Ctl(Of ToggleButton)(frm, "tog_DocSearch").ToggleState)
+                Assert.Equal("17", TestDb.Member(Of Control)(frm, "txtOfficeCode").Text)
+                Assert.Equal("9", TestDb.Member(Of Control)(frm, "txtMaxUsers").Text)
+                Assert.Equal("40", TestDb.Member(Of Control)(frm, "txtDaysRemain").Text)
+                Assert.Equal("60", TestDb.Member(Of Control)(frm, "txtTotalDays").Text)
+                Assert.Equal(ToggleButtonState.Active, TestDb.Member(Of ToggleButton)(frm, "tog_Work").ToggleState)
+                Assert.Equal(ToggleButtonState.Inactive, TestDb.Member(Of ToggleButton)(frm, "tog_Company").ToggleState)
+                Assert.Equal(ToggleButtonState.Inactive, TestDb.Member(Of ToggleButton)(frm, "tog_DocSearch").ToggleState)
 
                 ' The end date moved: ten days left, thirty in all.
-                Ctl(Of DateTimePicker)(frm, "dtpEnd").Value = Date.Today.AddDays(10)
-                Assert.Equal("10", Ctl(Of Control)(frm, "txtDaysRemain").Text)
-                Assert.Equal("30", Ctl(Of Control)(frm, "txtTotalDays").Text)
+                TestDb.Member(Of DateTimePicker)(frm, "dtpEnd").Value = Date.Today.AddDays(10)
+                Assert.Equal("10", TestDb.Member(Of Control)(frm, "txtDaysRemain").Text)
+                Assert.Equal("30", TestDb.Member(Of Control)(frm, "txtTotalDays").Text)
             End Sub)
-        TestDb.ClickModal(Ctl(Of Control)(dash, "btnLicense"))
+        TestDb.ClickModal(TestDb.Member(Of Control)(dash, "btnLicense"))
     End Sub
 
     <Fact>
@@ -79,15 +70,15 @@ Public Class AdminScreenTests
         Application.DoEvents()
 
         ' Document search is switched on only when the user agrees to register it.
-        Dim docSearch = Ctl(Of ToggleButton)(frm, "tog_DocSearch")
+        Dim docSearch = TestDb.Member(Of ToggleButton)(frm, "tog_DocSearch")
         docSearch.ToggleState = ToggleButtonState.Active
         Assert.Equal(Dalvatra.Confirm_DocSearch_Rigster, TestDb.ShownMessages.Last())
         Assert.Equal(ToggleButtonState.Inactive, docSearch.ToggleState)
         TestDb.AnswerYes = True
         docSearch.ToggleState = ToggleButtonState.Active
-        Ctl(Of ToggleButton)(frm, "tog_Work").ToggleState = ToggleButtonState.Active
-        Ctl(Of DateTimePicker)(frm, "dtpEnd").Value = Date.Today.AddDays(5)
-        TestDb.Click(Ctl(Of Control)(frm, "btnSave"))
+        TestDb.Member(Of ToggleButton)(frm, "tog_Work").ToggleState = ToggleButtonState.Active
+        TestDb.Member(Of DateTimePicker)(frm, "dtpEnd").Value = Date.Today.AddDays(5)
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
 
         Assert.Equal(Dalvatra.SaveSucessfully, TestDb.ShownMessages.Last())
         Dim saved = New clsFeatures().RetrieveLicInfo()
@@ -102,14 +93,14 @@ Public Class AdminScreenTests
     <Fact>
     Public Sub BackupThenRestoreFromTheMainWindowBringsBackACaseDeletedInBetween()
         Dim dash = TestDb.OpenMainWindow()
-        TestDb.Click(Ctl(Of Control)(dash, "btnDataBase"))
+        TestDb.Click(TestDb.Member(Of Control)(dash, "btnDataBase"))
         Dim frm = Assert.Single(Application.OpenForms.OfType(Of SQLBackup)())
-        Dim lst = Ctl(Of ListBox)(frm, "lstBackups")
+        Dim lst = TestDb.Member(Of ListBox)(frm, "lstBackups")
         Dim before = lst.Items.Cast(Of String)().ToList()
         Dim c = CaseCls.Insert(New CaseData With {.intLocation = 1, .intCourtType = 1, .intSerial = (Guid.NewGuid().GetHashCode() And &H3FFFFFFF) + 1,
             .intYear = 2026, .dtmCaseDate = Date.Today, .intCaseStatusCode = 5, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single()
 
-        TestDb.Click(Ctl(Of Control)(frm, "btnBackup"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnBackup"))
         Assert.Equal(Dalvatra.DataBackupSucess, TestDb.ShownMessages.Last())
         Dim made = Assert.Single(lst.Items.Cast(Of String)().Except(before))
 
@@ -118,17 +109,17 @@ Public Class AdminScreenTests
 
         ' The restore asks first; unanswered, nothing is restored.
         lst.SelectedItem = made
-        TestDb.Click(Ctl(Of Control)(frm, "btnRestore"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnRestore"))
         Assert.Equal(Dalvatra.RestoreConfirm, TestDb.ShownMessages.Last())
         Assert.Empty(CaseCls.GetCase(New CaseData With {.intCaseCode = c.intCaseCode}))
         TestDb.AnswerYes = True
-        TestDb.Click(Ctl(Of Control)(frm, "btnRestore"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnRestore"))
         Assert.Equal(Dalvatra.DataRestoredSucess, TestDb.ShownMessages.Last())
         Assert.Single(CaseCls.GetCase(New CaseData With {.intCaseCode = c.intCaseCode}))
 
         ' A backup that is not there: the restore fails with the program's error.
         lst.SelectedItem = Nothing
-        TestDb.Click(Ctl(Of Control)(frm, "btnRestore"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnRestore"))
         Assert.Equal(Dalvatra.ErrorMsg, TestDb.ShownMessages.Last())
         File.Delete(Path.Combine(Common.UtilCls.get_BackupFolder(), made))
 
@@ -139,25 +130,20 @@ Public Class AdminScreenTests
     <Fact>
     Public Sub ConnectionSettingsSavedAreReadBackAndTheProgramConnectsWithThem()
         Dim dash = TestDb.OpenMainWindow()
-        Dim open = Function() As frmConnChanger
-                       TestDb.Member(Of ToolStripMenuItem)(dash, "tsmConnectionSetting").PerformClick()
-                       Application.DoEvents()
-                       Return Assert.Single(Application.OpenForms.OfType(Of frmConnChanger)())
-                   End Function
-        Dim frm = open()
-        Assert.Equal(".run/local", Ctl(Of Control)(frm, "txtLocalServerAddress").Text)
-        Assert.Equal(TestDb.ConnString, Ctl(Of Control)(frm, "txtConn").Text)
+        Dim frm = TestDb.OpenFromMenu(Of frmConnChanger)(dash, "tsmConnectionSetting")
+        Assert.Equal(".run/local", TestDb.Member(Of Control)(frm, "txtLocalServerAddress").Text)
+        Assert.Equal(TestDb.ConnString, TestDb.Member(Of Control)(frm, "txtConn").Text)
         Dim folder = TestDb.Unique("folder"), server = TestDb.Unique("server"), conn = TestDb.ConnString & ";Application Name=" & TestDb.Unique("app")
-        Ctl(Of Control)(frm, "txtFolderName").Text = folder
-        Ctl(Of Control)(frm, "txtLocalServerAddress").Text = server
-        Ctl(Of Control)(frm, "txtConn").Text = conn
-        TestDb.Click(Ctl(Of Control)(frm, "btnSave"))
+        TestDb.Member(Of Control)(frm, "txtFolderName").Text = folder
+        TestDb.Member(Of Control)(frm, "txtLocalServerAddress").Text = server
+        TestDb.Member(Of Control)(frm, "txtConn").Text = conn
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
         frm.Close()
 
-        frm = open()
-        Assert.Equal(folder, Ctl(Of Control)(frm, "txtFolderName").Text)
-        Assert.Equal(server, Ctl(Of Control)(frm, "txtLocalServerAddress").Text)
-        Assert.Equal(conn, Ctl(Of Control)(frm, "txtConn").Text)
+        frm = TestDb.OpenFromMenu(Of frmConnChanger)(dash, "tsmConnectionSetting")
+        Assert.Equal(folder, TestDb.Member(Of Control)(frm, "txtFolderName").Text)
+        Assert.Equal(server, TestDb.Member(Of Control)(frm, "txtLocalServerAddress").Text)
+        Assert.Equal(conn, TestDb.Member(Of Control)(frm, "txtConn").Text)
         Assert.Equal(conn, GlobalCls.objLicenseAndFearturs.ConnString)
         Assert.NotEmpty(UsersCls.Sql_Users_GetAll())
     End Sub
@@ -169,8 +155,8 @@ Public Class AdminScreenTests
         Dim frm As New FrmLicense
         frm.Show()
         TestDb.WhenShown(Of frmVersionDetail)(
-            Sub(v) Assert.Equal(File.ReadAllText(strVersionFile).Trim(), Ctl(Of RichTextBox)(v, "RichTextBox1").Text.Trim()))
-        TestDb.ClickModal(Ctl(Of Control)(frm, "PictureBox1"))
+            Sub(v) Assert.Equal(File.ReadAllText(strVersionFile).Trim(), TestDb.Member(Of RichTextBox)(v, "RichTextBox1").Text.Trim()))
+        TestDb.ClickModal(TestDb.Member(Of Control)(frm, "PictureBox1"))
     End Sub
 
     <Fact>
@@ -182,12 +168,12 @@ Public Class AdminScreenTests
                 TestDb.WhenShown(Of frmHelpFiles)(
                     Sub(hlp)
                         help = hlp
-                        TestDb.Click(Ctl(Of Control)(Ctl(Of Control)(hlp, "CtrExitHelp1"), "btnExit"))
+                        TestDb.ClickIn(hlp, "CtrExitHelp1", "btnExit")
                         Assert.False(hlp.Visible)
                     End Sub)
-                TestDb.ClickModal(Ctl(Of Control)(Ctl(Of Control)(rpt, "CtrExitHelp1"), "btnHelp"))
-                Assert.NotNull(Ctl(Of WebBrowser)(help, "wbHelps"))
+                TestDb.ClickModal(TestDb.Member(Of Control)(TestDb.Member(Of Control)(rpt, "CtrExitHelp1"), "btnHelp"))
+                Assert.NotNull(TestDb.Member(Of WebBrowser)(help, "wbHelps"))
             End Sub)
-        TestDb.ClickModal(Ctl(Of Control)(dash, "btnClientMoneyReport"))
+        TestDb.ClickModal(TestDb.Member(Of Control)(dash, "btnClientMoneyReport"))
     End Sub
 End Class

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Common
 Imports Google.Apis.Auth.OAuth2
 Imports Google.Apis.Auth.OAuth2.Flows
@@ -12,42 +11,14 @@ Imports Xunit
 ''' a record's alerts list, the e-mail of an alert and its calendar sync.
 ''' </summary>
 Public Class AlertScreenTests
-    Implements IDisposable
-
-    Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmAllAlerts OrElse TypeOf f Is Notifier OrElse TypeOf f Is frmLawyerSchedule OrElse TypeOf f Is frmSearchTasks).ToList()
-            frm.Close()
-        Next
-        TestDb.UseTestDatabase()
-    End Sub
-
-    ''' <summary>Runs act on the first shown form of type T once a modal dialog has opened it.</summary>
-    Private Shared Sub WhenShown(Of T As Form)(act As Action(Of T))
-        Dim tmr As New Timer With {.Interval = 100}
-        AddHandler tmr.Tick, Sub()
-                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                 If frm Is Nothing Then Return
-                                 tmr.Stop()
-                                 tmr.Dispose()
-                                 Try
-                                     act(frm)
-                                 Finally
-                                     frm.Close()
-                                 End Try
-                             End Sub
-        tmr.Start()
-    End Sub
+    Inherits ScreenTest
 
     ''' <summary>The user's right click on the schedule (which sets the day the menu adds to), then its menu item.</summary>
     Private Shared Sub ScheduleMenu(schedule As MySchdule, caption As String)
         Dim host = TestDb.Find(Of Syncfusion.Windows.Forms.Schedule.ScheduleControl)(schedule, "scheduleControl1").GetScheduleHost()
-        host.GetType().GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(host, {New MouseEventArgs(MouseButtons.Right, 1, 2, 2, 0)})
+        TestDb.Raise(host, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 2, 2, 0))
         host.ContextMenu.MenuItems.Cast(Of MenuItem)().Single(Function(m) m.Text = caption).PerformClick()
+        TestDb.Rethrow()
     End Sub
 
     Private Shared Sub FillTask(frm As frmAllAlerts, subject As String)
@@ -69,12 +40,12 @@ Public Class AlertScreenTests
 
     ''' <summary>The alert's e-mail screen, opened from frmAllAlerts, sent to the address given.</summary>
     Private Shared Sub SendEmail(frm As frmAllAlerts, strTo As String)
-        WhenShown(Of frmSendEmail)(Sub(mail)
-                                        TestDb.Find(Of ctrTextBox)(mail, "txtFrom").Text = "office@example.com"
-                                        TestDb.Find(Of ctrTextBox)(mail, "txtTo").Text = strTo
-                                        TestDb.Click(TestDb.Find(Of Control)(mail, "btnSend"))
-                                    End Sub)
-        TestDb.Click(TestDb.Find(Of Control)(frm, "btn_A_SendEMail"))
+        TestDb.WhenShown(Of frmSendEmail)(Sub(mail)
+                                               TestDb.Find(Of ctrTextBox)(mail, "txtFrom").Text = "office@example.com"
+                                               TestDb.Find(Of ctrTextBox)(mail, "txtTo").Text = strTo
+                                               TestDb.Click(TestDb.Find(Of Control)(mail, "btnSend"))
+                                           End Sub)
+        TestDb.ClickModal(TestDb.Find(Of Control)(frm, "btn_A_SendEMail"))
     End Sub
 
     Private Shared Function Row(subject As String) As CalenderData
@@ -90,11 +61,11 @@ Public Class AlertScreenTests
         Dim before = CInt(count.Text)
         Dim subject = TestDb.Unique("Task")
 
-        WhenShown(Of frmAllAlerts)(Sub(frm)
-                                        FillTask(frm, subject)
-                                        Save(frm)
-                                        SendEmail(frm, "lawyer@example.com")
-                                    End Sub)
+        TestDb.WhenShown(Of frmAllAlerts)(Sub(frm)
+                                               FillTask(frm, subject)
+                                               Save(frm)
+                                               SendEmail(frm, "lawyer@example.com")
+                                           End Sub)
         ScheduleMenu(schedule, "Add Task")
 
         Dim saved = Row(subject)
@@ -137,18 +108,18 @@ Public Class AlertScreenTests
         view.ScreenCategory = Globals.RelatedCategory.Cases
         Dim subject = TestDb.Unique("CaseTask")
 
-        WhenShown(Of frmAllAlerts)(Sub(frm)
-                                        FillTask(frm, subject)
-                                        Save(frm)
-                                    End Sub)
-        TestDb.Click(TestDb.Find(Of Control)(view, "btnAddAlert"))
+        TestDb.WhenShown(Of frmAllAlerts)(Sub(frm)
+                                               FillTask(frm, subject)
+                                               Save(frm)
+                                           End Sub)
+        TestDb.ClickModal(TestDb.Find(Of Control)(view, "btnAddAlert"))
 
         Assert.Equal("1", TestDb.Find(Of Control)(view, "lblAll").Text)
         Assert.Equal("1", TestDb.Find(Of Control)(view, "lblToday").Text)
         Dim listed As New List(Of String)
-        WhenShown(Of frmShowRelatedAlerts)(Sub(frm) listed.AddRange(frm.lstCalenderData.Select(Function(c) c.strTitle)))
-        Dim lbl = TestDb.Find(Of Control)(view, "lblAll")
-        lbl.GetType().GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(lbl, {EventArgs.Empty})
+        TestDb.WhenShown(Of frmShowRelatedAlerts)(Sub(frm) listed.AddRange(frm.lstCalenderData.Select(Function(c) c.strTitle)))
+        TestDb.Raise(TestDb.Find(Of Control)(view, "lblAll"), "OnDoubleClick", EventArgs.Empty)
+        TestDb.Rethrow()
         Assert.Equal({subject}, listed)
         Assert.Equal(caseCode, Row(subject).intRelatedCode)
         view.Dispose()
@@ -268,8 +239,7 @@ Public Class AlertScreenTests
         TestDb.Click(TestDb.Find(Of Control)(agenda, "btnSearch"))
 
         Dim row = Assert.Single(agenda.lstHearingData)
-        Dim grid = TestDb.Find(Of DataGridView)(agenda, "dgvExecutionMethod")
-        grid.GetType().GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
+        TestDb.DoubleClickRow(TestDb.Find(Of DataGridView)(agenda, "dgvExecutionMethod"), 0)
 
         Assert.Equal(hearing.intHearingCode, CType(agenda.objSelectedBaseData, HearingData).intHearingCode)
         Assert.True(agenda.IsDisposed)
@@ -301,11 +271,11 @@ Public Class AlertScreenTests
             Dim dash = TestDb.OpenMainWindow()
             TestDb.Click(TestDb.Find(Of Control)(dash, "btn_DB_Calender"))
             Dim sent = Date.Now
-            WhenShown(Of frmAllAlerts)(Sub(frm)
-                                            FillTask(frm, TestDb.Unique("Task"))
-                                            Save(frm)
-                                            TestDb.Click(TestDb.Find(Of Control)(frm, "btnSendToGoogle"))
-                                        End Sub)
+            TestDb.WhenShown(Of frmAllAlerts)(Sub(frm)
+                                                   FillTask(frm, TestDb.Unique("Task"))
+                                                   Save(frm)
+                                                   TestDb.Click(TestDb.Find(Of Control)(frm, "btnSendToGoogle"))
+                                               End Sub)
             ScheduleMenu(TestDb.Find(Of MySchdule)(dash, "MySchdule1"), "Add Task")
 
             Dim ev = Assert.Single(Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of Google.Apis.Calendar.v3.Data.Event))(IO.File.ReadAllText(IO.Path.Combine(folder, "events-primary.json"))))

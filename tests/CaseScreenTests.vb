@@ -11,7 +11,7 @@ Imports Xunit
 ''' </summary>
 <Collection("CaseService globals")>
 Public Class CaseScreenTests
-    Implements IDisposable
+    Inherits ScreenTest
 
     ''' <summary>Court settings of one test: a location and court type with a panel of one judge, a party type, a case type, a status.</summary>
     Private Class Court
@@ -19,18 +19,12 @@ Public Class CaseScreenTests
     End Class
 
     Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
         GlobalCls.IsOpenCase = False
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ' The case screen refuses to close while a party or the panel is missing, so it is disposed.
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is frmCase OrElse TypeOf f Is MajorDashBoard).ToList()
-            If TypeOf frm Is frmCase Then frm.Dispose() Else frm.Close()
-        Next
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         GlobalCls.IsOpenCase = False
-        TestDb.UseTestDatabase()
     End Sub
 
     Private Shared Function NewCourt() As Court
@@ -61,20 +55,6 @@ Public Class CaseScreenTests
         CaseCls.Sql_Appearance_Trans(New JudgeData With {.strOpr = "Add", .intCaseCode = code, .intAppearanceCode = c.Panel, .intJudgeCode = c.Judge, .intJudgeChief = 1})
         Return code
     End Function
-
-    ''' <summary>A user's click on a grid row (the grid's CellMouseClick, as a mouse raises it).</summary>
-    Private Shared Sub ClickRow(grid As DataGridView, row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        grid.Rows(row).Selected = True
-        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid,
-            {New DataGridViewCellMouseEventArgs(0, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
-    End Sub
-
-    ''' <summary>A user's double-click on a grid row.</summary>
-    Private Shared Sub DoubleClickRow(grid As DataGridView, row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
-    End Sub
 
     Private Shared Function NewParticipant(name As String) As ParticipantData
         Dim p = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = name, .strFamilyName = "Party",
@@ -169,10 +149,10 @@ Public Class CaseScreenTests
 
         ' A hearing through the "set hearing" screen the hearings page opens.
         TestDb.WhenShown(Of frmHearing)(Sub(h)
-                                     TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(h, "CtrEditDeleteAdd1"), "btnAdd"))
+                                     TestDb.ClickIn(h, "CtrEditDeleteAdd1", "btnAdd")
                                      TestDb.Member(Of DateTimePicker)(h, "dtpFromDate").Value = Date.Today.AddDays(7)
                                      TestDb.Member(Of Control)(h, "txtHearingReason").Text = "first hearing"
-                                     TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(h, "CtrSaveCancle1"), "btnSave"))
+                                     TestDb.ClickIn(h, "CtrSaveCancle1", "btnSave")
                                  End Sub)
         TestDb.ClickModal(TestDb.Member(Of Control)(frm, "btnaddHearing"))
         ' A fee: an invoice of the case from its money summary, billing the client the fee as its line.
@@ -217,16 +197,16 @@ Public Class CaseScreenTests
                         TestDb.WhenShown(Of frmCaseStatusProgresses)(
                             Sub(st)
                                 TestDb.Member(Of ctrComboBox)(st, "cboCaseStatus").SelectedValue = c.Status
-                                TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(st, "CtrEditDeleteAdd1"), "btnAdd"))
+                                TestDb.ClickIn(st, "CtrEditDeleteAdd1", "btnAdd")
                                 history = TestDb.Member(Of DataGridView)(st, "dgvExecutionMethod").Rows.Count
-                                TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(st, "CtrEditDeleteAdd1"), "btnSelect"))
+                                TestDb.ClickIn(st, "CtrEditDeleteAdd1", "btnSelect")
                             End Sub)
                         TestDb.Click(TestDb.Member(Of ctrScreenOpener)(f, "CtrOpnerStatus").btnOpen)
                         Assert.Equal(2, history)
                         Assert.Equal(c.Status, CLng(TestDb.Member(Of ctrComboBox)(f, "cboCaseStatus").SelectedValue))
                         TestDb.Click(TestDb.Member(Of Control)(f, "btnSave"))
                     End Sub)
-                DoubleClickRow(TestDb.Find(Of DataGridView)(s, "dgvExecutionMethod"), 0)
+                TestDb.DoubleClickRow(TestDb.Find(Of DataGridView)(s, "dgvExecutionMethod"), 0)
             End Sub)
         TestDb.ClickModal(TestDb.Find(Of Control)(dash, "btn_Case_Srh_All"))
         Assert.Equal(c.Status, CaseCls.GetCase(New CaseData With {.intCaseCode = code, .loginLUserID = 1})(0).intCaseStatusCode.Value)
@@ -235,7 +215,7 @@ Public Class CaseScreenTests
         ' Deleted through the main window's delete-case screen.
         TestDb.WhenShown(Of frmDeleteCase)(Sub(d)
                                         GetCase(d, c, serial)
-                                        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(d, "CtrSaveCancle1"), "btnSave"))
+                                        TestDb.ClickIn(d, "CtrSaveCancle1", "btnSave")
                                     End Sub)
         TestDb.ClickModal(TestDb.Member(Of Control)(dash, "btnDeleteMyCase"))
         Assert.Equal(-1L, CaseOf(c, serial).intCaseCode.Value)
@@ -284,7 +264,7 @@ Public Class CaseScreenTests
         Assert.Equal({Dalvatra.RequiredField, Dalvatra.Exists}, TestDb.ShownMessages)
         Assert.Single(parties.lstPartyData)
 
-        ClickRow(TestDb.Find(Of DataGridView)(parties, "dgvParties"), 0)
+        TestDb.ClickRow(TestDb.Find(Of DataGridView)(parties, "dgvParties"), 0)
         TestDb.Click(TestDb.Find(Of Control)(parties, "btnDeleteParty"))
         AddParty(parties, second, c, 2)
         TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
@@ -303,16 +283,15 @@ Public Class CaseScreenTests
         Dim reasons = Function() HearingCls.Sql_Hearing_GetByCaseCode(CInt(code), -1, Nothing, Nothing).Select(Function(h) h.strHearingReason).ToArray()
 
         TestDb.WhenShown(Of frmHearing)(Sub(h)
-                                     Dim bar = TestDb.Member(Of Control)(h, "CtrEditDeleteAdd1"), save = TestDb.Member(Of Control)(h, "CtrSaveCancle1")
-                                     TestDb.Click(TestDb.Find(Of Control)(bar, "btnAdd"))
-                                     TestDb.Click(TestDb.Find(Of Control)(save, "btnSave"))
+                                     TestDb.ClickIn(h, "CtrEditDeleteAdd1", "btnAdd")
+                                     TestDb.ClickIn(h, "CtrSaveCancle1", "btnSave")
                                      Assert.Equal({Dalvatra.RequiredField}, TestDb.ShownMessages)
                                      TestDb.Member(Of Control)(h, "txtHearingReason").Text = "to be moved"
-                                     TestDb.Click(TestDb.Find(Of Control)(save, "btnSave"))
-                                     ClickRow(TestDb.Member(Of DataGridView)(h, "dgvExecutionMethod"), 0)
-                                     TestDb.Click(TestDb.Find(Of Control)(bar, "btnUpdate"))
+                                     TestDb.ClickIn(h, "CtrSaveCancle1", "btnSave")
+                                     TestDb.ClickRow(TestDb.Member(Of DataGridView)(h, "dgvExecutionMethod"), 0)
+                                     TestDb.ClickIn(h, "CtrEditDeleteAdd1", "btnUpdate")
                                      TestDb.Member(Of Control)(h, "txtHearingReason").Text = "moved"
-                                     TestDb.Click(TestDb.Find(Of Control)(save, "btnSave"))
+                                     TestDb.ClickIn(h, "CtrSaveCancle1", "btnSave")
                                  End Sub)
         TestDb.ClickModal(TestDb.Member(Of Control)(frm, "btnAddHearingOpr"))
         Dim saved = Assert.Single(HearingCls.Sql_Hearing_GetByCaseCode(CInt(code), -1, Nothing, Nothing))
@@ -321,9 +300,9 @@ Public Class CaseScreenTests
         Assert.Equal(1, TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Count)
 
         TestDb.WhenShown(Of frmHearing)(Sub(h)
-                                     ClickRow(TestDb.Member(Of DataGridView)(h, "dgvExecutionMethod"), 0)
+                                     TestDb.ClickRow(TestDb.Member(Of DataGridView)(h, "dgvExecutionMethod"), 0)
                                      TestDb.AnswerYes = True
-                                     TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(h, "CtrEditDeleteAdd1"), "btnDelete"))
+                                     TestDb.ClickIn(h, "CtrEditDeleteAdd1", "btnDelete")
                                  End Sub)
         TestDb.ClickModal(TestDb.Member(Of Control)(frm, "btnaddHearing"))
         Assert.Empty(reasons())
@@ -343,7 +322,7 @@ Public Class CaseScreenTests
                                         Assert.Equal({Dalvatra.NotExists}, TestDb.ShownMessages)
                                         GetCase(u, c, second)
                                         TestDb.AnswerYes = True
-                                        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(u, "CtrSaveCancle1"), "btnSave"))
+                                        TestDb.ClickIn(u, "CtrSaveCancle1", "btnSave")
                                     End Sub)
         TestDb.ClickModal(TestDb.Member(Of Control)(dash, "btnUnlickCase"))
         Assert.Null(CaseCls.GetCase(New CaseData With {.intCaseCode = secondCode, .loginLUserID = 1})(0).intCaseGroupCode)

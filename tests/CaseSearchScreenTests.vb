@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Common
 Imports DAL
@@ -12,19 +11,12 @@ Imports Xunit
 ''' The search and the case screen are modal: each is worked on by a timer once it shows, then closed.
 ''' </summary>
 Public Class CaseSearchScreenTests
-    Implements IDisposable
+    Inherits ScreenTest
 
     Public Sub New()
-        TestDb.UseTestDatabase()
         GlobalCls.IsOpenSearchCase = False
         GlobalCls.IsOpenSearchCase_Popup = False
         GlobalCls.IsOpenCase = False
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmSearchCases).ToList()
-            frm.Close()
-        Next
     End Sub
 
     Private Shared Function NewCase(Optional closed As Long = 0, Optional desc As String = Nothing, Optional monthsAgo As Integer = 0) As Long
@@ -49,8 +41,7 @@ Public Class CaseSearchScreenTests
 
     ''' <summary>The case codes the search found (all pages).</summary>
     Private Shared Function Found(frm As Form) As List(Of Long)
-        Dim lst = CType(frm.GetType().GetField("lstTempPaging", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm), SerializableList(Of CaseData))
-        Return lst.Select(Function(c) c.intCaseCode.Value).ToList()
+        Return TestDb.Member(Of SerializableList(Of CaseData))(frm, "lstTempPaging").Select(Function(c) c.intCaseCode.Value).ToList()
     End Function
 
     ''' <summary>The case codes of the page the grid shows.</summary>
@@ -58,13 +49,6 @@ Public Class CaseSearchScreenTests
         Dim dgv = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
         Return dgv.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, CaseData).intCaseCode.Value).ToList()
     End Function
-
-    ''' <summary>A user's double-click on a row of the grid.</summary>
-    Private Shared Sub DoubleClickRow(frm As Form, row As Integer)
-        Dim dgv = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
-        dgv.CurrentCell = dgv.Rows(row).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {New DataGridViewCellEventArgs(0, row)})
-    End Sub
 
     Private Shared Sub ShowTab(frm As Form, tab As String)
         Dim tbs = TestDb.Find(Of TabControl)(frm, "tbSearch")
@@ -115,7 +99,7 @@ Public Class CaseSearchScreenTests
                                          TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
                                          rows = Shown(frm)
                                          TestDb.WhenShown(Of frmCase)(Sub(c) opened = c.intCaseCode_Sened)
-                                         DoubleClickRow(frm, 1)
+                                         TestDb.DoubleClickRow(TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod"), 1)
                                      End Sub)
         TestDb.Click(TestDb.Find(Of Control)(dash, "btn_Case_Srh_All"))
         TestDb.Rethrow()
@@ -185,7 +169,7 @@ Public Class CaseSearchScreenTests
             TestDb.WhenShown(Of frmSearchCases_PopupV2)(Sub(frm)
                                                      TestDb.Find(Of CaseSRH)(frm, "ctrCaseNoCreate").strCaseSerial = serial.ToString
                                                      TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
-                                                     DoubleClickRow(frm, 0)
+                                                     TestDb.DoubleClickRow(TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod"), 0)
                                                  End Sub)
             opener.ScreenLookupType = ctrScreenOpener.LookupEnum.CaseSearchPopup
             TestDb.Rethrow()

@@ -12,20 +12,11 @@ Imports Xunit
 ''' </summary>
 <Collection("CaseService globals")>
 Public Class CaseSettingsScreenTests
-    Implements IDisposable
+    Inherits ScreenTest
 
     Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
         TestDb.AnswerYes = True
         GlobalCls.lstLoginInfo = New SerializableList(Of UserData) From {New UserData With {.intUserCode = 1}}
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        TestDb.AnswerYes = False
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is BaseForm OrElse TypeOf f Is MajorDashBoard).ToList()
-            frm.Close()
-        Next
     End Sub
 
     Private Shared Function Open(Of F As {Form, New})() As F
@@ -67,32 +58,6 @@ Public Class CaseSettingsScreenTests
         ClickOn(frm, "btnSave")
     End Sub
 
-    ''' <summary>
-    ''' The next time the program shows a form of type screen (this test's timer ticks inside the dialog's loop),
-    ''' runs act on it and closes it; returns what act threw, or Nothing, once the caller's click has returned.
-    ''' </summary>
-    Private Shared Function WhenShown(screen As Type, act As Action(Of Form)) As Func(Of Exception)
-        Dim thrown As Exception = Nothing, seen = False
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim frm = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType() Is screen AndAlso f.Visible)
-                               If frm Is Nothing Then Return
-                               t.Stop()
-                               seen = True
-                               Try
-                                   act(frm)
-                               Catch ex As Exception
-                                   thrown = ex
-                               End Try
-                               frm.Close()
-                           End Sub
-        t.Start()
-        Return Function()
-                   t.Dispose()
-                   Return If(thrown, If(seen, Nothing, New Exception(screen.Name & " was not shown")))
-               End Function
-    End Function
-
     <Fact>
     Public Sub EachMenuItemOpensItsScreenWhereALocationJudgeAndStatusAreAddedThatTheCaseScreensOffer()
         Dim dash = TestDb.OpenMainWindow()
@@ -103,18 +68,21 @@ Public Class CaseSettingsScreenTests
             {"tsmAddCustomField", GetType(frmCustomCType)}}
         Dim locationCode As Long? = Nothing
         For Each item In items
-            Dim done = WhenShown(item.Value, Sub(frm)
-                                                 If TypeOf frm Is frmCLocations Then Save(frm, "btnAdd", "txtName", location)
-                                                 If TypeOf frm Is frmCaseStatus Then Save(frm, "btnAdd", "txtName", status)
-                                                 If TypeOf frm Is frmJudges Then
-                                                     locationCode = CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Select"}).Single(Function(l) l.strCLocationName = location).intCLocationCode
-                                                     TestDb.Find(Of ctrComboBox)(frm, "cboCourtType").SelectedValue = court
-                                                     TestDb.Find(Of ctrComboBox)(frm, "cboLocation").SelectedValue = locationCode
-                                                     Save(frm, "btnAdd", "txtFirstName", judge)
-                                                 End If
-                                             End Sub)
-            TestDb.Member(Of ToolStripMenuItem)(dash, item.Key).PerformClick()
-            Assert.Null(done())
+            Dim shown As Type = Nothing
+            Dim act As Action(Of Form) = Sub(frm)
+                                             shown = frm.GetType()
+                                             If TypeOf frm Is frmCLocations Then Save(frm, "btnAdd", "txtName", location)
+                                             If TypeOf frm Is frmCaseStatus Then Save(frm, "btnAdd", "txtName", status)
+                                             If TypeOf frm Is frmJudges Then
+                                                 locationCode = CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Select"}).Single(Function(l) l.strCLocationName = location).intCLocationCode
+                                                 TestDb.Find(Of ctrComboBox)(frm, "cboCourtType").SelectedValue = court
+                                                 TestDb.Find(Of ctrComboBox)(frm, "cboLocation").SelectedValue = locationCode
+                                                 Save(frm, "btnAdd", "txtFirstName", judge)
+                                             End If
+                                         End Sub
+            ' TestDb.FromMenu(Of the item's screen) (its type known only here; an Action(Of Form) serves every screen)
+            GetType(TestDb).GetMethod("FromMenu").MakeGenericMethod(item.Value).Invoke(Nothing, {dash, item.Key, act})
+            Assert.Equal(item.Value, shown)
             Assert.Empty(Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType() Is item.Value))
         Next
         Assert.False(GlobalCls.IsOpenClocation OrElse GlobalCls.IsOpenJudges OrElse GlobalCls.IsOpenCaseStatus OrElse GlobalCls.IsOpenCType_CustomField)
@@ -134,12 +102,11 @@ Public Class CaseSettingsScreenTests
         Dim city = TestDb.Find(Of ctrComboBox)(TestDb.Member(Of CaseSRH)(cs, "ctrCaseNoCreate"), "cboCity")
         Dim name = TestDb.Unique("Loc")
         Dim lookup As Boolean
-        Dim done = WhenShown(GetType(frmCLocations), Sub(frm)
-                                                        lookup = CType(frm, BaseForm).BlnIsLookUp
-                                                        Save(frm, "btnAdd", "txtName", name)
-                                                    End Sub)
-        ClickOn(city, "btnOpen")
-        Assert.Null(done())
+        TestDb.WhileOpen(Of frmCLocations)(Sub() ClickOn(city, "btnOpen"),
+                                           Sub(frm)
+                                               lookup = frm.BlnIsLookUp
+                                               Save(frm, "btnAdd", "txtName", name)
+                                           End Sub)
         Assert.True(lookup)
         Assert.False(GlobalCls.IsOpenClocation)
         Assert.Contains(name, CType(city.DataSource, IEnumerable).Cast(Of LookupData)().Select(Function(l) l.strLookupText))
@@ -150,15 +117,14 @@ Public Class CaseSettingsScreenTests
         Dim court = NewCourtType(1), location = NewLocation()
         Dim judge = NewJudge(court, location)
         Dim selected As BaseData = Nothing
-        Dim done = WhenShown(GetType(frmJudges), Sub(frm)
-                                                    Assert.True(TestDb.Find(Of Control)(frm, "btnSelect").Visible)
-                                                    SelectRow(frm, TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows(0).Cells(0).FormattedValue.ToString)
-                                                    ClickOn(frm, "btnSelect")
-                                                    selected = CType(frm, BaseForm).objSelectedBaseData
-                                                End Sub)
         Dim opener As New ctrScreenOpener With {.intCourtType = court, .intLocation = location}
-        opener.ScreenLookupType = ctrScreenOpener.LookupEnum.Judges
-        Assert.Null(done())
+        TestDb.WhileOpen(Of frmJudges)(Sub() opener.ScreenLookupType = ctrScreenOpener.LookupEnum.Judges,
+                                       Sub(frm)
+                                           Assert.True(TestDb.Find(Of Control)(frm, "btnSelect").Visible)
+                                           SelectRow(frm, TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows(0).Cells(0).FormattedValue.ToString)
+                                           ClickOn(frm, "btnSelect")
+                                           selected = frm.objSelectedBaseData
+                                       End Sub)
         Assert.Equal(judge, CType(selected, JudgeData).intJudgeCode)
         Assert.Equal({judge}, CType(opener.lstBaseData, SerializableList(Of JudgeData)).Select(Function(j) j.intJudgeCode.Value))
     End Sub

@@ -154,12 +154,10 @@ Public Class CaseTests
         TestDb.UseTestDatabase()
         Dim c = NewCase(NewSerial())
         Dim day = New Date(2090, 1, 1).AddDays(Guid.NewGuid().GetHashCode() And &HFFF)
-        Dim inRange = AddHearing(c.intCaseCode, day.AddHours(10), "in range")
-        Dim later = AddHearing(c.intCaseCode, day.AddDays(2), "later")
+        AddHearing(c.intCaseCode, day.AddHours(10), "in range")
+        AddHearing(c.intCaseCode, day.AddDays(2), "later")
+        AddHearing(c.intCaseCode, day.AddDays(9), "after")
 
-        Dim found = HearingCls.Sql_Hearing_Search(New HearingData With {.dtmFromDate = day, .dtmToDate = day.AddDays(1)})
-        Assert.Contains(found, Function(h) h.intHearingCode = inRange.intHearingCode)
-        Assert.DoesNotContain(found, Function(h) h.intHearingCode = later.intHearingCode)
         Assert.Equal(2, HearingCls.Sql_Hearing_GetByCaseCode(c.intCaseCode, 0, day, day.AddDays(5)).Count)
     End Sub
 

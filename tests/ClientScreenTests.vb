@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Common
 Imports DAL
@@ -11,19 +10,11 @@ Imports Xunit
 ''' opening its screen.
 ''' </summary>
 Public Class ClientScreenTests
-    Implements IDisposable
+    Inherits ScreenTest
 
-    Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is BaseForm).ToList()
-            frm.Close()
-        Next
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         GlobalCls.IsOpenCase = False
-        TestDb.UseTestDatabase()
     End Sub
 
     Private party As Long?
@@ -57,7 +48,7 @@ Public Class ClientScreenTests
                                                  TestDb.Click(TestDb.Find(Of Control)(f, "btnSave"))
                                                  Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
                                                  grid.CurrentCell = grid.Rows(0).Cells(0)
-                                                 GetType(DataGridView).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {EventArgs.Empty})
+                                                 TestDb.Raise(grid, "OnDoubleClick", EventArgs.Empty)
                                              End Sub)
         TestDb.ClickModal(TestDb.Find(Of Control)(lookup, "btnOpen"))
     End Sub
@@ -71,19 +62,15 @@ Public Class ClientScreenTests
         Return page
     End Function
 
-    Private Shared Function Text(page As Control, name As String) As String
-        Return TestDb.Find(Of Control)(page, name).Text
-    End Function
-
     <Fact>
     Public Sub ChoosingAClientOnTheClientsPageShowsItsData()
         Dim caseCode As Long?, voucherNo As String = Nothing
         Dim name = AddClient(caseCode, voucherNo)
         Dim page = ChooseClient(name)
 
-        Assert.Equal({name, "Irbid", "0791111111"}, {Text(page, "lblTitleLabel"), Text(page, "txtAddress"), Text(page, "txtMobile")})
-        Assert.Equal({"1", "1"}, {Text(page, "lbl_Cases_Total"), Text(page, "lbl_Work_Total")})
-        Assert.Equal({Globals.ConvertMoney_By_Culture(150.0), Globals.ConvertMoney_By_Culture(20.0)}, {Text(page, "lbl_Money_Total"), Text(page, "lbl_Money_Total_Paid")})
+        Assert.Equal({name, "Irbid", "0791111111"}, {TestDb.Text(page, "lblTitleLabel"), TestDb.Text(page, "txtAddress"), TestDb.Text(page, "txtMobile")})
+        Assert.Equal({"1", "1"}, {TestDb.Text(page, "lbl_Cases_Total"), TestDb.Text(page, "lbl_Work_Total")})
+        Assert.Equal({Globals.ConvertMoney_By_Culture(150.0), Globals.ConvertMoney_By_Culture(20.0)}, {TestDb.Text(page, "lbl_Money_Total"), TestDb.Text(page, "lbl_Money_Total_Paid")})
         Assert.Equal(4, TestDb.Find(Of FlowLayoutPanel)(page, "FLP_Cases_Last").Controls.Count)
     End Sub
 
@@ -98,7 +85,7 @@ Public Class ClientScreenTests
         Dim page = ChooseClient(name)
         Dim vType = TestDb.Find(Of Syncfusion.WinForms.ListView.SfComboBox)(page, "cboVoucherType")
         Dim years = TestDb.Find(Of Syncfusion.WinForms.ListView.SfComboBox)(page, "cboDashBoard_Yers")
-        Dim money = Function() {Text(page, "lbl_Money_Total"), Text(page, "lbl_Cases_Total")}
+        Dim money = Function() {TestDb.Text(page, "lbl_Money_Total"), TestDb.Text(page, "lbl_Cases_Total")}
 
         ' Expenses: the client's purchase invoices of the year.
         vType.SelectedValue = 1
@@ -106,7 +93,7 @@ Public Class ClientScreenTests
         ' Revenue over all years (the first row of the years): this year's and last year's sales invoices.
         vType.SelectedValue = 2
         years.SelectedIndex = 0
-        GetType(Syncfusion.WinForms.ListView.SfComboBox).GetMethod("OnDropDownClosed", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(years, {EventArgs.Empty})
+        TestDb.Raise(years, "OnDropDownClosed", EventArgs.Empty)
         Assert.Equal({Globals.ConvertMoney_By_Culture(200.0), "1"}, money())
         ' No type ("---") loads nothing: the page keeps what it shows.
         vType.SelectedValue = -1
@@ -118,13 +105,13 @@ Public Class ClientScreenTests
         Dim caseCode As Long?, voucherNo As String = Nothing
         Dim name = AddClient(caseCode, voucherNo)
         Dim items = TestDb.Find(Of FlowLayoutPanel)(ChooseClient(name), "FLP_Cases_Last").Controls.Cast(Of ctrLastClientUpdated)().ToList()
-        Dim invoice = items.Single(Function(c) Text(c, "lblTheNameDesc") = voucherNo)
+        Dim invoice = items.Single(Function(c) TestDb.Text(c, "lblTheNameDesc") = voucherNo)
         Dim aCase = items.Single(Function(c) c.objDBData.intTheCode = caseCode AndAlso c.objDBData.strTheCategory = "قضايا")
         Assert.True(TestDb.Find(Of Control)(invoice, "PBVoc").Visible AndAlso TestDb.Find(Of Control)(aCase, "PBCase").Visible)
         Assert.False(TestDb.Find(Of Control)(invoice, "PBWork").Visible)
 
         Dim shownNo As String = Nothing, shownCase As Long? = Nothing
-        TestDb.WhenShown(Of frmVoucherMaster)(Sub(f) shownNo = Text(f, "txtCInvoiceNo"))
+        TestDb.WhenShown(Of frmVoucherMaster)(Sub(f) shownNo = TestDb.Text(f, "txtCInvoiceNo"))
         TestDb.ClickModal(TestDb.Find(Of Control)(invoice, "btnMsgType"))
         TestDb.WhenShown(Of frmCase)(Sub(f) shownCase = f.intCaseCode_Sened)
         TestDb.ClickModal(TestDb.Find(Of Control)(aCase, "btnMsgType"))

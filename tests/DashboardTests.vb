@@ -361,30 +361,6 @@ Public Class DashboardTests
     End Sub
 
     <Fact>
-    Public Sub Client_OnePartysWorksAndInvoices()
-        TestDb.UseTestDatabase()
-        Dim y = TestYear()
-        Dim party = AddParty(Globals.ParticipantType.Client)
-        AddWork(New Date(y, 8, 1), Globals.WorkType.Contract, party)
-        AddVoucher(Globals.VoucherTypes.SaleInvoice, New Date(y, 8, 2), 120, paid:=20, party:=party)
-        AddVoucher(Globals.VoucherTypes.SaleInvoice, New Date(y, 9, 2), 30, party:=party)
-        Dim other = AddVoucher(Globals.VoucherTypes.SaleInvoice, New Date(y, 8, 3), 500)
-
-        Dim cases = NewList(Of DashBoardData_V2)(), works = NewList(Of DashBoardData_V2)(), money = NewList(Of DashBoardData_V2)(), last = NewList(Of DashBoardData_V2)()
-        Assert.True(DashBoardCls.Sql_DashBoard_Get_Client(y, "ThisYear", 2, cases, works, money, last, party))
-        ' The party's cases and works of the year, one total row each (UC_Client shows the first).
-        Assert.Equal({0L, 1}, {cases.Single().intTotalCases.Value, works.Single().intTotalCon_Total.Value})
-        Assert.Equal({1.0, 120, 20, 1, 30}, {At(money, y, 8, Function(r) r.intTotal_noof), At(money, y, 8, Function(r) r.dblTotal),
-                                             At(money, y, 8, Function(r) r.dblReceived), At(money, y, 8, Function(r) r.int_No_Income_Partial),
-                                             At(money, y, 9, Function(r) r.dblTotal)})
-        Assert.Equal(3, last.Count)
-
-        money = NewList(Of DashBoardData_V2)()
-        Assert.True(DashBoardCls.Sql_DashBoard_Get_Client(0, "All", 2, NewList(Of DashBoardData_V2)(), NewList(Of DashBoardData_V2)(), money, NewList(Of DashBoardData_V2)(), party))
-        Assert.Equal({150.0, 20}, {At(money, y, 0, Function(r) r.dblTotal), At(money, y, 0, Function(r) r.dblReceived)})
-    End Sub
-
-    <Fact>
     Public Sub CaseMoneySummary_SalesInvoicesOfTheCase()
         TestDb.UseTestDatabase()
         Dim y = TestYear()

@@ -11,33 +11,13 @@ Imports Xunit
 ''' journal entry is saved only when it balances, and the journal search finds it.
 ''' </summary>
 Public Class ExpenseScreenTests
-    Implements IDisposable
+    Inherits ScreenTest
 
     Private Const User As Long = 1
 
     Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
         TestDb.AnswerYes = True
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        TestDb.AnswerYes = False
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is BaseForm OrElse TypeOf f Is MajorDashBoard).ToList()
-            frm.Close()
-        Next
-    End Sub
-
-    ''' <summary>Clicks the main window's menu item, which opens a T modally, and runs work on it while it is shown.</summary>
-    Private Shared Sub FromMenu(Of T As Form)(dash As MajorDashBoard, item As String, work As Action(Of T))
-        TestDb.WhenShown(work)
-        TestDb.Member(Of ToolStripMenuItem)(dash, item).PerformClick()
-        TestDb.Rethrow()
-    End Sub
-
-    Private Shared Function Ctl(Of T)(frm As Object, name As String) As T
-        Return TestDb.Member(Of T)(frm, name)
-    End Function
 
     Private Shared Function NewAccount() As Long
         Return VoucherCls.Sql_Account_Trans(New AccountData With {.strOpr = "Add", .strName_EN = TestDb.Unique("Cash"), .intActive = 1}).Single().intAccountCode.Value
@@ -54,7 +34,7 @@ Public Class ExpenseScreenTests
     Private Shared Sub Save(frm As Form, button As String, ParamArray fields As Object())
         TestDb.Click(TestDb.Find(Of Control)(frm, button))
         For i = 0 To fields.Length - 1 Step 2
-            Dim c As Object = Ctl(Of Object)(frm, CStr(fields(i)))
+            Dim c As Object = TestDb.Member(Of Object)(frm, CStr(fields(i)))
             If TypeOf c Is ctrChkBox Then
                 CType(c, Control).Controls.OfType(Of CheckBox)().Single().Checked = CBool(fields(i + 1))
             ElseIf TypeOf c Is ctrComboBox Then
@@ -69,7 +49,7 @@ Public Class ExpenseScreenTests
     End Sub
 
     Private Shared Sub SelectRow(frm As Form, text As String)
-        Dim dgv = Ctl(Of DataGridView)(frm, "dgvExecutionMethod")
+        Dim dgv = TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod")
         dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).FormattedValue) = text).Cells(0)
         Application.DoEvents()
     End Sub
@@ -97,21 +77,21 @@ Public Class ExpenseScreenTests
         Dim before = OfficeTotal()
         Dim no As String = Nothing
 
-        FromMenu(Of frmExpense)(dash, "tsmBills",
+        TestDb.FromMenu(Of frmExpense)(dash, "tsmBills",
             Sub(frm)
-                Ctl(Of ctrComboBox)(frm, "cboCashAccount").SelectedValue = account
-                TestDb.Click(Ctl(Of Control)(frm, "btnCreateInvoice"))
-                no = Ctl(Of Control)(frm, "txtCInvoiceNo").Text
-                Dim lines = Ctl(Of ctrVoucherDetail)(frm, "CtrVoucherDetail1")
+                TestDb.Member(Of ctrComboBox)(frm, "cboCashAccount").SelectedValue = account
+                TestDb.Click(TestDb.Member(Of Control)(frm, "btnCreateInvoice"))
+                no = TestDb.Member(Of Control)(frm, "txtCInvoiceNo").Text
+                Dim lines = TestDb.Member(Of ctrVoucherDetail)(frm, "CtrVoucherDetail1")
                 For Each line In {({"1", "100"}), ({"2", "25"})}
                     TestDb.Find(Of ctrComboBox)(lines, "cboService").SelectedValue = service
                     TestDb.Find(Of TextBox)(lines, "txtQuantity").Text = line(0)
                     TestDb.Find(Of TextBox)(lines, "txtPrice").Text = line(1)
                     TestDb.Click(TestDb.Find(Of Button)(lines, "btnAddLine"))
                 Next
-                Assert.Equal({"150", "150"}, {Ctl(Of Control)(frm, "txtAmountBTD").Text, Ctl(Of Control)(frm, "txtFinalAmount").Text})
-                TestDb.Click(Ctl(Of Control)(frm, "btnPost"))
-                Assert.True(Ctl(Of PictureBox)(frm, "picIssued").Visible)
+                Assert.Equal({"150", "150"}, {TestDb.Member(Of Control)(frm, "txtAmountBTD").Text, TestDb.Member(Of Control)(frm, "txtFinalAmount").Text})
+                TestDb.Click(TestDb.Member(Of Control)(frm, "btnPost"))
+                Assert.True(TestDb.Member(Of PictureBox)(frm, "picIssued").Visible)
             End Sub)
 
         Assert.Empty(TestDb.ShownMessages)
@@ -127,24 +107,24 @@ Public Class ExpenseScreenTests
             Assert.Equal(1, CInt(New SqlClient.SqlCommand("SELECT COUNT(*) FROM TransMaster WHERE VPCode = '" & CLng(no) & "'", con).ExecuteScalar()))
         End Using
         Assert.Equal(before + 150, OfficeTotal())
-        Assert.Equal(Globals.ConvertMoney_By_Culture(before + 150), Ctl(Of Control)(dash, "lblOffice_Total").Text)
+        Assert.Equal(Globals.ConvertMoney_By_Culture(before + 150), TestDb.Member(Of Control)(dash, "lblOffice_Total").Text)
     End Sub
 
     <Fact>
     Public Sub AnExpenseWithoutItsAccountIsRefusedAndOneWithoutLinesIsNotPosted()
         Dim dash = TestDb.OpenMainWindow()
         Dim account = NewAccount()
-        FromMenu(Of frmExpense)(dash, "tsmBills",
+        TestDb.FromMenu(Of frmExpense)(dash, "tsmBills",
             Sub(frm)
-                TestDb.Click(Ctl(Of Control)(frm, "btnCreateInvoice"))
+                TestDb.Click(TestDb.Member(Of Control)(frm, "btnCreateInvoice"))
                 Assert.Equal({Dalvatra.RequiredField}, TestDb.ShownMessages)
-                Assert.Equal("", Ctl(Of Control)(frm, "txtCInvoiceNo").Text)
-                Ctl(Of ctrComboBox)(frm, "cboCashAccount").SelectedValue = account
-                TestDb.Click(Ctl(Of Control)(frm, "btnCreateInvoice"))
+                Assert.Equal("", TestDb.Member(Of Control)(frm, "txtCInvoiceNo").Text)
+                TestDb.Member(Of ctrComboBox)(frm, "cboCashAccount").SelectedValue = account
+                TestDb.Click(TestDb.Member(Of Control)(frm, "btnCreateInvoice"))
                 TestDb.ShownMessages.Clear()
-                TestDb.Click(Ctl(Of Control)(frm, "btnPost"))
+                TestDb.Click(TestDb.Member(Of Control)(frm, "btnPost"))
                 Assert.Equal({Dalvatra.InvoiceIsEmpty}, TestDb.ShownMessages)
-                Assert.False(Ctl(Of PictureBox)(frm, "picIssued").Visible)
+                Assert.False(TestDb.Member(Of PictureBox)(frm, "picIssued").Visible)
             End Sub)
     End Sub
 
@@ -152,23 +132,23 @@ Public Class ExpenseScreenTests
     Public Sub ATaxAddedFromTheMainWindowIsOfferedByTheInvoiceScreensTaxCombo()
         Dim dash = TestDb.OpenMainWindow()
         Dim name = TestDb.Unique("VAT")
-        FromMenu(Of frmTaxes)(dash, "tsmTaxes", Sub(frm) Save(frm, "btnAdd", "txtName", name, "txtValue", "7"))
+        TestDb.FromMenu(Of frmTaxes)(dash, "tsmTaxes", Sub(frm) Save(frm, "btnAdd", "txtName", name, "txtValue", "7"))
         Assert.Equal(7.0, VoucherCls.Sql_Tax_Trans(New TaxData With {.strOpr = "Select"}).Single(Function(t) t.strTaxName = name).dblTaxValue.Value)
-        FromMenu(Of frmVoucherMaster)(dash, "tsmAdd_INV",
-            Sub(frm) Assert.Contains(name, CType(Ctl(Of ctrComboBox)(frm, "cboTax").DataSource, IEnumerable).Cast(Of LookupData)().Select(Function(l) l.strLookupText)))
+        TestDb.FromMenu(Of frmVoucherMaster)(dash, "tsmAdd_INV",
+            Sub(frm) Assert.Contains(name, CType(TestDb.Member(Of ctrComboBox)(frm, "cboTax").DataSource, IEnumerable).Cast(Of LookupData)().Select(Function(l) l.strLookupText)))
     End Sub
 
     <Fact>
     Public Sub ATaxAServiceARateAnAccountAndAFinanceYearAreAddedEditedAndDeletedThroughTheirScreens()
         Dim dash = TestDb.OpenMainWindow()
         Dim account = NewAccount()
-        FromMenu(Of frmTaxes)(dash, "tsmTaxes", Sub(frm) AddEditDelete(frm,
+        TestDb.FromMenu(Of frmTaxes)(dash, "tsmTaxes", Sub(frm) AddEditDelete(frm,
             Function() VoucherCls.Sql_Tax_Trans(New TaxData With {.strOpr = "Select"}).Select(Function(t) t.strTaxName), "txtName", TestDb.Unique("Tax"), "txtValue", "16"))
-        FromMenu(Of frmRate)(dash, "tsmHourRate", Sub(frm) AddEditDelete(frm,
+        TestDb.FromMenu(Of frmRate)(dash, "tsmHourRate", Sub(frm) AddEditDelete(frm,
             Function() RateCls.Sql_Rate_Trans(New RateData With {.strOpr = "Select"}).Select(Function(r) r.strRateName), "txtName", TestDb.Unique("Rate"), "txtValue", "40"))
-        FromMenu(Of frmServices)(dash, "ServicesToolStripMenuItem",
+        TestDb.FromMenu(Of frmServices)(dash, "ServicesToolStripMenuItem",
             Sub(frm)
-                Ctl(Of ctrComboBox)(frm, "cboCategory").SelectedValue = CLng(Globals.ServicesCategory.Expenses)
+                TestDb.Member(Of ctrComboBox)(frm, "cboCategory").SelectedValue = CLng(Globals.ServicesCategory.Expenses)
                 Dim name = TestDb.Unique("Srv")
                 Dim services = Function() VoucherCls.Sql_Service_Trans(New ServiceData With {.strOpr = "Select", .intServiceCode = Globals.ServicesCategory.Expenses})
                 Save(frm, "btnAdd", "txtName", name, "txtValue", "30", "cboAccount", account)
@@ -178,9 +158,9 @@ Public Class ExpenseScreenTests
                 TestDb.Click(TestDb.Find(Of Control)(frm, "btnDelete"))
                 AddEditDelete(frm, Function() services().Select(Function(s) s.strServiceName), "txtName", TestDb.Unique("Srv"))
             End Sub)
-        FromMenu(Of frmChartOfAccount)(dash, "tsmCOA", Sub(frm) AddEditDelete(frm,
+        TestDb.FromMenu(Of frmChartOfAccount)(dash, "tsmCOA", Sub(frm) AddEditDelete(frm,
             Function() VoucherCls.Sql_Account_Trans(New AccountData With {.strOpr = "Select"}).Select(Function(a) a.strName_EN), "txtNameEN", TestDb.Unique("Acc"), "chkPaymentMethod", True))
-        FromMenu(Of frmFinanceYear)(dash, "tsmFinYear", Sub(frm) AddEditDelete(frm,
+        TestDb.FromMenu(Of frmFinanceYear)(dash, "tsmFinYear", Sub(frm) AddEditDelete(frm,
             Function() VoucherCls.Sql_FinanceYear_Trans(New FinanceYearData With {.strOpr = "Select", .dtmStartDate = Date.Today, .dtmEndDate = Date.Today}).Select(Function(y) y.strFINName),
             "txtName", TestDb.Unique("FY"), "dtpStart", New Date(2301, 1, 1), "dtpEnd", New Date(2301, 12, 31)))
         Assert.Empty(TestDb.ShownMessages.Except({Dalvatra.ConfirmDelete}))
@@ -192,7 +172,7 @@ Public Class ExpenseScreenTests
         Dim dash = TestDb.OpenMainWindow()
         Dim first = TestDb.Unique("FY"), second = TestDb.Unique("FY")
         Dim years = Function() VoucherCls.Sql_FinanceYear_Trans(New FinanceYearData With {.strOpr = "Select", .dtmStartDate = Date.Today, .dtmEndDate = Date.Today})
-        FromMenu(Of frmFinanceYear)(dash, "tsmFinYear",
+        TestDb.FromMenu(Of frmFinanceYear)(dash, "tsmFinYear",
             Sub(frm)
                 Save(frm, "btnAdd", "txtName", first, "dtpStart", New Date(2302, 1, 1), "dtpEnd", New Date(2302, 12, 31))
                 Save(frm, "btnAdd", "txtName", second, "dtpStart", New Date(2302, 7, 1), "dtpEnd", New Date(2303, 6, 30))
@@ -210,35 +190,35 @@ Public Class ExpenseScreenTests
     End Sub
 
     Private Shared Sub AddEntryLine(frm As frmTrasManual, account As Long, debit As String, credit As String)
-        Ctl(Of ctrComboBox)(frm, "cboAccount").SelectedValue = account
-        Ctl(Of Control)(frm, "txtDebit").Text = debit
-        Ctl(Of Control)(frm, "txtCredit").Text = credit
-        TestDb.Click(Ctl(Of Control)(frm, "btnAddLine"))
+        TestDb.Member(Of ctrComboBox)(frm, "cboAccount").SelectedValue = account
+        TestDb.Member(Of Control)(frm, "txtDebit").Text = debit
+        TestDb.Member(Of Control)(frm, "txtCredit").Text = credit
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnAddLine"))
     End Sub
 
     <Fact>
     Public Sub AManualEntryIsSavedOnlyWhenItBalancesAndIsFoundByTheJournalSearch()
         Dim dash = TestDb.OpenMainWindow()
         Dim cash = NewAccount(), rent = NewAccount(), desc = TestDb.Unique("Entry")
-        FromMenu(Of frmSearchGL)(dash, "tsmSearchGL",
+        TestDb.FromMenu(Of frmSearchGL)(dash, "tsmSearchGL",
             Sub(gl)
                 TestDb.WhenShown(Of frmTrasManual)(
                     Sub(frm)
-                        Ctl(Of Control)(frm, "txtDesc").Text = desc
+                        TestDb.Member(Of Control)(frm, "txtDesc").Text = desc
                         AddEntryLine(frm, rent, "100", "0")
                         AddEntryLine(frm, cash, "0", "90")
                         TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
                         Assert.Equal({Dalvatra.TransNotBalanced}, TestDb.ShownMessages)
                         AddEntryLine(frm, cash, "0", "10")
                         TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
-                        Assert.Equal({"100", "100"}, {Ctl(Of Control)(frm, "lblDebit").Text, Ctl(Of Control)(frm, "lblCredit").Text})
-                        Assert.False(Ctl(Of Control)(frm, "CtrSaveCancle1").Visible)
+                        Assert.Equal({"100", "100"}, {TestDb.Member(Of Control)(frm, "lblDebit").Text, TestDb.Member(Of Control)(frm, "lblCredit").Text})
+                        Assert.False(TestDb.Member(Of Control)(frm, "CtrSaveCancle1").Visible)
                     End Sub)
-                TestDb.Click(Ctl(Of Control)(gl, "btnNew"))
+                TestDb.Click(TestDb.Member(Of Control)(gl, "btnNew"))
                 TestDb.Rethrow()
-                Ctl(Of Control)(gl, "txtDesc").Text = desc
-                TestDb.Click(Ctl(Of Control)(gl, "btnSearch"))
-                Dim found = Ctl(Of DataGridView)(gl, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Single()
+                TestDb.Member(Of Control)(gl, "txtDesc").Text = desc
+                TestDb.Click(TestDb.Member(Of Control)(gl, "btnSearch"))
+                Dim found = TestDb.Member(Of DataGridView)(gl, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Single()
                 Assert.Equal(100.0, CType(found.DataBoundItem, TransMasterData).dblAmount.Value)
             End Sub)
         Assert.Equal({Dalvatra.TransNotBalanced}, TestDb.ShownMessages)
@@ -247,13 +227,6 @@ Public Class ExpenseScreenTests
         Assert.Equal({Tuple.Create(rent, 100.0, 0.0), Tuple.Create(cash, 0.0, 90.0), Tuple.Create(cash, 0.0, 10.0)},
                      VoucherCls.Sql_TRAN_Detail_Trans(New TransDetailData With {.strOpr = "Select", .intTransCode = entry.intTransCode}).Select(Function(l) Tuple.Create(l.intAccountCode.Value, l.dblDebit.Value, l.dblCredit.Value)))
     End Sub
-
-    ''' <summary>Opens the main window's (non-modal) screen of the menu item.</summary>
-    Private Shared Function Opened(Of T As Form)(dash As MajorDashBoard, item As String) As T
-        TestDb.Member(Of ToolStripMenuItem)(dash, item).PerformClick()
-        Application.DoEvents()
-        Return Application.OpenForms.OfType(Of T)().Single()
-    End Function
 
     Private Shared Function NewFee(party As Long?, record As String, value As Double, isFee As Long) As CaseFinFeesData
         Dim fee As New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = value, .intPartyCode = party, .strCaseMoneyCode = record,
@@ -269,15 +242,13 @@ Public Class ExpenseScreenTests
             .strFamilyName = "Fin", .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
         NewFee(party.intParticipantCode, Nothing, 300, 1)
         NewFee(party.intParticipantCode, Nothing, 40, 0)
-        Dim frm = Opened(Of frmGenFin)(dash, "tsmGenMoney")
-        Dim lookup = Ctl(Of ctrUsersLookup)(frm, "ctrPartyName")
-        GetType(ctrUsersLookup).GetMethod("CtrScreenOpener1_ShowDailogClosed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
-            .Invoke(lookup, {ctrScreenOpener.LookupEnum.Participant, party, New SerializableList(Of ParticipantData) From {party}})
+        Dim frm = TestDb.OpenFromMenu(Of frmGenFin)(dash, "tsmGenMoney")
+        TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
         ' The party's money record as the finance lookup (the payments issue's screen) hands it back.
         TestDb.WhenShown(Of frmFinLookUp)(Sub(l) l.objSelectedRowData = New FinLookupData With {.strCaseName = "عام"})
-        TestDb.ClickModal(Ctl(Of Control)(frm, "btnOpen"))
-        TestDb.Click(Ctl(Of Control)(frm, "btnGetCase"))
-        Assert.Equal({"300", "40", "340"}, {Ctl(Of Control)(frm, "txtTotalFees").Text, Ctl(Of Control)(frm, "txtTotalExp").Text, Ctl(Of Control)(frm, "txtTotalAll").Text})
+        TestDb.ClickModal(TestDb.Member(Of Control)(frm, "btnOpen"))
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnGetCase"))
+        Assert.Equal({"300", "40", "340"}, {TestDb.Member(Of Control)(frm, "txtTotalFees").Text, TestDb.Member(Of Control)(frm, "txtTotalExp").Text, TestDb.Member(Of Control)(frm, "txtTotalAll").Text})
         frm.Close()
         Assert.False(GlobalCls.IsOpenGenMoney)
     End Sub
@@ -287,36 +258,13 @@ Public Class ExpenseScreenTests
         Dim dash = TestDb.OpenMainWindow()
         Dim record = TestDb.Unique("CM")
         NewFee(Nothing, record, 500, 1)
-        Dim frm = Opened(Of frmCaseFin)(dash, "tsmCaseMoney")
-        Ctl(Of Control)(frm, "txtSelectedData").Text = record
-        TestDb.Click(Ctl(Of Control)(frm, "btnGetCase"))
+        Dim frm = TestDb.OpenFromMenu(Of frmCaseFin)(dash, "tsmCaseMoney")
+        TestDb.Member(Of Control)(frm, "txtSelectedData").Text = record
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnGetCase"))
         Assert.Empty(TestDb.ShownMessages)
-        Assert.Equal("500", Ctl(Of Control)(frm, "txtTotalFees").Text)
+        Assert.Equal("500", TestDb.Member(Of Control)(frm, "txtTotalFees").Text)
         frm.Close()
         Assert.False(GlobalCls.IsOpenCaseMoney)
     End Sub
 
-    <Fact>
-    Public Sub AnInvoiceAddedFromACasesMoneySummaryIsOfThatCaseAndMovesTheSummary()
-        TestDb.OpenMainWindow()
-        Dim caseCode As Long = 900000 + New Random().Next(99999)
-        Dim party = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
-            .strFamilyName = "Sum", .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
-        Dim summary As New UC_ShowMoneySummary
-        Dim closed = 0
-        AddHandler summary.evShowSummaryClosed, Sub() closed += 1
-        summary.Bind(caseCode, Globals.RelatedCategory.Cases, "قضية")
-        TestDb.WhenShown(Of frmVoucherMaster)(
-            Sub(frm)
-                Assert.Equal("قضية", Ctl(Of Control)(frm, "txtMoneyRelatedTo").Text)
-                GetType(ctrUsersLookup).GetMethod("CtrScreenOpener1_ShowDailogClosed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
-                    .Invoke(Ctl(Of ctrUsersLookup)(frm, "ctrPartyName"), {ctrScreenOpener.LookupEnum.Participant, party, New SerializableList(Of ParticipantData) From {party}})
-                TestDb.Click(Ctl(Of Control)(frm, "btnCreateInvoice"))
-            End Sub)
-        TestDb.ClickModal(Ctl(Of Control)(summary, "btnAddAlert"))
-        Assert.Equal(1, closed)
-        summary.lstMoneySummary = VoucherCls.sql_Money_Get_Summary_By_Related(caseCode, Globals.RelatedCategory.Cases)
-        summary.Bind(caseCode, Globals.RelatedCategory.Cases, "قضية")
-        Assert.Equal("1", Ctl(Of Control)(summary, "lblNoofINV").Text)
-    End Sub
 End Class

@@ -13,7 +13,7 @@ Imports Xunit
 ''' Files are chosen in the program's open-file dialog as a user does.
 ''' </summary>
 Public Class FileScreenTests
-    Implements IDisposable
+    Inherits ScreenTest
 
     ''' <summary>The local copy of the files (App.config's LocalServerAddress).</summary>
     Private Shared ReadOnly strLocal As String = Path.GetFullPath(Common.UtilCls.get_LocalServerAddress())
@@ -21,8 +21,6 @@ Public Class FileScreenTests
         Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".run", "ftp")))
 
     Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
         Dim objFeatures = GlobalCls.objLicenseAndFearturs
         objFeatures.FTP_Address = "127.0.0.1"
         objFeatures.FTP_Port = If(Environment.GetEnvironmentVariable("NORRENOR_FTP_PORT"), "2121")
@@ -34,14 +32,10 @@ Public Class FileScreenTests
         objFeatures.myFolderName = "NorreNorFiles"
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot frmMessageBox).ToList()
-            ' The case screen refuses to close while its case lacks a party.
-            If TypeOf frm Is frmCase Then frm.Dispose() Else frm.Close()
-        Next
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         GlobalCls.IsOpenContracts = False
         GlobalCls.IsOpenCase = False
-        TestDb.UseTestDatabase()
     End Sub
 
     ''' <summary>Answers the next open-file dialog with strFile, as a user types its name and clicks Open (Nothing: Cancel).</summary>
@@ -67,12 +61,6 @@ Public Class FileScreenTests
         Next
     End Function
 
-    ''' <summary>Clicks a menu item of the files' right-click menu.</summary>
-    Private Shared Sub ClickItem(item As ToolStripItem)
-        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
     Private Shared Function NodeOf(tree As TreeView, item As Object) As TreeNode
         Return Descend(tree.Nodes).First(Function(n) n.Tag Is item)
     End Function
@@ -88,9 +76,9 @@ Public Class FileScreenTests
 
     ''' <summary>Makes a folder on the files tab: the menu's add-folder item, its name, the tab's save.</summary>
     Private Shared Function AddFolder(files As UC_FTP_Folders, strName As String) As FTP_FolderData
-        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmAddFolder"))
+        TestDb.Click(TestDb.Member(Of ToolStripItem)(files, "tsmAddFolder"))
         TestDb.Member(Of Control)(files, "txtNoteType").Text = strName
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(files, "CtrSaveCancle1"), "btnSave"))
+        TestDb.ClickIn(files, "CtrSaveCancle1", "btnSave")
         Return files.lstFTP_FolderData_To_Save.Single(Function(f) f.strFolderName = strName)
     End Function
 
@@ -99,8 +87,8 @@ Public Class FileScreenTests
         Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
         tree.SelectedNode = NodeOf(tree, objFolder)
         ChooseFile(strFile)
-        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmAddFile"))
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(files, "CtrSaveCancle1"), "btnSave"))
+        TestDb.Click(TestDb.Member(Of ToolStripItem)(files, "tsmAddFile"))
+        TestDb.ClickIn(files, "CtrSaveCancle1", "btnSave")
     End Sub
 
     Private Shared Function NewFile(strName As String, intSize As Integer) As String
@@ -133,10 +121,10 @@ Public Class FileScreenTests
         Dim strPicked = NewFile("contract.pdf", 5000)
         Dim btnSave = TestDb.Member(Of Control)(frm, "btnSave")
         ' The work's save button waits while a folder is being named; then the work must be saved.
-        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmAddFolder"))
+        TestDb.Click(TestDb.Member(Of ToolStripItem)(files, "tsmAddFolder"))
         Assert.False(btnSave.Enabled)
         TestDb.Member(Of Control)(files, "txtNoteType").Text = strFolder
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(files, "CtrSaveCancle1"), "btnSave"))
+        TestDb.ClickIn(files, "CtrSaveCancle1", "btnSave")
         Assert.True(btnSave.Enabled AndAlso files.MustSave_Lbl_Msgs)
         AddFile(files, files.lstFTP_FolderData_To_Save.Single(), strPicked)
         TestDb.Click(btnSave)
@@ -154,7 +142,7 @@ Public Class FileScreenTests
         Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
         tree.SelectedNode = Descend(tree.Nodes).First(Function(n) TypeOf n.Tag Is FTP_FileData)
         TestDb.AnswerYes = True
-        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFile"))
+        TestDb.Click(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFile"))
         TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
         Assert.False(File.Exists(OnServer(strPath)))
         Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(intCode, Globals.FilesTypeLocations.Contracts_Work).Single().lst_FTP_Files)
@@ -212,7 +200,7 @@ Public Class FileScreenTests
         Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
         tree.SelectedNode = Descend(tree.Nodes).First(Function(n) TypeOf n.Tag Is FTP_FileData)
         TestDb.AnswerYes = True
-        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFile"))
+        TestDb.Click(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFile"))
         TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
         Assert.False(File.Exists(OnServer(strPath)))
         Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(intCode, Globals.FilesTypeLocations.Case).Single().lst_FTP_Files)
@@ -259,7 +247,7 @@ Public Class FileScreenTests
 
         tree.SelectedNode = tree.Nodes(0)
         TestDb.AnswerYes = True
-        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFolder"))
+        TestDb.Click(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFolder"))
         SaveCase(objCase, files)
         Assert.False(Directory.Exists(strDir))
         Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(objCase.intCaseCode, Globals.FilesTypeLocations.Case))
@@ -287,10 +275,10 @@ Public Class FileScreenTests
         docs.enumFilesType = Globals.FilesTypeLocations.Generalfin
         docs.intMyCaseID = objCase.intCaseCode
         docs.Bind(New SerializableList(Of CaseFileData), New SerializableList(Of FolderData))
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(docs, "CtrEditDeleteAdd1"), "btnAdd"))
+        TestDb.ClickIn(docs, "CtrEditDeleteAdd1", "btnAdd")
         ChooseFile(NewFile("receipt.pdf", 100))
         TestDb.Click(TestDb.Member(Of Control)(docs, "btnOpenFileToSave"))
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(docs, "CtrSaveCancle1"), "btnSave"))
+        TestDb.ClickIn(docs, "CtrSaveCancle1", "btnSave")
         Assert.Equal(Dalvatra.RequiredField_Folder, TestDb.ShownMessages.Last())
         Assert.Empty(docs.lstCaseFileData_To_Save)
     End Sub
@@ -323,13 +311,11 @@ Public Class FileScreenTests
                         Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
                         tree.SelectedNode = Descend(tree.Nodes).First(Function(n) TypeOf n.Tag Is FTP_FileData)
                         TestDb.AnswerYes = True
-                        ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFile"))
+                        TestDb.Click(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFile"))
                         TestDb.Click(TestDb.Member(Of Control)(pf, "btn_DB_Upload"))
                         blnDeleted = Not File.Exists(strLocal & strPath)
                     End Sub)
-                Dim grid = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
-                GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid,
-                    {New DataGridViewCellMouseEventArgs(grid.Columns("PFiles").Index, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+                TestDb.ClickRow(TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod"), 0, "PFiles")
                 TestDb.Rethrow()
             End Sub)
         TestDb.ClickModal(TestDb.Find(Of Control)(dash, "btn_Party_Search"))
@@ -349,10 +335,9 @@ Public Class FileScreenTests
         Dim strPicked = NewFile("receipt.png", 1500)
         Dim strDir As String = Nothing
         Dim blnStored, blnListed As Boolean
-        TestDb.WhenShown(Of frmVoucherMaster)(
+        TestDb.FromMenu(Of frmVoucherMaster)(dash, "tsmAdd_INV",
             Sub(frm)
-                GetType(ctrUsersLookup).GetMethod("CtrScreenOpener1_ShowDailogClosed", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(
-                    TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), {ctrScreenOpener.LookupEnum.Participant, objParty, New SerializableList(Of ParticipantData) From {objParty}})
+                TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), objParty)
                 TestDb.Click(TestDb.Member(Of Control)(frm, "btnCreateInvoice"))
                 Dim objInvoice As New VoucherMasteData With {.strVoucherNo = TestDb.Member(Of Control)(frm, "txtCInvoiceNo").Text}
                 VoucherCls.Sql_InvoicMaster_GetDetails(objInvoice, Nothing, Nothing)
@@ -365,11 +350,9 @@ Public Class FileScreenTests
                 Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
                 tree.SelectedNode = tree.Nodes(0)
                 TestDb.AnswerYes = True
-                ClickItem(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFolder"))
+                TestDb.Click(TestDb.Member(Of ToolStripItem)(files, "tsmDeleteFolder"))
                 Assert.Empty(CaseCls.Sql_FTP_Folder_GetByRelatedCode(objInvoice.intVoucherCode, Globals.FilesTypeLocations.Vouchers_Sales))
             End Sub)
-        TestDb.Member(Of ToolStripMenuItem)(dash, "tsmAdd_INV").PerformClick()
-        TestDb.Rethrow()
         Assert.True(blnStored)
         Assert.True(blnListed)
         Assert.False(Directory.Exists(strDir))
@@ -388,19 +371,19 @@ Public Class FileScreenTests
         docs.intMyCaseID = 1
         docs.Bind(New SerializableList(Of CaseFileData), New SerializableList(Of FolderData))
         Dim folders = TestDb.Member(Of CtrFolders)(docs, "CtrFolders1")
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(folders, "CtrEditDeleteAddFolder"), "btnAdd"))
+        TestDb.ClickIn(folders, "CtrEditDeleteAddFolder", "btnAdd")
         Dim strFolder = TestDb.Unique("Fees")
         TestDb.Member(Of Control)(folders, "txtFolderName").Text = strFolder
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(folders, "CtrSaveCancleFolder"), "btnSave"))
+        TestDb.ClickIn(folders, "CtrSaveCancleFolder", "btnSave")
         Dim folderGrid = TestDb.Member(Of DataGridView)(folders, "dgvExecutionMethodFolder")
         folderGrid.Rows(0).Selected = True
         TestDb.Click(TestDb.Member(Of Control)(folders, "btnSelectFolder"))
 
         Dim strPicked = NewFile("receipt.pdf", 4000)
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(docs, "CtrEditDeleteAdd1"), "btnAdd"))
+        TestDb.ClickIn(docs, "CtrEditDeleteAdd1", "btnAdd")
         ChooseFile(strPicked)
         TestDb.Click(TestDb.Member(Of Control)(docs, "btnOpenFileToSave"))
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(docs, "CtrSaveCancle1"), "btnSave"))
+        TestDb.ClickIn(docs, "CtrSaveCancle1", "btnSave")
         Dim strPath = docs.lstCaseFileData_To_Save.Single().strFilePath
         Assert.EndsWith("/" & strFolder & "/receipt.pdf", strPath)
         Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(OnServer(strPath)))
@@ -410,17 +393,16 @@ Public Class FileScreenTests
         File.Delete(strLocalCopy)
         Dim grid = TestDb.Member(Of DataGridView)(docs, "dgvExecutionMethod")
         grid.Rows(0).Selected = True
-        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid,
-            {New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
+        TestDb.DoubleClickRow(grid, 0)
         Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(strLocalCopy))
 
         ' The folder renamed: its document moves on the server and in the local folder.
         Dim strOld = strPath
         Dim strRenamed = TestDb.Unique("Dues")
         folderGrid.CurrentCell = folderGrid.Rows(0).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(folders, "CtrEditDeleteAddFolder"), "btnUpdate"))
+        TestDb.ClickIn(folders, "CtrEditDeleteAddFolder", "btnUpdate")
         TestDb.Member(Of Control)(folders, "txtFolderName").Text = strRenamed
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(folders, "CtrSaveCancleFolder"), "btnSave"))
+        TestDb.ClickIn(folders, "CtrSaveCancleFolder", "btnSave")
         strPath = docs.lstCaseFileData_To_Save.Single().strFilePath
         Assert.Equal(strOld.Replace("/" & strFolder & "/", "/" & strRenamed & "/"), strPath)
         Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(OnServer(strPath)))
@@ -432,7 +414,7 @@ Public Class FileScreenTests
         ' The folder deleted: its document goes from the local folder and the server.
         folderGrid.Rows(0).Selected = True
         TestDb.AnswerYes = True
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of Control)(folders, "CtrEditDeleteAddFolder"), "btnDelete"))
+        TestDb.ClickIn(folders, "CtrEditDeleteAddFolder", "btnDelete")
         Assert.Empty(docs.lstCaseFileData_To_Save)
         Assert.False(File.Exists(OnServer(strPath)))
         Assert.False(File.Exists(strLocalCopy))
@@ -444,8 +426,7 @@ Public Class FileScreenTests
         Dim tree = TestDb.Member(Of TreeView)(files, "TreeViewAdv1")
         Dim node = Descend(tree.Nodes).First(Function(n) TypeOf n.Tag Is FTP_FileData AndAlso CType(n.Tag, FTP_FileData).strFileName = strName)
         Try
-            GetType(TreeView).GetMethod("OnNodeMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).
-                Invoke(tree, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 2, 0, 0)})
+            TestDb.Raise(tree, "OnNodeMouseDoubleClick", New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 2, 0, 0))
         Catch ex As TargetInvocationException When TypeOf ex.InnerException Is System.ComponentModel.Win32Exception
         End Try
     End Sub

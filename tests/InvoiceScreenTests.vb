@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Common
 Imports DAL
 Imports NorreNor
@@ -8,59 +7,25 @@ Imports Xunit
 ''' The invoice screens as a user drives them: a voucher made from the main window's bills menu (its party from
 ''' the party lookup, its lines in the line editor, discount and tax), posted with its journal entry and found by
 ''' the voucher search; the client invoices and the subscriptions saved and read back. The screens open modally,
-''' so each test works in them while they are shown (WhileOpen).
+''' so each test works in them while they are shown (TestDb.WhileOpen).
 ''' </summary>
 Public Class InvoiceScreenTests
-    Implements IDisposable
+    Inherits ScreenTest
 
     Private Const User As Long = 1
-
-    Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard).ToList()
-            frm.Close()
-        Next
-    End Sub
-
-    ''' <summary>Runs open (which shows a T modally) and, while that T is shown, work on it; then closes it.</summary>
-    Private Shared Sub WhileOpen(Of T As Form)(open As Action, work As Action(Of T))
-        TestDb.WhenShown(work)
-        open()
-        TestDb.Rethrow()
-    End Sub
 
     Private Shared Function NewParty() As ParticipantData
         Return ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
             .strFamilyName = "Invoice", .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
     End Function
 
-    ''' <summary>Chooses the party as the party lookup hands it back (its screen is the parties issue's).</summary>
-    Private Shared Sub ChooseParty(lookup As ctrUsersLookup, party As ParticipantData)
-        GetType(ctrUsersLookup).GetMethod("CtrScreenOpener1_ShowDailogClosed", BindingFlags.Instance Or BindingFlags.NonPublic) _
-            .Invoke(lookup, {ctrScreenOpener.LookupEnum.Participant, party, New SerializableList(Of ParticipantData) From {party}})
-    End Sub
-
     Private Shared Sub AddLine(frm As frmVoucherMaster, service As Long, quantity As String, price As String)
-        Dim lines = Ctl(Of ctrVoucherDetail)(frm, "CtrVoucherDetail1")
+        Dim lines = TestDb.Member(Of ctrVoucherDetail)(frm, "CtrVoucherDetail1")
         TestDb.Find(Of ctrComboBox)(lines, "cboService").SelectedValue = service
         TestDb.Find(Of TextBox)(lines, "txtQuantity").Text = quantity
         TestDb.Find(Of TextBox)(lines, "txtPrice").Text = price
         TestDb.Click(TestDb.Find(Of Button)(lines, "btnAddLine"))
     End Sub
-
-    ''' <summary>A control of a voucher screen by its designer name (Controls.Find stops under Mono at the files
-    ''' tab's label of no name).</summary>
-    Private Shared Function Ctl(Of T)(frm As Form, name As String) As T
-        Return TestDb.Member(Of T)(frm, name)
-    End Function
-
-    Private Shared Function Text(frm As Form, name As String) As String
-        Return Ctl(Of Control)(frm, name).Text
-    End Function
 
     ''' <summary>The journal lines (debit, credit) of the voucher's entries.</summary>
     Private Shared Function Journal(voucherNo As String) As List(Of Tuple(Of Decimal, Decimal))
@@ -88,22 +53,21 @@ Public Class InvoiceScreenTests
             .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single().intTaxCode
         Dim no As String = Nothing
 
-        WhileOpen(Of frmVoucherMaster)(
-            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmAdd_INV").PerformClick(),
+        TestDb.FromMenu(Of frmVoucherMaster)(dash, "tsmAdd_INV",
             Sub(frm)
-                ChooseParty(Ctl(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
-                Ctl(Of ctrComboBox)(frm, "cboDiscType").SelectedValue = 2L
-                Ctl(Of ctrTextBox)(frm, "txtDiscount").Text = "10"
-                Ctl(Of ctrComboBox)(frm, "cboTax").SelectedValue = tax
-                TestDb.Click(Ctl(Of Control)(frm, "btnCreateInvoice"))
-                no = Text(frm, "txtCInvoiceNo")
+                TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
+                TestDb.Member(Of ctrComboBox)(frm, "cboDiscType").SelectedValue = 2L
+                TestDb.Member(Of ctrTextBox)(frm, "txtDiscount").Text = "10"
+                TestDb.Member(Of ctrComboBox)(frm, "cboTax").SelectedValue = tax
+                TestDb.Click(TestDb.Member(Of Control)(frm, "btnCreateInvoice"))
+                no = TestDb.Text(frm, "txtCInvoiceNo")
                 AddLine(frm, service, "1", "100")
                 AddLine(frm, service, "2", "50")
 
-                Assert.Equal({"200", "20", "9", "189"}, {Text(frm, "txtAmountBTD"), Text(frm, "txtDiscountAmount"), Text(frm, "txtTaxAmount"), Text(frm, "txtFinalAmount")})
-                Assert.Equal(DAL.TafqeetCls.MoneyTafqeet("189"), TestDb.Member(Of ToolTip)(frm, "TTip").GetToolTip(Ctl(Of Control)(frm, "txtFinalAmount")))
-                TestDb.Click(Ctl(Of Control)(frm, "btnPost"))
-                Assert.True(Ctl(Of PictureBox)(frm, "picIssued").Visible)
+                Assert.Equal({"200", "20", "9", "189"}, {TestDb.Text(frm, "txtAmountBTD"), TestDb.Text(frm, "txtDiscountAmount"), TestDb.Text(frm, "txtTaxAmount"), TestDb.Text(frm, "txtFinalAmount")})
+                Assert.Equal(DAL.TafqeetCls.MoneyTafqeet("189"), TestDb.Member(Of ToolTip)(frm, "TTip").GetToolTip(TestDb.Member(Of Control)(frm, "txtFinalAmount")))
+                TestDb.Click(TestDb.Member(Of Control)(frm, "btnPost"))
+                Assert.True(TestDb.Member(Of PictureBox)(frm, "picIssued").Visible)
             End Sub)
 
         Assert.Empty(TestDb.ShownMessages)
@@ -116,15 +80,15 @@ Public Class InvoiceScreenTests
         Assert.Equal({Tuple.Create(189D, 0D), Tuple.Create(0D, 100D), Tuple.Create(0D, 100D)}, Journal(no))
 
         ' The money page's total opens the voucher search on the vouchers of the last years; a double-click opens it.
-        WhileOpen(Of frmSearchVoucher)(
+        TestDb.WhileOpen(Of frmSearchVoucher)(
             Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "lbl_Money_Total")),
             Sub(search)
                 Dim grid = TestDb.Member(Of Syncfusion.WinForms.DataGrid.SfDataGrid)(search, "dgvExecutionMethod")
                 Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, VoucherMasteData).strVoucherNo = no)
                 Assert.Equal(189.0, CType(row.DataBoundItem, VoucherMasteData).dblAmountATD.Value)
-                WhileOpen(Of frmVoucherMaster)(
-                    Sub() grid.GetType().GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, row.Index)}),
-                    Sub(frm) Assert.Equal({no, "189"}, {Text(frm, "txtCInvoiceNo"), Text(frm, "txtFinalAmount")}))
+                TestDb.WhileOpen(Of frmVoucherMaster)(
+                    Sub() TestDb.DoubleClickRow(grid, row.Index),
+                    Sub(frm) Assert.Equal({no, "189"}, {TestDb.Text(frm, "txtCInvoiceNo"), TestDb.Text(frm, "txtFinalAmount")}))
             End Sub)
         Assert.False(GlobalCls.IsOpenInvoiceSearch)
     End Sub
@@ -136,13 +100,12 @@ Public Class InvoiceScreenTests
                           Tuple.Create("tsmAdd_Collect_INV", Globals.VoucherTypes.InvoiceNote, "إشعار تحصيل")}
             Dim party = NewParty()
             Dim no As String = Nothing
-            WhileOpen(Of frmVoucherMaster)(
-                Sub() TestDb.Member(Of ToolStripMenuItem)(dash, item.Item1).PerformClick(),
+            TestDb.FromMenu(Of frmVoucherMaster)(dash, item.Item1,
                 Sub(frm)
-                    Assert.Equal(item.Item3, Text(frm, "lblTitleLabel"))
-                    ChooseParty(Ctl(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
-                    TestDb.Click(Ctl(Of Control)(frm, "btnCreateInvoice"))
-                    no = Text(frm, "txtCInvoiceNo")
+                    Assert.Equal(item.Item3, TestDb.Text(frm, "lblTitleLabel"))
+                    TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
+                    TestDb.Click(TestDb.Member(Of Control)(frm, "btnCreateInvoice"))
+                    no = TestDb.Text(frm, "txtCInvoiceNo")
                 End Sub)
             Dim saved As New VoucherMasteData With {.strVoucherNo = no}
             VoucherCls.Sql_InvoicMaster_GetDetails(saved, Nothing, Nothing)
@@ -159,24 +122,23 @@ Public Class InvoiceScreenTests
         CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = 300,
             .intPartyCode = party.intParticipantCode, .dtmDueDate = Date.Today, .IsFee = 1, .intCreatedBy = User, .intLastUpdatedBy = User})
 
-        WhileOpen(Of frmCInvoiceMaster)(
+        TestDb.WhileOpen(Of frmCInvoiceMaster)(
             Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "GunaAdvenceButton12")),
             Sub(frm)
-                ChooseParty(Ctl(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
-                TestDb.Click(Ctl(Of Control)(frm, "btnGetCase"))
-                TestDb.Click(TestDb.Find(Of Control)(Ctl(Of Control)(frm, "CtrEditDeleteAdd1"), "btnAdd"))
-                Ctl(Of Control)(frm, "txtInvoiceName").Text = name
-                TestDb.Click(TestDb.Find(Of Control)(Ctl(Of Control)(frm, "CtrSaveCancle1"), "btnSave"))
-                Dim grid = Ctl(Of DataGridView)(frm, "dgvExecutionMethod")
+                TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
+                TestDb.Click(TestDb.Member(Of Control)(frm, "btnGetCase"))
+                TestDb.ClickIn(frm, "CtrEditDeleteAdd1", "btnAdd")
+                TestDb.Member(Of Control)(frm, "txtInvoiceName").Text = name
+                TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
+                Dim grid = TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod")
                 Assert.Equal(name, CType(grid.Rows.Cast(Of DataGridViewRow)().Single().DataBoundItem, InvoiceMasteData).strInvoiceName)
                 grid.Rows(0).Selected = True
                 ' A double-click opens its lines: the client's fee added, "موافق" gives the total back.
-                WhileOpen(Of frmCInvoiceDetail)(
-                    Sub() grid.GetType().GetMethod("OnCellMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid,
-                              {New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))}),
+                TestDb.WhileOpen(Of frmCInvoiceDetail)(
+                    Sub() TestDb.DoubleClickRow(grid, 0),
                     Sub(detail)
                         TestDb.Click(TestDb.Find(Of Control)(detail, "btnAddItem"))
-                        Assert.Equal("300", Text(detail, "lblTotal"))
+                        Assert.Equal("300", TestDb.Text(detail, "lblTotal"))
                         TestDb.Click(TestDb.Find(Of Control)(detail, "btnOK"))
                     End Sub)
                 Assert.Equal(300.0, CType(grid.Rows(0).DataBoundItem, InvoiceMasteData).dblInvoiceFee.Value)
@@ -192,11 +154,10 @@ Public Class InvoiceScreenTests
     Public Sub AnInvoiceWithNoPartyIsRefusedWithTheProgramsMessage()
         Dim dash = TestDb.OpenMainWindow()
         Dim before = VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Select", .intVoucherType = Globals.VoucherTypes.SaleInvoice}).Count
-        WhileOpen(Of frmVoucherMaster)(
-            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmAdd_INV").PerformClick(),
+        TestDb.FromMenu(Of frmVoucherMaster)(dash, "tsmAdd_INV",
             Sub(frm)
-                TestDb.Click(Ctl(Of Control)(frm, "btnCreateInvoice"))
-                Assert.Equal("", Text(frm, "txtCInvoiceNo"))
+                TestDb.Click(TestDb.Member(Of Control)(frm, "btnCreateInvoice"))
+                Assert.Equal("", TestDb.Text(frm, "txtCInvoiceNo"))
             End Sub)
         Assert.Equal("هذا الحقل إلزامي", Assert.Single(TestDb.ShownMessages))
         Assert.Equal(before, VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Select", .intVoucherType = Globals.VoucherTypes.SaleInvoice}).Count)

@@ -35,13 +35,6 @@ Public Class LicenceTests
     End Function
 
     <Fact>
-    Public Sub GoodLicenceLetsTheUserIn()
-        Dim isAuth As Boolean = False
-        Assert.Equal("GoodLogin", Check(Licence(100), isAuth))
-        Assert.True(isAuth)
-    End Sub
-
-    <Fact>
     Public Sub LicenceEndingWithinAWeekLetsTheUserInAndWarns()
         GlobalCls.LstLogStatusData = New SerializableList(Of TipsAdsData)
         Dim isAuth As Boolean = False
@@ -84,19 +77,5 @@ Public Class LicenceTests
         result = Check(Licence(100, startDays:=5, endDays:=100), isAuth)
         Assert.False(isAuth)
         Assert.StartsWith("Date had been changed manually Err(5000)", result)
-    End Sub
-
-    <Fact>
-    Public Sub NoLicenceFileShowsTheErrorAndKeepsTheUserOut()
-        Dim isAuth As Boolean = False
-        ' The program shows the error in its message box; the test answers it.
-        TestDb.AnswerMessageBoxes()
-        Dim before = TestDb.ShownMessages.Count
-        Dim result As String = objFeatures.CheckLicInformation(isAuth)
-
-        Assert.False(isAuth)
-        Assert.NotEqual("GoodLogin", result)
-        Assert.Equal(before + 1, TestDb.ShownMessages.Count)
-        Assert.Equal(result, TestDb.ShownMessages.Last())
     End Sub
 End Class

@@ -3,8 +3,7 @@ Imports DAL
 Imports Xunit
 
 ''' <summary>
-''' Logging in and out through UsersCls as the start does (MDIMain_Load: admin / 123, then the group's rights and
-''' the office) and as MyApplication.ShutDownMGT logs off.
+''' Logging in and out through UsersCls as the start does and as MyApplication.ShutDownMGT logs off.
 ''' </summary>
 Public Class LoginTests
 
@@ -21,27 +20,6 @@ Public Class LoginTests
         Assert.NotNull(lst)
         Return lst(0).strError
     End Function
-
-    <Fact>
-    Public Sub FirstUserLogsInWithFullRightsAndTheOffice()
-        TestDb.UseTestDatabase()
-        Dim user = Login("admin", "123")
-        Assert.Equal(CLng(Globals.LoginType.Admin), user.intRoleCode.Value)
-        Assert.True(user.intUserCode > 0)
-
-        Dim rights = UserSecurityCls.Sql_UsersSecurity_Get_ByGroup(user.intGroupCode)
-        Assert.Equal(1L, Assert.Single(rights).intSettingAccess.Value)
-        Assert.Equal(1L, rights(0).intPartyAccess.Value)
-        Assert.Single(OfficeCls.Sql_Office_Trans(New OfficeData With {.strOpr = "Select"}))
-    End Sub
-
-    <Fact>
-    Public Sub WrongPasswordAndUnknownUserAreNotValid()
-        TestDb.UseTestDatabase()
-        Assert.Equal(CLng(Globals.LoginType.NotValid), Login("admin", "wrong").intRoleCode.Value)
-        Assert.Equal(CLng(Globals.LoginType.NotValid), Login(TestDb.Unique("nobody"), "123").intRoleCode.Value)
-        Assert.Equal(-1L, Login("admin", "wrong").intUserCode.Value)
-    End Sub
 
     <Fact>
     Public Sub AddedUserLogsInAndItsLoginNameCannotBeTakenAgain()

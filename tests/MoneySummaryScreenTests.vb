@@ -9,18 +9,7 @@ Imports Xunit
 ''' test writes (2400..2899).
 ''' </summary>
 Public Class MoneySummaryScreenTests
-    Implements IDisposable
-
-    Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.OfType(Of MajorDashBoard)().ToList()
-            frm.Close()
-        Next
-    End Sub
+    Inherits ScreenTest
 
     <Fact>
     Public Sub TheMoneyPagesYearShowsTheSalesInvoicesOfEachMonthInItsSummaryTiles()

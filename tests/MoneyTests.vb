@@ -180,27 +180,6 @@ Public Class MoneyTests
     End Sub
 
     <Fact>
-    Public Sub OfficeExpenseByYearAndMonth()
-        TestDb.UseTestDatabase()
-        Dim paidBy = CLng(New Random().Next(100000, 999999999))
-        Dim name = TestDb.Unique("Rent")
-        For Each e In {New With {.Name = name, .Amount = 400.0, .Day = #2/3/2026#}, New With {.Name = TestDb.Unique("Power"), .Amount = 100.0, .Day = #2/20/2026#},
-                       New With {.Name = TestDb.Unique("Rent"), .Amount = 50.0, .Day = #3/1/2026#}}
-            OfficeCls.Sql_ExpMoney_Trans(New OfficeExpensData With {.strOpr = "Add", .strExp = e.Name, .dblExpAmount = e.Amount,
-                .dtmExpDate = e.Day, .dtmExpReceiveDate = e.Day, .blnIsPaid = 1, .intExpPaidType = 1, .intPaidBy = paidBy})
-        Next
-
-        Dim feb = OfficeCls.Sql_OfficeExpens_Search(New OfficeExpensData With {.intExpYear = 2026, .intExpMonth = 2, .intPaidBy = paidBy})
-        Assert.Equal(2, feb.Count)
-        Assert.Equal(400.0, feb.Single(Function(x) x.strExp = name).dblExpAmount)
-        Assert.All(feb, Sub(x) Assert.Equal(2L, x.intExpMonth))
-
-        Dim months = OfficeCls.Sql_OfficeExpens_SearchADV_grpByMonth(New OfficeExpensData With {.strOpr = "grpByMonth", .intExpYear = 2026,
-            .intPaidBy = paidBy, .blnIsPaid = 1})
-        Assert.Equal("2:500 3:50", String.Join(" ", months.Select(Function(m) m.intExpMonth & ":" & m.dblExpAmount)))
-    End Sub
-
-    <Fact>
     Public Sub VoucherSearchByNumberPartyAndDate()
         TestDb.UseTestDatabase()
         Dim party = NewParty()

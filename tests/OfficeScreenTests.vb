@@ -9,61 +9,10 @@ Imports Xunit
 ''' information, rewards, salaries and loans, users, permission groups, the log and the favourites.
 ''' </summary>
 Public Class OfficeScreenTests
-    Implements IDisposable
-
-    Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) Not TypeOf f Is frmMessageBox).ToList()
-            frm.Close()
-        Next
-        TestDb.UseTestDatabase()
-    End Sub
-
-    ''' <summary>Clicks a modal screen's opener and, while the screen is shown, does what a user does on it, then closes it.</summary>
-    Private Shared Sub OnDialog(Of T As Form)(opener As Action, work As Action(Of T))
-        Dim tmr As New Timer With {.Interval = 100}
-        Dim failure As Exception = Nothing
-        AddHandler tmr.Tick, Sub()
-                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                 If frm Is Nothing Then Return
-                                 tmr.Stop()
-                                 Try
-                                     work(frm)
-                                 Catch ex As Exception
-                                     failure = ex
-                                 Finally
-                                     frm.Close()
-                                 End Try
-                             End Sub
-        tmr.Start()
-        opener()
-        tmr.Dispose()
-        If failure IsNot Nothing Then Throw New Exception("on the screen: " & failure.Message, failure)
-    End Sub
-
-    Private Shared Function Text(parent As Control, name As String) As String
-        Return TestDb.Find(Of Control)(parent, name).Text
-    End Function
+    Inherits ScreenTest
 
     Private Shared Sub SetText(parent As Control, name As String, value As String)
         TestDb.Find(Of Control)(parent, name).Text = value
-    End Sub
-
-    ''' <summary>A user's click on the grid row whose column shows the value (the row selected, then its cell clicked).</summary>
-    Private Shared Sub ClickRow(grid As DataGridView, column As String, value As Object)
-        Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Object.Equals(r.Cells(column).Value, value))
-        grid.CurrentCell = row.Cells(column)
-        row.Selected = True
-        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid,
-            {New DataGridViewCellMouseEventArgs(row.Cells(column).ColumnIndex, row.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
-    End Sub
-
-    Private Shared Sub ClickIn(parent As Control, holder As String, button As String)
-        TestDb.Click(TestDb.Find(Of Control)(TestDb.Find(Of Control)(parent, holder), button))
     End Sub
 
     Private Shared Function OfficeTotal() As Double
@@ -78,7 +27,7 @@ Public Class OfficeScreenTests
         Dim before = OfficeTotal()
         Dim name = TestDb.Unique("Rent")
         Dim rows As Integer, monthTotal As String = Nothing
-        OnDialog(Of frmOfficeExpense)(Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmOfficeExpens").PerformClick(),
+        TestDb.FromMenu(Of frmOfficeExpense)(dash, "tsmOfficeExpens",
             Sub(frm)
                 Dim ctr = TestDb.Find(Of ctrOfficeExpens)(frm, "CtrOfficeExpens1")
                 ' A month no other test writes, so its list is one page.
@@ -91,46 +40,39 @@ Public Class OfficeScreenTests
                 TestDb.Click(TestDb.Find(Of Control)(TestDb.Find(Of Control)(ctr, "CtrSaveCancle1"), "btnSave"))
                 Dim grid = TestDb.Find(Of DataGridView)(ctr, "dgvExecutionMethod")
                 rows = grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) CStr(r.Cells("strExp").Value) = name)
-                monthTotal = Text(ctr, "txtOrginal")
+                monthTotal = TestDb.Text(ctr, "txtOrginal")
             End Sub)
 
         Assert.Equal(1, rows)
         Dim month = OfficeCls.Sql_OfficeExpens_Search(New OfficeExpensData With {.intExpYear = 2011, .intExpMonth = 7})
         Assert.Equal(CStr(month.Sum(Function(x) x.dblExpAmount.Value)), monthTotal)
         Assert.False(GlobalCls.IsOpenOfficeExpens)
-        Assert.Equal(Globals.ConvertMoney_By_Culture(before + 125), Text(dash, "lblOffice_Total"))
+        Assert.Equal(Globals.ConvertMoney_By_Culture(before + 125), TestDb.Text(dash, "lblOffice_Total"))
         Assert.Contains(TestDb.Find(Of FlowLayoutPanel)(dash, "FLP_Office_Last_Ten").Controls.OfType(Of ctrOfficeLastTen)(), Function(c) c.objDBData.strExp = name)
     End Sub
-
-    ''' <summary>Opens a non-modal screen from a main-window menu item and returns it.</summary>
-    Private Shared Function OpenFromMenu(Of T As Form)(dash As MajorDashBoard, item As String) As T
-        TestDb.Member(Of ToolStripMenuItem)(dash, item).PerformClick()
-        Application.DoEvents()
-        Return Application.OpenForms.OfType(Of T)().Single()
-    End Function
 
     ''' <summary>Through the privileges and users screens: a group with the given rights checked, and a user in it.</summary>
     Private Shared Function MakeUserInNewGroup(dash As MajorDashBoard, login As String, ParamArray rights As String()) As Long?
         Dim group = TestDb.Unique("Grp")
-        Dim sec = OpenFromMenu(Of frmUsersSecurity)(dash, "tsmPrivilege")
-        ClickIn(sec, "CtrEditDeleteAdd1", "btnAdd")
+        Dim sec = TestDb.OpenFromMenu(Of frmUsersSecurity)(dash, "tsmPrivilege")
+        TestDb.ClickIn(sec, "CtrEditDeleteAdd1", "btnAdd")
         SetText(sec, "txtGroupName", group)
         For Each r In rights
             TestDb.Find(Of CheckBox)(sec, "chk" & r).Checked = True
         Next
-        ClickIn(sec, "CtrSaveCancle1", "btnSave")
+        TestDb.ClickIn(sec, "CtrSaveCancle1", "btnSave")
         sec.Close()
         Dim groupCode = UserSecurityCls.Sql_UsersSecurity_GetAll().Single(Function(g) g.strGroupName = group).intGroupCode
 
-        Dim users = OpenFromMenu(Of frmUsers)(dash, "tsmUsers")
-        ClickIn(users, "CtrEditDeleteAdd1", "btnAdd")
+        Dim users = TestDb.OpenFromMenu(Of frmUsers)(dash, "tsmUsers")
+        TestDb.ClickIn(users, "CtrEditDeleteAdd1", "btnAdd")
         SetText(users, "txtUserName", login & " name")
         SetText(users, "txtUserLogin", login)
         SetText(users, "txtPassword", "pw1")
         SetText(users, "txtPasswordConfirm", "pw1")
         TestDb.Find(Of ctrComboBox)(users, "cboRole").SelectedValue = CLng(Globals.LoginType.NormalUser)
         TestDb.Find(Of ctrComboBox)(users, "cboGroup").SelectedValue = groupCode
-        ClickIn(users, "CtrSaveCancle1", "btnSave")
+        TestDb.ClickIn(users, "CtrSaveCancle1", "btnSave")
         Dim grid = TestDb.Find(Of DataGridView)(users, "dgvExecutionMethod")
         Assert.Contains(grid.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("strUserLogin").Value) = login)
         users.Close()
@@ -152,7 +94,7 @@ Public Class OfficeScreenTests
         Assert.Contains(Dalvatra.NoPrivileges, TestDb.ShownMessages)
         Assert.Empty(Application.OpenForms.OfType(Of frmParticipants)())
         Dim visible As Boolean() = Nothing
-        OnDialog(Of frmOfficeExpense)(Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmOfficeExpens").PerformClick(),
+        TestDb.FromMenu(Of frmOfficeExpense)(dash, "tsmOfficeExpens",
             Sub(frm)
                 Dim eda = TestDb.Find(Of CtrEditDeleteAdd)(frm, "CtrEditDeleteAdd1")
                 visible = {eda.btnAddVisible, eda.btnUpdateVisible, eda.btnDeleteVisible}
@@ -165,19 +107,17 @@ Public Class OfficeScreenTests
         Dim login = TestDb.Unique("u")
         Dim dash = TestDb.OpenMainWindow()
         MakeUserInNewGroup(dash, login, "PartyAccess")
-        Dim users = OpenFromMenu(Of frmUsers)(dash, "tsmUsers")
-        ClickRow(TestDb.Find(Of DataGridView)(users, "dgvExecutionMethod"), "strUserLogin", login)
-        ClickIn(users, "CtrEditDeleteAdd1", "btnUpdate")
-        Assert.Equal(login, Text(users, "txtUserLogin"))
+        Dim users = TestDb.OpenFromMenu(Of frmUsers)(dash, "tsmUsers")
+        Dim grid = TestDb.Find(Of DataGridView)(users, "dgvExecutionMethod")
+        TestDb.ClickRow(grid, grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("strUserLogin").Value) = login).Index, "strUserLogin")
+        TestDb.ClickIn(users, "CtrEditDeleteAdd1", "btnUpdate")
+        Assert.Equal(login, TestDb.Text(users, "txtUserLogin"))
         TestDb.Find(Of CheckBox)(TestDb.Find(Of ctrChkBox)(users, "chkActive"), "chkActive").Checked = False
-        ClickIn(users, "CtrSaveCancle1", "btnSave")
+        TestDb.ClickIn(users, "CtrSaveCancle1", "btnSave")
         Assert.Equal(0L, UsersCls.Sql_Users_GetAll().Single(Function(u) u.strUserLogin = login).intActive)
         TestDb.ShownMessages.Clear()
 
-        Dim frm As New frmMain
-        SetText(frm, "txtUserName", login)
-        SetText(frm, "txtPassword", "pw1")
-        TestDb.Click(TestDb.Find(Of Control)(frm, "btnLogin"))
+        Dim frm = TestDb.LogIn(login, "pw1")
         Assert.Equal("هذا المستخدم غير فعال", Assert.Single(TestDb.ShownMessages))
         Assert.False(frm.IsDisposed)
         frm.Close()
@@ -186,29 +126,29 @@ Public Class OfficeScreenTests
     <Fact>
     Public Sub TheOfficesInformationIsSavedAndReadBack()
         Dim dash = TestDb.OpenMainWindow()
-        Dim frm = OpenFromMenu(Of frmOffice)(dash, "tsmOfficeInfo")
+        Dim frm = TestDb.OpenFromMenu(Of frmOffice)(dash, "tsmOfficeInfo")
         Dim name = TestDb.Unique("Office")
         SetText(frm, "txtOfficeName", name)
         SetText(frm, "txtOfficeMobile", "0790000000")
-        ClickIn(frm, "CtrSaveCancle1", "btnSave")
+        TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
 
         Dim row = OfficeCls.Sql_Office_Trans(New OfficeData With {.strOpr = "Select"}).Single()
         Assert.Equal({name, "0790000000"}, {row.strOfficeName, row.strOfficeMobile})
         Assert.Equal(name, GlobalCls.LstOfficeInfo(0).strOfficeName)
         frm.Close()
-        Assert.Equal(name, Text(OpenFromMenu(Of frmOffice)(dash, "tsmOfficeInfo"), "txtOfficeName"))
+        Assert.Equal(name, TestDb.Text(TestDb.OpenFromMenu(Of frmOffice)(dash, "tsmOfficeInfo"), "txtOfficeName"))
     End Sub
 
     <Fact>
     Public Sub ARewardGivenOnTheRewardsScreenIsSavedAndReadBack()
         Dim dash = TestDb.OpenMainWindow()
-        Dim frm = OpenFromMenu(Of frmPunish_Rewards)(dash, "tsmRewards")
+        Dim frm = TestDb.OpenFromMenu(Of frmPunish_Rewards)(dash, "tsmRewards")
         Dim reason = TestDb.Unique("Bonus")
         TestDb.Find(Of ctrComboBox)(frm, "cboEmployee").SelectedValue = GlobalCls.lstLoginInfo(0).intUserCode
-        ClickIn(frm, "CtrEditDeleteAdd1", "btnAdd")
+        TestDb.ClickIn(frm, "CtrEditDeleteAdd1", "btnAdd")
         SetText(frm, "txtAmount", "50")
         SetText(frm, "txtReason", reason)
-        ClickIn(frm, "CtrSaveCancle1", "btnSave")
+        TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
 
         Dim grid = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
         Assert.Contains(grid.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("strTheReason").Value) = reason)
@@ -225,7 +165,7 @@ Public Class OfficeScreenTests
         Dim dash = TestDb.OpenMainWindow()
         Dim reason = TestDb.Unique("Car")
         Dim instalments As Double() = Nothing
-        OnDialog(Of frmEmpSalary)(Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmEmpLoan").PerformClick(),
+        TestDb.FromMenu(Of frmEmpSalary)(dash, "tsmEmpLoan",
             Sub(frm)
                 Assert.Equal("tpLoans", TestDb.Find(Of TabControl)(frm, "tabMain").SelectedTab.Name)
                 TestDb.Find(Of ctrComboBox)(frm, "cboEmployee").SelectedValue = GlobalCls.lstLoginInfo(0).intUserCode
@@ -233,7 +173,8 @@ Public Class OfficeScreenTests
                 SetText(frm, "txtLoanReason", reason)
                 SetText(frm, "txtNoofPayments", "2")
                 TestDb.Click(TestDb.Find(Of Control)(frm, "btnAddLoan"))
-                ClickRow(TestDb.Find(Of DataGridView)(frm, "dgvLoans"), "strTheReason", reason)
+                Dim loans = TestDb.Find(Of DataGridView)(frm, "dgvLoans")
+                TestDb.ClickRow(loans, loans.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("strTheReason").Value) = reason).Index, "strTheReason")
                 instalments = TestDb.Find(Of DataGridView)(frm, "dgvLoanDetail").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CDbl(r.Cells("ddblAmount").Value)).ToArray()
             End Sub)
 
@@ -248,7 +189,7 @@ Public Class OfficeScreenTests
     Public Sub TheLogSearchFindsTheLogin()
         Dim dash = TestDb.OpenMainWindow()
         Dim rows As List(Of DataGridViewRow) = Nothing
-        OnDialog(Of frmLogSearch)(Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmLogFile").PerformClick(),
+        TestDb.FromMenu(Of frmLogSearch)(dash, "tsmLogFile",
             Sub(frm)
                 TestDb.Find(Of ctrComboBox)(frm, "cboUser").SelectedValue = GlobalCls.lstLoginInfo(0).intUserCode
                 TestDb.Find(Of ComboBox)(frm, "cboCategory").SelectedIndex = 4
@@ -271,7 +212,7 @@ Public Class OfficeScreenTests
         Dim all = OfficeCls.Sql_OfficeExpens_SearchADV(New OfficeExpensData With {.intExpYear = year, .intExpMonth = 3, .blnIsPaid = -1})
         Dim dash = TestDb.OpenMainWindow()
         Dim paid As String() = Nothing, total As String = Nothing, months As Integer
-        OnDialog(Of frmOfficeExpensSearch)(Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "lblOffice_Total")),
+        TestDb.WhileOpen(Of frmOfficeExpensSearch)(Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "lblOffice_Total")),
             Sub(frm)
                 SetText(frm, "txtYear", CStr(year))
                 TestDb.Find(Of ComboBox)(frm, "cboMonth").SelectedIndex = 3
@@ -283,7 +224,7 @@ Public Class OfficeScreenTests
                 TestDb.Find(Of CheckBox)(frm, "chkByMonth").Checked = True
                 TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
                 months = grid.Rows.Count
-                total = Text(frm, "lblTotal")
+                total = TestDb.Text(frm, "lblTotal")
             End Sub)
 
         Assert.Equal({"30"}, paid)
@@ -300,7 +241,7 @@ Public Class OfficeScreenTests
         CaseCls.Sql_BaseMoney_Trans(New BasicMoneyData With {.strOpr = "Add", .intCaseCode = caseCode, .strBase = name, .dblBaseAmount = amount, .dblBaseOrginal = amount,
             .blnIsPaid = 0, .dtmBaseDate = Date.Today, .intBasePaidType = 0})
         Dim dash = TestDb.OpenMainWindow()
-        Dim frm = OpenFromMenu(Of frmSearchBasicExpenss)(dash, "tsmBaseExpSearch")
+        Dim frm = TestDb.OpenFromMenu(Of frmSearchBasicExpenss)(dash, "tsmBaseExpSearch")
         TestDb.Find(Of ComboBox)(frm, "cboMoneyType").SelectedIndex = 1
         SetText(frm, "txtMinAmount", CStr(amount))
         SetText(frm, "txtMaxAmount", CStr(amount))
@@ -330,12 +271,7 @@ Public Class OfficeScreenTests
         Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("strRelatedName").Value).StartsWith(serial & " - 2026"))
         Assert.Equal("قضية", CStr(row.Cells("strCategoryName").Value))
         Dim opened As Long? = Nothing
-        OnDialog(Of frmCase)(Sub()
-                                 grid.CurrentCell = row.Cells(0)
-                                 GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid,
-                                     {New DataGridViewCellEventArgs(0, row.Index)})
-                             End Sub,
-            Sub(c) opened = c.intCaseCode_Sened)
+        TestDb.WhileOpen(Of frmCase)(Sub() TestDb.DoubleClickRow(grid, row.Index), Sub(c) opened = c.intCaseCode_Sened)
         Assert.Equal(caseCode, opened)
         fav.Dispose()
     End Sub

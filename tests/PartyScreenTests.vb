@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Common
 Imports NorreNor
@@ -10,24 +9,7 @@ Imports Xunit
 ''' The screens opened with ShowDialog are driven from a timer while their modal loop runs, as a user would.
 ''' </summary>
 Public Class PartyScreenTests
-    Implements IDisposable
-
-    Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is BaseForm OrElse f.Name = "host").ToList()
-            frm.Close()
-        Next
-        TestDb.UseTestDatabase()
-    End Sub
-
-    Private Shared Sub Raise(ctrl As Control, method As String, e As EventArgs)
-        ctrl.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctrl, {e})
-        Application.DoEvents()
-    End Sub
+    Inherits ScreenTest
 
     Private Shared Function GridNames(frm As frmParticipants) As List(Of String)
         Return TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, ParticipantData).strFullName).ToList()
@@ -53,7 +35,7 @@ Public Class PartyScreenTests
     End Sub
 
     Private Shared Function Label(dash As Form, name As String) As Long
-        Return CLng(dash.Controls.Find(name, True)(0).Text)
+        Return CLng(TestDb.Text(dash, name))
     End Function
 
     Private Shared Function PartyCount() As Integer
@@ -165,7 +147,7 @@ Public Class PartyScreenTests
                                           Search(f, type, first)
                                           Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
                                           grid.CurrentCell = grid.Rows(0).Cells(0)
-                                          Raise(grid, "OnDoubleClick", EventArgs.Empty)
+                                          TestDb.Raise(grid, "OnDoubleClick", EventArgs.Empty)
                                       End Sub)
         TestDb.ClickModal(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "ctrPartyName"), "btnOpen"))
     End Sub
@@ -218,7 +200,7 @@ Public Class PartyScreenTests
         ' (Mono's Controls.Find stops on a control of this screen, so its members are reached by name.)
         Dim uc = TestDb.Member(Of UC_PartyTransfer)(frm, "UC_PartyTransfer1")
 
-        Raise(TestDb.Member(Of DataGridView)(uc, "dgvParent"), "OnCellContentClick", New DataGridViewCellEventArgs(0, 1))
+        TestDb.Raise(TestDb.Member(Of DataGridView)(uc, "dgvParent"), "OnCellContentClick", New DataGridViewCellEventArgs(0, 1))
         TestDb.Member(Of ctrComboBox)(uc, "cboPartyType").SelectedValue = partyType
         TestDb.Click(TestDb.Member(Of Control)(uc, "btnAddSelected"))
         TestDb.Click(TestDb.Member(Of ctrSaveCancle)(uc, "CtrSaveCancle1").Controls.Find("btnSave", True)(0))

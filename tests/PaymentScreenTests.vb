@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Common
 Imports DAL
 Imports NorreNor
@@ -11,26 +10,9 @@ Imports Xunit
 ''' search filters a party's money; the money lookup hands back a case of the party with its money record.
 ''' </summary>
 Public Class PaymentScreenTests
-    Implements IDisposable
+    Inherits ScreenTest
 
     Private Const User As Long = 1
-
-    Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard).ToList()
-            frm.Close()
-        Next
-    End Sub
-
-    Private Shared Sub WhileOpen(Of T As Form)(open As Action, work As Action(Of T))
-        TestDb.WhenShown(work)
-        open()
-        TestDb.Rethrow()
-    End Sub
 
     Private Shared Function NewParty() As ParticipantData
         Return ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
@@ -56,38 +38,14 @@ Public Class PaymentScreenTests
         Return v.dblBalance.Value
     End Function
 
-    Private Shared Sub ChooseParty(lookup As ctrUsersLookup, party As ParticipantData)
-        GetType(ctrUsersLookup).GetMethod("CtrScreenOpener1_ShowDailogClosed", BindingFlags.Instance Or BindingFlags.NonPublic) _
-            .Invoke(lookup, {ctrScreenOpener.LookupEnum.Participant, party, New SerializableList(Of ParticipantData) From {party}})
-    End Sub
-
-    Private Shared Function Ctl(Of T)(frm As Form, name As String) As T
-        Return TestDb.Member(Of T)(frm, name)
-    End Function
-
-    Private Shared Sub ClickIn(frm As Form, holder As String, button As String)
-        TestDb.Click(TestDb.Find(Of Control)(Ctl(Of Control)(frm, holder), button))
-    End Sub
-
-    ''' <summary>A user's click on a row of the grid (its cell made current first).</summary>
-    Private Shared Sub ClickRow(grid As DataGridView, row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        grid.GetType().GetMethod("OnCellMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid,
-            {New DataGridViewCellMouseEventArgs(0, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
-    End Sub
-
-    Private Shared Sub DoubleClickRow(grid As DataGridView, row As Integer)
-        grid.GetType().GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
-    End Sub
-
     ''' <summary>The receipts screen from the bills menu, the invoice found by its number, an amount added and saved.</summary>
     Private Shared Sub Receive(frm As frmPayments, no As String, amount As String)
-        Ctl(Of Control)(frm, "txtInvNo").Text = no
-        TestDb.Click(Ctl(Of Control)(frm, "btnSearch"))
-        ClickIn(frm, "CtrEditDeleteAdd1", "btnAdd")
-        Ctl(Of Control)(frm, "txtAmount").Text = amount
-        Ctl(Of ctrComboBox)(frm, "cboPaymentType").SelectedValue = 1L
-        ClickIn(frm, "CtrSaveCancle1", "btnSave")
+        TestDb.Member(Of Control)(frm, "txtInvNo").Text = no
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSearch"))
+        TestDb.ClickIn(frm, "CtrEditDeleteAdd1", "btnAdd")
+        TestDb.Member(Of Control)(frm, "txtAmount").Text = amount
+        TestDb.Member(Of ctrComboBox)(frm, "cboPaymentType").SelectedValue = 1L
+        TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
     End Sub
 
     <Fact>
@@ -96,29 +54,27 @@ Public Class PaymentScreenTests
         Dim party = NewParty()
         Dim no = NewInvoice(party, 500)
 
-        WhileOpen(Of frmPayments)(
-            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmAddRecievable").PerformClick(),
+        TestDb.FromMenu(Of frmPayments)(dash, "tsmAddRecievable",
             Sub(frm)
                 Receive(frm, no, "200")
-                Assert.Equal({"300", "1"}, {Ctl(Of Control)(frm, "lblInvBalanceAmount").Text, CStr(Ctl(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Count)})
-                Assert.Equal(party.strFullName, Ctl(Of Control)(frm, "lblPartyName").Text)
+                Assert.Equal({"300", "1"}, {TestDb.Member(Of Control)(frm, "lblInvBalanceAmount").Text, CStr(TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Count)})
+                Assert.Equal(party.strFullName, TestDb.Member(Of Control)(frm, "lblPartyName").Text)
             End Sub)
         Assert.Empty(TestDb.ShownMessages)
         Assert.False(GlobalCls.IsOpenReceives)
         Assert.Equal(300.0, Balance(no))
 
         ' The payments search of the bills menu lists it for its party; a double click opens its invoice's payments.
-        WhileOpen(Of frmSearchPayments)(
-            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmSearchRec").PerformClick(),
+        TestDb.FromMenu(Of frmSearchPayments)(dash, "tsmSearchRec",
             Sub(search)
-                ChooseParty(Ctl(Of ctrUsersLookup)(search, "ctrPartyName"), party)
-                TestDb.Click(Ctl(Of Control)(search, "btnSearch"))
-                Dim grid = Ctl(Of DataGridView)(search, "dgvExecutionMethod")
+                TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(search, "ctrPartyName"), party)
+                TestDb.Click(TestDb.Member(Of Control)(search, "btnSearch"))
+                Dim grid = TestDb.Member(Of DataGridView)(search, "dgvExecutionMethod")
                 Dim found = CType(grid.Rows.Cast(Of DataGridViewRow)().Single().DataBoundItem, VoucherMasterPaymentData)
                 Assert.Equal({no, "200"}, {found.strVoucherNo, CStr(found.dblAmount)})
-                WhileOpen(Of frmPayments)(
-                    Sub() DoubleClickRow(grid, 0),
-                    Sub(frm) Assert.Equal({no, "300"}, {Ctl(Of Control)(frm, "txtInvNo").Text, Ctl(Of Control)(frm, "lblInvBalanceAmount").Text}))
+                TestDb.WhileOpen(Of frmPayments)(
+                    Sub() TestDb.DoubleClickRow(grid, 0),
+                    Sub(frm) Assert.Equal({no, "300"}, {TestDb.Member(Of Control)(frm, "txtInvNo").Text, TestDb.Member(Of Control)(frm, "lblInvBalanceAmount").Text}))
             End Sub)
         Assert.False(GlobalCls.IsOpenPaymentsSearch)
     End Sub
@@ -128,19 +84,18 @@ Public Class PaymentScreenTests
         Dim dash = TestDb.OpenMainWindow()
         Dim no = NewInvoice(NewParty(), 500, paid:=400)
 
-        WhileOpen(Of frmPayments)(
-            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmAddRecievable").PerformClick(),
+        TestDb.FromMenu(Of frmPayments)(dash, "tsmAddRecievable",
             Sub(frm)
                 Receive(frm, no, "150")
                 Assert.Equal(Dalvatra.TotalPaymentLager & " 500", TestDb.ShownMessages.Single())
-                Ctl(Of Control)(frm, "txtAmount").Text = ""
-                ClickIn(frm, "CtrSaveCancle1", "btnSave")
+                TestDb.Member(Of Control)(frm, "txtAmount").Text = ""
+                TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
                 Assert.Equal(Dalvatra.RequiredField, TestDb.ShownMessages.Last())
                 ' A double click on the balance takes all of it, which is accepted.
-                GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Ctl(Of Label)(frm, "lblInvBalanceAmount"), {EventArgs.Empty})
-                Assert.Equal("100", Ctl(Of Control)(frm, "txtAmount").Text)
-                ClickIn(frm, "CtrSaveCancle1", "btnSave")
-                Assert.Equal("0", Ctl(Of Control)(frm, "lblInvBalanceAmount").Text)
+                TestDb.Raise(TestDb.Member(Of Label)(frm, "lblInvBalanceAmount"), "OnDoubleClick", EventArgs.Empty)
+                Assert.Equal("100", TestDb.Member(Of Control)(frm, "txtAmount").Text)
+                TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
+                Assert.Equal("0", TestDb.Member(Of Control)(frm, "lblInvBalanceAmount").Text)
             End Sub)
         Assert.Equal(2, TestDb.ShownMessages.Count)
         Assert.Equal(0.0, Balance(no))
@@ -153,29 +108,28 @@ Public Class PaymentScreenTests
         Dim party = NewParty()
         Dim collected, transferred As Double?
 
-        WhileOpen(Of frmTrustAccount)(
-            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmTrustAccount").PerformClick(),
+        TestDb.FromMenu(Of frmTrustAccount)(dash, "tsmTrustAccount",
             Sub(frm)
-                ChooseParty(Ctl(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
+                TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
                 For Each item In {Tuple.Create(1L, "1000"), Tuple.Create(2L, "300"), Tuple.Create(2L, "800")}
-                    ClickIn(frm, "CtrEditDeleteAdd1", "btnAdd")
-                    Ctl(Of ctrComboBox)(frm, "cboTransType").SelectedValue = item.Item1
-                    Ctl(Of Control)(frm, "txtAmount").Text = item.Item2
-                    ClickIn(frm, "CtrSaveCancle1", "btnSave")
+                    TestDb.ClickIn(frm, "CtrEditDeleteAdd1", "btnAdd")
+                    TestDb.Member(Of ctrComboBox)(frm, "cboTransType").SelectedValue = item.Item1
+                    TestDb.Member(Of Control)(frm, "txtAmount").Text = item.Item2
+                    TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
                 Next
                 ' The last transfer is more than the 700 left.
                 Assert.Equal(Dalvatra.AmountLargethanOrginal & " 100", TestDb.ShownMessages.Single())
                 TestDb.ShownMessages.Clear()
                 TestDb.AnswerYes = True
-                ClickIn(frm, "CtrSaveCancle1", "btnCancle")
-                Assert.Equal({"1000", "300", "700"}, {Ctl(Of Control)(frm, "lblTotalCollected").Text, Ctl(Of Control)(frm, "lblTotalTransfered").Text,
-                                                      Ctl(Of Control)(frm, "lblClientWallet").Text})
+                TestDb.ClickIn(frm, "CtrSaveCancle1", "btnCancle")
+                Assert.Equal({"1000", "300", "700"}, {TestDb.Member(Of Control)(frm, "lblTotalCollected").Text, TestDb.Member(Of Control)(frm, "lblTotalTransfered").Text,
+                                                      TestDb.Member(Of Control)(frm, "lblClientWallet").Text})
 
                 ' The transfer deleted, the wallet is whole again.
-                Dim grid = Ctl(Of DataGridView)(frm, "dgvExecutionMethod")
-                ClickRow(grid, 1)
-                ClickIn(frm, "CtrEditDeleteAdd1", "btnDelete")
-                Assert.Equal({"0", "1000", "1"}, {Ctl(Of Control)(frm, "lblTotalTransfered").Text, Ctl(Of Control)(frm, "lblClientWallet").Text, CStr(grid.Rows.Count)})
+                Dim grid = TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod")
+                TestDb.ClickRow(grid, 1)
+                TestDb.ClickIn(frm, "CtrEditDeleteAdd1", "btnDelete")
+                Assert.Equal({"0", "1000", "1"}, {TestDb.Member(Of Control)(frm, "lblTotalTransfered").Text, TestDb.Member(Of Control)(frm, "lblClientWallet").Text, CStr(grid.Rows.Count)})
             End Sub)
         Assert.False(GlobalCls.IsOpenTrustAccount)
         VoucherCls.Sql_TrustAccount_Trans(New TrustAccountData With {.strOpr = "Select", .intPartyCode = party.intParticipantCode}, collected, transferred)
@@ -191,13 +145,12 @@ Public Class PaymentScreenTests
                 .intPartyCode = party.intParticipantCode, .dtmDueDate = Date.Today, .IsFee = 1, .blnIsPaid = paid, .intCreatedBy = User, .intLastUpdatedBy = User})
         Next
 
-        WhileOpen(Of frmSearchMoneyAdv)(
-            Sub() TestDb.Member(Of ToolStripMenuItem)(dash, "tsmSearchMoneyAdv").PerformClick(),
+        TestDb.FromMenu(Of frmSearchMoneyAdv)(dash, "tsmSearchMoneyAdv",
             Sub(search)
-                ChooseParty(Ctl(Of ctrUsersLookup)(search, "ctrPartyName"), party)
-                Ctl(Of ComboBox)(search, "cboPaid").SelectedIndex = 2
-                TestDb.Click(Ctl(Of Control)(search, "btnSearch"))
-                Dim found = CType(Ctl(Of DataGridView)(search, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Single().DataBoundItem, CaseFinFeesData)
+                TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(search, "ctrPartyName"), party)
+                TestDb.Member(Of ComboBox)(search, "cboPaid").SelectedIndex = 2
+                TestDb.Click(TestDb.Member(Of Control)(search, "btnSearch"))
+                Dim found = CType(TestDb.Member(Of DataGridView)(search, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Single().DataBoundItem, CaseFinFeesData)
                 Assert.Equal(100.0, found.dblValue.Value)
             End Sub)
         Assert.False(GlobalCls.IsOpenSearchCaseMoney)
@@ -215,7 +168,7 @@ Public Class PaymentScreenTests
         GlobalCls.IsOpenFinLookup = True
         Dim lookup As New frmFinLookUp With {.intPartyCode = party.intParticipantCode, .FinlookupType = 1}
         TestDb.WhenShown(Of frmFinLookUp)(
-            Sub(frm) DoubleClickRow(Ctl(Of DataGridView)(frm, "dgvExecutionMethod"), 0))
+            Sub(frm) TestDb.DoubleClickRow(TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod"), 0))
         lookup.ShowDialog()
         TestDb.Rethrow()
         Assert.Equal({record, c.intCaseCode.ToString()}, {lookup.objSelectedRowData.strCaseMoneyRecored, lookup.objSelectedRowData.intCaseID.ToString()})
@@ -223,7 +176,7 @@ Public Class PaymentScreenTests
 
         ' Sent a money record, it lists the cases of that record.
         Dim byRecord As New frmFinLookUp With {.strCaseMoneyRecored_send = record}
-        TestDb.WhenShown(Of frmFinLookUp)(Sub(frm) Assert.Single(Ctl(Of DataGridView)(frm, "dgvExecutionMethod").Rows))
+        TestDb.WhenShown(Of frmFinLookUp)(Sub(frm) Assert.Single(TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod").Rows))
         byRecord.ShowDialog()
         TestDb.Rethrow()
     End Sub

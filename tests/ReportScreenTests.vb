@@ -9,44 +9,21 @@ Imports Xunit
 ''' <summary>
 ''' Reports and exports as a user reaches them from the main window: the case search's Excel and PDF exports hold
 ''' the cases it found, its report button shows them in the report manager, a client's money report shows the
-''' client's invoices. Modal screens are worked on by a timer once they show, then closed.
+''' client's invoices; the dashboard pages' charts (UC_LiveChart_V1 cards) show the series of the rows their page
+''' loads. Modal screens are worked on by a timer once they show, then closed.
 ''' </summary>
 Public Class ReportScreenTests
-    Implements IDisposable
+    Inherits ScreenTest
 
-    Private Shared failure As Exception
+    Private ReadOnly host As New Form With {.Width = 1200, .Height = 800}
 
     Public Sub New()
-        TestDb.UseTestDatabase()
         GlobalCls.IsOpenSearchCase = False
-        failure = Nothing
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard).ToList()
-            frm.Close()
-        Next
-    End Sub
-
-    ''' <summary>Runs act on the form of type T once it shows, then closes it (a failure is kept for Rethrow).</summary>
-    Private Shared Sub WhenShown(Of T As Form)(act As Action(Of T))
-        Dim tmr As New Timer With {.Interval = 100}
-        AddHandler tmr.Tick, Sub()
-                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                 If frm Is Nothing Then Return
-                                 tmr.Stop()
-                                 Try
-                                     act(frm)
-                                 Catch ex As Exception
-                                     If failure Is Nothing Then failure = ex
-                                 End Try
-                                 If frm.Visible Then frm.Close()
-                             End Sub
-        tmr.Start()
-    End Sub
-
-    Private Shared Sub Rethrow()
-        If failure IsNot Nothing Then Throw New Exception("on the screen", failure)
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
+        host.Dispose()
     End Sub
 
     ''' <summary>A new client with two cases of its own; gives the client and the cases as the search finds them.</summary>
@@ -68,7 +45,7 @@ Public Class ReportScreenTests
     ''' <summary>Opens the case search from the main window, searches the client's cases and runs act on it.</summary>
     Private Shared Sub OnClientsSearch(party As ParticipantData, act As Action(Of Form))
         Dim dash = TestDb.OpenMainWindow()
-        WhenShown(Of frmSearchCases)(Sub(frm)
+        TestDb.WhenShown(Of frmSearchCases)(Sub(frm)
                                          Dim tbs = TestDb.Find(Of TabControl)(frm, "tbSearch")
                                          tbs.SelectedTab = TestDb.Find(Of TabPage)(frm, "TabPage2")
                                          TestDb.Find(Of Control)(frm, "txtFirstName").Text = party.strFirstName
@@ -76,8 +53,7 @@ Public Class ReportScreenTests
                                          TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
                                          act(frm)
                                      End Sub)
-        TestDb.Click(TestDb.Find(Of Control)(dash, "btn_Case_Srh_All"))
-        Rethrow()
+        TestDb.ClickModal(TestDb.Find(Of Control)(dash, "btn_Case_Srh_All"))
     End Sub
 
     <Fact>
@@ -112,14 +88,14 @@ Public Class ReportScreenTests
         Dim party = ClientWithTwoCases(cases)
         Dim shown As List(Of Long) = Nothing, title As String = Nothing, rows As List(Of Integer) = Nothing
         OnClientsSearch(party, Sub(frm)
-                                   WhenShown(Of frmReportManager)(Sub(rpt)
+                                   TestDb.WhenShown(Of frmReportManager)(Sub(rpt)
                                                                       Dim viewer = TestDb.Find(Of ReportViewer)(rpt, "rptViewer")
                                                                       Dim source = viewer.LocalReport.DataSources.Single(Function(d) d.Name = "Common_CaseData")
                                                                       shown = CType(source.Value, IEnumerable(Of CaseData)).Select(Function(c) c.intCaseCode.Value).ToList()
                                                                       title = viewer.LocalReport.ReportEmbeddedResource
                                                                       rows = viewer.Controls(0).Controls.OfType(Of DataGridView)().Select(Function(g) g.Rows.Count).ToList()
                                                                   End Sub)
-                                   TestDb.Click(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "CtrOpenReport1"), "btnOpen"))
+                                   TestDb.ClickModal(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "CtrOpenReport1"), "btnOpen"))
                                End Sub)
         Assert.Equal("NorreNor.rptSearchCaseResults.rdlc", title)
         Assert.Contains(2, rows)
@@ -138,21 +114,20 @@ Public Class ReportScreenTests
         Next
         Dim invoices As List(Of String) = Nothing, lines As List(Of String) = Nothing, caseRows As Integer
         Dim dash = TestDb.OpenMainWindow()
-        WhenShown(Of frmClientMoneyReports)(Sub(frm)
+        TestDb.WhenShown(Of frmClientMoneyReports)(Sub(frm)
                                                 Dim lookup = TestDb.Find(Of ctrUsersLookup)(frm, "ctrPartyName")
                                                 lookup.objCustomPaticipantData = party
                                                 lookup.txtUserFullName.Text = party.strFullName
                                                 TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
                                                 caseRows = TestDb.Find(Of DataGridView)(frm, "dgvCases").Rows.Count
-                                                WhenShown(Of frmReportManager)(Sub(rpt)
+                                                TestDb.WhenShown(Of frmReportManager)(Sub(rpt)
                                                                                    Dim sources = TestDb.Find(Of ReportViewer)(rpt, "rptViewer").LocalReport.DataSources
                                                                                    invoices = CType(sources.Single(Function(d) d.Name = "Common_VoucherMasteData").Value, IEnumerable(Of VoucherMasteData)).Select(Function(v) v.strVoucherNo).ToList()
                                                                                    lines = CType(sources.Single(Function(d) d.Name = "Common_VoucherDetailsData").Value, IEnumerable(Of VoucherDetailsData)).Select(Function(d) d.strVoucherNo).ToList()
                                                                                End Sub)
-                                                TestDb.Click(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "CtrOpenReportMoney"), "btnOpen"))
+                                                TestDb.ClickModal(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "CtrOpenReportMoney"), "btnOpen"))
                                             End Sub)
-        TestDb.Click(TestDb.Find(Of Control)(dash, "btnClientMoneyReport"))
-        Rethrow()
+        TestDb.ClickModal(TestDb.Find(Of Control)(dash, "btnClientMoneyReport"))
         Assert.False(GlobalCls.IsOpenClientReport)
         Assert.Equal(2, caseRows)
         Assert.Equal(numbers.OrderBy(Function(n) n), invoices.OrderBy(Function(n) n))
@@ -178,15 +153,41 @@ Public Class ReportScreenTests
             chart.Bind(rows, "الفواتير")
             Assert.Equal({"Total:120,180", "Receieve:20,80", "Balance:100,100"}, SeriesOf(TestDb.Find(Of LiveCharts.WinForms.ChartBase)(chart, "CC_Summary")))
             Dim zoomedRows As Object = Nothing, header As String = Nothing
-            WhenShown(Of frmZoomedLiveChart)(Sub(frm)
+            TestDb.WhenShown(Of frmZoomedLiveChart)(Sub(frm)
                                                  zoomedRows = frm.lstDashboard_Sended
                                                  header = frm.strHeaderName
                                              End Sub)
-            TestDb.Click(TestDb.Find(Of Control)(chart, "btnNext"))
-            Rethrow()
+            TestDb.ClickModal(TestDb.Find(Of Control)(chart, "btnNext"))
             Assert.Same(rows, zoomedRows)
             Assert.Equal("الفواتير", header)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheCasesPagesChartsShowTheCasesOfTheYearChosen()
+        Dim y = New Random().Next(3000, 9000)
+        Dim status = Function(closed As Long, win As Long) CaseStatusCls.Sql_CaseStatus_Trans(New CaseStatusData With {.strOpr = "Add",
+            .strCaseStatusName = TestDb.Unique("St"), .intCaseClosed = closed, .intCaseWinLose = win, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseStatusCode
+        Dim openSt = status(0, 0), wonSt = status(1, 1)
+        For Each c In {(New Date(y, 2, 3), openSt), (New Date(y, 2, 10), wonSt), (New Date(y, 5, 1), openSt)}
+            CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = y, .dtmCaseDate = c.Item1,
+                .intCaseStatusCode = c.Item2, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        Next
+        Dim page As New UC_Cases With {.Dock = DockStyle.Fill}
+        host.Controls.Add(page)
+        host.Show()
+        page.InitaiteCaseDashBoard()
+        ' The year combo as the page fills it (InitaiteCaseDashBoard fills it where the dashboard feature is on).
+        Dim cbo = TestDb.Member(Of ctrComboBox)(page, "cboDashBoard_Case_Yers")
+        cbo.Fill()
+        Dim years = TestDb.Member(Of ComboBox)(cbo, "cboLookupData")
+        years.SelectedIndex = years.FindStringExact(CStr(y))
+
+        Dim chart = TestDb.Find(Of LiveCharts.WinForms.ChartBase)(TestDb.Member(Of UC_LiveChart_V1)(page, "UC_LiveChart_V1_Cases"), "CC_Summary")
+        Assert.Equal({"Total:0,2,0,0,1,0,0,0,0,0,0,0", "Closed:0,1,0,0,0,0,0,0,0,0,0,0", "Opened:0,1,0,0,1,0,0,0,0,0,0,0"}, SeriesOf(chart))
+        Assert.Equal({"Jan", "Feb"}, chart.AxisX.Single().Labels.Take(2))
+        Dim pie = TestDb.Find(Of LiveCharts.WinForms.ChartBase)(TestDb.Member(Of UC_LiveChart_V1)(page, "UC_LiveChart_V1_Pie_WinLose"), "PieChart1")
+        Assert.Equal({"Win:1", "Lost:0"}, SeriesOf(pie))
     End Sub
 
     <Fact>
@@ -195,22 +196,22 @@ Public Class ReportScreenTests
         Dim party = ClientWithTwoCases(cases)
         Dim copied As List(Of Long) = Nothing, title As String = Nothing, formTitle As String = Nothing
         Dim dash = TestDb.OpenMainWindow()
-        WhenShown(Of frmClientReports)(Sub(frm)
+        TestDb.WhenShown(Of frmClientReports)(Sub(frm)
                                            formTitle = frm.Text
                                            Dim lookup = TestDb.Find(Of ctrUsersLookup)(frm, "ctrPartyName")
                                            lookup.objCustomPaticipantData = party
                                            lookup.txtUserFullName.Text = party.strFullName
                                            TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
-                                           WhenShown(Of frmClonedGrid)(Sub(copy)
+                                           TestDb.WhenShown(Of frmClonedGrid)(Sub(copy)
                                                                            title = copy.Text
                                                                            copied = copy.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, CaseData).intCaseCode.Value).ToList()
                                                                        End Sub)
                                            Dim dgv = TestDb.Find(Of DataGridView)(frm, "dgvCases")
                                            ' The corner's click goes to the handler it is joined to (Mono raises no cell click for the corner).
-                                           GetType(ctrDataGridView).GetMethod("ctrDataGridView_CellMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {dgv, New DataGridViewCellMouseEventArgs(-1, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                                           TestDb.Raise(dgv, "ctrDataGridView_CellMouseClick", dgv, New DataGridViewCellMouseEventArgs(-1, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+                                           TestDb.Rethrow()
                                        End Sub)
-        TestDb.Click(TestDb.Find(Of Control)(dash, "btnOpenReport"))
-        Rethrow()
+        TestDb.ClickModal(TestDb.Find(Of Control)(dash, "btnOpenReport"))
         Assert.False(GlobalCls.IsOpenClientReport)
         Assert.Equal(formTitle, title)
         Assert.Equal(cases.Select(Function(c) c.intCaseCode.Value).OrderBy(Function(x) x), copied.OrderBy(Function(x) x))
@@ -234,8 +235,7 @@ Public Class ReportScreenTests
                                                   TestDb.Click(TestDb.Find(Of Control)(frm, "btnGetCase"))
                                                   TestDb.Click(TestDb.Find(Of Control)(frm, "GPD_PrintExcel"))
                                               End Sub)
-        TestDb.Click(TestDb.Find(Of Control)(dash, "lbl_Money_Total"))
-        TestDb.Rethrow()
+        TestDb.ClickModal(TestDb.Find(Of Control)(dash, "lbl_Money_Total"))
         Using book As New ClosedXML.Excel.XLWorkbook(xlsx)
             Dim sheet = book.Worksheet(1)
             Assert.Equal(2, sheet.LastRowUsed().RowNumber())

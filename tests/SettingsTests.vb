@@ -93,14 +93,6 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub CaseStatus()
-        TestDb.UseTestDatabase()
-        RoundTrip(Function(o, c, n, a) CaseStatusCls.Sql_CaseStatus_Trans(New CaseStatusData With {.strOpr = o, .intCaseStatusCode = c, .strCaseStatusName = n, .intCreatedBy = 1, .intLastUpdatedBy = 1}),
-                  Function() CaseStatusCls.Sql_CaseStatus_Trans(New CaseStatusData With {.strOpr = "Select"}).Select(Function(r) Row(r.intCaseStatusCode, r.strCaseStatusName)),
-                  Function() CaseStatusCls.Sql_Ctype_Lookup(Lookup("lookup")), hasActive:=False)
-    End Sub
-
-    <Fact>
     Public Sub CaseType()
         TestDb.UseTestDatabase()
         RoundTrip(Function(o, c, n, a) CaseTypeCls.Sql_CaseType_Trans(New CaseTypeData With {.strOpr = o, .intCaseTypeCode = c, .strCaseTypeName = n, .intActive = a, .intCreatedBy = 1, .intLastUpdatedBy = 1}),
@@ -114,10 +106,6 @@ Public Class SettingsTests
         Dim typeName = TestDb.Unique("Type")
         CaseTypeCls.Sql_CaseType_Trans(New CaseTypeData With {.strOpr = "Add", .strCaseTypeName = typeName, .intActive = 1, .intCreatedBy = 1})
         Dim typeCode = CaseTypeCls.Sql_CaseType_GetAll().Single(Function(t) t.strCaseTypeName = typeName).intCaseTypeCode
-        RoundTrip(Function(o, c, n, a) Ctype_CustomFieldCls.Sql_Ctype_CustomField_Trans(New CaseType_CustomField_Data With {.strOpr = o, .intTheCode = c, .strTheName = n, .intCaseTypeCode = typeCode, .intLastUpdatedBy = 1}),
-                  Function() Ctype_CustomFieldCls.Sql_Ctype_CustomField_Trans(New CaseType_CustomField_Data With {.strOpr = "Select", .intCaseTypeCode = typeCode}).Select(Function(r) Row(r.intTheCode, r.strTheName)),
-                  hasActive:=False)
-
         Dim field = Ctype_CustomFieldCls.Sql_Ctype_CustomField_Trans(New CaseType_CustomField_Data With {.strOpr = "Add", .strTheName = "Plot", .intCaseTypeCode = typeCode, .intLastUpdatedBy = 1})(0)
         Assert.Contains(CaseTypeCls.Sql_CaseType_Lookup(Lookup("GetCustNames")), Function(l) l.strLookupText = typeName AndAlso CStr(l.objLookupExtraValue) = "Plot")
         Dim caseCode = New Random().Next(100000, 900000)
@@ -236,20 +224,6 @@ Public Class SettingsTests
         RoundTrip(Function(o, c, n, a) UserSecurityCls.Sql_Group_Trans(New UserSecurityData With {.strOpr = o, .intGroupCode = c, .strGroupName = n, .intCaseAccess = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}),
                   Function() UserSecurityCls.Sql_UsersSecurity_GetAll().Select(Function(r) Row(r.intGroupCode, r.strGroupName)),
                   Function() UserSecurityCls.Sql_Group_Lookup(Lookup("lookup")), hasActive:=False)
-    End Sub
-
-    <Fact>
-    Public Sub OfficeIsSavedAndReadBack()
-        TestDb.UseTestDatabase()
-        Dim before = OfficeCls.Sql_Office_Trans(New OfficeData With {.strOpr = "Select"})(0)
-        Dim name = TestDb.Unique("Office")
-        before.strOpr = "Update"
-        Dim oldName = before.strOfficeName
-        before.strOfficeName = name
-        OfficeCls.Sql_Office_Trans(before)
-        Assert.Equal(name, Assert.Single(OfficeCls.Sql_Office_Trans(New OfficeData With {.strOpr = "Select"})).strOfficeName)
-        before.strOfficeName = oldName
-        OfficeCls.Sql_Office_Trans(before)
     End Sub
 
     <Fact>

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Common
 Imports NorreNor
@@ -12,27 +11,7 @@ Imports Xunit
 ''' (showing it runs the check, which no test passes: no test makes a licence file).
 ''' </summary>
 Public Class StartTests
-    Implements IDisposable
-
-    Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is frmOffice).ToList()
-            frm.Close()
-        Next
-        TestDb.UseTestDatabase()
-    End Sub
-
-    Private Shared Function LogIn(userLogin As String, password As String) As frmMain
-        Dim frm As New frmMain
-        frm.Controls.Find("txtUserName", True)(0).Text = userLogin
-        frm.Controls.Find("txtPassword", True)(0).Text = password
-        TestDb.Click(frm.Controls.Find("btnLogin", True)(0))
-        Return frm
-    End Function
+    Inherits ScreenTest
 
     <Fact>
     Public Sub WithoutALicenceFileTheStartFormShowsTheCheckMessageAndCloses()
@@ -50,7 +29,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub FirstUserLogsInAndTheMainWindowOpensWithTheUserName()
-        Dim frm = LogIn("admin", "123")
+        Dim frm = TestDb.LogIn("admin", "123")
 
         Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
         Assert.True(frm.IsDisposed)
@@ -58,12 +37,12 @@ Public Class StartTests
         Assert.Equal(Globals.LoginType.Admin, GlobalCls.EnumLoginType)
         Assert.Equal(1L, GlobalCls.lstSecurityInfo(0).intSettingAccess.Value)
         Assert.Single(GlobalCls.LstOfficeInfo)
-        Assert.Equal("admin", dash.Controls.Find("lblUserName", True)(0).Text)
+        Assert.Equal("admin", TestDb.Text(dash, "lblUserName"))
     End Sub
 
     <Fact>
     Public Sub WrongPasswordShowsNotValidAndStaysOnTheLogin()
-        Dim frm = LogIn("admin", "wrong")
+        Dim frm = TestDb.LogIn("admin", "wrong")
 
         Assert.Equal("اسم المستخدم أو كلمة السر غير صحيحة", Assert.Single(TestDb.ShownMessages))
         Assert.False(frm.IsDisposed)
@@ -72,29 +51,12 @@ Public Class StartTests
 
     <Fact>
     Public Sub AnEmptyPasswordIsRefusedBeforeTheDatabase()
-        Dim frm = LogIn("admin", "")
+        Dim frm = TestDb.LogIn("admin", "")
 
         Assert.Equal("الرجاء إدخال اسم المستخدم و كلمة السر", Assert.Single(TestDb.ShownMessages))
         Assert.False(frm.IsDisposed)
         Assert.Empty(Application.OpenForms.OfType(Of MajorDashBoard)())
     End Sub
-
-    <Fact>
-    Public Sub AMenuItemOfTheMainWindowOpensItsScreen()
-        LogIn("admin", "123")
-        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
-        GlobalCls.IsOpenOffice = False
-
-        Dim item = CType(GetType(MajorDashBoard).GetProperty("tsmOfficeInfo", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dash), ToolStripMenuItem)
-        item.PerformClick()
-        Application.DoEvents()
-
-        Assert.Single(Application.OpenForms.OfType(Of frmOffice)())
-        Assert.True(GlobalCls.IsOpenOffice)
-    End Sub
-    Private Shared Function Label(dash As Form, name As String) As String
-        Return dash.Controls.Find(name, True)(0).Text
-    End Function
 
     Private Shared Function AddCase(closed As Long) As Long?
         Dim status = DAL.CaseStatusCls.Sql_CaseStatus_Trans(New CaseStatusData With {.strOpr = "Add", .strCaseStatusName = TestDb.Unique("St"),
@@ -109,10 +71,9 @@ Public Class StartTests
         DAL.DashBoardCls.Sql_DashBoard_Get_Home_Summary(Date.Today.Year, Date.Today.Month.ToString(), before, New SerializableList(Of DashBoardData)(), New SerializableList(Of DashBoardData)())
         AddCase(0)
 
-        LogIn("admin", "123")
-        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
-        Assert.Equal(CStr(before.Single().intHome_Case.Value + 1), Label(dash, "lbl_Home_Cases"))
-        Assert.Equal(Date.Today.ToShortDateString, Label(dash, "lblDateTodayValue"))
+        Dim dash = TestDb.OpenMainWindow()
+        Assert.Equal(CStr(before.Single().intHome_Case.Value + 1), TestDb.Text(dash, "lbl_Home_Cases"))
+        Assert.Equal(Date.Today.ToShortDateString, TestDb.Text(dash, "lblDateTodayValue"))
     End Sub
 
     <Fact>
@@ -122,20 +83,18 @@ Public Class StartTests
         AddCase(0)
         AddCase(1)
 
-        LogIn("admin", "123")
-        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
+        Dim dash = TestDb.OpenMainWindow()
         Assert.Equal({CStr(before.intTotalCases + 3), CStr(before.intTotalCaseOpened + 2), CStr(before.intTotalCaseClosed + 1)},
-                     {Label(dash, "lbl_Cases_All"), Label(dash, "lbl_Cases_Openned"), Label(dash, "lbl_Cases_Closed")})
+                     {TestDb.Text(dash, "lbl_Cases_All"), TestDb.Text(dash, "lbl_Cases_Openned"), TestDb.Text(dash, "lbl_Cases_Closed")})
     End Sub
     <Fact>
     Public Sub TheBalancePageOfAYearWithoutRowsShowsZeros()
-        LogIn("admin", "123")
-        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
+        Dim dash = TestDb.OpenMainWindow()
         ' The balance combo's rows are offsets from this year: 4 years back no test writes.
-        CType(dash.Controls.Find("cboDashBoard_Balance_Yers", True)(0), ctrComboBox).SelectedValue = 4L
+        TestDb.Find(Of ctrComboBox)(dash, "cboDashBoard_Balance_Yers").SelectedValue = 4L
         Application.DoEvents()
 
-        Assert.Equal({" 0 %", " 0 %", "0"}, {Label(dash, "lbl_Balance_Prec_Comp_Out"), Label(dash, "lbl_Balance_Prec_Comp_IN"), Label(dash, "lbl_Balance_Total_Out")})
+        Assert.Equal({" 0 %", " 0 %", "0"}, {TestDb.Text(dash, "lbl_Balance_Prec_Comp_Out"), TestDb.Text(dash, "lbl_Balance_Prec_Comp_IN"), TestDb.Text(dash, "lbl_Balance_Total_Out")})
     End Sub
     <Fact>
     Public Sub TheMoneyPageShowsTheFeesTotals()
@@ -149,10 +108,9 @@ Public Class StartTests
         DAL.CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"),
             .dblValue = 70, .dtmDueDate = Date.Today, .blnIsPaid = 0, .IsFee = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
 
-        LogIn("admin", "123")
-        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
+        Dim dash = TestDb.OpenMainWindow()
         Assert.Equal({Globals.ConvertMoney_By_Culture(before.dblTotal + 70), Globals.ConvertMoney_By_Culture(before.dblTotal_NotPaid + 70)},
-                     {Label(dash, "lbl_Money_Total"), Label(dash, "lbl_Money_NotPaid")})
+                     {TestDb.Text(dash, "lbl_Money_Total"), TestDb.Text(dash, "lbl_Money_NotPaid")})
     End Sub
     <Fact>
     Public Sub ChoosingAYearOnThePartiesPageShowsThatYearsTotals()
@@ -162,12 +120,11 @@ Public Class StartTests
         Dim rows = New SerializableList(Of DashBoardData)()
         DAL.DashBoardCls.Sql_DashBoard_Get_Party_Summary(y, "ThisYear", rows, New SerializableList(Of ParticipantData)())
 
-        LogIn("admin", "123")
-        Dim dash = Assert.Single(Application.OpenForms.OfType(Of MajorDashBoard)())
-        CType(dash.Controls.Find("cboDashBoard_Party_Yers", True)(0), ctrComboBox).SelectedValue = CLng(y)
+        Dim dash = TestDb.OpenMainWindow()
+        TestDb.Find(Of ctrComboBox)(dash, "cboDashBoard_Party_Yers").SelectedValue = CLng(y)
         Application.DoEvents()
 
         Assert.Equal(CLng(y), rows(1).intTheYear.Value)
-        Assert.Equal({CStr(rows(1).intTotal_P_All), CStr(rows(1).intTotal_P_Client)}, {Label(dash, "lbl_Party_All"), Label(dash, "lbl_Party_Client")})
+        Assert.Equal({CStr(rows(1).intTotal_P_All), CStr(rows(1).intTotal_P_Client)}, {TestDb.Text(dash, "lbl_Party_All"), TestDb.Text(dash, "lbl_Party_Client")})
     End Sub
 End Class

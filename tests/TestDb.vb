@@ -41,18 +41,70 @@ Public Module TestDb
         GC.WaitForPendingFinalizers()
         AnswerMessageBoxes()
         AnswerYes = False
+        ShownMessages.Clear()
         failure = Nothing
         GlobalCls.objLicenseAndFearturs = New FeaturesData With {.ConnString = ConnString, .myDataBaseName = "norrenor", .MaxUsersAllowed = "50"}
+    End Sub
+
+    ''' <summary>Closes the forms a test left open but the message boxes (a screen that refuses to close, as frmCase while its
+    ''' case lacks parties, is disposed); the program's questions are no longer answered Yes.</summary>
+    Public Sub CloseForms()
+        AnswerYes = False
+        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot frmMessageBox).ToList()
+            If Not frm.IsDisposed Then frm.Close()
+            If Not frm.IsDisposed AndAlso frm.Visible Then frm.Dispose()
+        Next
     End Sub
 
     ''' <summary>A name no earlier run has used, so tests can run again on the same database.</summary>
     Public Function Unique(prefix As String) As String
         Return prefix & "_" & Guid.NewGuid().ToString("N").Substring(0, 10)
     End Function
-    ''' <summary>Raises a control's Click as a user's click does (PerformClick clicks only a button on a shown form).</summary>
-    Public Sub Click(ctrl As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctrl, {EventArgs.Empty})
+    ''' <summary>Raises a control's or menu item's Click as a user's click does (PerformClick clicks only a button on a shown form).</summary>
+    Public Sub Click(ctrl As Object)
+        Raise(ctrl, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Calls a control's non-public method by name (an On* raiser, or a handler) with args, as the user's action would.</summary>
+    Public Sub Raise(target As Object, method As String, ParamArray args As Object())
+        target.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic).First(Function(m) m.Name = method AndAlso m.GetParameters().Length = args.Length).Invoke(target, args)
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>A user's click on a grid's row (on its cell of column, else its first shown cell): the cell made current, then CellMouseClick.</summary>
+    Public Sub ClickRow(grid As DataGridView, row As Integer, Optional column As String = Nothing)
+        Dim cell = If(column Is Nothing, grid.Rows(row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible), grid.Rows(row).Cells(column))
+        grid.CurrentCell = cell
+        grid.Rows(row).Selected = True
+        Raise(grid, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(cell.ColumnIndex, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
+    End Sub
+
+    ''' <summary>A user's double-click on a grid's row: its first shown cell made current, then CellDoubleClick and CellMouseDoubleClick (a screen joins one of them).</summary>
+    Public Sub DoubleClickRow(grid As DataGridView, row As Integer)
+        Dim cell = grid.Rows(row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        grid.CurrentCell = cell
+        Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(cell.ColumnIndex, row))
+        If grid.IsDisposed OrElse row >= grid.RowCount Then Return ' the first closed the screen or reloaded the grid
+        Raise(grid, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(cell.ColumnIndex, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)))
+    End Sub
+
+    ''' <summary>Chooses the party as the party lookup hands it back from its screen (the parties issue's).</summary>
+    Public Sub ChooseParty(lookup As ctrUsersLookup, party As ParticipantData)
+        Raise(lookup, "CtrScreenOpener1_ShowDailogClosed", ctrScreenOpener.LookupEnum.Participant, party, New SerializableList(Of ParticipantData) From {party})
+    End Sub
+
+    ''' <summary>The control of that name: a designer member of parent, else any control below it.</summary>
+    Private Function Ctl(parent As Control, name As String) As Control
+        Return If(Member(Of Control)(parent, name), Find(Of Control)(parent, name))
+    End Function
+
+    Public Function Text(parent As Control, name As String) As String
+        Return Ctl(parent, name).Text
+    End Function
+
+    ''' <summary>Clicks the button in the holder (a CtrEditDeleteAdd or CtrSaveCancle bar) of parent.</summary>
+    Public Sub ClickIn(parent As Control, holder As String, button As String)
+        Click(Ctl(Ctl(parent, holder), button))
     End Sub
 
     ''' <summary>The control of that name anywhere on the form or control.</summary>
@@ -60,19 +112,27 @@ Public Module TestDb
         Return CType(parent.Controls.Find(name, True)(0), T)
     End Function
 
-    ''' <summary>A designer member that is no control on the form (a menu item, a component) by its name.</summary>
+    ''' <summary>A designer member that is no control on the form (a menu item, a component), or a field, by its name; Nothing when there is none.</summary>
     Public Function Member(Of T)(owner As Object, name As String) As T
         Const all = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
         Dim p = owner.GetType().GetProperty(name, all)
-        Return CType(If(p IsNot Nothing, p.GetValue(owner), owner.GetType().GetField("_" & name, all).GetValue(owner)), T)
+        If p IsNot Nothing Then Return CType(p.GetValue(owner), T)
+        Dim f = If(owner.GetType().GetField("_" & name, all), owner.GetType().GetField(name, all))
+        Return If(f Is Nothing, Nothing, CType(f.GetValue(owner), T))
     End Function
 
-    ''' <summary>Logs in through the start form as a user does (behind the licence check) and returns the main window it opens.</summary>
-    Public Function OpenMainWindow(Optional userLogin As String = "admin", Optional password As String = "123") As MajorDashBoard
+    ''' <summary>Logs in through the start form as a user does (behind the licence check: the form is not shown) and returns it.</summary>
+    Public Function LogIn(userLogin As String, password As String) As frmMain
         Dim frm As New frmMain
-        frm.Controls.Find("txtUserName", True)(0).Text = userLogin
-        frm.Controls.Find("txtPassword", True)(0).Text = password
-        Click(frm.Controls.Find("btnLogin", True)(0))
+        Find(Of Control)(frm, "txtUserName").Text = userLogin
+        Find(Of Control)(frm, "txtPassword").Text = password
+        Click(Find(Of Control)(frm, "btnLogin"))
+        Return frm
+    End Function
+
+    ''' <summary>Logs in (LogIn) and returns the main window it opens.</summary>
+    Public Function OpenMainWindow(Optional userLogin As String = "admin", Optional password As String = "123") As MajorDashBoard
+        LogIn(userLogin, password)
         Return Application.OpenForms.OfType(Of MajorDashBoard)().LastOrDefault()
     End Function
     Private failure As Exception
@@ -108,4 +168,36 @@ Public Module TestDb
         Click(ctrl)
         Rethrow()
     End Sub
+
+    ''' <summary>Runs open (which shows a T modally) and, while that T is shown, work on it; then throws again what failed there.</summary>
+    Public Sub WhileOpen(Of T As Form)(open As Action, work As Action(Of T))
+        WhenShown(work)
+        open()
+        Rethrow()
+    End Sub
+
+    ''' <summary>Clicks the main window's menu item, which opens a T (not modally), and gives the T.</summary>
+    Public Function OpenFromMenu(Of T As Form)(dash As Form, item As String) As T
+        Member(Of ToolStripMenuItem)(dash, item).PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>Clicks the main window's menu item, which opens a T modally, and runs work on it while it is shown.</summary>
+    Public Sub FromMenu(Of T As Form)(dash As Form, item As String, work As Action(Of T))
+        WhileOpen(Sub() Member(Of ToolStripMenuItem)(dash, item).PerformClick(), work)
+    End Sub
 End Module
+
+''' <summary>A test of the program's screens: it begins on the test database and closes the forms it left open.</summary>
+Public MustInherit Class ScreenTest
+    Implements IDisposable
+
+    Public Sub New()
+        UseTestDatabase()
+    End Sub
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        CloseForms()
+    End Sub
+End Class

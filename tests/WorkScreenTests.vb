@@ -12,42 +12,13 @@ Imports Xunit
 ''' The party and case lookups are answered as their pop-ups answer: the chosen row handed back.
 ''' </summary>
 Public Class WorkScreenTests
-    Implements IDisposable
+    Inherits ScreenTest
 
     Private Const User As Long = 1
 
-    Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot frmMessageBox).ToList()
-            frm.Close()
-        Next
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         GlobalCls.IsOpenSearchCase_Popup = False
-        TestDb.UseTestDatabase()
-    End Sub
-
-    ''' <summary>Runs act on the dialog of type T once open() shows it, then closes the dialog.</summary>
-    Private Shared Sub WhileModal(Of T As Form)(open As Action, act As Action(Of T))
-        Dim failure As Exception = Nothing
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                   If frm Is Nothing OrElse Not frm.Visible Then Return
-                                   timer.Stop()
-                                   Try
-                                       act(frm)
-                                   Catch ex As Exception
-                                       failure = ex
-                                   End Try
-                                   If Not frm.IsDisposed Then frm.Close()
-                               End Sub
-        timer.Start()
-        open()
-        timer.Dispose()
-        If failure IsNot Nothing Then Throw failure
     End Sub
 
     Private Shared Function NewClient() As ParticipantData
@@ -124,7 +95,7 @@ Public Class WorkScreenTests
 
         ' The work search from the work card finds it by its client.
         Dim found As List(Of ContractData) = Nothing
-        WhileModal(Of frmSearchContracts)(
+        TestDb.WhileOpen(Of frmSearchContracts)(
             Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "btn_Works_Work_Search_open")),
             Sub(srh)
                 Ctl(Of ctrUsersLookup)(srh, "ctrPartyName").intParticipantId = client.intParticipantCode
@@ -148,7 +119,7 @@ Public Class WorkScreenTests
         AddParty(frm, client, clientType)
         AddParty(frm, other, otherType)
         ' The case is chosen in the case search pop-up, which hands it back.
-        WhileModal(Of frmSearchCases_PopupV2)(Sub() TestDb.Click(Ctl(Of Control)(frm, "btnGetCase")),
+        TestDb.WhileOpen(Of frmSearchCases_PopupV2)(Sub() TestDb.Click(Ctl(Of Control)(frm, "btnGetCase")),
                                               Sub(pop) pop.objSelectedBaseData = theCase)
         TestDb.Click(Ctl(Of Control)(frm, "btnSave"))
         Dim code = CLng(Ctl(Of Control)(frm, "lblContractNo").Text)
@@ -156,16 +127,15 @@ Public Class WorkScreenTests
         frm.Close()
 
         ' Read back: the search's double-click opens the work.
-        WhileModal(Of frmSearchContracts)(
+        TestDb.WhileOpen(Of frmSearchContracts)(
             Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "btn_Works_Work_Search_open")),
             Sub(srh)
                 Ctl(Of ctrUsersLookup)(srh, "ctrPartyName").intParticipantId = other.intParticipantCode
                 TestDb.Click(Ctl(Of Control)(srh, "btnGetCase"))
                 Dim grid = Ctl(Of DataGridView)(srh, "dgvExecutionMethod")
                 Assert.Equal(code, CType(grid.Rows(0).DataBoundItem, ContractData).intContractCode.Value)
-                WhileModal(Of frmContracts)(
-                    Sub() GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
-                        Invoke(grid, {New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))}),
+                TestDb.WhileOpen(Of frmContracts)(
+                    Sub() TestDb.DoubleClickRow(grid, 0),
                     Sub(work)
                         Assert.Equal(CStr(code), Ctl(Of Control)(work, "lblContractNo").Text)
                         Assert.Equal({client.strFullName, other.strFullName}.OrderBy(Function(n) n),
@@ -200,13 +170,12 @@ Public Class WorkScreenTests
         AddHandler opener.ShowDailogClosed, Sub(kind, data, lst) chosen = data
         GlobalCls.IsOpenWorkSearch_Popup = False
 
-        WhileModal(Of frmSearchContracts_Popup)(
+        TestDb.WhileOpen(Of frmSearchContracts_Popup)(
             Sub() opener.ScreenLookupType = ctrScreenOpener.LookupEnum.WorkSearchPopup,
             Sub(pop)
                 Ctl(Of ctrUsersLookup)(pop, "ctrPartyName").intParticipantId = client.intParticipantCode
                 TestDb.Click(Ctl(Of Control)(pop, "btnGetCase"))
-                GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
-                    Invoke(Ctl(Of DataGridView)(pop, "dgvExecutionMethod"), {New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
+                TestDb.DoubleClickRow(Ctl(Of DataGridView)(pop, "dgvExecutionMethod"), 0)
             End Sub)
 
         Assert.Equal(work.intContractCode, CType(chosen, ContractData).intContractCode)
