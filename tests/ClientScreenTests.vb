@@ -39,26 +39,12 @@ Public Class ClientScreenTests
         Return name
     End Function
 
-    ''' <summary>Chooses the party through the party lookup box (ctrUsersLookup), as a user does: its search, then a double click.</summary>
-    Private Shared Sub ChooseParty(lookup As Control, type As Globals.ParticipantType, name As String)
-        TestDb.WhenShown(Of frmParticipants)(Sub(f)
-                                                 If TestDb.Find(Of Control)(f, "CtrEditDeleteAdd1").Enabled Then TestDb.Click(TestDb.Find(Of Control)(f, "btnSearch"))
-                                                 TestDb.Find(Of ctrComboBox)(f, "cboParticipantType").SelectedValue = CLng(type)
-                                                 TestDb.Find(Of Control)(f, "txtFirstName").Text = name
-                                                 TestDb.Click(TestDb.Find(Of Control)(f, "btnSave"))
-                                                 Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
-                                                 grid.CurrentCell = grid.Rows(0).Cells(0)
-                                                 TestDb.Raise(grid, "OnDoubleClick", EventArgs.Empty)
-                                             End Sub)
-        TestDb.ClickModal(TestDb.Find(Of Control)(lookup, "btnOpen"))
-    End Sub
-
     ''' <summary>Opens the main window's clients page and chooses the client there.</summary>
     Private Shared Function ChooseClient(name As String) As UC_Client
         Dim dash = TestDb.OpenMainWindow()
         TestDb.Click(TestDb.Member(Of Control)(dash, "btn_DB_Client"))
         Dim page = TestDb.Member(Of UC_Client)(dash, "UC_Client1")
-        ChooseParty(TestDb.Find(Of Control)(page, "ctrPartyName"), Globals.ParticipantType.Client, name)
+        TestDb.ChooseParty(TestDb.Find(Of Control)(page, "ctrPartyName"), Globals.ParticipantType.Client, name)
         Return page
     End Function
 
@@ -128,11 +114,11 @@ Public Class ClientScreenTests
             .intParticipantType = If(i = 0, Globals.ParticipantType.Company, Globals.ParticipantType.Client), .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode).ToList()
         Dim shown As List(Of String) = Nothing
         Dim fill = Sub(c As frmCompany)
-                       ChooseParty(TestDb.Find(Of Control)(c, "ctrPartyName"), Globals.ParticipantType.Company, names(0))
+                       TestDb.ChooseParty(TestDb.Find(Of Control)(c, "ctrPartyName"), Globals.ParticipantType.Company, names(0))
                        TestDb.Click(TestDb.Find(Of Control)(c, "btnAddManager"))
-                       ChooseParty(TestDb.Find(Of Control)(c, "ctrMgtParty"), Globals.ParticipantType.Client, names(1))
+                       TestDb.ChooseParty(TestDb.Find(Of Control)(c, "ctrMgtParty"), Globals.ParticipantType.Client, names(1))
                        TestDb.Click(TestDb.Find(Of Control)(c, "btnAddManager"))
-                       ChooseParty(TestDb.Find(Of Control)(c, "ctrShareParty"), Globals.ParticipantType.Client, names(2))
+                       TestDb.ChooseParty(TestDb.Find(Of Control)(c, "ctrShareParty"), Globals.ParticipantType.Client, names(2))
                        TestDb.Find(Of Control)(c, "txtShareDividend").Text = "60%"
                        TestDb.Click(TestDb.Find(Of Control)(c, "btnAddShareHolder"))
                        ' Saved twice: the second save replaces the lists, it does not add them again.
@@ -144,7 +130,7 @@ Public Class ClientScreenTests
                 TestDb.WhenShown(Of frmCompany)(fill)
                 TestDb.ClickModal(TestDb.Find(Of Control)(s, "btnNewCompany"))
                 TestDb.WhenShown(Of frmCompany)(Sub(c)
-                                                     ChooseParty(TestDb.Find(Of Control)(c, "ctrPartyName"), Globals.ParticipantType.Company, names(0))
+                                                     TestDb.ChooseParty(TestDb.Find(Of Control)(c, "ctrPartyName"), Globals.ParticipantType.Company, names(0))
                                                      shown = {"dgvManagers", "dgvShareHolders"}.SelectMany(Function(g) TestDb.Find(Of DataGridView)(c, g).Rows.Cast(Of DataGridViewRow)() _
                                                          .Select(Function(r) CStr(r.Cells(0).Value) & "|" & CStr(r.Cells(1).Value))).ToList()
                                                  End Sub)

@@ -238,8 +238,7 @@ Public Class ExpenseScreenTests
     <Fact>
     Public Sub APartysGeneralFinanceShowsItsFeesAndExpensesWithTheirTotals()
         Dim dash = TestDb.OpenMainWindow()
-        Dim party = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
-            .strFamilyName = "Fin", .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
+        Dim party = TestDb.NewParty()
         NewFee(party.intParticipantCode, Nothing, 300, 1)
         NewFee(party.intParticipantCode, Nothing, 40, 0)
         Dim frm = TestDb.OpenFromMenu(Of frmGenFin)(dash, "tsmGenMoney")

@@ -297,10 +297,7 @@ Public Class FileScreenTests
         ' The parties' search finds the party; its files column opens its files, where a folder and a file are saved, then the file deleted.
         TestDb.WhenShown(Of frmParticipants)(
             Sub(frm)
-                If TestDb.Find(Of Control)(frm, "CtrEditDeleteAdd1").Enabled Then TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
-                TestDb.Find(Of ctrComboBox)(frm, "cboParticipantType").SelectedValue = CLng(Globals.ParticipantType.Client)
-                TestDb.Find(Of Control)(frm, "txtFirstName").Text = strFirst
-                TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
+                TestDb.SearchParties(frm, Globals.ParticipantType.Client, strFirst)
                 TestDb.WhenShown(Of frmPartyFiles)(
                     Sub(pf)
                         Dim files = TestDb.Member(Of UC_FTP_Folders)(pf, "UC_FTP_Folders1")
@@ -329,8 +326,7 @@ Public Class FileScreenTests
     <Fact>
     Public Sub AnInvoicesFilesAreStoredAtOnceAndItsFolderDeletedFromTheServer()
         Dim dash = TestDb.OpenMainWindow()
-        Dim objParty = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
-            .strFamilyName = "Invoice", .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single()
+        Dim objParty = TestDb.NewParty()
         Dim strFolder = TestDb.Unique("Receipts")
         Dim strPicked = NewFile("receipt.png", 1500)
         Dim strDir As String = Nothing

@@ -14,11 +14,6 @@ Public Class InvoiceScreenTests
 
     Private Const User As Long = 1
 
-    Private Shared Function NewParty() As ParticipantData
-        Return ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
-            .strFamilyName = "Invoice", .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
-    End Function
-
     Private Shared Sub AddLine(frm As frmVoucherMaster, service As Long, quantity As String, price As String)
         Dim lines = TestDb.Member(Of ctrVoucherDetail)(frm, "CtrVoucherDetail1")
         TestDb.Find(Of ctrComboBox)(lines, "cboService").SelectedValue = service
@@ -46,7 +41,7 @@ Public Class InvoiceScreenTests
     <Fact>
     Public Sub ASalesInvoiceOfTwoLinesIsSavedPostedAndFoundFromTheMainWindow()
         Dim dash = TestDb.OpenMainWindow()
-        Dim party = NewParty()
+        Dim party = TestDb.NewParty()
         Dim service = VoucherCls.Sql_Service_Trans(New ServiceData With {.strOpr = "Add", .intServiceCode = Globals.ServicesCategory.IncomeServices,
             .strServiceName = TestDb.Unique("Advice"), .intCalcutalte_Type = 1, .dblValue = 100, .intActive = 1, .intCreatedBy = User}).Single().intSubCode.Value
         Dim tax = VoucherCls.Sql_Tax_Trans(New TaxData With {.strOpr = "Add", .strTaxName = TestDb.Unique("VAT"), .dblTaxValue = 5,
@@ -98,7 +93,7 @@ Public Class InvoiceScreenTests
         Dim dash = TestDb.OpenMainWindow()
         For Each item In {Tuple.Create("tsmAdd_Buy_INV", Globals.VoucherTypes.PurchaseInvoice, "فاتورة شراء"),
                           Tuple.Create("tsmAdd_Collect_INV", Globals.VoucherTypes.InvoiceNote, "إشعار تحصيل")}
-            Dim party = NewParty()
+            Dim party = TestDb.NewParty()
             Dim no As String = Nothing
             TestDb.FromMenu(Of frmVoucherMaster)(dash, item.Item1,
                 Sub(frm)
@@ -117,7 +112,7 @@ Public Class InvoiceScreenTests
     <Fact>
     Public Sub AClientInvoiceIsAddedAndBillsAFeeOfTheClientAsItsLine()
         Dim dash = TestDb.OpenMainWindow()
-        Dim party = NewParty()
+        Dim party = TestDb.NewParty()
         Dim name = TestDb.Unique("Bill")
         CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = 300,
             .intPartyCode = party.intParticipantCode, .dtmDueDate = Date.Today, .IsFee = 1, .intCreatedBy = User, .intLastUpdatedBy = User})

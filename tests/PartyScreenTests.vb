@@ -15,19 +15,10 @@ Public Class PartyScreenTests
         Return TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, ParticipantData).strFullName).ToList()
     End Function
 
-    ''' <summary>Searches as a user does: the search button (the screen may already be searching), the type, the name parts, then the save button (its caption is then "بحث").</summary>
-    Private Shared Sub Search(frm As frmParticipants, type As Globals.ParticipantType, first As String, Optional third As String = "")
-        If TestDb.Find(Of Control)(frm, "CtrEditDeleteAdd1").Enabled Then TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
-        TestDb.Find(Of ctrComboBox)(frm, "cboParticipantType").SelectedValue = CLng(type)
-        TestDb.Find(Of Control)(frm, "txtFirstName").Text = first
-        TestDb.Find(Of Control)(frm, "txtThirdname").Text = third
-        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
-    End Sub
-
     ''' <summary>The screen's way to add: a search that finds no one offers to add the party typed (Yes), then save.</summary>
     Private Shared Sub AddThroughSearch(frm As frmParticipants, type As Globals.ParticipantType, first As String, Optional family As String = "", Optional third As String = "")
         TestDb.AnswerYes = True
-        Search(frm, type, first, third)
+        TestDb.SearchParties(frm, type, first, third)
         TestDb.AnswerYes = False
         TestDb.Find(Of Control)(frm, "txtFamilyName").Text = family
         TestDb.Find(Of Control)(frm, "txtMobOne").Text = "0790000000"
@@ -61,7 +52,7 @@ Public Class PartyScreenTests
         Assert.Equal({before(0) + 2, before(1) + 1, before(2) + 1}, {Label(dash, "lbl_Party_All"), Label(dash, "lbl_Party_Client"), Label(dash, "lbl_Party_Comapny")})
         Dim found As List(Of String) = Nothing
         TestDb.WhenShown(Of frmParticipants)(Sub(f)
-                                          Search(f, Globals.ParticipantType.Client, first.Substring(3, 6))
+                                          TestDb.SearchParties(f, Globals.ParticipantType.Client, first.Substring(3, 6))
                                           found = GridNames(f)
                                       End Sub)
         TestDb.ClickModal(partySearch)
@@ -142,14 +133,8 @@ Public Class PartyScreenTests
     End Sub
 
     ''' <summary>Chooses the party named through the party lookup box (ctrUsersLookup) of frm, as a user does.</summary>
-    Private Sub ChooseParty(frm As Form, type As Globals.ParticipantType, first As String)
-        TestDb.WhenShown(Of frmParticipants)(Sub(f)
-                                          Search(f, type, first)
-                                          Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
-                                          grid.CurrentCell = grid.Rows(0).Cells(0)
-                                          TestDb.Raise(grid, "OnDoubleClick", EventArgs.Empty)
-                                      End Sub)
-        TestDb.ClickModal(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "ctrPartyName"), "btnOpen"))
+    Private Shared Sub ChooseParty(frm As Form, type As Globals.ParticipantType, first As String)
+        TestDb.ChooseParty(TestDb.Find(Of Control)(frm, "ctrPartyName"), type, first)
     End Sub
 
     <Fact>

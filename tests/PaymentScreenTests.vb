@@ -14,11 +14,6 @@ Public Class PaymentScreenTests
 
     Private Const User As Long = 1
 
-    Private Shared Function NewParty() As ParticipantData
-        Return ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
-            .strFamilyName = "Payment", .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
-    End Function
-
     ''' <summary>A posted sales invoice of the party for the amount, paid already by paid when above 0.</summary>
     Private Shared Function NewInvoice(party As ParticipantData, amount As Double, Optional paid As Double = 0) As String
         Dim no = TestDb.Unique("INV")
@@ -51,7 +46,7 @@ Public Class PaymentScreenTests
     <Fact>
     Public Sub AReceiptOfPartOfAnInvoiceFromTheMainWindowLowersItsBalanceAndThePaymentsSearchListsIt()
         Dim dash = TestDb.OpenMainWindow()
-        Dim party = NewParty()
+        Dim party = TestDb.NewParty()
         Dim no = NewInvoice(party, 500)
 
         TestDb.FromMenu(Of frmPayments)(dash, "tsmAddRecievable",
@@ -82,7 +77,7 @@ Public Class PaymentScreenTests
     <Fact>
     Public Sub APaymentAboveTheBalanceOrWithoutAnAmountIsRefusedWithTheProgramsMessageAndTheWholeBalanceIsTaken()
         Dim dash = TestDb.OpenMainWindow()
-        Dim no = NewInvoice(NewParty(), 500, paid:=400)
+        Dim no = NewInvoice(TestDb.NewParty(), 500, paid:=400)
 
         TestDb.FromMenu(Of frmPayments)(dash, "tsmAddRecievable",
             Sub(frm)
@@ -105,7 +100,7 @@ Public Class PaymentScreenTests
     <Fact>
     Public Sub ATrustDepositAndATransferMoveTheClientsWalletAndATransferAboveItIsRefused()
         Dim dash = TestDb.OpenMainWindow()
-        Dim party = NewParty()
+        Dim party = TestDb.NewParty()
         Dim collected, transferred As Double?
 
         TestDb.FromMenu(Of frmTrustAccount)(dash, "tsmTrustAccount",
@@ -139,7 +134,7 @@ Public Class PaymentScreenTests
     <Fact>
     Public Sub TheMoneySearchListsAPartysUnpaidMoney()
         Dim dash = TestDb.OpenMainWindow()
-        Dim party = NewParty()
+        Dim party = TestDb.NewParty()
         For Each paid In {1L, 0L}
             CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = 100 + paid,
                 .intPartyCode = party.intParticipantCode, .dtmDueDate = Date.Today, .IsFee = 1, .blnIsPaid = paid, .intCreatedBy = User, .intLastUpdatedBy = User})
@@ -158,7 +153,7 @@ Public Class PaymentScreenTests
 
     <Fact>
     Public Sub TheMoneyLookupHandsBackACaseOfThePartyWithItsMoneyRecord()
-        Dim party = NewParty()
+        Dim party = TestDb.NewParty()
         Dim record = TestDb.Unique("MR")
         Dim c = CaseCls.Insert(New CaseData With {.intLocation = 1, .intCourtType = 1, .intSerial = New Random().Next(100000, 999999), .intYear = 2026,
             .dtmCaseDate = Date.Today, .intCaseStatusCode = 5, .strCaseMoneyRecord = record, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()

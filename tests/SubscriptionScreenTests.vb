@@ -19,11 +19,6 @@ Public Class SubscriptionScreenTests
         Assert.False(GlobalCls.IsOpenSubscription)
     End Sub
 
-    Private Shared Function NewClient() As ParticipantData
-        Return ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Client"),
-            .strFamilyName = "Subscriber", .intActive = 1, .intCreatedBy = User, .intLastUpdatedBy = User}).Single()
-    End Function
-
     Private Shared Sub ChooseClient(frm As frmSubscribtion, party As ParticipantData)
         TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
     End Sub
@@ -35,7 +30,7 @@ Public Class SubscriptionScreenTests
     <Fact>
     Public Sub AClientsSubscriptionIsSavedPostedAndReadBackFromTheBillsMenu()
         Dim dash = TestDb.OpenMainWindow()
-        Dim client = NewClient()
+        Dim client = TestDb.NewParty()
         Dim office = TestDb.Unique("OFC")
 
         OpenSubscriptions(dash, Sub(frm)
@@ -79,7 +74,7 @@ Public Class SubscriptionScreenTests
     <Fact>
     Public Sub AClientsLatestSubscriptionIsShownFirstAndADeletedOneLeavesTheEarlier()
         Dim dash = TestDb.OpenMainWindow()
-        Dim client = NewClient()
+        Dim client = TestDb.NewParty()
         For Each intYear In {2031, 2032}
             SubscriptionCls.Sql_Subscription_M_Trans(New Subscription_M_Data With {.strOpr = "Add", .strOfficeCode = "OFC" & intYear, .intPartynCode = client.intParticipantCode,
                 .dtmStartDate = New Date(intYear, 1, 1), .dtmEndDate = New Date(intYear, 12, 31), .intCreatedBy = User})
@@ -98,7 +93,7 @@ Public Class SubscriptionScreenTests
     <Fact>
     Public Sub ASubscriptionWithoutItsOfficeCodeIsRefusedWithTheProgramsMessage()
         Dim dash = TestDb.OpenMainWindow()
-        Dim client = NewClient()
+        Dim client = TestDb.NewParty()
         OpenSubscriptions(dash, Sub(frm)
                             ChooseClient(frm, client)
                             TestDb.Click(TestDb.Member(Of Control)(frm, "btnCreateInvoice"))

@@ -56,6 +56,12 @@ Public Module TestDb
         Next
     End Sub
 
+    ''' <summary>A new active party, its first name one no earlier run has used.</summary>
+    Public Function NewParty() As ParticipantData
+        Return DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = Unique("Client"), .strFamilyName = "Party",
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single()
+    End Function
+
     ''' <summary>A name no earlier run has used, so tests can run again on the same database.</summary>
     Public Function Unique(prefix As String) As String
         Return prefix & "_" & Guid.NewGuid().ToString("N").Substring(0, 10)
@@ -91,6 +97,28 @@ Public Module TestDb
     ''' <summary>Chooses the party as the party lookup hands it back from its screen (the parties issue's).</summary>
     Public Sub ChooseParty(lookup As ctrUsersLookup, party As ParticipantData)
         Raise(lookup, "CtrScreenOpener1_ShowDailogClosed", ctrScreenOpener.LookupEnum.Participant, party, New SerializableList(Of ParticipantData) From {party})
+    End Sub
+
+    ''' <summary>Searches the parties' screen as a user does: its search button (unless it is searching already), the type, the
+    ''' name parts, then the save button (its caption is then "بحث").</summary>
+    Public Sub SearchParties(frm As Form, type As Globals.ParticipantType, first As String, Optional third As String = "")
+        If Find(Of Control)(frm, "CtrEditDeleteAdd1").Enabled Then Click(Find(Of Control)(frm, "btnSearch"))
+        Find(Of ctrComboBox)(frm, "cboParticipantType").SelectedValue = CLng(type)
+        Find(Of Control)(frm, "txtFirstName").Text = first
+        Find(Of Control)(frm, "txtThirdname").Text = third
+        Click(Find(Of Control)(frm, "btnSave"))
+    End Sub
+
+    ''' <summary>Chooses the party through the party lookup box (ctrUsersLookup) as a user does: its screen searched by type
+    ''' and first name, the first row double-clicked.</summary>
+    Public Sub ChooseParty(lookup As Control, type As Globals.ParticipantType, first As String)
+        WhenShown(Of frmParticipants)(Sub(f)
+                                          SearchParties(f, type, first)
+                                          Dim grid = Find(Of DataGridView)(f, "dgvExecutionMethod")
+                                          grid.CurrentCell = grid.Rows(0).Cells(0)
+                                          Raise(grid, "OnDoubleClick", EventArgs.Empty)
+                                      End Sub)
+        ClickModal(Find(Of Control)(lookup, "btnOpen"))
     End Sub
 
     ''' <summary>The control of that name: a designer member of parent, else any control below it.</summary>
