@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Common
 Imports NorreNor
@@ -10,42 +9,16 @@ Imports Xunit
 ''' The screens opened with ShowDialog are driven from a timer while their modal loop runs, as a user would.
 ''' </summary>
 Public Class PartyScreenTests
-    Implements IDisposable
-
-    Public Sub New()
-        TestDb.UseTestDatabase()
-        TestDb.ShownMessages.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is MajorDashBoard OrElse TypeOf f Is BaseForm OrElse f.Name = "host").ToList()
-            frm.Close()
-        Next
-        TestDb.UseTestDatabase()
-    End Sub
-
-    Private Shared Sub Raise(ctrl As Control, method As String, e As EventArgs)
-        ctrl.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctrl, {e})
-        Application.DoEvents()
-    End Sub
+    Inherits ScreenTest
 
     Private Shared Function GridNames(frm As frmParticipants) As List(Of String)
         Return TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, ParticipantData).strFullName).ToList()
     End Function
 
-    ''' <summary>Searches as a user does: the search button (the screen may already be searching), the type, the name parts, then the save button (its caption is then "بحث").</summary>
-    Private Shared Sub Search(frm As frmParticipants, type As Globals.ParticipantType, first As String, Optional third As String = "")
-        If TestDb.Find(Of Control)(frm, "CtrEditDeleteAdd1").Enabled Then TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
-        TestDb.Find(Of ctrComboBox)(frm, "cboParticipantType").SelectedValue = CLng(type)
-        TestDb.Find(Of Control)(frm, "txtFirstName").Text = first
-        TestDb.Find(Of Control)(frm, "txtThirdname").Text = third
-        TestDb.Click(TestDb.Find(Of Control)(frm, "btnSave"))
-    End Sub
-
     ''' <summary>The screen's way to add: a search that finds no one offers to add the party typed (Yes), then save.</summary>
     Private Shared Sub AddThroughSearch(frm As frmParticipants, type As Globals.ParticipantType, first As String, Optional family As String = "", Optional third As String = "")
         TestDb.AnswerYes = True
-        Search(frm, type, first, third)
+        TestDb.SearchParties(frm, type, first, third)
         TestDb.AnswerYes = False
         TestDb.Find(Of Control)(frm, "txtFamilyName").Text = family
         TestDb.Find(Of Control)(frm, "txtMobOne").Text = "0790000000"
@@ -53,7 +26,7 @@ Public Class PartyScreenTests
     End Sub
 
     Private Shared Function Label(dash As Form, name As String) As Long
-        Return CLng(dash.Controls.Find(name, True)(0).Text)
+        Return CLng(TestDb.Text(dash, name))
     End Function
 
     Private Shared Function PartyCount() As Integer
@@ -79,7 +52,7 @@ Public Class PartyScreenTests
         Assert.Equal({before(0) + 2, before(1) + 1, before(2) + 1}, {Label(dash, "lbl_Party_All"), Label(dash, "lbl_Party_Client"), Label(dash, "lbl_Party_Comapny")})
         Dim found As List(Of String) = Nothing
         TestDb.WhenShown(Of frmParticipants)(Sub(f)
-                                          Search(f, Globals.ParticipantType.Client, first.Substring(3, 6))
+                                          TestDb.SearchParties(f, Globals.ParticipantType.Client, first.Substring(3, 6))
                                           found = GridNames(f)
                                       End Sub)
         TestDb.ClickModal(partySearch)
@@ -160,14 +133,8 @@ Public Class PartyScreenTests
     End Sub
 
     ''' <summary>Chooses the party named through the party lookup box (ctrUsersLookup) of frm, as a user does.</summary>
-    Private Sub ChooseParty(frm As Form, type As Globals.ParticipantType, first As String)
-        TestDb.WhenShown(Of frmParticipants)(Sub(f)
-                                          Search(f, type, first)
-                                          Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
-                                          grid.CurrentCell = grid.Rows(0).Cells(0)
-                                          Raise(grid, "OnDoubleClick", EventArgs.Empty)
-                                      End Sub)
-        TestDb.ClickModal(TestDb.Find(Of Control)(TestDb.Find(Of Control)(frm, "ctrPartyName"), "btnOpen"))
+    Private Shared Sub ChooseParty(frm As Form, type As Globals.ParticipantType, first As String)
+        TestDb.ChooseParty(TestDb.Find(Of Control)(frm, "ctrPartyName"), type, first)
     End Sub
 
     <Fact>
@@ -218,7 +185,7 @@ Public Class PartyScreenTests
         ' (Mono's Controls.Find stops on a control of this screen, so its members are reached by name.)
         Dim uc = TestDb.Member(Of UC_PartyTransfer)(frm, "UC_PartyTransfer1")
 
-        Raise(TestDb.Member(Of DataGridView)(uc, "dgvParent"), "OnCellContentClick", New DataGridViewCellEventArgs(0, 1))
+        TestDb.Raise(TestDb.Member(Of DataGridView)(uc, "dgvParent"), "OnCellContentClick", New DataGridViewCellEventArgs(0, 1))
         TestDb.Member(Of ctrComboBox)(uc, "cboPartyType").SelectedValue = partyType
         TestDb.Click(TestDb.Member(Of Control)(uc, "btnAddSelected"))
         TestDb.Click(TestDb.Member(Of ctrSaveCancle)(uc, "CtrSaveCancle1").Controls.Find("btnSave", True)(0))
