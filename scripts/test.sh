@@ -44,7 +44,9 @@ rm -f "$ROOT"/.run/test-results*.xml
 # libgdiplus may abort the whole process natively (a double free in its font code, while the finalizer thread
 # deletes fonts): each test class runs in a process of its own, and a class whose process died before it wrote
 # its results (not one whose tests failed) runs again, twice at most. Arguments, if any, go to one run instead.
-run() { xvfb-run -a -s "-screen 0 1600x1000x24" mono "$RUNNER" tests/bin/Debug/net48/Tests.dll -parallel none -noshadow "$@"; }
+# Mono may also hang on its way out (its timer thread aborted while it shuts down): a run is stopped after
+# NORRENOR_TEST_TIMEOUT seconds (300) and counts as one that died.
+run() { xvfb-run -a -s "-screen 0 1600x1000x24" timeout -k 10 "${NORRENOR_TEST_TIMEOUT:-300}" mono "$RUNNER" tests/bin/Debug/net48/Tests.dll -parallel none -noshadow "$@"; }
 set +e
 if [ $# -gt 0 ]; then
   run -xml "$ROOT/.run/test-results.xml" "$@"
