@@ -316,4 +316,31 @@ Public Class AlertScreenTests
             If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub APartyPickedForAnAlertThroughTheParticipantLookupIsSavedWithIt()
+        Dim name = TestDb.Unique("AlertParty")
+        Dim party = DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = name, .intActive = 1,
+            .intParticipantType = Globals.ParticipantType.Client, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode
+        Dim dash = TestDb.OpenMainWindow()
+        TestDb.Click(TestDb.Find(Of Control)(dash, "btn_DB_Calender"))
+        Dim subject = TestDb.Unique("PartyTask")
+        WhenShown(Of frmAllAlerts)(Sub(frm)
+                                        FillTask(frm, subject)
+                                        TestDb.WhenShown(Of frmParticipants)(Sub(f)
+                                                                                 TestDb.Find(Of ctrComboBox)(f, "cboParticipantType").SelectedValue = CLng(Globals.ParticipantType.Client)
+                                                                                 TestDb.Find(Of Control)(f, "txtFirstName").Text = name
+                                                                                 TestDb.Click(TestDb.Find(Of Control)(f, "btnSave"))
+                                                                                 Dim grid = TestDb.Find(Of DataGridView)(f, "dgvExecutionMethod")
+                                                                                 grid.CurrentCell = grid.Rows(0).Cells(0)
+                                                                                 TestDb.Click(TestDb.Find(Of Control)(f, "btnSelect"))
+                                                                             End Sub)
+                                        TestDb.ClickModal(TestDb.Find(Of ctrScreenOpener)(frm, "CtrScreenOpener2").btnOpen)
+                                        Save(frm)
+                                    End Sub)
+        ScheduleMenu(TestDb.Find(Of MySchdule)(dash, "MySchdule1"), "Add Task")
+
+        Dim saved = DAL.AlertCls.Sql_Get_Calendar_Party_ByAlertCode(New AlertPartyData With {.intAlertCode = Row(subject).intTEMCode})
+        Assert.Equal({party}, saved.Select(Function(p) p.intPartyCode))
+    End Sub
 End Class

@@ -428,11 +428,11 @@ Partial Public Class frmAllAlerts
                 ' An empty result leaves both lists and the current selection unchanged.
                 If CType(objlstData, SerializableList(Of ParticipantData)).Count = 0 Then Return
 
-                ' Participants are matched by lookup id against intParticipantCode. A repeat
-                ' returns before lstAlertPartyData is touched, so neither list changes. Users
-                ' added by GetAllUsers_addtoAttendance are matched by intUserCode instead.
+                ' Participants are matched by lookup id against intParticipantCode and by user code
+                ' (a user's entry has his user code as its id). A repeat returns before
+                ' lstAlertPartyData is touched, so neither list changes.
                 For index = 0 To lstLookupData_ALL.Count - 1
-                    If lstLookupData_ALL.Item(index).intLookupId = CType(ObjSendBaseData, ParticipantData).intParticipantCode Then
+                    If lstLookupData_ALL.Item(index).intLookupId = CType(ObjSendBaseData, ParticipantData).intParticipantCode AndAlso Object.Equals(lstLookupData_ALL.Item(index).intUserCode, CType(ObjSendBaseData, ParticipantData).intUserCode) Then
                         Return
                     End If
                 Next
