@@ -24,7 +24,7 @@ Public Class CaseSettingsScreenTests
     Public Sub Dispose() Implements IDisposable.Dispose
         TestDb.AnswerYes = False
         For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is BaseForm OrElse TypeOf f Is MajorDashBoard).ToList()
-            frm.Close()
+            If TypeOf frm Is frmCase Then frm.Dispose() Else frm.Close()
         Next
     End Sub
 
@@ -338,4 +338,77 @@ Public Class CaseSettingsScreenTests
     Private Shared Function NewLocation() As Long
         Return CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Add", .strCLocationName = TestDb.Unique("Loc"), .intActive = 1, .intCreatedBy = 1})(0).intCLocationCode.Value
     End Function
+
+    ''' <summary>A case screen with a new case of that court and location fetched by its number (the program's question answered Yes), as a user does.</summary>
+    Private Shared Function NewCaseScreen(court As Long, location As Long) As frmCase
+        Dim cs = Show(New frmCase With {.enmFormType = frmCase.FormType.Add})
+        Dim no = TestDb.Member(Of CaseSRH)(cs, "ctrCaseNoCreate")
+        TestDb.Find(Of ctrComboBox)(no, "cboCourtType").SelectedValue = court
+        TestDb.Find(Of ctrComboBox)(no, "cboCity").SelectedValue = location
+        TestDb.Find(Of Control)(no, "txtSerial").Text = CStr(New Random().Next(100000, 999999))
+        TestDb.Find(Of Control)(no, "txtYear").Text = "2026"
+        For i = 1 To 30
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Next
+        TestDb.Click(TestDb.Member(Of Control)(cs, "btnGetCase"))
+        Return cs
+    End Function
+
+    <Fact>
+    Public Sub AStatusLocationAndJudgeAddedFromTheMenuAreOfferedByTheCaseScreensCombosAndPanels()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim court = NewCourtType(1), location = TestDb.Unique("Loc"), judge = TestDb.Unique("J"), status = TestDb.Unique("Stat"), panel = TestDb.Unique("Panel")
+        Dim locationCode As Long
+        Dim items As New Dictionary(Of String, Type) From {{"tsmLocations", GetType(frmCLocations)}, {"tsmCaseStatus", GetType(frmCaseStatus)},
+            {"tsmJudges", GetType(frmJudges)}, {"tsmJury", GetType(frmAppearance)}}
+        For Each item In items
+            Dim done = WhenShown(item.Value, Sub(frm)
+                                                 If TypeOf frm Is frmCLocations Then Save(frm, "btnAdd", "txtName", location)
+                                                 If TypeOf frm Is frmCaseStatus Then Save(frm, "btnAdd", "txtName", status)
+                                                 If TypeOf frm Is frmCLocations Then locationCode = CLocationCls.Sql_Clocation_Trans(New CLocationData With {.strOpr = "Select"}).Single(Function(l) l.strCLocationName = location).intCLocationCode.Value
+                                                 If TypeOf frm Is frmJudges OrElse TypeOf frm Is frmAppearance Then
+                                                     TestDb.Find(Of ctrComboBox)(frm, "cboCourtType").SelectedValue = court
+                                                     TestDb.Find(Of ctrComboBox)(frm, "cboLocation").SelectedValue = locationCode
+                                                 End If
+                                                 If TypeOf frm Is frmJudges Then Save(frm, "btnAdd", "txtFirstName", judge)
+                                                 If TypeOf frm Is frmAppearance Then
+                                                     ClickOn(frm, "btnAdd")
+                                                     Dim all = TestDb.Find(Of ListBox)(frm, "lsbAlljudges")
+                                                     all.SelectedIndex = all.Items.Cast(Of JudgeData)().ToList().FindIndex(Function(j) j.strFullName.Trim = judge)
+                                                     ClickOn(frm, "btnAssignJudge2")
+                                                     TestDb.Find(Of Control)(frm, "txtName").Text = panel
+                                                     ClickOn(frm, "btnSave")
+                                                 End If
+                                             End Sub)
+            TestDb.Member(Of ToolStripMenuItem)(dash, item.Key).PerformClick()
+            Assert.Null(done())
+        Next
+
+        Dim cs = NewCaseScreen(court, locationCode)
+        Dim city = TestDb.Find(Of ctrComboBox)(TestDb.Member(Of CaseSRH)(cs, "ctrCaseNoCreate"), "cboCity")
+        Assert.Contains(location, CType(city.DataSource, IEnumerable).Cast(Of LookupData)().Select(Function(l) l.strLookupText))
+        Assert.Contains(status, CType(TestDb.Member(Of ctrComboBox)(cs, "cboCaseStatus").DataSource, IEnumerable).Cast(Of LookupData)().Select(Function(l) l.strLookupText))
+        Dim panels = TestDb.Member(Of ctrPanelAssign)(cs, "CtrPanelAssign2")
+        Dim lsbPanels = TestDb.Find(Of ListBox)(panels, "lsbAlljudges")
+        lsbPanels.SelectedIndex = lsbPanels.Items.Cast(Of AppearanceData)().ToList().FindIndex(Function(a) a.strAppearanceName = panel)
+        ClickOn(panels, "btnAssignJudge")
+        Assert.Equal({judge & " - رئيس "}, panels.lstJudgeAssignedData.Select(Function(j) j.strFullName))
+    End Sub
+
+    <Fact>
+    Public Sub ASubjectSavedUnderACourtTypeIsListedOnTheSubjectsTabOfACaseOfThatCourt()
+        Dim court = NewCourtType(1), location = NewLocation()
+        Dim judge = NewJudge(court, location)
+        Dim panel = AppearanceJudgesCls.Sql_Appearance_Trans(New AppearanceData With {.strOpr = "Add", .strAppearanceName = TestDb.Unique("Panel"),
+            .intAppearanceCourtCode = court, .intAppearanceLocationCode = location, .intActive = 1, .intCreatedBy = 1})(0).intAppearanceCode
+        AppearanceJudgesCls.Sql_AppearanceJudges_Trans(New JudgeData With {.strOpr = "Add", .intAppearanceCode = panel, .intJudgeCourt = court,
+            .intJudgeLocation = location, .intJudgeCode = judge, .intJudgeChief = 1})
+        Dim subject = TestDb.Unique("Subj")
+        Save(Show(New frmCaseClass With {.intCourtType = court}), "btnAdd", "txtName", subject)
+
+        Dim cs = NewCaseScreen(court, location)
+        Dim all = TestDb.Find(Of ListBox)(TestDb.Member(Of ctrCaseClassAssign)(cs, "CtrCaseClassAssign1"), "lsbAllClasses")
+        Assert.Equal({subject}, all.Items.Cast(Of CaseClassData)().Select(Function(c) c.strCaseClassName))
+    End Sub
 End Class
