@@ -1,7 +1,4 @@
 Imports Common
-Imports Google.Apis.Auth.OAuth2
-Imports Google.Apis.Auth.OAuth2.Flows
-Imports Google.Apis.Auth.OAuth2.Responses
 Imports NorreNor
 Imports Xunit
 
@@ -261,29 +258,29 @@ Public Class AlertScreenTests
     End Sub
 
     <Fact>
-    Public Sub ACalendarSyncFromTheAlertScreenWritesTheEventToTheStandIn()
-        ' What a finished sign-in from the Google menu leaves (GoogleUtli.LoginTogoogleAsync), with a token made here.
-        Dim user = TestDb.Unique("user")
-        Dim flow As New GoogleAuthorizationCodeFlow(New GoogleAuthorizationCodeFlow.Initializer With {.ClientSecrets = New ClientSecrets With {.ClientId = "test", .ClientSecret = "test"}})
-        GoogleUtli.My_GoogleProfileData = New GoogleProfileData With {.Email = user & "@example.com", .My_UserCredential = New UserCredential(flow, user, New TokenResponse With {.AccessToken = "test", .ExpiresInSeconds = 3600, .IssuedUtc = Date.UtcNow})}
-        Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "Google.Apis.Calendar.v3", user)
+    Public Sub TheGoogleButtonOfAnAlertSavedFromTheInboxAddsItsEventToTheSignedInUsersCalendar()
+        ' ClsGoogle.NewAuth signs in as "user": that profile's primary calendar of the Calendar stand-in.
+        Dim file = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "Google.Apis.Calendar.v3", "user", "events-primary.json")
+        Dim events = Function() If(IO.File.Exists(file), Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of Google.Apis.Calendar.v3.Data.Event))(IO.File.ReadAllText(file)), New List(Of Google.Apis.Calendar.v3.Data.Event))
+        Dim count = events().Count
+        ' The program's client secrets, beside the program (the runner's folder here).
+        Dim secrets = Application.StartupPath & "\client_secret_HK.json"
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "client_secret_HK.json"), secrets, True)
         Try
             Dim dash = TestDb.OpenMainWindow()
-            TestDb.Click(TestDb.Find(Of Control)(dash, "btn_DB_Calender"))
+            TestDb.Click(TestDb.Find(Of Control)(dash, "btnInbox"))
+            Dim frm = Application.OpenForms.OfType(Of frmAllAlerts)().Single()
+            FillTask(frm, TestDb.Unique("Task"))
+            Save(frm)
             Dim sent = Date.Now
-            TestDb.WhenShown(Of frmAllAlerts)(Sub(frm)
-                                                   FillTask(frm, TestDb.Unique("Task"))
-                                                   Save(frm)
-                                                   TestDb.Click(TestDb.Find(Of Control)(frm, "btnSendToGoogle"))
-                                               End Sub)
-            ScheduleMenu(TestDb.Find(Of MySchdule)(dash, "MySchdule1"), "Add Task")
+            TestDb.Click(TestDb.Find(Of Control)(frm, "btnSendToGoogle"))
 
-            Dim ev = Assert.Single(Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of Google.Apis.Calendar.v3.Data.Event))(IO.File.ReadAllText(IO.Path.Combine(folder, "events-primary.json"))))
-            Assert.Equal("a New Hearing Reminder", ev.Summary)
-            Assert.InRange(ev.Start.DateTime.Value, sent.AddDays(4).AddHours(2), Date.Now.AddDays(4).AddHours(2))
+            Dim added = events()
+            Assert.Equal(count + 1, added.Count)
+            Assert.Equal("a New Hearing Reminder", added.Last().Summary)
+            Assert.InRange(added.Last().Start.DateTime.Value, sent.AddDays(4).AddHours(2), Date.Now.AddDays(4).AddHours(2))
         Finally
-            GoogleUtli.My_GoogleProfileData = Nothing
-            If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+            IO.File.Delete(secrets)
         End Try
     End Sub
 

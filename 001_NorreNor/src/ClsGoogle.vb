@@ -178,9 +178,9 @@ Public Class ClsGoogle
     Public Function InserGoogleEvent(enmTowhom As Common.Globals.enumAlertCatType, objcalendar As Common.CalenderData) As Boolean
         Try
 
-            ' Without its own sign-in, the one made from the Google menu (GoogleUtli) serves. With
-            ' neither, the failure shows up as an exception at the Insert below and is caught as False.
-            If Not Me.NewAuth() AndAlso GoogleUtli.My_GoogleProfileData?.My_UserCredential IsNot Nothing Then CalendarService = New CalendarService(New BaseClientService.Initializer() With {.HttpClientInitializer = GoogleUtli.My_GoogleProfileData.My_UserCredential, .ApplicationName = ApplicationName})
+            ' The Boolean result is not checked. A failed sign-in shows up as an exception at the
+            ' Insert below and is caught as False.
+            Me.NewAuth()
 
             Dim ResultCalendar As New CalendarListEntry()
             Dim Myrec As Google.Apis.Calendar.v3.Data.Calendar = New Google.Apis.Calendar.v3.Data.Calendar()
