@@ -19,8 +19,8 @@ Public Class ExpenseScreenTests
         TestDb.AnswerYes = True
     End Sub
 
-    Private Shared Function NewAccount() As Long
-        Return VoucherCls.Sql_Account_Trans(New AccountData With {.strOpr = "Add", .strName_EN = TestDb.Unique("Cash"), .intActive = 1}).Single().intAccountCode.Value
+    Private Shared Function NewAccount(Optional name As String = Nothing) As Long
+        Return VoucherCls.Sql_Account_Trans(New AccountData With {.strOpr = "Add", .strName_EN = If(name, TestDb.Unique("Cash")), .intActive = 1}).Single().intAccountCode.Value
     End Function
 
     Private Shared Function OfficeTotal() As Double
@@ -226,6 +226,24 @@ Public Class ExpenseScreenTests
         Dim entry = VoucherCls.Sql_TRAN_Master_Trans(New TransMasterData With {.strOpr = "Select", .dtmTransDate = Date.Today}).Single(Function(t) t.strTransDesc = desc)
         Assert.Equal({Tuple.Create(rent, 100.0, 0.0), Tuple.Create(cash, 0.0, 90.0), Tuple.Create(cash, 0.0, 10.0)},
                      VoucherCls.Sql_TRAN_Detail_Trans(New TransDetailData With {.strOpr = "Select", .intTransCode = entry.intTransCode}).Select(Function(l) Tuple.Create(l.intAccountCode.Value, l.dblDebit.Value, l.dblCredit.Value)))
+    End Sub
+
+    <Fact>
+    Public Sub AManualEntrysLinesShowTheirAccountsNamesBeforeItIsSaved()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim names = {TestDb.Unique("Rent"), TestDb.Unique("Cash")}, shown As String() = Nothing
+        Dim rent = NewAccount(names(0)), cash = NewAccount(names(1))
+        TestDb.FromMenu(Of frmSearchGL)(dash, "tsmSearchGL",
+            Sub(gl)
+                TestDb.WhenShown(Of frmTrasManual)(
+                    Sub(frm)
+                        AddEntryLine(frm, rent, "100", "0")
+                        AddEntryLine(frm, cash, "0", "100")
+                        shown = TestDb.Member(Of DataGridView)(frm, "dgvLines").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("strAccountName").FormattedValue)).ToArray()
+                    End Sub)
+                TestDb.ClickModal(TestDb.Member(Of Control)(gl, "btnNew"))
+            End Sub)
+        Assert.Equal(names, shown)
     End Sub
 
     Private Shared Function NewFee(party As Long?, record As String, value As Double, isFee As Long) As CaseFinFeesData

@@ -186,6 +186,30 @@ Public Class OfficeScreenTests
     End Sub
 
     <Fact>
+    Public Sub ASalarysSocialSecurityNumberShowsWhenItsEmployeeIsChosenAgainAndIsKeptOnTheNextSave()
+        Dim login = TestDb.Unique("emp")
+        UsersCls.Sql_Users_Trans(New UserData With {.strOpr = "Add", .strUserLogin = login, .strUserName = login, .strUserPassword = "pw",
+            .intActive = 1, .intGroupCode = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        Dim emp = UsersCls.Sql_Users_Lookup(New LookupData With {.strOpr = "GetEMP"}).Single(Function(u) u.strLookupText = login).intLookupId
+        Dim shown As String() = Nothing
+        TestDb.FromMenu(Of frmEmpSalary)(TestDb.OpenMainWindow(), "EmpSalaryToolStripMenuItem",
+            Sub(frm)
+                Dim cbo = TestDb.Find(Of ctrComboBox)(frm, "cboEmployee")
+                cbo.SelectedValue = emp
+                SetText(frm, "txtMainSal", "500")
+                SetText(frm, "txtSocialSecNo", "SS-1")
+                TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
+                cbo.SelectedValue = GlobalCls.lstLoginInfo(0).intUserCode
+                Dim other = TestDb.Text(frm, "txtSocialSecNo")
+                cbo.SelectedValue = emp
+                shown = {other, TestDb.Text(frm, "txtSocialSecNo")}
+                TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
+            End Sub)
+        Assert.Equal({"", "SS-1"}, shown)
+        Assert.Equal("SS-1", EmpSalaryCls.Sql_EMP_Get_Data(New EmpSalaryData With {.strOpr = "Select", .intPartyCode = emp}).Single().strSocialSecNo)
+    End Sub
+
+    <Fact>
     Public Sub TheLogSearchFindsTheLogin()
         Dim dash = TestDb.OpenMainWindow()
         Dim rows As List(Of DataGridViewRow) = Nothing

@@ -252,7 +252,7 @@ Partial Class frmClientReports
         'dtmTimeDate
         '
         Me.dtmTimeDate.DataPropertyName = "dtmTimeDate"
-        DataGridViewCellStyle1.Format = "HH:MM"
+        DataGridViewCellStyle1.Format = "HH:mm"
         Me.dtmTimeDate.DefaultCellStyle = DataGridViewCellStyle1
         Me.dtmTimeDate.HeaderText = "الوقت"
         Me.dtmTimeDate.MinimumWidth = 40

@@ -54,6 +54,7 @@ Public Class frmEmpSalary
         txtMainSal.Text = If(objEmpSalaryData Is Nothing, "", CStr(objEmpSalaryData.dblMain_Value))
         txtSocialSal.Text = If(objEmpSalaryData Is Nothing, "", CStr(objEmpSalaryData.dblSocial_Value))
         txtNetSal.Text = If(objEmpSalaryData Is Nothing, "", CStr(objEmpSalaryData.dblNet_Value))
+        txtSocialSecNo.Text = If(objEmpSalaryData Is Nothing, "", objEmpSalaryData.strSocialSecNo)
         chkSalActive.Checked = objEmpSalaryData Is Nothing OrElse objEmpSalaryData.intActive = 1
         dgvServices.AutoGenerateColumns = False
         dgvServices.DataSource = If(objEmpSalaryData Is Nothing, Nothing, objEmpSalaryData.lst_EMP_Service)

@@ -60,7 +60,7 @@ Public Class frmTrasManual
             MessageShowCls.ShowError(Dalvatra.RequiredField)
             Exit Sub
         End If
-        lstLines.Add(New TransDetailData With {.intAccountCode = CLng(cboAccount.SelectedValue), .strAccountName = cboAccount.Text,
+        lstLines.Add(New TransDetailData With {.intAccountCode = CLng(cboAccount.SelectedValue), .strAccountName = cboAccount.SelectedText,
                      .dblDebit = dblDebit, .dblCredit = dblCredit, .intSerialCode = lstLines.Count + 1})
         txtDebit.Text = "0"
         txtCredit.Text = "0"

@@ -1569,7 +1569,7 @@ END $$
 DROP PROCEDURE IF EXISTS _HR_EMP_GetData $$
 CREATE PROCEDURE _HR_EMP_GetData(IN Opr VARCHAR(50), IN Party_Code INT)
 BEGIN
-    SELECT s.PartyCode, s.P_Main_Sal, s.P_Social_Sal, s.P_Net_Sal, s.Active, s.SALCode, s.ServCode
+    SELECT s.PartyCode, s.P_Main_Sal, s.P_Social_Sal, s.P_Net_Sal, s.Active, s.SALCode, s.ServCode, s.P_SocialSecurity_No
     FROM HR_EMP_SAL s WHERE s.PartyCode = Party_Code;
     SELECT i.Incen_Code AS Serv_Code, i.Incen_Name AS Srv_Desc, i.Incen_Value_Type AS Calculate_Type,
            CASE i.Incen_Value_Type WHEN 1 THEN 'Amount' WHEN 2 THEN 'Percentage' END AS CalculateTypeName,

@@ -193,6 +193,7 @@ Public Class EmpSalaryCls
                 objPartymData.intActive = Common.UtilConvertCls.intConvertToInt64(_sqlReader("Active"))
                 objPartymData.intSALCode = Common.UtilConvertCls.intConvertToInt64(_sqlReader("SALCode"))
                 objPartymData.intServiceCode = Common.UtilConvertCls.intConvertToInt64(_sqlReader("ServCode"))
+                objPartymData.strSocialSecNo = Common.UtilConvertCls.strConvertToString(_sqlReader("P_SocialSecurity_No"))
                 _objSerializableList.Add(objPartymData)
             End While
             ' The procedure's second result set holds the service rows. If there is none, Read
