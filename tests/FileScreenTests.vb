@@ -271,8 +271,8 @@ Public Class FileScreenTests
         Dim docs As New ctrCaseFiles With {.Dock = DockStyle.Fill}
         frm.Controls.Add(docs)
         frm.Show()
-        docs.InitiateCaseFiles(Globals.MajorFourmEnm.Money)
         docs.enumFilesType = Globals.FilesTypeLocations.Generalfin
+        docs.InitiateCaseFiles(Globals.MajorFourmEnm.Money)
         docs.intMyCaseID = objCase.intCaseCode
         docs.Bind(New SerializableList(Of CaseFileData), New SerializableList(Of FolderData))
         TestDb.ClickIn(docs, "CtrEditDeleteAdd1", "btnAdd")
@@ -362,24 +362,17 @@ Public Class FileScreenTests
         Dim docs As New ctrCaseFiles With {.Dock = DockStyle.Fill}
         frm.Controls.Add(docs)
         frm.Show()
-        docs.InitiateCaseFiles(Globals.MajorFourmEnm.Money)
         docs.enumFilesType = Globals.FilesTypeLocations.Generalfin
+        docs.InitiateCaseFiles(Globals.MajorFourmEnm.Money)
         docs.intMyCaseID = 1
         docs.Bind(New SerializableList(Of CaseFileData), New SerializableList(Of FolderData))
         Dim folders = TestDb.Member(Of CtrFolders)(docs, "CtrFolders1")
-        TestDb.ClickIn(folders, "CtrEditDeleteAddFolder", "btnAdd")
         Dim strFolder = TestDb.Unique("Fees")
-        TestDb.Member(Of Control)(folders, "txtFolderName").Text = strFolder
-        TestDb.ClickIn(folders, "CtrSaveCancleFolder", "btnSave")
+        AddMoneyFolder(docs, strFolder)
         Dim folderGrid = TestDb.Member(Of DataGridView)(folders, "dgvExecutionMethodFolder")
-        folderGrid.Rows(0).Selected = True
-        TestDb.Click(TestDb.Member(Of Control)(folders, "btnSelectFolder"))
-
+        ChooseMoneyFolder(docs)
         Dim strPicked = NewFile("receipt.pdf", 4000)
-        TestDb.ClickIn(docs, "CtrEditDeleteAdd1", "btnAdd")
-        ChooseFile(strPicked)
-        TestDb.Click(TestDb.Member(Of Control)(docs, "btnOpenFileToSave"))
-        TestDb.ClickIn(docs, "CtrSaveCancle1", "btnSave")
+        AddMoneyFile(docs, strPicked)
         Dim strPath = docs.lstCaseFileData_To_Save.Single().strFilePath
         Assert.EndsWith("/" & strFolder & "/receipt.pdf", strPath)
         Assert.Equal(File.ReadAllBytes(strPicked), File.ReadAllBytes(OnServer(strPath)))
@@ -414,6 +407,102 @@ Public Class FileScreenTests
         Assert.Empty(docs.lstCaseFileData_To_Save)
         Assert.False(File.Exists(OnServer(strPath)))
         Assert.False(File.Exists(strLocalCopy))
+    End Sub
+
+    ''' <summary>Makes a folder on a money screen's files tab (ctrCaseFiles): the folders' add button, its name, their save.</summary>
+    Private Shared Sub AddMoneyFolder(docs As ctrCaseFiles, strName As String)
+        Dim folders = TestDb.Member(Of CtrFolders)(docs, "CtrFolders1")
+        TestDb.ClickIn(folders, "CtrEditDeleteAddFolder", "btnAdd")
+        TestDb.Member(Of Control)(folders, "txtFolderName").Text = strName
+        TestDb.ClickIn(folders, "CtrSaveCancleFolder", "btnSave")
+    End Sub
+
+    ''' <summary>Chooses the first folder listed (its row, the select button); gives the folders' names and the chosen one's files' as listed.</summary>
+    Private Shared Function ChooseMoneyFolder(docs As ctrCaseFiles) As IEnumerable(Of String)
+        Dim folders = TestDb.Member(Of CtrFolders)(docs, "CtrFolders1")
+        Dim grid = TestDb.Member(Of DataGridView)(folders, "dgvExecutionMethodFolder")
+        If grid.Rows.Count > 0 Then grid.Rows(0).Selected = True : TestDb.Click(TestDb.Member(Of Control)(folders, "btnSelectFolder"))
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, FolderData).strFolderName).Concat(MoneyFiles(docs).Select(Function(f) f.strFileName)).ToList()
+    End Function
+
+    Private Shared Function MoneyFiles(docs As ctrCaseFiles) As IEnumerable(Of CaseFileData)
+        Return TestDb.Member(Of DataGridView)(docs, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, CaseFileData))
+    End Function
+
+    ''' <summary>Adds a file to the chosen folder of a money files tab: the add button, the file chosen, the save.</summary>
+    Private Shared Sub AddMoneyFile(docs As ctrCaseFiles, strFile As String)
+        TestDb.ClickIn(docs, "CtrEditDeleteAdd1", "btnAdd")
+        ChooseFile(strFile)
+        TestDb.Click(TestDb.Member(Of Control)(docs, "btnOpenFileToSave"))
+        TestDb.ClickIn(docs, "CtrSaveCancle1", "btnSave")
+    End Sub
+
+    ''' <summary>The stored rows (Folder, File) of the folder of that name.</summary>
+    Private Shared Function StoredRows(strFolder As String) As Integer
+        Using con As New SqlClient.SqlConnection(TestDb.ConnString)
+            con.Open()
+            Dim cmd As New SqlClient.SqlCommand("SELECT (SELECT COUNT(*) FROM Folder WHERE FolderName = @f) + (SELECT COUNT(*) FROM File WHERE FolderName = @f)", con)
+            cmd.Parameters.AddWithValue("@f", strFolder)
+            Return CInt(cmd.ExecuteScalar())
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub APartysMoneyFolderIsListedWithItsFilesWhenFetchedAgainAndGoesWhenDeleted()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim frm = TestDb.OpenFromMenu(Of frmGenFin)(dash, "tsmGenMoney")
+        TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), TestDb.NewParty())
+        TestDb.WhenShown(Of frmFinLookUp)(Sub(l) l.objSelectedRowData = New FinLookupData With {.strCaseName = "عام"})
+        TestDb.ClickModal(TestDb.Member(Of Control)(frm, "btnOpen"))
+        Dim btnGet = TestDb.Member(Of Control)(frm, "btnGetCase")
+        TestDb.Click(btnGet)
+        Dim docs = TestDb.Member(Of ctrCaseFiles)(frm, "CtrCaseFiles1")
+        Dim strFolder = TestDb.Unique("Dues")
+        AddMoneyFolder(docs, strFolder)
+        ChooseMoneyFolder(docs)
+        AddMoneyFile(docs, NewFile("a.pdf", 100))
+        AddMoneyFile(docs, NewFile("b.pdf", 100))
+        ' Fetched again (the button's reset, then its fetch).
+        TestDb.Click(btnGet) : TestDb.Click(btnGet)
+        Assert.Equal({strFolder, "a", "b"}, ChooseMoneyFolder(docs))
+        ' The folder deleted: its rows go; fetched again, nothing is listed.
+        TestDb.AnswerYes = True
+        TestDb.ClickIn(TestDb.Member(Of CtrFolders)(docs, "CtrFolders1"), "CtrEditDeleteAddFolder", "btnDelete")
+        Assert.Equal(0, StoredRows(strFolder))
+        TestDb.Click(btnGet) : TestDb.Click(btnGet)
+        Assert.Empty(ChooseMoneyFolder(docs))
+    End Sub
+
+    <Fact>
+    Public Sub ACaseMoneyRecordsFilesAreListedWhenFetchedAgainAndOneDeletedGoesAlone()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim record = TestDb.Unique("CM")
+        CaseFinancialCls.Sql_AgreedAmount_Trans(New CaseFinFeesData With {.strOpr = "add", .strCaseMoneyCode = record, .dblAgreedAmount = 100, .intCreatedBy = 1})
+        Dim frm = TestDb.OpenFromMenu(Of frmCaseFin)(dash, "tsmCaseMoney")
+        TestDb.Member(Of Control)(frm, "txtSelectedData").Text = record
+        Dim btnGet = TestDb.Member(Of Control)(frm, "btnGetCase")
+        TestDb.Click(btnGet)
+        Dim docs = TestDb.Member(Of ctrCaseFiles)(frm, "CtrCaseFiles1")
+        Dim strFolder = TestDb.Unique("Bills")
+        AddMoneyFolder(docs, strFolder)
+        ChooseMoneyFolder(docs)
+        AddMoneyFile(docs, NewFile("a.pdf", 100))
+        AddMoneyFile(docs, NewFile("b.pdf", 100))
+        TestDb.Click(btnGet) : TestDb.Click(btnGet)
+        Assert.Equal({strFolder, "a", "b"}, ChooseMoneyFolder(docs))
+        Dim strPaths = MoneyFiles(docs).Select(Function(f) OnServer(f.strFilePath)).ToList()
+        Assert.True(strPaths.All(AddressOf File.Exists))
+
+        ' The first file deleted alone: it goes from the server and the record.
+        TestDb.ClickRow(TestDb.Member(Of DataGridView)(docs, "dgvExecutionMethod"), 0)
+        TestDb.AnswerYes = True
+        TestDb.ClickIn(docs, "CtrEditDeleteAdd1", "btnDelete")
+        TestDb.Click(btnGet) : TestDb.Click(btnGet)
+        Assert.Equal({strFolder, "b"}, ChooseMoneyFolder(docs))
+        Assert.Equal({False, True}, strPaths.Select(AddressOf File.Exists))
+        ' The folder deleted: its rows go too.
+        TestDb.ClickIn(TestDb.Member(Of CtrFolders)(docs, "CtrFolders1"), "CtrEditDeleteAddFolder", "btnDelete")
+        Assert.Equal(0, StoredRows(strFolder))
     End Sub
 
     ''' <summary>Double-clicks a file in the tree. The program then opens the local copy with the desktop's program for it,

@@ -452,6 +452,11 @@ Public Class frmCaseFin
                 ' When no agreed-amount row was found, this is -1, because lblAgreedCode was set
                 ' to "-1" above.
                 CtrCaseFiles1.intMyCaseID = Convert.ToInt64(lblAgreedCode.Text)
+                ' The files tab joined as frmGenFin's: its type first (InitiateCaseFiles hands it its folders),
+                ' then the record's files and folders as SaveFiles stores them (Party, 9).
+                CtrCaseFiles1.enumFilesType = Globals.FilesTypeLocations.Party
+                CtrCaseFiles1.InitiateCaseFiles(Globals.MajorFourmEnm.Money)
+                CtrCaseFiles1.Bind(DAL.CaseCls.Sql_File_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), 9), DAL.CaseCls.Sql_Folder_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), 9))
 
                 EnableDisableTabs(True)
 
@@ -608,7 +613,7 @@ Public Class frmCaseFin
 
 #Region "Save Select CasrFiles"
     Private Sub CtrCaseFiles1_btnMustSave(ByVal blnMustSave As Boolean) Handles CtrCaseFiles1.btnMustSave
-        SaveFiles(CInt(ctrPartyName.objCustomPaticipantData.intParticipantCode.Value), 9)
+        SaveFiles(CInt(CtrCaseFiles1.intMyCaseID), 9)
     End Sub
     Private lstCompanyFiles As SerializableList(Of CaseFileData),
     lstCompanyFolder As SerializableList(Of FolderData)
@@ -618,12 +623,14 @@ Public Class frmCaseFin
 
     ''' <summary>
     ''' The rows are replaced rather than merged. A delete is sent through the first entry, then
-    ''' every entry is added again under intCompanyCode. For files, an empty list sends only a
-    ''' delete for that code and category.
+    ''' every entry is added again under intCompanyCode. An empty list sends only a delete for
+    ''' that code and category.
     ''' </summary>
     Private Sub SaveFiles(ByVal intCompanyCode As Integer, ByVal intFileCategory As Integer)
         objCaseFileData = New CaseFileData
         objCaseFolderData = New FolderData
+        lstCompanyFiles = CtrCaseFiles1.lstCaseFileData_To_Save
+        lstCompanyFolder = CtrCaseFiles1.CtrFolders1.lstFolderData
         If lstCompanyFolder.Count > 0 Then
             lstCompanyFolder(0).strOpr = "Delete"
             DAL.CaseCls.Sql_Folder_Trans(lstCompanyFolder(0))
@@ -638,13 +645,15 @@ Public Class frmCaseFin
             objCaseFolderData = New FolderData
             objCaseFolderData.intCaseCode = intCompanyCode
             objCaseFolderData.intFolderCategory = intFileCategory
-            objCaseFileData.strOpr = "Delete"
+            objCaseFolderData.strOpr = "Delete"
             DAL.CaseCls.Sql_Folder_Trans(objCaseFolderData)
         End If
 
 
         If lstCompanyFiles.Count > 0 Then
             lstCompanyFiles(0).strOpr = "Delete"
+            ' Without its code, the first entry's delete takes every file of the code and category.
+            lstCompanyFiles(0).intFileCode = Nothing
             DAL.CaseCls.Sql_File_Trans(lstCompanyFiles(0))
 
             For i As Integer = 0 To lstCompanyFiles.Count - 1

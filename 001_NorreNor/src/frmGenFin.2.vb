@@ -428,10 +428,10 @@ Partial Public Class frmGenFin
                 CtrCaseCollect1.InitiateExpens()
                 CtrCaseCashRec1.strPartyMoneyCode = xobject.strPartyMoneyCode
                 CtrCaseCashRec1.InitiateExpens()
-                ' The files control is initiated and given its type and ID before Bind receives
-                ' the current file and folder lists.
-                CtrCaseFiles1.InitiateCaseFiles(Globals.MajorFourmEnm.Money)
+                ' The files control is given its type (which InitiateCaseFiles hands its folders) and
+                ' ID before Bind receives the current file and folder lists.
                 CtrCaseFiles1.enumFilesType = Globals.FilesTypeLocations.Generalfin
+                CtrCaseFiles1.InitiateCaseFiles(Globals.MajorFourmEnm.Money)
 
                 If ctrPartyName.objCustomPaticipantData Is Nothing Then
                     CtrCaseFiles1.intMyCaseID = intPartyCode_sended
@@ -440,9 +440,9 @@ Partial Public Class frmGenFin
                     CtrCaseFiles1.intMyCaseID = ctrPartyName.objCustomPaticipantData.intParticipantCode
                 End If
 
-                ' The party's files and folders as SaveFiles stores them (category 9).
-                lstCompanyFiles = DAL.CaseCls.Sql_File_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), 9)
-                lstCompanyFolder = DAL.CaseCls.Sql_Folder_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), 9)
+                ' The party's files and folders as SaveFiles stores them (Generalfin).
+                lstCompanyFiles = DAL.CaseCls.Sql_File_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), Globals.FilesTypeLocations.Generalfin)
+                lstCompanyFolder = DAL.CaseCls.Sql_Folder_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), Globals.FilesTypeLocations.Generalfin)
                 CtrCaseFiles1.Bind(lstCompanyFiles, lstCompanyFolder)
 
 
@@ -635,10 +635,10 @@ Partial Public Class frmGenFin
 #Region "Save Files"
     Private Sub CtrCaseFiles1_btnMustSave(blnMustSave As Boolean) Handles CtrCaseFiles1.btnMustSave
         If ctrPartyName.objCustomPaticipantData Is Nothing Then
-            SaveFiles(intPartyCode_sended, Globals.MajorFourmEnm.Money)
+            SaveFiles(intPartyCode_sended, Globals.FilesTypeLocations.Generalfin)
 
         Else
-            SaveFiles(ctrPartyName.objCustomPaticipantData.intParticipantCode, Globals.MajorFourmEnm.Money)
+            SaveFiles(ctrPartyName.objCustomPaticipantData.intParticipantCode, Globals.FilesTypeLocations.Generalfin)
         End If
     End Sub
 
