@@ -228,9 +228,9 @@ Public Class ExpenseScreenTests
                      VoucherCls.Sql_TRAN_Detail_Trans(New TransDetailData With {.strOpr = "Select", .intTransCode = entry.intTransCode}).Select(Function(l) Tuple.Create(l.intAccountCode.Value, l.dblDebit.Value, l.dblCredit.Value)))
     End Sub
 
-    Private Shared Function NewFee(party As Long?, record As String, value As Double, isFee As Long) As CaseFinFeesData
+    Private Shared Function NewFee(party As Long?, record As String, value As Double, isFee As Long, Optional paid As Long = 0) As CaseFinFeesData
         Dim fee As New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = value, .intPartyCode = party, .strCaseMoneyCode = record,
-            .dtmDueDate = Date.Today, .IsFee = isFee, .intCreatedBy = User, .intLastUpdatedBy = User}
+            .dtmDueDate = Date.Today, .IsFee = isFee, .blnIsPaid = paid, .intCreatedBy = User, .intLastUpdatedBy = User}
         CaseFinancialCls.Sql_CaseMoneyRecored_Trans(fee)
         Return fee
     End Function
@@ -240,14 +240,15 @@ Public Class ExpenseScreenTests
         Dim dash = TestDb.OpenMainWindow()
         Dim party = TestDb.NewParty()
         NewFee(party.intParticipantCode, Nothing, 300, 1)
-        NewFee(party.intParticipantCode, Nothing, 40, 0)
+        NewFee(party.intParticipantCode, Nothing, 80, 1, paid:=1)
+        NewFee(party.intParticipantCode, Nothing, 25, 0)
         Dim frm = TestDb.OpenFromMenu(Of frmGenFin)(dash, "tsmGenMoney")
         TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
         ' The party's money record as the finance lookup (the payments issue's screen) hands it back.
         TestDb.WhenShown(Of frmFinLookUp)(Sub(l) l.objSelectedRowData = New FinLookupData With {.strCaseName = "عام"})
         TestDb.ClickModal(TestDb.Member(Of Control)(frm, "btnOpen"))
         TestDb.Click(TestDb.Member(Of Control)(frm, "btnGetCase"))
-        Assert.Equal({"300", "40", "340"}, {TestDb.Member(Of Control)(frm, "txtTotalFees").Text, TestDb.Member(Of Control)(frm, "txtTotalExp").Text, TestDb.Member(Of Control)(frm, "txtTotalAll").Text})
+        Assert.Equal({"380", "25", "405", "80", "325"}, {"txtTotalFees", "txtTotalExp", "txtTotalAll", "txtTotalPaid", "txtTotalNotPaid"}.Select(Function(n) TestDb.Member(Of Control)(frm, n).Text))
         frm.Close()
         Assert.False(GlobalCls.IsOpenGenMoney)
     End Sub
@@ -264,6 +265,25 @@ Public Class ExpenseScreenTests
         Assert.Equal("500", TestDb.Member(Of Control)(frm, "txtTotalFees").Text)
         frm.Close()
         Assert.False(GlobalCls.IsOpenCaseMoney)
+    End Sub
+
+    <Fact>
+    Public Sub AnAgreedAmountTypedOnACasesFinanceIsSavedAndSetsTheRemaining()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim record = TestDb.Unique("CM")
+        NewFee(Nothing, record, 250, 1)
+        NewFee(Nothing, record, 150, 1, paid:=1)
+        Dim frm = TestDb.OpenFromMenu(Of frmCaseFin)(dash, "tsmCaseMoney")
+        TestDb.Member(Of Control)(frm, "txtSelectedData").Text = record
+        Dim getCase = TestDb.Member(Of Control)(frm, "btnGetCase"), agreed = TestDb.Member(Of Control)(frm, "txtAgreedAmount")
+        TestDb.Click(getCase)
+        agreed.Text = "600"
+        TestDb.Raise(agreed, "OnLeave", EventArgs.Empty)
+        Assert.Equal("450", TestDb.Member(Of Control)(frm, "txtTotalNotPaid").Text)
+        Assert.Equal(600.0, CaseFinancialCls.Sql_AgreedAmount_Trans(New CaseFinFeesData With {.strOpr = "select", .strCaseMoneyCode = record}).Single().dblAgreedAmount.Value)
+        TestDb.Click(getCase)
+        TestDb.Click(getCase)
+        Assert.Equal("600", agreed.Text)
     End Sub
 
 End Class

@@ -152,6 +152,28 @@ Public Class PaymentScreenTests
     End Sub
 
     <Fact>
+    Public Sub ARowOfTheMoneySearchOpensItsPartysMoney()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim party = TestDb.NewParty()
+        For Each value In {300.0, 150.0}
+            CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = value,
+                .intPartyCode = party.intParticipantCode, .dtmDueDate = Date.Today, .IsFee = 1, .blnIsPaid = 0, .intCreatedBy = User, .intLastUpdatedBy = User})
+        Next
+
+        TestDb.FromMenu(Of frmSearchMoneyAdv)(dash, "tsmSearchMoneyAdv",
+            Sub(search)
+                TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(search, "ctrPartyName"), party)
+                TestDb.Member(Of ComboBox)(search, "cboPaid").SelectedIndex = 2
+                TestDb.Click(TestDb.Member(Of Control)(search, "btnSearch"))
+                TestDb.WhenShown(Of frmGenFin)(
+                    Sub(frm) Assert.Equal({"2", "450"}, {CStr(TestDb.Member(Of ctrCaseFEE)(frm, "CtrCaseFEE1").lstCaseFinFees.Count), TestDb.Member(Of Control)(frm, "txtTotalFees").Text}))
+                TestDb.DoubleClickRow(TestDb.Member(Of DataGridView)(search, "dgvExecutionMethod"), 0)
+                TestDb.Rethrow()
+            End Sub)
+        Assert.Empty(TestDb.ShownMessages)
+    End Sub
+
+    <Fact>
     Public Sub TheMoneyLookupHandsBackACaseOfThePartyWithItsMoneyRecord()
         Dim party = TestDb.NewParty()
         Dim record = TestDb.Unique("MR")

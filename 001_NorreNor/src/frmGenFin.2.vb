@@ -623,6 +623,7 @@ Partial Public Class frmGenFin
             ' The paid total counts fees and expenses only. Collected and cash-receipt payments
             ' are not part of it.
             txtTotalPaid.Text = (CtrCaseFEE1.TotalPaid.Value + CtrCaseEXP1.TotalPaid.Value).ToString
+            txtTotalNotPaid.Text = (Convert.ToDouble(txtTotalAll.Text) - Convert.ToDouble(txtTotalPaid.Text)).ToString
         Catch ex As Exception
 
         End Try

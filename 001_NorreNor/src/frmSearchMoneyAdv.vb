@@ -41,6 +41,10 @@ Partial Public Class frmSearchMoneyAdv
         Dim GenMoneyForm As New frmGenFin With {.BlnIsLookUp = True, .bln_Is_Case_Fin = Not String.IsNullOrEmpty(obj.strCaseMoneyCode),
             .strCaseMoneyCode = obj.strCaseMoneyCode, .strPartyMoneyCode = obj.strPartyMoneyCode, .intPartyCode_sended = obj.intPartyCode,
             .intCaseCode = obj.intCaseID, .intContractCode = obj.intContractCode}
+        ' As a lookup frmGenFin fetches at once, by its money record, party and related-to boxes.
+        GenMoneyForm.txtSelectedData.Text = obj.strCaseMoneyCode
+        GenMoneyForm.ctrPartyName.txtUserFullName.Text = obj.strPartyName
+        GenMoneyForm.txtMoneyRelatedTo.Text = obj.strMoneyDesc
         GenMoneyForm.ShowDialog()
     End Sub
 

@@ -952,13 +952,14 @@ BEGIN
 END $$
 
 -- The amount agreed with a party on a case money record. Opr select, add, update (add on a record that
--- has one updates it). Returns the record's rows.
+-- has one updates it; AgreedCode NULL, 0 or -1, frmCaseFin's "none yet", finds the record's row). Returns the
+-- record's rows.
 DROP PROCEDURE IF EXISTS _CaseMoney_AgreedAmount_Operations $$
 CREATE PROCEDURE _CaseMoney_AgreedAmount_Operations(
     IN Opr VARCHAR(50), IN CaseMoneyRecord VARCHAR(100), IN PartyMoneyRecord VARCHAR(100), IN PartyCode INT, IN AgreedCode INT,
     IN AgreedValue DECIMAL(18,3), IN CreatedBy INT, IN LastUpdatedBy INT, IN LastUpdatedDate DATETIME)
 BEGIN
-    DECLARE vCode INT DEFAULT NULLIF(AgreedCode, 0);
+    DECLARE vCode INT DEFAULT IF(AgreedCode > 0, AgreedCode, NULL);
     IF vCode IS NULL THEN
         SELECT a.AgreedCode INTO vCode FROM CaseMoney_AgreedAmount a
         WHERE a.CaseMoneyRecord <=> CaseMoneyRecord AND a.PartyCode <=> PartyCode ORDER BY a.AgreedCode LIMIT 1;
