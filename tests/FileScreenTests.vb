@@ -465,6 +465,10 @@ Public Class FileScreenTests
         ' Fetched again (the button's reset, then its fetch).
         TestDb.Click(btnGet) : TestDb.Click(btnGet)
         Assert.Equal({strFolder, "a", "b"}, ChooseMoneyFolder(docs))
+        ' A file added after the fetch: the save replaces the stored rows rather than adding to them.
+        AddMoneyFile(docs, NewFile("c.pdf", 100))
+        TestDb.Click(btnGet) : TestDb.Click(btnGet)
+        Assert.Equal({strFolder, "a", "b", "c"}, ChooseMoneyFolder(docs))
         ' The folder deleted: its rows go; fetched again, nothing is listed.
         TestDb.AnswerYes = True
         TestDb.ClickIn(TestDb.Member(Of CtrFolders)(docs, "CtrFolders1"), "CtrEditDeleteAddFolder", "btnDelete")

@@ -633,6 +633,8 @@ Public Class frmCaseFin
         lstCompanyFolder = CtrCaseFiles1.CtrFolders1.lstFolderData
         If lstCompanyFolder.Count > 0 Then
             lstCompanyFolder(0).strOpr = "Delete"
+            ' Without its code, the first entry's delete takes every folder of the code and category.
+            lstCompanyFolder(0).intFolderCode = Nothing
             DAL.CaseCls.Sql_Folder_Trans(lstCompanyFolder(0))
 
             For i As Integer = 0 To lstCompanyFolder.Count - 1

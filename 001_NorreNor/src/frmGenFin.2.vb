@@ -663,6 +663,8 @@ Partial Public Class frmGenFin
             ' loop.
             lstCompanyFolder(0).strOpr = "Delete"
             lstCompanyFolder(0).intCaseCode = intCompanyCode
+            ' Without its code, the first entry's delete takes every folder of the code and category.
+            lstCompanyFolder(0).intFolderCode = Nothing
             DAL.CaseCls.Sql_Folder_Trans(lstCompanyFolder(0))
 
             For intCounter = 0 To lstCompanyFolder.Count - 1
@@ -697,6 +699,7 @@ Partial Public Class frmGenFin
 
             lstCompanyFiles(0).strOpr = "Delete"
             lstCompanyFiles(0).intCaseCode = intCompanyCode
+            lstCompanyFiles(0).intFileCode = Nothing
             DAL.CaseCls.Sql_File_Trans(lstCompanyFiles(0))
 
             For intCounter = 0 To lstCompanyFiles.Count - 1
