@@ -114,7 +114,6 @@ Partial Class frmCaseStatusProgresses
         '
         Me.Panel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(173, Byte), Integer), CType(CType(211, Byte), Integer), CType(CType(186, Byte), Integer))
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Controls.Add(Me.CtrEditDeleteAdd1)
         Me.Panel2.Controls.Add(Me.CtrExitHelp1)
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Panel2.Name = "Panel2"
@@ -140,13 +139,15 @@ Partial Class frmCaseStatusProgresses
         'frmCaseStatusProgresses
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.ClientSize = New System.Drawing.Size(520, 360)
-        Me.Controls.Add(Me.dgvExecutionMethod)
-        Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.tblStatus)
+        Me.ClientSize = New System.Drawing.Size(640, 360)
+        Me.Guna2Panel1.Controls.Add(Me.dgvExecutionMethod)
+        Me.Guna2Panel1.Controls.Add(Me.CtrEditDeleteAdd1)
+        Me.Guna2Panel1.Controls.Add(Me.Panel2)
+        Me.Guna2Panel1.Controls.Add(Me.tblStatus)
         Me.Name = "frmCaseStatusProgresses"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.RightToLeftLayout = True
+        Me.strSetScreenName = "حالات القضية"
         Me.Text = "حالات القضية"
         Me.tblStatus.ResumeLayout(False)
         CType(Me.dgvExecutionMethod, System.ComponentModel.ISupportInitialize).EndInit()

@@ -90,8 +90,8 @@ Partial Class frmFinLookUp
         'frmFinLookUp
         '
         Me.ClientSize = New System.Drawing.Size(1006, 540)
-        Me.Controls.Add(Me.dgvExecutionMethod)
-        Me.Controls.Add(Me.pnlFilter)
+        Me.Guna2Panel1.Controls.Add(Me.dgvExecutionMethod)
+        Me.Guna2Panel1.Controls.Add(Me.pnlFilter)
         Me.Name = "frmFinLookUp"
         Me.RightToLeft = RightToLeft.Yes
         Me.RightToLeftLayout = True

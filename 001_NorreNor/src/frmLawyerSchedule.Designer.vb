@@ -105,8 +105,8 @@ Partial Class frmLawyerSchedule
         'frmLawyerSchedule
         '
         Me.ClientSize = New System.Drawing.Size(1006, 500)
-        Me.Controls.Add(Me.dgvExecutionMethod)
-        Me.Controls.Add(Me.pnlFilter)
+        Me.Guna2Panel1.Controls.Add(Me.dgvExecutionMethod)
+        Me.Guna2Panel1.Controls.Add(Me.pnlFilter)
         Me.Name = "frmLawyerSchedule"
         Me.RightToLeft = RightToLeft.Yes
         Me.RightToLeftLayout = True

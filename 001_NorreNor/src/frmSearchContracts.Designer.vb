@@ -176,10 +176,11 @@ Partial Class frmSearchContracts
         'frmSearchContracts
         '
         Me.ClientSize = New System.Drawing.Size(1100, 547)
-        Me.Controls.Add(Me.dgvExecutionMethod)
-        Me.Controls.Add(Me.pnlHeader)
+        Me.Guna2Panel1.Controls.Add(Me.dgvExecutionMethod)
+        Me.Guna2Panel1.Controls.Add(Me.pnlHeader)
         Me.Name = "frmSearchContracts"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.strSetScreenName = "بحث اعمال المحاماة"
         Me.Text = "بحث اعمال المحاماة"
         Me.pnlHeader.ResumeLayout(False)
         CType(Me.dgvExecutionMethod, System.ComponentModel.ISupportInitialize).EndInit()

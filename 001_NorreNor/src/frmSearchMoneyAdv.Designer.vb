@@ -193,8 +193,8 @@ Partial Class frmSearchMoneyAdv
         'frmSearchMoneyAdv
         '
         Me.ClientSize = New System.Drawing.Size(1006, 540)
-        Me.Controls.Add(Me.dgvExecutionMethod)
-        Me.Controls.Add(Me.pnlFilter)
+        Me.Guna2Panel1.Controls.Add(Me.dgvExecutionMethod)
+        Me.Guna2Panel1.Controls.Add(Me.pnlFilter)
         Me.Name = "frmSearchMoneyAdv"
         Me.RightToLeft = RightToLeft.Yes
         Me.RightToLeftLayout = True

@@ -190,8 +190,8 @@ Partial Class frmSearchPayments
         'frmSearchPayments
         '
         Me.ClientSize = New System.Drawing.Size(1006, 540)
-        Me.Controls.Add(Me.dgvExecutionMethod)
-        Me.Controls.Add(Me.pnlFilter)
+        Me.Guna2Panel1.Controls.Add(Me.dgvExecutionMethod)
+        Me.Guna2Panel1.Controls.Add(Me.pnlFilter)
         Me.Name = "frmSearchPayments"
         Me.RightToLeft = RightToLeft.Yes
         Me.RightToLeftLayout = True

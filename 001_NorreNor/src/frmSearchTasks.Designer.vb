@@ -95,8 +95,8 @@ Partial Class frmSearchTasks
         'frmSearchTasks
         '
         Me.ClientSize = New System.Drawing.Size(1006, 500)
-        Me.Controls.Add(Me.dgvExecutionMethod)
-        Me.Controls.Add(Me.pnlFilter)
+        Me.Guna2Panel1.Controls.Add(Me.dgvExecutionMethod)
+        Me.Guna2Panel1.Controls.Add(Me.pnlFilter)
         Me.Name = "frmSearchTasks"
         Me.RightToLeft = RightToLeft.Yes
         Me.RightToLeftLayout = True

@@ -84,7 +84,7 @@ Partial Class frmShowRelatedAlerts
         'frmShowRelatedAlerts
         '
         Me.ClientSize = New System.Drawing.Size(1006, 500)
-        Me.Controls.Add(Me.dgvExecutionMethod)
+        Me.Guna2Panel1.Controls.Add(Me.dgvExecutionMethod)
         Me.Name = "frmShowRelatedAlerts"
         Me.RightToLeft = RightToLeft.Yes
         Me.RightToLeftLayout = True
