@@ -27,4 +27,33 @@ Public Class FormCreationTests
         Assert.NotEmpty(types)
         Assert.True(failures.Count = 0, String.Join(Environment.NewLine, failures))
     End Sub
+
+    ''' <summary>Issue 33's screens, shown after a login: none of their controls lies behind a shown sibling in front of it
+    ''' that covers over half of it (as the content of a BaseForm left behind its Guna2Panel1 or MenuTop).</summary>
+    <Fact>
+    Public Sub NoControlOfTheScreensLiesBehindAnother()
+        TestDb.UseTestDatabase()
+        TestDb.LogIn("admin", "123")
+        Dim hidden As New List(Of String)
+        For Each t In {GetType(NorreNor.frmSearchContracts), GetType(NorreNor.frmSearchContracts_Popup), GetType(NorreNor.frmSearchMoneyAdv),
+                GetType(NorreNor.frmSearchPayments), GetType(NorreNor.frmSearchTasks), GetType(NorreNor.frmFinLookUp), GetType(NorreNor.frmLawyerSchedule),
+                GetType(NorreNor.frmShowRelatedAlerts), GetType(NorreNor.frmCaseStatusProgresses), GetType(NorreNor.frmCInvoiceDetail),
+                GetType(NorreNor.frmHearing), GetType(NorreNor.frmSendEmail)}
+            Dim frm = CType(Activator.CreateInstance(t), Form)
+            frm.Show()
+            Application.DoEvents()
+            hidden.AddRange(Covered(frm).Select(Function(c) t.Name & ": " & c))
+            frm.Dispose()
+        Next
+        TestDb.CloseForms()
+        Assert.True(hidden.Count = 0, String.Join(Environment.NewLine, hidden))
+    End Sub
+
+    ''' <summary>The shown controls below parent each with the shown sibling in front of it that covers over half of it.</summary>
+    Private Function Covered(parent As Control) As IEnumerable(Of String)
+        Dim kids = parent.Controls.Cast(Of Control)().Where(Function(c) c.Visible).ToList()
+        Dim area = Function(r As Drawing.Rectangle) r.Width * r.Height
+        Return kids.SelectMany(Function(c, i) kids.Take(i).Where(Function(s) 2 * area(Drawing.Rectangle.Intersect(s.Bounds, c.Bounds)) > area(c.Bounds)).
+            Select(Function(s) c.Name & " behind " & s.Name).Concat(Covered(c)))
+    End Function
 End Class

@@ -70,13 +70,14 @@ Partial Class frmCInvoiceDetail
         'frmCInvoiceDetail
         '
         Me.ClientSize = New System.Drawing.Size(760, 560)
-        Me.Controls.Add(Me.dgvFees)
-        Me.Controls.Add(Me.pnlButtons)
-        Me.Controls.Add(Me.dgvLines)
-        Me.Controls.Add(Me.lblTitleLabel)
+        Me.Guna2Panel1.Controls.Add(Me.dgvFees)
+        Me.Guna2Panel1.Controls.Add(Me.pnlButtons)
+        Me.Guna2Panel1.Controls.Add(Me.dgvLines)
+        Me.Guna2Panel1.Controls.Add(Me.lblTitleLabel)
         Me.Name = "frmCInvoiceDetail"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.strSetScreenName = "بنود الفاتورة"
         Me.Text = "بنود الفاتورة"
         Me.pnlButtons.ResumeLayout(False)
         Me.pnlButtons.PerformLayout()

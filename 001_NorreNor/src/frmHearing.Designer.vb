@@ -311,13 +311,14 @@ Partial Class frmHearing
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.ClientSize = New System.Drawing.Size(826, 560)
-        Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.grpHearing)
-        Me.Controls.Add(Me.pnlCase)
+        Me.Guna2Panel1.Controls.Add(Me.Panel1)
+        Me.Guna2Panel1.Controls.Add(Me.Panel2)
+        Me.Guna2Panel1.Controls.Add(Me.grpHearing)
+        Me.Guna2Panel1.Controls.Add(Me.pnlCase)
         Me.Name = "frmHearing"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.RightToLeftLayout = True
+        Me.strSetScreenName = "تحديد جلسة \ اجراء"
         Me.Text = "تحديد جلسة \ اجراء"
         Me.pnlCase.ResumeLayout(False)
         Me.grpHearing.ResumeLayout(False)

@@ -90,16 +90,16 @@ Partial Class frmSendEmail
         '
         'frmSendEmail
         '
-        Me.ClientSize = New System.Drawing.Size(700, 382)
-        Me.Controls.Add(Me.CtrMyLabel1)
-        Me.Controls.Add(Me.CtrMyLabel2)
-        Me.Controls.Add(Me.CtrMyLabel3)
-        Me.Controls.Add(Me.CtrMyLabel4)
-        Me.Controls.Add(Me.txtFrom)
-        Me.Controls.Add(Me.txtTo)
-        Me.Controls.Add(Me.txtSubject)
-        Me.Controls.Add(Me.txtBody)
-        Me.Controls.Add(Me.btnSend)
+        Me.ClientSize = New System.Drawing.Size(700, 499)
+        Me.Guna2Panel1.Controls.Add(Me.CtrMyLabel1)
+        Me.Guna2Panel1.Controls.Add(Me.CtrMyLabel2)
+        Me.Guna2Panel1.Controls.Add(Me.CtrMyLabel3)
+        Me.Guna2Panel1.Controls.Add(Me.CtrMyLabel4)
+        Me.Guna2Panel1.Controls.Add(Me.txtFrom)
+        Me.Guna2Panel1.Controls.Add(Me.txtTo)
+        Me.Guna2Panel1.Controls.Add(Me.txtSubject)
+        Me.Guna2Panel1.Controls.Add(Me.txtBody)
+        Me.Guna2Panel1.Controls.Add(Me.btnSend)
         Me.Name = "frmSendEmail"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
