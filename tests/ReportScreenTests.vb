@@ -237,6 +237,25 @@ Public Class ReportScreenTests
     End Sub
 
     <Fact>
+    Public Sub TheClientMoneyReportsHearingsShowTheirTimeInHoursAndMinutes()
+        Dim cases As List(Of CaseData) = Nothing
+        Dim party = ClientWithTwoCases(cases)
+        HearingCls.Sql_Hearing_Trans(New HearingData With {.strOpr = "Add", .intCaseCode = cases(0).intCaseCode, .strHearingReason = TestDb.Unique("Hear"),
+            .dtmFromDate = New Date(2026, 12, 20, 11, 0, 0), .dtmTimeDate = New Date(2026, 12, 20, 11, 0, 0), .intUserID = 1, .intHearingType = 1, .intLastUpdatedBy = 1})
+        Dim shown As String = Nothing
+        TestDb.WhileOpen(Of frmClientMoneyReports)(Sub() TestDb.Click(TestDb.Find(Of Control)(TestDb.OpenMainWindow(), "btnClientMoneyReport")),
+            Sub(frm)
+                TestDb.ChooseParty(TestDb.Find(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
+                TestDb.Find(Of Control)(frm, "txtNoOfHearing").Text = "10"
+                TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
+                Dim dgv = TestDb.Find(Of DataGridView)(frm, "dgvCases")
+                TestDb.ClickRow(dgv, dgv.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, CaseData).intCaseCode = cases(0).intCaseCode).Index)
+                shown = CStr(TestDb.Find(Of DataGridView)(frm, "dgvHearing").Rows(0).Cells("dtmTimeDate").FormattedValue)
+            End Sub)
+        Assert.Equal("11:00", shown)
+    End Sub
+
+    <Fact>
     Public Sub TheVoucherSearchsExcelExportHoldsTheVoucherFound()
         Dim party = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("P"),
             .strFamilyName = TestDb.Unique("F"), .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single()

@@ -223,7 +223,7 @@ Partial Class frmClientMoneyReports
         'dtmTimeDate
         '
         Me.dtmTimeDate.DataPropertyName = "dtmTimeDate"
-        DataGridViewCellStyle8.Format = "HH:MM"
+        DataGridViewCellStyle8.Format = "HH:mm"
         Me.dtmTimeDate.DefaultCellStyle = DataGridViewCellStyle8
         Me.dtmTimeDate.HeaderText = "الوقت"
         Me.dtmTimeDate.MinimumWidth = 40
