@@ -165,8 +165,8 @@ Public Class BaseForm
     End Sub
 
     Private Sub BaseFormNew_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' Set in Load, so it overwrites any page size a caller assigned before the form was shown.
-        Me.intDEFPageSize = 5
+        ' Set in Load only when no page size was assigned before the form was shown.
+        If Me.intDEFPageSize = 0 Then Me.intDEFPageSize = 5
     End Sub
 
     Private Sub BaseFormNew_Shown(sender As Object, e As EventArgs) Handles Me.Shown
