@@ -90,9 +90,10 @@ Public Class ClsGoogle_test
 
         For Each eventItem As [Event] In request.Execute().Items
             Dim [when] As String = "Unspecified"
-            ' All-day events fill Start.Date; timed events fill Start.DateTime instead, so they
-            ' print "Unspecified".
-            If eventItem.Start IsNot Nothing AndAlso eventItem.Start.Date IsNot Nothing Then
+            ' All-day events fill Start.Date; timed events fill Start.DateTime instead.
+            If eventItem.Start IsNot Nothing AndAlso eventItem.Start.DateTime.HasValue Then
+                [when] = eventItem.Start.DateTime.Value.ToString()
+            ElseIf eventItem.Start IsNot Nothing AndAlso eventItem.Start.Date IsNot Nothing Then
                 [when] = eventItem.Start.Date.ToString()
             End If
             Console.WriteLine(eventItem.Summary & ". " & "Start at: " & [when])
