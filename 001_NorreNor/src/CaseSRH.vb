@@ -22,6 +22,7 @@ Public Class CaseSRH
             cboCourtType.SelectedValue = "-1"
 
         Catch ex As Exception
+            MessageShowCls.ShowError(ex.Message)
         End Try
     End Sub
 
