@@ -202,10 +202,10 @@ Public Class ClsGoogle
             Dim Newdate As New EventDateTime()
             Dim mydate As Date = Date.Now.AddDays(4)
             ' For an entry created Monday at 09:00, the start is Friday at 11:00: four days plus
-            ' two hours.
+            ' two hours; the end is two hours after the start.
             Newdate.DateTime = mydate.AddHours(2)
             Newdate.TimeZone = "America/Los_Angeles"
-            Dim mydateto As Date = mydate.AddHours(2)
+            Dim mydateto As Date = mydate.AddHours(4)
             Dim Newdateto As New EventDateTime()
             Newdateto.TimeZone = "America/Los_Angeles"
             Newdateto.DateTime = mydateto
@@ -229,6 +229,7 @@ Public Class ClsGoogle
             mieve.Email = "organizer.user@mail.example"
             mieve.Organizer = False
             atend.Add(mieve)
+            mieve = New EventAttendee()
 
             mieve.Email = "calendar.admin@mail.example"
             mieve.Organizer = True
@@ -277,7 +278,7 @@ New EventReminder With {
             ' VB string compare. All-day entries, which carry only Start.Date, are therefore
             ' skipped.
             If currenteventforid.Start.DateTime.ToString <> Nothing Then
-                If currenteventforid.Start.DateTime.ToString.Substring(0, eventid.Length) = data.ToString() & " " & ora.ToString() Then
+                If currenteventforid.Start.DateTime.Value.ToShortDateString() & " " & currenteventforid.Start.DateTime.Value.ToShortTimeString() = eventid Then
                     Return currenteventforid.Id
                 End If
             End If
