@@ -36,6 +36,7 @@ Public Class CtrEditDelete
             Me.Refresh()
         Else
             Me.Controls.Remove(objctrProgressImage)
+            If Not objctrProgressImage Is Nothing Then objctrProgressImage.Dispose()
             ' Clearing the reference lets the click handlers pass clicks on again.
             objctrProgressImage = Nothing
             btnDelete.Visible = True
