@@ -135,12 +135,13 @@ Public Class CtrEditDeleteAdd
 
     Private Sub btnDelete_Click(sender As System.Object, e As System.EventArgs) Handles btnDelete.Click
         ' RaiseEvent runs the handlers inside this Try, so any exception from a btnDeleteClick
-        ' handler is swallowed here.
+        ' handler is caught here, the progress image is removed and the error is shown.
         Try
             If Not Me.objctrProgressImage Is Nothing Then If Me.objctrProgressImage.Visible = True Then Exit Sub
             RaiseEvent btnDeleteClick(sender, e)
         Catch ex As Exception
-
+            If Not Me.objctrProgressImage Is Nothing AndAlso Me.objctrProgressImage.Visible AndAlso Me.Controls.Contains(Me.objctrProgressImage) Then blnShowAsynchronousImage(False, False)
+            MessageShowCls.ShowError(ex.Message)
         End Try
     End Sub
 
