@@ -74,10 +74,11 @@ Public Class CtrMoneySummary
                 lblMonth.Visible = True
                 lblMonthName.Text = objDBData.strMonthName
             End If
-            lblYear.Text = objDBData.intTheYear.Value
-            lblCount.Text = objDBData.intTotal_noof.Value
+            ' A value with none (the totals row has no year) shows empty, or 0 for the total.
+            lblYear.Text = objDBData.intTheYear.ToString()
+            lblCount.Text = objDBData.intTotal_noof.ToString()
 
-            lblValue.Text = ConvertMoney_By_Culture(objDBData.dblTotal.Value)
+            lblValue.Text = ConvertMoney_By_Culture(objDBData.dblTotal.GetValueOrDefault())
             IndicatorUpDown1.LoadIndicater(objDBData.dblPrecintage_Diff, IsNegativGood,
                                            enmIsYealyData.Monthly, enmIsPlannedData.Actual)
         Catch ex As Exception
