@@ -10,6 +10,7 @@ Public Interface IGalreniaService
     <OperationContract()>
     Sub DoWork()
 
+    <OperationContract()>
     Function [Get]() As AlertData
 
 
