@@ -74,9 +74,9 @@ Public Class GoogleUtli
                 ' throws.
                 Dim p_request As System.Reflection.PropertyInfo = request.GetType().GetProperty(property_.Name)
                 ' Only values that are not Nothing are copied, so unset String options leave the
-                ' request untouched. Boolean and Integer options are boxed and are never Nothing,
-                ' so their defaults (False, 0) are copied every time.
-                If (Not (property_.GetValue(MyOptionals, Nothing)) Is Nothing) Then
+                ' request untouched. Boolean and Integer options are boxed and are never Nothing;
+                ' False is copied every time, while an Integer of 0 is treated as unset and skipped.
+                If (Not (property_.GetValue(MyOptionals, Nothing)) Is Nothing) AndAlso Not (TypeOf property_.GetValue(MyOptionals, Nothing) Is Integer AndAlso CInt(property_.GetValue(MyOptionals, Nothing)) = 0) Then
                     p_request.SetValue(request, property_.GetValue(MyOptionals, Nothing), Nothing)
                 End If
             Next
@@ -350,7 +350,7 @@ Public Class GoogleUtli
                 Throw New ArgumentNullException("service")
             End If
             If calendarId Is Nothing Then
-                Throw New ArgumentNullException(calendarId)
+                Throw New ArgumentNullException("calendarId")
             End If
 
             ' Make the request.
@@ -366,19 +366,22 @@ Public Class GoogleUtli
     Public Shared Sub CreateEventBody(ByVal objMycalendat As CalenderData, ByVal lstParty As SerializableList(Of AlertPartyData))
         Dim body As Google.Apis.Calendar.v3.Data.Event
 
-        ' Any exception while building the event is caught here and the caller gets no signal.
+        ' Any exception while building the event is rethrown to the caller.
         Try
 
             body = New Google.Apis.Calendar.v3.Data.Event
             Dim listeventDate As EventDateTime = New EventDateTime
 
 
+            body.Start = New EventDateTime
+            body.[End] = New EventDateTime
             body.Start.DateTime = objMycalendat.dtmDueDateFrom
             body.[End].DateTime = objMycalendat.dtmDueDateTo
 
             Dim single_attendee As New EventAttendee
             Dim lstAttendees As List(Of EventAttendee) = New List(Of EventAttendee)
             For Each Mydata As AlertPartyData In lstParty
+                single_attendee = New EventAttendee
                 single_attendee.Email = Mydata.strPartyEmail
                 lstAttendees.Add(single_attendee)
 
@@ -389,7 +392,7 @@ Public Class GoogleUtli
             ' intRMD_Dur_Time = 1440 sends the e-mail one day ahead.
             body.Reminders = New Google.Apis.Calendar.v3.Data.Event.RemindersData() With {.UseDefault = False, .Overrides = New EventReminder() {New EventReminder() With {.Method = "email", .Minutes = objMycalendat.intRMD_Dur_Time}, New EventReminder() With {.Method = "popup", .Minutes = 60}}}
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -474,7 +477,7 @@ Public Class GoogleUtli
     ''' <summary>
     ''' Stores the id of the app's calendar in My_GoogleProfileData.My_CalendarID, creating the
     ''' calendar when none matches. It needs My_CalendarService and My_GoogleProfileData to be set
-    ''' already. Errors are swallowed, so on failure My_CalendarID keeps its previous value.
+    ''' already. Errors are rethrown to the caller.
     ''' </summary>
     Public Shared Function CheckCalenderExists()
 
@@ -501,6 +504,7 @@ Public Class GoogleUtli
                 My_GoogleProfileData.My_CalendarID = mycalendarlist.Id
             End If
         Catch ex As Exception
+            Throw
         End Try
 
 
@@ -742,7 +746,7 @@ Public Class GoogleUtli
 
     ''' <summary>
     ''' Unlike the other steps of sign-in, this rethrows wrapped; LoginTogoogleAsync swallows it.
-    ''' CheckCalenderExists handles its own errors, so a failure there never reaches this Catch.
+    ''' A failure in CheckCalenderExists is also caught here and wrapped.
     ''' </summary>
     Private Shared Async Function GetService_Calendar(ByVal credential As UserCredential) As Task
         Try
