@@ -22,9 +22,11 @@ Partial Public Class MDIMain
                 If MenuStrip.MdiWindowListItem.DropDownItems.Item(iu).Text.Contains("شاشة الاختصارات") Then
                     MenuStrip.MdiWindowListItem.DropDownItems.Remove(MenuStrip.MdiWindowListItem.DropDownItems.Item(iu))
                     oiu -= 1
+                    iu -= 1
                 ElseIf MenuStrip.MdiWindowListItem.DropDownItems.Item(iu).Text.Contains("frmbackG") Then
                     MenuStrip.MdiWindowListItem.DropDownItems.Remove(MenuStrip.MdiWindowListItem.DropDownItems.Item(iu))
                     oiu -= 1
+                    iu -= 1
                 End If
             End If
         Next
@@ -224,6 +226,7 @@ Partial Public Class MDIMain
         Dim fs As New System.IO.FileStream("Tips_Ads/Tips.xml", IO.FileMode.Open, IO.FileAccess.Read)
         Dim i As Integer
         doc.Load(fs)
+        fs.Close()
         xmlnode = doc.GetElementsByTagName("TArow")
 
         ' Rows are appended without clearing LstTipsAdsData, so calling this twice lists every tip
@@ -265,6 +268,7 @@ Partial Public Class MDIMain
         Dim fs As New System.IO.FileStream("Tips_Ads/Ads.xml", IO.FileMode.Open, IO.FileAccess.Read)
         Dim i As Integer
         doc.Load(fs)
+        fs.Close()
         xmlnode = doc.GetElementsByTagName("TAds")
 
         Dim strTitle As String
