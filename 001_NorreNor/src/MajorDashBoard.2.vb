@@ -122,7 +122,7 @@ Partial Public Class MajorDashBoard
             Me.lbl_Home_INV_NotPaid.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal_NotPaid)
             Me.lbl_Home_INV_Paid.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotalPaid)
             Me.lbl_Home_INV_OverDue.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal_OverDue)
-            Me.lbl_Home_INV_InBills.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(0).intTotal_InBills_No_Of_Items)
+            Me.lbl_Home_INV_InBills.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal_InBills)
             Me.lbl_Home_INV_OutBills.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal_OutBills)
             ' The cost indicator passes Not_Good for negative values. The income and balance
             ' indicators below pass Good.
