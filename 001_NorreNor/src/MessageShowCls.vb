@@ -32,6 +32,7 @@ Public Class MessageShowCls
             istrMessage = istrMessage.Split(New Char() {"$"c}, StringSplitOptions.RemoveEmptyEntries)(0)
         End If
 
+        If iarrParams IsNot Nothing Then istrMessage = strReplaceParams(istrMessage, iarrParams)
         _objFrmMessageBox.strStackTrace = strStackTrace
         _objFrmMessageBox.DisplayText(istrMessage)
         _objFrmMessageBox.DisplayCaption("")
@@ -41,6 +42,7 @@ Public Class MessageShowCls
         ' blocks.
         _frmalt.setAlert(istrMessage, Globals.alertTypeEnum.Error)
         _objFrmMessageBox.ShowDialog()
+        _objFrmMessageBox.Dispose()
     End Sub
     Public Shared Sub ShowInfo(ByVal istrMessage As String, ByVal ParamArray iarrParams() As String)
         _objFrmMessageBox = New frmMessageBox
@@ -50,12 +52,14 @@ Public Class MessageShowCls
         _objFrmMessageBox.DisplayPic(frmMessageBox.PicEnm.WarningPic)
 
 
+        If iarrParams IsNot Nothing Then istrMessage = strReplaceParams(istrMessage, iarrParams)
         _objFrmMessageBox.DisplayText(istrMessage)
         _objFrmMessageBox.DisplayCaption("")
         _objFrmMessageBox.DisplayButton(frmMessageBox.EnumButtons.Ok)
         _objFrmMessageBox.StartPosition = FormStartPosition.CenterScreen
         _frmalt.setAlert(istrMessage, Globals.alertTypeEnum.Info)
         _objFrmMessageBox.ShowDialog()
+        _objFrmMessageBox.Dispose()
     End Sub
     Public Shared Sub ShowWarrning(ByVal istrMessage As String, ByVal ParamArray iarrParams() As String)
         _objFrmMessageBox = New frmMessageBox
@@ -65,6 +69,7 @@ Public Class MessageShowCls
         _objFrmMessageBox.DisplayPic(frmMessageBox.PicEnm.WarningPic)
 
 
+        If iarrParams IsNot Nothing Then istrMessage = strReplaceParams(istrMessage, iarrParams)
         _objFrmMessageBox.DisplayText(istrMessage)
         _objFrmMessageBox.DisplayCaption("")
         _objFrmMessageBox.DisplayButton(frmMessageBox.EnumButtons.Ok)
@@ -73,6 +78,7 @@ Public Class MessageShowCls
         ' Warning and Success boxes are TopMost; Error and Info boxes are not.
         _objFrmMessageBox.TopMost = True
         _objFrmMessageBox.ShowDialog()
+        _objFrmMessageBox.Dispose()
     End Sub
 
     Public Shared Sub ShowSuccess(ByVal istrMessage As String, ByVal ParamArray iarrParams() As String)
@@ -83,6 +89,7 @@ Public Class MessageShowCls
         _objFrmMessageBox.DisplayPic(frmMessageBox.PicEnm.SuccessPic)
 
 
+        If iarrParams IsNot Nothing Then istrMessage = strReplaceParams(istrMessage, iarrParams)
         _objFrmMessageBox.DisplayText(istrMessage)
         _objFrmMessageBox.DisplayCaption("")
         _objFrmMessageBox.DisplayButton(frmMessageBox.EnumButtons.Ok)
@@ -90,6 +97,7 @@ Public Class MessageShowCls
         _frmalt.setAlert(istrMessage, Globals.alertTypeEnum.Success)
         _objFrmMessageBox.TopMost = True
         _objFrmMessageBox.ShowDialog()
+        _objFrmMessageBox.Dispose()
     End Sub
 
     ''' <summary>
