@@ -422,7 +422,7 @@ Public Class MySchdule
 
 
         Catch ex As Exception
-
+            MessageShowCls.ShowError(ex.Message)
         End Try
 
     End Sub
@@ -530,7 +530,7 @@ Public Class MySchdule
 
 
         Catch ex As Exception
-
+            MessageShowCls.ShowError(ex.Message)
         End Try
     End Sub
 
