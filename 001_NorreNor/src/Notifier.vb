@@ -108,6 +108,9 @@ Public Class Notifier
         Else
 
             lblMsg.ForeColor = Drawing.Color.White
+            TimerHide.Stop()
+            timer.Stop()
+            Me.Close()
         End If
 
     End Sub
