@@ -333,7 +333,7 @@ Public Class TafqeetCls
         y = 0
 
         Dim strFils3 As String
-        Dim dblNumber As Double = CDbl(strNumberToConvert)
+        Dim dblNumber As Double = Math.Round(CDbl(strNumberToConvert), 3)
         num = Math.Floor(dblNumber)
 
 
@@ -346,7 +346,7 @@ Public Class TafqeetCls
 
         ' The fraction is rounded to three places, and the text after the decimal point becomes
         ' the fils digits. 12.5 leaves "5", and a whole number leaves "0".
-        strFils3 = Math.Round(dblNumber - Math.Floor(num), 3).ToString
+        strFils3 = Math.Round(dblNumber - Math.Floor(num), 3).ToString(System.Globalization.CultureInfo.InvariantCulture)
         strFils3 = strFils3.Substring(strFils3.IndexOf(".") + 1)
 
 
@@ -750,6 +750,7 @@ Public Class TafqeetCls
             Select Case num
                 Case Is < 0
                     strResult = "خطأ: يجب ان يكون الرقم اكبر من صفر"
+                    Return strResult
                 Case 0
 
                     ' With zero dinars, no dinar noun is added, so an amount below one dinar is
@@ -881,7 +882,7 @@ Public Class TafqeetCls
                     strOut = strFilsTwo
 
                 Else
-                    strOut = strResult & " " & strFilsOne
+                    strOut = strResult & " " & If(CDbl(strFils3) = 2, strFilsTwo, strFilsOne)
                 End If
 
             ElseIf CDbl(strFils3) >= 3 And CDbl(strFils3) <= 10 Then
