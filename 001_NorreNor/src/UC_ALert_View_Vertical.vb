@@ -82,6 +82,7 @@ Public Class UC_ALert_View_Vertical
             AlertForm.strMyCategoryDesc = strMyCategoryDesc
             Me.Enabled = True
             AlertForm.ShowDialog()
+            AlertForm.Dispose()
             GetAlert_Summary()
         End If
     End Sub
@@ -130,6 +131,7 @@ Public Class UC_ALert_View_Vertical
             FormTaskView.str_Search_opr = "Summary_All"
             Me.Enabled = True
             FormTaskView.ShowDialog()
+            FormTaskView.Dispose()
         End If
 
     End Sub
@@ -149,6 +151,7 @@ Public Class UC_ALert_View_Vertical
             FormTaskView.str_Search_opr = "Summary_New"
             Me.Enabled = True
             FormTaskView.ShowDialog()
+            FormTaskView.Dispose()
         End If
 
     End Sub
@@ -166,6 +169,7 @@ Public Class UC_ALert_View_Vertical
             FormTaskView.str_Search_opr = "Summary_InProg"
             Me.Enabled = True
             FormTaskView.ShowDialog()
+            FormTaskView.Dispose()
         End If
     End Sub
 
@@ -181,6 +185,7 @@ Public Class UC_ALert_View_Vertical
             FormTaskView.str_Search_opr = "Summary_Complete"
             Me.Enabled = True
             FormTaskView.ShowDialog()
+            FormTaskView.Dispose()
         End If
     End Sub
 
@@ -196,6 +201,7 @@ Public Class UC_ALert_View_Vertical
             FormTaskView.str_Search_opr = "Summary_Today"
             Me.Enabled = True
             FormTaskView.ShowDialog()
+            FormTaskView.Dispose()
         End If
     End Sub
 
@@ -211,6 +217,7 @@ Public Class UC_ALert_View_Vertical
             FormTaskView.str_Search_opr = "Summary_Week"
             Me.Enabled = True
             FormTaskView.ShowDialog()
+            FormTaskView.Dispose()
         End If
     End Sub
 
@@ -226,6 +233,7 @@ Public Class UC_ALert_View_Vertical
             FormTaskView.str_Search_opr = "Summary_Month"
             Me.Enabled = True
             FormTaskView.ShowDialog()
+            FormTaskView.Dispose()
         End If
     End Sub
 End Class
