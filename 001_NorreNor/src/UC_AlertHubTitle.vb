@@ -104,6 +104,7 @@ Public Class UC_AlertHubTitle
                 AlertForm.intSelectedRelatedToID = intRelatedCode
 
                 AlertForm.ShowDialog()
+                AlertForm.Dispose()
             End If
 
         Catch ex As Exception
@@ -119,6 +120,7 @@ Public Class UC_AlertHubTitle
             SearchTaskForm.strScreenTR = "Related Events"
             SearchTaskForm.lstCalenderData_Sended = lstCalenderData
             SearchTaskForm.ShowDialog()
+            SearchTaskForm.Dispose()
         End If
 
     End Sub
@@ -143,6 +145,7 @@ Public Class UC_AlertHubTitle
 
 
                 AlertForm.ShowDialog()
+                AlertForm.Dispose()
             End If
 
         Catch ex As Exception
