@@ -154,6 +154,9 @@ Public Class UC_Cases
             DoubleBuffered = False
         Catch ex As Exception
 
+        Finally
+            LoadFromMasterDash = False
+            DoubleBuffered = False
         End Try
     End Sub
     Private Sub ResetDashBoardCases()
@@ -342,6 +345,7 @@ Public Class UC_Cases
             SearchCaseForm = New frmSearchCases
             If (cboDashBoard_Case_Yers.SelectedValue > 0) Then
                 SearchCaseForm.enumSearchFromDash = Globals.SearchFromDashBoard.YearOnly
+                SearchCaseForm.intDBYear = cboDashBoard_Case_Yers.SelectedText
             Else
                 SearchCaseForm.enumSearchFromDash = Globals.SearchFromDashBoard.NoDash
             End If
@@ -500,19 +504,21 @@ Public Class UC_Cases
     Private Sub ManagePrevilige()
         Try
             ' Rights come from the first entry only. A 0 flag disables the button, and any other
-            ' value leaves the designer state. An empty list or a null flag throws, and the catch
-            ' skips the checks that follow.
-            If (GlobalCls.lstSecurityInfo(0).intSettingAccess.Value = 0) Then
+            ' value leaves the designer state. A null flag counts as 0, and an empty list throws,
+            ' so the catch disables all three buttons.
+            If (GlobalCls.lstSecurityInfo(0).intSettingAccess.GetValueOrDefault() = 0) Then
                 GIB_Cases_Setting.Enabled = False
             End If
-            If (GlobalCls.lstSecurityInfo(0).intCaseDelete.Value = 0) Then
+            If (GlobalCls.lstSecurityInfo(0).intCaseDelete.GetValueOrDefault() = 0) Then
                 btnDeleteMyCase.Enabled = False
             End If
-            If (GlobalCls.lstSecurityInfo(0).intCaseUnlink.Value = 0) Then
+            If (GlobalCls.lstSecurityInfo(0).intCaseUnlink.GetValueOrDefault() = 0) Then
                 btnUnlickCase.Enabled = False
             End If
         Catch ex As Exception
-
+            GIB_Cases_Setting.Enabled = False
+            btnDeleteMyCase.Enabled = False
+            btnUnlickCase.Enabled = False
         End Try
     End Sub
 End Class
