@@ -66,14 +66,21 @@ Public Class UC_Client
                     ' to even, so 62.5 shows as 62.
                     Dim oldMoneyReceived As Double? = lstDashBoard_Money(lastindex).dblTotal_CUM - (lstDashBoard_Money(lastindex).dblBalance_CUM)
                     BillsPercentage = oldMoneyReceived
-                    ' A total of zero makes the quotient infinite or NaN, and Convert.ToInt32
-                    ' throws. The outer Catch then exits before the last-ten panel is filled.
-                    CPBNot_In_Bills.Value = Convert.ToInt32(BillsPercentage / lstDashBoard_Money(lastindex).dblTotal_CUM * 100)
+                    ' A total of zero would make the quotient infinite or NaN, so the bar shows 0.
+                    If lstDashBoard_Money(lastindex).dblTotal_CUM = 0 Then
+                        CPBNot_In_Bills.Value = 0
+                    Else
+                        CPBNot_In_Bills.Value = Convert.ToInt32(BillsPercentage / lstDashBoard_Money(lastindex).dblTotal_CUM * 100)
+                    End If
                 ElseIf cboVoucherType.SelectedValue = 1 Then
                     ' The expense branch uses the same formula as the revenue branch.
                     Dim oldValue As Double? = lstDashBoard_Money(lastindex).dblTotal_CUM - (lstDashBoard_Money(lastindex).dblBalance_CUM)
                     BillsPercentage = oldValue
-                    CPBNot_In_Bills.Value = Convert.ToInt32(BillsPercentage / lstDashBoard_Money(lastindex).dblTotal_CUM * 100)
+                    If lstDashBoard_Money(lastindex).dblTotal_CUM = 0 Then
+                        CPBNot_In_Bills.Value = 0
+                    Else
+                        CPBNot_In_Bills.Value = Convert.ToInt32(BillsPercentage / lstDashBoard_Money(lastindex).dblTotal_CUM * 100)
+                    End If
 
                 End If
                 UC_LiveChart_V1_Pie_status.LC_LegendFilter = LiveCharts.LegendLocation.Right
@@ -88,9 +95,9 @@ Public Class UC_Client
                 ElseIf cboVoucherType.SelectedValue = 1 Then
                     vType = 1
                 End If
-                ' Index 0 is the all-years entry and index 1 is 1950. Both pass 0 as the year;
-                ' only higher indexes pass the selected year.
-                If cboDashBoard_Yers.SelectedIndex > 1 Then
+                ' Index 0 is the all-years entry and index 1 is 1950. Index 0 passes 0 as the year;
+                ' higher indexes pass the selected year.
+                If cboDashBoard_Yers.SelectedIndex > 0 Then
                     UC_LiveChart_V1_Pie_status.BindPie(lstDashBoard_Money, "Voucher status statics", cboDashBoard_Yers.SelectedValue, vType)
                 Else
                     UC_LiveChart_V1_Pie_status.BindPie(lstDashBoard_Money, "Voucher status statics", 0, vType)
@@ -361,6 +368,7 @@ Public Class UC_Client
                 GovProcSearchForm.enumSearchFromDash = Globals.SearchFromDashBoard.My_Works_Client
                 GovProcSearchForm.intPartyCode = ctrPartyName.intParticipantId
                 GovProcSearchForm.ShowDialog()
+                GovProcSearchForm.Dispose()
             End If
 
         Catch ex As Exception
@@ -394,9 +402,11 @@ Public Class UC_Client
                 objdata.strFullName = ctrPartyName.objCustomPaticipantData.strFullName
                 SearchCaseForm.objTheParty = objdata
                 SearchCaseForm.ShowDialog()
+                SearchCaseForm.Dispose()
 
             End If
         Catch ex As Exception
+            GlobalCls.IsOpenSearchCase = False
             Exit Sub
         End Try
     End Sub
