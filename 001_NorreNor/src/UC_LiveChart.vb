@@ -36,7 +36,7 @@ Public Class UC_LiveChart
                 ArrString.Add(strYear)
             Next
         End If
-        myChart.AxisX.Add(New Axis() With {.Title = xName, .Labels = ArrString.ToArray()})
+        If IsYearly <> 0 Then myChart.AxisX.Add(New Axis() With {.Title = xName, .Labels = ArrString.ToArray()})
         If IsY_Money = 1 Then
             myChart.AxisY.Add(New Axis() With {.Title = yName, .LabelFormatter = Function(value) CStr(ConvertMoney_By_Culture_XY(value))})
         Else
