@@ -304,6 +304,7 @@ Public Class UC_LiveChart_V1
                     name = MyList(i).intTheYear
                     x.Add(name)
                 Next
+                myChart.AxisX.Add(New Axis() With {.Title = xName, .Labels = x.ToArray()})
             End If
             ' Only 1 switches on money formatting; any other value shows plain numbers.
             If IsY_Money = 1 Then
@@ -346,8 +347,8 @@ Public Class UC_LiveChart_V1
             J = Me.LC_IgnoreFirstRow
             Dim xName As String = ""
             If IsYearly = Globals.YColumnType.Mounths Then
-                ' Month labels are fixed, so no list is passed.
-                Call generateXY(Nothing, IsYearly, "Month", Yname, myChart, IsYMoney)
+                ' Month labels are fixed; the list is passed for the balance party labels.
+                Call generateXY(MyList, IsYearly, "Month", Yname, myChart, IsYMoney)
             ElseIf IsYearly = Globals.YColumnType.Years Then
                 ' In yearly mode with no list, no axes are added.
                 If MyList IsNot Nothing Then
@@ -376,7 +377,7 @@ Public Class UC_LiveChart_V1
             Dim SeriesList As SerializableList(Of Common.SeriesData)
             SeriesList = creatListOfseries(MyseriesType)
             For i As Integer = 0 To SeriesList.Count - 1
-                Dim NoOfdata As Integer = 0
+                Dim NoOfdata As Double = 0
                 values = New List(Of Double)()
                 Dim t As Integer
                 ' With no list, every series gets a single zero point instead of one point per
@@ -396,11 +397,8 @@ Public Class UC_LiveChart_V1
                             If MyList(t).intTheYear Is Nothing Then Continue For
                         End If
 
-                        ' The lookup returns a String and NoOfdata is an Integer, so each value is
-                        ' converted twice. Money loses its fractions, and VB rounds half to even,
-                        ' so 2.5 plots as 2 and 3.5 as 4. A lookup that matches no branch gives 0.
-                        ' A value above Integer.MaxValue raises an overflow; the Catch swallows it
-                        ' and the chart keeps its previous series.
+                        ' The lookup returns a String, which is converted back to a Double. A
+                        ' lookup that matches no branch gives 0.
                         NoOfdata = Get_The_Data_By_SeriesType(SeriesList(i), MyList(t))
 
                         values.Add(NoOfdata)
@@ -881,7 +879,7 @@ Public Class UC_LiveChart_V1
     ''' <summary>
     ''' Picks the field for one series from one row, first by series type and then by column type. A
     ''' type or column with no branch returns Nothing, which becomes 0 when the caller stores it as
-    ''' an Integer.
+    ''' a Double.
     ''' </summary>
     Private Function Get_The_Data_By_SeriesType(objtSerie As Common.SeriesData, objdashboard As Common.DashBoardData_V2) As String
         If objtSerie.enSerieseNameTyp = Globals.SeriesType_V2.total_V2 Then
@@ -1039,8 +1037,10 @@ Public Class UC_LiveChart_V1
     Public Sub ResetGraph(myChart As LiveCharts.WinForms.CartesianChart)
 
         ' Same reset as ClearZoom, exposed so the owner can undo zoom.
-        myChart.AxisX(0).MinValue = Double.NaN
-        myChart.AxisX(0).MaxValue = Double.NaN
+        If myChart.AxisX.Count > 0 Then
+            myChart.AxisX(0).MinValue = Double.NaN
+            myChart.AxisX(0).MaxValue = Double.NaN
+        End If
         myChart.AxisY(0).MinValue = Double.NaN
         myChart.AxisY(0).MaxValue = Double.NaN
     End Sub
@@ -1220,6 +1220,7 @@ Public Class UC_LiveChart_V1
                     SearchMoney.ShowDialog(Me)
                 End If
             End If
+            SearchMoney.Dispose()
 
         End If
     End Sub
@@ -1237,6 +1238,7 @@ Public Class UC_LiveChart_V1
             frm.LC_IsYearlyDataFilter = Me.LC_YColumnFilter
             frm.strHeaderName = Me.lblTitle.Text
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
 
         End Try
