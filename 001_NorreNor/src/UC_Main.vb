@@ -86,7 +86,7 @@ Public Class UC_Main
       Dim lstDashBoard_GeneralTemp As SerializableList(Of DashBoardData_V2) = New SerializableList(Of DashBoardData_V2)()
 
       ' The last entry of the money list holds the running (CUM) totals for the year. If the list
-      ' is empty, the index throws and the empty Catch below leaves the cards half filled.
+      ' is empty, the index throws and the Catch below logs it and leaves the cards half filled.
       Expense_Progress.Maximum = lstDashBoard_Money(lstDashBoard_Money.Count - 1).dblTotal_Exp_CUM
       ' Maximum is set before Value so the value is measured against this period's total, not the
       ' previous one.
@@ -112,12 +112,12 @@ Public Class UC_Main
         lblPLValue.ForeColor = Color.DodgerBlue
       End If
 
-      ' These entries are indexed by today's month, not by intMonth. In March that is entry 2, so
-      ' the list must hold at least Now.Month entries.
-      Indicator_Home_Income.LoadIndicater(lstDashBoard_Money(Now.Month - 1).dblPrecintage_Diff, enmIsNegativeValueGood.No)
-      lblReceivedValue_mon.Text = ConvertMoney_By_Culture(lstDashBoard_Money(Now.Month - 1).dblReceived)
-      Indicator_Home_Outcome.LoadIndicater(lstDashBoard_Money(Now.Month - 1).dblPrecintage_Diff_Out, enmIsNegativeValueGood.Yes)
-      lblPaidValue_mon.Text = ConvertMoney_By_Culture(lstDashBoard_Money(Now.Month - 1).dblPaid)
+      ' These entries are indexed by the requested month, intMonth. In March that is entry 2, so
+      ' the list must hold at least intMonth entries.
+      Indicator_Home_Income.LoadIndicater(lstDashBoard_Money(intMonth - 1).dblPrecintage_Diff, enmIsNegativeValueGood.No)
+      lblReceivedValue_mon.Text = ConvertMoney_By_Culture(lstDashBoard_Money(intMonth - 1).dblReceived)
+      Indicator_Home_Outcome.LoadIndicater(lstDashBoard_Money(intMonth - 1).dblPrecintage_Diff_Out, enmIsNegativeValueGood.Yes)
+      lblPaidValue_mon.Text = ConvertMoney_By_Culture(lstDashBoard_Money(intMonth - 1).dblPaid)
 
 
       UC_LiveChart_V11.ShowSwitch = True
@@ -134,7 +134,7 @@ Public Class UC_Main
       UC_LiveChart_ExpBreakDown.BindPie(lstExpBreakdown, "Exp Breakdown", intYear, (Common.Globals.enmBreakdownType.SubJournals_Category))
 
     Catch ex As Exception
-
+      Common.ErrorHandlercls.WriteError(ex)
     End Try
   End Sub
 
