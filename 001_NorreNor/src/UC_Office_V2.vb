@@ -212,6 +212,7 @@ Public Class UC_Office_V2
             LoadFromMasterDash = False
         Catch ex As Exception
             LoadFromMasterDash = False
+            MessageShowCls.ShowError(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -234,6 +235,7 @@ Public Class UC_Office_V2
         ClearControls_From_Flow(FLP_Money_Invoices)
         ClearControls_From_Flow(FLP_Money_Summary)
         lbl_Money_Total.Text = Common.Globals.ConvertMoney_By_Culture(0)
+        lbl_Money_Total_Paid.Text = Common.Globals.ConvertMoney_By_Culture(0)
         lbl_Money_OutBill.Text = Common.Globals.ConvertMoney_By_Culture(0)
         CPBNot_In_Bills.Value = 0
         lbl_Old_Balance.Text = Common.Globals.ConvertMoney_By_Culture(0)
