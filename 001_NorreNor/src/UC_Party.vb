@@ -147,7 +147,8 @@ Public Class UC_Party
 
             LoadFromMasterDash = False
         Catch ex As Exception
-
+            LoadFromMasterDash = False
+            MessageShowCls.ShowError(ex.Message)
         End Try
 
     End Sub
@@ -161,12 +162,14 @@ Public Class UC_Party
         lbl_Party_Ofc_Lawyer.Text = 0
         lbl_Party_Ag_Lawyer.Text = 0
         lbl_Party_Supplier.Text = 0
+        lbl_Party_Experts.Text = 0
         CPB_P_Client.Value = 0
         CPB_P_emp.Value = 0
         CPB_P_ofc_lawyer.Value = 0
         CPB_P_Ag_lawyer.Value = 0
         CPB_P_Others.Value = 0
         CPB_P_Supplier.Value = 0
+        CPB_P_Experts.Value = 0
 
     End Sub
     ''' <summary>
