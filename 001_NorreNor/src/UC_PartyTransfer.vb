@@ -93,11 +93,11 @@ Public Class UC_PartyTransfer
             ' reach the stored originals.
             lstOrginalParentData = lstdataParent.objDeepClone()
             lstOrginalChild = lstInhirts.objDeepClone()
-            ' lstInheritsData is a separate clone from the list bound to dgvChild until the first
-            ' add or remove rebinds the grid.
+            ' lstInheritsData is a separate clone of the incoming list and is the list bound to
+            ' dgvChild.
             lstInheritsData = lstInhirts.objDeepClone()
             dgvParent.DataSource = lstdataParent
-            dgvChild.DataSource = lstInhirts
+            dgvChild.DataSource = lstInheritsData
         Catch ex As Exception
         End Try
     End Sub
@@ -190,7 +190,7 @@ Public Class UC_PartyTransfer
                     End If
                 Else
                     If partyrecord.intSelectedRow = True Then
-                        lstSelectedRows.Remove(partyrecord)
+                        lstSelectedRows.RemoveAll(Function(p) p Is partyrecord)
                     End If
                 End If
             End If
@@ -263,10 +263,10 @@ Public Class UC_PartyTransfer
     Private Sub btnRest_Click(sender As Object, e As EventArgs) Handles btnRest.Click
         Try
             dgvChild.DataSource = Nothing
-            dgvChild.DataSource = lstOrginalChild
-            dgvParent.DataSource = Nothing
-            dgvParent.DataSource = lstOrginalParentData
             lstInheritsData = lstOrginalChild.objDeepClone
+            dgvChild.DataSource = lstInheritsData
+            dgvParent.DataSource = Nothing
+            dgvParent.DataSource = lstOrginalParentData.objDeepClone
             lstSelectedRows.Clear()
             MessageShowCls.ShowStandard_Messeges(Dalvatra.SaveSucessfully, frmAlertSide.StatusEnum.Success)
         Catch ex As Exception
