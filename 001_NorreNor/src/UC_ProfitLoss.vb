@@ -156,10 +156,10 @@ Public Class UC_ProfitLoss
                 If intYear <= 0 Then
 
                     Dim chkDiffValueSummation As Double?
-                    ' In the all-years branch, netVal is taken from the first row, not the last.
+                    ' In the all-years branch, netVal is taken from the last row, as lblNet is.
                     ' It only sets lblNet's colour. For example, received 500 and paid 800 gives
                     ' -300, which shows Crimson.
-                    chkDiffValueSummation = lstDashBoard_Money(0).dblReceived_CUM - lstDashBoard_Money(0).dblPaid_CUM
+                    chkDiffValueSummation = lstDashBoard_Money(rows).dblReceived_CUM - lstDashBoard_Money(rows).dblPaid_CUM
 
                     netVal = chkDiffValueSummation
 
