@@ -38,10 +38,10 @@ Public Class UC_ShowMoneySummary
                 ' order.
                 Balance_Progress.Maximum = lstMoneySummary(0).dbl_Total_ALL_INV
 
-                Balance_Progress.Value = lstMoneySummary(0).dbl_Blnc_ALL_INV
+                Balance_Progress.Value = Math.Max(0, Math.Min(CInt(lstMoneySummary(0).dbl_Blnc_ALL_INV), Balance_Progress.Maximum))
 
                 Paid_Progress.Maximum = lstMoneySummary(0).dbl_Total_ALL_INV
-                Paid_Progress.Value = lstMoneySummary(0).dbl_All_Paid
+                Paid_Progress.Value = Math.Min(CInt(lstMoneySummary(0).dbl_All_Paid), Paid_Progress.Maximum)
 
                 lblNoofINV.Text = lstMoneySummary(0).int_Total_noof_INV
                 lblTotalValue.Text = Globals.ConvertMoney_By_Culture(lstMoneySummary(0).dbl_Total_ALL_INV)
@@ -80,6 +80,7 @@ Public Class UC_ShowMoneySummary
             VoucherSearchForm.intSelectedRelatedToID = intRelatedCode
             VoucherSearchForm.intSelectedRelatedToID_Category = intRelatedCategory
             VoucherSearchForm.ShowDialog()
+            VoucherSearchForm.Dispose()
             ' ShowDialog blocks, so this event is raised only after the dialog closes.
             RaiseEvent evShowSummaryClosed()
         End If
@@ -97,6 +98,7 @@ Public Class UC_ShowMoneySummary
             InvoiceForm.OpenFrom_UC_ShowSummary = True
             InvoiceForm.strDesc_RelatedName = strSendedRelatedDesc
             InvoiceForm.ShowDialog()
+            InvoiceForm.Dispose()
             RaiseEvent evShowSummaryClosed()
         End If
     End Sub
