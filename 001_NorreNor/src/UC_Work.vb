@@ -244,6 +244,7 @@ Public Class UC_Work
             GovProcSearchForm.intMyContractType = 1
             ' Modal, so the dashboard waits until the search closes.
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
