@@ -109,7 +109,12 @@ Public Class UtilCls
             If ReadHeader(ms) Then
                 ms.Position = 0
                 Dim zip As New System.IO.Compression.GZipStream(ms, IO.Compression.CompressionMode.Decompress)
-                zip.Read(buffer__3, 0, buffer__3.Length)
+                Dim intTotal As Integer = 0
+                Dim intRead As Integer = zip.Read(buffer__3, 0, buffer__3.Length)
+                While intRead > 0
+                    intTotal += intRead
+                    intRead = zip.Read(buffer__3, intTotal, buffer__3.Length - intTotal)
+                End While
                 Return buffer__3
             End If
         End If
@@ -597,7 +602,7 @@ Public Class GridUtilCls
             idgvgrid.CurrentCell = idgvgrid(iintColumnIndex, iintIndex)
             idgvgrid.Refresh()
         End If
-        idgvgrid.HorizontalScrollingOffset = iintScrollX - idgvgrid.HorizontalScrollingOffset
+        idgvgrid.HorizontalScrollingOffset = iintScrollX
         UtilCls.TogglePainting(idgvgrid, True)
     End Sub
 
