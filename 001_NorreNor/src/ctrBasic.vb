@@ -117,6 +117,7 @@ Public Class ctrBasic
         txtBaseName.Text = Me.lstBasicMoneyData.Item(dgvExecutionMethod.SelectedRows(0).Index).strBase
         txtBaseDesc.Text = Me.lstBasicMoneyData.Item(dgvExecutionMethod.SelectedRows(0).Index).strBaseDesc
         txtAmount.Text = Me.lstBasicMoneyData.Item(dgvExecutionMethod.SelectedRows(0).Index).dblBaseAmount
+        dtpBaseDate.value = Me.lstBasicMoneyData.Item(dgvExecutionMethod.SelectedRows(0).Index).dtmBaseDate
         dtpBaseReceiveDate.value = Me.lstBasicMoneyData.Item(dgvExecutionMethod.SelectedRows(0).Index).dtmBaseReceiveDate
         cboBasePaidType.SelectedIndex = Me.lstBasicMoneyData.Item(dgvExecutionMethod.SelectedRows(0).Index).intBasePaidType
         chkIsPaid.Checked = Me.lstBasicMoneyData.Item(dgvExecutionMethod.SelectedRows(0).Index).blnIsPaid
@@ -127,7 +128,7 @@ Public Class ctrBasic
         txtBaseDesc.Text = ""
         txtAmount.Text = 0
         dtpBaseDate.value = Date.Today
-        cboBasePaidType.SelectedValue = 0
+        cboBasePaidType.SelectedIndex = 0
         chkIsPaid.Checked = False
         dtpBaseReceiveDate.value = Date.Today
         dgvExecutionMethod.ClearSelection()
@@ -549,7 +550,7 @@ Public Class ctrBasic
         TotalNotPaid = 0
         ' Throws if txtOrginal holds non-numeric text; callers make sure it is not empty first.
         Dim dblOrginalBaseAmount As Double = Convert.ToDouble(txtOrginal.Text)
-        If Not Me.lstBasicMoneyData Is Nothing AndAlso Me.lstBasicMoneyData.Count > 0 Then
+        If Not Me.lstTempPaging Is Nothing AndAlso Me.lstTempPaging.Count > 0 Then
             For i As Integer = 0 To lstTempPaging.Count - 1
                 If lstTempPaging.Item(i).blnIsPaid = 1 Then
                     TotalPaid = TotalPaid + lstTempPaging.Item(i).dblBaseAmount
@@ -613,7 +614,7 @@ Public Class ctrBasic
                 ' is rejected with a message showing 300 as the most that can be added.
                 dblTotalSum = dblSum + dblCalcAmount
             Case Common.Globals.LookUpOperationEnm.Update
-                dblTotalSum = dblSum - dblCalcAmount
+                dblTotalSum = dblSum - Me.lstBasicMoneyData.Item(dgvExecutionMethod.SelectedRows(0).Index).dblBaseAmount + dblCalcAmount
         End Select
 
         Dim dblOriginal As Double = Convert.ToDouble(txtOrginal.Text)
