@@ -14,6 +14,7 @@ Public Class ctrButton
     End Enum
 
     Public Sub New()
+        InitializeComponent()
         Me.BackColor = Color.FromArgb(46, 72, 114)
         Me.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ForeColor = System.Drawing.Color.White
