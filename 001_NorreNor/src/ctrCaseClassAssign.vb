@@ -20,6 +20,7 @@ Public Class ctrCaseClassAssign
             ' Earlier lookup results are discarded, so each Bind replaces the available set rather
             ' than adding to it.
             lstTempPaging.Clear()
+            _intPageNo = Nothing
             Dim objCaseClassData As New CaseClassData
             For i As Integer = 0 To lstSendedCaseClassData.Count - 1
                 Dim objData As New CaseClassData
@@ -52,14 +53,14 @@ Public Class ctrCaseClassAssign
                 ' Only a single matching assigned record removes the subject; zero or duplicate
                 ' matches leave it listed.
                 If lstAssginedjudgesData.lstDefaultView("[intCaseClassCode = (" & lstBindedCaseClassData(i).intCaseClassCode.ToString & ") Asc]").Count = 1 Then
-                    lstCaseClassData.Remove(lstBindedCaseClassData(i))
+                    lstTempPaging.Remove(lstBindedCaseClassData(i))
                 End If
             Next
             For i As Integer = 0 To lstAssginedjudgesData.Count - 1
                 ' The main subject is marked by a suffix on its display name, and restoring
                 ' strOrginalCaseClassName takes the suffix off.
                 If lstAssginedjudgesData(i).intMainClass = 1 Then
-                    lstAssginedjudgesData(i).strCaseClassName = lstAssginedjudgesData(i).strCaseClassName & " - اساسي "
+                    lstAssginedjudgesData(i).strCaseClassName = lstAssginedjudgesData(i).strOrginalCaseClassName & " - اساسي "
                 End If
             Next
 
@@ -101,7 +102,7 @@ Public Class ctrCaseClassAssign
 
             FillGridPagingMethod()
         Catch ex As Exception
-
+            Common.ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
 
@@ -168,6 +169,7 @@ Public Class ctrCaseClassAssign
             For i As Integer = 0 To lstAssginedjudgesData.Count - 1
                 ' intMainClass must hold a value here, because .Value on an empty Long? throws.
                 If lstAssginedjudgesData(i).intMainClass.Value = 1 Then
+                    indexofCheif = i
                     Return True
                 End If
             Next
@@ -191,6 +193,7 @@ Public Class ctrCaseClassAssign
                         ojbC.intMainClass = 0
                         lstAssginedjudgesData.Add(ojbC)
                         lstCaseClassData.Remove(CType(lsbAllClasses.SelectedItem, CaseClassData))
+                        lstTempPaging.Remove(ojbC)
                         ' The snapshot is retaken after each add, so the add becomes part of the
                         ' baseline.
                         lstOrginalAssginedjudgesData = lstAssginedjudgesData.objDeepClone
@@ -205,7 +208,7 @@ Public Class ctrCaseClassAssign
             End If
 
         Catch ex As Exception
-
+            Common.ErrorHandlercls.WriteError(ex)
         End Try
 
     End Sub
@@ -231,7 +234,7 @@ Public Class ctrCaseClassAssign
 
             End If
         Catch ex As Exception
-
+            Common.ErrorHandlercls.WriteError(ex)
         End Try
 
     End Sub
@@ -397,8 +400,9 @@ Public Class ctrCaseClassAssign
 
     End Sub
     Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click
-        ' Stays on the current page at the last page; intPageCount must already be set, or .Value
-        ' throws.
+        ' Stays on the current page at the last page; does nothing until a lookup has set the
+        ' page values.
+        If Not intPageNo.HasValue OrElse Not intPageCount.HasValue Then Exit Sub
         If intPageNo.Value < 0 OrElse intPageNo.Value >= intPageCount.Value - 1 Then
             intPageNo = intPageNo.Value
         Else
@@ -409,6 +413,7 @@ Public Class ctrCaseClassAssign
 
 
     Private Sub btnPre_Click(sender As Object, e As EventArgs) Handles btnPre.Click
+        If Not intPageNo.HasValue Then Exit Sub
         If intPageNo.Value <> 0 Then
             intPageNo = intPageNo.Value - 1
             FillGridPagingMethod()
@@ -454,6 +459,7 @@ Public Class ctrCaseClassAssign
 
     Private Sub btnLast_Click(sender As Object, e As EventArgs) Handles btnLast.Click
 
+        If Not intPageCount.HasValue Then Exit Sub
         ' With a single page this is index 0.
         intPageNo = intPageCount.Value - 1
         FillGridPagingMethod()
