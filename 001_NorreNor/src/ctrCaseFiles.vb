@@ -3,7 +3,7 @@ Imports Common
 ''' <summary>
 ''' Two-tab control: folders on the first tab, documents of the selected folder on the second.
 ''' lstCaseFileData feeds the grid, and lstOrginalCaseFileData is restored on cancel.
-''' lstCaseFileData_To_Save holds pending entries for every folder, keyed by strFileName.
+''' lstCaseFileData_To_Save holds pending entries for every folder, keyed by strFileName and strFolderDesc.
 ''' </summary>
 Public Class ctrCaseFiles
 #Region "Members"
@@ -142,6 +142,7 @@ Public Class ctrCaseFiles
             ' Keeps only the designed strFileName column.
             dgvExecutionMethod.AutoGenerateColumns = False
             dgvExecutionMethod.DataSource = New SortableBindingList(Of CaseFileData)(lstCaseFileData)
+            lstOrginalCaseFileData = lstCaseFileData.objDeepClone
             GridUtilCls.SortGrid(dgvExecutionMethod, objColumn, objSortOrder)
             objOldObject = objSelectedObject
 
@@ -181,6 +182,7 @@ Public Class ctrCaseFiles
                 objExecutionMethodData.strFolderDesc = lblFolderName.Text
 
             Case Globals.LookUpOperationEnm.Update
+                objExecutionMethodData = lstCaseFileData(dgvExecutionMethod.SelectedRows(0).Index).objClone()
                 objExecutionMethodData.strOpr = "Update"
                 objExecutionMethodData.strFileName = txtNoteType.Text
                 objExecutionMethodData.strFileDesc = txtNote.Text
@@ -336,7 +338,8 @@ Public Class ctrCaseFiles
 
             FillDataObject(Globals.LookUpOperationEnm.Update)
 
-            If lstCaseFileData(Me.dgvExecutionMethod.CurrentRow.Index).blnCompareTwoObjects(objExecutionMethodData) Then
+            ' The comparison reads only the name and the path, so a changed description counts too.
+            If lstCaseFileData(Me.dgvExecutionMethod.CurrentRow.Index).blnCompareTwoObjects(objExecutionMethodData) AndAlso lstCaseFileData(Me.dgvExecutionMethod.CurrentRow.Index).strFileDesc = objExecutionMethodData.strFileDesc Then
                 EnableDisableUpdateDelete(False)
                 EnableDisableFormObjects(True)
                 ClearForm()
@@ -345,15 +348,16 @@ Public Class ctrCaseFiles
             CtrSaveCancle1.blnShowAsynchronousImage(True)
 
             ' The updated object is appended, so the edited entry moves to the end of the list.
+            Dim objOldData As CaseFileData = lstCaseFileData(Me.dgvExecutionMethod.CurrentRow.Index)
             For Index = 0 To lstCaseFileData.Count - 1
-                If lstCaseFileData(Index).strFileName = objExecutionMethodData.strFileName Then
+                If lstCaseFileData(Index).strFileName = objOldData.strFileName Then
                     lstCaseFileData.RemoveAt(Index)
                     Exit For
                 End If
             Next
 
             lstCaseFileData.Add(objExecutionMethodData)
-            FilesListManagement("Delete", lstCaseFileData(Me.dgvExecutionMethod.CurrentRow.Index), objExecutionMethodData)
+            FilesListManagement("Update", objOldData, objExecutionMethodData)
 
             Me.Refresh()
             AfterUpdateComplete()
@@ -414,7 +418,7 @@ Public Class ctrCaseFiles
 
             If lblFolderName.Text.Trim = "" Then
                 MessageShowCls.ShowInfo(Dalvatra.RequiredField_Folder)
-                TabPage1.Show()
+                TabControl1.SelectedTab = TabPage1
                 Return False
             End If
 
@@ -543,6 +547,7 @@ Public Class ctrCaseFiles
             If lstCaseFileData IsNot Nothing Then
                 lstCaseFileData.Clear()
                 lstCaseFileData = lstOrginalCaseFileData.objDeepClone
+                FillExecutionMethod(lstCaseFileData)
             End If
 
         End If
@@ -843,7 +848,7 @@ Public Class ctrCaseFiles
     End Sub
 
     ''' <summary>
-    ''' Pending changes are matched by strFileName, and only the first match is touched. Update
+    ''' Pending changes are matched by strFileName and strFolderDesc, and only the first match is touched. Update
     ''' removes the match for objCase and appends objCaseToUpdate, while Delete only removes.
     ''' objCaseToUpdate is read only for Update, and any other opr string does nothing.
     ''' </summary>
@@ -853,7 +858,7 @@ Public Class ctrCaseFiles
         ElseIf opr = "Update" Then
 
             For Index = 0 To lstCaseFileData_To_Save.Count - 1
-                If lstCaseFileData_To_Save(Index).strFileName = objCase.strFileName Then
+                If lstCaseFileData_To_Save(Index).strFileName = objCase.strFileName AndAlso lstCaseFileData_To_Save(Index).strFolderDesc = objCase.strFolderDesc Then
                     lstCaseFileData_To_Save.RemoveAt(Index)
                     Exit For
                 End If
@@ -863,7 +868,7 @@ Public Class ctrCaseFiles
 
         ElseIf opr = "Delete" Then
             For index = 0 To lstCaseFileData_To_Save.Count - 1
-                If lstCaseFileData_To_Save(index).strFileName = objCase.strFileName Then
+                If lstCaseFileData_To_Save(index).strFileName = objCase.strFileName AndAlso lstCaseFileData_To_Save(index).strFolderDesc = objCase.strFolderDesc Then
                     lstCaseFileData_To_Save.RemoveAt(index)
                     Exit For
                 End If
