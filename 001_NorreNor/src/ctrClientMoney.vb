@@ -116,7 +116,7 @@ Public Class ctrClientMoney
         Me.txtExpDesc.text = ""
         Me.txtAmount.text = 0
         Me.dtpExpDate.value = Date.Today
-        Me.cboExpPaidType.SelectedValue = 0
+        Me.cboExpPaidType.SelectedIndex = 0
         Me.chkIsPaid.Checked = False
         dgvExecutionMethod.ClearSelection()
         dgvExecutionMethod.CurrentCell = Nothing
@@ -191,7 +191,7 @@ Public Class ctrClientMoney
                     objExecutionMethodData.blnIsPaid = 0
                 End If
                 objExecutionMethodData.dblCMDAmount = System.Convert.ToDouble(Me.txtAmount.text)
-                objExecutionMethodData.intCreatedBy = lstLoginInfo(0).intUserCode
+                objExecutionMethodData.intCreatedBy = lstClientMoneyData(dgvExecutionMethod.SelectedRows(0).Index).intCreatedBy
                 objExecutionMethodData.intLastUpdatedBy = lstLoginInfo(0).intUserCode
                 ' Update keeps the selected entry's stored last-update date, while Add stamps the
                 ' current time.
@@ -228,6 +228,7 @@ Public Class ctrClientMoney
         objExecutionMethodData = New ClientMoneyData
         Try
             FillDataObject(Globals.LookUpOperationEnm.Update)
+            If validateAllControls() = False Then Exit Sub
             Me.CtrSaveCancle1.blnShowAsynchronousImage(True, False)
             ' The edited entry is removed by the current row's index and the new object is
             ' appended. An updated entry therefore moves to the end of the list.
@@ -276,7 +277,7 @@ Public Class ctrClientMoney
     Private Function validateAllControls() As Boolean
         Try
             ' This compares objExecutionMethodData, so it must already hold the new values.
-            If blnCheckIfExecutionMethodExist() Then
+            If objEnumSelectedOperation = Globals.LookUpOperationEnm.Add AndAlso blnCheckIfExecutionMethodExist() Then
                 MessageShowCls.ShowInfo(Dalvatra.Exists)
                 txtExpName.Focus()
                 Return False
@@ -531,6 +532,12 @@ Public Class ctrClientMoney
             txtOrginal.Text = 0
 
         End If
+        Dim dblCheck As Double
+        If Not Double.TryParse(txtAmount.Text, dblCheck) OrElse Not Double.TryParse(txtOrginal.Text, dblCheck) Then
+            MessageShowCls.ShowInfo(Dalvatra.RequiredField)
+            txtAmount.Focus()
+            Return False
+        End If
         Dim RemNotPaid As Double = TotalNotPaid + TotalPaid
         Dim amount As Double = System.Convert.ToDouble(txtAmount.Text)
         Select Case objEnumSelectedOperation
@@ -539,10 +546,12 @@ Public Class ctrClientMoney
         End Select
 
         ' The case amount may not be below paid plus remain. On rejection the amount stored on the
-        ' first entry is put back and nothing is saved.
+        ' first entry, if there is one, is put back and nothing is saved.
         If System.Convert.ToDouble(txtOrginal.Text) < TotalPaid + System.Convert.ToDouble(txtExpRemain.Text) Then
             MessageShowCls.ShowInfo("المبلغ المطلوب اقل من مجموع الدفعات, سو يتم ارجاع المبلغ الاصلي إن وجد")
-            txtOrginal.Text = lstClientMoneyData(0).dblCMDOrginal
+            If lstClientMoneyData.Count > 0 Then
+                txtOrginal.Text = lstClientMoneyData(0).dblCMDOrginal
+            End If
             txtOrginal.Focus()
             Return False
         Else
