@@ -54,6 +54,10 @@ Public Class ctrComboBox
 
             ElseIf LookupType = LookupEnum.AlertContactCategory Then
 
+                DisplayMember = "strLookupText"
+                ValueMember = "intLookupId"
+                DataSource = lstLookupData
+
             Else
 
                 DisplayMember = "strLookupText" 'Default Values
@@ -900,7 +904,7 @@ Public Class ctrComboBox
 
         Catch ex As Exception
 
-            Return ex.Message
+            Return False
 
         End Try
 
@@ -934,7 +938,7 @@ Public Class ctrComboBox
             Dim objLookups As New Common.LookupData
             objLookups.strLookupText = "----"
             objLookups.intLookupId = Nothing
-            lstLookupData.Insert(0, objLookups)
+            lstData.Add(objLookups)
 
         End If
         ' Each item is read through its properties by name, so the source can be any type that has
@@ -1195,7 +1199,7 @@ Public Class ctrComboBox
             ' -1 picks the first row, which is the placeholder when one was added, instead of
             ' searching for -1. Nothing is ignored, and so is any value before a DataSource is
             ' bound.
-            If (value = -1) Then
+            If IsNumeric(value) AndAlso (value = -1) Then
                 If cboLookupData.DataSource IsNot Nothing Then
 
                     cboLookupData.SelectedIndex = 0
