@@ -239,7 +239,9 @@ Partial Public Class ctrDateTime
             ' call graphics class here and pass wParam
             Dim g As Graphics = Graphics.FromHdc(m.WParam)
             ' fill rectangle and fix background color
-            g.FillRectangle(New SolidBrush(BackColor), Me.ClientRectangle)
+            Using br As New SolidBrush(BackColor)
+                g.FillRectangle(br, Me.ClientRectangle)
+            End Using
             g.Dispose()
             Return
         End If
