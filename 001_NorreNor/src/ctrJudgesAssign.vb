@@ -188,8 +188,10 @@ Public Class ctrJudgesAssign
     Private Function checkJudgeChief(ByRef indexofCheif As Integer) As Boolean
         If Not lstAssginedjudgesData Is Nothing Then
             For lstCouter As Integer = 0 To lstAssginedjudgesData.Count - 1
-                ' Each entry needs a value in intJudgeChief. The parameter is never written.
-                If lstAssginedjudgesData(lstCouter).intJudgeChief.Value = 1 Then
+                ' An entry with no value in intJudgeChief counts as not chief. The parameter
+                ' receives the chief's index.
+                If lstAssginedjudgesData(lstCouter).intJudgeChief.GetValueOrDefault() = 1 Then
+                    indexofCheif = lstCouter
                     Return True
                     Exit Function
                 End If
@@ -242,6 +244,10 @@ Public Class ctrJudgesAssign
                     Else
                         lstAssginedjudgesData = New SerializableList(Of JudgeData)
                         lstAssginedjudgesData.TrackChanges()
+                        Dim objJudge As JudgeData = CType(lsbAlljudges.SelectedItem, JudgeData)
+                        objJudge.intJudgeChief = 0
+                        lstAssginedjudgesData.Add(objJudge)
+                        lstJudgeData.Remove(objJudge)
                     End If
                     FillJudges()
                     FillAssignedJudges()
@@ -275,6 +281,12 @@ Public Class ctrJudgesAssign
         Try
             If lsbAssignedJudges.SelectedIndex <> -1 Then
                 objEnumSelectedOperation = Globals.LookUpOperationEnm.DELETE
+                Dim objRemoved As JudgeData = CType(lsbAssignedJudges.SelectedItem, JudgeData)
+                If objRemoved.intJudgeChief.GetValueOrDefault() = 1 Then
+                    objRemoved.intJudgeChief = 0
+                    ChiefIndex = -1
+                    RaiseEvent evChiefSelected("")
+                End If
                 lstJudgeData.Add(CType(lsbAssignedJudges.SelectedItem, JudgeData))
                 FillJudges()
                 ' The list box index is used on lstAssginedjudgesData, which holds only while the
@@ -336,10 +348,10 @@ Public Class ctrJudgesAssign
                     End If
                 Else
                     If ChiefIndex <> lsbAssignedJudges.SelectedIndex AndAlso lsbAssignedJudges.SelectedIndex > -1 Then
-                        ChiefIndex = lsbAssignedJudges.SelectedIndex
                         MessageShowCls.ShowInfo(lstAssginedjudgesData.Item(ChiefIndex).strFullName + " " + Dalvatra.ChiefExists)
-                        ' Unchecking here raises CheckedChanged again while the operation is still
-                        ' UPDATE, so the unchecked branch runs for the selected judge.
+                        ' The operation is set to DELETE first, so the CheckedChanged raised by
+                        ' unchecking here does not run the unchecked branch.
+                        objEnumSelectedOperation = Globals.LookUpOperationEnm.DELETE
                         chkPanelchief.Checked = False
 
                         Exit Sub
