@@ -13,9 +13,10 @@ Public Class ctrLastTemPayements
     Public Sub FillControlData()
         Try
 
-            lblDate.Text = objDBData.dtmPayDate.Value.ToShortDateString
+            ' A missing date or amount shows "---", so the rest of the card is still filled.
+            lblDate.Text = If(objDBData.dtmPayDate.HasValue, objDBData.dtmPayDate.Value.ToShortDateString, "---")
             lblinvType.Text = objDBData.intVoucherType.Value
-            lblValue.Text = Globals.ConvertMoney_By_Culture(objDBData.dblAmount.Value)
+            lblValue.Text = If(objDBData.dblAmount.HasValue, Globals.ConvertMoney_By_Culture(objDBData.dblAmount.Value), "---")
             lblPartyName.Text = objDBData.strPartyName
             btnMsgType.Tag = objDBData.strVoucherNo
             lblName.Text = objDBData.strRelated_Name
@@ -45,6 +46,7 @@ Public Class ctrLastTemPayements
                 ReceiveForm.strSendVoucherNo = btnMsgType.Tag
                 ReceiveForm.intInvoiceType = 2
                 ReceiveForm.ShowDialog()
+                ReceiveForm.Dispose()
             End If
         ElseIf lblinvType.Text = 6 Then
             If Not GlobalCls.IsOpenPayments Then
@@ -54,6 +56,7 @@ Public Class ctrLastTemPayements
                 ReceiveForm.strSendVoucherNo = btnMsgType.Tag
                 ReceiveForm.intInvoiceType = 6
                 ReceiveForm.ShowDialog()
+                ReceiveForm.Dispose()
             End If
         ElseIf lblinvType.Text = 1 Then
             If Not GlobalCls.IsOpenPayments Then
@@ -63,6 +66,7 @@ Public Class ctrLastTemPayements
                 ReceiveForm.strSendVoucherNo = btnMsgType.Tag
                 ReceiveForm.intInvoiceType = 1
                 ReceiveForm.ShowDialog()
+                ReceiveForm.Dispose()
             End If
         End If
 
