@@ -104,9 +104,9 @@ Partial Public Class ctrOfficeExpens
 
     Private Sub AfterDeleteComplete()
         If lstOfficeExpensData IsNot Nothing Then
-            If lstOfficeExpensData.Count = 0 Then
-                ' When the delete leaves the current page empty, the page index steps back one so
-                ' the refill shows the previous page.
+            If lstOfficeExpensData.Count = 0 AndAlso intPageNo.Value > 0 Then
+                ' When the delete leaves a page after the first empty, the page index steps back
+                ' one so the refill shows the previous page.
                 intPageNo = intPageNo.Value - 1
             End If
         End If
