@@ -8,7 +8,7 @@ Public Class ctrOfficeLastTen
             lblDate.Text = objDBData.dtmExpDate.Value.ToShortDateString()
             lblName.Text = objDBData.strExp
             lblValue.Text = Globals.ConvertMoney_By_Culture(objDBData.dblExpAmount)
-            lblPaidDate.Text = objDBData.dtmExpReceiveDate.Value.ToShortDateString()
+            lblPaidDate.Text = If(objDBData.dtmExpReceiveDate.HasValue, objDBData.dtmExpReceiveDate.Value.ToShortDateString(), "---")
 
             'Cash = 0, Cheque = 1
             If objDBData.intExpPaidType = 0 Then
