@@ -39,7 +39,7 @@ Public Class ctrOffice_Summary
                 End If
                 Me.PBNotPaid.BackColor = Color.Gold
                 Me.lblCount.Text = Me.objDBData.intTotal_No_Of_Items
-                Me.lblValue.Text = Me.objDBData.dblTotal
+                Me.lblValue.Text = Common.Globals.ConvertMoney_By_Culture(Me.objDBData.dblTotal)
 
             Else 'year or month data
                 Me.tblTotal.Visible = False
@@ -59,7 +59,7 @@ Public Class ctrOffice_Summary
                 Me.lblYear.Text = Me.objDBData.intTheYear
                 Me.lblCount.Text = Me.objDBData.intTotal_No_Of_Items
                 Me.lblValue.Text = Common.Globals.ConvertMoney_By_Culture(Me.objDBData.dblTotal)
-                Me.IndicatorUpDown1.LoadIndicater(Me.objDBData.dblPrecintage_Diff, Globals.enmIsNegativeValueGood.Yes, Globals.enmIsYealyData.Monthly, Globals.enmIsPlannedData.Yes)
+                Me.IndicatorUpDown1.LoadIndicater(Me.objDBData.dblPrecintage_Diff, Globals.enmIsNegativeValueGood.Yes, Me.Isyearly, Globals.enmIsPlannedData.Yes)
 
             End If
         Catch ex As Exception
