@@ -471,7 +471,11 @@ Public Class ctrOpenReport
     Private Sub setScreenOpenerLogicalName(ByVal iLookupEnum As LookupEnum)
         If iLookupEnum <> LookupEnum.NONE Then
 
-            ' A new dialog is built on every open, and it replaces whatever ReporForm held before.
+            ' A new dialog is built on every open, and it replaces whatever ReporForm held before,
+            ' which is released first.
+            If ReporForm IsNot Nothing Then
+                ReporForm.Dispose()
+            End If
             ReporForm = New frmReportManager
             ReporForm.lstBaseData = lstBaseData
             ReporForm.lstClassData = lstClassData
