@@ -59,10 +59,10 @@ Public Class ctrPanelAssign
 
 
             If lstAppearanceJudgeData_Saved Is Nothing Then
-                lstAppearanceData_Remain = lstAppearanceData_All_only_Active
+                lstAppearanceData_Remain = lstAppearanceData_All_only_Active.objDeepClone
                 lstAppearanceData_Saved = New SerializableList(Of AppearanceData)
             ElseIf lstAppearanceJudgeData_Saved.Count = 0 Then
-                lstAppearanceData_Remain = lstAppearanceData_All_only_Active
+                lstAppearanceData_Remain = lstAppearanceData_All_only_Active.objDeepClone
                 lstAppearanceData_Saved = New SerializableList(Of AppearanceData)
             Else
                 ' Only the first saved row's intAppearanceCode is read: every saved row is taken
@@ -276,6 +276,7 @@ Public Class ctrPanelAssign
             ' The saved list is emptied even if it held more than one entry, which keeps the
             ' one-panel rule.
             lstAppearanceData_Saved.Clear()
+            lstAppearanceJudgeData_Saved = New SerializableList(Of AppearanceJudgesData)
         Catch ex As Exception
         End Try
     End Sub
@@ -334,7 +335,7 @@ Public Class ctrPanelAssign
 
         ' Grid row indexes are used as indexes into lstJudgeAssignedData and lstSendedJudgeData,
         ' so rows must be in the order those lists were built.
-        If dgvExecutionMethod.Rows.Count > 0 Then
+        If dgvExecutionMethod.Rows.Count > 0 AndAlso dgvExecutionMethod.SelectedRows.Count > 0 Then
             Dim RowIndex = 0
             For i As Integer = 0 To dgvExecutionMethod.Rows.Count - 1
                 dgvExecutionMethod.Rows(i).DefaultCellStyle.BackColor = Color.White
@@ -451,8 +452,13 @@ Public Class ctrPanelAssign
                 GridUtilCls.SortGrid(dgvExecutionMethod, dgvExecutionMethod.Columns(e.ColumnIndex), newSortOrder)
 
 
-                If objOldSelectJudgeData IsNot Nothing AndAlso lstSendedJudgeData.IndexOf(objOldSelectJudgeData) > -1 Then
-                    GridUtilCls.SelectForDisplay(dgvExecutionMethod, lstSendedJudgeData.IndexOf(objOldSelectJudgeData), True)
+                Dim intNewRowIndex As Integer = -1
+                For Each row As DataGridViewRow In dgvExecutionMethod.Rows
+                    If objOldSelectJudgeData IsNot Nothing AndAlso row.DataBoundItem Is objOldSelectJudgeData Then intNewRowIndex = row.Index
+                Next
+
+                If objOldSelectJudgeData IsNot Nothing AndAlso intNewRowIndex > -1 Then
+                    GridUtilCls.SelectForDisplay(dgvExecutionMethod, intNewRowIndex, True)
                 Else
                     dgvExecutionMethod.ClearSelection()
                 End If
