@@ -53,7 +53,7 @@ Public Class ctrRowCounter
                 Else
                     ' Rows.Count includes the new-row placeholder when the grid allows adding
                     ' rows.
-                    lblCounter.Text = CountableGrid.Rows.Count
+                    lblCounter.Text = If(CountableGrid.NewRowIndex >= 0, CountableGrid.Rows.Count - 1, CountableGrid.Rows.Count)
                 End If
 
             End If
