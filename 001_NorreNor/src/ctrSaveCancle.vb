@@ -75,12 +75,14 @@ Public Class ctrSaveCancle
         Else
 
             ' The hide branch expects an earlier call with True, and it also shows the
-            ' save-success message.
+            ' save-success message unless the search flag is set.
             Controls.Remove(objctrProgressImage)
             objctrProgressImage.Dispose()
             objctrProgressImage = Nothing
             Me.btnSave.Visible = True
-            MessageShowCls.ShowStandard_Messeges(Dalvatra.SaveSucessfully, frmAlertSide.StatusEnum.Success)
+            If Not iblnIsSearch Then
+                MessageShowCls.ShowStandard_Messeges(Dalvatra.SaveSucessfully, frmAlertSide.StatusEnum.Success)
+            End If
             Me.Refresh()
         End If
     End Sub
@@ -155,11 +157,11 @@ Public Class ctrSaveCancle
 
         Dim objTips As TipsAdsData = New TipsAdsData()
 
-        ' When the log already holds 10 entries, the entry at index 9 is dropped and this call
-        ' adds nothing, so the next call adds an entry with code 10.
+        ' When the log already holds 10 entries, the oldest entry (index 0) is dropped and this
+        ' call adds an entry with code 10.
         If GlobalCls.LstLogStatusData.Count = 10 Then
-            GlobalCls.LstLogStatusData.RemoveAt(9)
-            Return
+            GlobalCls.LstLogStatusData.RemoveAt(0)
+            objTips.intTACode = GlobalCls.LstLogStatusData.Count + 1
         Else
             ' Codes follow list position: with 3 entries, the new one gets code 4.
             objTips.intTACode = GlobalCls.LstLogStatusData.Count + 1
