@@ -383,9 +383,9 @@ Public Class ctrScreenOpener
                 End If
             Case LookupEnum.Users
                 If GlobalCls.IsOpenParticipant = False Then
-                    ' This branch checks IsOpenParticipant but sets IsOpenAppearance, so the
-                    ' Participant guard stays clear here.
-                    GlobalCls.IsOpenAppearance = True
+                    ' This branch checks and sets IsOpenParticipant, the same guard as the
+                    ' Participant lookup.
+                    GlobalCls.IsOpenParticipant = True
                     ParticipantForm = New frmParticipants
                     ParticipantForm.BlnIsLookUp = True
                     ParticipantForm.ShowDialog(Me)
@@ -423,7 +423,7 @@ Public Class ctrScreenOpener
                     SearchContract_Popup.BlnIsLookUp = True
                     SearchContract_Popup.ShowDialog(Me)
                     MyObjData = SearchContract_Popup.objSelectedBaseData
-                Else : Common.GlobalCls.IsFormOpend(frmSearchCases)
+                Else : Common.GlobalCls.IsFormOpend(frmSearchContracts_Popup)
                 End If
             Case LookupEnum.CaseSearchPopup
                 If GlobalCls.IsOpenSearchCase_Popup = False Then
