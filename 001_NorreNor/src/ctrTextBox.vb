@@ -43,7 +43,7 @@ Public Class ctrTextBox
 
 #Region "For Tree View"
     Public Shadows Function Focus() As Boolean Implements IntValidatable.Focus
-        MyBase.Focus()
+        Return MyBase.Focus()
     End Function
 #End Region
 
@@ -153,7 +153,7 @@ Public Class ctrTextBox
                         End If
                     Else
                         'only end range is provided
-                        If CInt(Me.Text) <= dblRangeEnd.Value Then
+                        If Not dblRangeEnd.HasValue OrElse CInt(Me.Text) <= dblRangeEnd.Value Then
                             Return ""
 
                         Else
@@ -187,6 +187,11 @@ Public Class ctrTextBox
                             Else
                                 Return "MoneyFieldWithLowerRange"
                             End If
+                        End If
+                    Else
+                        'only end range is provided
+                        If dblRangeEnd.HasValue AndAlso Me.Text <> "" AndAlso Convert.ToDecimal(Me.Text) > dblRangeEnd.Value Then
+                            Return "MoneyFieldWithUpperRange"
                         End If
                     End If
                 Else
@@ -562,9 +567,9 @@ Public Class ctrTextBox
 
             Case CustomRegularExpressions.RegExTypesEnm.Text
                 If blnInputParmeter Then
-                    ' AscW reads only the first character of the whole text, so ";ab" is reverted
-                    ' while "a;b" is kept.
-                    If AscW(Me.Text) = AscW(";") Or AscW(Me.Text) = AscW("%") Or AscW(Me.Text) = AscW("#") Or AscW(Me.Text) = AscW("$") Or AscW(Me.Text) = AscW("*") Or AscW(Me.Text) = AscW("@") Or AscW(Me.Text) = AscW("?") Or AscW(Me.Text) = AscW("|") Then
+                    ' Any of these characters anywhere in the text reverts it, so both ";ab"
+                    ' and "a;b" are reverted.
+                    If Me.Text.IndexOfAny(";%#$*@?|".ToCharArray()) >= 0 Then
                         Me.Text = strBeforePasteText
                     End If
 
@@ -584,9 +589,11 @@ Public Class ctrTextBox
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         ' The base handler runs first so that Me.Text already holds the pasted or undone result
         ' when it is checked or recorded below.
+        Dim strSnapshot As String = strBeforePasteText
         MyBase.WndProc(m)
         Select Case m.Msg
             Case WM_PASTE 'paste by right mouse button and undo by CTRL Z *************
+                strBeforePasteText = strSnapshot
                 CheckPasted()
             Case WM_UNDO   '***************
                 ' After an undo, the restored text becomes the new baseline.
