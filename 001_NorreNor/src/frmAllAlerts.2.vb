@@ -366,16 +366,16 @@ Partial Public Class frmAllAlerts
             Next
             MultiSelectionComboBox1.DisplayMember = "strLookupText"
             MultiSelectionComboBox1.ValueMember = "intLookupId"
+            HandleAttendanceToList()
             ' Reassigning the same list instance would not count as a change, so the source is
             ' cleared first to make the box pick up entries appended above.
             MultiSelectionComboBox1.DataSource = Nothing
-            ' Both calls drop every current selection, so attendees picked before this method runs
-            ' are no longer selected when HandleAttendanceToList reads the box.
+            ' Both calls drop every current selection, so HandleAttendanceToList reads the box
+            ' before they run.
             MultiSelectionComboBox1.UnSelectAll()
             MultiSelectionComboBox1.SelectedItems.Clear()
             MultiSelectionComboBox1.DataSource = lstLookupData_ALL
 
-            HandleAttendanceToList()
         Catch ex As Exception
         End Try
     End Sub
@@ -401,14 +401,14 @@ Partial Public Class frmAllAlerts
             Dim objClass As AlertPartyData
             For index = 0 To MultiSelectionComboBox1.SelectedItems.Count - 1
                 objClass = New AlertPartyData
-                Dim selectedItems As DataRowView = CType(MultiSelectionComboBox1.SelectedItems.Item(index), DataRowView)
-                ' Columns are read by position: 1 is the party code, 4 the user code and 10 the
-                ' email. Changing the column order of the bound rows shifts these values. Each
-                ' code goes through Double before Long, so a cell holding 42 becomes 42.0 and then
-                ' 42.
-                objClass.intPartyCode = CType(CDbl(selectedItems.Row.ItemArray(1)), Long?)
-                objClass.intUserCode = CType(CDbl(selectedItems.Row.ItemArray(4)), Long?)
-                objClass.strPartyEmail = selectedItems.Row.ItemArray(10)
+                Dim selectedItems As LookupData = CType(MultiSelectionComboBox1.SelectedItems.Item(index), LookupData)
+                ' The lookup id is the party code (a user's entry has his user code as its id, and
+                ' no party code), intUserCode the user code and the extra value the email. Each
+                ' code goes through Double before Long, so a value of 42 becomes 42.0 and then 42.
+                objClass.intPartyCode = If(Object.Equals(selectedItems.intLookupId, selectedItems.intUserCode), Nothing, CType(CDbl(selectedItems.intLookupId), Long?))
+                objClass.strPartyName = selectedItems.strLookupText
+                objClass.intUserCode = CType(CDbl(selectedItems.intUserCode), Long?)
+                objClass.strPartyEmail = selectedItems.objLookupExtraValue
                 lstAlertPartyData.Add(objClass)
             Next
 
