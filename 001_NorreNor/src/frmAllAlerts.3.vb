@@ -105,7 +105,7 @@ Partial Public Class frmAllAlerts
         GetAlert_Party()
 
         If objCalenderData.intTEMType = 1 Then
-        ElseIf objCalenderData.intTEMCode = 2 Then
+        ElseIf objCalenderData.intTEMType = 2 Then
         ElseIf objCalenderData.intTEMType = 3 Then
         Else
             If objCalenderData.intTEMType = 7 Then
@@ -375,6 +375,7 @@ Partial Public Class frmAllAlerts
             frmEmailForm.lstPartyToSend = lstAlertPartyData
             frmEmailForm.SendedobjLookupData = lstLookupData_ALL
             frmEmailForm.ShowDialog()
+            frmEmailForm.Dispose()
         End If
 
     End Sub
@@ -383,14 +384,15 @@ Partial Public Class frmAllAlerts
         Try
             Dim objGoogle As New ClsGoogle
             If cboUserID.SelectedValue = 0 Then
-                objGoogle.InserGoogleEvent(enumAlertCatType.General, objCalenderData)
+                If Not objGoogle.InserGoogleEvent(enumAlertCatType.General, objCalenderData) Then MessageShowCls.ShowError(Dalvatra.ErrorMsg)
             Else
-                objGoogle.InserGoogleEvent(enumAlertCatType.General, objCalenderData)
+                If Not objGoogle.InserGoogleEvent(enumAlertCatType.General, objCalenderData) Then MessageShowCls.ShowError(Dalvatra.ErrorMsg)
 
 
             End If
 
         Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
         End Try
 
     End Sub
