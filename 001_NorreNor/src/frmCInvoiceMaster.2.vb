@@ -273,6 +273,7 @@ Partial Public Class frmCInvoiceMaster
                 chkIsPaid.BackColor = Color.Coral
             End If
             CtrOpenReport1.Enabled = False
+            dgvExecutionMethod.DataSource = Nothing
             dgvExecutionMethod.Rows.Clear()
             If lstTempPaging IsNot Nothing Then
                 lstTempPaging.Clear()
@@ -287,7 +288,7 @@ Partial Public Class frmCInvoiceMaster
     Private Sub dgvExecutionMethod_CellMouseDoubleClick_1(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvExecutionMethod.CellMouseDoubleClick
         ' The shared flag is set before the dialog opens so that another double-click cannot open
         ' a second details window.
-        If GlobalCls.IsOpenInvoiceDetails = False Then
+        If GlobalCls.IsOpenInvoiceDetails = False AndAlso dgvExecutionMethod.SelectedRows.Count > 0 Then
             GlobalCls.IsOpenInvoiceDetails = True
             InvoiceDetails = New frmCInvoiceDetail
             ' The row index is used directly as an index into lstInvMasterData, so the grid rows
@@ -341,8 +342,8 @@ Partial Public Class frmCInvoiceMaster
         Try
 
 
-            ' If no row is selected, SelectedRows(0) throws. The empty Catch then ends the handler
-            ' and the report is left unprepared.
+            ' If no row is selected, SelectedRows(0) throws. The Catch then logs the error, ends the
+            ' handler and the report is left unprepared.
             If dgvExecutionMethod.SelectedRows(0).Selected = True Then
                 ' The report list is cleared first so that it only ever holds the one selected
                 ' invoice.
@@ -372,6 +373,7 @@ Partial Public Class frmCInvoiceMaster
 
             End If
         Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
 
