@@ -273,7 +273,8 @@ Partial Public Class frmCase
             ' therefore stays False.
             IsDataLoaded = True
         Catch ex As Exception
-
+            FirstTimeCaseSave = False
+            ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
     ''' <summary>
