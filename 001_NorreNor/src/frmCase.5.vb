@@ -274,7 +274,9 @@ Partial Public Class frmCase
             HearingForm.Location = New Point(Me.Location.X, Me.Location.Y)
             HearingForm.Owner = Me
             HearingForm.ShowDialog()
-            lstCaseHearing = DAL.HearingCls.Sql_Hearing_GetByCaseCode(lstCaseData(0).intCaseCode, -1, Nothing, Nothing)
+            If lstCaseData(0).intCaseCode.HasValue Then
+                lstCaseHearing = DAL.HearingCls.Sql_Hearing_GetByCaseCode(CInt(lstCaseData(0).intCaseCode.Value), -1, Nothing, Nothing)
+            End If
             FillCaseHearingMethod()
         Else
             Dim result As DialogResult
@@ -468,8 +470,8 @@ Partial Public Class frmCase
                 End If
 
                 objLinkedCaseData.intCourtType = lstCaseDataChecker(0).intCourtType
-                objLinkedCaseData.intLocation = ctrCaseNoCreate.cboCity.SelectedValue
-                objLinkedCaseData.intSerial = lstCaseDataChecker(0).intCourtType
+                objLinkedCaseData.intLocation = lstCaseDataChecker(0).intLocation
+                objLinkedCaseData.intSerial = lstCaseDataChecker(0).intSerial
                 objLinkedCaseData.intYear = lstCaseDataChecker(0).intYear
 
 
