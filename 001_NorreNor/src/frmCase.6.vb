@@ -53,7 +53,7 @@ Partial Public Class frmCase
                     If lstCaseData(0).intCaseTypeCode = "-1" Then
                         CtrCustomField1.intCaseTypeCode = cboCaseType.SelectedValue
                     Else
-                        CtrCustomField1.intCaseTypeCode = lstCaseData(0).intCaseTypeCode
+                        CtrCustomField1.intCaseTypeCode = cboCaseType.SelectedValue
                     End If
                     CtrCustomField1.Bind(lstCust_CaseData, lstCust_BuildData)
                 End If
@@ -67,7 +67,7 @@ Partial Public Class frmCase
                     If lstCaseData(0).intCaseTypeCode = "-1" Then
                         CtrCustomField1.intCaseTypeCode = cboCaseType.SelectedValue
                     Else
-                        CtrCustomField1.intCaseTypeCode = lstCaseData(0).intCaseTypeCode
+                        CtrCustomField1.intCaseTypeCode = cboCaseType.SelectedValue
                     End If
                     CtrCustomField1.Bind(lstCust_CaseData, lstCust_BuildData)
                 End If
@@ -187,7 +187,7 @@ Partial Public Class frmCase
                 CtrCaseParties1.FillExecutionMethod(CtrCaseParties1.lstPartyData)
             End If
         Catch ex As Exception
-
+            MessageShowCls.ShowWarrning(ex.Message)
         End Try
 
     End Sub
