@@ -198,7 +198,7 @@ Public Class frmCaseUnlink
                 lstCaseData = DAL.CaseCls.CheckcaseIsExists(objCaseData)
                 ' A case code of -100 means the case is exclusive and cannot be opened by this
                 ' user; it is checked before the -1 not-found code.
-                If lstCaseData.Item(0).intCaseCode.Value = -100 Then
+                If lstCaseData IsNot Nothing AndAlso lstCaseData.Item(0).intCaseCode.Value = -100 Then
                     MessageShowCls.ShowError(Dalvatra.CantAccessExculsiveCase)
                     Exit Sub
                 End If
@@ -251,14 +251,13 @@ Public Class frmCaseUnlink
             ' The session log holds at most 10 entries.
             If LstLogStatusData.Count = 10 Then
                 LstLogStatusData.RemoveAt(9)
-            Else
-                ' The new entry's code is the count before adding, plus one: with 4 entries it
-                ' gets 5.
-                LogData.intTACode = LstLogStatusData.Count + 1
-                LogData.strTAName = ""
-                LogData.strTADesc = strInserteHistory
-                LstLogStatusData.Add(LogData)
             End If
+            ' The new entry's code is the count before adding, plus one: with 4 entries it
+            ' gets 5.
+            LogData.intTACode = LstLogStatusData.Count + 1
+            LogData.strTAName = ""
+            LogData.strTADesc = strInserteHistory
+            LstLogStatusData.Add(LogData)
 
             MessageShowCls.ShowSuccess(Dalvatra.SaveSucessfully)
 
