@@ -275,7 +275,7 @@ Public Class frmClientMoneyReports
 
             ElseIf e.RowIndex = -1 AndAlso e.ColumnIndex > -1 Then
 
-                Dim _SortingOrder As System.ComponentModel.ListSortDirection = GridUtilCls.objGetInvertColumnOrder(dgvCases, e.ColumnIndex)
+                Dim _SortingOrder As System.ComponentModel.ListSortDirection = GridUtilCls.objGetInvertColumnOrder(dgvHearing, e.ColumnIndex)
 
                 Dim _caseData As CaseData = Nothing
                 If dgvCases.SelectedRows IsNot Nothing AndAlso dgvCases.SelectedRows.Count <> 0 Then
@@ -283,7 +283,7 @@ Public Class frmClientMoneyReports
                 End If
 
 
-                GridUtilCls.SortGrid(dgvCases, dgvCases.Columns(e.ColumnIndex), _SortingOrder)
+                GridUtilCls.SortGrid(dgvHearing, dgvHearing.Columns(e.ColumnIndex), _SortingOrder)
 
                 If _caseData IsNot Nothing AndAlso lstCaseDataReport.IndexOf(_caseData) > -1 Then
                     GridUtilCls.SelectForDisplay(dgvCases, lstCaseDataReport.IndexOf(_caseData), True)
@@ -357,12 +357,12 @@ Public Class frmClientMoneyReports
     ''' <remarks></remarks>
     Private Sub txtNoOfHearing_TextChanged(sender As Object, e As EventArgs) Handles txtNoOfHearing.TextChanged
         ''Clear Grid dgvCases
-        dgvCases.Rows.Clear()
+        dgvCases.DataSource = Nothing
         ' Any change to the hearing limit throws away the shown results, so the grids never show
         ' data fetched under a different limit. The user must search again.
         lstCaseDataReport.Clear()
         ''Clear Grid dgvHearing
-        dgvHearing.Rows.Clear()
+        dgvHearing.DataSource = Nothing
         lstHearReport.Clear()
     End Sub
 
