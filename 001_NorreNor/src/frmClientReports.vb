@@ -279,8 +279,8 @@ Public Class frmClientReports
                 GridUtilCls.SortGrid(dgvHearing, dgvHearing.Columns(e.ColumnIndex), objSortDirection)
                 'Get new index for selected row and select it after sorting
                 'If there is a previous selecte row select it again.
-                If Not objCurrentSelecedData Is Nothing AndAlso lstHearReport.IndexOf(objCurrentSelecedData) > -1 Then
-                    GridUtilCls.SelectForDisplay(dgvHearing, lstHearReport.IndexOf(objCurrentSelecedData), True)
+                If Not objCurrentSelecedData Is Nothing AndAlso TypeOf dgvHearing.DataSource Is SortableBindingList(Of HearingData) AndAlso CType(dgvHearing.DataSource, SortableBindingList(Of HearingData)).IndexOf(objCurrentSelecedData) > -1 Then
+                    GridUtilCls.SelectForDisplay(dgvHearing, CType(dgvHearing.DataSource, SortableBindingList(Of HearingData)).IndexOf(objCurrentSelecedData), True)
                     'if no previous selected row 
                 Else
                     dgvHearing.ClearSelection()
