@@ -113,9 +113,10 @@ Partial Public Class frmContracts_V2
         ElseIf templateCode = TemplateNames.sanad_Dean Then 'سند دين
         ElseIf templateCode = TemplateNames.warning_3dly Then 'إنذار عدلي
             strTempleFileName = Application.StartupPath & "\Templates\" & "7.doc"
-            strPartySide_Client = "الالمنذر"
+            strPartySide_Client = "المنذر"
             strPartySide_Oppsite = "المنذر إليه"
         ElseIf templateCode = TemplateNames.warning_3dly_l3azel Then 'إنذار عدلي لإعزال
+            strTempleFileName = Application.StartupPath & "\Templates\" & "6.doc"
             strPartySide_Client = "المنذر"
             strPartySide_Oppsite = "المنذر إليه"
         ElseIf templateCode = TemplateNames.warning_3dly_2khla_ma2jor Then 'إنذار عدلي بإخلاء مأجور
@@ -166,7 +167,7 @@ Partial Public Class frmContracts_V2
         ' read, so an empty list throws here. Example: year 1440 and serial 12 give "1440 / 12".
         If Not lstContractData Is Nothing Then
             str_CaseNo = lstContractData(0).intContract_CaseYear.ToString + " / " + lstContractData(0).intContract_CaseSerial.ToString
-        Else
+        ElseIf objCaseData Is Nothing Then
             str_CaseNo = ""
         End If
         If contractyp = 6 Then 'إنذار عدلي لإخلاء مأجور
@@ -225,7 +226,9 @@ Partial Public Class frmContracts_V2
                 ' anywhere in the type name. An empty role, as set for type 21, matches every
                 ' party.
                 Dim invadeeRegex1 As New Regex(str_CourtName)
-                If invadeeRegex1.IsMatch(CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName) Then
+                If invadeeRegex1.IsMatch(CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName) AndAlso
+                    Not (str_CompanyName.Length > str_CourtName.Length AndAlso str_CompanyName.Contains(str_CourtName) AndAlso
+                         CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName.Contains(str_CompanyName)) Then
                     Cl.Add(CtrNoneCaseParties1.lstPartyData.Item(intC))
                 End If
             Next
@@ -263,7 +266,7 @@ Partial Public Class frmContracts_V2
 
     ''' <summary>
     ''' The output is always written to Templates\RSDOC.docx, overwriting the last one. If that file
-    ''' is still open elsewhere, Save fails and the catch hides it, so nothing opens.
+    ''' is still open elsewhere, Save fails and the catch shows the error, so nothing opens.
     ''' </summary>
     Private Sub OpenDocument()
         Try
@@ -279,18 +282,21 @@ Partial Public Class frmContracts_V2
             End If
 
             ' strTempleFileName must already be set by RetiveTemplateName. When it is "", Open
-            ' throws and the user sees nothing.
+            ' throws and the user sees only the error message.
             doc_Template.Open(strTempleFileName)
-            'Change field values
-            ControlMerge(cboContractType.SelectedValue, doc_Template)
-            'save merged document
-            doc_Template.Save(Application.StartupPath & "\Templates\" & "RSDOC.docx", FormatType.Docx)
-            'open merged document
-            System.Diagnostics.Process.Start(Application.StartupPath & "\Templates\" & "RSDOC.docx")
-            'dispose document
-            doc_Template.Close()
+            Try
+                'Change field values
+                ControlMerge(cboContractType.SelectedValue, doc_Template)
+                'save merged document
+                doc_Template.Save(Application.StartupPath & "\Templates\" & "RSDOC.docx", FormatType.Docx)
+                'open merged document
+                System.Diagnostics.Process.Start(Application.StartupPath & "\Templates\" & "RSDOC.docx")
+            Finally
+                'dispose document
+                doc_Template.Close()
+            End Try
         Catch ex As Exception
-
+            ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
 
