@@ -56,7 +56,7 @@ Public Class frmCustomDatagrid
             sfDataGrid1.Columns(4).Visible = False
             sfDataGrid1.Columns(5).Visible = False
             sfDataGrid1.DataSource = listCustomVoucherDetailsData
-            If listCustomDataData_VMaster Is Nothing OrElse listCustomDataData_VMaster.Count = 0 Then ControlBox = True
+            If listCustomVoucherDetailsData Is Nothing OrElse listCustomVoucherDetailsData.Count = 0 Then ControlBox = True
             Me.Style.TitleBar.BackColor = Color.Chocolate
             Me.Style.TitleBar.ForeColor = Color.White
         Else
