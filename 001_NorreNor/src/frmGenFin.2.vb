@@ -103,7 +103,7 @@ Partial Public Class frmGenFin
                 Dim objCompetitionData As New SerializableList(Of CaseFinFeesData)
                 Me.Refresh()
                 FillDataObject(Globals.LookUpOperationEnm.Delete)
-                If objCompetitionData IsNot Nothing AndAlso objCompetitionData(0).strError <> "-300" Then
+                If objCompetitionData IsNot Nothing AndAlso objCompetitionData.Count > 0 AndAlso objCompetitionData(0).strError <> "-300" Then
                     MessageShowCls.ShowError(Dalvatra.UsedInSystem)
                     Return
                 End If
@@ -225,7 +225,9 @@ Partial Public Class frmGenFin
     End Sub
 
     Private Sub CtrSaveCancelExecutionMethod_btnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        objEnumSelectedOperation = Globals.LookUpOperationEnm.Update
+        If objEnumSelectedOperation <> Globals.LookUpOperationEnm.AddNewRecord Then
+            objEnumSelectedOperation = Globals.LookUpOperationEnm.Update
+        End If
         Select Case objEnumSelectedOperation
             Case Globals.LookUpOperationEnm.AddNewRecord
                 AddExecutionMethod()
@@ -303,6 +305,7 @@ Partial Public Class frmGenFin
             If bln_Is_Case_Fin Then
                 If GlobalCls.IsOpenFinLookup Then Exit Sub
                 GlobalCls.IsOpenFinLookup = True
+                If finlookupForm IsNot Nothing Then finlookupForm.Dispose()
                 finlookupForm = New frmFinLookUp
                 finlookupForm.intPartyCode = ctrPartyName.objCustomPaticipantData.intParticipantCode
                 finlookupForm.FinlookupType = 1
@@ -468,6 +471,12 @@ Partial Public Class frmGenFin
             txtTotalFees.Text = "0"
             txtTotalNotPaid.Text = "0"
             txtTotalPaid.Text = "0"
+            txtTotalCollect.Text = "0"
+            txtTotalCollect_Recived.Text = "0"
+            txtTotalCollect_Not_Recived.Text = "0"
+            txtTotalCashRec.Text = "0"
+            txtTotalCashRecPaid.Text = "0"
+            txtTotalCashRec_Remain.Text = "0"
 
 
         End If
@@ -515,13 +524,16 @@ Partial Public Class frmGenFin
     End Sub
 
     Private Sub btnFinLookup_Click(sender As Object, e As EventArgs) Handles btnOpen.Click
-        ' Only the name text is checked here. The participant data read below must also be set, or
-        ' the property reads fail.
+        ' Both the name text and the participant data read below must be set, or the property
+        ' reads fail.
         If ctrPartyName.txtUserFullName.Text = "" Then
             MessageShowCls.ShowInfo(Dalvatra.RequiredField)
             ctrPartyName.txtUserFullName.Select()
 
 
+        ElseIf ctrPartyName.objCustomPaticipantData Is Nothing Then
+            MessageShowCls.ShowInfo(Dalvatra.RequiredField)
+            ctrPartyName.txtUserFullName.Select()
         ElseIf GlobalCls.IsOpenFinLookup Then
             Exit Sub
         Else
@@ -530,6 +542,7 @@ Partial Public Class frmGenFin
             ' The flag is set before the dialog opens. While it stays set, further clicks return
             ' without opening another lookup.
             GlobalCls.IsOpenFinLookup = True
+            If finlookupForm IsNot Nothing Then finlookupForm.Dispose()
             finlookupForm = New frmFinLookUp
             finlookupForm.intPartyCode = ctrPartyName.objCustomPaticipantData.intParticipantCode
             finlookupForm.lblPartyName.Text = ctrPartyName.objCustomPaticipantData.strFullName
