@@ -117,6 +117,8 @@ Public Class frmHearingNotice
                 CtrOpenReport1.Enabled = False
             End If
         Catch ex As Exception
+            CtrOpenReport1.Enabled = False
+            ErrorHandlercls.WriteError(ex)
 
         End Try
 
