@@ -10,6 +10,7 @@ Public Class frmPBar
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
 
+        Timer1.Stop()
         Try
             CaseForm = New frmCase With {.enmFormType = frmCase.FormType.Add}
             CaseForm.Owner = MajorDashBoard
