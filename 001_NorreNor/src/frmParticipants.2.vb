@@ -242,7 +242,7 @@ Partial Public Class frmParticipants
             ClearForm()
 
         Catch ex As Exception
-
+            ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
     Private Sub FillExecutionMethodSearch(Optional ByVal TTlis As SerializableList(Of ParticipantData) = Nothing)
@@ -312,7 +312,7 @@ Partial Public Class frmParticipants
             FillGridPagingMethod()
 
         Catch ex As Exception
-
+            ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
 End Class
