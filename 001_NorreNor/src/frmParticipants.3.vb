@@ -236,7 +236,7 @@ Partial Public Class frmParticipants
                 End If
             Else
                 ' This runs when validation fails, and it reads the first loaded row.
-                If lstParticipantData(0).IsExists.Value = 0 Then
+                If lstParticipantData IsNot Nothing AndAlso lstParticipantData.Count > 0 AndAlso lstParticipantData(0).IsExists.Value = 0 Then
                     If txtFamilyName.Text.Trim = "" AndAlso txtSecondName.Text.Trim = "" AndAlso txtFirstName.Text.Trim = "" AndAlso txtThirdname.Text.Trim = "" Then
                         dgvExecutionMethod.Enabled = True
                         CtrSaveCancle1.blnShowAsynchronousImage(False, False)
@@ -292,7 +292,9 @@ Partial Public Class frmParticipants
 
             End If
         Catch ex As Exception
-
+            dgvExecutionMethod.Enabled = True
+            CtrSaveCancle1.blnShowAsynchronousImage(False, False)
+            ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
     ''' <summary>
@@ -351,7 +353,8 @@ Partial Public Class frmParticipants
 
             End If
         Catch ex As Exception
-
+            CtrSaveCancle1.blnShowAsynchronousImage(False, False)
+            ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
     Private Sub UpdateExecutionMethod()
@@ -402,7 +405,8 @@ Partial Public Class frmParticipants
             End If
 
         Catch ex As Exception
-
+            CtrSaveCancle1.blnShowAsynchronousImage(False, False)
+            ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
 
