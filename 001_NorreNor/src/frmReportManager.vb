@@ -122,8 +122,8 @@ Public Class frmReportManager
         ' Set before any report is loaded so that external image references can render. Each Case
         ' sets it again after SetParameters.
         rptViewer.LocalReport.EnableExternalImages = True
-        ' Any exception from loading, binding or parameters is caught below and discarded. The
-        ' form then still opens, showing whatever the viewer holds.
+        ' Any exception from loading, binding or parameters is caught below, logged and its
+        ' message shown. The form then still opens, showing whatever the viewer holds.
         Try
 
             Select Case Me.ScreenLookupType
@@ -422,7 +422,7 @@ Public Class frmReportManager
             End Select
 
         Catch ex As Exception
-
+            ErrorHandlercls.WriteError(ex)
         End Try
 
     End Sub
