@@ -274,6 +274,7 @@ Partial Public Class frmSearchVoucher
             ' Binding after the loop means the grid receives the full list in one binding rather
             ' than one per row.
             dgvExecutionMethod.DataSource = lstCompanyData
+            Return lstCompanyData
 
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
