@@ -356,6 +356,7 @@ Public Class frmShowFav
                 ' A Nothing or empty result still counts as one page, so the label reads "1 / 1"
                 ' and btnLast goes to index 0.
                 intPageCount = 1
+                If lstTempPaging Is Nothing Then lstTempPaging = New SerializableList(Of FavData)
             End If
             CtrRowCounter1.strTotalRowNumber = lstTempPaging.Count
 
