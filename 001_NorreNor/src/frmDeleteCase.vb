@@ -96,11 +96,11 @@ Public Class frmDeleteCase
             MessageShowCls.ShowError(Dalvatra.RequiredField)
             ctrCaseNoCreate.cboCity.Focus()
             Return False
-        ElseIf ctrCaseNoCreate.txtSerial.Text.Trim = "" Then
+        ElseIf ctrCaseNoCreate.txtSerial.Text.Trim = "" OrElse Not IsNumeric(ctrCaseNoCreate.txtSerial.Text) Then
             MessageShowCls.ShowError(Dalvatra.RequiredField)
             ctrCaseNoCreate.txtSerial.Focus()
             Return False
-        ElseIf ctrCaseNoCreate.txtYear.Text.Trim = "" Then
+        ElseIf ctrCaseNoCreate.txtYear.Text.Trim = "" OrElse Not IsNumeric(ctrCaseNoCreate.txtYear.Text) Then
             MessageShowCls.ShowError(Dalvatra.RequiredField)
             ctrCaseNoCreate.txtYear.Focus()
             Return False
@@ -111,7 +111,7 @@ Public Class frmDeleteCase
         ' throw InvalidCastException.
         objCaseData.intCourtType = DirectCast(ctrCaseNoCreate.cboCourtType.SelectedValue, Long?)
         objCaseData.intLocation = DirectCast(ctrCaseNoCreate.cboCity.SelectedValue, Long?)
-        ' Only blank text is rejected above; non-numeric text makes CLng throw here.
+        ' Blank and non-numeric text are rejected above.
         objCaseData.intSerial = CLng(ctrCaseNoCreate.txtSerial.Text)
         objCaseData.intYear = CLng(ctrCaseNoCreate.txtYear.Text)
         ' This needs at least one login entry; the first entry's user code is used.
@@ -219,12 +219,12 @@ Public Class frmDeleteCase
                 ' The lookup reports a case the user may not access by returning -100 as the first
                 ' row's case code. This test must come before the -1 test, or such a case would
                 ' look found.
-                If lstCaseData(0).intCaseCode.Value = -100 Then
+                If Not lstCaseData Is Nothing AndAlso lstCaseData.Count > 0 AndAlso lstCaseData(0).intCaseCode.Value = -100 Then
                     MessageShowCls.ShowError(Dalvatra.CantAccessExculsiveCase)
                     Return
                 End If
                 ' A case code of -1 means no matching case.
-                If Not lstCaseData Is Nothing AndAlso lstCaseData(0).intCaseCode.Value <> -1 Then
+                If Not lstCaseData Is Nothing AndAlso lstCaseData.Count > 0 AndAlso lstCaseData(0).intCaseCode.Value <> -1 Then
                     EnableDisableTabs(True)
                     ' Locking the case fields keeps the row being deleted in step with the values
                     ' that were looked up.
