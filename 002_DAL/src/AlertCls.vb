@@ -114,7 +114,7 @@ Public Class AlertCls
     End Function
     ''' <summary>
     ''' This is the calendar counterpart of Sql_Alert_Party_Trans. Party type and email are not
-    ''' sent, so those fields of the argument have no effect here.
+    ''' sent, so those fields of the argument have no effect here. Returns Nothing on failure.
     ''' </summary>
     Public Shared Function Sql_Calendar_Party_Trans(objSendAlertPartyData As AlertPartyData) As SerializableList(Of AlertPartyData)
         Dim sqlConncetion As New SqlConnection
@@ -150,7 +150,7 @@ Public Class AlertCls
             Return DataList
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
-            Return DataList
+            Return Nothing
         Finally
             sqlConncetion.Close()
         End Try
