@@ -165,8 +165,8 @@ Public Class AppearanceJudgesCls
             objCmd.Parameters.Add(New SqlParameter("@JudgeCode", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCmd.Parameters.Add(New SqlParameter("@JudgeChief", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCmd.Parameters.Add(New SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            objCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            objCmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCmd.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
 
             'Fill Parameters
@@ -222,8 +222,8 @@ Public Class AppearanceJudgesCls
             objCmd.Parameters.Add(New SqlParameter("@AppearanceCode", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCmd.Parameters.Add(New SqlParameter("@AppearanceName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             objCmd.Parameters.Add(New SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            objCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            objCmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCmd.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             objCmd.Parameters.Add(New SqlParameter("@AppearanceCourt", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCmd.Parameters.Add(New SqlParameter("@AppearanceLocation", SqlDbType.Int)).Direction = ParameterDirection.Input
