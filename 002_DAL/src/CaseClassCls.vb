@@ -36,8 +36,8 @@ Public Class CaseClassCls
             objSqlCommand.Parameters.Add(New SqlParameter("@CaseClassName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             objSqlCommand.Parameters.Add(New SqlParameter("@CourtTypeCode", SqlDbType.Int)).Direction = ParameterDirection.Input
             objSqlCommand.Parameters.Add(New SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objSqlCommand.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objSqlCommand.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            objSqlCommand.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            objSqlCommand.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             objSqlCommand.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
 
             'Set Parameters Values
@@ -186,8 +186,8 @@ Public Class CaseStatusCls
             objSqlCommand.Parameters.Add(New SqlParameter("@CaseStatusName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             objSqlCommand.Parameters.Add(New SqlParameter("@CaseClosed", SqlDbType.Bit)).Direction = ParameterDirection.Input
             objSqlCommand.Parameters.Add(New SqlParameter("@CaseWinLose", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objSqlCommand.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objSqlCommand.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            objSqlCommand.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            objSqlCommand.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             objSqlCommand.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
 
             'Set Parameters Values
