@@ -54,15 +54,15 @@ Partial Public Class CaseCls
                 For FilesCounter = 0 To objSendFolderData.lst_FTP_Files.Count - 1
                     objSendFolderData.lst_FTP_Files(FilesCounter).strOpr = "Add"
                     objSendFolderData.lst_FTP_Files(FilesCounter).intFolderCode = objSendFolderData.intFolderCode
-                    ' The child call's result is not read here. On failure the child has already
-                    ' rolled back the shared transaction and closed the connection.
-                    Sql_FTP_File_Trans_ServiceTrans(objSendFolderData.lst_FTP_Files(FilesCounter), SQLCon, SQLCmd, MyTransaction)
+                    ' On failure the child has already rolled back the shared transaction and
+                    ' closed the connection, so 0 is passed straight back.
+                    If Sql_FTP_File_Trans_ServiceTrans(objSendFolderData.lst_FTP_Files(FilesCounter), SQLCon, SQLCmd, MyTransaction) = 0 Then Return 0
                 Next
             ElseIf objSendFolderData.strOpr = "Delete" Then
                 For FilesCounter = 0 To objSendFolderData.lst_FTP_Files.Count - 1
                     objSendFolderData.lst_FTP_Files(FilesCounter).strOpr = "Delete"
                     objSendFolderData.lst_FTP_Files(FilesCounter).intFolderCode = objSendFolderData.intFolderCode
-                    Sql_FTP_File_Trans_ServiceTrans(objSendFolderData.lst_FTP_Files(FilesCounter), SQLCon, SQLCmd, MyTransaction)
+                    If Sql_FTP_File_Trans_ServiceTrans(objSendFolderData.lst_FTP_Files(FilesCounter), SQLCon, SQLCmd, MyTransaction) = 0 Then Return 0
                 Next
             End If
 
@@ -177,7 +177,7 @@ Partial Public Class CaseCls
         Dim SQLCmd As New SqlClient.SqlCommand
         Try
             SQLCon.Open()
-            SQLCmd.CommandText = "_File_Operations"
+            SQLCmd.CommandText = "_FTP_File_Operations"
             SQLCmd.CommandType = CommandType.StoredProcedure
             SQLCmd.Connection = SQLCon
             SQLCmd.Parameters.Add(New SqlClient.SqlParameter("@Opr", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
@@ -190,9 +190,9 @@ Partial Public Class CaseCls
             SQLCmd.Parameters("@FileCode").Value = UtilConvertCls.objConvertToDBValue(objSendFTP_FileData.intFileCode)
             SQLCmd.Parameters("@FileNamee").Value = UtilConvertCls.objConvertToDBValue(objSendFTP_FileData.strFileName)
             SQLCmd.Parameters("@FolderCode").Value = UtilConvertCls.objConvertToDBValue(objSendFTP_FileData.intFolderCode)
-            ' This sends the readable size text, while the transactional version sends the numeric
-            ' size in the same NVarChar parameter.
-            SQLCmd.Parameters("@FileSizee").Value = UtilConvertCls.objConvertToDBValue(objSendFTP_FileData.strFileSize)
+            ' This sends the numeric size, as the transactional version does, in the same NVarChar
+            ' parameter.
+            SQLCmd.Parameters("@FileSizee").Value = UtilConvertCls.objConvertToDBValue(objSendFTP_FileData.dblFileSize)
 
             SQLCmd.ExecuteNonQuery()
             Return 1
