@@ -81,8 +81,8 @@ Partial Public Class CaseCls
 
     ''' <summary>
     ''' Adds or updates one folder through _Folder_Operations on a connection of its own, outside
-    ''' any caller transaction. Both the success and the error path return 0, so an error is visible
-    ''' only in the log written by ErrorHandlercls.
+    ''' any caller transaction. Returns 1 on success and 0 after an error, which is also written to
+    ''' the log by ErrorHandlercls.
     ''' </summary>
     Public Shared Function Sql_Folder_Trans(objSendFolderData As FolderData) As Integer
 
@@ -135,7 +135,7 @@ Partial Public Class CaseCls
 
             sqlcom.ExecuteNonQuery()
 
-            Return 0
+            Return 1
 
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
