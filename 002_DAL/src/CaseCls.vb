@@ -190,6 +190,7 @@ Partial Public Class CaseCls
             Next
             Return ObjReturnData
         Catch ex As SqlException
+            ErrorHandlercls.WriteError(ex)
             Return Nothing
         Finally
             objSqlConn.Close()
