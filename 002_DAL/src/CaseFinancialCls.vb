@@ -168,8 +168,8 @@ Public Class CaseFinancialCls
 
             For Each objRow As DataRow In objDataSet.Tables(0).Rows
                 Dim objLookupData As New CaseFinFeesData()
-                objLookupData.strCaseName = UtilConvertCls.intConvertToInt64(objRow("CaseName"))
-                objLookupData.strCustomCaseName = UtilConvertCls.intConvertToInt64(objRow("CaseCodeCustom"))
+                objLookupData.strCaseName = UtilConvertCls.strConvertToString(objRow("CaseName"))
+                objLookupData.strCustomCaseName = UtilConvertCls.strConvertToString(objRow("CaseCodeCustom"))
                 objLookupList.Add(objLookupData)
 
             Next
