@@ -44,9 +44,8 @@ Public Class CommonCls
 
 
     ''' <summary>
-    ''' Returns True only when ExecuteNonQuery finishes without an exception. The command keeps the
-    ''' default 30-second timeout, so a backup running longer raises a timeout and the method
-    ''' returns False.
+    ''' Returns True only when ExecuteNonQuery finishes without an exception. The command has no
+    ''' timeout, so a long-running backup is allowed to complete.
     ''' </summary>
     Shared Function Sql_Backup(ByVal strDatabaseName As String, ByVal BackType As String) As Boolean
         Dim sqlConnection1 As New SqlConnection
@@ -64,6 +63,7 @@ Public Class CommonCls
 
             ' The rows-affected count is ignored, and success means only that no exception was
             ' raised.
+            cmd.CommandTimeout = 0
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
@@ -93,8 +93,9 @@ Public Class CommonCls
             cmd.Parameters.Add(New SqlParameter("@SourceBkup_Folder", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             cmd.Parameters("@SourceBkup_Folder").Value = Common.UtilConvertCls.objConvertToDBValue(bkFilesDes)
 
-            ' The default 30-second command timeout also applies here, so a longer restore reports
-            ' False.
+            ' The command has no timeout here either, so a long-running restore is allowed to
+            ' complete.
+            cmd.CommandTimeout = 0
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
