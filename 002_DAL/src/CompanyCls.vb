@@ -141,7 +141,7 @@ Public Class CompanyCls
                 objData.dtmLastUpdateDate = UtilConvertCls.dtmConvertToDateTime(NewDataRow("LastUpdatedDate"))
 
                 objData.dtmCompanyCreationDate = UtilConvertCls.dtmConvertToDateTime(NewDataRow("CompanyCreationDate"))
-                objData.intCompanyTypeCodeTwo = UtilConvertCls.intConvertToInt64(NewDataRow("CompanyTypeCode"))
+                objData.intCompanyTypeCodeTwo = UtilConvertCls.intConvertToInt64(NewDataRow("CompanyTypeCodeTwo"))
                 objData.strCompanyTypeTwo = UtilConvertCls.strConvertToString(NewDataRow("CompanyTypeName"))
                 lstData.Add(objData)
             Next
@@ -709,7 +709,7 @@ Public Class CompanyCls
             ' With an empty list only the company code and the operation are set on this new
             ' object, so the Delete is keyed by the company code and every other field keeps its
             ' default.
-            objCompanyCommData = New CompanyCommData
+            Dim objCompanyCommData As New CompanyCommData
 
             objCompanyCommData.intCompanyCode = intCompanyCode
             objCompanyCommData.strOpr = "Delete"
