@@ -2,16 +2,16 @@ Imports Common
 
 ''' <summary>
 ''' Saves, loads and deletes a company's managers, commissions, shares, contacts, files and folders.
-''' The Shared fields are reused by every call and hold the last delete carrier built.
+''' The Shared fields are per thread, reused by every call on that thread and hold the last delete carrier built.
 ''' </summary>
 Public Class CompanyService
 
-    Private Shared objCompanyMgtData As CompanyMgtData
-    Private Shared objCompanyCommData As CompanyCommData
-    Private Shared objCompanyShareData As CompanyShareData
-    Private Shared objCompanyContactData As CompanyContactData
-    Private Shared objCaseFileData As New CaseFileData
-    Private Shared objCaseFolderData As New FolderData
+    <ThreadStatic> Private Shared objCompanyMgtData As CompanyMgtData
+    <ThreadStatic> Private Shared objCompanyCommData As CompanyCommData
+    <ThreadStatic> Private Shared objCompanyShareData As CompanyShareData
+    <ThreadStatic> Private Shared objCompanyContactData As CompanyContactData
+    <ThreadStatic> Private Shared objCaseFileData As New CaseFileData
+    <ThreadStatic> Private Shared objCaseFolderData As New FolderData
 
     ''' <summary>
     ''' For each list that is not Nothing, one Delete is sent, then every item is sent as Add. An
@@ -52,6 +52,7 @@ Public Class CompanyService
                 'Before Add Need To Delete 
                 If lstCompanyComm.Count > 0 Then
                     lstCompanyComm(0).strOpr = "Delete"
+                    lstCompanyComm(0).intCompanyCode = intCompanyCode
                     Sql_Company_Commi_Trans(lstCompanyComm(0))
                     For z = 0 To lstCompanyComm.Count - 1
                         lstCompanyComm(z).strOpr = "Add"
@@ -71,6 +72,7 @@ Public Class CompanyService
                 'Before Add Need To Delete 
                 If lstCompanyShared.Count > 0 Then
                     lstCompanyShared(0).strOpr = "Delete"
+                    lstCompanyShared(0).intCompanyCode = intCompanyCode
                     Sql_Company_Share_Trans(lstCompanyShared(0))
                     For z = 0 To lstCompanyShared.Count - 1
                         lstCompanyShared(z).strOpr = "Add"
@@ -91,6 +93,7 @@ Public Class CompanyService
                 'Before Add Need To Delete 
                 If lstCompanyContact.Count > 0 Then
                     lstCompanyContact(0).strOpr = "Delete"
+                    lstCompanyContact(0).intCompanyCode = intCompanyCode
                     Sql_Company_Contact_Trans(lstCompanyContact(0))
                     For z = 0 To lstCompanyContact.Count - 1
                         lstCompanyContact(z).strOpr = "Add"
@@ -111,6 +114,7 @@ Public Class CompanyService
                 If lstCompanyFolder.Count > 0 Then
                     ' Folders and files use intCaseCode to hold the company code.
                     lstCompanyFolder(0).strOpr = "Delete"
+                    lstCompanyFolder(0).intCaseCode = intCompanyCode
                     Sql_Folder_Trans(lstCompanyFolder(0))
                     For z = 0 To lstCompanyFolder.Count - 1
                         lstCompanyFolder(z).strOpr = "Add"
@@ -125,10 +129,13 @@ Public Class CompanyService
                     objCaseFolderData.strOpr = "Delete"
                     Sql_Folder_Trans(objCaseFolderData)
                 End If
+            End If
 
+            If Not lstCompanyFiles Is Nothing Then
                 'Before Add Need To Delete Files Here Also
                 If lstCompanyFiles.Count > 0 Then
                     lstCompanyFiles(0).strOpr = "Delete"
+                    lstCompanyFiles(0).intCaseCode = intCompanyCode
                     Sql_File_Trans(lstCompanyFiles(0))
                     For z = 0 To lstCompanyFiles.Count - 1
                         lstCompanyFiles(z).strOpr = "Add"
@@ -203,13 +210,19 @@ Public Class CompanyService
             objCaseFileData.strOpr = "Delete"
             Sql_File_Trans(objCaseFileData)
 
+            objCaseFolderData = New FolderData
+            objCaseFolderData.intCaseCode = intCompanyCode
+            objCaseFolderData.intFolderCategory = intFileCat
+            objCaseFolderData.strOpr = "Delete"
+            Sql_Folder_Trans(objCaseFolderData)
+
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Any exception returns the empty list created above without logging it. Callers cannot tell a
+    ''' Any exception is logged and returns the empty list created above. Callers cannot tell a
     ''' failure from a search with no matches.
     ''' </summary>
     Public Shared Function SearchCompany(ByRef objCompanyData As ComapanyMainData, ByVal intPartyCode As Long?) As SerializableList(Of ComapanyMainData)
@@ -218,6 +231,7 @@ Public Class CompanyService
             lstCompanyMain = Sql_Company_Search(objCompanyData, intPartyCode)
             Return lstCompanyMain
         Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
             Return lstCompanyMain
         End Try
 
