@@ -443,7 +443,7 @@ Public Class ContractCls
             SQLCmd.Parameters.Add(New SqlParameter("@ConDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlParameter("@ConAmount", SqlDbType.Decimal)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlParameter("@ConPaidType", SqlDbType.Int)).Direction = ParameterDirection.Input
-            SQLCmd.Parameters.Add(New SqlParameter("@OrginalAmount", SqlDbType.Int)).Direction = ParameterDirection.Input
+            SQLCmd.Parameters.Add(New SqlParameter("@OrginalAmount", SqlDbType.Decimal)).Direction = ParameterDirection.Input
             SQLCmd.Parameters.Add(New SqlParameter("@ConReceiveDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             SQLCmd.Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objSendContractMoneyData.strOpr)
             SQLCmd.Parameters("@ContractCode").Value = UtilConvertCls.objConvertToDBValue(objSendContractMoneyData.intContractCode)
@@ -459,7 +459,7 @@ Public Class ContractCls
             Dim sqlDataAdapt As New SqlDataAdapter(SQLCmd)
             ' Fill is used here only to execute the procedure. Any rows it returns are discarded.
             sqlDataAdapt.Fill(dsResult)
-            Return 0
+            Return 1
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
             Return 0
