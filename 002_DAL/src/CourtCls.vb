@@ -16,6 +16,7 @@ Public Class CourtCls
         Dim ds As New DataSet
         Dim dtb As New SerializableList(Of CLocationData)
         Cnn.Open()
+        Try
 
         cm.CommandText = "GetAuthors"
         cm.CommandType = CommandType.StoredProcedure
@@ -36,6 +37,9 @@ Public Class CourtCls
         Next
 
         Return dtb
+        Finally
+            Cnn.Dispose()
+        End Try
 
     End Function
 
