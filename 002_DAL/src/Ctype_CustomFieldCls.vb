@@ -32,7 +32,7 @@ Public Class Ctype_CustomFieldCls
             Cmd.Parameters.Add(New SqlParameter("@TheName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             Cmd.Parameters.Add(New SqlParameter("@TheType", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             Cmd.Parameters.Add(New SqlParameter("@IsSearchable", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            Cmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            Cmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             Cmd.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             Cmd.Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objSendCaseType_CustomField_Data.strOpr)
             Cmd.Parameters("@TheCode").Value = UtilConvertCls.objConvertToDBValue(objSendCaseType_CustomField_Data.intTheCode)
