@@ -58,9 +58,8 @@ Partial Public Class DashBoardCls
 
                 ' Both counts are Int64, and VB's / operator divides them as Double, so the result
                 ' is a ratio, not a percentage. For example, 2 paid of 3 gives 0.666…, which
-                ' rounds to 0.67. When noofTotalCount is 0, the division does not throw: it yields
-                ' NaN (0/0) or Infinity, and that value is stored.
-                objDashBoardData.dblPrecintage_To_Complete = Math.Round(Convert.ToDouble(UtilConvertCls.intConvertToInt64((Dr("paidCount"))) / UtilConvertCls.intConvertToInt64((Dr("noofTotalCount")))), 2)
+                ' rounds to 0.67. When noofTotalCount is 0, the ratio is stored as 0.
+                objDashBoardData.dblPrecintage_To_Complete = If(UtilConvertCls.intConvertToInt64((Dr("noofTotalCount"))) = 0, 0, Math.Round(Convert.ToDouble(UtilConvertCls.intConvertToInt64((Dr("paidCount"))) / UtilConvertCls.intConvertToInt64((Dr("noofTotalCount")))), 2))
                 lstOfficeSummary.Add(objDashBoardData)
             End While
             ' Each NextResult call moves to the next result set in the order the procedure returns
@@ -84,7 +83,7 @@ Partial Public Class DashBoardCls
                 objDashBoardData.dblTotal_NotPaid = UtilConvertCls.dtmConvertToDouble(Dr("notPaid"))
 
 
-                objDashBoardData.dblPrecintage_To_Complete = Math.Round(Convert.ToDouble(UtilConvertCls.intConvertToInt64((Dr("paidCount"))) / UtilConvertCls.intConvertToInt64((Dr("noofTotalCount")))), 2)
+                objDashBoardData.dblPrecintage_To_Complete = If(UtilConvertCls.intConvertToInt64((Dr("noofTotalCount"))) = 0, 0, Math.Round(Convert.ToDouble(UtilConvertCls.intConvertToInt64((Dr("paidCount"))) / UtilConvertCls.intConvertToInt64((Dr("noofTotalCount")))), 2))
                 lstOfficeCumlative.Add(objDashBoardData)
             End While
             Dr.NextResult()
@@ -112,7 +111,7 @@ Partial Public Class DashBoardCls
                 objDashBoardData.dblTotal_OutBills = UtilConvertCls.dtmConvertToDouble(Dr("OutBills"))
 
 
-                objDashBoardData.dblPrecintage_To_Complete = Math.Round(Convert.ToDouble(UtilConvertCls.intConvertToInt64((Dr("paidCount"))) / UtilConvertCls.intConvertToInt64((Dr("noofTotalCount")))), 2)
+                objDashBoardData.dblPrecintage_To_Complete = If(UtilConvertCls.intConvertToInt64((Dr("noofTotalCount"))) = 0, 0, Math.Round(Convert.ToDouble(UtilConvertCls.intConvertToInt64((Dr("paidCount"))) / UtilConvertCls.intConvertToInt64((Dr("noofTotalCount")))), 2))
                 lstMoneyummary.Add(objDashBoardData)
             End While
             Dr.NextResult()
@@ -138,12 +137,12 @@ Partial Public Class DashBoardCls
                 objDashBoardData.dblTotal_OutBills = UtilConvertCls.dtmConvertToDouble(Dr("OutBills"))
 
 
-                objDashBoardData.dblPrecintage_To_Complete = Math.Round(Convert.ToDouble(UtilConvertCls.intConvertToInt64((Dr("paidCount"))) / UtilConvertCls.intConvertToInt64((Dr("noofTotalCount")))), 2)
+                objDashBoardData.dblPrecintage_To_Complete = If(UtilConvertCls.intConvertToInt64((Dr("noofTotalCount"))) = 0, 0, Math.Round(Convert.ToDouble(UtilConvertCls.intConvertToInt64((Dr("paidCount"))) / UtilConvertCls.intConvertToInt64((Dr("noofTotalCount")))), 2))
 
                 ' This bills ratio is filled only in the money cumulative set. It is InBillsCount
-                ' over noofTotalCount, rounded to two places the same way as the paid ratio, with
-                ' the same NaN or Infinity result when the total is 0.
-                objDashBoardData.dblPrecintage_To_Complete_Bills = Math.Round(Convert.ToDouble(UtilConvertCls.intConvertToInt64((Dr("InBillsCount"))) / UtilConvertCls.intConvertToInt64((Dr("noofTotalCount")))), 2)
+                ' over noofTotalCount, rounded to two places the same way as the paid ratio, and
+                ' likewise stored as 0 when the total is 0.
+                objDashBoardData.dblPrecintage_To_Complete_Bills = If(UtilConvertCls.intConvertToInt64((Dr("noofTotalCount"))) = 0, 0, Math.Round(Convert.ToDouble(UtilConvertCls.intConvertToInt64((Dr("InBillsCount"))) / UtilConvertCls.intConvertToInt64((Dr("noofTotalCount")))), 2))
 
                 lstMoneyCumlative.Add(objDashBoardData)
             End While
