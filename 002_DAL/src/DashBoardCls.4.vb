@@ -193,7 +193,7 @@ Partial Public Class DashBoardCls
 
                 mySQLRec.dblPrecintage_Diff = Common.UtilConvertCls.dtmConvertToDouble(mySQLReader("precDiff"))
 
-                mySQLRec.dblPrecintage_Diff = Common.UtilConvertCls.dtmConvertToDouble(mySQLReader("PrecDiff_Exp"))
+                mySQLRec.dblPrecintage_Diff_Exp = Common.UtilConvertCls.dtmConvertToDouble(mySQLReader("PrecDiff_Exp"))
 
                 mySQLRec.intTotal_No_Of_Items = Common.UtilConvertCls.intConvertToInt64(mySQLReader("noofTotalCount"))
                 mySQLRec.dblTotal = Common.UtilConvertCls.dtmConvertToDouble(mySQLReader("total"))
