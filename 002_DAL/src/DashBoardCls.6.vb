@@ -38,6 +38,9 @@ Partial Public Class DashBoardCls
             myCommand.Parameters("@VCType").Value = UtilConvertCls.objConvertToDBValue(intFeeType)
 
             myReader = myCommand.ExecuteReader()
+            ' Only the first month's row carries the balance brought forward (the others 0), so the
+            ' rows' sum is that balance, and 0 for all years.
+            TheOldBalance = 0
             Do While myReader.Read
                 ObjRvt_Exp_data = New DashBoardData_V2
 
@@ -51,6 +54,7 @@ Partial Public Class DashBoardCls
                 ObjRvt_Exp_data.dblTotal = UtilConvertCls.dtmConvertToDouble(myReader("Total_In"))
                 ObjRvt_Exp_data.dblReceived = UtilConvertCls.dtmConvertToDouble(myReader("Received"))
                 ObjRvt_Exp_data.dblBalance_old = UtilConvertCls.dtmConvertToDouble(myReader("OldBalance_In"))
+                TheOldBalance += ObjRvt_Exp_data.dblBalance_old.Value
                 ObjRvt_Exp_data.dblBalance = UtilConvertCls.dtmConvertToDouble(myReader("balance"))
                 If myOpr = "ThisYear" Then
                     ObjRvt_Exp_data.int_No_Income_Open = UtilConvertCls.intConvertToInt64(myReader("noof_Open"))
