@@ -207,6 +207,8 @@ Partial Public Class DashBoardCls
 		Dim int_Closeaccount As Double? = 0
 		Dim int_NetProfit As Double? = 0
 		Dim int_NetProfitCum As Double? = 0
+		Dim int_LossCum As Double? = 0
+		Dim int_ProfitCum As Double? = 0
 		Try
 			For i = 0 To lstdata.Count - 1
 				If Not lstdata(i).intTheYear Is Nothing Then
@@ -221,23 +223,23 @@ Partial Public Class DashBoardCls
 
 					If int_NetProfit < 0 Then
 						lstdata(i).dblLoss = int_NetProfit
-						' This adds to the row's own dblLoss_CUM, not to a total carried over from
-						' earlier rows.
-						lstdata(i).dblLoss_CUM = lstdata(i).dblLoss_CUM + int_NetProfit
+						' This adds to the loss total carried over from earlier rows.
+						int_LossCum = int_LossCum + int_NetProfit
+						lstdata(i).dblLoss_CUM = int_LossCum
 
 						lstdata(i).dblProfit = 0
-						lstdata(i).dblProfit_CUM = lstdata(i).dblProfit_CUM
+						lstdata(i).dblProfit_CUM = int_ProfitCum
 					ElseIf int_NetProfit >= 0 Then
 						lstdata(i).dblProfit = int_NetProfit
-						' A Nothing start is reset to 0 so the addition below does not give
-						' Nothing.
+						' A Nothing start is reset to 0 before the running total is stored.
 						If lstdata(i).dblProfit_CUM Is Nothing Then
 							lstdata(i).dblProfit_CUM = 0
 						End If
-						lstdata(i).dblProfit_CUM = lstdata(i).dblProfit_CUM + int_NetProfit
+						int_ProfitCum = int_ProfitCum + int_NetProfit
+						lstdata(i).dblProfit_CUM = int_ProfitCum
 
 						lstdata(i).dblLoss = 0
-						lstdata(i).dblLoss_CUM = lstdata(i).dblLoss_CUM
+						lstdata(i).dblLoss_CUM = int_LossCum
 					Else
 						lstdata(i).dblProfit = int_NetProfit
 					End If
