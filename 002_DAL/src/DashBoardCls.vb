@@ -195,9 +195,13 @@ Partial Public Class DashBoardCls
                 dividend = UtilConvertCls.intConvertToInt64(objReader("paidCount"))
                 divisor = UtilConvertCls.intConvertToInt64(objReader("noofTotalCount"))
                 ' The operands are Double?, so this is floating point division: 3 paid of 4 items
-                ' gives 0.75, and 1 of 3 gives 0.33. A zero noofTotalCount gives NaN or Infinity
-                ' here rather than an exception.
-                objOneItemData.dblPrecintage_To_Complete = Math.Round(Convert.ToDouble(dividend / divisor), 2)
+                ' gives 0.75, and 1 of 3 gives 0.33. A zero noofTotalCount is not divided; the
+                ' ratio is set to Nothing instead.
+                If divisor = 0 Then
+                    objOneItemData.dblPrecintage_To_Complete = Nothing
+                Else
+                    objOneItemData.dblPrecintage_To_Complete = Math.Round(Convert.ToDouble(dividend / divisor), 2)
+                End If
 
                 lstOfficeSummary.Add(objOneItemData)
             End While
