@@ -8,10 +8,10 @@ Imports Common
 Public Class EmpLoanCls
 
     ''' <summary>
-    ''' Saves one loan master record. It returns nothing and only logs exceptions, so the caller
-    ''' cannot tell whether the save worked.
+    ''' Saves one loan master record. It returns True, or False after the error is logged, so the
+    ''' caller can tell whether the save worked.
     ''' </summary>
-    Public Shared Sub Sql_Master_Trans(ByVal objSendCLocationData As EMPLoanMasterData)
+    Public Shared Function Sql_Master_Trans(ByVal objSendCLocationData As EMPLoanMasterData) As Boolean
 
         Dim conn As New SqlConnection
 
@@ -67,14 +67,16 @@ Public Class EmpLoanCls
 
             ' Any rows the procedure returns are discarded.
             cmd.ExecuteNonQuery()
+            Return True
 
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
+            Return False
 
         Finally
             conn.Close()
         End Try
-    End Sub
+    End Function
     ''' <summary>
     ''' Reads all loans for one party. It expects two result sets in order: loan masters first, then
     ''' instalments. On exception it logs and returns Nothing.
