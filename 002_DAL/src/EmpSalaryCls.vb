@@ -85,7 +85,6 @@ Public Class EmpSalaryCls
             _SqlCommand.Parameters("@Opr").Value = Common.UtilConvertCls.objConvertToDBValue(objSendCLocationData.strOpr)
             _SqlCommand.Parameters("@PartyCode").Value = Common.UtilConvertCls.objConvertToDBValue(objSendCLocationData.intPartyCode)
             _SqlCommand.Parameters("@Incen_Code").Value = Common.UtilConvertCls.objConvertToDBValue(objSendCLocationData.intServiceCode)
-            _SqlCommand.Parameters("@Incen_Code").Value = Common.UtilConvertCls.objConvertToDBValue(objSendCLocationData.intCategoryCode)
             _SqlCommand.ExecuteNonQuery()
 
         Catch ex As Exception
@@ -206,9 +205,9 @@ Public Class EmpSalaryCls
                 objService.strServiceName = Common.UtilConvertCls.strConvertToString(_sqlReader("Srv_Desc"))
                 objService.intCalcutalte_Type = Common.UtilConvertCls.intConvertToInt64(_sqlReader("Calculate_Type"))
                 objService.strCalculate_Type = Common.UtilConvertCls.strConvertToString(_sqlReader("CalculateTypeName"))
-                ' ULConvertToUlong turns TheValue into a whole number before it is stored in
+                ' dblConvertToDouble reads TheValue as a double before it is stored in
                 ' dblValue.
-                objService.dblValue = Common.UtilConvertCls.ULConvertToUlong(_sqlReader("TheValue"))
+                objService.dblValue = Common.UtilConvertCls.dblConvertToDouble(_sqlReader("TheValue"))
                 objService.intPartyCode = Common.UtilConvertCls.intConvertToInt64(_sqlReader("Party_Code"))
                 objService.intCategoryCode = Common.UtilConvertCls.intConvertToInt64(_sqlReader("Cat_Code"))
                 objService.dblAccountCode = Common.UtilConvertCls.intConvertToInt64(_sqlReader("Acc_Code"))
