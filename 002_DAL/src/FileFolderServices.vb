@@ -9,7 +9,7 @@ Public Class FileFolderServices
     ''' </summary>
     Public Shared Function Files_Opeartions(ByVal RelatedCode As Long?, ByVal lstFolder As SerializableList(Of FTP_FolderData), ByVal SQLCon As SqlClient.SqlConnection, ByVal SQLCmd As SqlClient.SqlCommand, ByVal MyTransaction As SqlClient.SqlTransaction) As Boolean
         Try
-            Dim blnResult As Boolean = False
+            Dim blnResult As Boolean = True
 
             If lstFolder Is Nothing Then Return True
             Dim lstFilesChanged As New SerializableList(Of FTP_FolderData)
@@ -50,6 +50,7 @@ Public Class FileFolderServices
                             lstFileChanged(j).intFolderCode = lstFilesChanged(i).intFolderCode
                             lstFileChanged(j).strOpr = "Add"
                             blnResult = CaseCls.Sql_FTP_File_Trans_ServiceTrans(lstFileChanged(j), SQLCon, SQLCmd, MyTransaction)
+                            If blnResult = False Then Return False
                             utlc_Files.Operations(Globals.FileOperations.AddFile, lstFilesChanged(i), lstFileChanged(j))
 
                         ElseIf lstFileChanged(j).enmItemStatus = BaseData.ItemStatusEnm.UpdatedItem Then
@@ -59,11 +60,12 @@ Public Class FileFolderServices
                             lstFileChanged(j).intFolderCode = lstFilesChanged(i).intFolderCode
                             lstFileChanged(j).strOpr = "Delete"
                             blnResult = CaseCls.Sql_FTP_File_Trans_ServiceTrans(lstFileChanged(j), SQLCon, SQLCmd, MyTransaction)
+                            If blnResult = False Then Return False
                             utlc_Files.Operations(Globals.FileOperations.DeleteFile, lstFilesChanged(i), lstFileChanged(j))
 
                         End If
-                        lstFTPFilesFolders.Add(CType(lstFilesChanged(i).objClone, FTP_FolderData))
                     Next
+                    If lstFileChanged.Count > 0 Then lstFTPFilesFolders.Add(CType(lstFilesChanged(i).objClone, FTP_FolderData))
                     If blnResult = False Then
                         Return False
                     End If
@@ -87,12 +89,14 @@ Public Class FileFolderServices
             ' last database result.
             If GlobalCls.objLicenseAndFearturs.FOnlineFTP = 0 Then
                 Dim objF As New Util_FTP
-                blnResult = objF.FTP_Operations(lstFTPFilesFolders)
-                objF.Dispose()
+                Try
+                    blnResult = objF.FTP_Operations(lstFTPFilesFolders)
+                Finally
+                    objF.Dispose()
+                End Try
             End If
 
             If blnResult = False Then
-                SQLCon.Close()
                 Return False
             Else
                 Return True
