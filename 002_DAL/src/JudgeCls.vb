@@ -45,8 +45,8 @@ Public Class JudgeCls
             objCommand.Parameters.Add(New SqlClient.SqlParameter("@JudgeFamilyName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlClient.SqlParameter("@JudgeCourt", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlClient.SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCommand.Parameters.Add(New SqlClient.SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCommand.Parameters.Add(New SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            objCommand.Parameters.Add(New SqlClient.SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            objCommand.Parameters.Add(New SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlClient.SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
 
             objCommand.Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objSendJudgeData.strOpr)
