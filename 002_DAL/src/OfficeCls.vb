@@ -143,7 +143,7 @@ Public Class OfficeCls
             SqlQuery.Parameters.Add(New SqlParameter("@ExpDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             SqlQuery.Parameters.Add(New SqlParameter("@ExpAmount", SqlDbType.Decimal)).Direction = ParameterDirection.Input
             SqlQuery.Parameters.Add(New SqlParameter("@ExpPaidType", SqlDbType.Int)).Direction = ParameterDirection.Input
-            SqlQuery.Parameters.Add(New SqlParameter("@OrginalAmount", SqlDbType.Int)).Direction = ParameterDirection.Input
+            SqlQuery.Parameters.Add(New SqlParameter("@OrginalAmount", SqlDbType.Decimal)).Direction = ParameterDirection.Input
             SqlQuery.Parameters.Add(New SqlParameter("@ExpReceiveDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             SqlQuery.Parameters.Add(New SqlParameter("@ExpPaidBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             SqlQuery.Parameters.Add(New SqlParameter("@ExpYear", SqlDbType.Int)).Direction = ParameterDirection.Input
