@@ -36,8 +36,8 @@ Public Class PartTypeCls
             objCommand.Parameters.Add(New SqlParameter("@P_Type_Name", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlParameter("@CourtType", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCommand.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCommand.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            objCommand.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            objCommand.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
 
 
@@ -94,8 +94,8 @@ Public Class PartTypeCls
             objCommand.Parameters.Add(New SqlParameter("@P_Type_Name", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlParameter("@SideCode", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCommand.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCommand.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            objCommand.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            objCommand.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
 
 
