@@ -189,10 +189,9 @@ Public Class ParticipantCls
             ' already ended, and that exception is not caught here and leaves the method.
             MyTransaction.Rollback()
             SQLCon.Close()
-            ' The failure path returns the list built so far, which may be empty or partial,
-            ' rather than Nothing as the other methods do. A caller can only tell failure by the
-            ' rolled-back transaction and the closed connection.
-            Return LstParticipantData
+            ' Nothing, not an empty list, marks failure, as in the other methods. Callers must
+            ' check for it before iterating.
+            Return Nothing
 
         End Try
 
