@@ -57,7 +57,7 @@ Public Class UserSecurityCls
                 .Direction = ParameterDirection.Input
             End With
 
-            With SqlCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit))
+            With SqlCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int))
                 .Direction = ParameterDirection.Input
             End With
 
@@ -221,7 +221,7 @@ Public Class UserSecurityCls
             ' keep their defaults, so callers should read only strError from this list.
             For Each itm As DataRow In objdsUsers.Tables(0).Rows
                 Dim objSendUser As New UserSecurityData
-                objSendUser.strError = UtilConvertCls.intConvertToInt64(itm("strMessage"))
+                objSendUser.strError = UtilConvertCls.strConvertToString(itm("strMessage"))
                 objSendListUser.Add(objSendUser)
             Next
             ' If the procedure returns no rows, this list is empty rather than Nothing.
