@@ -308,8 +308,8 @@ Partial Public Class VoucherCls
             sqlCmd.Parameters.Add(New SqlParameter("@Acc_Code", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             sqlCmd.Parameters.Add(New SqlParameter("@Acc_Code_To", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             sqlCmd.Parameters.Add(New SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            sqlCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            sqlCmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            sqlCmd.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            sqlCmd.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             sqlCmd.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             sqlCmd.Parameters.Add(New SqlParameter("@Calculate_Type", SqlDbType.Int)).Direction = ParameterDirection.Input
             sqlCmd.Parameters.Add(New SqlParameter("@TheValue", SqlDbType.Decimal)).Direction = ParameterDirection.Input
