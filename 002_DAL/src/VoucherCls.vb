@@ -40,8 +40,8 @@ Partial Public Class VoucherCls
                 .Parameters.Add(New SqlClient.SqlParameter("@VoucherNo", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
                 .Parameters.Add(New SqlClient.SqlParameter("@VDueDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
                 .Parameters.Add(New SqlClient.SqlParameter("@VDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
-                .Parameters.Add(New SqlClient.SqlParameter("@VDiscountType", SqlDbType.Decimal)).Direction = ParameterDirection.Input
-                .Parameters.Add(New SqlClient.SqlParameter("@VDiscountRate", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlClient.SqlParameter("@VDiscountType", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlClient.SqlParameter("@VDiscountRate", SqlDbType.Decimal)).Direction = ParameterDirection.Input
                 .Parameters.Add(New SqlClient.SqlParameter("@VTaxCode", SqlDbType.Int)).Direction = ParameterDirection.Input
                 .Parameters.Add(New SqlClient.SqlParameter("@VStatus", SqlDbType.Int)).Direction = ParameterDirection.Input
                 .Parameters.Add(New SqlClient.SqlParameter("@Acc_Code", SqlDbType.Int)).Direction = ParameterDirection.Input
