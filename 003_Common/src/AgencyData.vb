@@ -106,7 +106,7 @@ Public Class AgencyData
         If TypeOf other Is AgencyData Then
             Dim Obj As AgencyData
             Obj = DirectCast(other, AgencyData)
-            If Not (strCheckNothing(Obj.strAgencyName.ToString).Trim) = strCheckNothing(strAgencyName.ToString) Then
+            If Not (strCheckNothing(Obj.strAgencyName).Trim) = strCheckNothing(strAgencyName) Then
                 Return False
             Else
 
