@@ -344,7 +344,7 @@ Public Class AlertData
         End If
     End Function
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
-        If TypeOf iobjOther Is HearingData Then
+        If TypeOf iobjOther Is AlertData Then
             Return True
         Else
             Return False
