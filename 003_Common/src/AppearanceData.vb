@@ -124,7 +124,7 @@ Public Class AppearanceData
         If TypeOf other Is AppearanceData Then
             Dim Obj As AppearanceData
             Obj = DirectCast(other, AppearanceData)
-            If Not (strCheckNothing(Obj.strAppearanceName.ToString).Trim) = strCheckNothing(strAppearanceName.ToString) Then
+            If Not (strCheckNothing(Obj.strAppearanceName).Trim) = strCheckNothing(strAppearanceName) Then
                 Return False
             Else
 
