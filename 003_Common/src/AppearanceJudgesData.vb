@@ -156,7 +156,7 @@ Public Class AppearanceJudgesData
         If TypeOf other Is AppearanceJudgesData Then
             Dim Obj As AppearanceJudgesData
             Obj = DirectCast(other, AppearanceJudgesData)
-            If Not (strCheckNothing(Obj.strAppearanceName.ToString).Trim) = strCheckNothing(strAppearanceName.ToString) Then
+            If Not (strCheckNothing(Obj.strAppearanceName).Trim) = strCheckNothing(strAppearanceName) Then
                 Return False
             Else
 
@@ -182,7 +182,7 @@ Public Class AppearanceJudgesData
         If TypeOf iobjOther Is AppearanceJudgesData Then
             Dim objTemp As AppearanceJudgesData = CType(iobjOther, AppearanceJudgesData)
 
-            If Not (strCheckNothing(objTemp.strAppearanceName).Trim = strCheckNothing(strAppearanceName.ToString).Trim) Then
+            If Not (strCheckNothing(objTemp.strAppearanceName).Trim = strCheckNothing(strAppearanceName).Trim) Then
                 Return False
             Else
                 Return True
