@@ -247,9 +247,13 @@ Public MustInherit Class BaseData
     Public Sub ReadXml(reader As XmlReader) Implements IXmlSerializable.ReadXml
 
         Dim strElementName As String = reader.Name
-        ' A self-closing element carries no properties. Nothing is read, and the filled list
-        ' keeps its earlier content.
-        If reader.IsEmptyElement Then Exit Sub
+        ' A self-closing element carries no properties. It is consumed, and the filled list
+        ' is emptied.
+        If reader.IsEmptyElement Then
+            _arrFilledProps = New String() {}
+            reader.Read()
+            Exit Sub
+        End If
         reader.Read()
 
         Dim lstFilledProps As New List(Of String)
@@ -749,11 +753,10 @@ Public Class CaseFileData
             Dim objCaseFile As CaseFileData = CType(other, CaseFileData)
 
             ' Only the file name and path decide whether a tracked file counts as changed.
-            ' Only the other side is trimmed, so trailing spaces on this object's value make
-            ' them differ.
-            If Not strCheckNothing(objCaseFile.strFileName).Trim = strCheckNothing(_strFileName) Then
+            ' Both sides are trimmed, so trailing spaces do not make them differ.
+            If Not strCheckNothing(objCaseFile.strFileName).Trim = strCheckNothing(_strFileName).Trim Then
                 Return False
-            ElseIf Not strCheckNothing(objCaseFile.strFilePath).Trim = strCheckNothing(_strFilePath) Then
+            ElseIf Not strCheckNothing(objCaseFile.strFilePath).Trim = strCheckNothing(_strFilePath).Trim Then
                 Return False
             Else
                 Return True
