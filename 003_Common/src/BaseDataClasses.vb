@@ -181,8 +181,8 @@ Public Class CustomData
 
 
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
-        If TypeOf (other) Is LogData Then
-            Dim m As LogData = CType(other, LogData)
+        If TypeOf (other) Is CustomData Then
+            Dim m As CustomData = CType(other, CustomData)
             Return True
         Else
             Return False
@@ -190,8 +190,8 @@ Public Class CustomData
     End Function
 
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
-        If TypeOf (iobjOther) Is LogData Then
-            Dim m As LogData = CType(iobjOther, LogData)
+        If TypeOf (iobjOther) Is CustomData Then
+            Dim m As CustomData = CType(iobjOther, CustomData)
             Return True
         Else
             Return False
