@@ -166,7 +166,7 @@ Public Class BasicMoneyData
             Dim objOther As BasicMoneyData
             objOther = CType(other, BasicMoneyData)
 
-            If Not Common.BaseData.strCheckNothing(objOther.strBase.ToString()).Trim() = Common.BaseData.strCheckNothing(Me.strBase.ToString()) Then
+            If Not Common.BaseData.strCheckNothing(objOther.strBase).Trim() = Common.BaseData.strCheckNothing(Me.strBase).Trim() Then
                 Return False
             End If
             ' Amounts are compared through their default text form, which shows at most 15
@@ -200,7 +200,7 @@ Public Class BasicMoneyData
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is BasicMoneyData Then
 
-            If Not strCheckNothing(CType(iobjOther, BasicMoneyData).strBase).Trim = strCheckNothing(Me.strBase.ToString).Trim Then
+            If Not strCheckNothing(CType(iobjOther, BasicMoneyData).strBase).Trim = strCheckNothing(Me.strBase).Trim Then
                 Return False
             End If
 
