@@ -6,8 +6,8 @@ Public Class CalendarGoogleCls
 
     ''' <summary>
     ''' Runs a PKCE (S256) browser sign-in and writes the token response to a file. Returns False if
-    ''' the sign-in fails to start, is not done within 30 seconds, or ends in any state other than
-    ''' 3.
+    ''' the sign-in fails to start, is not done within 30 seconds, ends in any state other than 3,
+    ''' or the token file cannot be written.
     ''' </summary>
     Private Function Auth_Token()
 
@@ -79,7 +79,7 @@ Public Class CalendarGoogleCls
 
         Dim success2 As Boolean = sbTokenResponse.WriteFile("qa_data/tokens/googleCalendar.json", "utf-8", False)
 
-        Return True
+        Return success2
 
 
     End Function
