@@ -544,13 +544,13 @@ Public Class CalenderData
 
     End Function
     ''' <summary>
-    ''' Likewise, any two CalenderData records count as the same entity, because no key field is
-    ''' compared.
+    ''' Two CalenderData records count as the same entity when their intTEMCode key values are
+    ''' equal.
     ''' </summary>
     Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf (iobjOther) Is CalenderData Then
 
-            Return True
+            Return Nullable.Equals(Me.intTEMCode, CType(iobjOther, CalenderData).intTEMCode)
         Else
             Return False
         End If
