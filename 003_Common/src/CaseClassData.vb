@@ -15,7 +15,7 @@ Public Class CaseClassData
 
         End Get
     End Property
-    Dim _arrGetPK() As String = {"intRegistrybookCode"}
+    Dim _arrGetPK() As String = {"intCaseClassCode"}
 
     
 
@@ -148,7 +148,7 @@ Public Class CaseClassData
         If TypeOf other Is CaseClassData Then
             Dim Obj As CaseClassData
             Obj = DirectCast(other, CaseClassData)
-            If Not (strCheckNothing(Obj.strCaseClassName.ToString).Trim) = strCheckNothing(strCaseClassName.ToString) Then
+            If Not (strCheckNothing(Obj.strCaseClassName).Trim) = strCheckNothing(strCaseClassName) Then
                 Return False
             Else
 
@@ -172,7 +172,7 @@ Public Class CaseClassData
         If TypeOf iobjOther Is CaseClassData Then
             Dim objTemp As CaseClassData = CType(iobjOther, CaseClassData)
 
-            If Not (strCheckNothing(objTemp.strCaseClassName).Trim = strCheckNothing(strCaseClassName.ToString).Trim) Then
+            If Not (strCheckNothing(objTemp.strCaseClassName).Trim = strCheckNothing(strCaseClassName).Trim) Then
                 Return False
             Else
 
