@@ -15,7 +15,7 @@ Public Class CaseFinFeesData
     Private _strPartyMoneyCode As String
     Private _strCaseMoneyCode As String
     Private _dblAgreedAmount As Double?
-    Private _intAgreedCode As String
+    Private _intAgreedCode As Long?
 
     Private _intCode As Long?
     Private _strName As String
