@@ -34,7 +34,7 @@ Public Class CaseResultData
         End Set
     End Property
 
-    Private _arrGetPK() As String = {"intCourtCode"}
+    Private _arrGetPK() As String = {"intCaseResultCode"}
     Public Overrides ReadOnly Property arrGetPK() As String()
         Get
             Return _arrGetPK
@@ -141,7 +141,7 @@ Public Class CaseResultData
             Dim objOther As CaseResultData
             objOther = CType(other, CaseResultData)
 
-            If Not Common.BaseData.strCheckNothing(objOther.strCaseResultNote.ToString()).Trim() = Common.BaseData.strCheckNothing(Me.strCaseResultNote.ToString()) Then
+            If Not Common.BaseData.strCheckNothing(objOther.strCaseResultNote).Trim() = Common.BaseData.strCheckNothing(Me.strCaseResultNote) Then
                 Return False
             End If
             ' The date is compared as default-format text, so times that differ only in
@@ -164,7 +164,7 @@ Public Class CaseResultData
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is CaseResultData Then
 
-            If Not strCheckNothing(CType(iobjOther, CaseResultData).strCaseResultType).Trim = strCheckNothing(Me.strCaseResultType.ToString).Trim Then
+            If Not strCheckNothing(CType(iobjOther, CaseResultData).strCaseResultType).Trim = strCheckNothing(Me.strCaseResultType).Trim Then
                 Return False
             End If
 
