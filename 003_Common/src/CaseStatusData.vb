@@ -15,7 +15,7 @@ Public Class CaseStatusData
 
         End Get
     End Property
-    Dim _arrGetPK() As String = {"intCourtCode"}
+    Dim _arrGetPK() As String = {"intCaseStatusCode"}
 
 
     Private _intCaseStatusCode As Nullable(Of Long)
@@ -116,7 +116,7 @@ Public Class CaseStatusData
         If TypeOf other Is CaseStatusData Then
             Dim Obj As CaseStatusData
             Obj = DirectCast(other, CaseStatusData)
-            If Not (strCheckNothing(Obj.strCaseStatusName.ToString).Trim) = strCheckNothing(strCaseStatusName.ToString) Then
+            If Not (strCheckNothing(Obj.strCaseStatusName).Trim) = strCheckNothing(strCaseStatusName) Then
                 Return False
             Else
 
@@ -140,7 +140,7 @@ Public Class CaseStatusData
         If TypeOf iobjOther Is CaseStatusData Then
             Dim objTemp As CaseStatusData = CType(iobjOther, CaseStatusData)
 
-            If Not (strCheckNothing(objTemp.strCaseStatusName).Trim = strCheckNothing(strCaseStatusName.ToString).Trim) Then
+            If Not (strCheckNothing(objTemp.strCaseStatusName).Trim = strCheckNothing(strCaseStatusName).Trim) Then
                 Return False
             Else
 
