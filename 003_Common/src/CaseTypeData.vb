@@ -105,7 +105,7 @@ Public Class CaseTypeData
         If TypeOf other Is CaseTypeData Then
             Dim Obj As CaseTypeData
             Obj = DirectCast(other, CaseTypeData)
-            If Not (strCheckNothing(Obj.strCaseTypeName.ToString).Trim) = strCheckNothing(strCaseTypeName.ToString) Then
+            If Not (strCheckNothing(Obj.strCaseTypeName).Trim) = strCheckNothing(strCaseTypeName) Then
                 Return False
             Else
 
@@ -130,7 +130,7 @@ Public Class CaseTypeData
         If TypeOf iobjOther Is CaseTypeData Then
             Dim objTemp As CaseTypeData = CType(iobjOther, CaseTypeData)
 
-            If Not (strCheckNothing(objTemp.strCaseTypeName).Trim = strCheckNothing(strCaseTypeName.ToString).Trim) Then
+            If Not (strCheckNothing(objTemp.strCaseTypeName).Trim = strCheckNothing(strCaseTypeName).Trim) Then
                 Return False
             Else
 
