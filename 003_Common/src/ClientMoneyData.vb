@@ -166,7 +166,7 @@ Public Class ClientMoneyData
             Dim objOther As ClientMoneyData
             objOther = CType(other, ClientMoneyData)
 
-            If Not Common.BaseData.strCheckNothing(objOther.strCMD.ToString()).Trim() = Common.BaseData.strCheckNothing(Me.strCMD.ToString()) Then
+            If Not Common.BaseData.strCheckNothing(objOther.strCMD).Trim() = Common.BaseData.strCheckNothing(Me.strCMD).Trim() Then
                 Return False
             End If
             ' Amounts are compared by their default text form, at most 15 significant digits. So
@@ -198,7 +198,7 @@ Public Class ClientMoneyData
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is ClientMoneyData Then
 
-            If Not strCheckNothing(CType(iobjOther, ClientMoneyData).strCMD).Trim = strCheckNothing(Me.strCMD.ToString).Trim Then
+            If Not strCheckNothing(CType(iobjOther, ClientMoneyData).strCMD).Trim = strCheckNothing(Me.strCMD).Trim Then
                 Return False
             End If
 
