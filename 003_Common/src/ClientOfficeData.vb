@@ -83,7 +83,7 @@ Public Class ClientOfficeData
             Return Me._strOffice_Code
         End Get
         Set(ByVal Value As Nullable(Of Int64))
-            Me._strOffice_Code = CType(Value, Int64)
+            Me._strOffice_Code = Value.GetValueOrDefault()
         End Set
     End Property
 
@@ -106,7 +106,7 @@ Public Class ClientOfficeData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf other Is ClientOfficeData Then
             With CType(other, ClientOfficeData)
-                If BaseData.strCheckNothing(.strOffice_Name.ToString).Trim <> BaseData.strCheckNothing(Me.strOffice_Name.ToString) Then Return False
+                If BaseData.strCheckNothing(.strOffice_Name).Trim <> BaseData.strCheckNothing(Me.strOffice_Name) Then Return False
                 If BaseData.strCheckNothing(.intActive.ToString).Trim <> BaseData.strCheckNothing(Me.intActive.ToString) Then Return False
             End With
         Else
@@ -122,7 +122,6 @@ Public Class ClientOfficeData
             With CType(iobjOther, ClientOfficeData)
 
                 If strCheckNothing(.strOffice_Code).Trim <> strCheckNothing(Me.strOffice_Code.ToString).Trim Then Return False
-                If strCheckNothing(.intActive).Trim <> strCheckNothing(Me.intActive.ToString).Trim Then Return False
             End With
         Else
             Return False
