@@ -350,7 +350,7 @@ Public Class ComapanyMainData
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
         If TypeOf (other) Is ComapanyMainData Then
 
-            If strCheckNothing(CType(other, ComapanyMainData).strCompanyName.ToString()).Trim <> strCheckNothing(strCompanyName.ToString()) Then
+            If strCheckNothing(CType(other, ComapanyMainData).strCompanyName).Trim <> strCheckNothing(strCompanyName) Then
                 Return False
             Else
                 Return True
