@@ -158,7 +158,7 @@ Public Class CompanyCommData
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
         If TypeOf (other) Is CompanyCommData Then
 
-            If strCheckNothing(CType(other, CompanyCommData).strCommPartyName.ToString()).Trim <> strCheckNothing(strCommPartyName.ToString()) Then
+            If strCheckNothing(CType(other, CompanyCommData).strCommPartyName).Trim <> strCheckNothing(strCommPartyName).Trim Then
                 Return False
             Else
                 Return True
@@ -172,7 +172,7 @@ Public Class CompanyCommData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf (iobjOther) Is CompanyCommData Then
-            If strCheckNothing(CType(iobjOther, CompanyCommData).strCommPartyName).Trim <> strCheckNothing(strCommPartyName.ToString()).Trim Then
+            If strCheckNothing(CType(iobjOther, CompanyCommData).strCommPartyName).Trim <> strCheckNothing(strCommPartyName).Trim Then
                 Return False
             Else
                 Return True
