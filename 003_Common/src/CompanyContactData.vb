@@ -111,15 +111,21 @@ Public Class CompanyContactData
 #End Region
 #Region "Functions"
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
-        If TypeOf (other) Is CompanyCommData Then
-            Return True
+        If TypeOf (other) Is CompanyContactData Then
+            Dim _CompanyContactData As CompanyContactData = DirectCast(other, CompanyContactData)
+            Return Nullable.Equals(_intCompanyCode, _CompanyContactData.intCompanyCode) AndAlso
+                Nullable.Equals(_intContactCode, _CompanyContactData.intContactCode) AndAlso
+                String.Equals(_strContactTel, _CompanyContactData.strContactTel) AndAlso
+                String.Equals(_strContactNote, _CompanyContactData.strContactNote) AndAlso
+                String.Equals(_strPartyName, _CompanyContactData.strPartyName)
         End If
         Return False
     End Function
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
-        If TypeOf (iobjOther) Is CompanyCommData Then
-            Dim _CompanyContactData As CompanyCommData = iobjOther
-            Return True
+        If TypeOf (iobjOther) Is CompanyContactData Then
+            Dim _CompanyContactData As CompanyContactData = DirectCast(iobjOther, CompanyContactData)
+            Return Nullable.Equals(_intCompanyCode, _CompanyContactData.intCompanyCode) AndAlso
+                Nullable.Equals(_intContactCode, _CompanyContactData.intContactCode)
         End If
         Return False
     End Function
