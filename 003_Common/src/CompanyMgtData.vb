@@ -148,7 +148,7 @@ Public Class CompanyMgtData
 #End Region
 #Region "Functions"
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
-        If TypeOf (other) Is CompanyCommData Then
+        If TypeOf (other) Is CompanyMgtData Then
             Return True
         End If
         Return False
