@@ -158,15 +158,15 @@ Public Class CompanyShareData
 #End Region
 #Region "Functions"
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
-        If TypeOf (other) Is CompanyCommData Then
+        If TypeOf (other) Is CompanyShareData Then
             Return True
         End If
         Return False
     End Function
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
-        If TypeOf (iobjOther) Is CompanyCommData Then
-            Dim _CompanyShareData As CompanyCommData = iobjOther
-            Return True
+        If TypeOf (iobjOther) Is CompanyShareData Then
+            Dim _CompanyShareData As CompanyShareData = DirectCast(iobjOther, CompanyShareData)
+            Return Nullable.Equals(_intCompanyCode, _CompanyShareData.intCompanyCode)
         End If
         Return False
     End Function
