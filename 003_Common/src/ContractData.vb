@@ -370,7 +370,7 @@ Public Class ContractData
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
         If TypeOf (other) Is ContractData Then
             Dim objOther As ContractData = other
-            If BaseData.strCheckNothing(objOther.strContractNote.ToString).Trim() <> BaseData.strCheckNothing(strContractNote.ToString()) Then
+            If BaseData.strCheckNothing(objOther.strContractNote).Trim() <> BaseData.strCheckNothing(strContractNote) Then
                 Return False
             End If
             ' The nullable date is compared by its text form. A date with no value gives an empty
@@ -390,7 +390,7 @@ Public Class ContractData
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf (iobjOther) Is ContractData Then
             Dim objOther As ContractData = iobjOther
-            If BaseData.strCheckNothing(objOther.strContractType).Trim() <> BaseData.strCheckNothing(Me.strContractType.ToString()).Trim() Then
+            If BaseData.strCheckNothing(objOther.strContractType).Trim() <> BaseData.strCheckNothing(Me.strContractType).Trim() Then
                 Return False
             End If
             Return True
