@@ -92,8 +92,8 @@ Public Class ContractFileData
     ''' against "a.pdf" there differs.
     ''' </summary>
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
-        If TypeOf other Is CaseFileData Then
-            Dim objOther As CaseFileData = CType(other, CaseFileData)
+        If TypeOf other Is ContractFileData Then
+            Dim objOther As ContractFileData = CType(other, ContractFileData)
             If strCheckNothing(objOther.strFileName.ToString).Trim <> strCheckNothing(Me.strFileName.ToString) Then
                 Return False
             Else
@@ -110,8 +110,8 @@ Public Class ContractFileData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
 
-        If TypeOf iobjOther Is CaseFileData Then
-            Dim objOther As CaseFileData = CType(iobjOther, CaseFileData)
+        If TypeOf iobjOther Is ContractFileData Then
+            Dim objOther As ContractFileData = CType(iobjOther, ContractFileData)
             If strCheckNothing(objOther.strFileName.ToString).Trim <> strCheckNothing(Me.strFileName.ToString) Then
                 Return False
             Else
