@@ -169,8 +169,8 @@ Public Class ContractMoneyData
     ''' date, original amount and contract code are not compared.
     ''' </summary>
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
-        If TypeOf other Is ExpensMoneyData Then
-            Dim objOther As ExpensMoneyData = CType(other, ExpensMoneyData)
+        If TypeOf other Is ContractMoneyData Then
+            Dim objOther As ContractMoneyData = CType(other, ContractMoneyData)
             If strCheckNothing(objOther.strExp.ToString).Trim <> strCheckNothing(Me.strExp.ToString) Then
                 Return False
             ElseIf strCheckNothing(objOther.dblExpAmount.ToString).Trim <> strCheckNothing(Me.dblExpAmount.ToString) Then
@@ -195,8 +195,8 @@ Public Class ContractMoneyData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
 
-        If TypeOf iobjOther Is ExpensMoneyData Then
-            Dim objOther As ExpensMoneyData = CType(iobjOther, ExpensMoneyData)
+        If TypeOf iobjOther Is ContractMoneyData Then
+            Dim objOther As ContractMoneyData = CType(iobjOther, ContractMoneyData)
             If strCheckNothing(objOther.strExp).Trim <> strCheckNothing(Me.strExp.ToString).Trim Then
                 Return False
             Else
