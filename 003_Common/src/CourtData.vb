@@ -332,7 +332,7 @@ Public Class CourtData
         ' A record of another type, or Nothing, never matches, because TypeOf on Nothing is False.
         If TypeOf other Is CourtData Then
             Dim objOther As CourtData = CType(other, CourtData)
-            If strCheckNothing(objOther.strCourtName).Trim() <> strCheckNothing(strCourtName) Then
+            If strCheckNothing(objOther.strCourtName).Trim() <> strCheckNothing(strCourtName).Trim() Then
                 Return False
             ElseIf strCheckNothing(objOther.intClocationCode.ToString()).Trim() <> strCheckNothing(intClocationCode).Trim() Then
                 Return False
