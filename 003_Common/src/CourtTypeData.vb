@@ -17,7 +17,7 @@ Public Class CourtTypeData
     Private _strLastUpdatedBy As String
     Private _dtmLastUpdatedDate As Date
 
-    Private _arrGetPK() As String = {"intCourtCode"}
+    Private _arrGetPK() As String = {"intCourtTypeCode"}
     Overrides ReadOnly Property arrGetPK() As String()
         Get
             Return Me._arrGetPK
@@ -148,7 +148,7 @@ Public Class CourtTypeData
     ''' </summary>
     Overrides Function blnEqualsBPK(ByVal iobjOther As Common.BaseData) As Boolean
         If TypeOf (iobjOther) Is CourtTypeData Then
-            If strCheckNothing(DirectCast(iobjOther, CourtTypeData).strCourtTypeName).Trim() <> strCheckNothing(Me.strCourtTypeName.ToString()).Trim() Then
+            If strCheckNothing(DirectCast(iobjOther, CourtTypeData).strCourtTypeName).Trim() <> strCheckNothing(Me.strCourtTypeName).Trim() Then
                 Return False
             End If
             Return True
