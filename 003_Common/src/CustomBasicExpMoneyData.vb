@@ -328,9 +328,9 @@ Public Class CustomBasicExpMoneyData
     ''' </summary>
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
 
-        If TypeOf other Is BasicMoneyData Then
-            Dim objOther As BasicMoneyData
-            objOther = CType(other, BasicMoneyData)
+        If TypeOf other Is CustomBasicExpMoneyData Then
+            Dim objOther As CustomBasicExpMoneyData
+            objOther = CType(other, CustomBasicExpMoneyData)
 
             If Not Common.BaseData.strCheckNothing(objOther.strBase.ToString()).Trim() = Common.BaseData.strCheckNothing(Me.strBase.ToString()) Then
                 Return False
@@ -365,9 +365,9 @@ Public Class CustomBasicExpMoneyData
     ''' dates do not affect it.
     ''' </summary>
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
-        If TypeOf iobjOther Is BasicMoneyData Then
+        If TypeOf iobjOther Is CustomBasicExpMoneyData Then
 
-            If Not strCheckNothing(CType(iobjOther, BasicMoneyData).strBase).Trim = strCheckNothing(Me.strBase.ToString).Trim Then
+            If Not strCheckNothing(CType(iobjOther, CustomBasicExpMoneyData).strBase).Trim = strCheckNothing(Me.strBase.ToString).Trim Then
                 Return False
             End If
 
