@@ -128,7 +128,7 @@ Public Class CutsData
             objOther = CType(other, CutsData)
             ' intParty_Code and strCut_Type_Name are not compared, so a change to only those is
             ' not seen as an edit.
-            If Not strCheckNothing(objOther.strCutName.ToString()).Trim() = strCheckNothing(strCutName.ToString()) Then
+            If Not strCheckNothing(objOther.strCutName).Trim() = strCheckNothing(strCutName) Then
 
                 Return False
             End If
@@ -161,7 +161,7 @@ Public Class CutsData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As Common.BaseData) As Boolean
         If TypeOf iobjOther Is CutsData Then
-            If Not strCheckNothing(CType(iobjOther, CutsData).strCutName).Trim() = strCheckNothing(strCutName.ToString()).Trim() Then
+            If Not strCheckNothing(CType(iobjOther, CutsData).strCutName).Trim() = strCheckNothing(strCutName).Trim() Then
 
                 Return False
 
