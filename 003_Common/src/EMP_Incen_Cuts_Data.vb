@@ -124,12 +124,12 @@ Public Class EMP_Incen_Cuts_Data
     ''' 250 and 250.0 count as unchanged.
     ''' </summary>
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
-        If TypeOf other Is IncentivesData Then
-            Dim objOther As IncentivesData
-            objOther = CType(other, IncentivesData)
+        If TypeOf other Is EMP_Incen_Cuts_Data Then
+            Dim objOther As EMP_Incen_Cuts_Data
+            objOther = CType(other, EMP_Incen_Cuts_Data)
             ' intParty_Code and strIncentive_Type_Name are not compared, so a change to only those
             ' is not seen as an edit.
-            If Not strCheckNothing(objOther.strIncentiveName.ToString()).Trim() = strCheckNothing(strIncentiveName.ToString()) Then
+            If Not strCheckNothing(objOther.strIncentiveName).Trim() = strCheckNothing(strIncentiveName) Then
 
                 Return False
             End If
@@ -160,8 +160,8 @@ Public Class EMP_Incen_Cuts_Data
     ''' name but different codes count as the same record. Both sides are trimmed here.
     ''' </summary>
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As Common.BaseData) As Boolean
-        If TypeOf iobjOther Is IncentivesData Then
-            If Not strCheckNothing(CType(iobjOther, IncentivesData).strIncentiveName).Trim() = strCheckNothing(strIncentiveName.ToString()).Trim() Then
+        If TypeOf iobjOther Is EMP_Incen_Cuts_Data Then
+            If Not strCheckNothing(CType(iobjOther, EMP_Incen_Cuts_Data).strIncentiveName).Trim() = strCheckNothing(strIncentiveName).Trim() Then
 
                 Return False
 
