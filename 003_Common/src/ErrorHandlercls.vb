@@ -21,7 +21,7 @@ Public Class ErrorHandlercls
 
             Dim strBuilder As New StringBuilder
 
-            Dim stream As New FileStream(FilePath, FileLogMode)
+            Using stream As New FileStream(FilePath, FileLogMode)
 
             strBuilder.Append(DateTime.Now.ToString)
             strBuilder.Append(Environment.NewLine)
@@ -38,7 +38,7 @@ Public Class ErrorHandlercls
             Dim Data_Log() As Byte = System.Text.Encoding.ASCII.GetBytes(errorMessage)
 
             stream.Write(Data_Log, 0, Data_Log.Length)
-            stream.Close()
+            End Using
 
             ' Reached only after the entry is on disk, so a logging failure returns False and
             ' shows nothing.
