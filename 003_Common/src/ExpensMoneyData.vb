@@ -165,7 +165,7 @@ Public Class ExpensMoneyData
             Dim objOther As ExpensMoneyData
             objOther = CType(other, ExpensMoneyData)
 
-            If Not Common.BaseData.strCheckNothing(objOther.strExp.ToString()).Trim() = Common.BaseData.strCheckNothing(Me.strExp.ToString()) Then
+            If Not Common.BaseData.strCheckNothing(objOther.strExp).Trim() = Common.BaseData.strCheckNothing(Me.strExp) Then
                 Return False
             End If
             ' Amounts are compared by their default text form, at most 15 significant digits. So
@@ -198,7 +198,7 @@ Public Class ExpensMoneyData
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is ExpensMoneyData Then
 
-            If Not strCheckNothing(CType(iobjOther, ExpensMoneyData).strExp).Trim = strCheckNothing(Me.strExp.ToString).Trim Then
+            If Not strCheckNothing(CType(iobjOther, ExpensMoneyData).strExp).Trim = strCheckNothing(Me.strExp).Trim Then
                 Return False
             End If
 
