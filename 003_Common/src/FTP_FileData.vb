@@ -128,7 +128,7 @@ Public Class FTP_FileData
         If TypeOf other Is FTP_FileData Then
             ' Only the other name is trimmed. "a.pdf " on the other side matches "a.pdf" here, but
             ' a trailing space on this side does not match.
-            If Not strCheckNothing(CType(other, FTP_FileData).strFileName.ToString()).Trim() = strCheckNothing(strFileName.ToString()) Then
+            If Not strCheckNothing(CType(other, FTP_FileData).strFileName).Trim() = strCheckNothing(strFileName) Then
 
                 Return False
             End If
@@ -148,7 +148,7 @@ Public Class FTP_FileData
                 Return False
 
             End If
-            If Not strCheckNothing(objFTP_File.strFileName.ToString()).Trim() = strCheckNothing(strFileName.ToString()) Then
+            If Not strCheckNothing(objFTP_File.strFileName).Trim() = strCheckNothing(strFileName) Then
 
                 Return False
 
