@@ -87,7 +87,7 @@ Public Class FTP_FolderData
         If TypeOf other Is FTP_FolderData Then
             Dim objOtherUser As FTP_FolderData
             objOtherUser = CType(other, FTP_FolderData)
-            If Not strCheckNothing(objOtherUser.strFolderName.ToString()).Trim() = strCheckNothing(strFolderName.ToString()) Then
+            If Not strCheckNothing(objOtherUser.strFolderName).Trim() = strCheckNothing(strFolderName) Then
 
                 Return False
             End If
@@ -100,7 +100,7 @@ Public Class FTP_FolderData
             End If
 
 
-            If Not strCheckNothing(objOtherUser.strFolderName.ToString()).Trim() = strCheckNothing(strFolderName.ToString()) Then
+            If Not strCheckNothing(objOtherUser.strFolderName).Trim() = strCheckNothing(strFolderName) Then
 
                 Return False
             End If
@@ -124,7 +124,7 @@ Public Class FTP_FolderData
                 Return False
 
             End If
-            If Not strCheckNothing(objFTP_Folder.strFolderName.ToString()).Trim() = strCheckNothing(strFolderName.ToString()) Then
+            If Not strCheckNothing(objFTP_Folder.strFolderName).Trim() = strCheckNothing(strFolderName) Then
 
                 Return False
 
