@@ -260,6 +260,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 4
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -275,6 +276,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 5
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -290,6 +292,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 6
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -305,6 +308,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 3
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -320,6 +324,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 2
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -335,6 +340,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 8
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -351,6 +357,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 7
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
