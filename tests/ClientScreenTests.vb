@@ -61,6 +61,31 @@ Public Class ClientScreenTests
     End Sub
 
     <Fact>
+    Public Sub AClientWithNoInvoicesStillShowsItsLastUpdatedCase()
+        Dim name = TestDb.Unique("Cl")
+        party = ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = name, .intActive = 1,
+            .intParticipantType = Globals.ParticipantType.Client, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode
+        Dim caseCode = CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = Date.Today.Year, .dtmCaseDate = Date.Today,
+            .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseCode
+        CaseCls.Sql_Party_Trans(New PartyData With {.strOpr = "Add", .intPartyCode = party, .intCaseCode = caseCode, .intCreatedBy = 1})
+
+        Dim items = TestDb.Find(Of FlowLayoutPanel)(ChooseClient(name), "FLP_Cases_Last").Controls.Cast(Of ctrLastClientUpdated)()
+        Assert.Equal(caseCode, Assert.Single(items).objDBData.intTheCode)
+    End Sub
+
+    <Fact>
+    Public Sub TheCasesButtonWithNoClientChosenLeavesTheCaseSearchOpening()
+        Dim dash = TestDb.OpenMainWindow()
+        TestDb.Click(TestDb.Member(Of Control)(dash, "btn_DB_Client"))
+        TestDb.Click(TestDb.Find(Of Control)(TestDb.Member(Of UC_Client)(dash, "UC_Client1"), "btnPartyCases"))
+
+        Dim shown = False
+        TestDb.WhenShown(Of frmSearchCases)(Sub(f) shown = True)
+        TestDb.ClickModal(TestDb.Find(Of Control)(dash, "btn_Case_Srh_All"))
+        Assert.True(shown)
+    End Sub
+
+    <Fact>
     Public Sub TheVoucherTypeAndYearReloadTheClientsMoneyAndNoTypeKeepsIt()
         Dim caseCode As Long?, voucherNo As String = Nothing
         Dim name = AddClient(caseCode, voucherNo)
