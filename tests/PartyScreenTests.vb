@@ -195,4 +195,21 @@ Public Class PartyScreenTests
         Assert.Equal({"P2", typeName}, {moved.strPartyName, moved.strPartyTypeName})
         Assert.Equal(2, TestDb.Member(Of DataGridView)(uc, "dgvParent").Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub APartyTransferRemovesTheTickedTargetParty()
+        TestDb.OpenMainWindow()
+        Dim frm As New frmPartyTransfer With {.strMyParentName = "Parent", .strMyChildName = "Child",
+            .lstparnt = New SerializableList(Of PartyData) From {New PartyData With {.intPartyCode = 1, .strPartyName = "P1"}},
+            .lstchild = New SerializableList(Of PartyData) From {New PartyData With {.intPartyCode = 3, .strPartyName = "C1"}, New PartyData With {.intPartyCode = 4, .strPartyName = "C2"}}}
+        frm.Show()
+        Dim uc = TestDb.Member(Of UC_PartyTransfer)(frm, "UC_PartyTransfer1")
+
+        TestDb.Raise(TestDb.Member(Of DataGridView)(uc, "dgvChild"), "OnCellContentClick", New DataGridViewCellEventArgs(0, 0))
+        TestDb.AnswerYes = True
+        TestDb.Click(TestDb.Member(Of Control)(uc, "btnRemoveParty"))
+        TestDb.Click(TestDb.Member(Of ctrSaveCancle)(uc, "CtrSaveCancle1").Controls.Find("btnSave", True)(0))
+
+        Assert.Equal({"C2"}, frm.lstchild.Select(Function(p) p.strPartyName))
+    End Sub
 End Class
