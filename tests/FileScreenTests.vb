@@ -509,6 +509,29 @@ Public Class FileScreenTests
         Assert.Equal(0, StoredRows(strFolder))
     End Sub
 
+    <Fact>
+    Public Sub ACaseMoneyRecordsFileKeepsItsEditedDescriptionWhenFetchedAgain()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim record = TestDb.Unique("CM")
+        CaseFinancialCls.Sql_AgreedAmount_Trans(New CaseFinFeesData With {.strOpr = "add", .strCaseMoneyCode = record, .dblAgreedAmount = 100, .intCreatedBy = 1})
+        Dim frm = TestDb.OpenFromMenu(Of frmCaseFin)(dash, "tsmCaseMoney")
+        TestDb.Member(Of Control)(frm, "txtSelectedData").Text = record
+        Dim btnGet = TestDb.Member(Of Control)(frm, "btnGetCase")
+        TestDb.Click(btnGet)
+        Dim docs = TestDb.Member(Of ctrCaseFiles)(frm, "CtrCaseFiles1")
+        AddMoneyFolder(docs, TestDb.Unique("Bills"))
+        ChooseMoneyFolder(docs)
+        AddMoneyFile(docs, NewFile("a.pdf", 100))
+        ' The file's row, the edit button, a description, the save.
+        TestDb.ClickRow(TestDb.Member(Of DataGridView)(docs, "dgvExecutionMethod"), 0)
+        TestDb.ClickIn(docs, "CtrEditDeleteAdd1", "btnUpdate")
+        TestDb.Member(Of Control)(docs, "txtNote").Text = "signed"
+        TestDb.ClickIn(docs, "CtrSaveCancle1", "btnSave")
+        TestDb.Click(btnGet) : TestDb.Click(btnGet)
+        ChooseMoneyFolder(docs)
+        Assert.Equal({"a|signed"}, MoneyFiles(docs).Select(Function(f) f.strFileName & "|" & f.strFileDesc))
+    End Sub
+
     ''' <summary>Double-clicks a file in the tree. The program then opens the local copy with the desktop's program for it,
     ''' which Mono under Xvfb has none of: that last step fails there.</summary>
     Private Shared Sub OpenFile(files As UC_FTP_Folders, strName As String)
