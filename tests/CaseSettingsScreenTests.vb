@@ -375,4 +375,24 @@ Public Class CaseSettingsScreenTests
         Dim all = TestDb.Find(Of ListBox)(TestDb.Member(Of ctrCaseClassAssign)(cs, "CtrCaseClassAssign1"), "lsbAllClasses")
         Assert.Equal({subject}, all.Items.Cast(Of CaseClassData)().Select(Function(c) c.strCaseClassName))
     End Sub
+
+    <Fact>
+    Public Sub ASubjectAssignedOnTheSubjectsTabOfACaseLeavesTheSubjectsOffered()
+        Dim court = NewCourtType(1), location = NewLocation()
+        Dim panel = AppearanceJudgesCls.Sql_Appearance_Trans(New AppearanceData With {.strOpr = "Add", .strAppearanceName = TestDb.Unique("Panel"),
+            .intAppearanceCourtCode = court, .intAppearanceLocationCode = location, .intActive = 1, .intCreatedBy = 1})(0).intAppearanceCode
+        AppearanceJudgesCls.Sql_AppearanceJudges_Trans(New JudgeData With {.strOpr = "Add", .intAppearanceCode = panel, .intJudgeCourt = court,
+            .intJudgeLocation = location, .intJudgeCode = NewJudge(court, location), .intJudgeChief = 1})
+        Dim subject = TestDb.Unique("Subj"), other = TestDb.Unique("Subj")
+        Dim classes = Show(New frmCaseClass With {.intCourtType = court})
+        Save(classes, "btnAdd", "txtName", subject)
+        Save(classes, "btnAdd", "txtName", other)
+
+        Dim subjects = TestDb.Member(Of ctrCaseClassAssign)(NewCaseScreen(court, location), "CtrCaseClassAssign1")
+        Dim all = TestDb.Find(Of ListBox)(subjects, "lsbAllClasses")
+        all.SelectedIndex = all.Items.Cast(Of CaseClassData)().ToList().FindIndex(Function(c) c.strCaseClassName = subject)
+        ClickOn(subjects, "btnAssignJudge")
+        Assert.Equal({subject}, subjects.lstAssginedjudgesData.Select(Function(c) c.strCaseClassName))
+        Assert.Equal({other}, all.Items.Cast(Of CaseClassData)().Select(Function(c) c.strCaseClassName))
+    End Sub
 End Class
