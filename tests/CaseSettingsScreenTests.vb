@@ -255,6 +255,28 @@ Public Class CaseSettingsScreenTests
     End Sub
 
     <Fact>
+    Public Sub TickingChiefOnASecondJudgeOfAPanelNamesTheChiefItHasAndKeepsIt()
+        Dim court = NewCourtType(2), location = NewLocation()
+        Dim chief = NewJudge(court, location), second = NewJudge(court, location)
+        Dim name = TestDb.Unique("Panel")
+        Dim panel = AppearanceJudgesCls.Sql_Appearance_Trans(New AppearanceData With {.strOpr = "Add", .strAppearanceName = name,
+            .intAppearanceCourtCode = court, .intAppearanceLocationCode = location, .intActive = 1, .intCreatedBy = 1})(0).intAppearanceCode
+        For Each judge In {chief, second}
+            AppearanceJudgesCls.Sql_AppearanceJudges_Trans(New JudgeData With {.strOpr = "Add", .intAppearanceCode = panel, .intJudgeCourt = court,
+                .intJudgeLocation = location, .intJudgeCode = judge, .intJudgeChief = If(judge = chief, 1, 0)})
+        Next
+        Dim frm = Show(New frmAppearance With {.intCourtID = court, .intLocationID = location})
+        SelectRow(frm, name)
+        Dim judges = TestDb.Member(Of ctrJudgesAssign)(frm, "CtrJudgesAssign1").lstAssginedjudgesData
+        TestDb.Find(Of ListBox)(frm, "lsbAssignedJudges").SelectedIndex = judges.FindIndex(Function(j) j.intJudgeCode = second)
+        TestDb.ShownMessages.Clear()
+        ClickOn(frm, "chkPanelchief")
+        Assert.Equal(judges.Single(Function(j) j.intJudgeCode = chief).strFullName & " " & Dalvatra.ChiefExists, TestDb.ShownMessages.Single())
+        Assert.Equal({chief}, judges.Where(Function(j) j.intJudgeChief.GetValueOrDefault = 1).Select(Function(j) j.intJudgeCode.Value))
+        Assert.False(TestDb.Find(Of CheckBox)(frm, "chkPanelchief").Checked)
+    End Sub
+
+    <Fact>
     Public Sub ACaseTypesCustomFieldIsEditedOnItsScreenAndShownOnACaseOfThatType()
         Dim typeName = TestDb.Unique("Type")
         Save(Open(Of frmCaseType)(), "btnAdd", "txtName", typeName)
