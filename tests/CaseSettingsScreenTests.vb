@@ -197,6 +197,15 @@ Public Class CaseSettingsScreenTests
     End Sub
 
     <Fact>
+    Public Sub ACaseStatusAddedFromTheMenuIsRecordedAsTheLoggedInUsers()
+        Dim login = TestDb.Unique("clerk"), status = TestDb.Unique("Stat")
+        UsersCls.Sql_Users_Trans(New UserData With {.strOpr = "Add", .strUserLogin = login, .strUserName = login, .strUserPassword = "pw",
+            .intActive = 1, .intRoleCode = Globals.LoginType.NormalUser, .intGroupCode = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        TestDb.FromMenu(Of frmCaseStatus)(TestDb.OpenMainWindow(login, "pw"), "tsmCaseStatus", Sub(frm) Save(frm, "btnAdd", "txtName", status))
+        Assert.Equal(login, CaseStatusCls.Sql_CaseStatus_Trans(New CaseStatusData With {.strOpr = "Select"}).Single(Function(r) r.strCaseStatusName = status).strLastUpdatedBy)
+    End Sub
+
+    <Fact>
     Public Sub ACourtTypeIsFiledUnderTheDegreeChosenInItsFilter()
         Dim degree = RegistryBookCls.Sql_RegBook_Trans(New RegistryData With {.strOpr = "Add", .strRegistryBookName = TestDb.Unique("Deg"), .intActive = 1, .intCreatedBy = 1})(0).intRegistryBookCode.Value
         Dim read = Function() CTypeCls.Sql_Ctype_Trans(New CourtTypeData With {.strOpr = "Select", .intRegBookCode = degree}).Select(Function(r) r.strCourtTypeName).ToList()
