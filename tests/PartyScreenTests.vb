@@ -171,6 +171,38 @@ Public Class PartyScreenTests
     End Sub
 
     <Fact>
+    Public Sub ACompanysSecondTypeIsShownWhenItsFileIsOpenedFromTheSearchAndKeptWhenSaved()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim newType = Function() DAL.CCompanyTypeCls.Sql_CCompanyType_Trans(New CCompanyTypeData With {.strOpr = "Add", .strCCompanyTypeName = TestDb.Unique("Ty"),
+            .intActive = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCCompanyTypeCode.Value
+        Dim first = newType(), second = newType()
+        Dim code = DAL.ParticipantCls.Sql_Party_Trans(New ParticipantData With {.strOpr = "Add", .strFirstName = TestDb.Unique("Comp"), .intActive = 1,
+            .intParticipantType = Globals.ParticipantType.Company, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intParticipantCode
+        DAL.CompanyCls.Sql_CompanyMain_Trans(New ComapanyMainData With {.strOpr = "Add", .intCompanyCode = code, .intCompanyType = first,
+            .intCompanyTypeCodeTwo = second, .dtmCompanyCreationDate = Date.Today, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        Dim shown As Object = Nothing
+
+        TestDb.WhenShown(Of frmSearchCompany)(
+            Sub(s)
+                TestDb.Find(Of ctrComboBox)(s, "cboCompanyType").SelectedValue = first
+                TestDb.Click(TestDb.Find(Of Control)(s, "btnSearch"))
+                Dim grid = TestDb.Find(Of DataGridView)(s, "dgvExecutionMethod")
+                TestDb.WhileOpen(Of frmCompany)(Sub()
+                                                    grid.CurrentCell = grid.Rows(0).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+                                                    TestDb.Raise(grid, "OnDoubleClick", EventArgs.Empty)
+                                                End Sub,
+                                                Sub(c)
+                                                    shown = TestDb.Find(Of ctrComboBox)(c, "cboCompanyTypeTwo").SelectedValue
+                                                    TestDb.Click(TestDb.Find(Of Control)(c, "btnSave"))
+                                                End Sub)
+            End Sub)
+        TestDb.ClickModal(TestDb.Find(Of Control)(dash, "btn_Party_Search_Comp"))
+
+        Assert.Equal(second, CLng(shown))
+        Assert.Equal(second, DAL.CompanyCls.Sql_Company_GetByCompanyCode(CInt(code.Value)).Single().intCompanyTypeCodeTwo.Value)
+    End Sub
+
+    <Fact>
     Public Sub APartyTransferMovesTheTickedPartiesWithTheTypeChosen()
         TestDb.OpenMainWindow()
         Dim court = DAL.CTypeCls.Sql_Ctype_Trans(New CourtTypeData With {.strOpr = "Add", .strCourtTypeName = TestDb.Unique("Court"),
