@@ -225,7 +225,7 @@ Partial Public Class DashBoardCls
 
                 dividend = UtilConvertCls.intConvertToInt64(objReader("paidCount"))
                 divisor = UtilConvertCls.intConvertToInt64(objReader("noofTotalCount"))
-                objOneItemData.dblPrecintage_To_Complete = Math.Round(Convert.ToDouble(dividend / divisor), 2)
+                If divisor <> 0 Then objOneItemData.dblPrecintage_To_Complete = Math.Round(Convert.ToDouble(dividend / divisor), 2)
 
                 lstOfficeCumlative.Add(objOneItemData)
             End While
