@@ -68,17 +68,16 @@ Partial Public Class DashBoardCls
                 ObjDashBoard.dblTotal_OutBills = UtilConvertCls.dtmConvertToDouble(mySqlREsult("OutBills"))
                 Dim paidCount As Double? = UtilConvertCls.intConvertToInt64(mySqlREsult("paidCount"))
                 Dim noofTotalCount As Double? = UtilConvertCls.intConvertToInt64(mySqlREsult("noofTotalCount"))
-                ' Both counts are Double?, so a zero total count gives NaN (0 of 0) or Infinity
-                ' instead of raising an error, and the NaN or Infinity is stored. The ratio stays
-                ' a fraction rounded to two places, not a percentage: 2 paid of 3 gives 0.67, not
-                ' 67.
-                ObjDashBoard.dblPrecintage_To_Complete = Math.Round(Convert.ToDouble(paidCount / noofTotalCount), 2)
+                ' Both counts are Double?; a zero total count stores 0 rather than dividing. The
+                ' ratio stays a fraction rounded to two places, not a percentage: 2 paid of 3
+                ' gives 0.67, not 67.
+                ObjDashBoard.dblPrecintage_To_Complete = If(noofTotalCount = 0, 0, Math.Round(Convert.ToDouble(paidCount / noofTotalCount), 2))
                 Dim InBillsCount As Double? = UtilConvertCls.intConvertToInt64(mySqlREsult("InBillsCount"))
                 ' This shares its denominator with the paid ratio, so the same zero-count rule
                 ' applies. 5 in-bill items of 8 gives 0.625, which is stored as 0.62 or 0.63
                 ' depending on how the double represents it and on Math.Round's default
                 ' round-half-to-even.
-                ObjDashBoard.dblPrecintage_To_Complete_Bills = Math.Round(Convert.ToDouble(InBillsCount / noofTotalCount), 2)
+                ObjDashBoard.dblPrecintage_To_Complete_Bills = If(noofTotalCount = 0, 0, Math.Round(Convert.ToDouble(InBillsCount / noofTotalCount), 2))
                 lstOfficeSummary.Add(ObjDashBoard)
             End While
 
@@ -107,9 +106,9 @@ Partial Public Class DashBoardCls
                 ' This keeps the division in Double? arithmetic, not integer arithmetic.
                 Dim paidCount As Double? = UtilConvertCls.intConvertToInt64(mySqlREsult("paidCount"))
                 Dim noofTotalCount As Double? = UtilConvertCls.intConvertToInt64(mySqlREsult("noofTotalCount"))
-                ObjDashBoard.dblPrecintage_To_Complete = Math.Round(Convert.ToDouble(paidCount / noofTotalCount), 2)
+                ObjDashBoard.dblPrecintage_To_Complete = If(noofTotalCount = 0, 0, Math.Round(Convert.ToDouble(paidCount / noofTotalCount), 2))
                 Dim InBillsCount As Double? = UtilConvertCls.intConvertToInt64(mySqlREsult("InBillsCount"))
-                ObjDashBoard.dblPrecintage_To_Complete_Bills = Math.Round(Convert.ToDouble(InBillsCount / noofTotalCount), 2)
+                ObjDashBoard.dblPrecintage_To_Complete_Bills = If(noofTotalCount = 0, 0, Math.Round(Convert.ToDouble(InBillsCount / noofTotalCount), 2))
                 lstOfficeCumlative.Add(ObjDashBoard)
             End While
 
