@@ -128,9 +128,12 @@ Public Class frmEmpSalary
             Exit Sub
         End If
         Dim intPayments = Math.Max(1, CInt(Val(txtNoofPayments.Text)))
-        EmpLoanCls.Sql_Master_Trans(New EMPLoanMasterData With {.strOpr = "Add", .intParty_Code = intPartyCode, .dblAmount = Val(txtLoanAmount.Text),
+        If Not EmpLoanCls.Sql_Master_Trans(New EMPLoanMasterData With {.strOpr = "Add", .intParty_Code = intPartyCode, .dblAmount = Val(txtLoanAmount.Text),
             .strTheReason = txtLoanReason.Text, .dtmIssueDate = dtpLoanIssue.value, .dtmStartPayDate = dtpLoanStart.value,
-            .intNoofPayments = intPayments, .intLoanPayCategory = If(intPayments > 1, 1, 0), .intIsPosted = 0})
+            .intNoofPayments = intPayments, .intLoanPayCategory = If(intPayments > 1, 1, 0), .intIsPosted = 0}) Then
+            MessageShowCls.ShowError(Dalvatra.Operation_Not_Complete)
+            Exit Sub
+        End If
         txtLoanAmount.Text = ""
         txtLoanReason.Text = ""
         txtNoofPayments.Text = ""
@@ -140,7 +143,7 @@ Public Class frmEmpSalary
 
     Private Sub btnDeleteLoan_Click(sender As Object, e As EventArgs) Handles btnDeleteLoan.Click
         If dgvLoans.SelectedRows.Count = 0 OrElse MessageShowCls.ShowDialog(Dalvatra.ConfirmDelete, "") <> DialogResult.Yes Then Exit Sub
-        EmpLoanCls.Sql_Master_Trans(New EMPLoanMasterData With {.strOpr = "Delete", .intTheCode = lstLoans(dgvLoans.SelectedRows(0).Index).intTheCode})
+        If Not EmpLoanCls.Sql_Master_Trans(New EMPLoanMasterData With {.strOpr = "Delete", .intTheCode = lstLoans(dgvLoans.SelectedRows(0).Index).intTheCode}) Then MessageShowCls.ShowError(Dalvatra.Operation_Not_Complete)
         FillEmployee()
     End Sub
 
