@@ -210,6 +210,29 @@ Public Class OfficeScreenTests
     End Sub
 
     <Fact>
+    Public Sub AnIncentiveOfTwelveAndAHalfPercentShowsItsFractionOnTheEmployeesServices()
+        Dim login = TestDb.Unique("emp")
+        UsersCls.Sql_Users_Trans(New UserData With {.strOpr = "Add", .strUserLogin = login, .strUserName = login, .strUserPassword = "pw",
+            .intActive = 1, .intGroupCode = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        Dim emp = UsersCls.Sql_Users_Lookup(New LookupData With {.strOpr = "GetEMP"}).Single(Function(u) u.strLookupText = login).intLookupId
+        Dim incentive = IncentiveCls.Sql_Trans(New IncentivesData With {.strOpr = "Add", .strIncentiveName = TestDb.Unique("Inc"),
+            .intIncentive_Type = 2, .dblIncentive_Value = 12.5, .intActive = 1})(0).intIncentiveCode
+        Dim shown As Object = Nothing
+        TestDb.FromMenu(Of frmEmpSalary)(TestDb.OpenMainWindow(), "EmpSalaryToolStripMenuItem",
+            Sub(frm)
+                TestDb.Find(Of ctrComboBox)(frm, "cboEmployee").SelectedValue = emp
+                SetText(frm, "txtMainSal", "500")
+                TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
+                Dim tabs = TestDb.Find(Of TabControl)(frm, "tabMain")
+                tabs.SelectedTab = TestDb.Find(Of TabPage)(frm, "tpServices")
+                TestDb.Find(Of ComboBox)(frm, "cboIncentive").SelectedValue = incentive
+                TestDb.Click(TestDb.Find(Of Control)(frm, "btnAddIncentive"))
+                shown = TestDb.Find(Of DataGridView)(frm, "dgvServices").Rows(0).Cells("dblValue").Value
+            End Sub)
+        Assert.Equal(12.5, CDbl(shown))
+    End Sub
+
+    <Fact>
     Public Sub TheLogSearchFindsTheLogin()
         Dim dash = TestDb.OpenMainWindow()
         Dim rows As List(Of DataGridViewRow) = Nothing
