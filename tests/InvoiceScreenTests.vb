@@ -89,6 +89,29 @@ Public Class InvoiceScreenTests
     End Sub
 
     <Fact>
+    Public Sub ADiscountRateOfTwoAndAHalfPercentIsSavedWithItsFraction()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim party = TestDb.NewParty()
+        Dim service = VoucherCls.Sql_Service_Trans(New ServiceData With {.strOpr = "Add", .intServiceCode = Globals.ServicesCategory.IncomeServices,
+            .strServiceName = TestDb.Unique("Advice"), .intCalcutalte_Type = 1, .dblValue = 100, .intActive = 1, .intCreatedBy = User}).Single().intSubCode.Value
+        Dim no As String = Nothing
+        TestDb.FromMenu(Of frmVoucherMaster)(dash, "tsmAdd_INV",
+            Sub(frm)
+                TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
+                TestDb.Member(Of ctrComboBox)(frm, "cboDiscType").SelectedValue = 2L
+                TestDb.Member(Of ctrTextBox)(frm, "txtDiscount").Text = "2.5"
+                TestDb.Click(TestDb.Member(Of Control)(frm, "btnCreateInvoice"))
+                no = TestDb.Text(frm, "txtCInvoiceNo")
+                AddLine(frm, service, "2", "100")
+            End Sub)
+
+        ' 2.5 % of the lines' 200.
+        Dim saved As New VoucherMasteData With {.strVoucherNo = no}
+        VoucherCls.Sql_InvoicMaster_GetDetails(saved, Nothing, Nothing)
+        Assert.Equal({2.5, 5, 195}, {saved.dblDiscountRate.Value, saved.dblDiscountAmount.Value, saved.dblAmountATD.Value})
+    End Sub
+
+    <Fact>
     Public Sub APurchaseInvoiceAndACollectionNoticeSaveAsTheirTypes()
         Dim dash = TestDb.OpenMainWindow()
         For Each item In {Tuple.Create("tsmAdd_Buy_INV", Globals.VoucherTypes.PurchaseInvoice, "فاتورة شراء"),
