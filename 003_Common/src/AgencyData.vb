@@ -131,7 +131,7 @@ Public Class AgencyData
         If TypeOf iobjOther Is AgencyData Then
             Dim objTemp As AgencyData = CType(iobjOther, AgencyData)
 
-            If Not (strCheckNothing(objTemp.strAgencyName).Trim = strCheckNothing(strAgencyName.ToString).Trim) Then
+            If Not (strCheckNothing(objTemp.strAgencyName).Trim = strCheckNothing(strAgencyName).Trim) Then
                 Return False
             Else
 
