@@ -150,7 +150,7 @@ Public Class AppearanceData
             Dim objTemp As AppearanceData = CType(iobjOther, AppearanceData)
 
             ' Trim is applied to both sides of this test, not only to the other record's value.
-            If Not (strCheckNothing(objTemp.strAppearanceName).Trim = strCheckNothing(strAppearanceName.ToString).Trim) Then
+            If Not (strCheckNothing(objTemp.strAppearanceName).Trim = strCheckNothing(strAppearanceName).Trim) Then
                 Return False
             ElseIf Not (strCheckNothing(objTemp.intActive).Trim = strCheckNothing(intActive.ToString).Trim) Then
                 Return False
