@@ -365,7 +365,7 @@ Public Class ComapanyMainData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf (iobjOther) Is ComapanyMainData Then
-            If strCheckNothing(CType(iobjOther, ComapanyMainData).strCompanyName).Trim <> strCheckNothing(strCompanyName.ToString()).Trim Then
+            If strCheckNothing(CType(iobjOther, ComapanyMainData).strCompanyName).Trim <> strCheckNothing(strCompanyName).Trim Then
                 Return False
             Else
                 Return True
