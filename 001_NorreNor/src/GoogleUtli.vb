@@ -412,7 +412,7 @@ Public Class GoogleUtli
                 Throw New ArgumentNullException("body")
             End If
             If calendarId Is Nothing Then
-                Throw New ArgumentNullException(calendarId)
+                Throw New ArgumentNullException("calendarId")
             End If
 
             ' Make the request.
@@ -434,7 +434,7 @@ Public Class GoogleUtli
                 Throw New ArgumentNullException("body")
             End If
             If calendarId Is Nothing Then
-                Throw New ArgumentNullException(calendarId)
+                Throw New ArgumentNullException("calendarId")
             End If
             If eventId Is Nothing Then
                 Throw New ArgumentNullException(eventId)
@@ -461,7 +461,7 @@ Public Class GoogleUtli
                 Throw New ArgumentNullException("service")
             End If
             If calendarId Is Nothing Then
-                Throw New ArgumentNullException(calendarId)
+                Throw New ArgumentNullException("calendarId")
             End If
             If eventId Is Nothing Then
                 Throw New ArgumentNullException(eventId)
