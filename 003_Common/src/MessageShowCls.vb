@@ -37,6 +37,7 @@ Public Class MessageShowCls
         ' The side alert gets the message with any stack trace already removed.
         _frmalt.setAlert(istrMessage, Globals.alertTypeEnum.Error)
         _objFrmMessageBox.ShowDialog()
+        _objFrmMessageBox.Dispose()
     End Sub
 
     Public Shared Sub ShowInfo(ByVal istrMessage As String, ByVal ParamArray iarrParams() As String)
@@ -52,6 +53,7 @@ Public Class MessageShowCls
         _objFrmMessageBox.StartPosition = FormStartPosition.CenterScreen
         _frmalt.setAlert(istrMessage, Globals.alertTypeEnum.Info)
         _objFrmMessageBox.ShowDialog()
+        _objFrmMessageBox.Dispose()
     End Sub
 
     Public Shared Sub ShowWarrning(ByVal istrMessage As String, ByVal ParamArray iarrParams() As String)
@@ -67,7 +69,7 @@ Public Class MessageShowCls
         _frmalt.setAlert(istrMessage, Globals.alertTypeEnum.Warning)
         _objFrmMessageBox.TopMost = True
         _objFrmMessageBox.ShowDialog()
-
+        _objFrmMessageBox.Dispose()
     End Sub
 
     Public Shared Sub ShowSuccess(ByVal istrMessage As String, ByVal ParamArray iarrParams() As String)
@@ -83,6 +85,7 @@ Public Class MessageShowCls
         _frmalt.setAlert(istrMessage, Globals.alertTypeEnum.Success)
         _objFrmMessageBox.TopMost = True
         _objFrmMessageBox.ShowDialog()
+        _objFrmMessageBox.Dispose()
     End Sub
 
     Public Shared Function ShowDialog(ByVal istrmessage As String, ByVal ParamArray iarrParams() As String) As DialogResult
