@@ -77,6 +77,21 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub TheHomePageShowsThisMonthsBilledFeesAsTheirSum()
+        Dim before = New SerializableList(Of DashBoardData)()
+        DAL.DashBoardCls.Sql_DashBoard_Get_Home_Summary(Date.Today.Year, Date.Today.Month.ToString(), before, New SerializableList(Of DashBoardData)(), New SerializableList(Of DashBoardData)())
+        Dim party = TestDb.NewParty()
+        DAL.CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = 250,
+            .intPartyCode = party.intParticipantCode, .dtmDueDate = Date.Today, .IsFee = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        Dim fee = DAL.CaseFinancialCls.Sql_CaseMoneyRecored_Search(New CaseFinFeesData With {.intPartyCode = party.intParticipantCode}).Single()
+        DAL.InvoiceMasterCls.Sql_InvoicDetail_Trans(New InvoiceDetailsData With {.strOpr = "Add", .strInvoiceNo = TestDb.Unique("INV"),
+            .intCode = fee.intCode, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+
+        Dim dash = TestDb.OpenMainWindow()
+        Assert.Equal(CStr(Globals.ConvertMoney_By_Culture(before.Single().dblTotal_InBills.Value + 250)), TestDb.Text(dash, "lbl_Home_INV_InBills"))
+    End Sub
+
+    <Fact>
     Public Sub TheCasesTabShowsTheCountsOfTheCasesAdded()
         Dim before = DAL.DashBoardCls.Sql_DashBoard_Get_Cases_Summary(0, "All", New SerializableList(Of CaseData)(), New SerializableList(Of CaseResultData)(), New SerializableList(Of HearingData)())(0)
         AddCase(0)
