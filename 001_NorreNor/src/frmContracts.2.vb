@@ -132,6 +132,7 @@ Partial Public Class frmContracts
             strPartySide_Client = "المنذر"
             strPartySide_Oppsite = "المنذر إليه"
         ElseIf (templateCode = TemplateNames.warning_3dly_l3azel) Then
+            strTempleFileName = System.Windows.Forms.Application.StartupPath & "\Templates\6.doc"
             strPartySide_Client = "المنذر"
             strPartySide_Oppsite = "المنذر إليه"
         ElseIf (templateCode = TemplateNames.warning_3dly_2khla_ma2jor) Then
@@ -203,7 +204,7 @@ Partial Public Class frmContracts
             ' When lstContractData is set, its first entry gives the case number and replaces the
             ' one from objCaseData. For example, year 1442 and serial 45 give " 1442 / 45 ".
             strFullCaseNo = lstContractData(0).intContract_CaseYear.ToString + " / " + lstContractData(0).intContract_CaseSerial.ToString
-        Else
+        ElseIf objCaseData Is Nothing Then
             strFullCaseNo = ""
 
         End If
@@ -284,7 +285,9 @@ Partial Public Class frmContracts
                 ' the type name, as IndexOf does above. A side text containing regex
                 ' metacharacters would change what matches.
                 Dim regEx As New System.Text.RegularExpressions.Regex(strClientPartSide)
-                If regEx.IsMatch(CtrNoneCaseParties1.lstPartyData(C).strPartyTypeName) = True Then
+                If regEx.IsMatch(CtrNoneCaseParties1.lstPartyData(C).strPartyTypeName) = True AndAlso
+                    Not (strOppsitePartSide.Length > strClientPartSide.Length AndAlso strOppsitePartSide.Contains(strClientPartSide) AndAlso
+                         CtrNoneCaseParties1.lstPartyData(C).strPartyTypeName.Contains(strOppsitePartSide)) Then
                     lstPartyData_C.Add(CtrNoneCaseParties1.lstPartyData(C))
 
                 End If
@@ -339,18 +342,20 @@ Partial Public Class frmContracts
 
             End If
             doc.Open(strTempleFileName)
+            Try
+                ' The selected contract type value decides the merge path. A value of 6 uses the
+                ' single-field merge.
+                ControlMerge(cboContractType.SelectedValue, doc)
 
-            ' The selected contract type value decides the merge path. A value of 6 uses the
-            ' single-field merge.
-            ControlMerge(cboContractType.SelectedValue, doc)
+                ' Saved as .docx even though the templates are .doc files.
+                doc.Save(System.Windows.Forms.Application.StartupPath & "\Templates\RSDOC.docx", FormatType.Docx)
 
-            ' Saved as .docx even though the templates are .doc files.
-            doc.Save(System.Windows.Forms.Application.StartupPath & "\Templates\RSDOC.docx", FormatType.Docx)
-
-            System.Diagnostics.Process.Start(System.Windows.Forms.Application.StartupPath & "\Templates\RSDOC.docx")
-
-            doc.Close()
+                System.Diagnostics.Process.Start(System.Windows.Forms.Application.StartupPath & "\Templates\RSDOC.docx")
+            Finally
+                doc.Close()
+            End Try
         Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
     ''' <summary>
