@@ -921,7 +921,7 @@ Partial Class frmContracts_V2
         Me.txtRequestNo.PlaceholderForeColor = System.Drawing.Color.FromArgb(CType(CType(192,Byte),Integer), CType(CType(192,Byte),Integer), CType(CType(192,Byte),Integer))
         Me.txtRequestNo.PlaceholderText = "رقم الطلب"
         Me.txtRequestNo.ReadOnly = false
-        Me.txtRequestNo.Required = true
+        Me.txtRequestNo.Required = false
         Me.txtRequestNo.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.txtRequestNo.ScrollBars = System.Windows.Forms.ScrollBars.None
         Me.txtRequestNo.SelectedText = ""
