@@ -310,4 +310,27 @@ Public Class AlertScreenTests
         Dim saved = DAL.AlertCls.Sql_Get_Calendar_Party_ByAlertCode(New AlertPartyData With {.intAlertCode = Row(subject).intTEMCode})
         Assert.Equal({party}, saved.Select(Function(p) p.intPartyCode))
     End Sub
+
+    <Fact>
+    Public Sub AnAttendeePickedBeforeTheSendToUserIsChangedIsSavedAsThatUser()
+        Dim login = TestDb.Unique("aide")
+        DAL.UsersCls.Sql_Users_Trans(New UserData With {.strOpr = "Add", .strUserLogin = login, .strUserName = login, .strUserPassword = "pw",
+            .intActive = 1, .intRoleCode = Globals.LoginType.NormalUser, .intGroupCode = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        TestDb.OpenMainWindow()
+        Dim subject = TestDb.Unique("Meeting")
+        Dim frm As New frmAllAlerts With {.ScreenType = Globals.ScreenCalenderCategoryEnum.AddTask}
+        frm.Show()
+        FillTask(frm, subject)
+        Dim box = TestDb.Find(Of Syncfusion.Windows.Forms.Tools.MultiSelectionComboBox)(frm, "MultiSelectionComboBox1")
+        Dim aide = box.Items.Cast(Of LookupData)().Single(Function(u) u.strLookupText = login)
+        box.SelectedItem = aide
+        TestDb.Raise(box, "OnSelectionChangeCommitted", EventArgs.Empty)
+        TestDb.Find(Of ctrComboBox)(frm, "cboUserID").SelectedValue = aide.intLookupId
+        Save(frm)
+
+        Dim saved = Assert.Single(DAL.AlertCls.Sql_Get_Calendar_Party_ByAlertCode(New AlertPartyData With {.intAlertCode = Row(subject).intTEMCode}))
+        Assert.Equal(aide.intLookupId, saved.intUserCode)
+        Assert.Null(saved.intPartyCode)
+        Assert.Equal(login, saved.strPartyName)
+    End Sub
 End Class
