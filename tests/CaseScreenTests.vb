@@ -352,6 +352,28 @@ Public Class CaseScreenTests
     End Sub
 
     <Fact>
+    Public Sub AFieldOfTheCaseTypeChosenOnTheCaseScreenIsSavedUnderThatType()
+        Dim c = NewCourt()
+        Dim serial = NewSerial()
+        NewCase(c, serial)
+        Dim typeName = TestDb.Unique("CType")
+        CaseTypeCls.Sql_CaseType_Trans(New CaseTypeData With {.strOpr = "Add", .strCaseTypeName = typeName, .intActive = 1, .intCreatedBy = 1})
+        Dim newType = CaseTypeCls.Sql_CaseType_GetAll().Single(Function(t) t.strCaseTypeName = typeName).intCaseTypeCode.Value
+        Ctype_CustomFieldCls.Sql_Ctype_CustomField_Trans(New CaseType_CustomField_Data With {.strOpr = "Add", .intCaseTypeCode = newType,
+            .strTheName = TestDb.Unique("Field"), .intTheType = 1, .IsSearchable = 0, .intLastUpdatedBy = 1})
+        Dim frm = OpenCaseScreen(TestDb.OpenMainWindow())
+        GetCase(frm, c, serial)
+        ' The new type's question (its fields replace the old ones) answered Yes.
+        TestDb.AnswerYes = True
+        TestDb.Member(Of ctrComboBox)(frm, "cboCaseType").SelectedValue = newType
+        TestDb.Member(Of ctrCustomField)(frm, "CtrCustomField1").Controls.OfType(Of DataGridView)().Single().Rows(0).Cells(1).Value = "value"
+        TestDb.Click(TestDb.Member(Of Control)(frm, "btnSave"))
+
+        Dim saved = Assert.Single(Ctype_CustomFieldCls.Sql_CustomField_Data_Get(New Case_CustomField_Data With {.intCaseCode = CaseOf(c, serial).intCaseCode}))
+        Assert.Equal({"value", CStr(newType)}, {saved.strTheValue, CStr(saved.intCaseTypeCode)})
+    End Sub
+
+    <Fact>
     Public Sub AResultAndANoteAreSavedOnceTheNoteIsHisWhoSavedItAndTheResultShownAsTheCasesLast()
         Dim c = NewCourt()
         Dim serial = NewSerial()
