@@ -31,8 +31,8 @@ Public Class RegistryBookCls
             objCommand.Parameters.Add(New SqlClient.SqlParameter("@RegistryBookCode", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlClient.SqlParameter("@RegistryBookName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlClient.SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCommand.Parameters.Add(New SqlClient.SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            objCommand.Parameters.Add(New SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            objCommand.Parameters.Add(New SqlClient.SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+            objCommand.Parameters.Add(New SqlClient.SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             objCommand.Parameters.Add(New SqlClient.SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
 
             objCommand.Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objSendRegistryData.strOpr)
