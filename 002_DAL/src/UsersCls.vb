@@ -19,7 +19,7 @@ Public Class UsersCls
             com.Parameters.Add(New SqlParameter("@UserFullName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             com.Parameters.Add(New SqlParameter("@UserLoginName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             com.Parameters.Add(New SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            com.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            com.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             com.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             com.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             com.Parameters.Add(New SqlParameter("@UserPassword", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
@@ -269,7 +269,7 @@ Public Class UsersCls
             com.Parameters.Add(New SqlParameter("@UserFullName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             com.Parameters.Add(New SqlParameter("@UserLoginName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
             com.Parameters.Add(New SqlParameter("@Active", SqlDbType.Bit)).Direction = ParameterDirection.Input
-            com.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+            com.Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             com.Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
             com.Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
             com.Parameters.Add(New SqlParameter("@UserPassword", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
