@@ -32,4 +32,20 @@ Public Class MoneySummaryScreenTests
         Assert.Contains(CStr(y), TestDb.Member(Of Control)(dash, "lblMoney_Header_Summary").Text)
     End Sub
 
+    <Fact>
+    Public Sub TheMoneyPagesAllYearsTileShowsTheCountAndTotalOfEveryYear()
+        Assert.Single(VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = TestDb.Unique("MS"),
+            .intVoucherType = Globals.VoucherTypes.SaleInvoice, .dtmVoucherDate = Date.Today, .dblAmountBTD = 45,
+            .dblAmountATD = 45, .intCreatedBy = 1, .intLastUpdatedBy = 1}))
+        Dim rows As New SerializableList(Of DashBoardData_V2)
+        DashBoardCls.Sql_DashBoard_Get_Income_Summary_V2(0, "All", 2, rows, New SerializableList(Of VoucherMasterPaymentData),
+            New SerializableList(Of VoucherMasteData), New SerializableList(Of DashBoardData_V2), 0, 0)
+        Dim dash = TestDb.OpenMainWindow()
+
+        ' The first tile is the totals row, which has no year.
+        Dim total = TestDb.Member(Of FlowLayoutPanel)(dash, "FLP_Money_Summary").Controls.OfType(Of CtrMoneySummary)().First()
+        Assert.Equal({"", CStr(rows(0).intTotal_noof), CStr(Globals.ConvertMoney_By_Culture(rows(0).dblTotal.Value))},
+                     {"lblYear", "lblCount", "lblValue"}.Select(Function(n) TestDb.Member(Of Control)(total, n).Text))
+    End Sub
+
 End Class
