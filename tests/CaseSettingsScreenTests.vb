@@ -197,6 +197,15 @@ Public Class CaseSettingsScreenTests
     End Sub
 
     <Fact>
+    Public Sub ACaseStatusAddedFromTheMenuIsRecordedAsTheLoggedInUsers()
+        Dim login = TestDb.Unique("clerk"), status = TestDb.Unique("Stat")
+        UsersCls.Sql_Users_Trans(New UserData With {.strOpr = "Add", .strUserLogin = login, .strUserName = login, .strUserPassword = "pw",
+            .intActive = 1, .intRoleCode = Globals.LoginType.NormalUser, .intGroupCode = 1, .intCreatedBy = 1, .intLastUpdatedBy = 1})
+        TestDb.FromMenu(Of frmCaseStatus)(TestDb.OpenMainWindow(login, "pw"), "tsmCaseStatus", Sub(frm) Save(frm, "btnAdd", "txtName", status))
+        Assert.Equal(login, CaseStatusCls.Sql_CaseStatus_Trans(New CaseStatusData With {.strOpr = "Select"}).Single(Function(r) r.strCaseStatusName = status).strLastUpdatedBy)
+    End Sub
+
+    <Fact>
     Public Sub ACourtTypeIsFiledUnderTheDegreeChosenInItsFilter()
         Dim degree = RegistryBookCls.Sql_RegBook_Trans(New RegistryData With {.strOpr = "Add", .strRegistryBookName = TestDb.Unique("Deg"), .intActive = 1, .intCreatedBy = 1})(0).intRegistryBookCode.Value
         Dim read = Function() CTypeCls.Sql_Ctype_Trans(New CourtTypeData With {.strOpr = "Select", .intRegBookCode = degree}).Select(Function(r) r.strCourtTypeName).ToList()
@@ -252,6 +261,28 @@ Public Class CaseSettingsScreenTests
         ClickOn(frm, "btnDelete")
         Assert.Empty(panels())
         Assert.Empty(AppearanceJudgesCls.Sql_GetAppearanceJudges(New AppearanceJudgesData With {.intAppearanceCourtCode = court, .intAppearanceLocationCode = location}))
+    End Sub
+
+    <Fact>
+    Public Sub TickingChiefOnASecondJudgeOfAPanelNamesTheChiefItHasAndKeepsIt()
+        Dim court = NewCourtType(2), location = NewLocation()
+        Dim chief = NewJudge(court, location), second = NewJudge(court, location)
+        Dim name = TestDb.Unique("Panel")
+        Dim panel = AppearanceJudgesCls.Sql_Appearance_Trans(New AppearanceData With {.strOpr = "Add", .strAppearanceName = name,
+            .intAppearanceCourtCode = court, .intAppearanceLocationCode = location, .intActive = 1, .intCreatedBy = 1})(0).intAppearanceCode
+        For Each judge In {chief, second}
+            AppearanceJudgesCls.Sql_AppearanceJudges_Trans(New JudgeData With {.strOpr = "Add", .intAppearanceCode = panel, .intJudgeCourt = court,
+                .intJudgeLocation = location, .intJudgeCode = judge, .intJudgeChief = If(judge = chief, 1, 0)})
+        Next
+        Dim frm = Show(New frmAppearance With {.intCourtID = court, .intLocationID = location})
+        SelectRow(frm, name)
+        Dim judges = TestDb.Member(Of ctrJudgesAssign)(frm, "CtrJudgesAssign1").lstAssginedjudgesData
+        TestDb.Find(Of ListBox)(frm, "lsbAssignedJudges").SelectedIndex = judges.FindIndex(Function(j) j.intJudgeCode = second)
+        TestDb.ShownMessages.Clear()
+        ClickOn(frm, "chkPanelchief")
+        Assert.Equal(judges.Single(Function(j) j.intJudgeCode = chief).strFullName & " " & Dalvatra.ChiefExists, TestDb.ShownMessages.Single())
+        Assert.Equal({chief}, judges.Where(Function(j) j.intJudgeChief.GetValueOrDefault = 1).Select(Function(j) j.intJudgeCode.Value))
+        Assert.False(TestDb.Find(Of CheckBox)(frm, "chkPanelchief").Checked)
     End Sub
 
     <Fact>
@@ -374,5 +405,25 @@ Public Class CaseSettingsScreenTests
         Dim cs = NewCaseScreen(court, location)
         Dim all = TestDb.Find(Of ListBox)(TestDb.Member(Of ctrCaseClassAssign)(cs, "CtrCaseClassAssign1"), "lsbAllClasses")
         Assert.Equal({subject}, all.Items.Cast(Of CaseClassData)().Select(Function(c) c.strCaseClassName))
+    End Sub
+
+    <Fact>
+    Public Sub ASubjectAssignedOnTheSubjectsTabOfACaseLeavesTheSubjectsOffered()
+        Dim court = NewCourtType(1), location = NewLocation()
+        Dim panel = AppearanceJudgesCls.Sql_Appearance_Trans(New AppearanceData With {.strOpr = "Add", .strAppearanceName = TestDb.Unique("Panel"),
+            .intAppearanceCourtCode = court, .intAppearanceLocationCode = location, .intActive = 1, .intCreatedBy = 1})(0).intAppearanceCode
+        AppearanceJudgesCls.Sql_AppearanceJudges_Trans(New JudgeData With {.strOpr = "Add", .intAppearanceCode = panel, .intJudgeCourt = court,
+            .intJudgeLocation = location, .intJudgeCode = NewJudge(court, location), .intJudgeChief = 1})
+        Dim subject = TestDb.Unique("Subj"), other = TestDb.Unique("Subj")
+        Dim classes = Show(New frmCaseClass With {.intCourtType = court})
+        Save(classes, "btnAdd", "txtName", subject)
+        Save(classes, "btnAdd", "txtName", other)
+
+        Dim subjects = TestDb.Member(Of ctrCaseClassAssign)(NewCaseScreen(court, location), "CtrCaseClassAssign1")
+        Dim all = TestDb.Find(Of ListBox)(subjects, "lsbAllClasses")
+        all.SelectedIndex = all.Items.Cast(Of CaseClassData)().ToList().FindIndex(Function(c) c.strCaseClassName = subject)
+        ClickOn(subjects, "btnAssignJudge")
+        Assert.Equal({subject}, subjects.lstAssginedjudgesData.Select(Function(c) c.strCaseClassName))
+        Assert.Equal({other}, all.Items.Cast(Of CaseClassData)().Select(Function(c) c.strCaseClassName))
     End Sub
 End Class

@@ -244,6 +244,7 @@ Public Class UC_Work
             GovProcSearchForm.intMyContractType = 1
             ' Modal, so the dashboard waits until the search closes.
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -259,6 +260,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 4
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -274,6 +276,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 5
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -289,6 +292,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 6
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -304,6 +308,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 3
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -319,6 +324,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 2
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -334,6 +340,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 8
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 
@@ -350,6 +357,7 @@ Public Class UC_Work
             End If
             GovProcSearchForm.intMyContractType = 7
             GovProcSearchForm.ShowDialog()
+            GovProcSearchForm.Dispose()
         End If
     End Sub
 

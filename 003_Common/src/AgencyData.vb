@@ -106,7 +106,7 @@ Public Class AgencyData
         If TypeOf other Is AgencyData Then
             Dim Obj As AgencyData
             Obj = DirectCast(other, AgencyData)
-            If Not (strCheckNothing(Obj.strAgencyName.ToString).Trim) = strCheckNothing(strAgencyName.ToString) Then
+            If Not (strCheckNothing(Obj.strAgencyName).Trim) = strCheckNothing(strAgencyName) Then
                 Return False
             Else
 
@@ -131,7 +131,7 @@ Public Class AgencyData
         If TypeOf iobjOther Is AgencyData Then
             Dim objTemp As AgencyData = CType(iobjOther, AgencyData)
 
-            If Not (strCheckNothing(objTemp.strAgencyName).Trim = strCheckNothing(strAgencyName.ToString).Trim) Then
+            If Not (strCheckNothing(objTemp.strAgencyName).Trim = strCheckNothing(strAgencyName).Trim) Then
                 Return False
             Else
 

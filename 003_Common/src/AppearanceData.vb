@@ -124,7 +124,7 @@ Public Class AppearanceData
         If TypeOf other Is AppearanceData Then
             Dim Obj As AppearanceData
             Obj = DirectCast(other, AppearanceData)
-            If Not (strCheckNothing(Obj.strAppearanceName.ToString).Trim) = strCheckNothing(strAppearanceName.ToString) Then
+            If Not (strCheckNothing(Obj.strAppearanceName).Trim) = strCheckNothing(strAppearanceName) Then
                 Return False
             Else
 
@@ -150,7 +150,7 @@ Public Class AppearanceData
             Dim objTemp As AppearanceData = CType(iobjOther, AppearanceData)
 
             ' Trim is applied to both sides of this test, not only to the other record's value.
-            If Not (strCheckNothing(objTemp.strAppearanceName).Trim = strCheckNothing(strAppearanceName.ToString).Trim) Then
+            If Not (strCheckNothing(objTemp.strAppearanceName).Trim = strCheckNothing(strAppearanceName).Trim) Then
                 Return False
             ElseIf Not (strCheckNothing(objTemp.intActive).Trim = strCheckNothing(intActive.ToString).Trim) Then
                 Return False
