@@ -103,7 +103,7 @@ Public Class FileSerializer
 #End Region
 #Region "Faild task"
     Public Shared Sub Serialize_FaildTask(ByVal strPath As String, ByVal myFile As FailedTaskData)
-        Dim fileStream As New FileStream(strPath, FileMode.OpenOrCreate)
+        Dim fileStream As New FileStream(strPath, FileMode.Create)
         Dim bFormatter As New BinaryFormatter()
         Try
             bFormatter.Serialize(fileStream, myFile)
@@ -123,6 +123,8 @@ Public Class FileSerializer
         Catch ex As SerializationException
             MessageBox.Show(ex.StackTrace, ex.Message, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return myFile
+        Finally
+            fileStream.Close()
         End Try
     End Function
 #End Region
