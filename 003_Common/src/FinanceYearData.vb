@@ -147,7 +147,7 @@ Public Class FinanceYearData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf other Is FinanceYearData Then
             Dim objAnotherInstance As FinanceYearData = CType(other, FinanceYearData)
-            If Not strCheckNothing(objAnotherInstance.strFINName.ToString).Trim() = strCheckNothing(Me.strFINName.ToString()) Then
+            If Not strCheckNothing(objAnotherInstance.strFINName).Trim() = strCheckNothing(Me.strFINName) Then
                 Return False
             End If
 
@@ -181,7 +181,7 @@ Public Class FinanceYearData
             If Not strCheckNothing(obj.intFINCode).Trim() = strCheckNothing(Me.intFINCode.ToString()).Trim() Then
                 Return False
             End If
-            If Not strCheckNothing(obj.strFINName).Trim() = strCheckNothing(Me.strFINName.ToString()).Trim() Then
+            If Not strCheckNothing(obj.strFINName).Trim() = strCheckNothing(Me.strFINName).Trim() Then
                 Return False
             End If
 
