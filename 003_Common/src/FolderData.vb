@@ -124,7 +124,7 @@ Public Class FolderData
             Dim objOther As FolderData
             objOther = CType(other, FolderData)
 
-            If Not Common.BaseData.strCheckNothing(objOther.strFolderName.ToString()).Trim() = Common.BaseData.strCheckNothing(Me.strFolderName.ToString()) Then
+            If Not Common.BaseData.strCheckNothing(objOther.strFolderName).Trim() = Common.BaseData.strCheckNothing(Me.strFolderName) Then
                 Return False
             End If
 
