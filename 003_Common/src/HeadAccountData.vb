@@ -164,8 +164,8 @@ Public Class HeadAccountData
 
     End Sub
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
-        If (TypeOf (other) Is FinanceYearData) Then
-            Dim x = CType(other, FinanceYearData)
+        If (TypeOf (other) Is HeadAccountData) Then
+            Dim x = CType(other, HeadAccountData)
 
             Return True
         Else
@@ -173,9 +173,9 @@ Public Class HeadAccountData
         End If
     End Function
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
-        If (TypeOf (iobjOther) Is FinanceYearData) Then
-            Dim obj As FinanceYearData = CType(iobjOther, FinanceYearData)
-            Return True
+        If (TypeOf (iobjOther) Is HeadAccountData) Then
+            Dim obj As HeadAccountData = CType(iobjOther, HeadAccountData)
+            Return Nullable.Equals(obj.intHeadCode, intHeadCode)
         Else
             Return False
         End If
