@@ -52,7 +52,7 @@ Public Class HearingData
     Private _strExculsiveTo As String
     Private _strHearingType As String
     Private _strDepartmentName As String
-    Private _intDepartmentCode As String
+    Private _intDepartmentCode As Nullable(Of Long)
 
     Private _strLawerName_Offence As String
     Private _intHearingNoticeCode As Nullable(Of Long)
@@ -470,7 +470,7 @@ Public Class HearingData
 
 
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
-        If TypeOf other Is AgencyData Then
+        If TypeOf other Is HearingData Then
             Return True
         Else
             Return False
