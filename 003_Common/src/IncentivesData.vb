@@ -130,7 +130,7 @@ Public Class IncentivesData
             Dim objOther As IncentivesData = DirectCast(other, IncentivesData)
             ' A Nullable with no value gives an empty string from ToString, so Nothing on both
             ' sides compares as equal.
-            If strCheckNothing(objOther.strIncentiveName.ToString()).Trim <> strCheckNothing(Me.strIncentiveName.ToString()) Then
+            If strCheckNothing(objOther.strIncentiveName).Trim <> strCheckNothing(Me.strIncentiveName).Trim Then
                 Return False
             ElseIf strCheckNothing(objOther.intAcc_Code.ToString()).Trim <> strCheckNothing(Me.intAcc_Code.ToString()) Then
                 Return False
@@ -154,7 +154,7 @@ Public Class IncentivesData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is IncentivesData Then
-            If strCheckNothing(DirectCast(iobjOther, IncentivesData).strIncentiveName).Trim <> strCheckNothing(Me.strIncentiveName.ToString()).Trim Then
+            If strCheckNothing(DirectCast(iobjOther, IncentivesData).strIncentiveName).Trim <> strCheckNothing(Me.strIncentiveName).Trim Then
                 Return False
             Else
                 Return True
