@@ -10,7 +10,7 @@ Public Class InvoiceMasteData
     Private _strInvoiceNo As String
     Private _strInvoiceName As String
     Private _dblInvoiceFee As Nullable(Of Double)
-    Private _intAgreedCode As String
+    Private _intAgreedCode As Nullable(Of Long)
     Private _IsDeleted As Nullable(Of Long)
     Private _strIsDeleted As String
     Private _dblValue As Nullable(Of Double)
@@ -333,7 +333,7 @@ Public Class InvoiceMasteData
             Dim objOther As InvoiceMasteData = CType(other, InvoiceMasteData)
             ' Only the other record's value is trimmed. A trailing space on this record's name
             ' counts as a change: "Fee " here against "Fee" there differs.
-            If strCheckNothing(objOther.strInvoiceName.ToString).Trim = strCheckNothing(Me.strInvoiceName.ToString) Then
+            If strCheckNothing(objOther.strInvoiceName).Trim = strCheckNothing(Me.strInvoiceName) Then
                 intCountTrue = intCountTrue + 1
             Else
                 intCountFalse = intCountFalse + 1
@@ -345,7 +345,7 @@ Public Class InvoiceMasteData
             Else
                 intCountFalse = intCountFalse + 1
             End If
-            If strCheckNothing(objOther.strNote.ToString).Trim = strCheckNothing(Me.strNote.ToString) Then
+            If strCheckNothing(objOther.strNote).Trim = strCheckNothing(Me.strNote) Then
                 intCountTrue = intCountTrue + 1
             Else
                 intCountFalse = intCountFalse + 1
