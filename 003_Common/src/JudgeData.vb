@@ -14,7 +14,7 @@ Public Class JudgeData
     Private _strThirdName As String
     Private _strFamilyName As String
     Private _strFullName As String
-    Private _intActive As String
+    Private _intActive As Nullable(Of Long)
     Private _strOpr As String
     Private _strError As String
     Private _intJudgeChief As Nullable(Of Long)
@@ -22,7 +22,7 @@ Public Class JudgeData
     Private _intAppearanceCode As Nullable(Of Long)
     Private _strAppearanceName As String
     Private _intCaseCode As Nullable(Of Long)
-    Private _arrGetPK As String() = {"intCourtCode"}
+    Private _arrGetPK As String() = {"intJudgeCode"}
 
     ''' <summary>
     ''' Returns the same array instance each time; changing an element changes it for this object.
@@ -214,13 +214,13 @@ Public Class JudgeData
                 Return False
             ElseIf strCheckNothing(objOther.intJudgeCourt.ToString()).Trim() = strCheckNothing(Me.intJudgeCourt.ToString()) = False Then
                 Return False
-            ElseIf strCheckNothing(objOther.strFirstName.ToString()).Trim() = strCheckNothing(Me.strFirstName.ToString()) = False Then
+            ElseIf strCheckNothing(objOther.strFirstName).Trim() = strCheckNothing(Me.strFirstName) = False Then
                 Return False
-            ElseIf strCheckNothing(objOther.strSecondName.ToString()).Trim() = strCheckNothing(Me.strSecondName.ToString()) = False Then
+            ElseIf strCheckNothing(objOther.strSecondName).Trim() = strCheckNothing(Me.strSecondName) = False Then
                 Return False
-            ElseIf strCheckNothing(objOther.strThirdName.ToString()).Trim() = strCheckNothing(Me.strThirdName.ToString()) = False Then
+            ElseIf strCheckNothing(objOther.strThirdName).Trim() = strCheckNothing(Me.strThirdName) = False Then
                 Return False
-            ElseIf strCheckNothing(objOther.strFamilyName.ToString()).Trim() = strCheckNothing(Me.strFamilyName.ToString()) = False Then
+            ElseIf strCheckNothing(objOther.strFamilyName).Trim() = strCheckNothing(Me.strFamilyName) = False Then
                 Return False
             ElseIf strCheckNothing(objOther.intActive.ToString()).Trim() = strCheckNothing(Me.intActive.ToString()) = False Then
                 Return False
@@ -245,7 +245,7 @@ Public Class JudgeData
             ' Full name is compared only when the other record has one; leaving it Nothing matches
             ' any name.
             If otherJudge.strFullName IsNot Nothing Then
-                If strCheckNothing(otherJudge.strFullName.ToString()).Trim() = strCheckNothing(Me.strFullName.ToString()) = False Then
+                If strCheckNothing(otherJudge.strFullName).Trim() = strCheckNothing(Me.strFullName) = False Then
                     Return False
                 End If
 
@@ -268,13 +268,13 @@ Public Class JudgeData
                 ' Name parts are compared only when the other record has a first name; without
                 ' one, none of the four parts is checked.
                 If otherJudge.strFirstName IsNot Nothing Then
-                    If strCheckNothing(otherJudge.strFirstName.ToString()).Trim() = strCheckNothing(Me.strFirstName.ToString()) = False Then
+                    If strCheckNothing(otherJudge.strFirstName).Trim() = strCheckNothing(Me.strFirstName) = False Then
                         Return False
-                    ElseIf strCheckNothing(otherJudge.strSecondName.ToString()).Trim() = strCheckNothing(Me.strSecondName.ToString()) = False Then
+                    ElseIf strCheckNothing(otherJudge.strSecondName).Trim() = strCheckNothing(Me.strSecondName) = False Then
                         Return False
-                    ElseIf strCheckNothing(otherJudge.strThirdName.ToString()).Trim() = strCheckNothing(Me.strThirdName.ToString()) = False Then
+                    ElseIf strCheckNothing(otherJudge.strThirdName).Trim() = strCheckNothing(Me.strThirdName) = False Then
                         Return False
-                    ElseIf strCheckNothing(otherJudge.strFamilyName.ToString()).Trim() = strCheckNothing(Me.strFamilyName.ToString()) = False Then
+                    ElseIf strCheckNothing(otherJudge.strFamilyName).Trim() = strCheckNothing(Me.strFamilyName) = False Then
                         Return False
                     End If
                 End If
