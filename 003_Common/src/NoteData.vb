@@ -130,9 +130,9 @@ Public Class NoteData
 
             ' Content match checks the note type first, then the note text. intActive, strOpr and
             ' the case links are not compared, so a change to only those still counts as equal.
-            If BaseData.strCheckNothing(p.strNoteType.ToString()).Trim <> BaseData.strCheckNothing(strNoteType.ToString()) Then
+            If BaseData.strCheckNothing(p.strNoteType).Trim <> BaseData.strCheckNothing(strNoteType) Then
                 Return False
-            ElseIf BaseData.strCheckNothing(p.strNote.ToString()).Trim() <> BaseData.strCheckNothing(strNote.ToString()) Then
+            ElseIf BaseData.strCheckNothing(p.strNote).Trim() <> BaseData.strCheckNothing(strNote) Then
                 Return False
             Else
                 Return True
