@@ -224,9 +224,9 @@ Public Class OfficeExpensData
     ''' Description, receive date, payer, case and year/month are left out.
     ''' </summary>
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
-        If TypeOf (other) Is ExpensMoneyData Then
-            Dim objOther As ExpensMoneyData = other
-            If BaseData.strCheckNothing(objOther.strExp.ToString).Trim() <> BaseData.strCheckNothing(strExp.ToString()) Then
+        If TypeOf (other) Is OfficeExpensData Then
+            Dim objOther As OfficeExpensData = other
+            If BaseData.strCheckNothing(objOther.strExp).Trim() <> BaseData.strCheckNothing(strExp) Then
                 Return False
             End If
             ' The amount is compared by its text form, so 10.5 and 10.50 both give "10.5" and
@@ -254,9 +254,9 @@ Public Class OfficeExpensData
     ''' same text count as the same key whatever their amounts or dates.
     ''' </summary>
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
-        If TypeOf (iobjOther) Is ExpensMoneyData Then
-            Dim objOther As ExpensMoneyData = iobjOther
-            If BaseData.strCheckNothing(objOther.strExp).Trim() <> BaseData.strCheckNothing(Me.strExp.ToString()).Trim() Then
+        If TypeOf (iobjOther) Is OfficeExpensData Then
+            Dim objOther As OfficeExpensData = iobjOther
+            If BaseData.strCheckNothing(objOther.strExp).Trim() <> BaseData.strCheckNothing(Me.strExp).Trim() Then
                 Return False
             End If
             Return True
