@@ -136,7 +136,7 @@ Public Class ParticipantData
     End Property
 
 
-    Private _arrGetPK() As String = {"intCourtCode"}
+    Private _arrGetPK() As String = {"intParticipantCode"}
     ''' <summary>
     ''' Backing fields for properties declared above. Member order inside a Visual Basic class has
     ''' no effect, so they may stay here.
