@@ -248,8 +248,8 @@ Public Class PartyData
     ''' address, contract and active flag are not compared.
     ''' </summary>
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
-        If TypeOf other Is PartyCaseData Then
-            Dim objOther As PartyCaseData = CType(other, PartyCaseData)
+        If TypeOf other Is PartyData Then
+            Dim objOther As PartyData = CType(other, PartyData)
             ' Codes are Nullable Long values compared as text. An unset code prints "" and matches
             ' only another unset code, never 0. Only the other record's text is trimmed.
             If strCheckNothing(objOther.intPartyCode.ToString).Trim <> strCheckNothing(Me.intPartyCode.ToString) Then
@@ -274,8 +274,8 @@ Public Class PartyData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
 
-        If TypeOf iobjOther Is PartyCaseData Then
-            Dim objOther As PartyCaseData = CType(iobjOther, PartyCaseData)
+        If TypeOf iobjOther Is PartyData Then
+            Dim objOther As PartyData = CType(iobjOther, PartyData)
             If strCheckNothing(objOther.intPartyCode).Trim <> strCheckNothing(Me.intPartyCode.ToString).Trim Then
                 Return False
             ElseIf strCheckNothing(objOther.intPartyTypeCode).Trim <> strCheckNothing(Me.intPartyTypeCode.ToString).Trim Then
