@@ -15,10 +15,10 @@ Public Class Plan_M_Data
     <DBColumn()>
     Public Property strSeatCode As String
         Set(value As String)
-            Me._intF_DocSearch = value
+            Me._strSeatCode = value
         End Set
         Get
-            Return Me._intF_DocSearch
+            Return Me._strSeatCode
         End Get
     End Property
 
