@@ -25,6 +25,7 @@ Public Class RateData
         End Get
     End Property
 
+    <DBColumn>
     Public Property dblRatePerHour() As Nullable(Of Double)
         Get
             Return Me._dblRatePerHour
