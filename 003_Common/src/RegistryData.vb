@@ -16,7 +16,7 @@ Public Class RegistryData
     ''' DateTime.MinValue rather than Nothing.
     ''' </summary>
     Private _dtmLastUpdatedDate As DateTime
-    Private _arrGetPK As String() = {"intCourtCode"}
+    Private _arrGetPK As String() = {"intRegistryBookCode"}
 
     ''' <summary>
     ''' Returns the same array instance each time; changing an element changes it for this object.
