@@ -338,7 +338,7 @@ Public Class SerializableList(Of T As BaseData) : Inherits List(Of T)
                         If objPropInfo.PropertyType.FullName = GetType(Byte()).FullName Then
                             Dim strbyte As String
                             If reader.Value = "" Then
-                                strbyte = Nothing
+                                strbyte = String.Empty
                             Else
                                 strbyte = reader.Value
                             End If
@@ -471,7 +471,7 @@ Public Class SerializableList(Of T As BaseData) : Inherits List(Of T)
             writer.WriteEndElement()
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -590,10 +590,10 @@ L_NextItemResumeCopy:
             Return
         End If
         ' Clear also removes the items from the parent list when there is one. AddRange then
-        ' puts back the snapshot objects themselves, not clones, and does not add them to the
+        ' puts back clones of the snapshot objects, and does not add them to the
         ' parent.
         Me.Clear()
-        MyBase.AddRange(_trackedList)
+        MyBase.AddRange(_trackedList.objDeepClone())
         _blnTrackChanges = False
     End Sub
 #End Region
