@@ -223,7 +223,7 @@ Public Class ServiceData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf other Is ServiceData Then
             Dim objAnotherInstance As ServiceData = CType(other, ServiceData)
-            If Not strCheckNothing(objAnotherInstance.strServiceName.ToString).Trim() = strCheckNothing(Me.strServiceName.ToString()) Then
+            If Not strCheckNothing(objAnotherInstance.strServiceName).Trim() = strCheckNothing(Me.strServiceName) Then
                 Return False
             End If
 
