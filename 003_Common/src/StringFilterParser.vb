@@ -55,7 +55,7 @@ Public Class StringFilterParser
                                     If (strpart.Substring(z, 1) <> ")") Then
                                         strvalue += strpart.Substring(z, 1)
                                     Else
-                                        v = z + 1
+                                        v = z
                                         ' Empty parentheses "()" add no value.
                                         If (strvalue = "") Then
                                             Exit For
@@ -84,6 +84,7 @@ Public Class StringFilterParser
 
                             End If
                         Next
+                        Exit For
                     ElseIf (strpart.Substring(i, 1) = "<") Then
                         objproperty.enmArithmeticOerationEnm = PropertyCriteria.ArithmeticOerationEnm.NotEqual
                         ' "<" is read as "<>", so the value scan starts after both characters.
@@ -94,7 +95,7 @@ Public Class StringFilterParser
                                     If (strpart.Substring(z, 1) <> ")") Then
                                         strvalue += strpart.Substring(z, 1)
                                     Else
-                                        v = z + 1
+                                        v = z
                                         If (strvalue = "") Then
                                             Exit For
                                         Else
@@ -120,6 +121,7 @@ Public Class StringFilterParser
 
                             End If
                         Next
+                        Exit For
                     End If
                 End If
             Next
