@@ -85,7 +85,7 @@ Public Class Subscription_M_Data
         If TypeOf other Is Subscription_M_Data Then
             Dim iobjOther As Subscription_M_Data = CType(other, Subscription_M_Data)
 
-            If Not BaseData.strCheckNothing(iobjOther.strOfficeCode.ToString).Trim = BaseData.strCheckNothing(strOfficeCode.ToString) Then
+            If Not BaseData.strCheckNothing(iobjOther.strOfficeCode).Trim = BaseData.strCheckNothing(strOfficeCode) Then
                 Return False
             End If
             If Not BaseData.strCheckNothing(iobjOther.intPlanCode.ToString).Trim = BaseData.strCheckNothing(intPlanCode.ToString) Then
@@ -120,7 +120,7 @@ Public Class Subscription_M_Data
                 Return False
             End If
 
-            If Not (String.Equals(BaseData.strCheckNothing(other.strOfficeCode).Trim, BaseData.strCheckNothing(Me.strOfficeCode.ToString).Trim)) Then
+            If Not (String.Equals(BaseData.strCheckNothing(other.strOfficeCode).Trim, BaseData.strCheckNothing(Me.strOfficeCode).Trim)) Then
                 Return False
             End If
 
