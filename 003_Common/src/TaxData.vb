@@ -100,7 +100,7 @@ Public Class TaxData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf other Is TaxData Then
             Dim objAnotherInstance As TaxData = CType(other, TaxData)
-            If Not strCheckNothing(objAnotherInstance.strTaxName.ToString).Trim() = strCheckNothing(Me.strTaxName.ToString()) Then
+            If Not strCheckNothing(objAnotherInstance.strTaxName).Trim() = strCheckNothing(Me.strTaxName) Then
                 Return False
             End If
 
@@ -120,7 +120,7 @@ Public Class TaxData
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is TaxData Then
             Dim other As TaxData = CType(iobjOther, TaxData)
-            If Not strCheckNothing(other.strTaxName).Trim() = strCheckNothing(Me.strTaxName.ToString()).Trim() Then
+            If Not strCheckNothing(other.strTaxName).Trim() = strCheckNothing(Me.strTaxName).Trim() Then
                 Return False
             End If
             If Not strCheckNothing(other.intActive).Trim() = strCheckNothing(Me.intActive.ToString()).Trim() Then
