@@ -20,7 +20,7 @@ Public Class TipsAdsData
 #End Region
 
 #Region "Public Property"
-    Dim _arrGetPK() As String = {"intCourtCode"}
+    Dim _arrGetPK() As String = {"intTACode"}
     Public Overrides ReadOnly Property arrGetPK() As String()
         Get
             Return _arrGetPK
@@ -105,15 +105,16 @@ Public Class TipsAdsData
 
 #Region "Public Methods"
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
-        If TypeOf (other) Is CLocationData Then
-            Return True
+        If TypeOf (other) Is TipsAdsData Then
+            Dim objOther As TipsAdsData = DirectCast(other, TipsAdsData)
+            Return Nullable.Equals(_intTACode, objOther.intTACode) AndAlso _strTAName = objOther.strTAName AndAlso _strTADesc = objOther.strTADesc AndAlso _strTALink = objOther.strTALink
         End If
         Return False
     End Function
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
-        If TypeOf (iobjOther) Is CLocationData Then
-            Dim objOther As CLocationData = iobjOther
-            Return True
+        If TypeOf (iobjOther) Is TipsAdsData Then
+            Dim objOther As TipsAdsData = DirectCast(iobjOther, TipsAdsData)
+            Return Nullable.Equals(_intTACode, objOther.intTACode)
         End If
         Return False
     End Function
