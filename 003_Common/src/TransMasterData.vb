@@ -108,7 +108,7 @@ Public Class TransMasterData
             Return _dtmTransDate
         End Get
         Set(value As Date?)
-            _dtmTransDate = value
+            _dtmTransDate = value.GetValueOrDefault()
         End Set
     End Property
 
