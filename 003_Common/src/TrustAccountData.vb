@@ -339,7 +339,7 @@ Public Class TrustAccountData
             Dim objAnotherInstance As TrustAccountData = CType(other, TrustAccountData)
             ' Each check turns both sides into text before comparing. An empty Nullable prints as
             ' an empty string, so two empty values match.
-            If Not strCheckNothing(objAnotherInstance.strTransNo.ToString).Trim() = strCheckNothing(Me.strTransNo.ToString()) Then
+            If Not strCheckNothing(objAnotherInstance.strTransNo).Trim() = strCheckNothing(Me.strTransNo) Then
                 Return False
             End If
             ' Dates are compared by their current-culture text, which includes the time, so the
@@ -356,11 +356,11 @@ Public Class TrustAccountData
                 Return False
             End If
 
-            If Not strCheckNothing(objAnotherInstance.strRefNo.ToString).Trim() = strCheckNothing(Me.strRefNo.ToString()) Then
+            If Not strCheckNothing(objAnotherInstance.strRefNo).Trim() = strCheckNothing(Me.strRefNo).Trim() Then
                 Return False
             End If
 
-            If Not strCheckNothing(objAnotherInstance.strNote.ToString).Trim() = strCheckNothing(Me.strNote.ToString()) Then
+            If Not strCheckNothing(objAnotherInstance.strNote).Trim() = strCheckNothing(Me.strNote).Trim() Then
                 Return False
             End If
             If Not strCheckNothing(objAnotherInstance.blnPosted.ToString).Trim() = strCheckNothing(Me.blnPosted.ToString()) Then
@@ -382,7 +382,7 @@ Public Class TrustAccountData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is TrustAccountData Then
-            If Not strCheckNothing(CType(iobjOther, TrustAccountData).strTransNo).Trim() = strCheckNothing(Me.strTransNo.ToString()).Trim() Then
+            If Not strCheckNothing(CType(iobjOther, TrustAccountData).strTransNo).Trim() = strCheckNothing(Me.strTransNo).Trim() Then
                 Return False
             End If
             Return True
