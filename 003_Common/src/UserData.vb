@@ -223,9 +223,9 @@ Public Class UserData
             ' The implicit narrowing from BaseData compiles because of Option Strict Off, and the
             ' TypeOf test above means it cannot fail.
             Dim objOther As UserData = other
-            ' Only the other record's value is trimmed, so spaces around this record's value count
-            ' as a difference.
-            If strCheckNothing(objOther.strUserLogin.ToString()).Trim() <> strCheckNothing(Me.strUserLogin.ToString()) Then
+            ' Both values are trimmed, so spaces around either record's value do not count as a
+            ' difference.
+            If strCheckNothing(objOther.strUserLogin).Trim() <> strCheckNothing(Me.strUserLogin).Trim() Then
                 Return False
             End If
             ' ToString turns a Nullable with no value into empty text before strCheckNothing sees
@@ -247,7 +247,7 @@ Public Class UserData
     ''' </summary>
     Overrides Function blnEqualsBPK(ByVal iobjOther As Common.BaseData) As Boolean
         If TypeOf (iobjOther) Is UserData Then
-            If strCheckNothing(DirectCast(iobjOther, UserData).strUserLogin).Trim() <> strCheckNothing(Me.strUserLogin.ToString()).Trim() Then
+            If strCheckNothing(DirectCast(iobjOther, UserData).strUserLogin).Trim() <> strCheckNothing(Me.strUserLogin).Trim() Then
                 Return False
             End If
             Return True
