@@ -336,17 +336,18 @@ Public Class UtilCls
             My.Computer.Network.DownloadFile("https://www.dropbox.com/s/blalblakasdd/version.txt?dl=1", SLocalVersion)
         Catch ex As Exception
             MsgBox(ex.Message & " You are up to date.")
+            Exit Sub
         End Try
 
         Dim SOnlineversionValue As String = My.Computer.FileSystem.ReadAllText(SLocalVersion)
-        If sLocalVersionValue < SOnlineversionValue Then
+        If New Version(sLocalVersionValue) < New Version(SOnlineversionValue.Trim()) Then
             MsgBox("Update Available!")
             Try
                 My.Computer.Network.DownloadFile("https://www.dropbox.com/s/blalblakasd/program.exe?dl=1", System.Windows.Forms.Application.StartupPath & "/program.exe")
+                Process.Start(System.Windows.Forms.Application.StartupPath & "/program.exe")
             Catch ex As Exception
                 MsgBox(ex.Message & " Error Downloading update.")
             End Try
-            Process.Start(System.Windows.Forms.Application.StartupPath & "/Latest.exe")
         Else
             MsgBox("Program is up to date")
         End If
@@ -385,24 +386,26 @@ Public Class UtilCls
 
             Dim Body As String = "a new lic info: LicID = " & objlicInfo.strClientID & " -- LicType = " & objlicInfo.strLicType & " -- Expiry date = " & objlicInfo.dtmExp.ToString
             'create the mail message 
-            Dim mail As New System.Net.Mail.MailMessage()
+            Using mail As New System.Net.Mail.MailMessage()
 
-            'set the addresses 
-            mail.From = New System.Net.Mail.MailAddress(SenderEmailAddress)
-            mail.To.Add(RecieverEmailAddress)
+                'set the addresses
+                mail.From = New System.Net.Mail.MailAddress(SenderEmailAddress)
+                mail.To.Add(RecieverEmailAddress)
 
-            'set the content 
-            mail.Subject = "New Lic Had been issued"
-            mail.Body = Body
+                'set the content
+                mail.Subject = "New Lic Had been issued"
+                mail.Body = Body
 
-            'send the message 
-            Dim smtp As New System.Net.Mail.SmtpClient()
-            smtp.Credentials = New System.Net.NetworkCredential(SenderEmailAddress, Pass)
-            smtp.Host = "smtp.live.com"
-            smtp.Port = 587
-            smtp.EnableSsl = True
-            smtp.Send(mail)
-            Return True
+                'send the message
+                Using smtp As New System.Net.Mail.SmtpClient()
+                    smtp.Credentials = New System.Net.NetworkCredential(SenderEmailAddress, Pass)
+                    smtp.Host = "smtp.live.com"
+                    smtp.Port = 587
+                    smtp.EnableSsl = True
+                    smtp.Send(mail)
+                    Return True
+                End Using
+            End Using
 
         Catch ex As Exception
             Return False
@@ -416,7 +419,7 @@ Public Class UtilCls
                 objUtil_FTP.DeleteDirectory(strFoldername, objUtil_FTP.ConnFtpClient)
                 Return True
             End If
-            Return True
+            Return False
         Catch ex As Exception
             Return False
         End Try
@@ -536,7 +539,7 @@ Public Class UtilCls
                             If lst_FTP_Files(k).enmItemStatus = BaseData.ItemStatusEnm.Added Then
                                 Await objFTP.UploadFileAsync(lst_FTP_Files(k).strExistingFilePath, path, objFTP.ConnFtpClient)
                             ElseIf lst_FTP_Files(k).enmItemStatus = BaseData.ItemStatusEnm.Deleted Then
-                                Await objFTP.DeleteFileAsync(lst_FTP_Files(k).strFilePath, objFTP.ConnFtpClient)
+                                Await objFTP.DeleteFileAsync(path, objFTP.ConnFtpClient)
                             End If
 
                         Next
@@ -545,6 +548,8 @@ Public Class UtilCls
                         Await objFTP.DeleteDirectoryAsync(lstFolder(i).strFolderPath, objFTP.ConnFtpClient)
                     End If
                 Next
+            Else
+                Return False
             End If
 
             Return True
