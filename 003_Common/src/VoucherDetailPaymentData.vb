@@ -39,11 +39,11 @@ Public Class VoucherDetailPaymentData
             _intPaymentCode = value
         End Set
     End Property
-    <DBColumn()> Public Property dblAmount() As Nullable(Of Int64)
+    <DBColumn()> Public Property dblAmount() As Nullable(Of Double)
         Get
             Return _dblAmount
         End Get
-        Set(ByVal value As Nullable(Of Int64))
+        Set(ByVal value As Nullable(Of Double))
             _dblAmount = value
         End Set
     End Property
