@@ -343,7 +343,7 @@ Public Class VoucherDetailsData
                 Return False
             ElseIf strCheckNothing(objOther.intHours.ToString()).Trim() <> strCheckNothing(intHours.ToString()) Then
                 Return False
-            ElseIf strCheckNothing(objOther.strNote.ToString()).Trim() <> strCheckNothing(strNote.ToString()) Then
+            ElseIf strCheckNothing(objOther.strNote).Trim() <> strCheckNothing(strNote) Then
                 Return False
             ElseIf strCheckNothing(objOther.intFeeType.ToString()).Trim() <> strCheckNothing(intFeeType.ToString()) Then
                 Return False
@@ -366,7 +366,7 @@ Public Class VoucherDetailsData
         If TypeOf iobjOther Is VoucherDetailsData Then
 
             Dim objOther As VoucherDetailsData = CType(iobjOther, VoucherDetailsData)
-            If strCheckNothing(objOther.strVoucherNo).Trim <> strCheckNothing(strVoucherNo.ToString()).Trim Then
+            If strCheckNothing(objOther.strVoucherNo).Trim <> strCheckNothing(strVoucherNo).Trim Then
                 Return False
             ElseIf strCheckNothing(objOther.intService_Code.ToString()).Trim() <> strCheckNothing(intService_Code.ToString()) Then
                 Return False
