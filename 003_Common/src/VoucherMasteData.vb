@@ -660,7 +660,7 @@ Public Class VoucherMasteData
 
         If TypeOf iobjOther Is VoucherMasteData Then
             Dim objOther As VoucherMasteData = CType(iobjOther, VoucherMasteData)
-            If strCheckNothing(objOther.strVoucherNo).Trim <> strCheckNothing(strVoucherNo.ToString()).Trim Then
+            If strCheckNothing(objOther.strVoucherNo).Trim <> strCheckNothing(strVoucherNo).Trim Then
                 Return False
             Else
                 Return True
