@@ -361,7 +361,7 @@ Public Class VoucherMasterPaymentData
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
         If TypeOf other Is VoucherMasterPaymentData Then
             Dim objOther As VoucherMasterPaymentData = CType(other, VoucherMasterPaymentData)
-            If strCheckNothing(objOther.strPaymentNo.ToString()).Trim() <> strCheckNothing(strPaymentNo.ToString()) Then
+            If strCheckNothing(objOther.strPaymentNo).Trim() <> strCheckNothing(strPaymentNo) Then
                 Return False
             ElseIf strCheckNothing(objOther.dtmPayDate.ToString()).Trim() <> strCheckNothing(dtmPayDate.ToString()) Then
                 Return False
@@ -369,9 +369,9 @@ Public Class VoucherMasterPaymentData
                 Return False
             ElseIf strCheckNothing(objOther.intPayeeCode.ToString()).Trim() <> strCheckNothing(intPayeeCode.ToString()) Then
                 Return False
-            ElseIf strCheckNothing(objOther.strRefNo.ToString()).Trim() <> strCheckNothing(strRefNo.ToString()) Then
+            ElseIf strCheckNothing(objOther.strRefNo).Trim() <> strCheckNothing(strRefNo) Then
                 Return False
-            ElseIf strCheckNothing(objOther.strNote.ToString()).Trim() <> strCheckNothing(strNote.ToString()) Then
+            ElseIf strCheckNothing(objOther.strNote).Trim() <> strCheckNothing(strNote) Then
                 Return False
             ElseIf strCheckNothing(objOther.blnPosted.ToString()).Trim() <> strCheckNothing(blnPosted.ToString()) Then
                 Return False
@@ -393,7 +393,7 @@ Public Class VoucherMasterPaymentData
 
         If TypeOf iobjOther Is VoucherMasterPaymentData Then
             Dim objOther As VoucherMasterPaymentData = CType(iobjOther, VoucherMasterPaymentData)
-            If strCheckNothing(objOther.strPaymentNo).Trim <> strCheckNothing(strPaymentNo.ToString()).Trim Then
+            If strCheckNothing(objOther.strPaymentNo).Trim <> strCheckNothing(strPaymentNo).Trim Then
                 Return False
             Else
                 Return True
