@@ -17,7 +17,7 @@ Public Class WarningData
     Private _strLastUpdatedBy As String
     Private _intCaseCode As Long?
     Private _intCaseGroupID As Long?
-    Private _arrGetPK As String() = {"intCourtCode"}
+    Private _arrGetPK As String() = {"intWarningCode"}
 #End Region
 
 #Region " Properties "
@@ -153,7 +153,7 @@ Public Class WarningData
         If TypeOf (other) Is WarningData Then
             Dim p As WarningData = CType(other, WarningData)
 
-            If BaseData.strCheckNothing(p.strWarningName.ToString()).Trim <> BaseData.strCheckNothing(strWarningName.ToString()) Then
+            If BaseData.strCheckNothing(p.strWarningName).Trim <> BaseData.strCheckNothing(strWarningName).Trim Then
                 Return False
             Else
                 Return True
@@ -169,7 +169,7 @@ Public Class WarningData
             ' Both names are trimmed, so names that differ only by leading or trailing spaces are
             ' the same key. Because the key is the name, renaming a warning changes which records
             ' it matches.
-            If BaseData.strCheckNothing(CType(iobjOther, WarningData).strWarningName).Trim <> BaseData.strCheckNothing(strWarningName.ToString()).Trim Then
+            If BaseData.strCheckNothing(CType(iobjOther, WarningData).strWarningName).Trim <> BaseData.strCheckNothing(strWarningName).Trim Then
                 Return False
             End If
             Return True
