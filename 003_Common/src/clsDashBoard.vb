@@ -993,11 +993,11 @@ Public Class DashBoard_OfficeData
     Private _dblTotalExpense As Nullable(Of Double)
 
     <DBColumn()>
-    Public Property dblTotalExpense() As Nullable(Of Long)
+    Public Property dblTotalExpense() As Nullable(Of Double)
         Get
             Return Me._dblTotalExpense
         End Get
-        Set(ByVal value As Nullable(Of Long))
+        Set(ByVal value As Nullable(Of Double))
             Me._dblTotalExpense = value
         End Set
     End Property
