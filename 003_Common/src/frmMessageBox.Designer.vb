@@ -249,7 +249,7 @@ Partial Class frmMessageBox
         Me.btnOk.OnPressedColor = System.Drawing.Color.Black
         Me.btnOk.Size = New System.Drawing.Size(91, 30)
         Me.btnOk.TabIndex = 13
-        Me.btnOk.Text = "لا"
+        Me.btnOk.Text = "موافق"
         '
         'frmMessageBox
         '
