@@ -37,7 +37,7 @@ Public Class utliOutlookcls
             json.EmitCompact = False
             Dim fac As FileAccess
             fac = New FileAccess()
-            fac.WriteEntireTextFile("qa_data/tokens/outlookCalendar.json", json.Emit, "utf-8", False)
+            If (fac.WriteEntireTextFile("qa_data/tokens/outlookCalendar.json", json.Emit, "utf-8", False) <> True) Then Return False
             Return True
         Catch ex As Exception
             Return False
