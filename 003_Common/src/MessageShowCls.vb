@@ -29,6 +29,7 @@ Public Class MessageShowCls
                 istrMessage = istrMessage.Split(New Char() {"$"c}, StringSplitOptions.RemoveEmptyEntries)(0)
             End If
         End If
+        If iarrParams IsNot Nothing Then istrMessage = strReplaceParams(istrMessage, iarrParams)
         _objFrmMessageBox.strStackTrace = StackTrace
         _objFrmMessageBox.DisplayText(istrMessage)
         _objFrmMessageBox.DisplayCaption("")
@@ -47,6 +48,7 @@ Public Class MessageShowCls
         _objFrmMessageBox.ObjEnumButtons = frmMessageBox.EnumButtons.Ok
         _objFrmMessageBox.ObjEnumDefaultButton = frmMessageBox.EnumDefaultButton.Button1
         _objFrmMessageBox.DisplayPic(frmMessageBox.PicEnm.WarningPic)
+        If iarrParams IsNot Nothing Then istrMessage = strReplaceParams(istrMessage, iarrParams)
         _objFrmMessageBox.DisplayText(istrMessage)
         _objFrmMessageBox.DisplayCaption("")
         _objFrmMessageBox.DisplayButton(frmMessageBox.EnumButtons.Ok)
@@ -62,6 +64,7 @@ Public Class MessageShowCls
         _objFrmMessageBox.ObjEnumButtons = frmMessageBox.EnumButtons.Ok
         _objFrmMessageBox.ObjEnumDefaultButton = frmMessageBox.EnumDefaultButton.Button1
         _objFrmMessageBox.DisplayPic(frmMessageBox.PicEnm.WarningPic)
+        If iarrParams IsNot Nothing Then istrMessage = strReplaceParams(istrMessage, iarrParams)
         _objFrmMessageBox.DisplayText(istrMessage)
         _objFrmMessageBox.DisplayCaption("")
         _objFrmMessageBox.DisplayButton(frmMessageBox.EnumButtons.Ok)
@@ -78,6 +81,7 @@ Public Class MessageShowCls
         _objFrmMessageBox.ObjEnumButtons = frmMessageBox.EnumButtons.Ok
         _objFrmMessageBox.ObjEnumDefaultButton = frmMessageBox.EnumDefaultButton.Button1
         _objFrmMessageBox.DisplayPic(frmMessageBox.PicEnm.SuccessPic)
+        If iarrParams IsNot Nothing Then istrMessage = strReplaceParams(istrMessage, iarrParams)
         _objFrmMessageBox.DisplayText(istrMessage)
         _objFrmMessageBox.DisplayCaption("")
         _objFrmMessageBox.DisplayButton(frmMessageBox.EnumButtons.Ok)
@@ -95,6 +99,7 @@ Public Class MessageShowCls
         ' first.
         _objFrmMessageBox.ObjEnumDefaultButton = frmMessageBox.EnumDefaultButton.Button2
         _objFrmMessageBox.DisplayPic(frmMessageBox.PicEnm.AffirmationPic)
+        If iarrParams IsNot Nothing Then istrmessage = strReplaceParams(istrmessage, iarrParams)
         _objFrmMessageBox.DisplayText(istrmessage)
         _objFrmMessageBox.DisplayCaption("")
         _objFrmMessageBox.DisplayButton(frmMessageBox.EnumButtons.YesNo)
