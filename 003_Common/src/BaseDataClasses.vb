@@ -266,7 +266,7 @@ Public Class OpenedFormsData
         ' False for it.
         If TypeOf (other) Is OpenedFormsData Then
             Dim m As OpenedFormsData = CType(other, OpenedFormsData)
-            If strCheckNothing(m.strFormName.ToString()).Trim() <> strCheckNothing(strFormName.ToString()) Then
+            If strCheckNothing(m.strFormName).Trim() <> strCheckNothing(strFormName) Then
                 Return False
             End If
             ' An unset code formats to the same text on both sides, so two entries that both lack
@@ -936,7 +936,7 @@ Public Class UserSecurityData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf (other) Is UserSecurityData Then
             Dim m As UserSecurityData = CType(other, UserSecurityData)
-            If strCheckNothing(m.strGroupName.ToString()).Trim() <> strCheckNothing(strGroupName.ToString()) Then
+            If strCheckNothing(m.strGroupName).Trim() <> strCheckNothing(strGroupName) Then
                 Return False
             End If
             If strCheckNothing(m.intGroupCode.ToString()).Trim() <> strCheckNothing(intGroupCode.ToString()) Then
@@ -955,7 +955,7 @@ Public Class UserSecurityData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
         If TypeOf (iobjOther) Is UserSecurityData Then
-            If strCheckNothing(CType(iobjOther, UserSecurityData).strGroupName).Trim() <> strCheckNothing(strGroupName.ToString()).Trim() Then
+            If strCheckNothing(CType(iobjOther, UserSecurityData).strGroupName).Trim() <> strCheckNothing(strGroupName).Trim() Then
                 Return False
             End If
             Return True
@@ -1068,7 +1068,7 @@ Public Class GovProcData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf (other) Is GovProcData Then
             Dim m As GovProcData = CType(other, GovProcData)
-            If strCheckNothing(m.strGovProcName.ToString()).Trim() <> strCheckNothing(strGovProcName.ToString()) Then
+            If strCheckNothing(m.strGovProcName).Trim() <> strCheckNothing(strGovProcName) Then
                 Return False
             End If
 
@@ -1084,7 +1084,7 @@ Public Class GovProcData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
         If TypeOf (iobjOther) Is GovProcData Then
-            If strCheckNothing(CType(iobjOther, GovProcData).strGovProcName).Trim() <> strCheckNothing(strGovProcName.ToString()).Trim() Then
+            If strCheckNothing(CType(iobjOther, GovProcData).strGovProcName).Trim() <> strCheckNothing(strGovProcName).Trim() Then
                 Return False
             End If
             Return True
@@ -1196,7 +1196,7 @@ Public Class DepartmentData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf (other) Is DepartmentData Then
             Dim m As DepartmentData = CType(other, DepartmentData)
-            If strCheckNothing(m.strDepartmentName.ToString()).Trim() <> strCheckNothing(strDepartmentName.ToString()) Then
+            If strCheckNothing(m.strDepartmentName).Trim() <> strCheckNothing(strDepartmentName) Then
                 Return False
             End If
 
@@ -1215,7 +1215,7 @@ Public Class DepartmentData
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
         If TypeOf (iobjOther) Is DepartmentData Then
             Dim m As DepartmentData = CType(iobjOther, DepartmentData)
-            If strCheckNothing(m.strDepartmentName).Trim() <> strCheckNothing(strDepartmentName.ToString()).Trim() Then
+            If strCheckNothing(m.strDepartmentName).Trim() <> strCheckNothing(strDepartmentName).Trim() Then
                 Return False
             End If
             ' The active flag is part of a department's business key. The same name with a
@@ -1329,7 +1329,7 @@ Public Class CLocationData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf (other) Is CLocationData Then
             Dim m As CLocationData = CType(other, CLocationData)
-            If strCheckNothing(m.strCLocationName.ToString()).Trim() <> strCheckNothing(strCLocationName.ToString()) Then
+            If strCheckNothing(m.strCLocationName).Trim() <> strCheckNothing(strCLocationName) Then
                 Return False
             End If
 
@@ -1349,7 +1349,7 @@ Public Class CLocationData
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
         If TypeOf (iobjOther) Is CLocationData Then
             Dim m As CLocationData = CType(iobjOther, CLocationData)
-            If strCheckNothing(m.strCLocationName).Trim() <> strCheckNothing(strCLocationName.ToString()).Trim() Then
+            If strCheckNothing(m.strCLocationName).Trim() <> strCheckNothing(strCLocationName).Trim() Then
                 Return False
             End If
             If strCheckNothing(m.intActive).Trim() <> strCheckNothing(intActive.ToString()).Trim() Then
@@ -1462,7 +1462,7 @@ Public Class CClassifcationData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf (other) Is CClassifcationData Then
             Dim m As CClassifcationData = CType(other, CClassifcationData)
-            If strCheckNothing(m.strCourtDegreeName.ToString()).Trim() <> strCheckNothing(strCourtDegreeName.ToString()) Then
+            If strCheckNothing(m.strCourtDegreeName).Trim() <> strCheckNothing(strCourtDegreeName) Then
                 Return False
             End If
 
@@ -1481,7 +1481,7 @@ Public Class CClassifcationData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
         If TypeOf (iobjOther) Is CClassifcationData Then
-            If strCheckNothing(CType(iobjOther, CClassifcationData).strCourtDegreeName).Trim() <> strCheckNothing(strCourtDegreeName.ToString()).Trim() Then
+            If strCheckNothing(CType(iobjOther, CClassifcationData).strCourtDegreeName).Trim() <> strCheckNothing(strCourtDegreeName).Trim() Then
                 Return False
             End If
             Return True
