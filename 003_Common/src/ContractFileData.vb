@@ -94,7 +94,7 @@ Public Class ContractFileData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf other Is ContractFileData Then
             Dim objOther As ContractFileData = CType(other, ContractFileData)
-            If strCheckNothing(objOther.strFileName.ToString).Trim <> strCheckNothing(Me.strFileName.ToString) Then
+            If strCheckNothing(objOther.strFileName).Trim <> strCheckNothing(Me.strFileName) Then
                 Return False
             Else
                 Return True
@@ -112,7 +112,7 @@ Public Class ContractFileData
 
         If TypeOf iobjOther Is ContractFileData Then
             Dim objOther As ContractFileData = CType(iobjOther, ContractFileData)
-            If strCheckNothing(objOther.strFileName.ToString).Trim <> strCheckNothing(Me.strFileName.ToString) Then
+            If strCheckNothing(objOther.strFileName).Trim <> strCheckNothing(Me.strFileName) Then
                 Return False
             Else
                 Return True
