@@ -171,7 +171,7 @@ Public Class ContractMoneyData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf other Is ContractMoneyData Then
             Dim objOther As ContractMoneyData = CType(other, ContractMoneyData)
-            If strCheckNothing(objOther.strExp.ToString).Trim <> strCheckNothing(Me.strExp.ToString) Then
+            If strCheckNothing(objOther.strExp).Trim <> strCheckNothing(Me.strExp) Then
                 Return False
             ElseIf strCheckNothing(objOther.dblExpAmount.ToString).Trim <> strCheckNothing(Me.dblExpAmount.ToString) Then
                 Return False
@@ -197,7 +197,7 @@ Public Class ContractMoneyData
 
         If TypeOf iobjOther Is ContractMoneyData Then
             Dim objOther As ContractMoneyData = CType(iobjOther, ContractMoneyData)
-            If strCheckNothing(objOther.strExp).Trim <> strCheckNothing(Me.strExp.ToString).Trim Then
+            If strCheckNothing(objOther.strExp).Trim <> strCheckNothing(Me.strExp).Trim Then
                 Return False
             Else
                 Return True
