@@ -126,7 +126,7 @@ Public Class CourtTypeData
             Dim objOther As CourtTypeData = other
             ' Only the other record's value is trimmed, so spaces around this record's name count
             ' as a difference.
-            If strCheckNothing(objOther.strCourtTypeName.ToString()).Trim() <> strCheckNothing(Me.strCourtTypeName.ToString()) Then
+            If strCheckNothing(objOther.strCourtTypeName).Trim() <> strCheckNothing(Me.strCourtTypeName) Then
                 Return False
             End If
             If strCheckNothing(objOther.intActive.ToString()).Trim() <> strCheckNothing(Me.intActive.ToString()) Then
