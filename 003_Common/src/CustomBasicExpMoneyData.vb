@@ -332,7 +332,7 @@ Public Class CustomBasicExpMoneyData
             Dim objOther As CustomBasicExpMoneyData
             objOther = CType(other, CustomBasicExpMoneyData)
 
-            If Not Common.BaseData.strCheckNothing(objOther.strBase.ToString()).Trim() = Common.BaseData.strCheckNothing(Me.strBase.ToString()) Then
+            If Not Common.BaseData.strCheckNothing(objOther.strBase).Trim() = Common.BaseData.strCheckNothing(Me.strBase) Then
                 Return False
             End If
             ' Amounts are compared by their default text form, at most 15 significant digits. So
@@ -367,7 +367,7 @@ Public Class CustomBasicExpMoneyData
     Public Overrides Function blnEqualsBPK(ByVal iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is CustomBasicExpMoneyData Then
 
-            If Not strCheckNothing(CType(iobjOther, CustomBasicExpMoneyData).strBase).Trim = strCheckNothing(Me.strBase.ToString).Trim Then
+            If Not strCheckNothing(CType(iobjOther, CustomBasicExpMoneyData).strBase).Trim = strCheckNothing(Me.strBase).Trim Then
                 Return False
             End If
 
