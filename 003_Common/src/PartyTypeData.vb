@@ -130,7 +130,7 @@ Public Class PartyTypeData
             Dim objOther As PartyTypeData = CType(other, PartyTypeData)
             ' Parsed as (a = b) = False, true when the strings differ; only the other record's
             ' value is trimmed.
-            If strCheckNothing(objOther.strP_Type_Name.ToString()).Trim() = strCheckNothing(Me.strP_Type_Name.ToString()) = False Then
+            If strCheckNothing(objOther.strP_Type_Name).Trim() = strCheckNothing(Me.strP_Type_Name) = False Then
                 Return False
             ElseIf strCheckNothing(objOther.intActive.ToString()).Trim() = strCheckNothing(Me.intActive.ToString()) = False Then
                 Return False
@@ -150,7 +150,7 @@ Public Class PartyTypeData
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is PartyTypeData = True Then
             Dim otherEmployeeGroupType As PartyTypeData = CType(iobjOther, PartyTypeData)
-            If strCheckNothing(otherEmployeeGroupType.strP_Type_Name).Trim() = strCheckNothing(Me.strP_Type_Name.ToString()).Trim() = False Then
+            If strCheckNothing(otherEmployeeGroupType.strP_Type_Name).Trim() = strCheckNothing(Me.strP_Type_Name).Trim() = False Then
                 Return False
             ElseIf strCheckNothing(otherEmployeeGroupType.intP_Type_Code).Trim() = strCheckNothing(Me.intP_Type_Code.ToString()).Trim() = False Then
                 Return False
