@@ -85,7 +85,7 @@ Public Class Plan_M_Data
         If TypeOf other Is Plan_M_Data Then
             Dim iobjOther As Plan_M_Data = CType(other, Plan_M_Data)
 
-            If Not BaseData.strCheckNothing(iobjOther.strOfficeCode.ToString).Trim = BaseData.strCheckNothing(strOfficeCode.ToString) Then
+            If Not BaseData.strCheckNothing(iobjOther.strOfficeCode).Trim = BaseData.strCheckNothing(strOfficeCode) Then
                 Return False
             End If
             If Not BaseData.strCheckNothing(iobjOther.intPlanCode.ToString).Trim = BaseData.strCheckNothing(intPlanCode.ToString) Then
@@ -100,7 +100,7 @@ Public Class Plan_M_Data
             If Not BaseData.strCheckNothing(iobjOther.dtmStartDate.ToString).Trim = BaseData.strCheckNothing(dtmStartDate.ToString) Then
                 Return False
             End If
-            If Not BaseData.strCheckNothing(iobjOther.strSeatCode.ToString).Trim = BaseData.strCheckNothing(strSeatCode.ToString) Then
+            If Not BaseData.strCheckNothing(iobjOther.strSeatCode).Trim = BaseData.strCheckNothing(strSeatCode) Then
                 Return False
             End If
 
@@ -121,7 +121,7 @@ Public Class Plan_M_Data
                 Return False
             End If
 
-            If Not (String.Equals(BaseData.strCheckNothing(other.strOfficeCode).Trim, BaseData.strCheckNothing(Me.strOfficeCode.ToString).Trim)) Then
+            If Not (String.Equals(BaseData.strCheckNothing(other.strOfficeCode).Trim, BaseData.strCheckNothing(Me.strOfficeCode).Trim)) Then
                 Return False
             End If
 
