@@ -115,7 +115,7 @@ Public Class RateData
     Public Overrides Function blnCompareTwoObjects(other As BaseData) As Boolean
         If TypeOf other Is RateData Then
             Dim objOther As RateData = CType(other, RateData)
-            If strCheckNothing(objOther.strRateName.ToString).Trim <> strCheckNothing(Me.strRateName.ToString) Then
+            If strCheckNothing(objOther.strRateName).Trim <> strCheckNothing(Me.strRateName) Then
                 Return False
             ElseIf strCheckNothing(objOther.intActive.ToString).Trim <> strCheckNothing(Me.intActive.ToString) Then
                 Return False
@@ -135,7 +135,7 @@ Public Class RateData
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is RateData Then
             Dim objOther As RateData = CType(iobjOther, RateData)
-            If strCheckNothing(objOther.strRateName).Trim <> strCheckNothing(Me.strRateName.ToString).Trim Then
+            If strCheckNothing(objOther.strRateName).Trim <> strCheckNothing(Me.strRateName).Trim Then
                 Return False
             ElseIf strCheckNothing(objOther.intActive).Trim <> strCheckNothing(Me.intActive.ToString).Trim Then
                 Return False
