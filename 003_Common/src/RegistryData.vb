@@ -105,7 +105,7 @@ Public Class RegistryData
             Dim objOther As RegistryData = CType(other, RegistryData)
             ' VB reads this as (a = b) = False, which is true when the two strings differ. Only
             ' the other record's value is trimmed here.
-            If strCheckNothing(objOther.strRegistryBookName.ToString()).Trim() = strCheckNothing(Me.strRegistryBookName.ToString()) = False Then
+            If strCheckNothing(objOther.strRegistryBookName).Trim() = strCheckNothing(Me.strRegistryBookName) = False Then
                 Return False
             ElseIf strCheckNothing(objOther.intActive.ToString()).Trim() = strCheckNothing(Me.intActive.ToString()) = False Then
                 Return False
@@ -125,7 +125,7 @@ Public Class RegistryData
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is RegistryData = True Then
             Dim otherEmployeeGroupType As RegistryData = CType(iobjOther, RegistryData)
-            If strCheckNothing(otherEmployeeGroupType.strRegistryBookName).Trim() = strCheckNothing(Me.strRegistryBookName.ToString()).Trim() = False Then
+            If strCheckNothing(otherEmployeeGroupType.strRegistryBookName).Trim() = strCheckNothing(Me.strRegistryBookName).Trim() = False Then
                 Return False
             Else
                 Return True
