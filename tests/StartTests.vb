@@ -58,6 +58,13 @@ Public Class StartTests
         Assert.Empty(Application.OpenForms.OfType(Of MajorDashBoard)())
     End Sub
 
+    <Fact>
+    Public Sub TheProgramsMessageIsConfirmedWithAnOkButtonNotANoButton()
+        TestDb.LogIn("admin", "wrong")
+
+        Assert.Equal("موافق", Assert.Single(TestDb.ShownButtons))
+    End Sub
+
     Private Shared Function AddCase(closed As Long) As Long?
         Dim status = DAL.CaseStatusCls.Sql_CaseStatus_Trans(New CaseStatusData With {.strOpr = "Add", .strCaseStatusName = TestDb.Unique("St"),
             .intCaseClosed = closed, .intCaseWinLose = 0, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single().intCaseStatusCode

@@ -17,6 +17,8 @@ Public Module TestDb
 
     ''' <summary>The texts of the program's message boxes, which the tests answer: a modal box would wait forever.</summary>
     Public ReadOnly ShownMessages As New List(Of String)
+    ''' <summary>The captions of each box's shown buttons, as "OK" or "Yes|No".</summary>
+    Public ReadOnly ShownButtons As New List(Of String)
     <ThreadStatic> Private answerer As Timer
 
     Public Sub AnswerMessageBoxes()
@@ -26,6 +28,7 @@ Public Module TestDb
                                       For Each frm In Application.OpenForms.OfType(Of frmMessageBox)().ToList()
                                           ShownMessages.Add(frm.Controls.Find("lblMessage", True)(0).Text)
                                           Console.Error.WriteLine("message box: " & ShownMessages.Last())
+                                          ShownButtons.Add(String.Join("|", {"btnOk", "btnYes", "btnNo"}.Select(Function(n) frm.Controls.Find(n, True)(0)).Where(Function(b) b.Visible).Select(Function(b) b.Text)))
                                           If AnswerYes Then Click(frm.Controls.Find("btnYes", True)(0)) Else frm.Close()
                                       Next
                                   End Sub
@@ -42,6 +45,7 @@ Public Module TestDb
         AnswerMessageBoxes()
         AnswerYes = False
         ShownMessages.Clear()
+        ShownButtons.Clear()
         failure = Nothing
         GlobalCls.objLicenseAndFearturs = New FeaturesData With {.ConnString = ConnString, .myDataBaseName = "norrenor", .MaxUsersAllowed = "50"}
     End Sub
