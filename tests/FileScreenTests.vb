@@ -532,6 +532,24 @@ Public Class FileScreenTests
         Assert.Equal({"a|signed"}, MoneyFiles(docs).Select(Function(f) f.strFileName & "|" & f.strFileDesc))
     End Sub
 
+    <Fact>
+    Public Sub AFolderWhoseNameHoldsAnEqualsSignListsItsFilesWhenFetchedAgain()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim record = TestDb.Unique("CM")
+        CaseFinancialCls.Sql_AgreedAmount_Trans(New CaseFinFeesData With {.strOpr = "add", .strCaseMoneyCode = record, .dblAgreedAmount = 100, .intCreatedBy = 1})
+        Dim frm = TestDb.OpenFromMenu(Of frmCaseFin)(dash, "tsmCaseMoney")
+        TestDb.Member(Of Control)(frm, "txtSelectedData").Text = record
+        Dim btnGet = TestDb.Member(Of Control)(frm, "btnGetCase")
+        TestDb.Click(btnGet)
+        Dim docs = TestDb.Member(Of ctrCaseFiles)(frm, "CtrCaseFiles1")
+        Dim strFolder = TestDb.Unique("Paid=2026")
+        AddMoneyFolder(docs, strFolder)
+        ChooseMoneyFolder(docs)
+        AddMoneyFile(docs, NewFile("a.pdf", 100))
+        TestDb.Click(btnGet) : TestDb.Click(btnGet)
+        Assert.Equal({strFolder, "a"}, ChooseMoneyFolder(docs))
+    End Sub
+
     ''' <summary>Double-clicks a file in the tree. The program then opens the local copy with the desktop's program for it,
     ''' which Mono under Xvfb has none of: that last step fails there.</summary>
     Private Shared Sub OpenFile(files As UC_FTP_Folders, strName As String)
