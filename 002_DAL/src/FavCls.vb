@@ -20,18 +20,16 @@ Public Class Favcls
             With objCommand
 
                 .CommandText = "_MyFav_Operations"
-                ' 4 is CommandType.StoredProcedure. The Direction value 1 below is
-                ' ParameterDirection.Input.
-                .CommandType = 4
+                .CommandType = CommandType.StoredProcedure
                 .Connection = objConnection
 
 
-                .Parameters.Add(New SqlParameter("@Opr", SqlDbType.NVarChar)).Direction = 1
-                .Parameters.Add(New SqlParameter("@FavCode", SqlDbType.Int)).Direction = 1
-                .Parameters.Add(New SqlParameter("@UserCode", SqlDbType.Int)).Direction = 1
-                .Parameters.Add(New SqlParameter("@RelatedCode", SqlDbType.NVarChar)).Direction = 1
-                .Parameters.Add(New SqlParameter("@RelatedCategory", SqlDbType.Int)).Direction = 1
-                .Parameters.Add(New SqlParameter("@VoucherType", SqlDbType.Int)).Direction = 1
+                .Parameters.Add(New SqlParameter("@Opr", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@FavCode", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@UserCode", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@RelatedCode", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@RelatedCategory", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@VoucherType", SqlDbType.Int)).Direction = ParameterDirection.Input
 
                 .Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objSendFavData.strOpr)
                 .Parameters("@FavCode").Value = UtilConvertCls.objConvertToDBValue(objSendFavData.intFavCode)

@@ -23,17 +23,17 @@ Public Class GovProcCls
             With objCommand
 
                 .CommandText = "_GovProc_Operations"
-                .CommandType = 4
+                .CommandType = CommandType.StoredProcedure
                 .Connection = objConnection
 
 
-                .Parameters.Add(New SqlParameter("@Opr", SqlDbType.NVarChar)).Direction = 1
-                .Parameters.Add(New SqlParameter("@DepartmentCode", SqlDbType.Int)).Direction = 1
-                .Parameters.Add(New SqlParameter("@GovProcCode", SqlDbType.Int)).Direction = 1
-                .Parameters.Add(New SqlParameter("@GovProcName", SqlDbType.NVarChar)).Direction = 1
-                .Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = 1
-                .Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = 1
-                .Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = 1
+                .Parameters.Add(New SqlParameter("@Opr", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@DepartmentCode", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@GovProcCode", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@GovProcName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
 
                 .Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objSendGovProcData.strOpr)
                 .Parameters("@DepartmentCode").Value = UtilConvertCls.objConvertToDBValue(objSendGovProcData.intDepartmentCode)
@@ -88,19 +88,19 @@ Public Class GovProcCls
             With objCommand
 
                 .CommandText = "_GovProc_Operations"
-                .CommandType = 4
+                .CommandType = CommandType.StoredProcedure
                 .Connection = objConnection
 
 
-                .Parameters.Add(New SqlParameter("@Opr", SqlDbType.NVarChar)).Direction = 1
-                .Parameters.Add(New SqlParameter("@DepartmentCode", SqlDbType.Int)).Direction = 1
-                .Parameters.Add(New SqlParameter("@GovProcCode", SqlDbType.Int)).Direction = 1
-                .Parameters.Add(New SqlParameter("@GovProcName", SqlDbType.NVarChar)).Direction = 1
+                .Parameters.Add(New SqlParameter("@Opr", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@DepartmentCode", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@GovProcCode", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@GovProcName", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
                 ' These two are Bit here but Int in Sql_GovProc_Trans. Only DBNull is ever sent,
                 ' so no value is converted under either type.
-                .Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = 1
-                .Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = 1
-                .Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = 1
+                .Parameters.Add(New SqlParameter("@CreatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@LastUpdatedBy", SqlDbType.Bit)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@LastUpdatedDate", SqlDbType.DateTime)).Direction = ParameterDirection.Input
 
 
                 .Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objSendCourtTypeData.strOpr)

@@ -24,15 +24,15 @@ Public Class LogCls
             With objCommand
 
                 .CommandText = "_Log_Operations"
-                .CommandType = 4
+                .CommandType = CommandType.StoredProcedure
                 .Connection = objConnection
 
 
-                .Parameters.Add(New SqlParameter("@Opr", SqlDbType.NVarChar)).Direction = 1
-                .Parameters.Add(New SqlParameter("@UserCode", SqlDbType.Int)).Direction = 1
-                .Parameters.Add(New SqlParameter("@dateFrom", SqlDbType.DateTime)).Direction = 1
-                .Parameters.Add(New SqlParameter("@dateTo", SqlDbType.DateTime)).Direction = 1
-                .Parameters.Add(New SqlParameter("@CategoryCode", SqlDbType.Int)).Direction = 1
+                .Parameters.Add(New SqlParameter("@Opr", SqlDbType.NVarChar)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@UserCode", SqlDbType.Int)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@dateFrom", SqlDbType.DateTime)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@dateTo", SqlDbType.DateTime)).Direction = ParameterDirection.Input
+                .Parameters.Add(New SqlParameter("@CategoryCode", SqlDbType.Int)).Direction = ParameterDirection.Input
 
                 .Parameters("@Opr").Value = UtilConvertCls.objConvertToDBValue(objLogData.strOpr)
                 .Parameters("@dateFrom").Value = UtilConvertCls.objConvertToDBValue(objLogData.dtmFromDate)

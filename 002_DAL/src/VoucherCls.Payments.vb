@@ -20,9 +20,9 @@ Partial Public Class VoucherCls
         Try
             Mycon.Open()
             MyCom.CommandText = "_Voucher_Pay_Master_Operations"
-            ' 4 is CommandType.StoredProcedure, so the parameter names below bind by name and must
+            ' The command runs a stored procedure, so the parameter names below bind by name and must
             ' match the procedure's parameter names exactly.
-            MyCom.CommandType = 4
+            MyCom.CommandType = CommandType.StoredProcedure
             MyCom.Connection = Mycon
 
 
@@ -124,7 +124,7 @@ Partial Public Class VoucherCls
         Try
             Mycon.Open()
             MyCom.CommandText = "_Voucher_Pay_Get_by_VOC"
-            MyCom.CommandType = 4
+            MyCom.CommandType = CommandType.StoredProcedure
             MyCom.Connection = Mycon
 
 
@@ -193,7 +193,7 @@ Partial Public Class VoucherCls
         Try
             Mycon.Open()
             MyCom.CommandText = "_Voucher_Pay_Detail_Operations"
-            MyCom.CommandType = 4
+            MyCom.CommandType = CommandType.StoredProcedure
             MyCom.Connection = Mycon
 
 
@@ -248,7 +248,7 @@ Partial Public Class VoucherCls
         Try
             Mycon.Open()
             MyCom.CommandText = "_Voucher_Pay_Search"
-            MyCom.CommandType = 4
+            MyCom.CommandType = CommandType.StoredProcedure
             MyCom.Connection = Mycon
 
 
