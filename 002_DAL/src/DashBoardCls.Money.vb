@@ -166,11 +166,9 @@ Partial Public Class DashBoardCls
                 ObjInvoiceMaster.strIsPaidName = UtilConvertCls.strConvertToString(mySqlREsult("IsPaidName"))
                 ObjInvoiceMaster.intInvoiceType = UtilConvertCls.intConvertToInt64(mySqlREsult("InvoiceType"))
                 ObjInvoiceMaster.strInvoiceType = UtilConvertCls.strConvertToString(mySqlREsult("InvoiceTypeName"))
-                Dim InvoiceFeeValue = UtilConvertCls.dblConvertToDouble(mySqlREsult("InvoiceFee"))
-
                 ' The text comes from the same InvoiceFee column as dblInvoiceFee, so the number
                 ' and its words always describe one value.
-                ObjInvoiceMaster.strInvoiceFeeValue = TafqeetCls.MoneyTafqeet(InvoiceFeeValue)
+                ObjInvoiceMaster.strInvoiceFeeValue = TafqeetCls.MoneyTafqeet(UtilConvertCls.dblConvertToDouble(mySqlREsult("InvoiceFee")))
                 lstInvoiceMasterData.Add(ObjInvoiceMaster)
             End While
 
