@@ -66,7 +66,7 @@ Public Class ContractService
             Else
                 For i As Integer = 0 To lstContractParties.Count - 1
                     lstContractParties(i).strOpr = "Add"
-                    ' intCaseCode was set here, so the new parties went without their contract's code.
+                    ' The new parties take their contract's code, not a case code.
                     lstContractParties(i).intContractCode = RelatedCode
                     result = ContractCls.Sql_Party_Trans_ServiceTrans(lstContractParties(i), sqlConn, sqlCmd, sqlTrans)
                     If result = False Then
