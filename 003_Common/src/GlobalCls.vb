@@ -1225,7 +1225,7 @@ Public Class GlobalCls
             Return
         End If
         If strop = "" Then
-            objTipsAdsData.strTADesc = CStr(strFormName & " : " & strop & " " & strdata & "في قاعدة البيانات  ")
+            objTipsAdsData.strTADesc = strFormName & " : " & strop & " " & strdata & "في قاعدة البيانات  "
         End If
 
         ' The code is one past the current count. With 4 entries, the new entry gets code 5. After

@@ -456,7 +456,7 @@ Public Class SerializableList(Of T As BaseData) : Inherits List(Of T)
                                 Else
                                     strAttribValue = objPropInfo.GetValue(objInstance).ToString
                                 End If
-                                writer.WriteAttributeString("v", strAttribValue.ToString())
+                                writer.WriteAttributeString("v", strAttribValue)
                             End If
                         End If
                         writer.WriteEndElement()
