@@ -77,9 +77,7 @@ Public Class CalendarGoogleCls
 
         sbTokenResponse.Append(Me.oauth2.AccessTokenResponse)
 
-        Dim success2 As Boolean = sbTokenResponse.WriteFile("qa_data/tokens/googleCalendar.json", "utf-8", False)
-
-        Return success2
+        Return sbTokenResponse.WriteFile("qa_data/tokens/googleCalendar.json", "utf-8", False)
 
 
     End Function

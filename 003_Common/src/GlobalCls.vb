@@ -1284,8 +1284,7 @@ Public Class GlobalCls
                 Return strCategoryName
             End If
         Catch ex As Exception
-            Dim strCategoryName As String = ""
-            Return strCategoryName
+            Return ""
         End Try
     End Function
     ''' <summary>

@@ -322,8 +322,7 @@ Public Class SerializableList(Of T As BaseData) : Inherits List(Of T)
 
                 objInstance = Activator.CreateInstance(GetType(T))
 
-                Dim i As Integer = _arrFilledProperties.Length - 1
-                For X As Integer = 0 To i
+                For X As Integer = 0 To _arrFilledProperties.Length - 1
                     While (reader.Name.ToLower <> "k")
                         reader.Read()
 
@@ -399,8 +398,7 @@ Public Class SerializableList(Of T As BaseData) : Inherits List(Of T)
             Dim strCommCols As New Text.StringBuilder
             ' Names are joined with commas, e.g. {"intId","strName"} becomes "intId,strName".
             ' This order fixes the column order of every row.
-            Dim i As Integer = _arrFilledProperties.Length - 1
-            For x As Integer = 0 To i
+            For x As Integer = 0 To _arrFilledProperties.Length - 1
                 Dim strColumn As String = _arrFilledProperties(x)
                 If x = _arrFilledProperties.Length - 1 Then
                     strCommCols.Append(strColumn)
@@ -433,8 +431,7 @@ Public Class SerializableList(Of T As BaseData) : Inherits List(Of T)
                     ' Rows are numbered after the removal above, so the names stay consecutive
                     ' from r0, as ReadXml requires.
                     writer.WriteStartElement("r" & intX, "http://tempuri.org/")
-                    Dim j As Integer = _arrFilledProperties.Length - 1
-                    For y As Integer = 0 To j
+                    For y As Integer = 0 To _arrFilledProperties.Length - 1
                         writer.WriteStartElement("k", "http://tempuri.org/")
                         Dim strCol As String = _arrFilledProperties(y)
                         Dim objPropInfo As PropertyInfo = objInstance.GetType.GetProperty(strCol)
@@ -626,8 +623,7 @@ L_NextItemResumeCopy:
     ''' </summary>
     Public Overridable Function objClone() As SerializableList(Of T)
         Dim objreturn As New SerializableList(Of T)
-        Dim objRange As IEnumerable(Of T) = Me.GetRange(0, Me.Count)
-        objreturn.AddRange(objRange)
+        objreturn.AddRange(Me.GetRange(0, Me.Count))
         Return objreturn
     End Function
     Public Overridable Function objDeepClone() As SerializableList(Of T)

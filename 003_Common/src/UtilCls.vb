@@ -171,7 +171,6 @@ Public Class UtilCls
 
     Public Shared Function Decompress(ByVal gzBuffer As Byte()) As Byte()
         Dim stream As New MemoryStream()
-        Dim gzB() = gzBuffer
         Dim msgLength As Integer = BitConverter.ToInt32(gzBuffer, 0)
         stream.Write(gzBuffer, 4, gzBuffer.Length - 4)
         Dim buffer__2 = New Byte(msgLength - 1) {} 'length of original data
@@ -188,7 +187,7 @@ Public Class UtilCls
             Loop
             Return buffer__2
         Else
-            Return gzB
+            Return gzBuffer
         End If
     End Function
 
