@@ -1266,13 +1266,13 @@ Public Class GlobalCls
             ' Every branch below reassigns this before returning, so "---" is never returned.
             Dim strCategoryName As String = "---"
             If intCategory IsNot Nothing Then
-                If intCategory = 1 Then
+                If intCategory = Globals.RelatedCategory.Cases Then
                     strCategoryName = "قضايا"
                     Return strCategoryName
-                ElseIf intCategory = 3 Then
+                ElseIf intCategory = Globals.RelatedCategory.Works Then
                     strCategoryName = "أعمال"
                     Return strCategoryName
-                ElseIf intCategory = 0 Then
+                ElseIf intCategory = Globals.RelatedCategory.None Then
                     strCategoryName = "لاشيء"
                     Return strCategoryName
                 Else

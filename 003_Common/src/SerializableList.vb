@@ -637,7 +637,7 @@ L_NextItemResumeCopy:
 
 #Region "Paging"
 
-    Private _pageSize As Integer = 50
+    Private _pageSize As Integer = DefaultPageSize
 
     Public Property PageSize As Long?
         Get

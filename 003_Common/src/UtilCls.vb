@@ -445,7 +445,7 @@ Public Class UtilCls
                 Dim progress As Action(Of FluentFTP.FtpProgress) = Sub(p)
                                                                        Dim percent = p.Progress
                                                                    End Sub
-                ftp.UploadFile(localPath, Ftppath, CType(4, FluentFTP.FtpRemoteExists), False, FluentFTP.FtpVerify.None, progress)
+                ftp.UploadFile(localPath, Ftppath, FluentFTP.FtpRemoteExists.Overwrite, False, FluentFTP.FtpVerify.None, progress)
 
                 Return True
             End Using
