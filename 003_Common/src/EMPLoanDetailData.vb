@@ -96,8 +96,8 @@ Public Class EMPLoanDetailData
     ''' </summary>
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
         If TypeOf other Is EMPLoanDetailData Then
-            Dim objOtherRevList As EMPLoanDetailData
-            objOtherRevList = CType(other, EMPLoanDetailData)
+            Dim objOther As EMPLoanDetailData
+            objOther = CType(other, EMPLoanDetailData)
 
             Return True
 

@@ -177,8 +177,8 @@ Public Class EMPLoanMasterData
     ''' </summary>
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
         If TypeOf other Is EMPLoanMasterData Then
-            Dim objOtherRevList As EMPLoanMasterData
-            objOtherRevList = CType(other, EMPLoanMasterData)
+            Dim objOther As EMPLoanMasterData
+            objOther = CType(other, EMPLoanMasterData)
 
             Return True
 

@@ -129,30 +129,30 @@ Public Class EmpSalaryData
     ''' </summary>
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
         If TypeOf other Is EmpSalaryData Then
-            Dim objOtherUser As EmpSalaryData
-            objOtherUser = CType(other, EmpSalaryData)
+            Dim objOther As EmpSalaryData
+            objOther = CType(other, EmpSalaryData)
 
             ' dblNet_Value, intSALCode, strSocialSecNo and lst_EMP_Service are not compared, so
             ' editing only those does not count as a change.
-            If Not strCheckNothing(objOtherUser.intPartyCode.ToString()).Trim() = strCheckNothing(intPartyCode.ToString()) Then
+            If Not strCheckNothing(objOther.intPartyCode.ToString()).Trim() = strCheckNothing(intPartyCode.ToString()) Then
 
                 Return False
             End If
             ' Doubles compare by their printed form. 1200.5 and 1200.50 both print as "1200.5", so
             ' they count as equal.
-            If Not strCheckNothing(objOtherUser.dblMain_Value.ToString()).Trim() = strCheckNothing(dblMain_Value.ToString()) Then
+            If Not strCheckNothing(objOther.dblMain_Value.ToString()).Trim() = strCheckNothing(dblMain_Value.ToString()) Then
 
                 Return False
             End If
-            If Not strCheckNothing(objOtherUser.dblSocial_Value.ToString()).Trim() = strCheckNothing(dblSocial_Value.ToString()) Then
+            If Not strCheckNothing(objOther.dblSocial_Value.ToString()).Trim() = strCheckNothing(dblSocial_Value.ToString()) Then
 
                 Return False
             End If
-            If Not strCheckNothing(objOtherUser.intServiceCode.ToString()).Trim() = strCheckNothing(intServiceCode.ToString()) Then
+            If Not strCheckNothing(objOther.intServiceCode.ToString()).Trim() = strCheckNothing(intServiceCode.ToString()) Then
 
                 Return False
             End If
-            If Not strCheckNothing(objOtherUser.intActive.ToString()).Trim() = strCheckNothing(intActive.ToString()) Then
+            If Not strCheckNothing(objOther.intActive.ToString()).Trim() = strCheckNothing(intActive.ToString()) Then
 
                 Return False
             End If

@@ -85,22 +85,22 @@ Public Class FTP_FolderData
     ''' </summary>
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
         If TypeOf other Is FTP_FolderData Then
-            Dim objOtherUser As FTP_FolderData
-            objOtherUser = CType(other, FTP_FolderData)
-            If Not strCheckNothing(objOtherUser.strFolderName).Trim() = strCheckNothing(strFolderName) Then
+            Dim objOther As FTP_FolderData
+            objOther = CType(other, FTP_FolderData)
+            If Not strCheckNothing(objOther.strFolderName).Trim() = strCheckNothing(strFolderName) Then
 
                 Return False
             End If
             ' Only the other folder's list is asked for changes, so files edited on this copy
             ' alone do not show up here.
-            Dim objChangedFiles As SerializableList(Of FTP_FileData) = objOtherUser.lst_FTP_Files.lstGetChanges(False)
+            Dim objChangedFiles As SerializableList(Of FTP_FileData) = objOther.lst_FTP_Files.lstGetChanges(False)
             If objChangedFiles.Count > 0 Then
 
                 Return False
             End If
 
 
-            If Not strCheckNothing(objOtherUser.strFolderName).Trim() = strCheckNothing(strFolderName) Then
+            If Not strCheckNothing(objOther.strFolderName).Trim() = strCheckNothing(strFolderName) Then
 
                 Return False
             End If

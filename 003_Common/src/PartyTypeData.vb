@@ -149,10 +149,10 @@ Public Class PartyTypeData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is PartyTypeData = True Then
-            Dim otherEmployeeGroupType As PartyTypeData = CType(iobjOther, PartyTypeData)
-            If strCheckNothing(otherEmployeeGroupType.strP_Type_Name).Trim() = strCheckNothing(Me.strP_Type_Name).Trim() = False Then
+            Dim objOther As PartyTypeData = CType(iobjOther, PartyTypeData)
+            If strCheckNothing(objOther.strP_Type_Name).Trim() = strCheckNothing(Me.strP_Type_Name).Trim() = False Then
                 Return False
-            ElseIf strCheckNothing(otherEmployeeGroupType.intP_Type_Code).Trim() = strCheckNothing(Me.intP_Type_Code.ToString()).Trim() = False Then
+            ElseIf strCheckNothing(objOther.intP_Type_Code).Trim() = strCheckNothing(Me.intP_Type_Code.ToString()).Trim() = False Then
                 Return False
             Else
                 Return True

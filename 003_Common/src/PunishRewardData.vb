@@ -129,8 +129,8 @@ Public Class PunishRewardData
     ''' </summary>
     Public Overrides Function blnCompareTwoObjects(ByVal other As BaseData) As Boolean
         If TypeOf other Is PunishRewardData Then
-            Dim objOtherRevList As PunishRewardData
-            objOtherRevList = CType(other, PunishRewardData)
+            Dim objOther As PunishRewardData
+            objOther = CType(other, PunishRewardData)
 
             Return True
 

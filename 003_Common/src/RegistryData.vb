@@ -124,8 +124,8 @@ Public Class RegistryData
     ''' </summary>
     Public Overrides Function blnEqualsBPK(iobjOther As BaseData) As Boolean
         If TypeOf iobjOther Is RegistryData = True Then
-            Dim otherEmployeeGroupType As RegistryData = CType(iobjOther, RegistryData)
-            If strCheckNothing(otherEmployeeGroupType.strRegistryBookName).Trim() = strCheckNothing(Me.strRegistryBookName).Trim() = False Then
+            Dim objOther As RegistryData = CType(iobjOther, RegistryData)
+            If strCheckNothing(objOther.strRegistryBookName).Trim() = strCheckNothing(Me.strRegistryBookName).Trim() = False Then
                 Return False
             Else
                 Return True

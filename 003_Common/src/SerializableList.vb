@@ -186,10 +186,10 @@ Public Class SerializableList(Of T As BaseData) : Inherits List(Of T)
         ' the view. The properties copied are the ones ilstData lists, not this list's.
         If ilstData.Count <> 0 Then
             Dim objInstance As T
-            Dim lstUnChanged As SerializableList(Of T) = Me("[enmItemStatus=(1),(2) Asc]")
+            Dim lstAddedUpdated As SerializableList(Of T) = Me("[enmItemStatus=(1),(2) Asc]")
 
-            For i As Integer = 0 To lstUnChanged.Count - 1
-                objInstance = lstUnChanged.Item(i)
+            For i As Integer = 0 To lstAddedUpdated.Count - 1
+                objInstance = lstAddedUpdated.Item(i)
                 For Each strProp As String In ilstData._arrFilledProperties
                     Dim objPropInfo As PropertyInfo = GetType(T).GetProperty(strProp)
                     objPropInfo.SetValue(objInstance, objPropInfo.GetValue(ilstData.Item(i)))
