@@ -6,10 +6,10 @@ Public Class MessageShowCls
     Private Shared _objFrmMessageBox As frmMessageBox
     Private Shared _frmalt As frmAlertSide
 
-    Public Shared Sub ShowStandard_Messeges(ByVal istrMessage As String, ByVal iarrParams As frmAlertSide.StatusEnum)
+    Public Shared Sub ShowStandard_Messeges(ByVal istrMessage As String, ByVal ienmStatus As frmAlertSide.StatusEnum)
         ' Only the side alert is used here; no modal box is created.
         _frmalt = New frmAlertSide
-        _frmalt.setAlert(istrMessage, iarrParams)
+        _frmalt.setAlert(istrMessage, ienmStatus)
     End Sub
 
     Public Shared Sub ShowError(ByVal istrMessage As String, ByVal ParamArray iarrParams() As String)
