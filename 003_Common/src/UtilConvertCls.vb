@@ -51,7 +51,7 @@ Public Class UtilConvertCls
         Return Convert.ToDouble(objValue)
     End Function
 
-    Public Shared Function dtmConvertToChar(ByVal objValue As Object) As System.Nullable(Of Char)
+    Public Shared Function chrConvertToChar(ByVal objValue As Object) As System.Nullable(Of Char)
         If objValue Is DBNull.Value Then Return Nothing
         ' A string value must hold exactly one character or Convert.ToChar throws.
         Return Convert.ToChar(objValue)
