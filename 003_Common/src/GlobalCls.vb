@@ -1225,7 +1225,7 @@ Public Class GlobalCls
             Return
         End If
         If strop = "" Then
-            objTipsAdsData.strTADesc = CStr(strFormName & " : " & strop & " " & strdata & "في قاعدة البيانات  ")
+            objTipsAdsData.strTADesc = strFormName & " : " & strop & " " & strdata & "في قاعدة البيانات  "
         End If
 
         ' The code is one past the current count. With 4 entries, the new entry gets code 5. After
@@ -1266,13 +1266,13 @@ Public Class GlobalCls
             ' Every branch below reassigns this before returning, so "---" is never returned.
             Dim strCategoryName As String = "---"
             If intCategory IsNot Nothing Then
-                If intCategory = 1 Then
+                If intCategory = Globals.RelatedCategory.Cases Then
                     strCategoryName = "قضايا"
                     Return strCategoryName
-                ElseIf intCategory = 3 Then
+                ElseIf intCategory = Globals.RelatedCategory.Works Then
                     strCategoryName = "أعمال"
                     Return strCategoryName
-                ElseIf intCategory = 0 Then
+                ElseIf intCategory = Globals.RelatedCategory.None Then
                     strCategoryName = "لاشيء"
                     Return strCategoryName
                 Else
@@ -1284,8 +1284,7 @@ Public Class GlobalCls
                 Return strCategoryName
             End If
         Catch ex As Exception
-            Dim strCategoryName As String = ""
-            Return strCategoryName
+            Return ""
         End Try
     End Function
     ''' <summary>
