@@ -262,7 +262,7 @@ Public Class ExpenseScreenTests
         NewFee(party.intParticipantCode, Nothing, 25, 0)
         Dim frm = TestDb.OpenFromMenu(Of frmGenFin)(dash, "tsmGenMoney")
         TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
-        ' The party's money record as the finance lookup (the payments issue's screen) hands it back.
+        ' The party's money record as the finance lookup (frmFinLookUp) hands it back.
         TestDb.WhenShown(Of frmFinLookUp)(Sub(l) l.objSelectedRowData = New FinLookupData With {.strCaseName = "عام"})
         TestDb.ClickModal(TestDb.Member(Of Control)(frm, "btnOpen"))
         TestDb.Click(TestDb.Member(Of Control)(frm, "btnGetCase"))

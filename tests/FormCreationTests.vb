@@ -28,7 +28,7 @@ Public Class FormCreationTests
         Assert.True(failures.Count = 0, String.Join(Environment.NewLine, failures))
     End Sub
 
-    ''' <summary>Issue 33's screens, shown after a login: none of their controls lies behind a shown sibling in front of it
+    ''' <summary>These screens, shown after a login: none of their controls lies behind a shown sibling in front of it
     ''' that covers over half of it (as the content of a BaseForm left behind its Guna2Panel1 or MenuTop).</summary>
     <Fact>
     Public Sub NoControlOfTheScreensLiesBehindAnother()

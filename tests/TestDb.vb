@@ -98,7 +98,7 @@ Public Module TestDb
         Raise(grid, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(cell.ColumnIndex, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)))
     End Sub
 
-    ''' <summary>Chooses the party as the party lookup hands it back from its screen (the parties issue's).</summary>
+    ''' <summary>Chooses the party as the party lookup hands it back from the parties' screen.</summary>
     Public Sub ChooseParty(lookup As ctrUsersLookup, party As ParticipantData)
         Raise(lookup, "CtrScreenOpener1_ShowDailogClosed", ctrScreenOpener.LookupEnum.Participant, party, New SerializableList(Of ParticipantData) From {party})
     End Sub
