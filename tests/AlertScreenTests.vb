@@ -162,7 +162,7 @@ Public Class AlertScreenTests
         Dim schedule = TestDb.Find(Of MySchdule)(dash, "MySchdule1")
         Dim day = New Date(Date.Today.Year, Date.Today.Month, 1).AddMonths(2).AddDays(4).AddHours(10)
         Dim subject = TestDb.Unique("NextMonth")
-        DAL.CalenderCls.Sql_Calender_Trans(New CalenderData With {.strOpr = "Add", .intTEMType = 1, .intTEMCategoryCode = 1, .strTitle = subject, .dtmDueDate = day,
+        DAL.CalenderCls.Sql_Calender_Trans(New CalenderData With {.strOpr = "Add", .intTEMType = Globals.ScreenCalenderCategoryEnum.Tasks, .intTEMCategoryCode = 1, .strTitle = subject, .dtmDueDate = day,
             .tmStart = day, .tmEnd = day.AddHours(1), .intSendTo = 1, .intSendFrom = 1})
         Dim raised = 0
         AddHandler schedule.UC_CalenderChanged, Sub() raised += 1
@@ -175,7 +175,7 @@ Public Class AlertScreenTests
     End Sub
 
     Private Shared Sub AddToday(subject As String)
-        DAL.CalenderCls.Sql_Calender_Trans(New CalenderData With {.strOpr = "Add", .intTEMType = 1, .intTEMCategoryCode = 1, .strTitle = subject,
+        DAL.CalenderCls.Sql_Calender_Trans(New CalenderData With {.strOpr = "Add", .intTEMType = Globals.ScreenCalenderCategoryEnum.Tasks, .intTEMCategoryCode = 1, .strTitle = subject,
             .dtmDueDate = Date.Today, .tmStart = Date.Now, .tmEnd = Date.Now, .intSendTo = 1, .intSendFrom = 1, .intLastUpdatedBy = 1})
     End Sub
 

@@ -190,8 +190,8 @@ Public Class CaseTests
     Public Sub CalendarItemFoundByMonthAndReminderTimeThenDeleted()
         TestDb.UseTestDatabase()
         Dim start = Date.Now.AddMinutes(10)
-        Dim item = New CalenderData With {.strOpr = "Add", .strTitle = TestDb.Unique("task"), .intTEMType = 1, .intTEMCategoryCode = 4,
-            .dtmDueDate = start, .tmStart = start, .tmEnd = start.AddHours(1), .intTEMStatus = 1, .intRMD_Dur_Time = 15,
+        Dim item = New CalenderData With {.strOpr = "Add", .strTitle = TestDb.Unique("task"), .intTEMType = Globals.ScreenCalenderCategoryEnum.Tasks, .intTEMCategoryCode = 4,
+            .dtmDueDate = start, .tmStart = start, .tmEnd = start.AddHours(1), .intTEMStatus = Globals.TEMStatus.NewStatus, .intRMD_Dur_Time = 15,
             .intSendTo = User, .intSendFrom = User, .intLastUpdatedBy = User}
         Dim code = CalenderCls.Sql_Calender_Trans(item)
         Assert.True(code > 0)

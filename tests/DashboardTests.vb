@@ -335,7 +335,7 @@ Public Class DashboardTests
         Assert.NotNull(FavCls.Sql_Fav_Trans(New FavData With {.strOpr = "Add", .intUserCode = 1, .intRelatedCode = TestDb.Unique("R"),
             .intRelatedCategory = Globals.RelatedCategory.Cases}).Result)
         CalenderCls.Sql_Calender_Trans(New CalenderData With {.strOpr = "Add", .strTitle = TestDb.Unique("T"), .dtmDueDate = Date.Now,
-            .tmStart = Date.Now, .tmEnd = Date.Now, .intSendTo = 1, .intSendFrom = 1, .intTEMStatus = 1, .intTEMType = 1,
+            .tmStart = Date.Now, .tmEnd = Date.Now, .intSendTo = 1, .intSendFrom = 1, .intTEMStatus = Globals.TEMStatus.NewStatus, .intTEMType = Globals.ScreenCalenderCategoryEnum.Tasks,
             .intTEMCategoryCode = 4, .intLastUpdatedBy = 1})
 
         Dim b1 = NewList(Of DashBoardData_V2)(), hb1 = NewList(Of DashBoardData_V2)(), g1 = NewList(Of DashBoardData_V2)()

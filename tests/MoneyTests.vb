@@ -165,17 +165,17 @@ Public Class MoneyTests
         Dim party = NewParty()
         Dim saved As Double? = Nothing, received As Double? = Nothing
         Dim trans = Function(amount As Double, drCr As Long) VoucherCls.Sql_TrustAccount_Trans(New TrustAccountData With {.strOpr = "Add",
-            .intPartyCode = party, .dtmPayDate = Date.Today, .dblAmount = amount, .intIs_DR_CR = drCr, .intTransType = 1,
+            .intPartyCode = party, .dtmPayDate = Date.Today, .dblAmount = amount, .intIs_DR_CR = drCr, .intTransType = Globals.TransType.PAY_REC,
             .intCreatedBy = User, .intLastUpdatedBy = User}, saved, received)
 
-        Assert.Single(trans(1000, 1))
-        Assert.Equal(2, trans(300, 2).Count)
+        Assert.Single(trans(1000, Globals.VoucherDebitCredit.DR))
+        Assert.Equal(2, trans(300, Globals.VoucherDebitCredit.CR).Count)
         Assert.Equal(1000.0, saved.Value)
         Assert.Equal(300.0, received.Value)
         Assert.Equal(700.0, saved.Value - received.Value)
 
         ' More than the balance cannot be withdrawn.
-        Assert.Equal(2, trans(800, 2).Count)
+        Assert.Equal(2, trans(800, Globals.VoucherDebitCredit.CR).Count)
         Assert.Equal(300.0, received.Value)
     End Sub
 

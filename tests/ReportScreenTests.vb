@@ -108,7 +108,7 @@ Public Class ReportScreenTests
         Dim party = ClientWithTwoCases(cases)
         Dim numbers = {TestDb.Unique("INV"), TestDb.Unique("INV")}
         For Each no In numbers
-            VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = no, .intVoucherType = 2,
+            VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = no, .intVoucherType = Globals.VoucherTypes.SaleInvoice,
                 .intPartyCode = party.intParticipantCode, .dtmVoucherDate = Date.Today, .dtmVoucherDueDate = Date.Today.AddDays(30), .intCreatedBy = 1, .intLastUpdatedBy = 1})
             VoucherCls.Sql_VoucherDetail_Trans(New VoucherDetailsData With {.strOpr = "Add", .strVoucherNo = no, .intCalculateType = 1, .dblAmount = 150})
         Next

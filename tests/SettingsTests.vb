@@ -214,7 +214,7 @@ Public Class SettingsTests
         ' Sql_Account_Trans fills no strError: it reads the procedure's strMessage as a number into dblBalance.
         RoundTrip(Function(o, c, n, a) VoucherCls.Sql_Account_Trans(New AccountData With {.strOpr = o, .intAccountCode = c, .strName_EN = n, .intSubCode = 1, .intActive = a}).Select(Function(r) New AccountData With {.strError = CStr(r.dblBalance)}),
                   Function() VoucherCls.Sql_Account_Trans(New AccountData With {.strOpr = "Select"}).Select(Function(r) Row(r.intAccountCode, r.strName_EN)))
-        RoundTrip(Function(o, c, n, a) VoucherCls.Sql_Service_Trans(New ServiceData With {.strOpr = o, .intSubCode = c, .strServiceName = n, .intServiceCode = 1, .intActive = a, .intCreatedBy = 1, .intLastUpdatedBy = 1}),
+        RoundTrip(Function(o, c, n, a) VoucherCls.Sql_Service_Trans(New ServiceData With {.strOpr = o, .intSubCode = c, .strServiceName = n, .intServiceCode = Globals.ServicesCategory.Expenses, .intActive = a, .intCreatedBy = 1, .intLastUpdatedBy = 1}),
                   Function() VoucherCls.Sql_Service_Trans(New ServiceData With {.strOpr = "Select"}).Select(Function(r) Row(r.intSubCode, r.strServiceName)))
     End Sub
 
@@ -230,7 +230,7 @@ Public Class SettingsTests
     Public Async Function FavouritesOfTheUser() As Threading.Tasks.Task
         TestDb.UseTestDatabase()
         Dim item = New Random().Next(100000, 900000)
-        Dim fav = Function(opr As String) Favcls.Sql_Fav_Trans(New FavData With {.strOpr = opr, .intUserCode = 1, .intRelatedCode = item, .intRelatedCategory = 1})
+        Dim fav = Function(opr As String) Favcls.Sql_Fav_Trans(New FavData With {.strOpr = opr, .intUserCode = 1, .intRelatedCode = item, .intRelatedCategory = Globals.FavCategory.Case})
         Await fav("Add")
         Assert.Equal(1L, CLng((Await fav("CheckIfFav"))(0).Is_Fav))
         Assert.Contains(Await fav("Select"), Function(f) CLng(f.intRelatedCode) = item)
@@ -264,7 +264,7 @@ Public Class SettingsTests
     Public Sub PunishmentsRewardsAndLoans()
         TestDb.UseTestDatabase()
         Dim party = New Random().Next(100000, 900000)
-        Dim trans = Function(o As String, c As Long?, reason As String) PunishRewardCls.Sql_Trans(New PunishRewardData With {.strOpr = o, .intTheCode = c, .strTheReason = reason, .intCat_Pun_Rew = 1, .dblAmount = 10, .dtmIssueDate = Date.Today, .intParty_Code = party})
+        Dim trans = Function(o As String, c As Long?, reason As String) PunishRewardCls.Sql_Trans(New PunishRewardData With {.strOpr = o, .intTheCode = c, .strTheReason = reason, .intCat_Pun_Rew = Globals.RewardsPunish.Reward, .dblAmount = 10, .dtmIssueDate = Date.Today, .intParty_Code = party})
         Dim added = trans("Add", Nothing, "late")(0)
         Assert.Equal("-100", added.strError)
         Assert.Equal("late", Assert.Single(trans("Select", Nothing, Nothing)).strTheReason)
