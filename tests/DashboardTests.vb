@@ -54,7 +54,7 @@ Public Class DashboardTests
         Dim no = TestDb.Unique("DV")
         Assert.Single(VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = no,
             .intVoucherType = type, .dtmVoucherDate = day, .dblAmountBTD = amount, .dblAmountATD = amount, .intPartyCode = party,
-            .intRelated_Code = caseCode, .intRelated_Category = If(caseCode Is Nothing, Nothing, CType(1, Long?)),
+            .intRelated_Code = caseCode, .intRelated_Category = If(caseCode Is Nothing, Nothing, CType(Globals.RelatedCategory.Case, Long?)),
             .intCreatedBy = 1, .intLastUpdatedBy = 1}))
         If paid > 0 Then
             VoucherCls.Sql_PaymentMaster_Trans(New VoucherMasterPaymentData With {.strOpr = "Add", .strVoucherNo = no,
