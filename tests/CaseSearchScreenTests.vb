@@ -46,13 +46,11 @@ Public Class CaseSearchScreenTests
 
     ''' <summary>The case codes of the page the grid shows.</summary>
     Private Shared Function Shown(frm As Form) As List(Of Long)
-        Dim dgv = TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod")
-        Return dgv.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, CaseData).intCaseCode.Value).ToList()
+        Return TestDb.Find(Of DataGridView)(frm, "dgvExecutionMethod").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, CaseData).intCaseCode.Value).ToList()
     End Function
 
     Private Shared Sub ShowTab(frm As Form, tab As String)
-        Dim tbs = TestDb.Find(Of TabControl)(frm, "tbSearch")
-        tbs.SelectedTab = TestDb.Find(Of TabPage)(frm, tab)
+        TestDb.Find(Of TabControl)(frm, "tbSearch").SelectedTab = TestDb.Find(Of TabPage)(frm, tab)
     End Sub
 
     <Fact>

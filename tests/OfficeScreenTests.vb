@@ -223,8 +223,7 @@ Public Class OfficeScreenTests
                 TestDb.Find(Of ctrComboBox)(frm, "cboEmployee").SelectedValue = emp
                 SetText(frm, "txtMainSal", "500")
                 TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
-                Dim tabs = TestDb.Find(Of TabControl)(frm, "tabMain")
-                tabs.SelectedTab = TestDb.Find(Of TabPage)(frm, "tpServices")
+                TestDb.Find(Of TabControl)(frm, "tabMain").SelectedTab = TestDb.Find(Of TabPage)(frm, "tpServices")
                 TestDb.Find(Of ComboBox)(frm, "cboIncentive").SelectedValue = incentive
                 TestDb.Click(TestDb.Find(Of Control)(frm, "btnAddIncentive"))
                 shown = TestDb.Find(Of DataGridView)(frm, "dgvServices").Rows(0).Cells("dblValue").Value

@@ -46,8 +46,7 @@ Public Class ReportScreenTests
     Private Shared Sub OnClientsSearch(party As ParticipantData, act As Action(Of Form))
         Dim dash = TestDb.OpenMainWindow()
         TestDb.WhenShown(Of frmSearchCases)(Sub(frm)
-                                         Dim tbs = TestDb.Find(Of TabControl)(frm, "tbSearch")
-                                         tbs.SelectedTab = TestDb.Find(Of TabPage)(frm, "TabPage2")
+                                         TestDb.Find(Of TabControl)(frm, "tbSearch").SelectedTab = TestDb.Find(Of TabPage)(frm, "TabPage2")
                                          TestDb.Find(Of Control)(frm, "txtFirstName").Text = party.strFirstName
                                          TestDb.Find(Of Control)(frm, "txtFamilyName").Text = party.strFamilyName
                                          TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
