@@ -46,8 +46,7 @@ Public Class ReportScreenTests
     Private Shared Sub OnClientsSearch(party As ParticipantData, act As Action(Of Form))
         Dim dash = TestDb.OpenMainWindow()
         TestDb.WhenShown(Of frmSearchCases)(Sub(frm)
-                                         Dim tbs = TestDb.Find(Of TabControl)(frm, "tbSearch")
-                                         tbs.SelectedTab = TestDb.Find(Of TabPage)(frm, "TabPage2")
+                                         TestDb.Find(Of TabControl)(frm, "tbSearch").SelectedTab = TestDb.Find(Of TabPage)(frm, "TabPage2")
                                          TestDb.Find(Of Control)(frm, "txtFirstName").Text = party.strFirstName
                                          TestDb.Find(Of Control)(frm, "txtFamilyName").Text = party.strFamilyName
                                          TestDb.Click(TestDb.Find(Of Control)(frm, "btnSearch"))
@@ -108,7 +107,7 @@ Public Class ReportScreenTests
         Dim party = ClientWithTwoCases(cases)
         Dim numbers = {TestDb.Unique("INV"), TestDb.Unique("INV")}
         For Each no In numbers
-            VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = no, .intVoucherType = 2,
+            VoucherCls.Sql_InvoicMaster_Trans(New VoucherMasteData With {.strOpr = "Add", .strVoucherNo = no, .intVoucherType = Globals.VoucherTypes.SaleInvoice,
                 .intPartyCode = party.intParticipantCode, .dtmVoucherDate = Date.Today, .dtmVoucherDueDate = Date.Today.AddDays(30), .intCreatedBy = 1, .intLastUpdatedBy = 1})
             VoucherCls.Sql_VoucherDetail_Trans(New VoucherDetailsData With {.strOpr = "Add", .strVoucherNo = no, .intCalculateType = 1, .dblAmount = 150})
         Next
