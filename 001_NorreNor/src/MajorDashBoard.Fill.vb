@@ -3,7 +3,7 @@ Imports Common.Globals
 ''' <summary>
 ''' Opening the dashboard: the header and every page are filled from the dashboard procedures,
 ''' through the page fills and the year-combo handlers (the loader, charts and flows they call are
-''' in MajorDashBoard.Missing.vb).
+''' in MajorDashBoard.Charts.vb).
 ''' </summary>
 Partial Public Class MajorDashBoard
 
