@@ -106,7 +106,7 @@ Partial Public Class MDIMain
         NotifyIcon1.ShowBalloonTip(1000)
     End Sub
 
-    Private Sub Notifier_TitleClick() Handles taskbarNotifier1.Disaapeared
+    Private Sub Notifier_Disappeared() Handles taskbarNotifier1.Disaapeared
         NotifyIcon1.Icon = My.Resources.Alert
         NotifyIcon1.Visible = True
 
@@ -161,7 +161,7 @@ Partial Public Class MDIMain
         NotifyIconHearingNotice.ShowBalloonTip(1000)
     End Sub
 
-    Private Sub taskbarNotifier_HearingNotice_TitleClick() Handles taskbarNotifier_HearingNotice.Disaapeared
+    Private Sub taskbarNotifier_HearingNotice_Disappeared() Handles taskbarNotifier_HearingNotice.Disaapeared
         NotifyIconHearingNotice.Visible = True
 
         NotifyIconHearingNotice.BalloonTipIcon = ToolTipIcon.Info
@@ -323,7 +323,7 @@ Partial Public Class MDIMain
         End If
     End Sub
 
-    Private Sub tsmShortcut_Click(sender As Object, e As EventArgs) Handles tsmBackUpRestore.Click
+    Private Sub tsmBackUpRestore_Click(sender As Object, e As EventArgs) Handles tsmBackUpRestore.Click
         If CInt(Common.UtilCls.getSettingAllowBackUp()) = 1 Then
             If Not GlobalCls.IsOpenBackUpRestore Then
                 GlobalCls.IsOpenBackUpRestore = True
@@ -549,7 +549,7 @@ Partial Public Class MDIMain
 
         End Try
     End Sub
-    Private Sub tsmBackUpRestore_Click(sender As Object, e As EventArgs) Handles tsmShortCut.Click
+    Private Sub tsmShortCut_Click(sender As Object, e As EventArgs) Handles tsmShortCut.Click
         If Not GlobalCls.IsOpenShortCut Then
             GlobalCls.IsOpenShortCut = True
             ShortCutForm = New frmLeftMenu()

@@ -12,21 +12,21 @@ Partial Public Class MDIMain
     ''' for switching.
     ''' </summary>
     Private Sub WindowsMenu_MouseEnter(sender As Object, e As System.EventArgs) Handles WindowsMenu.MouseEnter
-        ' A VB For loop reads its upper bound once, so lowering oiu below does not shorten the
-        ' loop; the check at the next step is what stops reads past the shrunken list.
-        Dim oiu = MenuStrip.MdiWindowListItem.DropDownItems.Count - 1
-        For iu As Integer = 0 To oiu
-            ' After a removal the list is one shorter, so indexes above the reduced oiu no longer
-            ' exist and must be skipped.
-            If iu <= oiu Then
-                If MenuStrip.MdiWindowListItem.DropDownItems.Item(iu).Text.Contains("شاشة الاختصارات") Then
-                    MenuStrip.MdiWindowListItem.DropDownItems.Remove(MenuStrip.MdiWindowListItem.DropDownItems.Item(iu))
-                    oiu -= 1
-                    iu -= 1
-                ElseIf MenuStrip.MdiWindowListItem.DropDownItems.Item(iu).Text.Contains("frmbackG") Then
-                    MenuStrip.MdiWindowListItem.DropDownItems.Remove(MenuStrip.MdiWindowListItem.DropDownItems.Item(iu))
-                    oiu -= 1
-                    iu -= 1
+        ' A VB For loop reads its upper bound once, so lowering intLastIndex below does not shorten
+        ' the loop; the check at the next step is what stops reads past the shrunken list.
+        Dim intLastIndex = MenuStrip.MdiWindowListItem.DropDownItems.Count - 1
+        For i As Integer = 0 To intLastIndex
+            ' After a removal the list is one shorter, so indexes above the reduced intLastIndex no
+            ' longer exist and must be skipped.
+            If i <= intLastIndex Then
+                If MenuStrip.MdiWindowListItem.DropDownItems.Item(i).Text.Contains("شاشة الاختصارات") Then
+                    MenuStrip.MdiWindowListItem.DropDownItems.Remove(MenuStrip.MdiWindowListItem.DropDownItems.Item(i))
+                    intLastIndex -= 1
+                    i -= 1
+                ElseIf MenuStrip.MdiWindowListItem.DropDownItems.Item(i).Text.Contains("frmbackG") Then
+                    MenuStrip.MdiWindowListItem.DropDownItems.Remove(MenuStrip.MdiWindowListItem.DropDownItems.Item(i))
+                    intLastIndex -= 1
+                    i -= 1
                 End If
             End If
         Next
@@ -355,7 +355,7 @@ Partial Public Class MDIMain
         End If
     End Sub
 
-    Private Sub tsmProcs_Click(sender As Object, e As EventArgs) Handles tsmContracts.Click
+    Private Sub tsmContracts_Click(sender As Object, e As EventArgs) Handles tsmContracts.Click
         If (Not Common.GlobalCls.IsOpenContracts) Then
             Common.GlobalCls.IsOpenContracts = True
             ContractsForm = New frmContracts()
