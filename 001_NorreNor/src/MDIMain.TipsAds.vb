@@ -53,8 +53,7 @@ Partial Public Class MDIMain
         enGB.DateTimeFormat.DateSeparator = "/"
         ' Parsing uses the en-GB settings set just above, so the day comes before the month
         ' whatever the machine's regional settings are.
-        Dim dDate2 As DateTime = Convert.ToDateTime(strdate, enGB.DateTimeFormat)
-        Return dDate2
+        Return Convert.ToDateTime(strdate, enGB.DateTimeFormat)
     End Function
 
     ''' <summary>
@@ -385,9 +384,7 @@ Partial Public Class MDIMain
     Private Sub TestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestToolStripMenuItem.Click
         ' Uses the VB default instance of frmUsersSecurity, bypassing IsOpenUserSecurity and
         ' MdiParent, unlike tsmSecurity_Click.
-        Dim frm = frmUsersSecurity
-
-        frm.Show()
+        frmUsersSecurity.Show()
     End Sub
 
     Private Sub ManagePrevilige()
