@@ -142,9 +142,9 @@ Partial Public Class MajorDashBoard
             lbl_Balance_Total_Out.Text = ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotal)
             lbl_Balance_Paid_Out.Text = ConvertMoney_By_Culture(lstDashBoard_General(0).dblTotalPaid)
             If Guna2ToggleSwitch1.Checked = True Then
-                IndicatorUpDown_Balance_Out.LoadIndicater(lstDashBoard_General(0).dblPrecintage_Diff, 1, enmIsYealyData.Yes, enmIsPlannedData.Yes)
+                IndicatorUpDown_Balance_Out.LoadIndicater(lstDashBoard_General(0).dblPrecintage_Diff, enmIsNegativeValueGood.Not_Good, enmIsYealyData.Yes, enmIsPlannedData.Yes)
             Else
-                IndicatorUpDown_Balance_Out.LoadIndicater(lstDashBoard_General(0).dblPrecintage_Diff, 1, enmIsYealyData.Yes, enmIsPlannedData.Yes)
+                IndicatorUpDown_Balance_Out.LoadIndicater(lstDashBoard_General(0).dblPrecintage_Diff, enmIsNegativeValueGood.Not_Good, enmIsYealyData.Yes, enmIsPlannedData.Yes)
             End If
             ' The stored value is a fraction, so it is scaled to a percent for both the text and
             ' the bar.
@@ -163,9 +163,9 @@ Partial Public Class MajorDashBoard
             lbl_Balance_Total_IN.Text = ConvertMoney_By_Culture(lstDashBoard_General_IN(0).dblTotal)
             lbl_Balance_Paid_IN.Text = ConvertMoney_By_Culture(lstDashBoard_General_IN(0).dblTotalPaid)
             If Guna2ToggleSwitch1.Checked = True Then
-                IndicatorUpDown_Balance_IN.LoadIndicater(lstDashBoard_General_IN(0).dblPrecintage_Diff, 0, enmIsYealyData.Yes, enmIsPlannedData.Yes)
+                IndicatorUpDown_Balance_IN.LoadIndicater(lstDashBoard_General_IN(0).dblPrecintage_Diff, enmIsNegativeValueGood.Good, enmIsYealyData.Yes, enmIsPlannedData.Yes)
             Else
-                IndicatorUpDown_Balance_IN.LoadIndicater(lstDashBoard_General_IN(0).dblPrecintage_Diff, 0, enmIsYealyData.Yes, enmIsPlannedData.Yes)
+                IndicatorUpDown_Balance_IN.LoadIndicater(lstDashBoard_General_IN(0).dblPrecintage_Diff, enmIsNegativeValueGood.Good, enmIsYealyData.Yes, enmIsPlannedData.Yes)
 
             End If
             PB_Balance_Prec_IN.Text = (lstDashBoard_General_IN(0).dblPrecintage_To_Complete * 100)
@@ -223,18 +223,18 @@ Partial Public Class MajorDashBoard
             dblprofMoney = (Math.Round(dblprofMoney, 2)) * 100
             If Guna2ToggleSwitch1.Checked = True Then
                 ' Actual (paid) figures pass enmIsPlannedData.No. Recorded figures pass Yes.
-                IndicatorUpDown_Balance_profit.LoadIndicater(dblprof, 0, enmIsYealyData.Yes, enmIsPlannedData.No)
+                IndicatorUpDown_Balance_profit.LoadIndicater(dblprof, enmIsNegativeValueGood.Good, enmIsYealyData.Yes, enmIsPlannedData.No)
             Else
-                IndicatorUpDown_Balance_profit.LoadIndicater(dblprof, 0, enmIsYealyData.Yes, enmIsPlannedData.Yes)
+                IndicatorUpDown_Balance_profit.LoadIndicater(dblprof, enmIsNegativeValueGood.Good, enmIsYealyData.Yes, enmIsPlannedData.Yes)
 
             End If
         Else
             dblprof = Math.Round(0, 2) * 100
             dblprofMoney = Math.Round(0, 2) * 100
             If Guna2ToggleSwitch1.Checked = True Then
-                IndicatorUpDown_Balance_profit.LoadIndicater(0, 0, enmIsYealyData.Yes, enmIsPlannedData.No)
+                IndicatorUpDown_Balance_profit.LoadIndicater(0, enmIsNegativeValueGood.Good, enmIsYealyData.Yes, enmIsPlannedData.No)
             Else
-                IndicatorUpDown_Balance_profit.LoadIndicater(0, 0, enmIsYealyData.Yes, enmIsPlannedData.Yes)
+                IndicatorUpDown_Balance_profit.LoadIndicater(0, enmIsNegativeValueGood.Good, enmIsYealyData.Yes, enmIsPlannedData.Yes)
 
             End If
 
@@ -307,8 +307,8 @@ Partial Public Class MajorDashBoard
         lbl_Balance_Paid_Out.Text = 0
         lbl_Balance_Total_IN.Text = 0
         lbl_Balance_Paid_IN.Text = 0
-        IndicatorUpDown_Balance_Out.LoadIndicater(0, 1, enmIsYealyData.Yes, enmIsPlannedData.Yes)
-        IndicatorUpDown_Balance_IN.LoadIndicater(0, 0, enmIsYealyData.Yes, enmIsPlannedData.Yes)
+        IndicatorUpDown_Balance_Out.LoadIndicater(0, enmIsNegativeValueGood.Not_Good, enmIsYealyData.Yes, enmIsPlannedData.Yes)
+        IndicatorUpDown_Balance_IN.LoadIndicater(0, enmIsNegativeValueGood.Good, enmIsYealyData.Yes, enmIsPlannedData.Yes)
         ResetChart(CC_Balance_CUM_Out)
         ResetChart(CC_Balance_CUM_IN)
         ResetChart(CC_Balance_IN_Out)

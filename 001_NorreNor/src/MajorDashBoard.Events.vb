@@ -594,7 +594,7 @@ Partial Public Class MajorDashBoard
         If GlobalCls.IsOpenParticipant = False Then
             GlobalCls.IsOpenParticipant = True
             ParticipantForm = New frmParticipants
-            ParticipantForm.enumSearchFromDash = CType(15, Common.Globals.SearchFromDashBoard)
+            ParticipantForm.enumSearchFromDash = Common.Globals.SearchFromDashBoard.PartyTotal
             ParticipantForm.ShowDialog()
         End If
     End Sub
