@@ -1,5 +1,5 @@
-' Members frmCase calls on its case-number control (the control the old code called CaseNo) and
-' no file held, in their plainest working form.
+' CaseSRH's mode, its custom case-code box and the locking of the number's parts, as frmCase uses
+' them.
 Partial Class CaseSRH
 
     ''' <summary>What the case number is being used for: NONE while it is typed, GetMode once a

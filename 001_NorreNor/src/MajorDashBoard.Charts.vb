@@ -1,6 +1,6 @@
-' Members MajorDashBoard's code calls and no file held, in their plainest working form, after the
-' dashboard pages' twins (UC_Cases, UC_Work, UC_Party, UC_Main, UC_LiveChart_V1): loading a page's
-' data for a year, drawing its charts from the loaded rows, and filling its lists of last items.
+' MajorDashBoard's page data and drawing, after the dashboard pages' twins (UC_Cases, UC_Work,
+' UC_Party, UC_Main, UC_LiveChart_V1): loading a page's data for a year, drawing its charts from
+' the loaded rows, and filling its lists of last items.
 Imports LiveCharts.Wpf
 
 Partial Public Class MajorDashBoard

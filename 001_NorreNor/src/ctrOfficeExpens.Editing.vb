@@ -1,5 +1,5 @@
-' Members ctrOfficeExpens' code and its holder (frmOfficeExpense) call and no file held, in their
-' plainest working form, after its twin ctrClientMoney.
+' ctrOfficeExpens' fields, grid and editing, readied by its holder frmOfficeExpense, after its twin
+' ctrClientMoney.
 Partial Public Class ctrOfficeExpens
 
     Public Property blnSucessOperation As Boolean

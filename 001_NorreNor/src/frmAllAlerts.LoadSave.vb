@@ -1,4 +1,4 @@
-' Members frmAllAlerts' code calls and no file held, in their plainest working form.
+' frmAllAlerts' opening, required colour, save and cancel.
 Partial Public Class frmAllAlerts
 
     ''' <summary>Marks the title box, the one field an alert needs, while adding or editing.</summary>

@@ -1,4 +1,4 @@
-' Members frmCInvoiceMaster's code calls and no file held, in their plainest working form.
+' frmCInvoiceMaster's invoice type, list fill, field binding and field states.
 Partial Public Class frmCInvoiceMaster
 
     ''' <summary>0 invoices, 1 receipt vouchers, other values payment vouchers (the opener sets it).</summary>

@@ -1,4 +1,4 @@
-' Members frmCase's code calls and no file held.
+' How frmCase shows and hides its panels.
 Partial Public Class frmCase
 
     ''' <summary>

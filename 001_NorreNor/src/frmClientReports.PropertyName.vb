@@ -1,4 +1,4 @@
-' Members frmClientReports' code calls and no file held, in their plainest working form.
+' The property-name helper frmClientReports' hearing filters use.
 Partial Public Class frmClientReports
 
     ''' <summary>The name of the property a lambda reads, e.g. "intCaseCode" for
