@@ -137,8 +137,8 @@ Partial Public Class ctrOfficeExpens
 
             Next
         End If
-        Dim Paid As Double = TotalNotPaid.Value
-        Dim NotPaid As Double = TotalPaid.Value
+        Dim NotPaid As Double = TotalNotPaid.Value
+        Dim Paid As Double = TotalPaid.Value
         txtPaid.Text = CStr(TotalPaid.Value)
 
         txtNotpaid.Text = CStr(TotalNotPaid.Value)
@@ -189,8 +189,8 @@ Partial Public Class ctrOfficeExpens
             MoneyCheckerOnSave = False
             Exit Function
         Else
-            Dim Paid As Double = Me.TotalNotPaid.Value + Me.TotalPaid.Value
-            Dim NotPaid As Double = Convert.ToDouble(txtExpFeeAmount.Text)
+            Dim MonthTotal As Double = Me.TotalNotPaid.Value + Me.TotalPaid.Value
+            Dim ExpAmount As Double = Convert.ToDouble(txtExpFeeAmount.Text)
             Dim TotalOrginal As Double = 0
 
             Select Case Me.objEnumSelectedOperation
