@@ -115,10 +115,10 @@ Partial Public Class frmAllAlerts
 
     Public Property DataProvider() As GridScheduleSample.SimpleScheduleDataProvider
         Get
-            Return dataProvider_Renamed
+            Return _dataProvider
         End Get
         Set(ByVal value As GridScheduleSample.SimpleScheduleDataProvider)
-            dataProvider_Renamed = value
+            _dataProvider = value
         End Set
     End Property
 

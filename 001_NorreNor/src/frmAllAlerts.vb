@@ -69,6 +69,6 @@ Partial Public Class frmAllAlerts
     Private _intRelatedCode As Long?
     Private _intRelatedCategoryCode As Long?
     Private _intSubCategoryCode As Long?
-    Private dataProvider_Renamed As NorreNor.GridScheduleSample.SimpleScheduleDataProvider
+    Private _dataProvider As NorreNor.GridScheduleSample.SimpleScheduleDataProvider
 
 End Class
