@@ -86,8 +86,8 @@ Partial Public Class frmAllAlerts
         objExecutionMethodData.dtmDueDate = dtpDueDate.Value.Date
         objExecutionMethodData.tmStart = If(swAllDay.Checked, dtpDueDate.Value.Date, dtpTimeFrom.Value)
         objExecutionMethodData.tmEnd = If(swAllDay.Checked, dtpDueDate.Value.Date, dtpTimeTo.Value)
-        objExecutionMethodData.intTEMStatus = If(btnCompleted.Checked, 3, If(btnInProgress.Checked, 2, 1))
-        objExecutionMethodData.intAllDay = If(swAllDay.Checked, 1, 0)
+        objExecutionMethodData.intTEMStatus = If(btnCompleted.Checked, Common.Globals.TEMStatus.Completed, If(btnInProgress.Checked, Common.Globals.TEMStatus.InProgress, Common.Globals.TEMStatus.New_St))
+        objExecutionMethodData.intAllDay = If(swAllDay.Checked, Common.Globals.yesno.yes, Common.Globals.yesno.no)
         objExecutionMethodData.intRMD_Dur_Code = cboReminderDuration.SelectedValue
         objExecutionMethodData.intSendTo = cboUserID.SelectedValue
         objExecutionMethodData.intSendFrom = GlobalCls.lstLoginInfo(0).intUserCode

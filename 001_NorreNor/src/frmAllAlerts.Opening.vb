@@ -104,11 +104,11 @@ Partial Public Class frmAllAlerts
         BindingData(objCalenderData)
         GetAlert_Party()
 
-        If objCalenderData.intTEMType = 1 Then
-        ElseIf objCalenderData.intTEMType = 2 Then
-        ElseIf objCalenderData.intTEMType = 3 Then
+        If objCalenderData.intTEMType = ScreenCalenderCategoryEnum.Task Then
+        ElseIf objCalenderData.intTEMType = ScreenCalenderCategoryEnum.AEvent Then
+        ElseIf objCalenderData.intTEMType = ScreenCalenderCategoryEnum.Msg Then
         Else
-            If objCalenderData.intTEMType = 7 Then
+            If objCalenderData.intTEMType = ScreenCalenderCategoryEnum.Auto Then
                 btnEvent.Enabled = False
             End If
         End If
@@ -118,11 +118,11 @@ Partial Public Class frmAllAlerts
 
         ' Status 1, 2 and 3 map to New, In Progress and Completed; any other value checks no
         ' status button. AddItem_Schdule uses the same numbers as marker values.
-        If objCalenderData.intTEMStatus = 1 Then
+        If objCalenderData.intTEMStatus = TEMStatus.New_St Then
             btnNew.Checked = True
-        ElseIf objCalenderData.intTEMStatus = 2 Then
+        ElseIf objCalenderData.intTEMStatus = TEMStatus.InProgress Then
             btnInProgress.Checked = True
-        ElseIf objCalenderData.intTEMStatus = 3 Then
+        ElseIf objCalenderData.intTEMStatus = TEMStatus.Completed Then
             btnCompleted.Checked = True
             ViewOnly()
         End If
@@ -266,7 +266,7 @@ Partial Public Class frmAllAlerts
                 appointment.LabelValue = objItem.intTEMCategoryCode
                 appointment.Content = objItem.strNote
 
-                If objItem.intAllDay = 1 Then
+                If objItem.intAllDay = yesno.yes Then
                     appointment.AllDay = True
                     ' tmStart and tmEnd must have values; reading Value of an empty nullable
                     ' throws.
@@ -279,11 +279,11 @@ Partial Public Class frmAllAlerts
                 End If
 
                 ' Any status other than 1 to 3 leaves MarkerValue unset.
-                If objItem.intTEMStatus = 1 Then
+                If objItem.intTEMStatus = TEMStatus.New_St Then
                     appointment.MarkerValue = 1
-                ElseIf objItem.intTEMStatus = 2 Then
+                ElseIf objItem.intTEMStatus = TEMStatus.InProgress Then
                     appointment.MarkerValue = 2
-                ElseIf objItem.intTEMStatus = 3 Then ' Scheduler is completed
+                ElseIf objItem.intTEMStatus = TEMStatus.Completed Then ' Scheduler is completed
                     appointment.MarkerValue = 3
                 End If
                 appointment.Owner = objItem.intSendTo
