@@ -401,14 +401,14 @@ Partial Public Class frmAllAlerts
             Dim objClass As AlertPartyData
             For index = 0 To MultiSelectionComboBox1.SelectedItems.Count - 1
                 objClass = New AlertPartyData
-                Dim selectedItems As LookupData = CType(MultiSelectionComboBox1.SelectedItems.Item(index), LookupData)
+                Dim selectedItem As LookupData = CType(MultiSelectionComboBox1.SelectedItems.Item(index), LookupData)
                 ' The lookup id is the party code (a user's entry has his user code as its id, and
                 ' no party code), intUserCode the user code and the extra value the email. Each
                 ' code goes through Double before Long, so a value of 42 becomes 42.0 and then 42.
-                objClass.intPartyCode = If(Object.Equals(selectedItems.intLookupId, selectedItems.intUserCode), Nothing, CType(CDbl(selectedItems.intLookupId), Long?))
-                objClass.strPartyName = selectedItems.strLookupText
-                objClass.intUserCode = CType(CDbl(selectedItems.intUserCode), Long?)
-                objClass.strPartyEmail = selectedItems.objLookupExtraValue
+                objClass.intPartyCode = If(Object.Equals(selectedItem.intLookupId, selectedItem.intUserCode), Nothing, CType(CDbl(selectedItem.intLookupId), Long?))
+                objClass.strPartyName = selectedItem.strLookupText
+                objClass.intUserCode = CType(CDbl(selectedItem.intUserCode), Long?)
+                objClass.strPartyEmail = selectedItem.objLookupExtraValue
                 lstAlertPartyData.Add(objClass)
             Next
 
