@@ -46,7 +46,7 @@ Partial Public Class frmCase
                         ' The favourite control needs the code, category, type and user set before
                         ' Fav_Check_IS_Fav is called.
                         UC_Fav1.intRelatedCode = value(0).intCaseCode.Value
-                        UC_Fav1.intRelatedCategory = 1
+                        UC_Fav1.intRelatedCategory = Globals.RelatedCategory.Case
                         UC_Fav1.intVOC_Type = 0
                         ' Assumes at least one entry in lstLoginInfo, the logged-in user.
                         UC_Fav1.intUserCode = GlobalCls.lstLoginInfo(0).intUserCode
