@@ -33,10 +33,7 @@ Partial Public Class frmCase
         Dim clsCtypeCust As New CaseType_CustomField_Data
 
         If dataChanged Then
-            Dim msgret As DialogResult
-
-            msgret = MessageShowCls.ShowDialog(Dalvatra.ConfirmDelete, "")
-            If msgret = DialogResult.Yes Then
+            If MessageShowCls.ShowDialog(Dalvatra.ConfirmDelete, "") = DialogResult.Yes Then
                 clsCaseCust.intCaseCode = lstCaseData(0).intCaseCode
                 clsCaseCust.strOpr = "DeleteALL"
                 DAL.Ctype_CustomFieldCls.Sql_CustomField_Trans(clsCaseCust)

@@ -27,20 +27,14 @@ Partial Public Class frmCase
         End If
     End Sub
     Private Function pntCalculateProgressImageLocation(ictrBaseControl As Control) As Point
-        Dim ptIndicatorFlagLocation As Point
-        ptIndicatorFlagLocation = New Point(ictrBaseControl.Location)
-        Return ptIndicatorFlagLocation
+        Return New Point(ictrBaseControl.Location)
     End Function
 
     Private Function pntCalculateProgressImageLocationGet(ictrBaseControl As Control) As Point
-        Dim ptIndicatorFlagLocation As Point
-        ptIndicatorFlagLocation = New Point(ictrBaseControl.Location)
-        Return ptIndicatorFlagLocation
+        Return New Point(ictrBaseControl.Location)
     End Function
     Private Function pntCalculateProgressImageLocationLink(ictrBaseControl As Control) As Point
-        Dim ptIndicatorFlagLocation As Point
-        ptIndicatorFlagLocation = New Point(ictrBaseControl.Location)
-        Return ptIndicatorFlagLocation
+        Return New Point(ictrBaseControl.Location)
     End Function
 
 #End Region
@@ -225,12 +219,9 @@ Partial Public Class frmCase
 
             FillCaseHearingMethod()
         Else
-            Dim result As DialogResult
-
             For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
                 If frm.Name = "frmHearing" Then
-                    result = MessageShowCls.ShowDialog(" شاشة تحديد الجلسات " & Dalvatra.ClosingForm, "")
-                    If result = DialogResult.Yes Then
+                    If MessageShowCls.ShowDialog(" شاشة تحديد الجلسات " & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                         frm.Close()
 
                     End If
@@ -279,13 +270,9 @@ Partial Public Class frmCase
             End If
             FillCaseHearingMethod()
         Else
-            Dim result As DialogResult
-
             For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
                 If frm.Name = "frmHearing" Then
-                    result = MessageShowCls.ShowDialog(" شاشة تحديد الجلسات " & Dalvatra.ClosingForm, "")
-
-                    If result = DialogResult.Yes Then
+                    If MessageShowCls.ShowDialog(" شاشة تحديد الجلسات " & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                         frm.Close()
 
                     End If
@@ -419,9 +406,7 @@ Partial Public Class frmCase
                         End If
                     End If
                 End If
-                Dim res As DialogResult
-                res = MessageShowCls.ShowDialog(Dalvatra.WanaAddPartiesFromRelatedCase, "")
-                If res = DialogResult.Yes Then
+                If MessageShowCls.ShowDialog(Dalvatra.WanaAddPartiesFromRelatedCase, "") = DialogResult.Yes Then
                     Dim FirmPartyTransfer = New frmPartyTransfer()
                     FirmPartyTransfer.lstparnt = lstParentParty
                     FirmPartyTransfer.lstchild = CtrCaseParties1.lstPartyData
@@ -434,12 +419,9 @@ Partial Public Class frmCase
                     If FirmPartyTransfer.lstchild Is Nothing Then
                     Else
 
-                        Dim res11 As DialogResult
-
-                        res11 = MessageShowCls.ShowDialog(Dalvatra.OrginalPartyWillBeDeleted, "")
                         ' Existing parties are removed only after this second confirmation, and
                         ' then the transferred parties are added.
-                        If res11 = DialogResult.Yes Then
+                        If MessageShowCls.ShowDialog(Dalvatra.OrginalPartyWillBeDeleted, "") = DialogResult.Yes Then
 
                             blnMustSave = True
 
