@@ -92,8 +92,7 @@ Public Class frmClientReports
     End Sub
 
     Private Function blnRefetchExecMethod(ByVal iintExecMethodId As Integer) As Boolean
-        Dim blnExecMethod As Boolean = False
-        Return blnExecMethod
+        Return False
     End Function
 
     ''' <summary>
