@@ -192,8 +192,7 @@ Partial Public Class MajorDashBoard
                     ' Change against the prior year: (this year's net - last year's net) / |last
                     ' year's net|. Example: net 120 against 100 gives 0.2, or 20 %. The absolute
                     ' value keeps the sign right when last year's net was negative.
-                    Dim dblLastYear As Double = ((lstDashBoard_General_IN(0).dblTotalPaid - lstDashBoard_General(0).dblTotalPaid) - (objDashBoard_for_lastTear_Balance.dbl_Balance_Paid_yearBefore)) / Math.Abs(objDashBoard_for_lastTear_Balance.dbl_Balance_Paid_yearBefore.Value)
-                    dblprof = dblLastYear
+                    dblprof = ((lstDashBoard_General_IN(0).dblTotalPaid - lstDashBoard_General(0).dblTotalPaid) - (objDashBoard_for_lastTear_Balance.dbl_Balance_Paid_yearBefore)) / Math.Abs(objDashBoard_for_lastTear_Balance.dbl_Balance_Paid_yearBefore.Value)
 
                     lbl_Balamce_prof_Money.Text = ConvertMoney_By_Culture(lstDashBoard_General_IN(0).dblTotalPaid - lstDashBoard_General(0).dblTotalPaid)
                 End If
@@ -205,8 +204,7 @@ Partial Public Class MajorDashBoard
                     ' This is the same margin and year-over-year change as above, but it uses
                     ' recorded totals instead of paid amounts.
                     dblprofMoney = ((lstDashBoard_General_IN(0).dblTotal - lstDashBoard_General(0).dblTotal) / lstDashBoard_General(0).dblTotal)
-                    Dim dblLastYear As Double = ((lstDashBoard_General_IN(0).dblTotal - lstDashBoard_General(0).dblTotal) - (objDashBoard_for_lastTear_Balance.dbl_Balance_Total_yearBefore)) / Math.Abs(objDashBoard_for_lastTear_Balance.dbl_Balance_Total_yearBefore.Value)
-                    dblprof = dblLastYear
+                    dblprof = ((lstDashBoard_General_IN(0).dblTotal - lstDashBoard_General(0).dblTotal) - (objDashBoard_for_lastTear_Balance.dbl_Balance_Total_yearBefore)) / Math.Abs(objDashBoard_for_lastTear_Balance.dbl_Balance_Total_yearBefore.Value)
 
                     lbl_Balamce_prof_Money.Text = ConvertMoney_By_Culture(lstDashBoard_General_IN(0).dblTotal - lstDashBoard_General(0).dblTotal)
                 End If
