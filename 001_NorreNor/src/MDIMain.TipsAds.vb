@@ -12,21 +12,21 @@ Partial Public Class MDIMain
     ''' for switching.
     ''' </summary>
     Private Sub WindowsMenu_MouseEnter(sender As Object, e As System.EventArgs) Handles WindowsMenu.MouseEnter
-        ' A VB For loop reads its upper bound once, so lowering oiu below does not shorten the
-        ' loop; the check at the next step is what stops reads past the shrunken list.
-        Dim oiu = MenuStrip.MdiWindowListItem.DropDownItems.Count - 1
-        For iu As Integer = 0 To oiu
-            ' After a removal the list is one shorter, so indexes above the reduced oiu no longer
-            ' exist and must be skipped.
-            If iu <= oiu Then
-                If MenuStrip.MdiWindowListItem.DropDownItems.Item(iu).Text.Contains("شاشة الاختصارات") Then
-                    MenuStrip.MdiWindowListItem.DropDownItems.Remove(MenuStrip.MdiWindowListItem.DropDownItems.Item(iu))
-                    oiu -= 1
-                    iu -= 1
-                ElseIf MenuStrip.MdiWindowListItem.DropDownItems.Item(iu).Text.Contains("frmbackG") Then
-                    MenuStrip.MdiWindowListItem.DropDownItems.Remove(MenuStrip.MdiWindowListItem.DropDownItems.Item(iu))
-                    oiu -= 1
-                    iu -= 1
+        ' A VB For loop reads its upper bound once, so lowering intLastIndex below does not shorten
+        ' the loop; the check at the next step is what stops reads past the shrunken list.
+        Dim intLastIndex = MenuStrip.MdiWindowListItem.DropDownItems.Count - 1
+        For i As Integer = 0 To intLastIndex
+            ' After a removal the list is one shorter, so indexes above the reduced intLastIndex no
+            ' longer exist and must be skipped.
+            If i <= intLastIndex Then
+                If MenuStrip.MdiWindowListItem.DropDownItems.Item(i).Text.Contains("شاشة الاختصارات") Then
+                    MenuStrip.MdiWindowListItem.DropDownItems.Remove(MenuStrip.MdiWindowListItem.DropDownItems.Item(i))
+                    intLastIndex -= 1
+                    i -= 1
+                ElseIf MenuStrip.MdiWindowListItem.DropDownItems.Item(i).Text.Contains("frmbackG") Then
+                    MenuStrip.MdiWindowListItem.DropDownItems.Remove(MenuStrip.MdiWindowListItem.DropDownItems.Item(i))
+                    intLastIndex -= 1
+                    i -= 1
                 End If
             End If
         Next
@@ -53,8 +53,7 @@ Partial Public Class MDIMain
         enGB.DateTimeFormat.DateSeparator = "/"
         ' Parsing uses the en-GB settings set just above, so the day comes before the month
         ' whatever the machine's regional settings are.
-        Dim dDate2 As DateTime = Convert.ToDateTime(strdate, enGB.DateTimeFormat)
-        Return dDate2
+        Return Convert.ToDateTime(strdate, enGB.DateTimeFormat)
     End Function
 
     ''' <summary>
@@ -355,7 +354,7 @@ Partial Public Class MDIMain
         End If
     End Sub
 
-    Private Sub tsmProcs_Click(sender As Object, e As EventArgs) Handles tsmContracts.Click
+    Private Sub tsmContracts_Click(sender As Object, e As EventArgs) Handles tsmContracts.Click
         If (Not Common.GlobalCls.IsOpenContracts) Then
             Common.GlobalCls.IsOpenContracts = True
             ContractsForm = New frmContracts()
@@ -385,9 +384,7 @@ Partial Public Class MDIMain
     Private Sub TestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestToolStripMenuItem.Click
         ' Uses the VB default instance of frmUsersSecurity, bypassing IsOpenUserSecurity and
         ' MdiParent, unlike tsmSecurity_Click.
-        Dim frm = frmUsersSecurity
-
-        frm.Show()
+        frmUsersSecurity.Show()
     End Sub
 
     Private Sub ManagePrevilige()
