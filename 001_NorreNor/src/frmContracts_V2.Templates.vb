@@ -135,25 +135,24 @@ Partial Public Class frmContracts_V2
     Private Sub ControlMerge(ByVal contractyp As Integer, ByVal doc As WordDocument)
         Dim str_CaseNo As String
         Dim strMakfool As String = ""
-        Dim strInvadeeName As String = ""
-        Dim strInvadeeSocialID As String = ""
-        Dim strInvadeeAddress As String = ""
-        Dim strInvadeeTel As String = ""
+        Dim strClientName As String = ""
+        Dim strClientSocialID As String = ""
+        Dim strClientAddress As String = ""
+        Dim strClientTel As String = ""
         Dim mFieldNames() As String
         Dim mFieldValues() As String
-        ' These hold the client and opposite party roles, not a court or company name. The loops
-        ' below split parties by them.
-        Dim str_CourtName As String = strPartySide_Client
-        Dim str_CompanyName As String = strPartySide_Oppsite
+        ' These hold the client and opposite party roles. The loops below split parties by them.
+        Dim strClientPartSide As String = strPartySide_Client
+        Dim strOppsitePartSide As String = strPartySide_Oppsite
         Dim strCourtNames As String
-        Dim lCl As New LookupData
+        Dim objLawyerLookup As New LookupData
         Dim Cl As New SerializableList(Of PartyData)
 
         strCourtNames = cboCity.SelectedText & " " & cboCourtType.SelectedText
 
-        ' If no user is selected, lCl is Nothing, and the branch that reads objLookupExtraValue_2
-        ' would throw.
-        lCl = CType(cboUserID.cboLookupData.SelectedItem, LookupData)
+        ' If no user is selected, objLawyerLookup is Nothing, and the branch that reads
+        ' objLookupExtraValue_2 would throw.
+        objLawyerLookup = CType(cboUserID.cboLookupData.SelectedItem, LookupData)
 
         Dim Ol As New SerializableList(Of PartyData)
 
@@ -178,12 +177,12 @@ Partial Public Class frmContracts_V2
                 ' IndexOf matches any type name that contains the role text. So a party typed
                 ' "المنذر إليه" also lands in Cl for the role "المنذر". Only Cl(0) is read below,
                 ' so list order decides who fills the fields.
-                If CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName.IndexOf(str_CourtName) <> -1 Then
+                If CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName.IndexOf(strClientPartSide) <> -1 Then
                     Cl.Add(CtrNoneCaseParties1.lstPartyData.Item(intC))
                 End If
             Next
             For intC As Integer = 0 To CtrNoneCaseParties1.lstPartyData.Count - 1
-                If CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName.IndexOf(str_CompanyName) <> -1 Then
+                If CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName.IndexOf(strOppsitePartSide) <> -1 Then
                     Ol.Add(CtrNoneCaseParties1.lstPartyData.Item(intC))
                 End If
             Next
@@ -192,10 +191,10 @@ Partial Public Class frmContracts_V2
             ' If no party matches a role, the fields stay "" and merge as blanks.
             If Not Cl Is Nothing Then
                 If Cl.Count > 0 Then
-                    strInvadeeName = Cl(0).strPartyName
-                    strInvadeeAddress = Cl(0).strAddress
-                    strInvadeeTel = Cl(0).strMainTel
-                    strInvadeeSocialID = Cl(0).strSocial_Party
+                    strClientName = Cl(0).strPartyName
+                    strClientAddress = Cl(0).strAddress
+                    strClientTel = Cl(0).strMainTel
+                    strClientSocialID = Cl(0).strSocial_Party
                 End If
             End If
             If Not Ol Is Nothing Then
@@ -213,8 +212,8 @@ Partial Public Class frmContracts_V2
                                         objHijri.GetDayOfMonth(dOrig),
                                         objHijri.GetMonth(dOrig),
                                         objHijri.GetYear(dOrig), strCourtNames,
-                                        strInvadeeName,
-                                       strInvadeeSocialID, strInvadeeAddress, strInvadeeTel, strMakfool}
+                                        strClientName,
+                                       strClientSocialID, strClientAddress, strClientTel, strMakfool}
 
 
         Else
@@ -225,16 +224,16 @@ Partial Public Class frmContracts_V2
                 ' The role text is used as a regular-expression pattern, unanchored, so it matches
                 ' anywhere in the type name. An empty role, as set for type 21, matches every
                 ' party.
-                Dim invadeeRegex1 As New Regex(str_CourtName)
-                If invadeeRegex1.IsMatch(CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName) AndAlso
-                    Not (str_CompanyName.Length > str_CourtName.Length AndAlso str_CompanyName.Contains(str_CourtName) AndAlso
-                         CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName.Contains(str_CompanyName)) Then
+                Dim clientRegex As New Regex(strClientPartSide)
+                If clientRegex.IsMatch(CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName) AndAlso
+                    Not (strOppsitePartSide.Length > strClientPartSide.Length AndAlso strOppsitePartSide.Contains(strClientPartSide) AndAlso
+                         CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName.Contains(strOppsitePartSide)) Then
                     Cl.Add(CtrNoneCaseParties1.lstPartyData.Item(intC))
                 End If
             Next
             For intC As Integer = 0 To CtrNoneCaseParties1.lstPartyData.Count - 1
-                Dim invadeeRegex1 As New Regex(str_CompanyName)
-                If invadeeRegex1.IsMatch(CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName) Then
+                Dim oppsiteRegex As New Regex(strOppsitePartSide)
+                If oppsiteRegex.IsMatch(CtrNoneCaseParties1.lstPartyData(intC).strPartyTypeName) Then
                     Ol.Add(CtrNoneCaseParties1.lstPartyData.Item(intC))
                 End If
             Next
@@ -251,7 +250,7 @@ Partial Public Class frmContracts_V2
             ' field.
             mFieldValues = New String() {" " + str_CaseNo + " ",
                                        " " + cboUserID.SelectedText + " ",
-                                        " " + lCl.objLookupExtraValue_2 + " ",
+                                        " " + objLawyerLookup.objLookupExtraValue_2 + " ",
                                         dtpNoneCaseDate.Value.ToShortDateString,
                                         strCourtNames,
                                         txtClocation.Text,
