@@ -219,7 +219,7 @@ Partial Public Class frmContracts_V2
         Else
 
             '--------------------
-            Dim unchangedRegex As New Regex("")
+            Dim emptyRegex As New Regex("")
             For intC As Integer = 0 To CtrNoneCaseParties1.lstPartyData.Count - 1
                 ' The role text is used as a regular-expression pattern, unanchored, so it matches
                 ' anywhere in the type name. An empty role, as set for type 21, matches every
