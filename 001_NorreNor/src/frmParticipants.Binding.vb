@@ -245,7 +245,7 @@ Partial Public Class frmParticipants
             ErrorHandlercls.WriteError(ex)
         End Try
     End Sub
-    Private Sub FillExecutionMethodSearch(Optional ByVal TTlis As SerializableList(Of ParticipantData) = Nothing)
+    Private Sub FillExecutionMethodSearch(Optional ByVal lstResult As SerializableList(Of ParticipantData) = Nothing)
         Try
             dgvExecutionMethod.ClearSelection()
 
@@ -263,11 +263,11 @@ Partial Public Class frmParticipants
 
             ' When a list is passed in, it replaces the search result without a new query. The
             ' previous result list is emptied first.
-            If TTlis Is Nothing Then
+            If lstResult Is Nothing Then
                 lstTempPaging = ParticipantCls.Sql_PartySearch_Trans(objExecutionMethodData)
             Else
                 lstTempPaging.Clear()
-                lstTempPaging = TTlis
+                lstTempPaging = lstResult
             End If
 
             If lstTempPaging IsNot Nothing AndAlso lstTempPaging.Count > 0 Then
