@@ -16,7 +16,7 @@ Partial Public Class frmSearchVoucher
 
         Dim objCommand As New SqlCommand
         Dim da As SqlDataAdapter
-        Dim dtm As DataSet = New DataSet
+        Dim ds As DataSet = New DataSet
 
         Try
 
@@ -67,10 +67,10 @@ Partial Public Class frmSearchVoucher
             ' the Finally closes it.
             objConnection.Open()
             da = New SqlDataAdapter(objCommand)
-            da.Fill(dtm)
+            da.Fill(ds)
 
 
-            For Each row As System.Data.DataRow In dtm.Tables(0).Rows
+            For Each row As System.Data.DataRow In ds.Tables(0).Rows
 
                 Dim clsVoucherMasteData As New VoucherMasteData
                 ' The item type comes from the bound list. If the view returns something other
@@ -138,7 +138,7 @@ Partial Public Class frmSearchVoucher
 
         Dim objCommand As New SqlCommand
         Dim da As SqlDataAdapter
-        Dim dtm As DataSet = New DataSet
+        Dim ds As DataSet = New DataSet
 
         Try
 
@@ -174,9 +174,9 @@ Partial Public Class frmSearchVoucher
 
             objConnection.Open()
             da = New SqlDataAdapter(objCommand)
-            da.Fill(dtm)
+            da.Fill(ds)
             ' Replacing the data source drops any earlier binding to lstCompanyData.
-            dgvExecutionMethod.DataSource = dtm.Tables(0)
+            dgvExecutionMethod.DataSource = ds.Tables(0)
             dgvExecutionMethod.Refresh()
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
