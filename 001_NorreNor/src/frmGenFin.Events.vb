@@ -100,10 +100,10 @@ Partial Public Class frmGenFin
             objExecutionMethodData = New CaseFinFeesData
             Try
 
-                Dim objCompetitionData As New SerializableList(Of CaseFinFeesData)
+                Dim lstDeleteResult As New SerializableList(Of CaseFinFeesData)
                 Me.Refresh()
                 FillDataObject(Globals.LookUpOperationEnm.Delete)
-                If objCompetitionData IsNot Nothing AndAlso objCompetitionData.Count > 0 AndAlso objCompetitionData(0).strError <> "-300" Then
+                If lstDeleteResult IsNot Nothing AndAlso lstDeleteResult.Count > 0 AndAlso lstDeleteResult(0).strError <> "-300" Then
                     MessageShowCls.ShowError(Dalvatra.UsedInSystem)
                     Return
                 End If
