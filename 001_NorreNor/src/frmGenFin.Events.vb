@@ -494,16 +494,12 @@ Partial Public Class frmGenFin
     ''' </summary>
     Private Function CheckExists() As Boolean
         If bln_Is_Case_Fin Then
-            Dim s = txtSelectedData.Text.Trim
-
-            If s = "" Then
+            If txtSelectedData.Text.Trim = "" Then
                 Return False
             End If
 
         Else
-            Dim companyName As String = ctrPartyName.txtUserFullName.Text.Trim
-
-            If companyName = "0" Then
+            If ctrPartyName.txtUserFullName.Text.Trim = "0" Then
                 Return False
             End If
 
