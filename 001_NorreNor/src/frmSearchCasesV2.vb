@@ -44,8 +44,7 @@ Partial Public Class frmSearchCasesV2
             SortedCol = GridUtilCls.objGetSortedColumn(dgvExecutionMethod, sortOrder)
 
             dgvExecutionMethod.AutoGenerateColumns = False
-            Dim blList As New SortableBindingList(Of CaseData)(lstCaseData)
-            dgvExecutionMethod.DataSource = blList
+            dgvExecutionMethod.DataSource = New SortableBindingList(Of CaseData)(lstCaseData)
 
             GridUtilCls.SortGrid(dgvExecutionMethod, SortedCol, sortOrder)
 
