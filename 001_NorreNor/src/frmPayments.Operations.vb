@@ -25,17 +25,17 @@ Partial Public Class frmPayments
                 objExecutionMethodData.intPayeeCode = cboUserID.SelectedValue
                 objExecutionMethodData.intAcc_Code = cboAccount.SelectedValue
                 objExecutionMethodData.intVoucherType = lstVoucherMasterData(0).intVoucherType
-                ' Maps the invoice type to intIs_DR_CR: type 1 gives 2, 2 gives 1, 5 gives 0 and 6
-                ' gives 2. Any other type leaves the value the new object was created with. Only
-                ' Insert sets this field.
-                If intInvoiceType = 1 Then
-                    objExecutionMethodData.intIs_DR_CR = 2
-                ElseIf intInvoiceType = 2 Then
-                    objExecutionMethodData.intIs_DR_CR = 1
-                ElseIf intInvoiceType = 5 Then
-                    objExecutionMethodData.intIs_DR_CR = 0
-                ElseIf intInvoiceType = 6 Then
-                    objExecutionMethodData.intIs_DR_CR = 2
+                ' Maps the invoice type to intIs_DR_CR: a purchase invoice or a bill gives CR, a sales
+                ' invoice DR and an invoice note None. Any other type leaves the value the new object
+                ' was created with. Only Insert sets this field.
+                If intInvoiceType = VoucherTypes.PurchaseInv Then
+                    objExecutionMethodData.intIs_DR_CR = VoucherDebitCredit.CR
+                ElseIf intInvoiceType = VoucherTypes.SalesInvoice Then
+                    objExecutionMethodData.intIs_DR_CR = VoucherDebitCredit.DR
+                ElseIf intInvoiceType = VoucherTypes.InvoiceNote Then
+                    objExecutionMethodData.intIs_DR_CR = VoucherDebitCredit.None
+                ElseIf intInvoiceType = VoucherTypes.Bills Then
+                    objExecutionMethodData.intIs_DR_CR = VoucherDebitCredit.CR
                 End If
                 ' Insert records the current user as both creator and last updater. Update and the
                 ' other cases set only the last updater and date.
@@ -309,7 +309,7 @@ Partial Public Class frmPayments
 
                 Me.CtrEditDeleteAdd1.MajorFourmEnmType = MajorFourmEnm.payments
 
-            ElseIf intInvoiceType.Value = 2 Then
+            ElseIf intInvoiceType.Value = VoucherTypes.SalesInvoice Then
                 CtrEditDeleteAdd1.MajorFourmEnmType = MajorFourmEnm.receives
                 strSetScreenName = " شاشة اصدار المقبوضات "
                 grpLocation.Text = "سندات القبض"
@@ -321,7 +321,7 @@ Partial Public Class frmPayments
                 grpLocation.Text = "سندات الصرف"
                 grpLocationInfo.Text = "معلومات الصرف"
 
-            ElseIf intInvoiceType.Value = 5 Then
+            ElseIf intInvoiceType.Value = VoucherTypes.InvoiceNote Then
                 Me.CtrEditDeleteAdd1.MajorFourmEnmType = MajorFourmEnm.CSales
                 strSetScreenName = " شاشة اصدار المقبوضات "
                 grpLocation.Text = "سندات القبض"

@@ -52,7 +52,7 @@ Partial Public Class frmPayments
     ''' Zero is the enum's default value, and it is the starting value until a lookup operation is
     ''' assigned.
     ''' </summary>
-    Public _objEnumSelectedOperation As Common.Globals.LookUpOperationEnm = 0
+    Public _objEnumSelectedOperation As Common.Globals.LookUpOperationEnm = Common.Globals.LookUpOperationEnm.None
     Private _blnSucessOperation As Boolean
     Private Event btnOpenLookupClosed As btnOpenLookupClosedEventHandler
     Private lstTempPaging As New SerializableList(Of VoucherMasterPaymentData)
