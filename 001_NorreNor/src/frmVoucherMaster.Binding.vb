@@ -23,15 +23,16 @@ Partial Public Class frmVoucherMaster
                 ' The favourite is keyed by the voucher number of the first row only; any later
                 ' rows play no part here.
                 UC_Fav1.intRelatedCode = value(0).strVoucherNo
-                ' Type 2 maps to favourite category 7 and type 1 to category 8. Any other type
-                ' leaves the category and type from the previously loaded voucher.
-                If value(0).intVoucherType = 2 Then
-                    UC_Fav1.intRelatedCategory = 7
-                    UC_Fav1.intVOC_Type = 2
+                ' A sales invoice maps to the sales invoice favourite category and a purchase invoice
+                ' to the purchases one. Any other type leaves the category and type from the
+                ' previously loaded voucher.
+                If value(0).intVoucherType = VoucherTypes.SalesInvoice Then
+                    UC_Fav1.intRelatedCategory = FavCategory.SalesInvoice
+                    UC_Fav1.intVOC_Type = VoucherTypes.SalesInvoice
                 Else
-                    If value(0).intVoucherType = 1 Then
-                        UC_Fav1.intRelatedCategory = 8
-                        UC_Fav1.intVOC_Type = 1
+                    If value(0).intVoucherType = VoucherTypes.PurchaseInvoice Then
+                        UC_Fav1.intRelatedCategory = FavCategory.PurchasesInvoice
+                        UC_Fav1.intVOC_Type = VoucherTypes.PurchaseInvoice
                     End If
                 End If
                 ' This expects lstLoginInfo to hold at least one entry, or indexing it throws.
@@ -270,7 +271,7 @@ Partial Public Class frmVoucherMaster
         End If
 
         ' This assigns through the property so the group box colour is recomputed.
-        objEnumSelectedOperation = 0
+        objEnumSelectedOperation = LookUpOperationEnm.None
 
         SetRequiredColor(False)
         ' This comes after the operation reset so the detail button stays disabled on a cleared
