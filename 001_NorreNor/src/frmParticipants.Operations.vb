@@ -114,7 +114,7 @@ Partial Public Class frmParticipants
                 ' intRelatedCode.
                 If ShowRelatedParty = True Then
 
-                    If intRelatedCategory = 1 Then
+                    If intRelatedCategory = RelatedCategory.Case Then
                         objExecutionMethodData.strOpr = "GetCaseParty"
 
                     ElseIf intRelatedCategory = 2 Then
