@@ -100,10 +100,10 @@ Partial Public Class frmGenFin
             objExecutionMethodData = New CaseFinFeesData
             Try
 
-                Dim objCompetitionData As New SerializableList(Of CaseFinFeesData)
+                Dim lstDeleteResult As New SerializableList(Of CaseFinFeesData)
                 Me.Refresh()
                 FillDataObject(Globals.LookUpOperationEnm.Delete)
-                If objCompetitionData IsNot Nothing AndAlso objCompetitionData.Count > 0 AndAlso objCompetitionData(0).strError <> "-300" Then
+                If lstDeleteResult IsNot Nothing AndAlso lstDeleteResult.Count > 0 AndAlso lstDeleteResult(0).strError <> "-300" Then
                     MessageShowCls.ShowError(Dalvatra.UsedInSystem)
                     Return
                 End If
@@ -494,16 +494,12 @@ Partial Public Class frmGenFin
     ''' </summary>
     Private Function CheckExists() As Boolean
         If bln_Is_Case_Fin Then
-            Dim s = txtSelectedData.Text.Trim
-
-            If s = "" Then
+            If txtSelectedData.Text.Trim = "" Then
                 Return False
             End If
 
         Else
-            Dim companyName As String = ctrPartyName.txtUserFullName.Text.Trim
-
-            If companyName = "0" Then
+            If ctrPartyName.txtUserFullName.Text.Trim = "0" Then
                 Return False
             End If
 
