@@ -269,7 +269,7 @@ New EventReminder With {
         Dim calendarList As IList(Of CalendarListEntry) = Google_Service.CalendarList.List().Execute().Items
         ' Index 0 is the first entry in the order the calendar list returns. An empty list throws
         ' here.
-        Dim Myrequest As EventsResource.ListRequest = Google_Service.Events.List(calendarList(CType("0", Integer)).Id)
+        Dim Myrequest As EventsResource.ListRequest = Google_Service.Events.List(calendarList(0).Id)
         Myrequest.Q = testo
         For Each currenteventforid As [Event] In Myrequest.Execute().Items
             Dim eventid As String = data.ToString() + " " + ora.ToString()
@@ -369,7 +369,7 @@ New EventReminder With {
     ''' </summary>
     Public Sub GetCalendar(ByVal MinDate As Date, Optional ByVal MaxDate As Date = #12:00:00 AM#)
         Dim calendarList As IList(Of CalendarListEntry) = Google_Service.CalendarList.List().Execute().Items
-        Dim myrequest = Google_Service.Events.List(calendarList(CType("0", Integer)).Id)
+        Dim myrequest = Google_Service.Events.List(calendarList(0).Id)
         myrequest.TimeMin = MinDate
         If Not MaxDate = #12:00:00 AM# Then
             myrequest.TimeMax = MaxDate

@@ -498,7 +498,7 @@ Public Class ctrClientMoney
         ' Every entry gets the same case amount. Cancel and the save check read it back from entry
         ' 0, so this loop must run after any change to the list.
         For intCounter = 0 To dgvExecutionMethod.Rows.Count - 1
-            lstClientMoneyData(intCounter).dblCMDOrginal = CDbl(Orginal)
+            lstClientMoneyData(intCounter).dblCMDOrginal = Orginal
         Next
     End Sub
     Private Sub dgvExecutionMethod_SelectionChanged(sender As Object, e As EventArgs)
