@@ -254,7 +254,7 @@ New EventReminder With {
 }
             myevent.Recurrence = Nothing
             ' The entry goes to the primary calendar of the account signed in by NewAuth.
-            Dim RES123 As [Event] = CalendarService.Events.Insert(myevent, "primary").Execute()
+            CalendarService.Events.Insert(myevent, "primary").Execute()
             Return True
         Catch ex As Exception
             Return False

@@ -526,9 +526,7 @@ Public Class CtrFolders
 
     Private Function blnRefetchExecMethod(ByVal iintExecMethodId As Integer) As Boolean
 
-        Dim blnSuccess As Boolean = False
-
-        Return blnSuccess
+        Return False
 
     End Function
 

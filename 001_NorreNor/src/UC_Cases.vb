@@ -472,8 +472,7 @@ Public Class UC_Cases
 
         clickedLabel = CType(sender, Guna.UI.WinForms.GunaLabel)
         setColor()
-        Dim label = CType(sender, Guna.UI.WinForms.GunaLabel)
-        clickedLabel = label
+        clickedLabel = CType(sender, Guna.UI.WinForms.GunaLabel)
     End Sub
 
     Public Sub setColor()

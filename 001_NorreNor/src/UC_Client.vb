@@ -453,8 +453,7 @@ Public Class UC_Client
         clickedLabel = sender
         setColor()
 
-        Dim tempLabel As Guna.UI.WinForms.GunaLabel = CType(sender, Guna.UI.WinForms.GunaLabel)
-        Me.clickedLabel = tempLabel
+        Me.clickedLabel = CType(sender, Guna.UI.WinForms.GunaLabel)
 
     End Sub
 

@@ -724,9 +724,7 @@ Public Class UC_FTP_Folders
     End Sub
 
     Private Function blnRefetchExecMethod(ByVal iintExecMethodId As Int32) As Boolean
-        Dim blnRetFlag As Boolean = False
-
-        Return blnRetFlag
+        Return False
 
     End Function
 

@@ -283,9 +283,8 @@ Public Class UC_Main
   Private Sub labelClick(ByVal sender As Object, ByVal e As EventArgs)
     clickedLabel = DirectCast(sender, Guna.UI.WinForms.GunaLabel)
     setColor()
-    Dim label As Guna.UI.WinForms.GunaLabel = DirectCast(sender, Guna.UI.WinForms.GunaLabel)
 
-    clickedLabel = label
+    clickedLabel = DirectCast(sender, Guna.UI.WinForms.GunaLabel)
   End Sub
 
   Public Sub setColor()

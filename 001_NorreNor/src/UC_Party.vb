@@ -485,8 +485,7 @@ Public Class UC_Party
     Private Sub labelClick(sender As Object, e As EventArgs)
         clickedLabel = DirectCast(sender, Guna.UI.WinForms.GunaLabel)
         setColor()
-        Dim lbl As Guna.UI.WinForms.GunaLabel = DirectCast(sender, Guna.UI.WinForms.GunaLabel)
-        clickedLabel = lbl
+        clickedLabel = DirectCast(sender, Guna.UI.WinForms.GunaLabel)
 
     End Sub
 

@@ -408,8 +408,7 @@ Public Class UC_Work
     Private Sub labelClick(sender As Object, e As EventArgs)
         clickedLabel = sender
         setColor()
-        Dim newLabel As Guna.UI.WinForms.GunaLabel = sender
-        clickedLabel = newLabel
+        clickedLabel = sender
     End Sub
     ''' <summary>
     ''' A white label stays white; a label of any other colour turns yellow.

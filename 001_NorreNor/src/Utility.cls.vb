@@ -29,8 +29,7 @@ Public Class UtilCls
         End Set
     End Property
     Public Shared Function enmGetFormPrivilege(ByVal istrFormName As String) As Common.Globals.PrivilegeNumberEnm
-        Dim enmPrivilege As Common.Globals.PrivilegeNumberEnm = Nothing
-        Return enmPrivilege
+        Return Nothing
     End Function
 #Region " Compression & Decompression of data "
 

@@ -405,8 +405,7 @@ Public Class ctrCaseFiles
         CtrEditDeleteAdd1.btnDeleteEnabled = iblnFlag
     End Sub
     Private Function blnRefetchExecMethod(ByVal iintExecMethodId As Integer) As Boolean
-        Dim blnSuccess = False
-        Return blnSuccess
+        Return False
     End Function
 
     ''' <summary>

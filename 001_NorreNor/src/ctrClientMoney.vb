@@ -268,8 +268,7 @@ Public Class ctrClientMoney
         CtrEditDeleteAdd1.btnDeleteEnabled = iblnFlag
     End Sub
     Private Function blnRefetchExecMethod(ByVal iintExecMethodId As Integer) As Boolean
-        Dim blnResult As Boolean = False
-        Return blnResult
+        Return False
     End Function
 
 #End Region
