@@ -291,16 +291,16 @@ Public Class UC_FTP_Folders
 
         Select Case unit.ToLower
             Case "k"
-                Dim b As Double = numBytes / 1024
+                Dim b As Double = numBytes / kiloB
                 Return b.ToString(strformat) & " KB"
             Case "m"
-                Dim b As Double = numBytes / 1048576
+                Dim b As Double = numBytes / megaB
                 Return b.ToString(strformat) & " MB"
             Case "g"
-                Dim b As Double = numBytes / 1073741824
+                Dim b As Double = numBytes / gigaB
                 Return b.ToString(strformat) & " GB"
             Case "t"
-                Dim b As Double = numBytes / 1099511627776
+                Dim b As Double = numBytes / teraB
                 Return b.ToString(strformat) & " TB"
         End Select
 
@@ -1264,17 +1264,17 @@ Public Class UC_FTP_Folders
 
                 Case Is >= &H10000000000
 
-                    Return FormatNumber(TheSize / 1099511627776, 2) & " TB"
+                    Return FormatNumber(TheSize / teraB, 2) & " TB"
 
                 Case &H40000000 To &HFFFFFFFFFF
 
-                    Return FormatNumber(TheSize / 1073741824, 2) & " GB"
+                    Return FormatNumber(TheSize / gigaB, 2) & " GB"
                 Case &H100000 To &H3FFFFFFF
 
-                    Return FormatNumber(TheSize / 1048576, 2) & " MB"
+                    Return FormatNumber(TheSize / megaB, 2) & " MB"
                 Case &H400 To &HFFFFF
 
-                    Return FormatNumber(TheSize / 1024, 2) & " KB"
+                    Return FormatNumber(TheSize / kiloB, 2) & " KB"
                 Case &H0 To &H3FF
 
                     Return FormatNumber(TheSize, 2) & " bytes"

@@ -325,7 +325,7 @@ Public Class UC_Party
             GlobalCls.IsOpenParticipant = True
             ParticipantForm = New frmParticipants
             ' No party type or year is set here; only the search mode is passed.
-            ParticipantForm.enumSearchFromDash = CType(15, Globals.SearchFromDashBoard)
+            ParticipantForm.enumSearchFromDash = Globals.SearchFromDashBoard.PartyTotal
 
             ParticipantForm.ShowDialog()
         End If
