@@ -291,17 +291,13 @@ Public Class UC_FTP_Folders
 
         Select Case unit.ToLower
             Case "k"
-                Dim b As Double = numBytes / kiloB
-                Return b.ToString(strformat) & " KB"
+                Return (numBytes / kiloB).ToString(strformat) & " KB"
             Case "m"
-                Dim b As Double = numBytes / megaB
-                Return b.ToString(strformat) & " MB"
+                Return (numBytes / megaB).ToString(strformat) & " MB"
             Case "g"
-                Dim b As Double = numBytes / gigaB
-                Return b.ToString(strformat) & " GB"
+                Return (numBytes / gigaB).ToString(strformat) & " GB"
             Case "t"
-                Dim b As Double = numBytes / teraB
-                Return b.ToString(strformat) & " TB"
+                Return (numBytes / teraB).ToString(strformat) & " TB"
         End Select
 
     End Function
