@@ -1293,9 +1293,9 @@ Public Class UC_FTP_Folders
         End If
         Dim Path As String = ""
         Dim PathOnline As String = ""
-        Dim ffff As FTP_FileData = CType(TreeViewAdv1.SelectedItem, FTP_FileData)
+        Dim objSelectedFile As FTP_FileData = CType(TreeViewAdv1.SelectedItem, FTP_FileData)
 
-        Path = GetFilePath_Offline(ffff.strFilePath, ffff.strFileName, 0)
+        Path = GetFilePath_Offline(objSelectedFile.strFilePath, objSelectedFile.strFileName, 0)
 
         ' A result of 1 means a local copy exists and 0 means it does not. Any other value is
         ' treated as a permission failure.
@@ -1307,11 +1307,11 @@ Public Class UC_FTP_Folders
             ' No opens the local copy as it is.
             If GlobalCls.objLicenseAndFearturs.FOnlineFTP = 0 Then
                 If MessageShowCls.ShowDialog(" يوجد هناك نسخة لهذا الملف هل تريد تحميله مرة اخرى؟  ", "") = Windows.Forms.DialogResult.Yes Then
-                    Path = GetPathFile(False, ffff.strFilePath, ffff.strFileName)
+                    Path = GetPathFile(False, objSelectedFile.strFilePath, objSelectedFile.strFileName)
                     ' Despite the names, PathOnline holds the local path (ISLocal True) and Path
                     ' holds the server path with forward slashes. The local copy is the one that
                     ' gets opened.
-                    PathOnline = GetPathFile(True, ffff.strFilePath, ffff.strFileName)
+                    PathOnline = GetPathFile(True, objSelectedFile.strFilePath, objSelectedFile.strFileName)
 
                     Dim ftp As Util_FTP = New Util_FTP()
                     If ftp.DownloadFile_Single(PathOnline, Path) Then
@@ -1321,7 +1321,7 @@ Public Class UC_FTP_Folders
 
 
                 Else
-                    PathOnline = GetPathFile(True, ffff.strFilePath, ffff.strFileName)
+                    PathOnline = GetPathFile(True, objSelectedFile.strFilePath, objSelectedFile.strFileName)
                     Process.Start(PathOnline)
                 End If
             Else
@@ -1333,8 +1333,8 @@ Public Class UC_FTP_Folders
             ' When there is no local copy and the mode is not offline FTP, nothing is opened.
             If GlobalCls.objLicenseAndFearturs.FOnlineFTP = 0 Then
 
-                Path = GetPathFile(False, ffff.strFilePath, ffff.strFileName)
-                PathOnline = GetPathFile(True, ffff.strFilePath, ffff.strFileName)
+                Path = GetPathFile(False, objSelectedFile.strFilePath, objSelectedFile.strFileName)
+                PathOnline = GetPathFile(True, objSelectedFile.strFilePath, objSelectedFile.strFileName)
 
                 Dim ftp As Util_FTP = New Util_FTP()
                 If ftp.DownloadFile_Single(PathOnline, Path) Then
@@ -1396,10 +1396,10 @@ Public Class UC_FTP_Folders
             Dim Path As String = ""
             Dim PathOnline As String = ""
             ' Any failure, including a folder or no selection, is swallowed without a message.
-            Dim ffff As FTP_FileData = CType(TreeViewAdv1.SelectedItem, FTP_FileData)
+            Dim objSelectedFile As FTP_FileData = CType(TreeViewAdv1.SelectedItem, FTP_FileData)
 
-            Path = GetPathFile(True, ffff.strFilePath, ffff.strFileName)
-            PathOnline = GetPathFile(False, ffff.strFilePath, ffff.strFileName)
+            Path = GetPathFile(True, objSelectedFile.strFilePath, objSelectedFile.strFileName)
+            PathOnline = GetPathFile(False, objSelectedFile.strFilePath, objSelectedFile.strFileName)
 
             Dim ftp As Util_FTP = New Util_FTP()
             ftp.UploadFile_Single(PathOnline, Path)

@@ -175,13 +175,13 @@ Public Class UC_Income
                     Return
                 End If
 
-                ' Count is at least 1 here, so dmm is never negative. The cumulative totals are
+                ' Count is at least 1 here, so LastIndex is never negative. The cumulative totals are
                 ' read from the last row.
-                Dim dmm As Integer = lstDashBoard_General.Count - 1
+                Dim LastIndex As Integer = lstDashBoard_General.Count - 1
 
-                lbl_Money_Total.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(dmm).dblTotal_CUM)
-                lbl_Money_Total_Paid.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(dmm).dblReceived_CUM)
-                lbl_Money_OutBill.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(dmm).dblBalance_CUM)
+                lbl_Money_Total.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(LastIndex).dblTotal_CUM)
+                lbl_Money_Total_Paid.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(LastIndex).dblReceived_CUM)
+                lbl_Money_OutBill.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(LastIndex).dblBalance_CUM)
                 If intYear <= 0 Then
 
                     lbl_Old_Balance.Text = 0
@@ -193,7 +193,7 @@ Public Class UC_Income
                     UC_LiveChart_V1_Income_Summary.LC_SeriesTypeFilter = Globals.SeriesType_V2.StackingSeries
                     UC_LiveChart_V1_Income_Summary.Bind(lstDashBoard_General, "All Years")
                 Else
-                    lbl_Old_Balance.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(dmm).dblBalance_old_CUM)
+                    lbl_Old_Balance.Text = Globals.ConvertMoney_By_Culture(lstDashBoard_General(LastIndex).dblBalance_old_CUM)
                     UC_LiveChart_V1_Income_Summary.LC_IgnoreFirstRow = 0
                     UC_LiveChart_V1_Income_Summary.LC_IsMoneyFilter = 1
                     UC_LiveChart_V1_Income_Summary.LC_ChartTypeFilter = Globals.MyChartType.Line
@@ -206,12 +206,12 @@ Public Class UC_Income
                 Dim Received_Money As Decimal = 0
                 ' Received is total minus outstanding balance. For example, a total of 1000 and a
                 ' balance of 250 gives 750, which shows as 75 on the circle.
-                Received_Money = (lstDashBoard_General(dmm).dblTotal_CUM - lstDashBoard_General(dmm).dblBalance_CUM)
+                Received_Money = (lstDashBoard_General(LastIndex).dblTotal_CUM - lstDashBoard_General(LastIndex).dblBalance_CUM)
                 ' A zero total would mean dividing by zero, so the circle is set straight to 0.
-                If lstDashBoard_General(dmm).dblTotal_CUM = 0 Then
+                If lstDashBoard_General(LastIndex).dblTotal_CUM = 0 Then
                     CPBNot_In_Bills.Value = 0
                 Else
-                    CPBNot_In_Bills.Value = CInt((Convert.ToDouble(Received_Money) / lstDashBoard_General(dmm).dblTotal_CUM) * 100)
+                    CPBNot_In_Bills.Value = CInt((Convert.ToDouble(Received_Money) / lstDashBoard_General(LastIndex).dblTotal_CUM) * 100)
                 End If
 
                 GenerateFlow(FLP_Money_Payment, Globals.MyFlowLayoutType.PaymentsDoc)
@@ -225,7 +225,7 @@ Public Class UC_Income
                 UC_LiveChart_V1_top_Balances.Bind(lstDB_Top_Cust_Money, "Top 5 Client Balances")
                 UC_LiveChart_V1_Pie_status.LC_LegendFilter = LiveCharts.LegendLocation.Bottom
 
-                UC_LiveChart_V1_Pie_status.LC_IgnoreFirstRow = dmm
+                UC_LiveChart_V1_Pie_status.LC_IgnoreFirstRow = LastIndex
 
                 UC_LiveChart_V1_Pie_status.LC_ChartTypeFilter = Globals.MyChartType.Pie
                 UC_LiveChart_V1_Pie_status.LC_YNameFilter = "Voucher Status"

@@ -902,9 +902,9 @@ Public Class ctrCaseFiles
             If e.RowIndex <> -1 Then
                 If dgvExecutionMethod.SelectedCells.Count > 0 Then
                     Dim ftp = New MyFtpClass
-                    Dim sss As String = Common.UtilCls.get_LocalserverName() & lstCaseFileData(dgvExecutionMethod.SelectedRows(0).Index).strFilePath
+                    Dim strLocalFilePath As String = Common.UtilCls.get_LocalserverName() & lstCaseFileData(dgvExecutionMethod.SelectedRows(0).Index).strFilePath
                     ftp.OpenFileOnClick(lstCaseFileData(dgvExecutionMethod.SelectedRows(0).Index))
-                    System.Diagnostics.Process.Start(sss.Replace("/", "\"))
+                    System.Diagnostics.Process.Start(strLocalFilePath.Replace("/", "\"))
 
                 Else
                     EnableDisableUpdateDelete(False)
