@@ -29,13 +29,13 @@ Public Class ctrCaseClassAssign
                 lstBindedCaseClassData.Add(lstSendedCaseClassData(i))
                 lstTempPaging.Add(lstSendedCaseClassData(i))
             Next
-            FillJudges()
+            FillClasses()
         End If
     End Sub
     Private _intMaxNumbersOfJudges As Long?
     Dim _blnValidateMaxNumberOfJudges As Boolean = True
     Private _intCourtID As Long?, _LocationID As Long?
-    Private _chiefIndex As Long? = -1
+    Private _mainClassIndex As Long? = -1
     Private _intRegBook As Long?, lstTempPaging As New SerializableList(Of CaseClassData)
 
     ''' <summary>
@@ -65,16 +65,16 @@ Public Class ctrCaseClassAssign
             Next
 
         End If
-        FillAssignedJudges()
+        FillAssignedClasses()
 
-        FillJudges()
+        FillClasses()
     End Sub
 
     Public Sub ClearForm()
 
     End Sub
 
-    Private Sub FillJudges()
+    Private Sub FillClasses()
         Try
             If (lstCaseClassData.Count > 0) Then
                 lsbAllClasses.DataSource = Nothing
@@ -106,7 +106,7 @@ Public Class ctrCaseClassAssign
         End Try
     End Sub
 
-    Private Sub FillAssignedJudges()
+    Private Sub FillAssignedClasses()
         Try
             If (Not IsNothing(lstAssginedjudgesData)) Then
                 If (lstAssginedjudgesData.Count > 0) Then
@@ -154,7 +154,7 @@ Public Class ctrCaseClassAssign
 
     End Sub
 
-    Private Function checkJudgeExist() As Boolean
+    Private Function checkClassExist() As Boolean
         For i As Integer = 0 To lsbAssignedClasses.Items.Count - 1
             ' Needs a selected available item; the caller returns early when SelectedIndex is -1.
             If CType(lsbAllClasses.SelectedItem, CaseClassData).blnEqualsBPK(CType(lsbAssignedClasses.Items.Item(i), BaseData)) Then
@@ -164,12 +164,12 @@ Public Class ctrCaseClassAssign
         Return False
     End Function
 
-    Private Function checkJudgeChief(ByRef indexofCheif As Integer) As Boolean
+    Private Function checkMainClass(ByRef indexofMainClass As Integer) As Boolean
         If (Not IsNothing(lstAssginedjudgesData)) Then
             For i As Integer = 0 To lstAssginedjudgesData.Count - 1
                 ' intMainClass must hold a value here, because .Value on an empty Long? throws.
                 If lstAssginedjudgesData(i).intMainClass.Value = 1 Then
-                    indexofCheif = i
+                    indexofMainClass = i
                     Return True
                 End If
             Next
@@ -185,7 +185,7 @@ Public Class ctrCaseClassAssign
                 MessageShowCls.ShowInfo("Select.Judge")
                 Exit Sub
             Else
-                If Not checkJudgeExist() Then
+                If Not checkClassExist() Then
                     If (lstCaseClassData IsNot Nothing) Then
                         Dim ojbC As New CaseClassData
                         ojbC = CType(lsbAllClasses.SelectedItem, CaseClassData)
@@ -197,8 +197,8 @@ Public Class ctrCaseClassAssign
                         ' The snapshot is retaken after each add, so the add becomes part of the
                         ' baseline.
                         lstOrginalAssginedjudgesData = lstAssginedjudgesData.objDeepClone
-                        FillJudges()
-                        FillAssignedJudges()
+                        FillClasses()
+                        FillAssignedClasses()
 
                     End If
                 Else
@@ -225,11 +225,11 @@ Public Class ctrCaseClassAssign
                 ' back to the available list.
                 CType(lsbAssignedClasses.SelectedItem, CaseClassData).strCaseClassName = CType(lsbAssignedClasses.SelectedItem, CaseClassData).strOrginalCaseClassName
                 lstCaseClassData.Add(CType(lsbAssignedClasses.SelectedItem, CaseClassData))
-                FillJudges()
-                ' Must run while the selection still points at the removed row: FillJudges rebinds
-                ' only the available list, but FillAssignedJudges below clears this selection.
+                FillClasses()
+                ' Must run while the selection still points at the removed row: FillClasses rebinds
+                ' only the available list, but FillAssignedClasses below clears this selection.
                 Me.lstAssginedjudgesData.RemoveAt(lsbAssignedClasses.SelectedIndex)
-                FillAssignedJudges()
+                FillAssignedClasses()
 
 
             End If
@@ -292,12 +292,12 @@ Public Class ctrCaseClassAssign
             _intRegBook = value
         End Set
     End Property
-    Private Property ChiefIndex() As Long?
+    Private Property MainClassIndex() As Long?
         Get
-            Return _chiefIndex
+            Return _mainClassIndex
         End Get
         Set(ByVal value As Long?)
-            _chiefIndex = value
+            _mainClassIndex = value
         End Set
     End Property
 
@@ -334,20 +334,20 @@ Public Class ctrCaseClassAssign
     Private Sub chkMainClass_CheckedChanged(sender As Object, e As EventArgs)
         If CType(sender, CheckBox).Checked = True Then
 
-            If checkJudgeChief(ChiefIndex) = False Then  'no chief founded
+            If checkMainClass(MainClassIndex) = False Then  'no chief founded
                 If lsbAssignedClasses.SelectedIndex > -1 Then
 
                     lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).intMainClass = 1
                     lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName = lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName & " -  اساسي"
-                    ChiefIndex = lsbAssignedClasses.SelectedIndex
+                    MainClassIndex = lsbAssignedClasses.SelectedIndex
                 End If
 
             Else
 
 
-                If ChiefIndex.Value <> -1 Then
-                    If ChiefIndex.Value <> lsbAssignedClasses.SelectedIndex Then
-                        MessageShowCls.ShowInfo(lstAssginedjudgesData.Item(CInt(ChiefIndex.Value)).strCaseClassName & " " & Dalvatra.ChiefExists)
+                If MainClassIndex.Value <> -1 Then
+                    If MainClassIndex.Value <> lsbAssignedClasses.SelectedIndex Then
+                        MessageShowCls.ShowInfo(lstAssginedjudgesData.Item(CInt(MainClassIndex.Value)).strCaseClassName & " " & Dalvatra.ChiefExists)
                         CtrChkBox1.chkActive.Checked = False
                     End If
                 End If
@@ -361,7 +361,7 @@ Public Class ctrCaseClassAssign
             End If
         End If
 
-        FillAssignedJudges()
+        FillAssignedClasses()
 
     End Sub
     Private Property intPageNo() As Long?
@@ -476,20 +476,20 @@ Public Class ctrCaseClassAssign
         If CtrChkBox1.chkActive.Checked = True Then
 
             ' Only one subject can be main: checking marks the selection only when no main exists,
-            ' and otherwise unchecks it with a message if it differs from ChiefIndex.
-            If checkJudgeChief(ChiefIndex) = False Then  'no chief founded
+            ' and otherwise unchecks it with a message if it differs from MainClassIndex.
+            If checkMainClass(MainClassIndex) = False Then  'no chief founded
                 If lsbAssignedClasses.SelectedIndex > -1 Then
                     lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).intMainClass = 1
                     lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName = lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName & " -  اساسي"
-                    ChiefIndex = lsbAssignedClasses.SelectedIndex
+                    MainClassIndex = lsbAssignedClasses.SelectedIndex
                 End If
 
             Else
 
 
-                If ChiefIndex.Value <> -1 Then
-                    If ChiefIndex.Value <> lsbAssignedClasses.SelectedIndex Then
-                        MessageShowCls.ShowInfo(lstAssginedjudgesData.Item(CInt(ChiefIndex.Value)).strCaseClassName & " " & Dalvatra.ChiefExists)
+                If MainClassIndex.Value <> -1 Then
+                    If MainClassIndex.Value <> lsbAssignedClasses.SelectedIndex Then
+                        MessageShowCls.ShowInfo(lstAssginedjudgesData.Item(CInt(MainClassIndex.Value)).strCaseClassName & " " & Dalvatra.ChiefExists)
                         CtrChkBox1.chkActive.Checked = False
                     End If
                 End If
@@ -504,6 +504,6 @@ Public Class ctrCaseClassAssign
             End If
         End If
 
-        FillAssignedJudges()
+        FillAssignedClasses()
     End Sub
 End Class
