@@ -393,15 +393,15 @@ Public Class ctrClientMoney
             ElseIf e.RowIndex = -1 AndAlso e.ColumnIndex > -1 Then
                 Dim enmSortingOrder As System.ComponentModel.ListSortDirection
                 enmSortingOrder = GridUtilCls.objGetInvertColumnOrder(dgvExecutionMethod, e.ColumnIndex)
-                Dim objSelectedAchievement As ClientMoneyData = Nothing
+                Dim objSelectedClientMoneyData As ClientMoneyData = Nothing
                 If dgvExecutionMethod.SelectedRows IsNot Nothing AndAlso dgvExecutionMethod.SelectedRows.Count <> 0 Then
                     ' Items are the bound ClientMoneyData objects themselves, so this is a direct
                     ' cast.
-                    objSelectedAchievement = DirectCast(dgvExecutionMethod.SelectedRows(0).DataBoundItem, ClientMoneyData)
+                    objSelectedClientMoneyData = DirectCast(dgvExecutionMethod.SelectedRows(0).DataBoundItem, ClientMoneyData)
                 End If
                 GridUtilCls.SortGrid(dgvExecutionMethod, dgvExecutionMethod.Columns(e.ColumnIndex), enmSortingOrder)
-                If IsNothing(objSelectedAchievement) = False AndAlso lstClientMoneyData.IndexOf(objSelectedAchievement) > -1 Then
-                    GridUtilCls.SelectForDisplay(Me.dgvExecutionMethod, lstClientMoneyData.IndexOf(objSelectedAchievement), True)
+                If IsNothing(objSelectedClientMoneyData) = False AndAlso lstClientMoneyData.IndexOf(objSelectedClientMoneyData) > -1 Then
+                    GridUtilCls.SelectForDisplay(Me.dgvExecutionMethod, lstClientMoneyData.IndexOf(objSelectedClientMoneyData), True)
                 Else
                     dgvExecutionMethod.ClearSelection()
                 End If
