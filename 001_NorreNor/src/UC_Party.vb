@@ -325,7 +325,7 @@ Public Class UC_Party
             GlobalCls.IsOpenParticipant = True
             ParticipantForm = New frmParticipants
             ' No party type or year is set here; only the search mode is passed.
-            ParticipantForm.enumSearchFromDash = CType(15, Globals.SearchFromDashBoard)
+            ParticipantForm.enumSearchFromDash = Globals.SearchFromDashBoard.PartyTotal
 
             ParticipantForm.ShowDialog()
         End If
@@ -485,8 +485,7 @@ Public Class UC_Party
     Private Sub labelClick(sender As Object, e As EventArgs)
         clickedLabel = DirectCast(sender, Guna.UI.WinForms.GunaLabel)
         setColor()
-        Dim lbl As Guna.UI.WinForms.GunaLabel = DirectCast(sender, Guna.UI.WinForms.GunaLabel)
-        clickedLabel = lbl
+        clickedLabel = DirectCast(sender, Guna.UI.WinForms.GunaLabel)
 
     End Sub
 
