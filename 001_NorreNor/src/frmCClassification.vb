@@ -1,4 +1,4 @@
-' Screen not finished yet (issue 13): the class its callers create, with the members they use.
+' The screen its callers keep in their frmCClass field, not built yet: the class they create, with the members they use.
 Public Class frmCClassification
     Inherits BaseForm
 

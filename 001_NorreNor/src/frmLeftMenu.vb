@@ -1,4 +1,4 @@
-' Screen not finished yet (issue 13): the class its callers create, with the members they use.
+' The shortcuts pane the old MDI shell opens (its shortcut item and LeftMenuForm), not built yet: the class, with the members its callers use.
 Public Class frmLeftMenu
     Inherits Form
 

@@ -1,4 +1,4 @@
-' Screen not finished yet (issue 13): the class its callers create, with the members they use.
+' The notice splash MajorDashBoard keeps in SplashNotifiy, not built yet: the class its callers create, with the members they use.
 Public Class frmShowSplash
     Inherits Form
 
