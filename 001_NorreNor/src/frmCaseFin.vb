@@ -198,10 +198,10 @@ Public Class frmCaseFin
     ''' <summary>
     ''' This clears the IsOpenCaseMoney flag however the form is closed.
     ''' </summary>
-    Private Sub frmClocations_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmCaseFin_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         GlobalCls.IsOpenCaseMoney = False
     End Sub
-    Private Sub frmClocations_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCaseFin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             blnSucessOperation = False
             EnableDisableTabs(False)
@@ -278,7 +278,7 @@ Public Class frmCaseFin
         End Select
     End Sub
 
-    Private Sub frmExecutionMethod_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+    Private Sub frmCaseFin_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
     End Sub
 #End Region
     Private Sub AfterInsertComplete()

@@ -148,12 +148,12 @@ Public Class frmCaseUnlink
     End Sub
 #End Region
 
-    Private Sub frmClocations_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmCaseUnlink_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the shared open flag whenever this screen closes, however it was closed.
         GlobalCls.IsOpenUnlinkCase = False
     End Sub
 
-    Private Sub frmClocations_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmCaseUnlink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         blnSucessOperation = False
         ' Save and Cancel start hidden until a case is fetched.
         Call EnableDisableFormObjects(True)

@@ -132,11 +132,11 @@ Public Class frmClientMoneyReports
         Me.Refresh()
     End Sub
 
-    Private Sub frmClocations_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmClientMoneyReports_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the global flag so the screen is no longer counted as open.
         GlobalCls.IsOpenClientReport = False
     End Sub
-    Private Sub frmClocations_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmClientMoneyReports_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             blnSucessOperation = False
             EnableDisableFormObjects(True)

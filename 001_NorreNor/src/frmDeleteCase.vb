@@ -127,13 +127,13 @@ Public Class frmDeleteCase
     Private Sub EnableDisableUpdateDelete(ByVal iblnFlag As Boolean)
     End Sub
 
-    Private Sub frmClocations_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) _
+    Private Sub frmDeleteCase_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) _
         Handles Me.FormClosed
         ' The shared flag is reset on every close, however the form is closed.
         GlobalCls.IsOpenDeleteCase = False
     End Sub
 
-    Private Sub frmClocations_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDeleteCase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         blnSucessOperation = False
         EnableDisableFormObjects(True)
         EnableDisableUpdateDelete(False)
@@ -192,7 +192,7 @@ Public Class frmDeleteCase
 
     End Sub
 
-    Private Sub frmExecutionMethod_Shown(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub frmDeleteCase_Shown(ByVal sender As Object, ByVal e As System.EventArgs) _
         Handles Me.Shown
     End Sub
 

@@ -129,12 +129,12 @@ Public Class frmHearingNotice
 #Region "Form Events"
 
 
-    Private Sub frmClocations_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmHearingNotice_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the shared flag so other screens see this form as closed.
         GlobalCls.IsOpenHearing = False
     End Sub
 
-    Private Sub frmClocations_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmHearingNotice_Load(sender As Object, e As EventArgs) Handles Me.Load
         blnSucessOperation = False
         EnableDisableFormObjects(True)
 
@@ -154,7 +154,7 @@ Public Class frmHearingNotice
     End Sub
 
 
-    Private Sub frmExecutionMethod_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmHearingNotice_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         dgvExecutionMethod.ClearSelection()
     End Sub
 

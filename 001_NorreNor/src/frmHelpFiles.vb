@@ -3,9 +3,9 @@ Public Class frmHelpFiles
     Dim CaseForm As frmCase
     Public Property count As Long?
     ''' <summary>
-    ''' Bound to this form's Load through Handles, whatever its name.
+    ''' Bound to this form's Load through Handles.
     ''' </summary>
-    Private Sub frmPBar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmHelpFiles_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
     ''' <summary>

@@ -50,12 +50,12 @@ Public Class frmShowFav
 
     End Function
 
-    Private Sub frmClocations_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmShowFav_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the flag so the favourites screen can be opened again.
         GlobalCls.IsOpenFav = False
     End Sub
 
-    Private Sub frmClocations_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmShowFav_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
 
@@ -124,7 +124,7 @@ Public Class frmShowFav
         Dim dd As Boolean = IsMdiChild
 
     End Sub
-    Private Sub frmExecutionMethod_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub frmShowFav_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' Binding selects a row by default. Clear it so the form first appears with nothing
         ' selected.
         dgvExecutionMethod.ClearSelection()
