@@ -4,7 +4,7 @@ Public Class ctrProgressImage
     ''' Last instance created; each new instance disposes it so only one indicator exists at a time.
     ''' </summary>
     Private Shared objOldInstance As ctrProgressImage = Nothing
-    Public Delegate Sub AddListBox(ByVal ctrToAdd As Control)
+    Public Delegate Sub AddControlCallback(ByVal ctrToAdd As Control)
 
     Private Declare Auto Function CreateIconFromResource Lib "user32.dll" _
         (ByVal presbits() As Byte, ByVal dwResSize As UInt32, _
@@ -55,10 +55,10 @@ Public Class ctrProgressImage
 
     Private Sub AddControlToForm(ByVal ctr As Control)
         If Me.InvokeRequired Then
-            Dim ctr1 As AddListBox = New AddListBox(AddressOf AddControlToForm)
+            Dim objAddControl As AddControlCallback = New AddControlCallback(AddressOf AddControlToForm)
             ' Controls may only be added on the thread that created this control, so calls from
             ' other threads are marshalled here and wait.
-            Me.Invoke(ctr1, New Object() {(ctr)})
+            Me.Invoke(objAddControl, New Object() {(ctr)})
         Else
             Me.Controls.Add(ctr)
         End If

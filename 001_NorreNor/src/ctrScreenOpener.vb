@@ -120,9 +120,9 @@ Public Class ctrScreenOpener
     ''' </summary>
     Public Event btnOpenFrom(ByVal sender As System.Object, ByVal e As System.EventArgs)
     ''' <summary>
-    ''' The first argument is lstBaseDataTwo and p1 is lstBaseDataThree, both untyped.
+    ''' The first argument is lstBaseDataTwo and objlstDataThree is lstBaseDataThree, both untyped.
     ''' </summary>
-    Public Event ShowDailogClosed_List_Two(ByVal objlstDataTwo As Object, p1 As Object)
+    Public Event ShowDailogClosed_List_Two(ByVal objlstDataTwo As Object, objlstDataThree As Object)
     ''' <summary>
     ''' Carries the lookup that was requested, the current MyObjData and lstBaseData.
     ''' </summary>
@@ -510,7 +510,7 @@ Public Class ctrScreenOpener
         RaiseEvent ShowDailogClosed(iLookupEnum, MyObjData, lstBaseData)
         ' lstBaseDataTwo and lstBaseDataThree are only assigned by the Appearance branch. For
         ' every other lookup this event passes whatever they already held, or Nothing.
-        RaiseEvent ShowDailogClosed_List_Two(lstBaseDataTwo, p1:=lstBaseDataThree)
+        RaiseEvent ShowDailogClosed_List_Two(lstBaseDataTwo, objlstDataThree:=lstBaseDataThree)
     End Sub
     ''' <summary>
     ''' Returns strToolTip as well as storing it. Values with no text assigned, including CJudges,

@@ -16,7 +16,7 @@ Public Class frmCaseFin
     Private _blnSucessOperation As Boolean
     Event btnOpenLookupClosed(sender As Object, e As EventArgs)
     Public finlookupForm As frmFinLookUp
-    Private xobject As CaseFinFeesData
+    Private objAgreedAmountData As CaseFinFeesData
 
 
     Private _strPartyMoneyCode, _strCaseMoneyCode As String
@@ -374,12 +374,12 @@ Public Class frmCaseFin
         ' breaks the toggle.
         If btnGetCase.Text = "إحضار" Then
             If CheckExists() = True Then
-                xobject = New CaseFinFeesData
+                objAgreedAmountData = New CaseFinFeesData
 
 
-                xobject.strOpr = "select"
+                objAgreedAmountData.strOpr = "select"
                 If bln_Is_Case_Fin = True Then
-                    xobject.strCaseMoneyCode = txtSelectedData.Text.Trim
+                    objAgreedAmountData.strCaseMoneyCode = txtSelectedData.Text.Trim
                 Else
                     ' CheckExists only tests the name text, so this line requires the lookup to
                     ' already hold at least one participant in lstCustomPaticipantData.
@@ -388,15 +388,15 @@ Public Class frmCaseFin
                         MessageShowCls.ShowInfo("Party must have a money recored")
                         Exit Sub
                     End If
-                    xobject.strPartyMoneyCode = ctrPartyName.lstCustomPaticipantData(0).strMoneyRecord
-                    xobject.strCaseMoneyCode = Nothing
-                    xobject.strPartyName = ctrPartyName.txtUserFullName.Text
+                    objAgreedAmountData.strPartyMoneyCode = ctrPartyName.lstCustomPaticipantData(0).strMoneyRecord
+                    objAgreedAmountData.strCaseMoneyCode = Nothing
+                    objAgreedAmountData.strPartyName = ctrPartyName.txtUserFullName.Text
                 End If
-                xobject.intCreatedBy = GlobalCls.lstLoginInfo.Item(0).intUserCode
-                xobject.intLastUpdatedBy = GlobalCls.lstLoginInfo.Item(0).intUserCode
-                xobject.dblAgreedAmount = 0
+                objAgreedAmountData.intCreatedBy = GlobalCls.lstLoginInfo.Item(0).intUserCode
+                objAgreedAmountData.intLastUpdatedBy = GlobalCls.lstLoginInfo.Item(0).intUserCode
+                objAgreedAmountData.dblAgreedAmount = 0
 
-                lstCaseAgreeAmount = DAL.CaseFinancialCls.Sql_AgreedAmount_Trans(xobject)
+                lstCaseAgreeAmount = DAL.CaseFinancialCls.Sql_AgreedAmount_Trans(objAgreedAmountData)
 
                 If lstCaseAgreeAmount IsNot Nothing Then
                     If lstCaseAgreeAmount.Count > 0 Then
@@ -440,11 +440,11 @@ Public Class frmCaseFin
                     CtrCaseEXP1.strCaseMoneyCode = Nothing
 
                 End If
-                ' In case mode xobject.strPartyMoneyCode is never set, so both controls receive
+                ' In case mode objAgreedAmountData.strPartyMoneyCode is never set, so both controls receive
                 ' Nothing and work from the case money code alone.
-                CtrCaseFEE1.strPartyMoneyCode = xobject.strPartyMoneyCode
+                CtrCaseFEE1.strPartyMoneyCode = objAgreedAmountData.strPartyMoneyCode
                 CtrCaseFEE1.InitiateExpens()
-                CtrCaseEXP1.strPartyMoneyCode = xobject.strPartyMoneyCode
+                CtrCaseEXP1.strPartyMoneyCode = objAgreedAmountData.strPartyMoneyCode
                 CtrCaseEXP1.InitiateExpens()
                 ' The totals of the rows fetched, as frmGenFin shows them.
                 CalculateAll()
@@ -494,7 +494,7 @@ Public Class frmCaseFin
             ' An empty financial number means nothing has been fetched, so there is nothing to
             ' save the amount against.
             If txtSelectedData.Text = "" Then Exit Sub
-            xobject = New CaseFinFeesData
+            objAgreedAmountData = New CaseFinFeesData
             If txtAgreedAmount.Text.Trim = "" Then txtAgreedAmount.Text = 0
 
             If lblAgreedCode.Text.Trim = "" Then lblAgreedCode.Text = 0
@@ -502,31 +502,31 @@ Public Class frmCaseFin
             ' The value "-1" in the hidden lblAgreedCode means no agreed-amount row exists yet, so
             ' the amount is sent as "add". Any other code sends "update" against that code.
             If lblAgreedCode.Text = "-1" Then
-                xobject.strOpr = "add"
+                objAgreedAmountData.strOpr = "add"
             Else
-                xobject.strOpr = "update"
+                objAgreedAmountData.strOpr = "update"
             End If
             If bln_Is_Case_Fin = True Then
-                xobject.strCaseMoneyCode = txtSelectedData.Text.Trim
-                xobject.strPartyMoneyCode = Nothing
+                objAgreedAmountData.strCaseMoneyCode = txtSelectedData.Text.Trim
+                objAgreedAmountData.strPartyMoneyCode = Nothing
             Else
-                xobject.strCaseMoneyCode = Nothing
-                xobject.strPartyMoneyCode = ctrPartyName.lstCustomPaticipantData(0).strMoneyRecord
+                objAgreedAmountData.strCaseMoneyCode = Nothing
+                objAgreedAmountData.strPartyMoneyCode = ctrPartyName.lstCustomPaticipantData(0).strMoneyRecord
             End If
             ' The hidden label text is assigned to the numeric code, so it must hold a number. The
             ' blank case was replaced with 0 just above.
-            xobject.intAgreedCode = lblAgreedCode.Text
-            xobject.dblAgreedAmount = Convert.ToDouble(txtAgreedAmount.Text)
-            xobject.intCreatedBy = GlobalCls.lstLoginInfo.Item(0).intUserCode
-            xobject.intLastUpdatedBy = GlobalCls.lstLoginInfo.Item(0).intUserCode
+            objAgreedAmountData.intAgreedCode = lblAgreedCode.Text
+            objAgreedAmountData.dblAgreedAmount = Convert.ToDouble(txtAgreedAmount.Text)
+            objAgreedAmountData.intCreatedBy = GlobalCls.lstLoginInfo.Item(0).intUserCode
+            objAgreedAmountData.intLastUpdatedBy = GlobalCls.lstLoginInfo.Item(0).intUserCode
             ' The creator, updater and update time are stamped on every add and update from the
             ' first entry of the login list.
-            xobject.dtmLastUpdateDate = UtilCls.dtmGetCurrentDateTime
+            objAgreedAmountData.dtmLastUpdateDate = UtilCls.dtmGetCurrentDateTime
 
-            DAL.CaseFinancialCls.Sql_AgreedAmount_Trans(xobject)
+            DAL.CaseFinancialCls.Sql_AgreedAmount_Trans(objAgreedAmountData)
             If lblAgreedCode.Text = "-1" Then
 
-                lblAgreedCode.Text = DAL.CaseFinancialCls.Sql_AgreedAmount_Trans(xobject).Item(0).intAgreedCode
+                lblAgreedCode.Text = DAL.CaseFinancialCls.Sql_AgreedAmount_Trans(objAgreedAmountData).Item(0).intAgreedCode
             End If
             CalculateAll()
         Catch ex As Exception

@@ -21,11 +21,11 @@ Public Class frmConnChanger
     End Sub
     Private Sub frmConnChanger_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim ConfigFilePath As New XmlDocument()
+            Dim ConfigFile As New XmlDocument()
             Dim Hostareservername As String = ""
             Dim LocalServerAddress As String = ""
-            ConfigFilePath.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
-            For Each element As XmlElement In ConfigFilePath.DocumentElement
+            ConfigFile.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
+            For Each element As XmlElement In ConfigFile.DocumentElement
                 If element.Name = "appSettings" Then
                     ' Positional read: the second attribute of the first appSettings child fills
                     ' the folder name and that of the second fills the server address, so

@@ -203,8 +203,8 @@ Public Class frmShowFav
             objExecutionMethodData = New FavData
             objExecutionMethodData.strOpr = "Select"
 
-            Dim objDeletedColumn As DataGridViewColumn = Nothing
-            Dim objDeletedOrder As System.ComponentModel.ListSortDirection
+            Dim objSortedColumn As DataGridViewColumn = Nothing
+            Dim objSortedOrder As System.ComponentModel.ListSortDirection
 
             If intPageNo.HasValue Then
                 ' Assigning the same value runs the setter again, which refreshes lblPageNo now
@@ -216,10 +216,10 @@ Public Class frmShowFav
             ' intPageNo is zero-based. lstFavData holds only this page's entries, up to 50.
             lstFavData = SerializableList(Of FavData).GetPaging(lstTempPaging, CInt(intPageNo.Value), 50)
 
-            objDeletedColumn = GridUtilCls.objGetSortedColumn(dgvExecutionMethod, objDeletedOrder)
+            objSortedColumn = GridUtilCls.objGetSortedColumn(dgvExecutionMethod, objSortedOrder)
             dgvExecutionMethod.AutoGenerateColumns = False
             dgvExecutionMethod.DataSource = New SortableBindingList(Of FavData)(lstFavData)
-            GridUtilCls.SortGrid(dgvExecutionMethod, objDeletedColumn, objDeletedOrder)
+            GridUtilCls.SortGrid(dgvExecutionMethod, objSortedColumn, objSortedOrder)
 
             If (Not objExecutionMethodData Is Nothing AndAlso lstFavData.IndexOf(objExecutionMethodData) > -1) Then
                 GridUtilCls.SelectForDisplay(dgvExecutionMethod, lstFavData.IndexOf(objExecutionMethodData), True)
@@ -362,15 +362,15 @@ Public Class frmShowFav
 
             CtrRowCounter1.strTotalRowNumber = lstTempPaging.Count
 
-            Dim objDeletedColumn As DataGridViewColumn = Nothing
-            Dim objDeletedOrder As System.ComponentModel.ListSortDirection
+            Dim objSortedColumn As DataGridViewColumn = Nothing
+            Dim objSortedOrder As System.ComponentModel.ListSortDirection
 
             ' Read the current sort column and direction before rebinding, so the same sort can be
             ' applied again to the new data source.
-            objDeletedColumn = GridUtilCls.objGetSortedColumn(dgvExecutionMethod, objDeletedOrder)
+            objSortedColumn = GridUtilCls.objGetSortedColumn(dgvExecutionMethod, objSortedOrder)
             dgvExecutionMethod.AutoGenerateColumns = False
             dgvExecutionMethod.DataSource = New SortableBindingList(Of FavData)(lstTempPaging)
-            GridUtilCls.SortGrid(dgvExecutionMethod, objDeletedColumn, objDeletedOrder)
+            GridUtilCls.SortGrid(dgvExecutionMethod, objSortedColumn, objSortedOrder)
             If (Not objExecutionMethodData Is Nothing AndAlso lstTempPaging.IndexOf(objExecutionMethodData) > -1) Then
                 GridUtilCls.SelectForDisplay(dgvExecutionMethod, lstTempPaging.IndexOf(objExecutionMethodData), True)
             End If
