@@ -449,7 +449,7 @@ Public Class ctrTextBox
                         Case CustomRegularExpressions.RegExTypesEnm.Money, CustomRegularExpressions.RegExTypesEnm.Float
                             ' Decimal rounding to 3 places uses round-half-to-even, e.g. "1.2345"
                             ' becomes "1.234" and ".5" becomes "0.5".
-                            Me.Text = Math.Round(CType(Me.Text, Decimal), CInt(3))
+                            Me.Text = Math.Round(CType(Me.Text, Decimal), 3)
                     End Select
                 End If
             End If

@@ -135,7 +135,7 @@ Public Class frmCaseUnlink
             objCaseData.intSerial = ctrCaseNoCreate.txtSerial.Text
             objCaseData.intYear = ctrCaseNoCreate.txtYear.Text
             ' The acting user is always taken from the first login entry.
-            objCaseData.loginLUserID = CType(lstLoginInfo.Item(0), UserData).intUserCode
+            objCaseData.loginLUserID = lstLoginInfo.Item(0).intUserCode
             Return True
         End If
 

@@ -56,7 +56,7 @@ Public Class frmPartyFiles
             Dim lstSaved As New SerializableList(Of FTP_FolderData)
             Dim lstFiles As New SerializableList(Of FTP_FileData)
             Dim intDetailsCode As Long? = 0
-            lstSaved = CType(lstFolder.lstGetChanges(False), SerializableList(Of FTP_FolderData))
+            lstSaved = lstFolder.lstGetChanges(False)
             Dim lstOnlineFTP As New SerializableList(Of FTP_FolderData)
             If lstSaved IsNot Nothing Then
                 For RowIndex As Integer = 0 To lstSaved.Count - 1
