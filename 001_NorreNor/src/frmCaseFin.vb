@@ -162,9 +162,7 @@ Public Class frmCaseFin
     End Sub
     Private Function blnRefetchExecMethod(ByVal iintExecMethodId As Integer) As Boolean
 
-        Dim blnFound As Boolean = False
-
-        Return blnFound
+        Return False
 
     End Function
     Private Function validateAllControls() As Boolean

@@ -113,8 +113,7 @@ Public Class frmClientMoneyReports
         End Try
     End Sub
     Private Function blnRefetchExecMethod(ByVal iintExecMethodId As Integer) As Boolean
-        Dim lblnReturn As Boolean = False
-        Return lblnReturn
+        Return False
     End Function
 
     ''' <summary>
@@ -185,9 +184,7 @@ Public Class frmClientMoneyReports
 
 
     Private Function blnCheckIfExecutionMethodExist() As Boolean
-        Dim blnReturn As Boolean = False
-
-        Return blnReturn
+        Return False
     End Function
     Private Sub txtExecutionMethod_evValidating(ByVal objSender As ctrTextBox)
         blnCheckIfExecutionMethodExist()

@@ -27,11 +27,7 @@ Public Class frmShowFav
 
     Private Function blnRefetchExecMethod(ByVal iintExecMethodId As Integer) As Boolean
 
-        Dim blnReturn As Boolean = False
-
-
-
-        Return blnReturn
+        Return False
 
     End Function
 
