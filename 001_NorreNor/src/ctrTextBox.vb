@@ -60,8 +60,8 @@ Public Class ctrTextBox
         End Enum
         ''' <summary>
         ''' The patterns are indexed by enum value, but only indices 0 to 4 exist, so Range (5) and
-        ''' PhoneNumber (6) must never index by their own value; their branches use fixed indices 2
-        ''' and 3 instead.
+        ''' PhoneNumber (6) must never index by their own value; their branches use the Numeric (2)
+        ''' and Money (3) patterns instead.
         ''' </summary>
         Public Shared ArrTypes() As String = {"", _
                                     "^([a-zA-Z0-9_\-])([a-zA-Z0-9_\-\.]*)@(\[((25[0-5]|2[0-4][0-9]|1[0-9][0-9]|[1-9][0-9]|[0-9])\.){3}|((([a-zA-Z0-9\-]+)\.)+))([a-zA-Z]{2,}|(25[0-5]|2[0-4][0-9]|1[0-9][0-9]|[1-9][0-9]|[0-9])\])$", _
@@ -128,7 +128,7 @@ Public Class ctrTextBox
         If _enmValidationPattern <> CustomRegularExpressions.RegExTypesEnm.Text Then
             If _enmValidationPattern = CustomRegularExpressions.RegExTypesEnm.Range Then
                 'create regular expression object and set pattern
-                _objValidationExpression = New System.Text.RegularExpressions.Regex(CustomRegularExpressions.ArrTypes(2))
+                _objValidationExpression = New System.Text.RegularExpressions.Regex(CustomRegularExpressions.ArrTypes(CustomRegularExpressions.RegExTypesEnm.Numeric))
                 'check whether control's text matches pattern or not
                 If _objValidationExpression.IsMatch(Me.Text) Then
                     'check if range has been provided
@@ -165,7 +165,7 @@ Public Class ctrTextBox
                 End If 'end of if-else for regular expression
             ElseIf _enmValidationPattern = CustomRegularExpressions.RegExTypesEnm.Money Then
                 'create regular expression object and set pattern
-                _objValidationExpression = New System.Text.RegularExpressions.Regex(CustomRegularExpressions.ArrTypes(3))
+                _objValidationExpression = New System.Text.RegularExpressions.Regex(CustomRegularExpressions.ArrTypes(CustomRegularExpressions.RegExTypesEnm.Money))
                 'check whether control's text matches pattern or not
                 If _objValidationExpression.IsMatch(Me.Text) Then
                     'check if range has been provided
@@ -205,7 +205,7 @@ Public Class ctrTextBox
                         Me.Text = ""
                     End If
                     'create regular expression object and set pattern
-                    _objValidationExpression = New System.Text.RegularExpressions.Regex(CustomRegularExpressions.ArrTypes(3))
+                    _objValidationExpression = New System.Text.RegularExpressions.Regex(CustomRegularExpressions.ArrTypes(CustomRegularExpressions.RegExTypesEnm.Money))
                 Else
 
                     'create regular expression object and set pattern
@@ -287,7 +287,7 @@ Public Class ctrTextBox
             Select Case AscW(e.KeyChar)
                 ' In a single-line box, Enter moves focus with a TAB keystroke unless blnSkipEnter
                 ' is set; Exit Sub skips the format filter for that key.
-                Case 13 'enter key
+                Case Keys.Enter 'enter key
                     If blnSkipEnter = False Then
                         SendKeys.Send("{TAB}")
                         Exit Sub

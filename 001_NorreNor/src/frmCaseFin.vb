@@ -454,7 +454,7 @@ Public Class frmCaseFin
                 ' then the record's files and folders as SaveFiles stores them (Party, 9).
                 CtrCaseFiles1.enumFilesType = Globals.FilesTypeLocations.Party
                 CtrCaseFiles1.InitiateCaseFiles(Globals.MajorFourmEnm.Money)
-                CtrCaseFiles1.Bind(DAL.CaseCls.Sql_File_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), 9), DAL.CaseCls.Sql_Folder_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), 9))
+                CtrCaseFiles1.Bind(DAL.CaseCls.Sql_File_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), Globals.FilesTypeLocations.Party), DAL.CaseCls.Sql_Folder_GetByCaseCode(CInt(CtrCaseFiles1.intMyCaseID), Globals.FilesTypeLocations.Party))
 
                 EnableDisableTabs(True)
 
@@ -611,7 +611,7 @@ Public Class frmCaseFin
 
 #Region "Save Select CasrFiles"
     Private Sub CtrCaseFiles1_btnMustSave(ByVal blnMustSave As Boolean) Handles CtrCaseFiles1.btnMustSave
-        SaveFiles(CInt(CtrCaseFiles1.intMyCaseID), 9)
+        SaveFiles(CInt(CtrCaseFiles1.intMyCaseID), Globals.FilesTypeLocations.Party)
     End Sub
     Private lstCompanyFiles As SerializableList(Of CaseFileData),
     lstCompanyFolder As SerializableList(Of FolderData)

@@ -268,7 +268,7 @@ Public Class frmShowFav
                         ContractForm = New frmContracts()
 
                         ContractForm.intContractCode = CLng(lstFavData(dgvExecutionMethod.SelectedRows(0).Index).intRelatedCode)
-                        ContractForm.objEnumSelectedOperation = CType(2, Globals.LookUpOperationEnm)
+                        ContractForm.objEnumSelectedOperation = Globals.LookUpOperationEnm.Update
                         Me.Enabled = True
                         ContractForm.ShowDialog()
                         Exit Sub
