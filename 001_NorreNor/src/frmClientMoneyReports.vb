@@ -113,8 +113,7 @@ Public Class frmClientMoneyReports
         End Try
     End Sub
     Private Function blnRefetchExecMethod(ByVal iintExecMethodId As Integer) As Boolean
-        Dim lblnReturn As Boolean = False
-        Return lblnReturn
+        Return False
     End Function
 
     ''' <summary>
@@ -132,11 +131,11 @@ Public Class frmClientMoneyReports
         Me.Refresh()
     End Sub
 
-    Private Sub frmClocations_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmClientMoneyReports_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the global flag so the screen is no longer counted as open.
         GlobalCls.IsOpenClientReport = False
     End Sub
-    Private Sub frmClocations_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmClientMoneyReports_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             blnSucessOperation = False
             EnableDisableFormObjects(True)
@@ -185,9 +184,7 @@ Public Class frmClientMoneyReports
 
 
     Private Function blnCheckIfExecutionMethodExist() As Boolean
-        Dim blnReturn As Boolean = False
-
-        Return blnReturn
+        Return False
     End Function
     Private Sub txtExecutionMethod_evValidating(ByVal objSender As ctrTextBox)
         blnCheckIfExecutionMethodExist()

@@ -27,11 +27,7 @@ Public Class frmShowFav
 
     Private Function blnRefetchExecMethod(ByVal iintExecMethodId As Integer) As Boolean
 
-        Dim blnReturn As Boolean = False
-
-
-
-        Return blnReturn
+        Return False
 
     End Function
 
@@ -50,12 +46,12 @@ Public Class frmShowFav
 
     End Function
 
-    Private Sub frmClocations_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmShowFav_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the flag so the favourites screen can be opened again.
         GlobalCls.IsOpenFav = False
     End Sub
 
-    Private Sub frmClocations_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmShowFav_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
 
@@ -124,7 +120,7 @@ Public Class frmShowFav
         Dim dd As Boolean = IsMdiChild
 
     End Sub
-    Private Sub frmExecutionMethod_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub frmShowFav_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' Binding selects a row by default. Clear it so the form first appears with nothing
         ' selected.
         dgvExecutionMethod.ClearSelection()
@@ -203,8 +199,8 @@ Public Class frmShowFav
             objExecutionMethodData = New FavData
             objExecutionMethodData.strOpr = "Select"
 
-            Dim objDeletedColumn As DataGridViewColumn = Nothing
-            Dim objDeletedOrder As System.ComponentModel.ListSortDirection
+            Dim objSortedColumn As DataGridViewColumn = Nothing
+            Dim objSortedOrder As System.ComponentModel.ListSortDirection
 
             If intPageNo.HasValue Then
                 ' Assigning the same value runs the setter again, which refreshes lblPageNo now
@@ -216,10 +212,10 @@ Public Class frmShowFav
             ' intPageNo is zero-based. lstFavData holds only this page's entries, up to 50.
             lstFavData = SerializableList(Of FavData).GetPaging(lstTempPaging, CInt(intPageNo.Value), 50)
 
-            objDeletedColumn = GridUtilCls.objGetSortedColumn(dgvExecutionMethod, objDeletedOrder)
+            objSortedColumn = GridUtilCls.objGetSortedColumn(dgvExecutionMethod, objSortedOrder)
             dgvExecutionMethod.AutoGenerateColumns = False
             dgvExecutionMethod.DataSource = New SortableBindingList(Of FavData)(lstFavData)
-            GridUtilCls.SortGrid(dgvExecutionMethod, objDeletedColumn, objDeletedOrder)
+            GridUtilCls.SortGrid(dgvExecutionMethod, objSortedColumn, objSortedOrder)
 
             If (Not objExecutionMethodData Is Nothing AndAlso lstFavData.IndexOf(objExecutionMethodData) > -1) Then
                 GridUtilCls.SelectForDisplay(dgvExecutionMethod, lstFavData.IndexOf(objExecutionMethodData), True)
@@ -272,7 +268,7 @@ Public Class frmShowFav
                         ContractForm = New frmContracts()
 
                         ContractForm.intContractCode = CLng(lstFavData(dgvExecutionMethod.SelectedRows(0).Index).intRelatedCode)
-                        ContractForm.objEnumSelectedOperation = CType(2, Globals.LookUpOperationEnm)
+                        ContractForm.objEnumSelectedOperation = Globals.LookUpOperationEnm.Update
                         Me.Enabled = True
                         ContractForm.ShowDialog()
                         Exit Sub
@@ -362,15 +358,15 @@ Public Class frmShowFav
 
             CtrRowCounter1.strTotalRowNumber = lstTempPaging.Count
 
-            Dim objDeletedColumn As DataGridViewColumn = Nothing
-            Dim objDeletedOrder As System.ComponentModel.ListSortDirection
+            Dim objSortedColumn As DataGridViewColumn = Nothing
+            Dim objSortedOrder As System.ComponentModel.ListSortDirection
 
             ' Read the current sort column and direction before rebinding, so the same sort can be
             ' applied again to the new data source.
-            objDeletedColumn = GridUtilCls.objGetSortedColumn(dgvExecutionMethod, objDeletedOrder)
+            objSortedColumn = GridUtilCls.objGetSortedColumn(dgvExecutionMethod, objSortedOrder)
             dgvExecutionMethod.AutoGenerateColumns = False
             dgvExecutionMethod.DataSource = New SortableBindingList(Of FavData)(lstTempPaging)
-            GridUtilCls.SortGrid(dgvExecutionMethod, objDeletedColumn, objDeletedOrder)
+            GridUtilCls.SortGrid(dgvExecutionMethod, objSortedColumn, objSortedOrder)
             If (Not objExecutionMethodData Is Nothing AndAlso lstTempPaging.IndexOf(objExecutionMethodData) > -1) Then
                 GridUtilCls.SelectForDisplay(dgvExecutionMethod, lstTempPaging.IndexOf(objExecutionMethodData), True)
             End If
