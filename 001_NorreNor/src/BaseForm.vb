@@ -164,12 +164,12 @@ Public Class BaseForm
         Me.Close()
     End Sub
 
-    Private Sub BaseFormNew_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub BaseForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Set in Load only when no page size was assigned before the form was shown.
         If Me.intDEFPageSize = 0 Then Me.intDEFPageSize = 5
     End Sub
 
-    Private Sub BaseFormNew_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub BaseForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' A parented form is pinned to the top-left corner and skips the screen-name sizing.
         If Me.Parent IsNot Nothing Then
             Me.Location = New Point(0, 0)

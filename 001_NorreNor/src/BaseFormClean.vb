@@ -68,11 +68,11 @@ Public Class BaseFormClean
 
     End Function
 
-    Private Sub BaseForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub BaseFormClean_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
     End Sub
 
-    Private Sub BaseForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub BaseFormClean_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
 
     End Sub
 

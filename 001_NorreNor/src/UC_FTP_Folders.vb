@@ -1080,7 +1080,7 @@ Public Class UC_FTP_Folders
         End If
 
     End Sub
-    Private Sub ctrCaseFiles_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub UC_FTP_Folders_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -352,11 +352,11 @@ Public Class CtrCaseLookup
     ''' <summary>
     ''' Focus here resolves to the overload declared in this class, not Control.Focus.
     ''' </summary>
-    Private Sub ctrUsersLookup_GotFocus(sender As Object, e As EventArgs) Handles Me.GotFocus
+    Private Sub CtrCaseLookup_GotFocus(sender As Object, e As EventArgs) Handles Me.GotFocus
         Focus()
     End Sub
 
-    Private Sub ctrUsersLookup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub CtrCaseLookup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Me.DesignMode Then Exit Sub
     End Sub
 

@@ -671,10 +671,10 @@ Public Class ctrComboBox_autoComplete
         ' Forwards the inner combo as the sender, not this control.
         RaiseEvent cboLookUpIndexChanged(sender, e)
     End Sub
-    Private Sub ctrComboBox_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub ctrComboBox_autoComplete_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
 
     End Sub
-    Private Sub ctrComboBox_EnabledChanged(sender As Object, e As EventArgs) Handles Me.EnabledChanged
+    Private Sub ctrComboBox_autoComplete_EnabledChanged(sender As Object, e As EventArgs) Handles Me.EnabledChanged
         If CType(sender, ctrComboBox_autoComplete).Enabled = True Then
             If Me.Required Then
                 Me.cboLookupData.FillColor = Color.LightYellow
@@ -1056,7 +1056,7 @@ Public Class ctrComboBox_autoComplete
         End Select
     End Sub
 
-    Private Sub ctrComboBox_RightToLeftChanged(sender As Object, e As EventArgs) Handles Me.RightToLeftChanged
+    Private Sub ctrComboBox_autoComplete_RightToLeftChanged(sender As Object, e As EventArgs) Handles Me.RightToLeftChanged
 
     End Sub
 

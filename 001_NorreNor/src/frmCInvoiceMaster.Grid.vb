@@ -55,7 +55,7 @@ Partial Public Class frmCInvoiceMaster
 
 #Region "Form Method"
 
-    Private Sub frmExecutionMethod_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmCInvoiceMaster_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Start with no row selected on page 0 of 1, so the label reads "1 / 1".
         Me.dgvExecutionMethod.ClearSelection()
         intPageNo = 0

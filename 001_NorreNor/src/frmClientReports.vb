@@ -113,7 +113,7 @@ Public Class frmClientReports
         Me.Refresh()
     End Sub
 
-    Private Sub frmClocations_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmClientReports_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         GlobalCls.IsOpenClientReport = False
     End Sub
 
@@ -121,7 +121,7 @@ Public Class frmClientReports
     ''' Each row counter is tied to its grid here. Printing stays disabled until a search finds
     ''' cases.
     ''' </summary>
-    Private Sub frmClocations_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmClientReports_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             blnSucessOperation = False
             EnableDisableFormObjects(True)

@@ -154,13 +154,13 @@ Partial Public Class frmGenFin
 
 #Region "Form Events"
 
-    Private Sub frmClocations_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmGenFin_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Cleared on close. If it were left set, the global flag would keep reporting this form as
         ' open.
         GlobalCls.IsOpenGenMoney = False
     End Sub
 
-    Private Sub frmClocations_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGenFin_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             Me.blnSucessOperation = False
@@ -239,7 +239,7 @@ Partial Public Class frmGenFin
 
     End Sub
 
-    Private Sub frmExecutionMethod_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmGenFin_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
     End Sub
 

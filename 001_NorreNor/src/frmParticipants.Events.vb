@@ -26,7 +26,7 @@ Partial Public Class frmParticipants
         End If
     End Sub
 
-    Private Sub frmExecutionMethod_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+    Private Sub frmParticipants_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
         dgvExecutionMethod.ClearSelection()
         If intPageCount Is Nothing Then
             intPageNo = 0

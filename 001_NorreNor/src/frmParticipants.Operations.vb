@@ -490,12 +490,12 @@ Partial Public Class frmParticipants
     Private Sub SearchMode(Optional ByVal blnSearch As Boolean = False)
     End Sub
 
-    Private Sub frmClocations_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmParticipants_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' The shared open flag is cleared on every close, whatever the reason.
         GlobalCls.IsOpenParticipant = False
     End Sub
 
-    Private Sub frmClocations_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmParticipants_Load(sender As Object, e As EventArgs) Handles Me.Load
         blnSucessOperation = False
         EnableDisableFormObjects(True)
         EnableDisableUpdateDelete(False)

@@ -272,7 +272,7 @@ Partial Public Class frmPayments
 
 #Region "Form Events"
 
-    Private Sub CInvoiceMaster_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmPayments_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         ' Payments, ReturnPurchase and PurchaseInv clear IsOpenPayments (as their openers set it).
         ' Receivables, SalesInvoice and InvoiceNote clear IsOpenReceives.
         If intInvoiceType.Value = VoucherTypes.payments Then
@@ -288,7 +288,7 @@ Partial Public Class frmPayments
         End If
     End Sub
 
-    Private Sub CInvoiceMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPayments_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             CtrEditDeleteAdd1.btnSelect.Text = " Post"
             CtrOpenReport1.Enabled = False
@@ -523,7 +523,7 @@ Partial Public Class frmPayments
     End Sub
 
 
-    Private Sub frmExecutionMethod_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmPayments_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         dgvExecutionMethod.ClearSelection()
         ' The page number is set before the page count here, so the label built by the setter uses
         ' the count that was held before this line.

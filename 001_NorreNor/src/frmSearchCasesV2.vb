@@ -115,7 +115,7 @@ Partial Public Class frmSearchCasesV2
 
     End Sub
 
-    Private Sub frmSearchCases_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+    Private Sub frmSearchCasesV2_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
     End Sub
 
     Private Sub cboCaseType_cboLookUpIndexChanged(sender As Object, e As EventArgs) Handles cboCaseType.cboLookUpIndexChanged

@@ -101,7 +101,7 @@ Partial Public Class frmSearchCases_Popup
 
     End Sub
 
-    Private Sub frmSearchCases_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+    Private Sub frmSearchCases_Popup_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
     End Sub
 
     Private Sub cboCaseType_cboLookUpIndexChanged(sender As Object, e As EventArgs) Handles cboCaseType.cboLookUpIndexChanged
