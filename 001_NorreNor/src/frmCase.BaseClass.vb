@@ -1,4 +1,0 @@
-Partial Public Class frmCase
-    Inherits BaseForm
-
-End Class
