@@ -423,7 +423,7 @@ Public Class CaseSettingsScreenTests
         Dim all = TestDb.Find(Of ListBox)(subjects, "lsbAllClasses")
         all.SelectedIndex = all.Items.Cast(Of CaseClassData)().ToList().FindIndex(Function(c) c.strCaseClassName = subject)
         ClickOn(subjects, "btnAssignJudge")
-        Assert.Equal({subject}, subjects.lstAssginedjudgesData.Select(Function(c) c.strCaseClassName))
+        Assert.Equal({subject}, subjects.lstAssginedClassData.Select(Function(c) c.strCaseClassName))
         Assert.Equal({other}, all.Items.Cast(Of CaseClassData)().Select(Function(c) c.strCaseClassName))
     End Sub
 End Class

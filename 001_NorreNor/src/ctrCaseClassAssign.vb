@@ -5,9 +5,9 @@ Public Class ctrCaseClassAssign
     Dim lstBindedCaseClassData As SerializableList(Of CaseClassData)
     Dim lstSendedCaseClassData As SerializableList(Of CaseClassData)
 
-    Public lstAssginedjudgesData As SerializableList(Of CaseClassData)
-    Public lstOrginalAssginedjudgesData As SerializableList(Of CaseClassData)
-    Public lstOfflineAssginedjudgesData As SerializableList(Of CaseClassData)
+    Public lstAssginedClassData As SerializableList(Of CaseClassData)
+    Public lstOrginalAssginedClassData As SerializableList(Of CaseClassData)
+    Public lstOfflineAssginedClassData As SerializableList(Of CaseClassData)
 
     Private blnDateTimeChecked As Boolean
 
@@ -43,24 +43,24 @@ Public Class ctrCaseClassAssign
     ''' </summary>
     Public Sub BindingData(ByVal iobjDataList As Object)
 
-        lstAssginedjudgesData = iobjDataList
-        lstAssginedjudgesData.TrackChanges()
-        If lstAssginedjudgesData IsNot Nothing Then
+        lstAssginedClassData = iobjDataList
+        lstAssginedClassData.TrackChanges()
+        If lstAssginedClassData IsNot Nothing Then
             ' Snapshot of the assigned list as loaded, kept apart from later edits by a deep
             ' clone.
-            lstOrginalAssginedjudgesData = CType(iobjDataList, SerializableList(Of CaseClassData)).objDeepClone
+            lstOrginalAssginedClassData = CType(iobjDataList, SerializableList(Of CaseClassData)).objDeepClone
             For i As Integer = 0 To lstBindedCaseClassData.Count - 1
                 ' Only a single matching assigned record removes the subject; zero or duplicate
                 ' matches leave it listed.
-                If lstAssginedjudgesData.lstDefaultView("[intCaseClassCode = (" & lstBindedCaseClassData(i).intCaseClassCode.ToString & ") Asc]").Count = 1 Then
+                If lstAssginedClassData.lstDefaultView("[intCaseClassCode = (" & lstBindedCaseClassData(i).intCaseClassCode.ToString & ") Asc]").Count = 1 Then
                     lstTempPaging.Remove(lstBindedCaseClassData(i))
                 End If
             Next
-            For i As Integer = 0 To lstAssginedjudgesData.Count - 1
+            For i As Integer = 0 To lstAssginedClassData.Count - 1
                 ' The main subject is marked by a suffix on its display name, and restoring
                 ' strOrginalCaseClassName takes the suffix off.
-                If lstAssginedjudgesData(i).intMainClass = 1 Then
-                    lstAssginedjudgesData(i).strCaseClassName = lstAssginedjudgesData(i).strOrginalCaseClassName & " - اساسي "
+                If lstAssginedClassData(i).intMainClass = 1 Then
+                    lstAssginedClassData(i).strCaseClassName = lstAssginedClassData(i).strOrginalCaseClassName & " - اساسي "
                 End If
             Next
 
@@ -108,12 +108,12 @@ Public Class ctrCaseClassAssign
 
     Private Sub FillAssignedClasses()
         Try
-            If (Not IsNothing(lstAssginedjudgesData)) Then
-                If (lstAssginedjudgesData.Count > 0) Then
+            If (Not IsNothing(lstAssginedClassData)) Then
+                If (lstAssginedClassData.Count > 0) Then
                     ' Clearing first makes the list box read the items again even when the same
                     ' list object is bound.
                     lsbAssignedClasses.DataSource = Nothing
-                    lsbAssignedClasses.DataSource = lstAssginedjudgesData
+                    lsbAssignedClasses.DataSource = lstAssginedClassData
                     lsbAssignedClasses.DisplayMember = "strCaseClassName"
                     lsbAssignedClasses.ValueMember = "intCaseClassCode"
                     ' No row stays selected after a refresh, so every remove or main-flag action
@@ -123,12 +123,12 @@ Public Class ctrCaseClassAssign
                     Me.btnRemoveAssignedJudge.Enabled = True
                     ' A separate deep copy of the assigned list, retaken on each refresh, or
                     ' Nothing when the list is empty.
-                    lstOfflineAssginedjudgesData = lstAssginedjudgesData.objDeepClone
-                    CtrRowCounter1.strTotalRowNumber = lstAssginedjudgesData.Count.ToString
+                    lstOfflineAssginedClassData = lstAssginedClassData.objDeepClone
+                    CtrRowCounter1.strTotalRowNumber = lstAssginedClassData.Count.ToString
                 Else
                     Me.btnRemoveAssignedJudge.Enabled = False
                     lsbAssignedClasses.DataSource = Nothing
-                    lstOfflineAssginedjudgesData = Nothing
+                    lstOfflineAssginedClassData = Nothing
                     CtrRowCounter1.strTotalRowNumber = "0"
                 End If
             Else
@@ -165,10 +165,10 @@ Public Class ctrCaseClassAssign
     End Function
 
     Private Function checkMainClass(ByRef indexofMainClass As Integer) As Boolean
-        If (Not IsNothing(lstAssginedjudgesData)) Then
-            For i As Integer = 0 To lstAssginedjudgesData.Count - 1
+        If (Not IsNothing(lstAssginedClassData)) Then
+            For i As Integer = 0 To lstAssginedClassData.Count - 1
                 ' intMainClass must hold a value here, because .Value on an empty Long? throws.
-                If lstAssginedjudgesData(i).intMainClass.Value = 1 Then
+                If lstAssginedClassData(i).intMainClass.Value = 1 Then
                     indexofMainClass = i
                     Return True
                 End If
@@ -191,12 +191,12 @@ Public Class ctrCaseClassAssign
                         ojbC = CType(lsbAllClasses.SelectedItem, CaseClassData)
                         ' A newly assigned subject never starts as the main one.
                         ojbC.intMainClass = 0
-                        lstAssginedjudgesData.Add(ojbC)
+                        lstAssginedClassData.Add(ojbC)
                         lstCaseClassData.Remove(CType(lsbAllClasses.SelectedItem, CaseClassData))
                         lstTempPaging.Remove(ojbC)
                         ' The snapshot is retaken after each add, so the add becomes part of the
                         ' baseline.
-                        lstOrginalAssginedjudgesData = lstAssginedjudgesData.objDeepClone
+                        lstOrginalAssginedClassData = lstAssginedClassData.objDeepClone
                         FillClasses()
                         FillAssignedClasses()
 
@@ -228,7 +228,7 @@ Public Class ctrCaseClassAssign
                 FillClasses()
                 ' Must run while the selection still points at the removed row: FillClasses rebinds
                 ' only the available list, but FillAssignedClasses below clears this selection.
-                Me.lstAssginedjudgesData.RemoveAt(lsbAssignedClasses.SelectedIndex)
+                Me.lstAssginedClassData.RemoveAt(lsbAssignedClasses.SelectedIndex)
                 FillAssignedClasses()
 
 
@@ -243,9 +243,9 @@ Public Class ctrCaseClassAssign
         If lsbAssignedClasses.SelectedIndex <> -1 Then
             Me.CtrChkBox1.chkActive.Enabled = True
             If lsbAssignedClasses.Items.Count > 0 Then
-                ' The list box is bound straight to lstAssginedjudgesData, so its index also
+                ' The list box is bound straight to lstAssginedClassData, so its index also
                 ' indexes that list.
-                If lstAssginedjudgesData(lsbAssignedClasses.SelectedIndex).intMainClass.Value = 1 Then
+                If lstAssginedClassData(lsbAssignedClasses.SelectedIndex).intMainClass.Value = 1 Then
                     CtrChkBox1.chkActive.Checked = True
                 Else
                     CtrChkBox1.chkActive.Checked = False
@@ -326,7 +326,7 @@ Public Class ctrCaseClassAssign
             ' subjects that are already assigned.
             Bind(objlstData)
 
-            BindingData(Me.lstAssginedjudgesData)
+            BindingData(Me.lstAssginedClassData)
         End If
 
     End Sub
@@ -337,8 +337,8 @@ Public Class ctrCaseClassAssign
             If checkMainClass(MainClassIndex) = False Then  'no chief founded
                 If lsbAssignedClasses.SelectedIndex > -1 Then
 
-                    lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).intMainClass = 1
-                    lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName = lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName & " -  اساسي"
+                    lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).intMainClass = 1
+                    lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName = lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName & " -  اساسي"
                     MainClassIndex = lsbAssignedClasses.SelectedIndex
                 End If
 
@@ -347,7 +347,7 @@ Public Class ctrCaseClassAssign
 
                 If MainClassIndex.Value <> -1 Then
                     If MainClassIndex.Value <> lsbAssignedClasses.SelectedIndex Then
-                        MessageShowCls.ShowInfo(lstAssginedjudgesData.Item(CInt(MainClassIndex.Value)).strCaseClassName & " " & Dalvatra.ChiefExists)
+                        MessageShowCls.ShowInfo(lstAssginedClassData.Item(CInt(MainClassIndex.Value)).strCaseClassName & " " & Dalvatra.ChiefExists)
                         CtrChkBox1.chkActive.Checked = False
                     End If
                 End If
@@ -355,8 +355,8 @@ Public Class ctrCaseClassAssign
 
         Else
             If lsbAssignedClasses.SelectedIndex > -1 Then
-                lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).intMainClass = 0
-                lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName = lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strOrginalCaseClassName
+                lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).intMainClass = 0
+                lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName = lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).strOrginalCaseClassName
 
             End If
         End If
@@ -479,8 +479,8 @@ Public Class ctrCaseClassAssign
             ' and otherwise unchecks it with a message if it differs from MainClassIndex.
             If checkMainClass(MainClassIndex) = False Then  'no chief founded
                 If lsbAssignedClasses.SelectedIndex > -1 Then
-                    lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).intMainClass = 1
-                    lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName = lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName & " -  اساسي"
+                    lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).intMainClass = 1
+                    lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName = lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName & " -  اساسي"
                     MainClassIndex = lsbAssignedClasses.SelectedIndex
                 End If
 
@@ -489,7 +489,7 @@ Public Class ctrCaseClassAssign
 
                 If MainClassIndex.Value <> -1 Then
                     If MainClassIndex.Value <> lsbAssignedClasses.SelectedIndex Then
-                        MessageShowCls.ShowInfo(lstAssginedjudgesData.Item(CInt(MainClassIndex.Value)).strCaseClassName & " " & Dalvatra.ChiefExists)
+                        MessageShowCls.ShowInfo(lstAssginedClassData.Item(CInt(MainClassIndex.Value)).strCaseClassName & " " & Dalvatra.ChiefExists)
                         CtrChkBox1.chkActive.Checked = False
                     End If
                 End If
@@ -498,8 +498,8 @@ Public Class ctrCaseClassAssign
         Else
             ' Unchecking clears the flag and restores the name without the suffix.
             If lsbAssignedClasses.SelectedIndex > -1 Then
-                lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).intMainClass = 0
-                lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName = lstAssginedjudgesData.Item(lsbAssignedClasses.SelectedIndex).strOrginalCaseClassName
+                lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).intMainClass = 0
+                lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).strCaseClassName = lstAssginedClassData.Item(lsbAssignedClasses.SelectedIndex).strOrginalCaseClassName
 
             End If
         End If

@@ -92,7 +92,7 @@ Partial Public Class frmCase
         ' The report receives the lists the controls hold at the moment it opens, and no warning
         ' list is passed.
         CtrOpenReport1.lstBaseData = lstCaseData
-        CtrOpenReport1.lstClassData = CtrCaseClassAssign1.lstAssginedjudgesData
+        CtrOpenReport1.lstClassData = CtrCaseClassAssign1.lstAssginedClassData
         CtrOpenReport1.lstNoteData = CtrNotes1.lstNoteData
         CtrOpenReport1.lstWarningData = Nothing
         CtrOpenReport1.lstPartyData = CtrCaseParties1.lstPartyData

@@ -231,7 +231,7 @@ Partial Public Class frmCase
 
                     ' All child lists are taken from their controls in one call, so every part of
                     ' the case is saved together.
-                    Dim blnSaved As Boolean = DAL.CaseService.SaveCase(objCaseData, lstCaseData, CtrRelatedCases1.lstRelatedCaseData, CtrCaseClassAssign1.lstAssginedjudgesData, CtrCaseParties1.lstPartyData, CtrNotes1.lstNoteData, CtrPanelAssign2.lstJudgeAssignedData, UC_FTP_Folders1.lstFTP_FolderData_To_Save, CtrCaseResults1.lstCaseResultData, CtrCustomField1.lstCase_CustomField_Data)
+                    Dim blnSaved As Boolean = DAL.CaseService.SaveCase(objCaseData, lstCaseData, CtrRelatedCases1.lstRelatedCaseData, CtrCaseClassAssign1.lstAssginedClassData, CtrCaseParties1.lstPartyData, CtrNotes1.lstNoteData, CtrPanelAssign2.lstJudgeAssignedData, UC_FTP_Folders1.lstFTP_FolderData_To_Save, CtrCaseResults1.lstCaseResultData, CtrCustomField1.lstCase_CustomField_Data)
                     IsSaveinProgress = False
                     If blnSaved Then
                         ' When the save leaves no case list, only a success message is shown, the
