@@ -1,4 +1,4 @@
-' Members frmContracts' code and openers use and no file held, in their plainest working form.
+' frmContracts' contract and operation, set by its openers, and its save on Enter.
 Partial Public Class frmContracts
 
     ''' <summary>The contract the opener asks the screen to show.</summary>

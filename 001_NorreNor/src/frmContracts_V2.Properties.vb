@@ -1,5 +1,5 @@
-' Members frmContracts_V2's code calls and no file held: the template and party-side names the
-' document merge sets, and the contract list it reads the case number from.
+' frmContracts_V2's template and party-side names, which the document merge sets, and the contract
+' list it reads the case number from.
 Partial Public Class frmContracts_V2
 
     Public Property strTempleFileName() As String

@@ -1,4 +1,4 @@
-' Members frmExpense's openers set and no file held, in their plainest working form.
+' frmExpense's voucher type and number, set by its openers.
 Partial Public Class frmExpense
 
     ''' <summary>The voucher type the opener sets.</summary>

@@ -1,4 +1,4 @@
-' frmParticipants' handlers of its buttons, grid, pager and boxes, which no file held.
+' frmParticipants' handlers of its buttons, grid, pager and boxes.
 ' tblTel.Paint stays unjoined: there is nothing to paint.
 Imports Common
 Imports Common.Globals

@@ -1,4 +1,4 @@
-' Members frmParticipants' code calls and no file held, in their plainest working form.
+' frmParticipants' grid paging, the steps after an add, update or delete, and its search and select buttons.
 Partial Public Class frmParticipants
 
     Private Property intPageNo As Nullable(Of Long)

@@ -1,4 +1,4 @@
-' Members frmPayments' code calls and no file held, in their plainest working form.
+' frmPayments' lists and state, and how it fills, clears and enables its fields and works out the balance.
 Partial Public Class frmPayments
 
     ''' <summary>The voucher's payments shown in the grid.</summary>

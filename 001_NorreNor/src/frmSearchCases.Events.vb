@@ -1,5 +1,5 @@
-' The case search's handlers (the first commit left the form without methods): the dashboard presets on
-' opening, the search of each tab, the pager, the chosen case opened in frmCase or handed back to a lookup.
+' The case search's handlers: the dashboard presets on opening, the search of each tab, the pager, the
+' chosen case opened in frmCase or handed back to a lookup.
 Imports Syncfusion.WinForms.DataGridConverter
 
 Partial Public Class frmSearchCases

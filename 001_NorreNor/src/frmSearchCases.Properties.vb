@@ -1,4 +1,4 @@
-' Members frmSearchCases' openers set and no file held, in their plainest working form.
+' frmSearchCases' dashboard preset, year and party, set by its openers.
 Partial Public Class frmSearchCases
 
     Public Property enumSearchFromDash As Common.Globals.SearchFromDashBoard

@@ -1,4 +1,4 @@
-' Members frmSearchCasesV2's pager calls and no file held, in their plainest working form.
+' frmSearchCasesV2's page number and count, and the clearing its pager calls.
 Partial Public Class frmSearchCasesV2
 
     Private Property intPageNo As Nullable(Of Long)

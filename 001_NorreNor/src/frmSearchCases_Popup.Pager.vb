@@ -1,4 +1,4 @@
-' Members frmSearchCases_Popup's pager calls and no file held, in their plainest working form.
+' frmSearchCases_Popup's page number and count, and the clearing its pager calls.
 Partial Public Class frmSearchCases_Popup
 
     Private Property intPageNo As Nullable(Of Long)

@@ -1,5 +1,5 @@
-' The case pop-up's handlers (the first commit left the form without methods), as its twin frmSearchCases has
-' them: the search of each tab, the pager, the chosen case handed back to the caller (ctrScreenOpener).
+' The case pop-up's handlers, as its twin frmSearchCases has them: the search of each tab, the pager, the
+' chosen case handed back to the caller (ctrScreenOpener).
 Imports Syncfusion.WinForms.DataGridConverter
 
 Partial Public Class frmSearchCases_PopupV2

@@ -1,4 +1,4 @@
-' Members frmVoucherMaster's code calls and no file held, in their plainest working form.
+' frmVoucherMaster's required-field colours and which of its buttons a voucher's state offers.
 Partial Public Class frmVoucherMaster
 
     ''' <summary>Marks the field a voucher needs, its party, while adding or editing.</summary>
