@@ -1,5 +1,5 @@
 ''' <summary>
-''' Empty form; its designer adds only the component container.
+''' An alert's e-mail screen; its handlers are in frmSendEmail.Events.vb.
 ''' </summary>
 Public Class frmSendEmail
     Inherits BaseForm
