@@ -11,7 +11,7 @@ Partial Public Class frmGenFin
     ''' Holds the select request built on fetch. Its party money code is passed to all four tab
     ''' controls.
     ''' </summary>
-    Private xobject As CaseFinFeesData
+    Private objAgreedAmountData As CaseFinFeesData
 
 
     ''' <summary>
@@ -339,21 +339,21 @@ Partial Public Class frmGenFin
             ' If the check fails, the method exits before the caption changes, so the button stays
             ' in fetch mode.
             If CheckExists() = True Then
-                xobject = New CaseFinFeesData
-                xobject.strOpr = "select"
+                objAgreedAmountData = New CaseFinFeesData
+                objAgreedAmountData.strOpr = "select"
 
                 If bln_Is_Case_Fin Then
 
-                    xobject.strCaseMoneyCode = txtSelectedData.Text.Trim
+                    objAgreedAmountData.strCaseMoneyCode = txtSelectedData.Text.Trim
 
                 Else
 
 
                     ' In party mode every tab control receives party money code "0" and no case
                     ' money code.
-                    xobject.strPartyMoneyCode = "0"
-                    xobject.strCaseMoneyCode = Nothing
-                    xobject.strPartyName = ctrPartyName.txtUserFullName.Text
+                    objAgreedAmountData.strPartyMoneyCode = "0"
+                    objAgreedAmountData.strCaseMoneyCode = Nothing
+                    objAgreedAmountData.strPartyName = ctrPartyName.txtUserFullName.Text
 
                 End If
 
@@ -423,13 +423,13 @@ Partial Public Class frmGenFin
                 End If
                 ' Each control's codes must be assigned before its InitiateExpens call, since
                 ' initiating happens after all assignments.
-                CtrCaseFEE1.strPartyMoneyCode = xobject.strPartyMoneyCode
+                CtrCaseFEE1.strPartyMoneyCode = objAgreedAmountData.strPartyMoneyCode
                 CtrCaseFEE1.InitiateExpens()
-                CtrCaseEXP1.strPartyMoneyCode = xobject.strPartyMoneyCode
+                CtrCaseEXP1.strPartyMoneyCode = objAgreedAmountData.strPartyMoneyCode
                 CtrCaseEXP1.InitiateExpens()
-                CtrCaseCollect1.strPartyMoneyCode = xobject.strPartyMoneyCode
+                CtrCaseCollect1.strPartyMoneyCode = objAgreedAmountData.strPartyMoneyCode
                 CtrCaseCollect1.InitiateExpens()
-                CtrCaseCashRec1.strPartyMoneyCode = xobject.strPartyMoneyCode
+                CtrCaseCashRec1.strPartyMoneyCode = objAgreedAmountData.strPartyMoneyCode
                 CtrCaseCashRec1.InitiateExpens()
                 ' The files control is given its type (which InitiateCaseFiles hands its folders) and
                 ' ID before Bind receives the current file and folder lists.
