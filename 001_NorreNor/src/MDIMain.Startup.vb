@@ -144,7 +144,6 @@ Partial Public Class MDIMain
             Me.Enabled = True
 
 
-            GlobalCls.lstLoginInfo = UsersCls.Sql_Users_Login(New UserData With {.strUserLogin = "admin", .strUserPassword = "123"})
             GlobalCls.lstSecurityInfo = UserSecurityCls.Sql_UsersSecurity_Get_ByGroup(GlobalCls.lstLoginInfo(0).intGroupCode)
             GlobalCls.EnumLoginType = CType(GlobalCls.lstLoginInfo(0).intRoleCode, Globals.LoginType)
 
