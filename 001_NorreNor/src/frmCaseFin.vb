@@ -489,9 +489,9 @@ Public Class frmCaseFin
     Private Sub txtAgreedAmount_Leave(sender As Object, e As EventArgs) Handles txtAgreedAmount.Leave
         Try
 
-            ' An empty financial number means nothing has been fetched, so there is nothing to
-            ' save the amount against.
-            If txtSelectedData.Text = "" Then Exit Sub
+            ' With no financial number (case mode) or party name (party mode) nothing has been
+            ' fetched, so there is nothing to save the amount against.
+            If Not CheckExists() Then Exit Sub
             objAgreedAmountData = New CaseFinFeesData
             If txtAgreedAmount.Text.Trim = "" Then txtAgreedAmount.Text = 0
 
@@ -521,10 +521,10 @@ Public Class frmCaseFin
             ' first entry of the login list.
             objAgreedAmountData.dtmLastUpdateDate = UtilCls.dtmGetCurrentDateTime
 
-            DAL.CaseFinancialCls.Sql_AgreedAmount_Trans(objAgreedAmountData)
+            Dim lstSavedAgreedAmount = DAL.CaseFinancialCls.Sql_AgreedAmount_Trans(objAgreedAmountData)
             If lblAgreedCode.Text = "-1" Then
 
-                lblAgreedCode.Text = DAL.CaseFinancialCls.Sql_AgreedAmount_Trans(objAgreedAmountData).Item(0).intAgreedCode
+                lblAgreedCode.Text = lstSavedAgreedAmount.Item(0).intAgreedCode
             End If
             CalculateAll()
         Catch ex As Exception
