@@ -174,6 +174,27 @@ Public Class AlertScreenTests
         Assert.Contains(subject, control.GetScheduleHost().Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
     End Sub
 
+    <Fact>
+    Public Sub AnItemMovedToAnotherDayThroughTheSchedulesEditMenuIsOnThatDayOfTheSchedule()
+        Dim subject = TestDb.Unique("Moved")
+        AddToday(subject)
+        Dim dash = TestDb.OpenMainWindow()
+        TestDb.Click(TestDb.Find(Of Control)(dash, "btn_DB_Calender"))
+        Dim schedule = TestDb.Find(Of MySchdule)(dash, "MySchdule1")
+        Dim control = TestDb.Find(Of Syncfusion.Windows.Forms.Schedule.ScheduleControl)(schedule, "scheduleControl1")
+        control.GetScheduleHost().Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = subject).Selected = True
+        Dim day = Date.Today.AddDays(2)
+
+        TestDb.WhenShown(Of frmAllAlerts)(Sub(frm)
+                                               TestDb.Find(Of DateTimePicker)(frm, "dtpDueDate").Value = day
+                                               Save(frm)
+                                           End Sub)
+        ScheduleMenu(schedule, "Edit appointments")
+
+        Assert.Contains(subject, control.DataSource.GetScheduleForDay(day).Select(Function(a) a.Subject))
+        Assert.DoesNotContain(subject, control.DataSource.GetScheduleForDay(Date.Today).Select(Function(a) a.Subject))
+    End Sub
+
     Private Shared Sub AddToday(subject As String)
         DAL.CalenderCls.Sql_Calender_Trans(New CalenderData With {.strOpr = "Add", .intTEMType = Globals.ScreenCalenderCategoryEnum.Tasks, .intTEMCategoryCode = 1, .strTitle = subject,
             .dtmDueDate = Date.Today, .tmStart = Date.Now, .tmEnd = Date.Now, .intSendTo = 1, .intSendFrom = 1, .intLastUpdatedBy = 1})

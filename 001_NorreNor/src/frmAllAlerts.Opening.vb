@@ -240,9 +240,9 @@ Partial Public Class frmAllAlerts
     End Sub
     Private Sub UpdateSchItem(objItem As CalenderData)
         Try
-            ' Only appointments on the day in dtpDueDate are searched; an item stored under
-            ' another day is neither removed nor re-added.
-            Dim appts As ScheduleAppointmentList = DataProvider.GetScheduleForDay(dtpDueDate.Value)
+            ' Every appointment is searched, so the item is found under its old day when its
+            ' due date was changed.
+            Dim appts As ScheduleAppointmentList = DataProvider.GetSchedule(Date.MinValue, Date.MaxValue)
             For Each appt As ScheduleAppointment In appts
                 If appt.UniqueID = objItem.intTEMCode Then
                     DataProvider.RemoveItem(appt)
