@@ -110,6 +110,18 @@ Public Class StartTests
                      {TestDb.Text(dash, "lbl_Cases_All"), TestDb.Text(dash, "lbl_Cases_Openned"), TestDb.Text(dash, "lbl_Cases_Closed")})
     End Sub
     <Fact>
+    Public Sub OpeningTheCasesPageAgainKeepsTheRecentCasesAndTheRecentParties()
+        AddCase(0)
+        TestDb.NewParty()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim counts = Function() {"FLP_Cases_Last", "FLP_Party_Last"}.Select(Function(n) TestDb.Find(Of FlowLayoutPanel)(dash, n).Controls.Count).ToArray()
+        Dim before = counts()
+        TestDb.Click(TestDb.Find(Of Control)(dash, "btn_DB_Cases"))
+
+        Assert.DoesNotContain(0, before)
+        Assert.Equal(before, counts())
+    End Sub
+    <Fact>
     Public Sub TheBalancePageOfAYearWithoutRowsShowsZeros()
         Dim dash = TestDb.OpenMainWindow()
         ' The balance combo's rows are offsets from this year: 4 years back no test writes.

@@ -84,7 +84,7 @@ Partial Public Class MajorDashBoard
     End Sub
 
     Private Sub ResetDashBoardCases()
-        ClearControls_From_Flow(FLP_Party_Last)
+        ClearControls_From_Flow(FLP_Cases_Last)
         ClearControls_From_Flow(FLP_Cases_results)
         ClearControls_From_Flow(FLPHearUndraft)
         ResetChart(CC_Cases_Summary)
