@@ -28,6 +28,17 @@ Public Class FormCreationTests
         Assert.True(failures.Count = 0, String.Join(Environment.NewLine, failures))
     End Sub
 
+    ''' <summary>The save bar's progress image, the first since the program started, shows the wait cursor while it saves.</summary>
+    <Fact>
+    Public Sub TheFirstProgressImageOfASaveShowsTheWaitCursor()
+        GetType(NorreNor.ctrProgressImage).GetField("objOldInstance", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Nothing)
+        Cursor.Current = Cursors.Default
+        Using bar As New NorreNor.ctrSaveCancle
+            bar.blnShowAsynchronousImage(True)
+            Assert.Equal(Cursors.WaitCursor, Cursor.Current)
+        End Using
+    End Sub
+
     ''' <summary>These screens, shown after a login: none of their controls lies behind a shown sibling in front of it
     ''' that covers over half of it (as the content of a BaseForm left behind its Guna2Panel1 or MenuTop).</summary>
     <Fact>

@@ -19,15 +19,15 @@ Public Class ctrProgressImage
         'If so it removes the other instance through its Dispose() function.
         If objOldInstance IsNot Nothing Then
             objOldInstance.Dispose()
-            ' Must come after Dispose, because the old instance's Disposed handler resets the
-            ' cursor to default and would replace the wait cursor.
-            Try
-                Cursor.Current = CreateCursor()
-            Catch ex As Exception When TypeOf ex Is EntryPointNotFoundException OrElse TypeOf ex Is DllNotFoundException
-                ' The animated cursor comes from Windows' user32; elsewhere (Mono) the wait cursor stands in.
-                Cursor.Current = Cursors.WaitCursor
-            End Try
         End If
+        ' Must come after Dispose, because the old instance's Disposed handler resets the
+        ' cursor to default and would replace the wait cursor.
+        Try
+            Cursor.Current = CreateCursor()
+        Catch ex As Exception When TypeOf ex Is EntryPointNotFoundException OrElse TypeOf ex Is DllNotFoundException
+            ' The animated cursor comes from Windows' user32; elsewhere (Mono) the wait cursor stands in.
+            Cursor.Current = Cursors.WaitCursor
+        End Try
         objOldInstance = Me
         ' Add any initialization after the InitializeComponent() call.
 
