@@ -47,7 +47,7 @@ Partial Public Class CaseCls
             ' closes it.
             Dim objSqlAdapter As New SqlDataAdapter(SQLCmd)
             objSqlAdapter.Fill(objDataSet)
-            Return 0
+            Return 1
         Catch ex As Exception
             WriteError(ex)
             Return 0
