@@ -168,9 +168,8 @@ Public Class OfficeCls
             sda.Fill(dts)
 
 
-            ' The result is 0 on success and also on failure, so a caller cannot tell from the
-            ' return value whether the procedure ran. Errors reach only the log.
-            Return 0
+            ' The result is 1 on success and 0 on failure. Errors reach only the log.
+            Return 1
         Catch exp As Exception
             ErrorHandlercls.WriteError(exp)
             Return 0
