@@ -19,8 +19,8 @@ Public Class AlertCls
         Dim ds As New DataSet
         Dim DataList As New SerializableList(Of AlertPartyData)
 
-        ' Failures are logged and not rethrown, so the caller always gets a list back and never
-        ' sees the exception.
+        ' Failures are logged and not rethrown, so the caller never sees the exception: it gets
+        ' Nothing back instead of a list.
         Try
             sqlConncetion.Open()
 
@@ -52,7 +52,7 @@ Public Class AlertCls
             Return DataList
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
-            Return DataList
+            Return Nothing
         Finally
             sqlConncetion.Close()
         End Try
