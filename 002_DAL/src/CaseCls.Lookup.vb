@@ -319,7 +319,7 @@ Partial Public Class CaseCls
             Dim SQLDa As New SqlDataAdapter(SQLCmd)
             ' Result sets from the procedure are read into objDs and not returned.
             SQLDa.Fill(objDs)
-            Return 0
+            Return 1
         Catch ex As Exception
             WriteError(ex)
             Return 0
