@@ -6,8 +6,8 @@ Partial Public Class CaseCls
 #Region "اصول مالی کارشناسی "
     ''' <summary>
     ''' Runs the expert-fee procedure with the operation code from strOpr and the record's fields.
-    ''' The result is 0 whether the call succeeds or fails. A failure only goes to the error log, so
-    ''' a caller cannot learn the outcome from the return value.
+    ''' The result is 1 when the call succeeds and 0 when it fails. A failure only goes to the error
+    ''' log.
     ''' </summary>
     Public Shared Function Sql_ExpMoney_Trans(ByVal objSendExpensMoneyData As ExpensMoneyData) As Integer
         Dim Myconn As New SqlConnection
@@ -50,7 +50,7 @@ Partial Public Class CaseCls
             ' never read.
             Dim da As New SqlDataAdapter(mycmd)
             da.Fill(myDs)
-            Return 0
+            Return 1
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
             Return 0
@@ -117,7 +117,7 @@ Partial Public Class CaseCls
 #Region "هزینه های مستقیم پرونده "
     ''' <summary>
     ''' This has the same contract as Sql_ExpMoney_Trans, but for the client's direct costs through
-    ''' _ClnMoney_Operations. It returns 0 in every case and only logs failures.
+    ''' _ClnMoney_Operations. It returns 1 on success, and 0 after a failure, which it only logs.
     ''' </summary>
     Public Shared Function Sql_ClientMoney_Trans(ByVal objSendClientMoneyData As ClientMoneyData) As Integer
         Dim Myconn As New SqlConnection
@@ -160,7 +160,7 @@ Partial Public Class CaseCls
             mycmd.Parameters("@ClnReceiveDate").Value = UtilConvertCls.objConvertToDBValue(objSendClientMoneyData.dtmCMDReceiveDate)
             Dim da As New SqlDataAdapter(mycmd)
             da.Fill(myDs)
-            Return 0
+            Return 1
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
             Return 0
