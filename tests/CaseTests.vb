@@ -187,6 +187,22 @@ Public Class CaseTests
     End Sub
 
     <Fact>
+    Public Sub AWarningSavedReturnsOneAndIsReadBack()
+        TestDb.UseTestDatabase()
+        Dim c = NewCase(NewSerial())
+        Dim name = TestDb.Unique("W")
+        Assert.Equal(1, CaseCls.Sql_Warning_Trans(New WarningData With {.strOpr = "Add", .intCaseCode = c.intCaseCode,
+            .strWarningName = name, .dtmWarningDate = Date.Today, .intCreatedBy = User}))
+        Assert.Equal(name, Assert.Single(CaseCls.Sql_Warning_GetWarningByCaseCode(c.intCaseCode)).strWarningName)
+    End Sub
+
+    <Fact>
+    Public Sub AnAlertPartyWithoutItsAlertIsNotSavedAndReturnsNothing()
+        TestDb.UseTestDatabase()
+        Assert.Null(AlertCls.Sql_Alert_Party_Trans(New AlertPartyData With {.strOpr = "Add", .intUserCode = User}))
+    End Sub
+
+    <Fact>
     Public Sub CalendarItemFoundByMonthAndReminderTimeThenDeleted()
         TestDb.UseTestDatabase()
         Dim start = Date.Now.AddMinutes(10)

@@ -249,6 +249,12 @@ Public Class OfficeScreenTests
     End Sub
 
     <Fact>
+    Public Sub AnOfficeExpenseSavedReturnsOne()
+        Assert.Equal(1, OfficeCls.Sql_ExpMoney_Trans(New OfficeExpensData With {.strOpr = "Add", .strExp = TestDb.Unique("Paper"),
+            .dblExpAmount = 5.0, .dtmExpDate = New Date(2019, 4, 2), .intExpYear = 2019, .intExpMonth = 4}))
+    End Sub
+
+    <Fact>
     Public Sub TheOfficeExpensesSearchFiltersByPaidAndSumsByMonth()
         Dim year = 2019, name = TestDb.Unique("Ink")
         For Each e In {(name, 30.0, 1L), (name, 20.0, 0L)}
