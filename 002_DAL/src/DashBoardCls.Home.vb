@@ -118,7 +118,7 @@ Partial Public Class DashBoardCls
                 mySQLRec.intHome_Client = Common.UtilConvertCls.intConvertToInt64(mySQLReader("ClientThisMonth"))
 
                 mySQLRec.dbl_Cost_Prec = Common.UtilConvertCls.dtmConvertToDouble(mySQLReader("Cost_Prec"))
-                mySQLRec.int_Cost_Count_Total = Common.UtilConvertCls.intConvertToInt64(mySQLReader("CostTotal"))
+                mySQLRec.int_Cost_Count_Total = Common.UtilConvertCls.intConvertToInt64(mySQLReader("CostCount_Total"))
                 mySQLRec.dbl_Cost_Total = Common.UtilConvertCls.dtmConvertToDouble(mySQLReader("CostTotal"))
                 mySQLRec.dblTotal = Common.UtilConvertCls.dtmConvertToDouble(mySQLReader("CostTotal"))
 
