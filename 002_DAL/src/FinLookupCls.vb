@@ -154,7 +154,7 @@ Public Class FinLookupCls
             objcmd.Parameters("@Case_Year").Value = UtilConvertCls.objConvertToDBValue(objSendFinLookupData.intYear)
             objcmd.Parameters("@ContractType").Value = UtilConvertCls.objConvertToDBValue(objSendFinLookupData.intContractType)
             objcmd.Parameters("@DateFrom").Value = UtilConvertCls.objConvertToDBValue(objSendFinLookupData.dtmFromDate)
-            objcmd.Parameters("@DateTo").Value = UtilConvertCls.objConvertToDBValue(objSendFinLookupData.dtmFromDate)
+            objcmd.Parameters("@DateTo").Value = UtilConvertCls.objConvertToDBValue(objSendFinLookupData.dtmToDate)
 
             objcmd.Parameters("@PartyCode").Value = UtilConvertCls.objConvertToDBValue(objSendFinLookupData.intPartyCode)
 
