@@ -422,4 +422,21 @@ Public Class DashboardTests
                                            h1.dblTotalPaid.Value - h0.dblTotalPaid.Value, h1.dblTotal_OverDue.Value - h0.dblTotal_OverDue.Value})
     End Sub
 
+    <Fact>
+    Public Sub OlderHome_CostCountIsTheNumberOfExpenses()
+        TestDb.UseTestDatabase()
+        Dim y = TestYear()
+        Dim readHome = Function()
+                           Dim general = NewList(Of DashBoardData)()
+                           Assert.True(DashBoardCls.Sql_DashBoard_Get_Home_Summary(y, "4", general, NewList(Of DashBoardData)(), NewList(Of DashBoardData)()))
+                           Return general.Single()
+                       End Function
+        Dim h0 = readHome()
+        AddExpense(New Date(y, 4, 1), TestDb.Unique("إيجار"), 100, True)
+        AddExpense(New Date(y, 4, 2), TestDb.Unique("كهرباء"), 30, False)
+        Dim h1 = readHome()
+        ' April's two expenses: their number, and 130 in all.
+        Assert.Equal({2L, 130}, {h1.int_Cost_Count_Total.Value - h0.int_Cost_Count_Total.Value, CLng(h1.dbl_Cost_Total.Value - h0.dbl_Cost_Total.Value)})
+    End Sub
+
 End Class
