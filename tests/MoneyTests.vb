@@ -214,4 +214,16 @@ Public Class MoneyTests
             .dtmFromDate = #1/1/2024#, .dtmToDate = #1/31/2024#})
         Assert.Equal({#1/5/2024#, #1/20/2024#}, found.Select(Function(f) f.dtmDueDate.Value).ToArray())
     End Sub
+
+    <Fact>
+    Public Sub WorksOfAPartyFoundByDateRange()
+        TestDb.UseTestDatabase()
+        Dim party = NewParty()
+        Dim name = TestDb.Unique("Work")
+        Assert.NotNull(ContractCls.Sql_Contract_Trans(New ContractData With {.strOpr = "Add", .intContractType = Globals.WorkType.Meeting,
+            .strContractName = name, .dtmContractDate = #3/10/2024#, .intParticipantCode = party, .intLastUpdatedBy = User}))
+        Dim found = FinLookupCls.Sql_FinLookup_Get_RelatedCases_Contract_By_PartyCode_WithFilter(New FinLookupData With {.intSearchType = 2,
+            .intPartyCode = party, .dtmFromDate = #3/1/2024#, .dtmToDate = #3/31/2024#})
+        Assert.Equal(name, Assert.Single(found).strContractName)
+    End Sub
 End Class
