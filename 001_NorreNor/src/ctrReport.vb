@@ -137,7 +137,7 @@ Public Class ctrReport
                     Exit Sub
                 Else
                     If Common.GlobalCls.IsOpenParticipant = False Then
-                        Common.GlobalCls.IsOpenAppearance = True
+                        Common.GlobalCls.IsOpenParticipant = True
                         ParticipantForm = New frmParticipants
                         ParticipantForm.BlnIsLookUp = True
                         ' The current selection and list go in so the dialog can start from them.
