@@ -109,7 +109,7 @@ Partial Public Class frmPayments
                 Exit Sub
             End If
 
-            If validateAllControls(objExecutionMethodData.dblAmount.Value) Then
+            If validateAllControls(lstPaymentData(dgvExecutionMethod.CurrentRow.Index).dblAmount.Value) Then
                 CtrSaveCancle1.blnShowAsynchronousImage(True)
                 Me.Refresh()
                 lstPaymentData = VoucherCls.Sql_PaymentMaster_Trans(objExecutionMethodData)
@@ -143,7 +143,7 @@ Partial Public Class frmPayments
                     Exit Sub
                 End If
 
-                If validateAllControls() Then
+                If validateAllControls(lstPaymentData(dgvExecutionMethod.CurrentRow.Index).dblAmount.Value) Then
                     CtrSaveCancle1.blnShowAsynchronousImage(True)
                     Me.Refresh()
                     lstPaymentData = VoucherCls.Sql_PaymentMaster_Trans(objExecutionMethodData)
