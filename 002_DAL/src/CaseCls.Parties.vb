@@ -379,7 +379,7 @@ Partial Public Class CaseCls
             ' Only completion without an exception is observed. The procedure's result is not
             ' read.
             CMD.ExecuteNonQuery()
-            Return 0
+            Return 1
 
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
