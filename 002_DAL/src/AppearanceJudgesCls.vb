@@ -135,9 +135,8 @@ Public Class AppearanceJudgesCls
     End Function
 
     ''' <summary>
-    ''' Sends one judge assignment to _AppearanceJudge_Operations. The return value is 0 whether the
-    ''' procedure succeeds or throws, so it does not report the outcome. Errors are only written
-    ''' through ErrorHandlercls.WriteError.
+    ''' Sends one judge assignment to _AppearanceJudge_Operations. Returns 1 when the procedure
+    ''' succeeds and 0 when it throws. Errors are only written through ErrorHandlercls.WriteError.
     ''' </summary>
     Public Shared Function Sql_AppearanceJudges_Trans(objSendJudgeData As JudgeData) As Integer
         Dim objConn As New SqlConnection
@@ -189,7 +188,7 @@ Public Class AppearanceJudgesCls
             ' Fill is used only to execute the procedure. Any rows it returns go into objDs and
             ' are not read.
             objAdapter.Fill(objDs)
-            Return 0
+            Return 1
         Catch ex As Exception
             ErrorHandlercls.WriteError(ex)
             Return 0
