@@ -199,6 +199,7 @@ Partial Public Class CaseCls
                 ClientMoneyDataL.intCaseCode = UtilConvertCls.intConvertToInt64(Dr("CaseCode"))
                 ClientMoneyDataL.intCMDCode = UtilConvertCls.intConvertToInt64(Dr("ClnCode"))
                 ClientMoneyDataL.strCMD = UtilConvertCls.strConvertToString(Dr("ClnName"))
+                ClientMoneyDataL.strCMDDesc = UtilConvertCls.strConvertToString(Dr("ClnDesc"))
                 ClientMoneyDataL.dtmCMDDate = UtilConvertCls.dtmConvertToDateTime(Dr("ClnDate"))
                 ClientMoneyDataL.blnIsPaid = UtilConvertCls.intConvertToInt64(Dr("ClnIsPaid"))
                 ClientMoneyDataL.dblCMDAmount = UtilConvertCls.dblConvertToDouble(Dr("ClnAmount"))
