@@ -329,8 +329,8 @@ Public Class InvoiceMasterCls
                 ' InvoiceContractCode links the line to its contract, and is the same value that
                 ' was sent as @InvoiceContractCode.
                 objInvoiceDetailsData.intContractCode = UtilConvertCls.intConvertToInt64(row2("InvoiceContractCode"))
-                objInvoiceDetailsData.strContractTypeName = UtilConvertCls.strConvertToString(row2("CaseName"))
-                objInvoiceDetailsData.strCaseName = UtilConvertCls.strConvertToString(row2("ContractName"))
+                objInvoiceDetailsData.strContractTypeName = UtilConvertCls.strConvertToString(row2("ContractName"))
+                objInvoiceDetailsData.strCaseName = UtilConvertCls.strConvertToString(row2("CaseName"))
                 ' FEDueDate of the fee becomes the line's date.
                 objInvoiceDetailsData.dtmFeeItemDate = UtilConvertCls.dtmConvertToDateTime(row2("FEDueDate"))
                 objRetInvoiceDetailsData.Add(objInvoiceDetailsData)
