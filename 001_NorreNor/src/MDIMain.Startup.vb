@@ -265,7 +265,7 @@ Partial Public Class MDIMain
 
     Private Sub tsmAgency_Click(sender As Object, e As EventArgs) Handles tsmAgency.Click
         If Not GlobalCls.IsOpenAgency Then
-            GlobalCls.IsOpenCClass = True
+            GlobalCls.IsOpenAgency = True
             RegBookForm = New frmRegBook
             RegBookForm.MdiParent = Me
             RegBookForm.Show()
