@@ -59,7 +59,7 @@ Partial Public Class MajorDashBoard
         ' Flows and charts are cleared before regenerating, so items from an earlier fill are not
         ' duplicated.
         ResetDashBoardCases()
-        If Not lstDashBoard_General Is Nothing Then
+        If Not lstDashBoard_General Is Nothing AndAlso lstDashBoard_General.Count <> 0 Then
 
 
             lbl_Cases_All.Text = lstDashBoard_General(0).intTotalCases
