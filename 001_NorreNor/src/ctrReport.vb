@@ -315,7 +315,7 @@ Public Class ctrReport
                     Me.UsersForm.ShowDialog(Me)
                 Else
                     For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                        If CForm.Name = "frmCaseType" Then
+                        If CForm.Name = "frmUsers" Then
                             If MessageShowCls.ShowDialog(" شاشة المستخدمين" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()
                             End If
@@ -348,8 +348,8 @@ Public Class ctrReport
                     PartyTypeForm.ShowDialog(Me)
                 Else
                     For Each CForm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                        If CForm.Name = "frmCType" Then
-                            If MessageShowCls.ShowDialog(" شاشة أنواع المحاكم" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
+                        If CForm.Name = "frmPartyType" Then
+                            If MessageShowCls.ShowDialog(" شاشة أنواع الأطراف" & Dalvatra.ClosingForm, "") = DialogResult.Yes Then
                                 CForm.Close()
                             End If
                         End If
