@@ -528,6 +528,7 @@ Public Class frmCaseFin
             End If
             CalculateAll()
         Catch ex As Exception
+            ErrorHandlercls.WriteError(ex)
             Return
         End Try
 
