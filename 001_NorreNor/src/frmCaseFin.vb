@@ -490,8 +490,9 @@ Public Class frmCaseFin
         Try
 
             ' With no financial number (case mode) or party name (party mode) nothing has been
-            ' fetched, so there is nothing to save the amount against.
-            If Not CheckExists() Then Exit Sub
+            ' fetched, so there is nothing to save the amount against. The box is read-only until a
+            ' fetch and again after a reset, when its "0" is no amount the user typed.
+            If Not CheckExists() OrElse txtAgreedAmount.ReadOnly Then Exit Sub
             objAgreedAmountData = New CaseFinFeesData
             If txtAgreedAmount.Text.Trim = "" Then txtAgreedAmount.Text = 0
 
