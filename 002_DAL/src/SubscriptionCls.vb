@@ -92,7 +92,7 @@ Public Class SubscriptionCls
         connSql.ConnectionString = GlobalCls.objLicenseAndFearturs.ConnString
         Dim cmdSql As SqlCommand = New SqlCommand()
         Dim dsTables As New DataSet()
-        Dim objList As New SerializableList(Of CLocationData)("intCLocationCode", "intActive", "strCLocationName", "strError")
+        Dim objList As New SerializableList(Of ClientOfficeData)("strOffice_Code", "intActive", "strOffice_Name", "strError")
 
         Try
             connSql.Open()
@@ -120,10 +120,10 @@ Public Class SubscriptionCls
             ' Each returned row becomes one item, so an operation whose procedure returns no rows
             ' yields an empty list.
             For Each dr As DataRow In dsTables.Tables(0).Rows
-                Dim objBase As New CLocationData()
-                objBase.intCLocationCode = intConvertToInt64(dr("LocationCode"))
+                Dim objBase As New ClientOfficeData()
+                objBase.strOffice_Code = intConvertToInt64(dr("LocationCode"))
                 objBase.intActive = intConvertToInt64(dr("Active"))
-                objBase.strCLocationName = strConvertToString(dr("LocationName"))
+                objBase.strOffice_Name = strConvertToString(dr("LocationName"))
                 objBase.strError = strConvertToString(dr("strMessage"))
                 objBase.strLastUpdatedBy = strConvertToString(dr("LastUpdatedByName"))
                 objBase.dtmLastUpdateDate = dtmConvertToDateTime(dr("LastUpdatedDate"))
