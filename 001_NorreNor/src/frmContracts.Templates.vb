@@ -126,7 +126,9 @@ Partial Public Class frmContracts
             strPartySide_Client = "كفيل"
             strPartySide_Oppsite = "مكفول"
         ElseIf (templateCode = TemplateNames.sanad_Dean) Then
-
+            strTempleFileName = ""
+            strPartySide_Client = "None"
+            strPartySide_Oppsite = "None"
         ElseIf (templateCode = TemplateNames.warning_3dly) Then
             strTempleFileName = System.Windows.Forms.Application.StartupPath & "\Templates\7.doc"
             strPartySide_Client = "المنذر"

@@ -111,6 +111,9 @@ Partial Public Class frmContracts_V2
             strPartySide_Client = "كفيل"
             strPartySide_Oppsite = "مكفول"
         ElseIf templateCode = TemplateNames.sanad_Dean Then 'سند دين
+            strTempleFileName = ""
+            strPartySide_Client = "None"
+            strPartySide_Oppsite = "None"
         ElseIf templateCode = TemplateNames.warning_3dly Then 'إنذار عدلي
             strTempleFileName = Application.StartupPath & "\Templates\" & "7.doc"
             strPartySide_Client = "المنذر"
