@@ -98,6 +98,25 @@ Public Class PaymentScreenTests
     End Sub
 
     <Fact>
+    Public Sub AnEditedPaymentAboveTheVouchersBalanceIsRefusedAndKeepsItsAmount()
+        Dim dash = TestDb.OpenMainWindow()
+        Dim no = NewInvoice(TestDb.NewParty(), 1000)
+
+        TestDb.FromMenu(Of frmPayments)(dash, "tsmAddRecievable",
+            Sub(frm)
+                Receive(frm, no, "600")
+                ' The saved payment raised to 1200: with its stored 600 left out, 1200 is above the 1000 allowed.
+                TestDb.ClickRow(TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod"), 0)
+                TestDb.ClickIn(frm, "CtrEditDeleteAdd1", "btnUpdate")
+                TestDb.Member(Of Control)(frm, "txtAmount").Text = "1200"
+                TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
+                Assert.Equal(Dalvatra.TotalPaymentLager & " 1000", Assert.Single(TestDb.ShownMessages))
+            End Sub)
+        Assert.Equal(600.0, VoucherCls.Sql_PaymentMaster_Get_By_VocNo(no).Single().dblAmount.Value)
+        Assert.Equal(400.0, Balance(no))
+    End Sub
+
+    <Fact>
     Public Sub ATrustDepositAndATransferMoveTheClientsWalletAndATransferAboveItIsRefused()
         Dim dash = TestDb.OpenMainWindow()
         Dim party = TestDb.NewParty()
