@@ -324,6 +324,17 @@ Public Class FileScreenTests
     End Sub
 
     <Fact>
+    Public Sub AFolderRecordSavedReturnsOne()
+        Dim objCase = CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = Date.Today.Year,
+            .dtmCaseDate = Date.Today, .intCreatedBy = 1, .intLastUpdatedBy = 1}).Single()
+        Dim strFolder = TestDb.Unique("Deeds")
+        Assert.Equal(1, CaseCls.Sql_FTP_Folder_Trans(New FTP_FolderData With {.strOpr = "Add", .intRelatedCode = objCase.intCaseCode, .strFolderName = strFolder,
+            .strFolderPath = "/NorreNorFiles/" & CInt(Globals.FilesTypeLocations.Case) & "/" & objCase.intCaseCode & "/" & strFolder,
+            .intFolderCategory = Globals.FilesTypeLocations.Case}))
+        Assert.Equal(strFolder, CaseCls.Sql_FTP_Folder_GetByRelatedCode(objCase.intCaseCode, Globals.FilesTypeLocations.Case).Single().strFolderName)
+    End Sub
+
+    <Fact>
     Public Sub AnInvoicesFilesAreStoredAtOnceAndItsFolderDeletedFromTheServer()
         Dim dash = TestDb.OpenMainWindow()
         Dim objParty = TestDb.NewParty()
