@@ -286,6 +286,18 @@ Public Class CaseSettingsScreenTests
     End Sub
 
     <Fact>
+    Public Sub AJudgeAssignmentSavedReturnsOne()
+        Dim court = NewCourtType(1), location = NewLocation()
+        Dim judge = NewJudge(court, location)
+        Dim panel = AppearanceJudgesCls.Sql_Appearance_Trans(New AppearanceData With {.strOpr = "Add", .strAppearanceName = TestDb.Unique("Panel"),
+            .intAppearanceCourtCode = court, .intAppearanceLocationCode = location, .intActive = 1, .intCreatedBy = 1})(0).intAppearanceCode
+        Assert.Equal(1, AppearanceJudgesCls.Sql_AppearanceJudges_Trans(New JudgeData With {.strOpr = "Add", .intAppearanceCode = panel, .intJudgeCourt = court,
+            .intJudgeLocation = location, .intJudgeCode = judge, .intJudgeChief = 1}))
+        Dim link = AppearanceJudgesCls.Sql_GetAppearanceJudges(New AppearanceJudgesData With {.intAppearanceCourtCode = court, .intAppearanceLocationCode = location}).Single()
+        Assert.Equal({panel, judge}, {link.intAppearanceCode, link.intJudgeCode})
+    End Sub
+
+    <Fact>
     Public Sub ACaseTypesCustomFieldIsEditedOnItsScreenAndShownOnACaseOfThatType()
         Dim typeName = TestDb.Unique("Type")
         Save(Open(Of frmCaseType)(), "btnAdd", "txtName", typeName)
