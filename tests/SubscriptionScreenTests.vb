@@ -103,4 +103,15 @@ Public Class SubscriptionScreenTests
         Assert.Empty(SubscriptionCls.Sql_Subscription_M_Trans(New Subscription_M_Data With {.strOpr = "Search", .intPartynCode = client.intParticipantCode}))
     End Sub
 
+    <Fact>
+    Public Sub AClientOfficeAddedIsListed()
+        Dim name = TestDb.Unique("Office")
+        Dim added = SubscriptionCls.Sql_Clocation_Trans(New ClientOfficeData With {.strOpr = "Add", .strOffice_Name = name, .intActive = 1, .intCreatedBy = User})
+        Assert.NotNull(added)
+        ' Listed by its code: the class's code is never empty (0 when unset, which matches no office).
+        Dim listed = SubscriptionCls.Sql_Clocation_Trans(New ClientOfficeData With {.strOpr = "Select", .strOffice_Code = added.Single().strOffice_Code})
+        Assert.NotNull(listed)
+        Assert.Equal({name}, listed.Select(Function(o) o.strOffice_Name))
+    End Sub
+
 End Class
