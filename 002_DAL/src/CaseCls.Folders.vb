@@ -404,7 +404,7 @@ Partial Public Class CaseCls
                 objBasicMoneyData.dblBaseAmount = UtilConvertCls.dblConvertToDouble(sqlDRow.Item("BaseAmount"))
                 objBasicMoneyData.intBasePaidType = UtilConvertCls.intConvertToInt64(sqlDRow.Item("BasePaidType"))
                 objBasicMoneyData.strBasePaidType = UtilConvertCls.strConvertToString(sqlDRow.Item("BasePaidTypeDesc"))
-                objBasicMoneyData.dblBaseOrginal = UtilConvertCls.strConvertToString(sqlDRow.Item("OrginalAmount"))
+                objBasicMoneyData.dblBaseOrginal = UtilConvertCls.dblConvertToDouble(sqlDRow.Item("OrginalAmount"))
                 objBasicMoneyData.dtmBaseReceiveDate = UtilConvertCls.dtmConvertToDateTime(sqlDRow.Item("BaseReceiveDate"))
 
 
