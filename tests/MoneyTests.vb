@@ -228,13 +228,14 @@ Public Class MoneyTests
     End Sub
 
     <Fact>
-    Public Sub AClientCostIsListedWithItsDescription()
+    Public Sub AnUnpaidClientCostIsListedWithItsDescription()
         TestDb.UseTestDatabase()
         Dim caseCode = CaseCls.Insert(New CaseData With {.intSerial = New Random().Next(100000, 999999), .intYear = 2026, .dtmCaseDate = Date.Today,
             .intCreatedBy = User, .intLastUpdatedBy = User}).Single().intCaseCode.Value
         Dim name = TestDb.Unique("Cost"), desc = TestDb.Unique("Stamps")
+        ' Unpaid: no original amount and no receive date yet.
         Assert.Equal(1, CaseCls.Sql_ClientMoney_Trans(New ClientMoneyData With {.strOpr = "Add", .intCaseCode = caseCode, .strCMD = name, .strCMDDesc = desc,
-            .blnIsPaid = 0, .dtmCMDDate = Date.Today, .dblCMDAmount = 75, .dblCMDOrginal = 75, .intCMDPaidType = 0, .dtmCMDReceiveDate = Date.Today}))
+            .blnIsPaid = 0, .dtmCMDDate = Date.Today, .dblCMDAmount = 75, .intCMDPaidType = 0}))
         Dim listed = Assert.Single(CaseCls.Sql_ClientMoney_GetByCaseCode(caseCode))
         Assert.Equal({name, desc}, {listed.strCMD, listed.strCMDDesc})
     End Sub
