@@ -271,8 +271,8 @@ Public Class CaseSettingsScreenTests
         Dim panel = AppearanceJudgesCls.Sql_Appearance_Trans(New AppearanceData With {.strOpr = "Add", .strAppearanceName = name,
             .intAppearanceCourtCode = court, .intAppearanceLocationCode = location, .intActive = 1, .intCreatedBy = 1})(0).intAppearanceCode
         For Each judge In {chief, second}
-            AppearanceJudgesCls.Sql_AppearanceJudges_Trans(New JudgeData With {.strOpr = "Add", .intAppearanceCode = panel, .intJudgeCourt = court,
-                .intJudgeLocation = location, .intJudgeCode = judge, .intJudgeChief = If(judge = chief, 1, 0)})
+            Assert.Equal(1, AppearanceJudgesCls.Sql_AppearanceJudges_Trans(New JudgeData With {.strOpr = "Add", .intAppearanceCode = panel, .intJudgeCourt = court,
+                .intJudgeLocation = location, .intJudgeCode = judge, .intJudgeChief = If(judge = chief, 1, 0)}))
         Next
         Dim frm = Show(New frmAppearance With {.intCourtID = court, .intLocationID = location})
         SelectRow(frm, name)
@@ -283,18 +283,6 @@ Public Class CaseSettingsScreenTests
         Assert.Equal(judges.Single(Function(j) j.intJudgeCode = chief).strFullName & " " & Dalvatra.ChiefExists, TestDb.ShownMessages.Single())
         Assert.Equal({chief}, judges.Where(Function(j) j.intJudgeChief.GetValueOrDefault = 1).Select(Function(j) j.intJudgeCode.Value))
         Assert.False(TestDb.Find(Of CheckBox)(frm, "chkPanelchief").Checked)
-    End Sub
-
-    <Fact>
-    Public Sub AJudgeAssignmentSavedReturnsOne()
-        Dim court = NewCourtType(1), location = NewLocation()
-        Dim judge = NewJudge(court, location)
-        Dim panel = AppearanceJudgesCls.Sql_Appearance_Trans(New AppearanceData With {.strOpr = "Add", .strAppearanceName = TestDb.Unique("Panel"),
-            .intAppearanceCourtCode = court, .intAppearanceLocationCode = location, .intActive = 1, .intCreatedBy = 1})(0).intAppearanceCode
-        Assert.Equal(1, AppearanceJudgesCls.Sql_AppearanceJudges_Trans(New JudgeData With {.strOpr = "Add", .intAppearanceCode = panel, .intJudgeCourt = court,
-            .intJudgeLocation = location, .intJudgeCode = judge, .intJudgeChief = 1}))
-        Dim link = AppearanceJudgesCls.Sql_GetAppearanceJudges(New AppearanceJudgesData With {.intAppearanceCourtCode = court, .intAppearanceLocationCode = location}).Single()
-        Assert.Equal({panel, judge}, {link.intAppearanceCode, link.intJudgeCode})
     End Sub
 
     <Fact>

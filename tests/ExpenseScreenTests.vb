@@ -300,27 +300,11 @@ Public Class ExpenseScreenTests
         Assert.Equal("450", TestDb.Member(Of Control)(frm, "txtTotalNotPaid").Text)
         Assert.Equal(600.0, CaseFinancialCls.Sql_AgreedAmount_Trans(New CaseFinFeesData With {.strOpr = "select", .strCaseMoneyCode = record}).Single().dblAgreedAmount.Value)
         TestDb.Click(getCase)
+        ' After the reset the box shows a read-only "0": leaving it saves nothing over the stored 600.
+        Assert.Equal("0", agreed.Text)
+        TestDb.Raise(agreed, "OnLeave", EventArgs.Empty)
         TestDb.Click(getCase)
         Assert.Equal("600", agreed.Text)
-    End Sub
-
-    <Fact>
-    Public Sub AfterAResetLeavingTheAgreedAmountKeepsTheStoredAmount()
-        Dim dash = TestDb.OpenMainWindow()
-        Dim record = TestDb.Unique("CM")
-        NewFee(Nothing, record, 250, 1)
-        Dim frm = TestDb.OpenFromMenu(Of frmCaseFin)(dash, "tsmCaseMoney")
-        TestDb.Member(Of Control)(frm, "txtSelectedData").Text = record
-        Dim getCase = TestDb.Member(Of Control)(frm, "btnGetCase"), agreed = TestDb.Member(Of Control)(frm, "txtAgreedAmount")
-        TestDb.Click(getCase)
-        agreed.Text = "600"
-        TestDb.Raise(agreed, "OnLeave", EventArgs.Empty)
-        ' The second click resets the screen: the box shows a read-only "0", the record and its agreed code stay.
-        TestDb.Click(getCase)
-        Assert.Equal("0", agreed.Text)
-        TestDb.Raise(agreed, "OnEnter", EventArgs.Empty)
-        TestDb.Raise(agreed, "OnLeave", EventArgs.Empty)
-        Assert.Equal(600.0, CaseFinancialCls.Sql_AgreedAmount_Trans(New CaseFinFeesData With {.strOpr = "select", .strCaseMoneyCode = record}).Single().dblAgreedAmount.Value)
     End Sub
 
 End Class

@@ -137,8 +137,11 @@ Public Class InvoiceScreenTests
         Dim dash = TestDb.OpenMainWindow()
         Dim party = TestDb.NewParty()
         Dim name = TestDb.Unique("Bill")
+        Dim serial = (Guid.NewGuid().GetHashCode() And &H3FFFFFFF) + 1
+        Dim caseCode = CaseCls.Insert(New CaseData With {.intLocation = 1, .intCourtType = 1, .intSerial = serial, .intYear = 2026,
+            .dtmCaseDate = Date.Today, .intCaseStatusCode = 5, .intCreatedBy = User, .intLastUpdatedBy = User}).Single().intCaseCode
         CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = 300,
-            .intPartyCode = party.intParticipantCode, .dtmDueDate = Date.Today, .IsFee = 1, .intCreatedBy = User, .intLastUpdatedBy = User})
+            .intPartyCode = party.intParticipantCode, .intCaseID = caseCode, .dtmDueDate = Date.Today, .IsFee = 1, .intCreatedBy = User, .intLastUpdatedBy = User})
 
         TestDb.WhileOpen(Of frmCInvoiceMaster)(
             Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "GunaAdvenceButton12")),
@@ -157,6 +160,10 @@ Public Class InvoiceScreenTests
                     Sub(detail)
                         TestDb.Click(TestDb.Find(Of Control)(detail, "btnAddItem"))
                         Assert.Equal("300", TestDb.Text(detail, "lblTotal"))
+                        ' The fee's line shows its case (its number - year first) under "القضية".
+                        Dim lines = TestDb.Find(Of DataGridView)(detail, "dgvLines")
+                        Dim column = lines.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.HeaderText = "القضية")
+                        Assert.StartsWith(serial & " - 2026", CStr(lines.Rows.Cast(Of DataGridViewRow)().Single().Cells(column.Index).FormattedValue))
                         TestDb.Click(TestDb.Find(Of Control)(detail, "btnOK"))
                     End Sub)
                 Assert.Equal(300.0, CType(grid.Rows(0).DataBoundItem, InvoiceMasteData).dblInvoiceFee.Value)
@@ -165,40 +172,6 @@ Public Class InvoiceScreenTests
         Dim saved = InvoiceMasterCls.Sql_InvoicMaster_Search(New InvoiceMasteData With {.intPartyCode = party.intParticipantCode, .intInvoiceType = 0}).Single()
         Assert.Equal({name, "300"}, {saved.strInvoiceName, CStr(saved.dblInvoiceFee)})
         Assert.Single(InvoiceMasterCls.Sql_InvoicDetail_Trans(New InvoiceDetailsData With {.strOpr = "Select", .strInvoiceNo = saved.strInvoiceNo}))
-        Assert.Empty(TestDb.ShownMessages)
-    End Sub
-
-    <Fact>
-    Public Sub AnInvoiceLineNamesItsCase()
-        Dim dash = TestDb.OpenMainWindow()
-        Dim party = TestDb.NewParty()
-        Dim serial = (Guid.NewGuid().GetHashCode() And &H3FFFFFFF) + 1
-        Dim caseCode = CaseCls.Insert(New CaseData With {.intLocation = 1, .intCourtType = 1, .intSerial = serial, .intYear = 2026,
-            .dtmCaseDate = Date.Today, .intCaseStatusCode = 5, .intCreatedBy = User, .intLastUpdatedBy = User}).Single().intCaseCode
-        CaseFinancialCls.Sql_CaseMoneyRecored_Trans(New CaseFinFeesData With {.strOpr = "Add", .strName = TestDb.Unique("Fee"), .dblValue = 300,
-            .intPartyCode = party.intParticipantCode, .intCaseID = caseCode, .dtmDueDate = Date.Today, .IsFee = 1, .intCreatedBy = User, .intLastUpdatedBy = User})
-
-        TestDb.WhileOpen(Of frmCInvoiceMaster)(
-            Sub() TestDb.Click(TestDb.Find(Of Control)(dash, "GunaAdvenceButton12")),
-            Sub(frm)
-                TestDb.ChooseParty(TestDb.Member(Of ctrUsersLookup)(frm, "ctrPartyName"), party)
-                TestDb.Click(TestDb.Member(Of Control)(frm, "btnGetCase"))
-                TestDb.ClickIn(frm, "CtrEditDeleteAdd1", "btnAdd")
-                TestDb.Member(Of Control)(frm, "txtInvoiceName").Text = TestDb.Unique("Bill")
-                TestDb.ClickIn(frm, "CtrSaveCancle1", "btnSave")
-                Dim grid = TestDb.Member(Of DataGridView)(frm, "dgvExecutionMethod")
-                grid.Rows(0).Selected = True
-                ' The fee's line shows its case (its number - year first) under "القضية".
-                TestDb.WhileOpen(Of frmCInvoiceDetail)(
-                    Sub() TestDb.DoubleClickRow(grid, 0),
-                    Sub(detail)
-                        TestDb.Click(TestDb.Find(Of Control)(detail, "btnAddItem"))
-                        Dim lines = TestDb.Find(Of DataGridView)(detail, "dgvLines")
-                        Dim column = lines.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.HeaderText = "القضية")
-                        Assert.StartsWith(serial & " - 2026", CStr(lines.Rows.Cast(Of DataGridViewRow)().Single().Cells(column.Index).FormattedValue))
-                        TestDb.Click(TestDb.Find(Of Control)(detail, "btnOK"))
-                    End Sub)
-            End Sub)
         Assert.Empty(TestDb.ShownMessages)
     End Sub
 

@@ -91,6 +91,12 @@ Public Class WorkScreenTests
             Assert.Contains(title, text)
             Assert.DoesNotContain("«", text)
         End Using
+        ' The debt bond, a sub type of the bonds (type 6), has no Templates\8.doc: it fills no earlier type's template.
+        File.Delete(result)
+        Ctl(Of ctrComboBox)(frm, "cboContractType").SelectedValue = 6L
+        Ctl(Of ctrComboBox)(frm, "cboContractTypeSub").SelectedValue = 8L
+        TestDb.Click(Ctl(Of Control)(frm, "btnOpenTemplate"))
+        Assert.False(File.Exists(result), "the debt bond filled the previous type's template into RSDOC.docx")
         frm.Close()
 
         ' The work search from the work card finds it by its client.
@@ -146,31 +152,6 @@ Public Class WorkScreenTests
             End Sub)
         Assert.False(ContractCls.Sql_Get_Contract_ById(code).Single().intCaseCode.HasValue)
     End Sub
-    <Fact>
-    Public Sub TheDebtBondWhichHasNoTemplateDoesNotFillThePreviousTypesTemplate()
-        Dim frm = OpenNewWork(TestDb.OpenMainWindow())
-        Ctl(Of ctrComboBox)(frm, "cboContractType").SelectedValue = 4L
-        Ctl(Of ctrComboBox)(frm, "cboContractTypeSub").SelectedValue = 1L
-        Dim dir = Application.StartupPath & "\Templates"
-        Directory.CreateDirectory(dir)
-        For Each f In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates"))
-            File.Copy(f, Path.Combine(dir, Path.GetFileName(f)), True)
-        Next
-        Dim result = dir & "\RSDOC.docx"
-        File.Delete(result)
-        TestDb.Click(Ctl(Of Control)(frm, "btnOpenTemplate"))
-        Assert.True(File.Exists(result))
-        File.Delete(result)
-
-        ' The debt bond, a sub type of the bonds (type 6), has no Templates\8.doc.
-        Ctl(Of ctrComboBox)(frm, "cboContractType").SelectedValue = 6L
-        Ctl(Of ctrComboBox)(frm, "cboContractTypeSub").SelectedValue = 8L
-        Assert.Equal(8L, CLng(Ctl(Of ctrComboBox)(frm, "cboContractTypeSub").SelectedValue))
-        TestDb.Click(Ctl(Of Control)(frm, "btnOpenTemplate"))
-
-        Assert.False(File.Exists(result), "the debt bond filled the previous type's template into RSDOC.docx")
-    End Sub
-
     <Fact>
     Public Sub AWorkWithoutItsTypeIsRefusedWithTheProgramsMessage()
         Dim before = ContractCls.Sql_Get_Contract(Nothing, Nothing, Nothing, Nothing, "Search", Nothing, 0).Count
